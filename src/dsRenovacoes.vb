@@ -1,0 +1,6 @@
+Partial Class dsRenovacoes
+    Partial Public Class clientesDataTable
+
+    End Class
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class frmAuto
+    Inherits DevExpress.XtraEditors.XtraForm
+
+End Class

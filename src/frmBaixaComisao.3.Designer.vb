@@ -1,0 +1,4 @@
+Partial Class frmBaixaComisao
+    Inherits DevExpress.XtraEditors.XtraForm
+
+End Class

@@ -1,0 +1,5 @@
+Partial Class frmBaixaComisao
+    Inherits DevExpress.XtraEditors.XtraForm
+
+
+End Class

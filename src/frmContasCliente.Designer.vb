@@ -1,0 +1,341 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmContasCliente
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    'Descartar substituições de formulário para limpar a lista de componentes.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Exigido pelo Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'OBSERVAÇÃO: o procedimento a seguir é exigido pelo Windows Form Designer
+    'Pode ser modificado usando o Windows Form Designer.  
+    'Não o modifique usando o editor de códigos.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmContasCliente))
+        Me.GridControl1 = New DevExpress.XtraGrid.GridControl()
+        Me.ClientescontasBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.DsCliente = New SyteLio.dsCliente()
+        Me.GridView1 = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.colcodbanco = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.colnomebanco = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.RepositoryItemLookUpEdit1 = New DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit()
+        Me.AbancoBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.DsApoio = New SyteLio.dsApoio()
+        Me.colagencia = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.colconta = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.colcodpessoa = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.RepositoryItemLookUpEdit2 = New DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit()
+        Me.ApessoaBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.colcpfcnpj = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.colobs = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.NavBarControl1 = New DevExpress.XtraNavBar.NavBarControl()
+        Me.NavBarGroup1 = New DevExpress.XtraNavBar.NavBarGroup()
+        Me.navSelecionar = New DevExpress.XtraNavBar.NavBarItem()
+        Me.navSair = New DevExpress.XtraNavBar.NavBarItem()
+        CType(Me.GridControl1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.ClientescontasBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DsCliente, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GridView1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.RepositoryItemLookUpEdit1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.AbancoBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DsApoio, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.RepositoryItemLookUpEdit2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.ApessoaBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.NavBarControl1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'GridControl1
+        '
+        Me.GridControl1.DataSource = Me.ClientescontasBindingSource
+        Me.GridControl1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.GridControl1.Location = New System.Drawing.Point(125, 0)
+        Me.GridControl1.MainView = Me.GridView1
+        Me.GridControl1.Name = "GridControl1"
+        Me.GridControl1.RepositoryItems.AddRange(New DevExpress.XtraEditors.Repository.RepositoryItem() {Me.RepositoryItemLookUpEdit1, Me.RepositoryItemLookUpEdit2})
+        Me.GridControl1.Size = New System.Drawing.Size(659, 301)
+        Me.GridControl1.TabIndex = 22
+        Me.GridControl1.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GridView1})
+        '
+        'ClientescontasBindingSource
+        '
+        Me.ClientescontasBindingSource.DataMember = "clientes_contas"
+        Me.ClientescontasBindingSource.DataSource = Me.DsCliente
+        '
+        'DsCliente
+        '
+        Me.DsCliente.DataSetName = "dsCliente"
+        Me.DsCliente.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'GridView1
+        '
+        Me.GridView1.ColumnPanelRowHeight = 35
+        Me.GridView1.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colcodbanco, Me.colnomebanco, Me.colagencia, Me.colconta, Me.colcodpessoa, Me.colcpfcnpj, Me.colobs})
+        Me.GridView1.GridControl = Me.GridControl1
+        Me.GridView1.Name = "GridView1"
+        Me.GridView1.OptionsDetail.EnableMasterViewMode = False
+        Me.GridView1.OptionsView.ShowDetailButtons = False
+        Me.GridView1.OptionsView.ShowGroupPanel = False
+        Me.GridView1.RowHeight = 28
+        '
+        'colcodbanco
+        '
+        Me.colcodbanco.AppearanceCell.Options.UseTextOptions = True
+        Me.colcodbanco.AppearanceCell.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.colcodbanco.AppearanceCell.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.colcodbanco.AppearanceHeader.Options.UseTextOptions = True
+        Me.colcodbanco.AppearanceHeader.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.colcodbanco.AppearanceHeader.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.colcodbanco.Caption = "N° do Banco"
+        Me.colcodbanco.FieldName = "codbanco"
+        Me.colcodbanco.Name = "colcodbanco"
+        Me.colcodbanco.OptionsColumn.AllowEdit = False
+        Me.colcodbanco.OptionsColumn.AllowFocus = False
+        Me.colcodbanco.OptionsFilter.AllowAutoFilter = False
+        Me.colcodbanco.OptionsFilter.AllowFilter = False
+        Me.colcodbanco.Visible = True
+        Me.colcodbanco.VisibleIndex = 0
+        Me.colcodbanco.Width = 43
+        '
+        'colnomebanco
+        '
+        Me.colnomebanco.AppearanceCell.Options.UseTextOptions = True
+        Me.colnomebanco.AppearanceCell.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.colnomebanco.AppearanceHeader.Options.UseTextOptions = True
+        Me.colnomebanco.AppearanceHeader.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.colnomebanco.Caption = "Banco"
+        Me.colnomebanco.ColumnEdit = Me.RepositoryItemLookUpEdit1
+        Me.colnomebanco.FieldName = "codbanco"
+        Me.colnomebanco.Name = "colnomebanco"
+        Me.colnomebanco.OptionsColumn.AllowEdit = False
+        Me.colnomebanco.OptionsColumn.AllowFocus = False
+        Me.colnomebanco.OptionsFilter.AllowAutoFilter = False
+        Me.colnomebanco.OptionsFilter.AllowFilter = False
+        Me.colnomebanco.Visible = True
+        Me.colnomebanco.VisibleIndex = 1
+        Me.colnomebanco.Width = 116
+        '
+        'RepositoryItemLookUpEdit1
+        '
+        Me.RepositoryItemLookUpEdit1.AutoHeight = False
+        Me.RepositoryItemLookUpEdit1.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
+        Me.RepositoryItemLookUpEdit1.Columns.AddRange(New DevExpress.XtraEditors.Controls.LookUpColumnInfo() {New DevExpress.XtraEditors.Controls.LookUpColumnInfo("descricao", "Banco", 55, DevExpress.Utils.FormatType.None, "", True, DevExpress.Utils.HorzAlignment.[Default], DevExpress.Data.ColumnSortOrder.None, DevExpress.Utils.DefaultBoolean.[Default])})
+        Me.RepositoryItemLookUpEdit1.DataSource = Me.AbancoBindingSource
+        Me.RepositoryItemLookUpEdit1.DisplayMember = "descricao"
+        Me.RepositoryItemLookUpEdit1.Name = "RepositoryItemLookUpEdit1"
+        Me.RepositoryItemLookUpEdit1.ValueMember = "codigo"
+        '
+        'AbancoBindingSource
+        '
+        Me.AbancoBindingSource.DataMember = "a_banco"
+        Me.AbancoBindingSource.DataSource = Me.DsApoio
+        '
+        'DsApoio
+        '
+        Me.DsApoio.DataSetName = "dsApoio"
+        Me.DsApoio.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'colagencia
+        '
+        Me.colagencia.AppearanceCell.Options.UseTextOptions = True
+        Me.colagencia.AppearanceCell.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.colagencia.AppearanceCell.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.colagencia.AppearanceHeader.Options.UseTextOptions = True
+        Me.colagencia.AppearanceHeader.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.colagencia.AppearanceHeader.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.colagencia.Caption = "Agência"
+        Me.colagencia.FieldName = "agencia"
+        Me.colagencia.Name = "colagencia"
+        Me.colagencia.OptionsColumn.AllowEdit = False
+        Me.colagencia.OptionsColumn.AllowFocus = False
+        Me.colagencia.OptionsFilter.AllowAutoFilter = False
+        Me.colagencia.OptionsFilter.AllowFilter = False
+        Me.colagencia.Visible = True
+        Me.colagencia.VisibleIndex = 2
+        Me.colagencia.Width = 56
+        '
+        'colconta
+        '
+        Me.colconta.AppearanceCell.Options.UseTextOptions = True
+        Me.colconta.AppearanceCell.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.colconta.AppearanceCell.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.colconta.AppearanceHeader.Options.UseTextOptions = True
+        Me.colconta.AppearanceHeader.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.colconta.AppearanceHeader.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.colconta.Caption = "Conta"
+        Me.colconta.FieldName = "conta"
+        Me.colconta.Name = "colconta"
+        Me.colconta.OptionsColumn.AllowEdit = False
+        Me.colconta.OptionsColumn.AllowFocus = False
+        Me.colconta.OptionsFilter.AllowAutoFilter = False
+        Me.colconta.OptionsFilter.AllowFilter = False
+        Me.colconta.Visible = True
+        Me.colconta.VisibleIndex = 3
+        Me.colconta.Width = 90
+        '
+        'colcodpessoa
+        '
+        Me.colcodpessoa.AppearanceCell.Options.UseTextOptions = True
+        Me.colcodpessoa.AppearanceCell.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.colcodpessoa.AppearanceHeader.Options.UseTextOptions = True
+        Me.colcodpessoa.AppearanceHeader.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.colcodpessoa.Caption = "Pessoa"
+        Me.colcodpessoa.ColumnEdit = Me.RepositoryItemLookUpEdit2
+        Me.colcodpessoa.FieldName = "codpessoa"
+        Me.colcodpessoa.Name = "colcodpessoa"
+        Me.colcodpessoa.OptionsColumn.AllowEdit = False
+        Me.colcodpessoa.OptionsColumn.AllowFocus = False
+        Me.colcodpessoa.OptionsFilter.AllowAutoFilter = False
+        Me.colcodpessoa.OptionsFilter.AllowFilter = False
+        Me.colcodpessoa.Visible = True
+        Me.colcodpessoa.VisibleIndex = 4
+        Me.colcodpessoa.Width = 59
+        '
+        'RepositoryItemLookUpEdit2
+        '
+        Me.RepositoryItemLookUpEdit2.AutoHeight = False
+        Me.RepositoryItemLookUpEdit2.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
+        Me.RepositoryItemLookUpEdit2.Columns.AddRange(New DevExpress.XtraEditors.Controls.LookUpColumnInfo() {New DevExpress.XtraEditors.Controls.LookUpColumnInfo("descricao", "Pessoa", 55, DevExpress.Utils.FormatType.None, "", True, DevExpress.Utils.HorzAlignment.[Default], DevExpress.Data.ColumnSortOrder.None, DevExpress.Utils.DefaultBoolean.[Default])})
+        Me.RepositoryItemLookUpEdit2.DataSource = Me.ApessoaBindingSource
+        Me.RepositoryItemLookUpEdit2.DisplayMember = "descricao"
+        Me.RepositoryItemLookUpEdit2.Name = "RepositoryItemLookUpEdit2"
+        Me.RepositoryItemLookUpEdit2.ValueMember = "codigo"
+        '
+        'ApessoaBindingSource
+        '
+        Me.ApessoaBindingSource.DataMember = "a_pessoa"
+        Me.ApessoaBindingSource.DataSource = Me.DsCliente
+        '
+        'colcpfcnpj
+        '
+        Me.colcpfcnpj.AppearanceCell.Options.UseTextOptions = True
+        Me.colcpfcnpj.AppearanceCell.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.colcpfcnpj.AppearanceCell.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.colcpfcnpj.AppearanceHeader.Options.UseTextOptions = True
+        Me.colcpfcnpj.AppearanceHeader.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.colcpfcnpj.AppearanceHeader.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.colcpfcnpj.Caption = "CPF/CNPJ"
+        Me.colcpfcnpj.FieldName = "cpfcnpj"
+        Me.colcpfcnpj.Name = "colcpfcnpj"
+        Me.colcpfcnpj.OptionsColumn.AllowEdit = False
+        Me.colcpfcnpj.OptionsColumn.AllowFocus = False
+        Me.colcpfcnpj.OptionsFilter.AllowAutoFilter = False
+        Me.colcpfcnpj.OptionsFilter.AllowFilter = False
+        Me.colcpfcnpj.Visible = True
+        Me.colcpfcnpj.VisibleIndex = 5
+        Me.colcpfcnpj.Width = 115
+        '
+        'colobs
+        '
+        Me.colobs.AppearanceCell.Options.UseTextOptions = True
+        Me.colobs.AppearanceCell.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.colobs.AppearanceHeader.Options.UseTextOptions = True
+        Me.colobs.AppearanceHeader.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.colobs.Caption = "Observações"
+        Me.colobs.FieldName = "obs"
+        Me.colobs.Name = "colobs"
+        Me.colobs.OptionsColumn.AllowEdit = False
+        Me.colobs.OptionsColumn.AllowFocus = False
+        Me.colobs.OptionsFilter.AllowAutoFilter = False
+        Me.colobs.OptionsFilter.AllowFilter = False
+        Me.colobs.Visible = True
+        Me.colobs.VisibleIndex = 6
+        Me.colobs.Width = 162
+        '
+        'NavBarControl1
+        '
+        Me.NavBarControl1.ActiveGroup = Me.NavBarGroup1
+        Me.NavBarControl1.Dock = System.Windows.Forms.DockStyle.Left
+        Me.NavBarControl1.Groups.AddRange(New DevExpress.XtraNavBar.NavBarGroup() {Me.NavBarGroup1})
+        Me.NavBarControl1.Items.AddRange(New DevExpress.XtraNavBar.NavBarItem() {Me.navSair, Me.navSelecionar})
+        Me.NavBarControl1.Location = New System.Drawing.Point(0, 0)
+        Me.NavBarControl1.Name = "NavBarControl1"
+        Me.NavBarControl1.OptionsNavPane.ExpandedWidth = 125
+        Me.NavBarControl1.Size = New System.Drawing.Size(125, 301)
+        Me.NavBarControl1.TabIndex = 23
+        Me.NavBarControl1.Text = "NavBarControl1"
+        Me.NavBarControl1.View = New DevExpress.XtraNavBar.ViewInfo.StandardSkinNavigationPaneViewInfoRegistrator("Office 2013 Light Gray")
+        '
+        'NavBarGroup1
+        '
+        Me.NavBarGroup1.Appearance.Options.UseTextOptions = True
+        Me.NavBarGroup1.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.NavBarGroup1.Caption = "Principal"
+        Me.NavBarGroup1.Expanded = True
+        Me.NavBarGroup1.ItemLinks.AddRange(New DevExpress.XtraNavBar.NavBarItemLink() {New DevExpress.XtraNavBar.NavBarItemLink(Me.navSelecionar), New DevExpress.XtraNavBar.NavBarItemLink(Me.navSair)})
+        Me.NavBarGroup1.Name = "NavBarGroup1"
+        '
+        'navSelecionar
+        '
+        Me.navSelecionar.Appearance.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.navSelecionar.Appearance.ForeColor = System.Drawing.Color.Navy
+        Me.navSelecionar.Appearance.Options.UseFont = True
+        Me.navSelecionar.Appearance.Options.UseForeColor = True
+        Me.navSelecionar.Appearance.Options.UseTextOptions = True
+        Me.navSelecionar.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.navSelecionar.Caption = "Selecionar"
+        Me.navSelecionar.ImageOptions.SvgImage = CType(resources.GetObject("navSelecionar.ImageOptions.SvgImage"), DevExpress.Utils.Svg.SvgImage)
+        Me.navSelecionar.Name = "navSelecionar"
+        '
+        'navSair
+        '
+        Me.navSair.Appearance.Options.UseTextOptions = True
+        Me.navSair.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.navSair.Caption = "Sair"
+        Me.navSair.ImageOptions.SvgImage = CType(resources.GetObject("navSair.ImageOptions.SvgImage"), DevExpress.Utils.Svg.SvgImage)
+        Me.navSair.Name = "navSair"
+        '
+        'frmContasCliente
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(784, 301)
+        Me.Controls.Add(Me.GridControl1)
+        Me.Controls.Add(Me.NavBarControl1)
+        Me.IconOptions.ShowIcon = False
+        Me.Name = "frmContasCliente"
+        Me.ShowInTaskbar = False
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Contas do Cliente"
+        CType(Me.GridControl1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ClientescontasBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DsCliente, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GridView1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.RepositoryItemLookUpEdit1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.AbancoBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DsApoio, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.RepositoryItemLookUpEdit2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ApessoaBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NavBarControl1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents GridControl1 As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridView1 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents NavBarControl1 As DevExpress.XtraNavBar.NavBarControl
+    Friend WithEvents NavBarGroup1 As DevExpress.XtraNavBar.NavBarGroup
+    Friend WithEvents navSelecionar As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents navSair As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents DsCliente As SyteLio.dsCliente
+    Friend WithEvents ClientescontasBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents colcodbanco As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colnomebanco As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colagencia As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colconta As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colcodpessoa As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colcpfcnpj As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colobs As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents RepositoryItemLookUpEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit
+    Friend WithEvents RepositoryItemLookUpEdit2 As DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit
+    Friend WithEvents DsApoio As SyteLio.dsApoio
+    Friend WithEvents AbancoBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents ApessoaBindingSource As System.Windows.Forms.BindingSource
+End Class

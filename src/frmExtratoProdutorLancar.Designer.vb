@@ -1,0 +1,284 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmExtratoProdutorLancar
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    'Descartar substituições de formulário para limpar a lista de componentes.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Exigido pelo Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'OBSERVAÇÃO: o procedimento a seguir é exigido pelo Windows Form Designer
+    'Pode ser modificado usando o Windows Form Designer.  
+    'Não o modifique usando o editor de códigos.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmExtratoProdutorLancar))
+        Dim EditorButtonImageOptions1 As DevExpress.XtraEditors.Controls.EditorButtonImageOptions = New DevExpress.XtraEditors.Controls.EditorButtonImageOptions()
+        Dim SerializableAppearanceObject1 As DevExpress.Utils.SerializableAppearanceObject = New DevExpress.Utils.SerializableAppearanceObject()
+        Dim SerializableAppearanceObject2 As DevExpress.Utils.SerializableAppearanceObject = New DevExpress.Utils.SerializableAppearanceObject()
+        Dim SerializableAppearanceObject3 As DevExpress.Utils.SerializableAppearanceObject = New DevExpress.Utils.SerializableAppearanceObject()
+        Dim SerializableAppearanceObject4 As DevExpress.Utils.SerializableAppearanceObject = New DevExpress.Utils.SerializableAppearanceObject()
+        Me.PanelControl2 = New DevExpress.XtraEditors.PanelControl()
+        Me.cmdCancela = New DevExpress.XtraEditors.SimpleButton()
+        Me.cmdConfirma = New DevExpress.XtraEditors.SimpleButton()
+        Me.GroupControl3 = New DevExpress.XtraEditors.GroupControl()
+        Me.lookProdutor = New DevExpress.XtraEditors.LookUpEdit()
+        Me.ProdutoresBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.DsCadastros = New SyteLio.dsCadastros()
+        Me.GroupControl5 = New DevExpress.XtraEditors.GroupControl()
+        Me.calValor = New DevExpress.XtraEditors.CalcEdit()
+        Me.GroupControl6 = New DevExpress.XtraEditors.GroupControl()
+        Me.txtDescricao = New DevExpress.XtraEditors.TextEdit()
+        Me.GroupControl1 = New DevExpress.XtraEditors.GroupControl()
+        Me.RadioGroup1 = New DevExpress.XtraEditors.RadioGroup()
+        Me.PanelControl1 = New DevExpress.XtraEditors.PanelControl()
+        CType(Me.PanelControl2, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.PanelControl2.SuspendLayout()
+        CType(Me.GroupControl3, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupControl3.SuspendLayout()
+        CType(Me.lookProdutor.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.ProdutoresBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DsCadastros, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GroupControl5, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupControl5.SuspendLayout()
+        CType(Me.calValor.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GroupControl6, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupControl6.SuspendLayout()
+        CType(Me.txtDescricao.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GroupControl1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupControl1.SuspendLayout()
+        CType(Me.RadioGroup1.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PanelControl1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.PanelControl1.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'PanelControl2
+        '
+        Me.PanelControl2.Controls.Add(Me.cmdCancela)
+        Me.PanelControl2.Controls.Add(Me.cmdConfirma)
+        Me.PanelControl2.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.PanelControl2.Location = New System.Drawing.Point(0, 110)
+        Me.PanelControl2.Name = "PanelControl2"
+        Me.PanelControl2.Size = New System.Drawing.Size(591, 69)
+        Me.PanelControl2.TabIndex = 9
+        '
+        'cmdCancela
+        '
+        Me.cmdCancela.Dock = System.Windows.Forms.DockStyle.Right
+        Me.cmdCancela.ImageOptions.Location = DevExpress.XtraEditors.ImageLocation.MiddleCenter
+        Me.cmdCancela.ImageOptions.SvgImage = CType(resources.GetObject("cmdCancela.ImageOptions.SvgImage"), DevExpress.Utils.Svg.SvgImage)
+        Me.cmdCancela.Location = New System.Drawing.Point(524, 2)
+        Me.cmdCancela.Name = "cmdCancela"
+        Me.cmdCancela.Size = New System.Drawing.Size(65, 65)
+        Me.cmdCancela.TabIndex = 11
+        Me.cmdCancela.Text = "Cancela"
+        '
+        'cmdConfirma
+        '
+        Me.cmdConfirma.Dock = System.Windows.Forms.DockStyle.Left
+        Me.cmdConfirma.ImageOptions.Location = DevExpress.XtraEditors.ImageLocation.MiddleCenter
+        Me.cmdConfirma.ImageOptions.SvgImage = CType(resources.GetObject("cmdConfirma.ImageOptions.SvgImage"), DevExpress.Utils.Svg.SvgImage)
+        Me.cmdConfirma.Location = New System.Drawing.Point(2, 2)
+        Me.cmdConfirma.Name = "cmdConfirma"
+        Me.cmdConfirma.Size = New System.Drawing.Size(65, 65)
+        Me.cmdConfirma.TabIndex = 10
+        Me.cmdConfirma.Text = "Confirma"
+        '
+        'GroupControl3
+        '
+        Me.GroupControl3.AppearanceCaption.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GroupControl3.AppearanceCaption.ForeColor = System.Drawing.Color.Navy
+        Me.GroupControl3.AppearanceCaption.Options.UseFont = True
+        Me.GroupControl3.AppearanceCaption.Options.UseForeColor = True
+        Me.GroupControl3.Controls.Add(Me.lookProdutor)
+        Me.GroupControl3.Dock = System.Windows.Forms.DockStyle.Left
+        Me.GroupControl3.Location = New System.Drawing.Point(2, 2)
+        Me.GroupControl3.Name = "GroupControl3"
+        Me.GroupControl3.Size = New System.Drawing.Size(239, 52)
+        Me.GroupControl3.TabIndex = 3
+        Me.GroupControl3.Text = "Produtor"
+        '
+        'lookProdutor
+        '
+        Me.lookProdutor.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.lookProdutor.EnterMoveNextControl = True
+        Me.lookProdutor.Location = New System.Drawing.Point(2, 22)
+        Me.lookProdutor.Name = "lookProdutor"
+        Me.lookProdutor.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lookProdutor.Properties.Appearance.Options.UseFont = True
+        Me.lookProdutor.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
+        Me.lookProdutor.Properties.Columns.AddRange(New DevExpress.XtraEditors.Controls.LookUpColumnInfo() {New DevExpress.XtraEditors.Controls.LookUpColumnInfo("nome", "Produtor", 75, DevExpress.Utils.FormatType.None, "", True, DevExpress.Utils.HorzAlignment.Near, DevExpress.Data.ColumnSortOrder.None, DevExpress.Utils.DefaultBoolean.[Default])})
+        Me.lookProdutor.Properties.DataSource = Me.ProdutoresBindingSource
+        Me.lookProdutor.Properties.DisplayMember = "nome"
+        Me.lookProdutor.Properties.NullText = ""
+        Me.lookProdutor.Properties.ValueMember = "codprod"
+        Me.lookProdutor.Size = New System.Drawing.Size(235, 28)
+        Me.lookProdutor.TabIndex = 4
+        '
+        'ProdutoresBindingSource
+        '
+        Me.ProdutoresBindingSource.DataMember = "produtores"
+        Me.ProdutoresBindingSource.DataSource = Me.DsCadastros
+        '
+        'DsCadastros
+        '
+        Me.DsCadastros.DataSetName = "dsCadastros"
+        Me.DsCadastros.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'GroupControl5
+        '
+        Me.GroupControl5.AppearanceCaption.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GroupControl5.AppearanceCaption.ForeColor = System.Drawing.Color.Navy
+        Me.GroupControl5.AppearanceCaption.Options.UseFont = True
+        Me.GroupControl5.AppearanceCaption.Options.UseForeColor = True
+        Me.GroupControl5.Controls.Add(Me.calValor)
+        Me.GroupControl5.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.GroupControl5.Location = New System.Drawing.Point(410, 2)
+        Me.GroupControl5.Name = "GroupControl5"
+        Me.GroupControl5.Size = New System.Drawing.Size(179, 52)
+        Me.GroupControl5.TabIndex = 7
+        Me.GroupControl5.Text = "Valor"
+        '
+        'calValor
+        '
+        Me.calValor.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.calValor.EditValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.calValor.EnterMoveNextControl = True
+        Me.calValor.Location = New System.Drawing.Point(2, 22)
+        Me.calValor.Name = "calValor"
+        Me.calValor.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.calValor.Properties.Appearance.Options.UseFont = True
+        Me.calValor.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo, "", -1, True, False, False, EditorButtonImageOptions1, New DevExpress.Utils.KeyShortcut(System.Windows.Forms.Keys.None), SerializableAppearanceObject1, SerializableAppearanceObject2, SerializableAppearanceObject3, SerializableAppearanceObject4, "", Nothing, Nothing, DevExpress.Utils.ToolTipAnchor.[Default])})
+        Me.calValor.Properties.DisplayFormat.FormatString = "n2"
+        Me.calValor.Properties.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.calValor.Properties.EditFormat.FormatString = "n2"
+        Me.calValor.Properties.EditFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.calValor.Properties.Mask.EditMask = "n2"
+        Me.calValor.Size = New System.Drawing.Size(175, 28)
+        Me.calValor.TabIndex = 8
+        '
+        'GroupControl6
+        '
+        Me.GroupControl6.AppearanceCaption.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GroupControl6.AppearanceCaption.ForeColor = System.Drawing.Color.Navy
+        Me.GroupControl6.AppearanceCaption.Options.UseFont = True
+        Me.GroupControl6.AppearanceCaption.Options.UseForeColor = True
+        Me.GroupControl6.Controls.Add(Me.txtDescricao)
+        Me.GroupControl6.Dock = System.Windows.Forms.DockStyle.Top
+        Me.GroupControl6.Location = New System.Drawing.Point(0, 0)
+        Me.GroupControl6.Name = "GroupControl6"
+        Me.GroupControl6.Size = New System.Drawing.Size(591, 53)
+        Me.GroupControl6.TabIndex = 0
+        Me.GroupControl6.Text = "Descrição do Lançamento"
+        '
+        'txtDescricao
+        '
+        Me.txtDescricao.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.txtDescricao.EditValue = ""
+        Me.txtDescricao.EnterMoveNextControl = True
+        Me.txtDescricao.Location = New System.Drawing.Point(2, 22)
+        Me.txtDescricao.Name = "txtDescricao"
+        Me.txtDescricao.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtDescricao.Properties.Appearance.Options.UseFont = True
+        Me.txtDescricao.Properties.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
+        Me.txtDescricao.Properties.MaxLength = 60
+        Me.txtDescricao.Size = New System.Drawing.Size(587, 28)
+        Me.txtDescricao.TabIndex = 1
+        '
+        'GroupControl1
+        '
+        Me.GroupControl1.AppearanceCaption.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GroupControl1.AppearanceCaption.ForeColor = System.Drawing.Color.Navy
+        Me.GroupControl1.AppearanceCaption.Options.UseFont = True
+        Me.GroupControl1.AppearanceCaption.Options.UseForeColor = True
+        Me.GroupControl1.Controls.Add(Me.RadioGroup1)
+        Me.GroupControl1.Dock = System.Windows.Forms.DockStyle.Left
+        Me.GroupControl1.Location = New System.Drawing.Point(241, 2)
+        Me.GroupControl1.Name = "GroupControl1"
+        Me.GroupControl1.Size = New System.Drawing.Size(169, 52)
+        Me.GroupControl1.TabIndex = 5
+        Me.GroupControl1.Text = "Tipo"
+        '
+        'RadioGroup1
+        '
+        Me.RadioGroup1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.RadioGroup1.EnterMoveNextControl = True
+        Me.RadioGroup1.Location = New System.Drawing.Point(2, 22)
+        Me.RadioGroup1.Name = "RadioGroup1"
+        Me.RadioGroup1.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.RadioGroup1.Properties.Appearance.Options.UseFont = True
+        Me.RadioGroup1.Properties.Items.AddRange(New DevExpress.XtraEditors.Controls.RadioGroupItem() {New DevExpress.XtraEditors.Controls.RadioGroupItem("C", "Crédito"), New DevExpress.XtraEditors.Controls.RadioGroupItem("D", "Débito")})
+        Me.RadioGroup1.Size = New System.Drawing.Size(165, 28)
+        Me.RadioGroup1.TabIndex = 6
+        '
+        'PanelControl1
+        '
+        Me.PanelControl1.Controls.Add(Me.GroupControl5)
+        Me.PanelControl1.Controls.Add(Me.GroupControl1)
+        Me.PanelControl1.Controls.Add(Me.GroupControl3)
+        Me.PanelControl1.Dock = System.Windows.Forms.DockStyle.Top
+        Me.PanelControl1.Location = New System.Drawing.Point(0, 53)
+        Me.PanelControl1.Name = "PanelControl1"
+        Me.PanelControl1.Size = New System.Drawing.Size(591, 56)
+        Me.PanelControl1.TabIndex = 2
+        '
+        'frmExtratoProdutorLancar
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(591, 179)
+        Me.Controls.Add(Me.PanelControl1)
+        Me.Controls.Add(Me.GroupControl6)
+        Me.Controls.Add(Me.PanelControl2)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
+        Me.IconOptions.ShowIcon = False
+        Me.MaximizeBox = False
+        Me.MinimizeBox = False
+        Me.Name = "frmExtratoProdutorLancar"
+        Me.ShowInTaskbar = False
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Lançamento Extrato do Produtor"
+        CType(Me.PanelControl2, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.PanelControl2.ResumeLayout(False)
+        CType(Me.GroupControl3, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupControl3.ResumeLayout(False)
+        CType(Me.lookProdutor.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ProdutoresBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DsCadastros, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GroupControl5, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupControl5.ResumeLayout(False)
+        CType(Me.calValor.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GroupControl6, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupControl6.ResumeLayout(False)
+        CType(Me.txtDescricao.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GroupControl1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupControl1.ResumeLayout(False)
+        CType(Me.RadioGroup1.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PanelControl1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.PanelControl1.ResumeLayout(False)
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents PanelControl2 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents cmdCancela As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdConfirma As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GroupControl3 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents lookProdutor As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GroupControl5 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents calValor As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents GroupControl6 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents txtDescricao As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GroupControl1 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents RadioGroup1 As DevExpress.XtraEditors.RadioGroup
+    Friend WithEvents PanelControl1 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents DsCadastros As dsCadastros
+    Friend WithEvents ProdutoresBindingSource As System.Windows.Forms.BindingSource
+End Class

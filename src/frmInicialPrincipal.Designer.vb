@@ -1,0 +1,57 @@
+Partial Class frmInicial
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents lblConexao As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblUsuario As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents panelClientes As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents GalleryControlGallery1 As DevExpress.XtraBars.Ribbon.Gallery.GalleryControlGallery
+    Friend WithEvents GridControl1 As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridView1 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents DsCliente As SyteLio.dsCliente
+    Friend WithEvents ClientesBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents colnome As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents fraBuscaCliente As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents CheckedComboBoxEdit1 As DevExpress.XtraEditors.CheckedComboBoxEdit
+    Friend WithEvents fraTipoCliente As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents ButtonEdit1 As DevExpress.XtraEditors.ButtonEdit
+    Friend WithEvents lblVersao As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GridColumn1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents RepositoryItemLookUpEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit
+    Friend WithEvents AtipoclienteBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents parametrosBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents DsLocal As SyteLio.dsLocal
+    Friend WithEvents RepositoryItemMemoEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemMemoEdit
+    Friend WithEvents SchedulerControl1 As DevExpress.XtraScheduler.SchedulerControl
+    Friend WithEvents DsAgenda As SyteLio.dsAgenda
+    Friend WithEvents AppointmentsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents UsuariosBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents DateNavigator1 As DevExpress.XtraScheduler.DateNavigator
+    Friend WithEvents PanelControl5 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents cmdAgendaMes As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdAgendaSemana As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdAgendaDia As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents lblUsuarioAgenda As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents PanelControl6 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents cmdExcluirLayout As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdSalvarLayout As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SimpleButton35 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SimpleButton57 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents frameBackup As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents frameChamados As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GridColumn2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents RepositoryItemLookUpEdit2 As DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit
+    Friend WithEvents AstatusclienteBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents cmdOpcoesAgenda As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GridColumn3 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents cmdAtualizarAgenda As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SimpleButton4 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents TimerChamados As System.Windows.Forms.Timer
+    Private WithEvents SchedulerStorage1 As DevExpress.XtraScheduler.SchedulerStorage
+    Friend WithEvents PanelControl10 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents panelLogo As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents PictureEdit2 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents PanelControl11 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents ribGeral As DevExpress.XtraBars.Ribbon.RibbonControl
+    Friend WithEvents ribPersonalizado As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents RibbonPageGroup1 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+End Class

@@ -1,0 +1,238 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmMailSelecionarTexto
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    'Descartar substituições de formulário para limpar a lista de componentes.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Exigido pelo Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'OBSERVAÇÃO: o procedimento a seguir é exigido pelo Windows Form Designer
+    'Pode ser modificado usando o Windows Form Designer.  
+    'Não o modifique usando o editor de códigos.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Dim FormatRule1 As DevExpress.XtraGrid.GridFormatRule = New DevExpress.XtraGrid.GridFormatRule()
+        Dim FormatConditionRuleValue1 As DevExpress.XtraEditors.FormatConditionRuleValue = New DevExpress.XtraEditors.FormatConditionRuleValue()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmMailSelecionarTexto))
+        Me.GridControl1 = New DevExpress.XtraGrid.GridControl()
+        Me.MailtextoselecionaBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.DsMail = New SyteLio.dsMail()
+        Me.GridView1 = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.coluna_tipo = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn1 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.RepositoryItemMemoEdit1 = New DevExpress.XtraEditors.Repository.RepositoryItemMemoEdit()
+        Me.colnome_cliente = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.NavBarControl1 = New DevExpress.XtraNavBar.NavBarControl()
+        Me.NavBarGroup1 = New DevExpress.XtraNavBar.NavBarGroup()
+        Me.navSelecionar = New DevExpress.XtraNavBar.NavBarItem()
+        Me.navSair = New DevExpress.XtraNavBar.NavBarItem()
+        CType(Me.GridControl1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.MailtextoselecionaBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DsMail, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GridView1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.RepositoryItemMemoEdit1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.NavBarControl1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'GridControl1
+        '
+        Me.GridControl1.DataSource = Me.MailtextoselecionaBindingSource
+        Me.GridControl1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.GridControl1.Location = New System.Drawing.Point(125, 0)
+        Me.GridControl1.MainView = Me.GridView1
+        Me.GridControl1.Name = "GridControl1"
+        Me.GridControl1.RepositoryItems.AddRange(New DevExpress.XtraEditors.Repository.RepositoryItem() {Me.RepositoryItemMemoEdit1})
+        Me.GridControl1.Size = New System.Drawing.Size(740, 662)
+        Me.GridControl1.TabIndex = 36
+        Me.GridControl1.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GridView1})
+        '
+        'MailtextoselecionaBindingSource
+        '
+        Me.MailtextoselecionaBindingSource.DataMember = "mail_texto_seleciona"
+        Me.MailtextoselecionaBindingSource.DataSource = Me.DsMail
+        '
+        'DsMail
+        '
+        Me.DsMail.DataSetName = "dsMail"
+        Me.DsMail.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'GridView1
+        '
+        Me.GridView1.Appearance.GroupRow.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GridView1.Appearance.GroupRow.ForeColor = System.Drawing.Color.Navy
+        Me.GridView1.Appearance.GroupRow.Options.UseFont = True
+        Me.GridView1.Appearance.GroupRow.Options.UseForeColor = True
+        Me.GridView1.AppearancePrint.EvenRow.BackColor = System.Drawing.Color.White
+        Me.GridView1.AppearancePrint.EvenRow.Options.UseBackColor = True
+        Me.GridView1.AppearancePrint.EvenRow.Options.UseTextOptions = True
+        Me.GridView1.AppearancePrint.EvenRow.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.GridView1.AppearancePrint.HeaderPanel.Options.UseTextOptions = True
+        Me.GridView1.AppearancePrint.HeaderPanel.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.GridView1.ColumnPanelRowHeight = 35
+        Me.GridView1.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.coluna_tipo, Me.GridColumn1, Me.colnome_cliente})
+        FormatRule1.Name = "Format0"
+        FormatConditionRuleValue1.Appearance.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        FormatConditionRuleValue1.Appearance.ForeColor = System.Drawing.Color.White
+        FormatConditionRuleValue1.Appearance.Options.HighPriority = True
+        FormatConditionRuleValue1.Appearance.Options.UseBackColor = True
+        FormatConditionRuleValue1.Appearance.Options.UseForeColor = True
+        FormatConditionRuleValue1.Condition = DevExpress.XtraEditors.FormatCondition.Equal
+        FormatConditionRuleValue1.Value1 = False
+        FormatRule1.Rule = FormatConditionRuleValue1
+        Me.GridView1.FormatRules.Add(FormatRule1)
+        Me.GridView1.GridControl = Me.GridControl1
+        Me.GridView1.GroupRowHeight = 28
+        Me.GridView1.Name = "GridView1"
+        Me.GridView1.OptionsCustomization.AllowRowSizing = True
+        Me.GridView1.OptionsPrint.EnableAppearanceEvenRow = True
+        Me.GridView1.OptionsView.ShowGroupPanel = False
+        Me.GridView1.RowHeight = 25
+        '
+        'coluna_tipo
+        '
+        Me.coluna_tipo.AppearanceCell.Options.UseTextOptions = True
+        Me.coluna_tipo.AppearanceCell.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.coluna_tipo.AppearanceCell.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.coluna_tipo.AppearanceHeader.Options.UseTextOptions = True
+        Me.coluna_tipo.AppearanceHeader.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.coluna_tipo.AppearanceHeader.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.coluna_tipo.Caption = "Tipo"
+        Me.coluna_tipo.FieldName = "tipo_descricao"
+        Me.coluna_tipo.Name = "coluna_tipo"
+        Me.coluna_tipo.OptionsColumn.AllowEdit = False
+        Me.coluna_tipo.OptionsColumn.AllowFocus = False
+        Me.coluna_tipo.OptionsFilter.FilterPopupMode = DevExpress.XtraGrid.Columns.FilterPopupMode.CheckedList
+        Me.coluna_tipo.Visible = True
+        Me.coluna_tipo.VisibleIndex = 0
+        Me.coluna_tipo.Width = 218
+        '
+        'GridColumn1
+        '
+        Me.GridColumn1.AppearanceCell.Options.UseTextOptions = True
+        Me.GridColumn1.AppearanceCell.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.GridColumn1.AppearanceCell.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.GridColumn1.AppearanceHeader.Options.UseTextOptions = True
+        Me.GridColumn1.AppearanceHeader.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.GridColumn1.AppearanceHeader.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.GridColumn1.Caption = "Assunto"
+        Me.GridColumn1.ColumnEdit = Me.RepositoryItemMemoEdit1
+        Me.GridColumn1.FieldName = "assunto"
+        Me.GridColumn1.Name = "GridColumn1"
+        Me.GridColumn1.OptionsColumn.AllowEdit = False
+        Me.GridColumn1.OptionsColumn.AllowFocus = False
+        Me.GridColumn1.Visible = True
+        Me.GridColumn1.VisibleIndex = 1
+        Me.GridColumn1.Width = 255
+        '
+        'RepositoryItemMemoEdit1
+        '
+        Me.RepositoryItemMemoEdit1.Appearance.Options.UseTextOptions = True
+        Me.RepositoryItemMemoEdit1.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.RepositoryItemMemoEdit1.Name = "RepositoryItemMemoEdit1"
+        '
+        'colnome_cliente
+        '
+        Me.colnome_cliente.AppearanceCell.Options.UseTextOptions = True
+        Me.colnome_cliente.AppearanceCell.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.colnome_cliente.AppearanceCell.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.colnome_cliente.AppearanceHeader.Options.UseTextOptions = True
+        Me.colnome_cliente.AppearanceHeader.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.colnome_cliente.AppearanceHeader.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.colnome_cliente.Caption = "Título"
+        Me.colnome_cliente.ColumnEdit = Me.RepositoryItemMemoEdit1
+        Me.colnome_cliente.FieldName = "titulo"
+        Me.colnome_cliente.Name = "colnome_cliente"
+        Me.colnome_cliente.OptionsColumn.AllowEdit = False
+        Me.colnome_cliente.OptionsColumn.AllowFocus = False
+        Me.colnome_cliente.OptionsFilter.FilterPopupMode = DevExpress.XtraGrid.Columns.FilterPopupMode.CheckedList
+        Me.colnome_cliente.Visible = True
+        Me.colnome_cliente.VisibleIndex = 2
+        Me.colnome_cliente.Width = 268
+        '
+        'NavBarControl1
+        '
+        Me.NavBarControl1.ActiveGroup = Me.NavBarGroup1
+        Me.NavBarControl1.Dock = System.Windows.Forms.DockStyle.Left
+        Me.NavBarControl1.Groups.AddRange(New DevExpress.XtraNavBar.NavBarGroup() {Me.NavBarGroup1})
+        Me.NavBarControl1.Items.AddRange(New DevExpress.XtraNavBar.NavBarItem() {Me.navSair, Me.navSelecionar})
+        Me.NavBarControl1.Location = New System.Drawing.Point(0, 0)
+        Me.NavBarControl1.Name = "NavBarControl1"
+        Me.NavBarControl1.OptionsNavPane.ExpandedWidth = 125
+        Me.NavBarControl1.Size = New System.Drawing.Size(125, 662)
+        Me.NavBarControl1.TabIndex = 35
+        Me.NavBarControl1.Text = "NavBarControl1"
+        Me.NavBarControl1.View = New DevExpress.XtraNavBar.ViewInfo.StandardSkinNavigationPaneViewInfoRegistrator("Office 2013 Light Gray")
+        '
+        'NavBarGroup1
+        '
+        Me.NavBarGroup1.Appearance.Options.UseTextOptions = True
+        Me.NavBarGroup1.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.NavBarGroup1.Caption = "Principal"
+        Me.NavBarGroup1.Expanded = True
+        Me.NavBarGroup1.ItemLinks.AddRange(New DevExpress.XtraNavBar.NavBarItemLink() {New DevExpress.XtraNavBar.NavBarItemLink(Me.navSelecionar), New DevExpress.XtraNavBar.NavBarItemLink(Me.navSair)})
+        Me.NavBarGroup1.Name = "NavBarGroup1"
+        '
+        'navSelecionar
+        '
+        Me.navSelecionar.Appearance.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.navSelecionar.Appearance.ForeColor = System.Drawing.Color.Navy
+        Me.navSelecionar.Appearance.Options.UseFont = True
+        Me.navSelecionar.Appearance.Options.UseForeColor = True
+        Me.navSelecionar.Appearance.Options.UseTextOptions = True
+        Me.navSelecionar.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.navSelecionar.Caption = "Selecionar"
+        Me.navSelecionar.ImageOptions.SvgImage = CType(resources.GetObject("navSelecionar.ImageOptions.SvgImage"), DevExpress.Utils.Svg.SvgImage)
+        Me.navSelecionar.Name = "navSelecionar"
+        '
+        'navSair
+        '
+        Me.navSair.Appearance.Options.UseTextOptions = True
+        Me.navSair.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.navSair.Caption = "Sair"
+        Me.navSair.ImageOptions.SvgImage = CType(resources.GetObject("navSair.ImageOptions.SvgImage"), DevExpress.Utils.Svg.SvgImage)
+        Me.navSair.Name = "navSair"
+        '
+        'frmMailSelecionarTexto
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(865, 662)
+        Me.Controls.Add(Me.GridControl1)
+        Me.Controls.Add(Me.NavBarControl1)
+        Me.IconOptions.ShowIcon = False
+        Me.Name = "frmMailSelecionarTexto"
+        Me.ShowInTaskbar = False
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Selecionar Texto"
+        CType(Me.GridControl1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.MailtextoselecionaBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DsMail, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GridView1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.RepositoryItemMemoEdit1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NavBarControl1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
+
+    Friend WithEvents GridControl1 As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridView1 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents coluna_tipo As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents RepositoryItemMemoEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemMemoEdit
+    Friend WithEvents colnome_cliente As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents NavBarControl1 As DevExpress.XtraNavBar.NavBarControl
+    Friend WithEvents NavBarGroup1 As DevExpress.XtraNavBar.NavBarGroup
+    Friend WithEvents navSelecionar As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents navSair As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents MailtextoselecionaBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents DsMail As SyteLio.dsMail
+End Class

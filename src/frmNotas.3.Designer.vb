@@ -1,0 +1,4 @@
+Partial Class frmNotas
+    Inherits DevExpress.XtraEditors.XtraForm
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class frmProducaoDetalhada
+    Inherits DevExpress.XtraEditors.XtraForm
+
+End Class

@@ -1,0 +1,221 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmSeguradoras
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    'Descartar substituições de formulário para limpar a lista de componentes.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Exigido pelo Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'OBSERVAÇÃO: o procedimento a seguir é exigido pelo Windows Form Designer
+    'Pode ser modificado usando o Windows Form Designer.  
+    'Não o modifique usando o editor de códigos.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmSeguradoras))
+        Me.GridControl1 = New DevExpress.XtraGrid.GridControl()
+        Me.SeguradorasBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.DsCadastros = New SyteLio.dsCadastros()
+        Me.GridView1 = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.coldescricao = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn1 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.NavBarControl1 = New DevExpress.XtraNavBar.NavBarControl()
+        Me.NavBarGroup1 = New DevExpress.XtraNavBar.NavBarGroup()
+        Me.navIncluir = New DevExpress.XtraNavBar.NavBarItem()
+        Me.navAlterar = New DevExpress.XtraNavBar.NavBarItem()
+        Me.navExcluir = New DevExpress.XtraNavBar.NavBarItem()
+        Me.navConsultar = New DevExpress.XtraNavBar.NavBarItem()
+        Me.navDigital = New DevExpress.XtraNavBar.NavBarItem()
+        Me.navSair = New DevExpress.XtraNavBar.NavBarItem()
+        CType(Me.GridControl1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.SeguradorasBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DsCadastros, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GridView1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.NavBarControl1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'GridControl1
+        '
+        Me.GridControl1.DataSource = Me.SeguradorasBindingSource
+        Me.GridControl1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.GridControl1.Location = New System.Drawing.Point(125, 0)
+        Me.GridControl1.MainView = Me.GridView1
+        Me.GridControl1.Name = "GridControl1"
+        Me.GridControl1.Size = New System.Drawing.Size(559, 666)
+        Me.GridControl1.TabIndex = 22
+        Me.GridControl1.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GridView1})
+        '
+        'SeguradorasBindingSource
+        '
+        Me.SeguradorasBindingSource.DataMember = "seguradoras"
+        Me.SeguradorasBindingSource.DataSource = Me.DsCadastros
+        '
+        'DsCadastros
+        '
+        Me.DsCadastros.DataSetName = "dsCadastros"
+        Me.DsCadastros.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'GridView1
+        '
+        Me.GridView1.ColumnPanelRowHeight = 35
+        Me.GridView1.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.coldescricao, Me.GridColumn1})
+        Me.GridView1.GridControl = Me.GridControl1
+        Me.GridView1.Name = "GridView1"
+        Me.GridView1.OptionsDetail.EnableMasterViewMode = False
+        Me.GridView1.OptionsView.ShowAutoFilterRow = True
+        Me.GridView1.OptionsView.ShowDetailButtons = False
+        Me.GridView1.OptionsView.ShowGroupPanel = False
+        Me.GridView1.RowHeight = 28
+        '
+        'coldescricao
+        '
+        Me.coldescricao.AppearanceCell.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.coldescricao.AppearanceCell.Options.UseFont = True
+        Me.coldescricao.AppearanceHeader.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.coldescricao.AppearanceHeader.Options.UseFont = True
+        Me.coldescricao.AppearanceHeader.Options.UseTextOptions = True
+        Me.coldescricao.AppearanceHeader.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.coldescricao.Caption = "Descrição"
+        Me.coldescricao.FieldName = "descricao"
+        Me.coldescricao.Name = "coldescricao"
+        Me.coldescricao.OptionsColumn.AllowEdit = False
+        Me.coldescricao.OptionsColumn.AllowFocus = False
+        Me.coldescricao.Visible = True
+        Me.coldescricao.VisibleIndex = 0
+        Me.coldescricao.Width = 304
+        '
+        'GridColumn1
+        '
+        Me.GridColumn1.AppearanceCell.Options.UseTextOptions = True
+        Me.GridColumn1.AppearanceCell.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.GridColumn1.AppearanceCell.TextOptions.WordWrap = DevExpress.Utils.WordWrap.NoWrap
+        Me.GridColumn1.AppearanceHeader.Options.UseTextOptions = True
+        Me.GridColumn1.AppearanceHeader.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.GridColumn1.AppearanceHeader.TextOptions.WordWrap = DevExpress.Utils.WordWrap.NoWrap
+        Me.GridColumn1.Caption = "Fone Assistência"
+        Me.GridColumn1.FieldName = "fone24horas"
+        Me.GridColumn1.Name = "GridColumn1"
+        Me.GridColumn1.OptionsColumn.AllowEdit = False
+        Me.GridColumn1.OptionsColumn.AllowFocus = False
+        Me.GridColumn1.Visible = True
+        Me.GridColumn1.VisibleIndex = 1
+        Me.GridColumn1.Width = 237
+        '
+        'NavBarControl1
+        '
+        Me.NavBarControl1.ActiveGroup = Me.NavBarGroup1
+        Me.NavBarControl1.Dock = System.Windows.Forms.DockStyle.Left
+        Me.NavBarControl1.Groups.AddRange(New DevExpress.XtraNavBar.NavBarGroup() {Me.NavBarGroup1})
+        Me.NavBarControl1.Items.AddRange(New DevExpress.XtraNavBar.NavBarItem() {Me.navSair, Me.navExcluir, Me.navAlterar, Me.navIncluir, Me.navDigital, Me.navConsultar})
+        Me.NavBarControl1.Location = New System.Drawing.Point(0, 0)
+        Me.NavBarControl1.Name = "NavBarControl1"
+        Me.NavBarControl1.OptionsNavPane.ExpandedWidth = 125
+        Me.NavBarControl1.Size = New System.Drawing.Size(125, 666)
+        Me.NavBarControl1.TabIndex = 23
+        Me.NavBarControl1.Text = "NavBarControl1"
+        Me.NavBarControl1.View = New DevExpress.XtraNavBar.ViewInfo.StandardSkinNavigationPaneViewInfoRegistrator("Office 2013 Light Gray")
+        '
+        'NavBarGroup1
+        '
+        Me.NavBarGroup1.Appearance.Options.UseTextOptions = True
+        Me.NavBarGroup1.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.NoWrap
+        Me.NavBarGroup1.Caption = "Principal"
+        Me.NavBarGroup1.Expanded = True
+        Me.NavBarGroup1.ItemLinks.AddRange(New DevExpress.XtraNavBar.NavBarItemLink() {New DevExpress.XtraNavBar.NavBarItemLink(Me.navIncluir), New DevExpress.XtraNavBar.NavBarItemLink(Me.navAlterar), New DevExpress.XtraNavBar.NavBarItemLink(Me.navExcluir), New DevExpress.XtraNavBar.NavBarItemLink(Me.navConsultar), New DevExpress.XtraNavBar.NavBarItemLink(Me.navDigital), New DevExpress.XtraNavBar.NavBarItemLink(Me.navSair)})
+        Me.NavBarGroup1.Name = "NavBarGroup1"
+        '
+        'navIncluir
+        '
+        Me.navIncluir.Appearance.Options.UseTextOptions = True
+        Me.navIncluir.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.NoWrap
+        Me.navIncluir.Caption = "Incluir"
+        Me.navIncluir.ImageOptions.SvgImage = CType(resources.GetObject("navIncluir.ImageOptions.SvgImage"), DevExpress.Utils.Svg.SvgImage)
+        Me.navIncluir.Name = "navIncluir"
+        Me.navIncluir.Tag = "500210010"
+        '
+        'navAlterar
+        '
+        Me.navAlterar.Appearance.Options.UseTextOptions = True
+        Me.navAlterar.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.NoWrap
+        Me.navAlterar.Caption = "Alterar"
+        Me.navAlterar.ImageOptions.SvgImage = CType(resources.GetObject("navAlterar.ImageOptions.SvgImage"), DevExpress.Utils.Svg.SvgImage)
+        Me.navAlterar.Name = "navAlterar"
+        Me.navAlterar.Tag = "500210020"
+        '
+        'navExcluir
+        '
+        Me.navExcluir.Appearance.Options.UseTextOptions = True
+        Me.navExcluir.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.NoWrap
+        Me.navExcluir.Caption = "Excluir"
+        Me.navExcluir.ImageOptions.SvgImage = CType(resources.GetObject("navExcluir.ImageOptions.SvgImage"), DevExpress.Utils.Svg.SvgImage)
+        Me.navExcluir.Name = "navExcluir"
+        Me.navExcluir.Tag = "500210030"
+        '
+        'navConsultar
+        '
+        Me.navConsultar.Caption = "Consultar"
+        Me.navConsultar.ImageOptions.SvgImage = CType(resources.GetObject("navConsultar.ImageOptions.SvgImage"), DevExpress.Utils.Svg.SvgImage)
+        Me.navConsultar.Name = "navConsultar"
+        Me.navConsultar.Tag = "500210040"
+        '
+        'navDigital
+        '
+        Me.navDigital.Appearance.Options.UseTextOptions = True
+        Me.navDigital.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.NoWrap
+        Me.navDigital.Caption = "Arquivo Digital"
+        Me.navDigital.ImageOptions.SvgImage = CType(resources.GetObject("navDigital.ImageOptions.SvgImage"), DevExpress.Utils.Svg.SvgImage)
+        Me.navDigital.Name = "navDigital"
+        Me.navDigital.Tag = "500210050"
+        '
+        'navSair
+        '
+        Me.navSair.Appearance.Options.UseTextOptions = True
+        Me.navSair.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.NoWrap
+        Me.navSair.Caption = "Sair"
+        Me.navSair.ImageOptions.SvgImage = CType(resources.GetObject("navSair.ImageOptions.SvgImage"), DevExpress.Utils.Svg.SvgImage)
+        Me.navSair.Name = "navSair"
+        '
+        'frmSeguradoras
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(684, 666)
+        Me.Controls.Add(Me.GridControl1)
+        Me.Controls.Add(Me.NavBarControl1)
+        Me.IconOptions.ShowIcon = False
+        Me.Name = "frmSeguradoras"
+        Me.ShowInTaskbar = False
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Seguradoras"
+        CType(Me.GridControl1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.SeguradorasBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DsCadastros, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GridView1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NavBarControl1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
+
+    Friend WithEvents GridControl1 As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridView1 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents coldescricao As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents NavBarControl1 As DevExpress.XtraNavBar.NavBarControl
+    Friend WithEvents NavBarGroup1 As DevExpress.XtraNavBar.NavBarGroup
+    Friend WithEvents navIncluir As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents navAlterar As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents navExcluir As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents navSair As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents DsCadastros As dsCadastros
+    Friend WithEvents SeguradorasBindingSource As BindingSource
+    Friend WithEvents navDigital As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents navConsultar As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents GridColumn1 As DevExpress.XtraGrid.Columns.GridColumn
+End Class

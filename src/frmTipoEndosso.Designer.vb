@@ -1,0 +1,266 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
+Partial Class frmTipoEndosso
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    'Descartar substituições de formulário para limpar a lista de componentes.
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Exigido pelo Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'OBSERVAÇÃO: o procedimento a seguir é exigido pelo Windows Form Designer
+    'Pode ser modificado usando o Windows Form Designer.  
+    'Não o modifique usando o editor de códigos.
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmTipoEndosso))
+        Me.GridControl1 = New DevExpress.XtraGrid.GridControl()
+        Me.AtipoendossoBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.DsSeguros = New SyteLio.dsSeguros()
+        Me.GridView1 = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.GridColumn2 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.RepositoryItemLookUpEdit1 = New DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit()
+        Me.RamosBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.DsCadastros = New SyteLio.dsCadastros()
+        Me.coldescricao = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn1 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.RepositoryItemLookUpEdit2 = New DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit()
+        Me.AtruefalseBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.NavBarControl1 = New DevExpress.XtraNavBar.NavBarControl()
+        Me.NavBarGroup1 = New DevExpress.XtraNavBar.NavBarGroup()
+        Me.navIncluir = New DevExpress.XtraNavBar.NavBarItem()
+        Me.navAlterar = New DevExpress.XtraNavBar.NavBarItem()
+        Me.navExcluir = New DevExpress.XtraNavBar.NavBarItem()
+        Me.navSair = New DevExpress.XtraNavBar.NavBarItem()
+        CType(Me.GridControl1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.AtipoendossoBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DsSeguros, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GridView1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.RepositoryItemLookUpEdit1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.RamosBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DsCadastros, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.RepositoryItemLookUpEdit2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.AtruefalseBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.NavBarControl1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'GridControl1
+        '
+        Me.GridControl1.DataSource = Me.AtipoendossoBindingSource
+        Me.GridControl1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.GridControl1.Location = New System.Drawing.Point(125, 0)
+        Me.GridControl1.MainView = Me.GridView1
+        Me.GridControl1.Name = "GridControl1"
+        Me.GridControl1.RepositoryItems.AddRange(New DevExpress.XtraEditors.Repository.RepositoryItem() {Me.RepositoryItemLookUpEdit1, Me.RepositoryItemLookUpEdit2})
+        Me.GridControl1.Size = New System.Drawing.Size(489, 662)
+        Me.GridControl1.TabIndex = 26
+        Me.GridControl1.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GridView1})
+        '
+        'AtipoendossoBindingSource
+        '
+        Me.AtipoendossoBindingSource.DataMember = "a_tipoendosso"
+        Me.AtipoendossoBindingSource.DataSource = Me.DsSeguros
+        '
+        'DsSeguros
+        '
+        Me.DsSeguros.DataSetName = "dsSeguros"
+        Me.DsSeguros.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'GridView1
+        '
+        Me.GridView1.Appearance.GroupRow.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GridView1.Appearance.GroupRow.ForeColor = System.Drawing.Color.Navy
+        Me.GridView1.Appearance.GroupRow.Options.UseFont = True
+        Me.GridView1.Appearance.GroupRow.Options.UseForeColor = True
+        Me.GridView1.ColumnPanelRowHeight = 35
+        Me.GridView1.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.GridColumn2, Me.coldescricao, Me.GridColumn1})
+        Me.GridView1.GridControl = Me.GridControl1
+        Me.GridView1.GroupCount = 1
+        Me.GridView1.GroupRowHeight = 28
+        Me.GridView1.Name = "GridView1"
+        Me.GridView1.OptionsDetail.EnableMasterViewMode = False
+        Me.GridView1.OptionsView.ShowDetailButtons = False
+        Me.GridView1.RowHeight = 28
+        Me.GridView1.SortInfo.AddRange(New DevExpress.XtraGrid.Columns.GridColumnSortInfo() {New DevExpress.XtraGrid.Columns.GridColumnSortInfo(Me.GridColumn2, DevExpress.Data.ColumnSortOrder.Ascending)})
+        '
+        'GridColumn2
+        '
+        Me.GridColumn2.Caption = "Ramo"
+        Me.GridColumn2.ColumnEdit = Me.RepositoryItemLookUpEdit1
+        Me.GridColumn2.FieldName = "cod_ramo"
+        Me.GridColumn2.Name = "GridColumn2"
+        Me.GridColumn2.OptionsColumn.AllowEdit = False
+        Me.GridColumn2.OptionsColumn.AllowFocus = False
+        Me.GridColumn2.Visible = True
+        Me.GridColumn2.VisibleIndex = 0
+        '
+        'RepositoryItemLookUpEdit1
+        '
+        Me.RepositoryItemLookUpEdit1.AutoHeight = False
+        Me.RepositoryItemLookUpEdit1.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
+        Me.RepositoryItemLookUpEdit1.Columns.AddRange(New DevExpress.XtraEditors.Controls.LookUpColumnInfo() {New DevExpress.XtraEditors.Controls.LookUpColumnInfo("descricao", "Ramo", 55, DevExpress.Utils.FormatType.None, "", True, DevExpress.Utils.HorzAlignment.Near, DevExpress.Data.ColumnSortOrder.None, DevExpress.Utils.DefaultBoolean.[Default])})
+        Me.RepositoryItemLookUpEdit1.DataSource = Me.RamosBindingSource
+        Me.RepositoryItemLookUpEdit1.DisplayMember = "descricao"
+        Me.RepositoryItemLookUpEdit1.Name = "RepositoryItemLookUpEdit1"
+        Me.RepositoryItemLookUpEdit1.ValueMember = "codigo"
+        '
+        'RamosBindingSource
+        '
+        Me.RamosBindingSource.DataMember = "ramos"
+        Me.RamosBindingSource.DataSource = Me.DsCadastros
+        '
+        'DsCadastros
+        '
+        Me.DsCadastros.DataSetName = "dsCadastros"
+        Me.DsCadastros.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'coldescricao
+        '
+        Me.coldescricao.AppearanceCell.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.coldescricao.AppearanceCell.Options.UseFont = True
+        Me.coldescricao.AppearanceHeader.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.coldescricao.AppearanceHeader.Options.UseFont = True
+        Me.coldescricao.AppearanceHeader.Options.UseTextOptions = True
+        Me.coldescricao.AppearanceHeader.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.coldescricao.Caption = "Descrição"
+        Me.coldescricao.FieldName = "descricao"
+        Me.coldescricao.Name = "coldescricao"
+        Me.coldescricao.OptionsColumn.AllowEdit = False
+        Me.coldescricao.OptionsColumn.AllowFocus = False
+        Me.coldescricao.Visible = True
+        Me.coldescricao.VisibleIndex = 0
+        Me.coldescricao.Width = 312
+        '
+        'GridColumn1
+        '
+        Me.GridColumn1.Caption = "Cancela"
+        Me.GridColumn1.ColumnEdit = Me.RepositoryItemLookUpEdit2
+        Me.GridColumn1.FieldName = "cancela"
+        Me.GridColumn1.Name = "GridColumn1"
+        Me.GridColumn1.OptionsColumn.AllowEdit = False
+        Me.GridColumn1.OptionsColumn.AllowFocus = False
+        Me.GridColumn1.Visible = True
+        Me.GridColumn1.VisibleIndex = 1
+        '
+        'RepositoryItemLookUpEdit2
+        '
+        Me.RepositoryItemLookUpEdit2.AutoHeight = False
+        Me.RepositoryItemLookUpEdit2.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
+        Me.RepositoryItemLookUpEdit2.Columns.AddRange(New DevExpress.XtraEditors.Controls.LookUpColumnInfo() {New DevExpress.XtraEditors.Controls.LookUpColumnInfo("descricao", "Cancela", 55, DevExpress.Utils.FormatType.None, "", True, DevExpress.Utils.HorzAlignment.Near, DevExpress.Data.ColumnSortOrder.None, DevExpress.Utils.DefaultBoolean.[Default])})
+        Me.RepositoryItemLookUpEdit2.DataSource = Me.AtruefalseBindingSource
+        Me.RepositoryItemLookUpEdit2.DisplayMember = "descricao"
+        Me.RepositoryItemLookUpEdit2.Name = "RepositoryItemLookUpEdit2"
+        Me.RepositoryItemLookUpEdit2.ValueMember = "codigo"
+        '
+        'AtruefalseBindingSource
+        '
+        Me.AtruefalseBindingSource.DataMember = "a_truefalse"
+        Me.AtruefalseBindingSource.DataSource = Me.DsSeguros
+        '
+        'NavBarControl1
+        '
+        Me.NavBarControl1.ActiveGroup = Me.NavBarGroup1
+        Me.NavBarControl1.Dock = System.Windows.Forms.DockStyle.Left
+        Me.NavBarControl1.Groups.AddRange(New DevExpress.XtraNavBar.NavBarGroup() {Me.NavBarGroup1})
+        Me.NavBarControl1.Items.AddRange(New DevExpress.XtraNavBar.NavBarItem() {Me.navSair, Me.navExcluir, Me.navAlterar, Me.navIncluir})
+        Me.NavBarControl1.Location = New System.Drawing.Point(0, 0)
+        Me.NavBarControl1.Name = "NavBarControl1"
+        Me.NavBarControl1.OptionsNavPane.ExpandedWidth = 125
+        Me.NavBarControl1.Size = New System.Drawing.Size(125, 662)
+        Me.NavBarControl1.TabIndex = 27
+        Me.NavBarControl1.Text = "NavBarControl1"
+        Me.NavBarControl1.View = New DevExpress.XtraNavBar.ViewInfo.StandardSkinNavigationPaneViewInfoRegistrator("Office 2013 Light Gray")
+        '
+        'NavBarGroup1
+        '
+        Me.NavBarGroup1.Appearance.Options.UseTextOptions = True
+        Me.NavBarGroup1.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.NavBarGroup1.Caption = "Principal"
+        Me.NavBarGroup1.Expanded = True
+        Me.NavBarGroup1.ItemLinks.AddRange(New DevExpress.XtraNavBar.NavBarItemLink() {New DevExpress.XtraNavBar.NavBarItemLink(Me.navIncluir), New DevExpress.XtraNavBar.NavBarItemLink(Me.navAlterar), New DevExpress.XtraNavBar.NavBarItemLink(Me.navExcluir), New DevExpress.XtraNavBar.NavBarItemLink(Me.navSair)})
+        Me.NavBarGroup1.Name = "NavBarGroup1"
+        '
+        'navIncluir
+        '
+        Me.navIncluir.Appearance.Options.UseTextOptions = True
+        Me.navIncluir.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.navIncluir.Caption = "Incluir"
+        Me.navIncluir.ImageOptions.SvgImage = CType(resources.GetObject("navIncluir.ImageOptions.SvgImage"), DevExpress.Utils.Svg.SvgImage)
+        Me.navIncluir.Name = "navIncluir"
+        '
+        'navAlterar
+        '
+        Me.navAlterar.Appearance.Options.UseTextOptions = True
+        Me.navAlterar.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.navAlterar.Caption = "Alterar"
+        Me.navAlterar.ImageOptions.SvgImage = CType(resources.GetObject("navAlterar.ImageOptions.SvgImage"), DevExpress.Utils.Svg.SvgImage)
+        Me.navAlterar.Name = "navAlterar"
+        '
+        'navExcluir
+        '
+        Me.navExcluir.Appearance.Options.UseTextOptions = True
+        Me.navExcluir.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.navExcluir.Caption = "Excluir"
+        Me.navExcluir.ImageOptions.SvgImage = CType(resources.GetObject("navExcluir.ImageOptions.SvgImage"), DevExpress.Utils.Svg.SvgImage)
+        Me.navExcluir.Name = "navExcluir"
+        '
+        'navSair
+        '
+        Me.navSair.Appearance.Options.UseTextOptions = True
+        Me.navSair.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.navSair.Caption = "Sair"
+        Me.navSair.ImageOptions.SvgImage = CType(resources.GetObject("navSair.ImageOptions.SvgImage"), DevExpress.Utils.Svg.SvgImage)
+        Me.navSair.Name = "navSair"
+        '
+        'frmTipoEndosso
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(614, 662)
+        Me.Controls.Add(Me.GridControl1)
+        Me.Controls.Add(Me.NavBarControl1)
+        Me.IconOptions.ShowIcon = False
+        Me.Name = "frmTipoEndosso"
+        Me.ShowInTaskbar = False
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Tipos de Endosso/Cancelamento"
+        CType(Me.GridControl1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.AtipoendossoBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DsSeguros, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GridView1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.RepositoryItemLookUpEdit1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.RamosBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DsCadastros, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.RepositoryItemLookUpEdit2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.AtruefalseBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NavBarControl1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
+
+    Friend WithEvents GridControl1 As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridView1 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents GridColumn2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents RepositoryItemLookUpEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit
+    Friend WithEvents GridColumn1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents RepositoryItemLookUpEdit2 As DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit
+    Friend WithEvents coldescricao As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents NavBarControl1 As DevExpress.XtraNavBar.NavBarControl
+    Friend WithEvents NavBarGroup1 As DevExpress.XtraNavBar.NavBarGroup
+    Friend WithEvents navIncluir As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents navAlterar As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents navExcluir As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents navSair As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents DsSeguros As dsSeguros
+    Friend WithEvents AtipoendossoBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents DsCadastros As dsCadastros
+    Friend WithEvents RamosBindingSource As BindingSource
+    Friend WithEvents AtruefalseBindingSource As BindingSource
+End Class

@@ -1,0 +1,4 @@
+Partial Class frmTitulo_Pagos
+    Inherits DevExpress.XtraEditors.XtraForm
+
+End Class

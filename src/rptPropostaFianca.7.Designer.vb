@@ -1,0 +1,4 @@
+Partial Class rptPropostaFianca
+    Inherits DevExpress.XtraReports.UI.XtraReport
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class rptPropostaPessoas
+    Inherits DevExpress.XtraReports.UI.XtraReport
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class rptPropostaRE
+    Inherits DevExpress.XtraReports.UI.XtraReport
+
+End Class

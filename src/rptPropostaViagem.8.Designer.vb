@@ -1,0 +1,4 @@
+Partial Class rptPropostaViagem
+    Inherits DevExpress.XtraReports.UI.XtraReport
+
+End Class
