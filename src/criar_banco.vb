@@ -219,7 +219,7 @@ Module criar_banco
         c.Add("CREATE TABLE acessorios_tipo (codigo int IDENTITY(1,1) NOT NULL, descricao varchar(100) NULL, CONSTRAINT PK_acessorios_tipo PRIMARY KEY (codigo))")
 
         'registros iniciais
-        c.Add("INSERT INTO parametros_sistema (codigo,versaoservidor,versaocorreta,link_atualizacao_servidor,limitemaquinas,regiao,arquivosonline,pasta_google) VALUES (1,'6.50','6.50','',1,1,0,'')")
+        c.Add("INSERT INTO parametros_sistema (codigo,databackup,versaoservidor,versaocorreta,link_atualizacao_servidor,limitemaquinas,regiao,arquivosonline,pasta_google) VALUES (1,getdate(),'6.50','6.50','',1,1,0,'')")
         c.Add("INSERT INTO parametros (chave,razao,nome,fantasia,cidade,estado,cep,tipologradouro,logradouro,numero,complemento,bairro,fones,email,website) VALUES (1,'CORRETORA DE SEGUROS','CORRETORA DE SEGUROS','CORRETORA','SÃO PAULO','SP','','','','','','','','','')")
         c.Add("INSERT INTO parametros_email (chave,smtp,usuario,senha,porta,contacopia,usuarioalternativo,chkssl,chkcopia,chkconfirmacao) VALUES (1,'','','',587,'','',0,0,0)")
         c.Add("INSERT INTO parametros_fichaseguro (codigo,acessorios,acompanhante,alteracoes,assinatura,beneficiarios,clausulas,coberturas,comissao,condutores,dependentes,detalhes,emails,enderecos,extracapa,extraitem,fones,imobiliaria,locador,locatario,obscapa,obsitem,parcelas,parcelascomissao,perfil,premios,rodape,s_cobertura,s_hsegurado,s_hterceiro,s_terceiro,tab_pl,tituloficha) VALUES (1,'ACESSÓRIOS','ACOMPANHANTE','ALTERAÇÕES','','BENEFICIÁRIOS','CLÁUSULAS','COBERTURAS','COMISSÃO','CONDUTORES','DEPENDENTES','DETALHES','E-MAILS','ENDEREÇOS','INFORMAÇÕES ADICIONAIS DO SEGURO','INFORMAÇÕES ADICIONAIS DO ITEM','TELEFONES','IMOBILIÁRIA','LOCADOR','LOCATÁRIO','OBSERVAÇÕES DO SEGURO','OBSERVAÇÕES DO ITEM','PARCELAS','PARCELAS DE COMISSÃO','PERFIL','PRÊMIOS','','PREJUÍZOS POR COBERTURA','HISTÓRICO DO SEGURADO','HISTÓRICO DO TERCEIRO','TERCEIROS','PRÊMIO LÍQUIDO','FICHA DO SEGURO')")
@@ -248,7 +248,7 @@ Module criar_banco
         c.Add("INSERT INTO usuarios_tipo (codigo,descricao) VALUES (3,'PRODUTOR')")
         ' The password of ADMINISTRADOR (codigo 1) is written as frmUsuarioSenha_Gravar_U writes
         ' it: 123 encrypted with the key derived from the user code.
-        c.Add("INSERT INTO usuarios (nome,senha,ativo,cod_tipo,adm,agenda_visual,agenda_horario,vercomissao,verrateio,confirma_duplica,verchamandoscliente,veroutroschamandos,webcomissao,usuarioweb,horariorestrito,horaincial,horafinal) VALUES ('ADMINISTRADOR','" & Senhas.criptografa("123", strzeron(1, 4)) & "',1,1,'S',0,0,1,1,0,1,1,0,0,0,'00:00','00:00')")
+        c.Add("INSERT INTO usuarios (nome,senha,ativo,cod_tipo,cod_produtor,adm,agenda_visual,agenda_horario,vercomissao,verrateio,confirma_duplica,verchamandoscliente,veroutroschamandos,webcomissao,usuarioweb,horariorestrito,horaincial,horafinal) VALUES ('ADMINISTRADOR','" & Senhas.criptografa("123", strzeron(1, 4)) & "',1,1,0,'S',0,0,1,1,0,1,1,0,0,0,'00:00','00:00')")
         c.Add("INSERT INTO a_tipocliente (codigo,descricao) VALUES (1,'CLIENTE')")
         c.Add("INSERT INTO a_tipocliente (codigo,descricao) VALUES (2,'EX-CLIENTE')")
         c.Add("INSERT INTO a_tipocliente (codigo,descricao) VALUES (3,'PROSPECT')")
