@@ -423,7 +423,7 @@ Partial Public Class frmInicial
             ' The password was decrypted in memory at the DIRETA branch, so it is encrypted again
             ' here before the row is written back to parametros.xml.
             DsLocal.parametros.Rows(0).Item("senha_banco") = criptografa(DsLocal.parametros.Rows(0).Item("senha_banco"), "")
-            DsLocal.parametros.Rows(0).Item("endereco_banco2") = "http://203.0.113.10"
+            DsLocal.parametros.Rows(0).Item("endereco_banco2") = "http://" & wc_ip_validacao_autorun
             DsLocal.parametros.WriteXml(CurDir() & "\parametros.xml")
             Return True
         Catch ex As Exception

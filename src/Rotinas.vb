@@ -369,7 +369,7 @@ Module Rotinas
                     ' One year is subtracted while this year's birthday is still ahead. For
                     ' example, someone born on 15 March is still one year younger on 10 March.
                     If Month(Today) = Month(wd_data) Then
-                        If Day(Today) < Day(wd_data) Then i = 1
+                        If DateAndTime.Day(Today) < DateAndTime.Day(wd_data) Then i = 1
                     Else
                         If Month(Today) < Month(wd_data) Then i = 1
                     End If
@@ -400,7 +400,7 @@ Module Rotinas
                 If data_1_menorigual_2(wd_data, Today) Then
                     i = 0
                     If Month(Today) = Month(wd_data) Then
-                        If Day(Today) < Day(wd_data) Then i = 1
+                        If DateAndTime.Day(Today) < DateAndTime.Day(wd_data) Then i = 1
                     Else
                         If Month(Today) < Month(wd_data) Then i = 1
                     End If

@@ -115,7 +115,7 @@ Module VariaveisPublicas
     ''' The only connection-related value with a built-in default. The wc_cn* strings start as
     ''' Nothing until assigned.
     ''' </summary>
-    Public wc_ip_validacao_autorun As String = "203.0.113.10"
+    Public wc_ip_validacao_autorun As String = If(System.Configuration.ConfigurationManager.AppSettings("ip_validacao_autorun"), "203.0.113.10")
 
     'mensagem de confirmação
     Public wc_mensagem_titulo As String

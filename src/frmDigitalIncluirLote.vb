@@ -120,7 +120,7 @@ Public Class frmDigitalIncluirLote
             End With
         Next
         Dim OK As Boolean = True
-        Dim dt As New Data.DataTable
+        Dim dt As New DataTable
         If VariaveisPublicas.wc_tipoacesso = "D" Then
             Try
                 exibir_aguardando()

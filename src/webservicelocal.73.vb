@@ -17,15 +17,6 @@ Imports System.Runtime.Remoting.Messaging
 
 Partial Module webservicelocal
     ''' <summary>
-    ''' Splits on "." and brackets each part, so "dbo.clientes_campos" becomes
-    ''' "[dbo].[clientes_campos]". A "]" inside a name is doubled, and a null name gives "".
-    ''' </summary>
-    Private Function identificador_sql(ByVal wc_nome As String) As String
-        If wc_nome Is Nothing Then Return ""
-        Dim cb As New SqlCommandBuilder
-        Return String.Join(".", wc_nome.Split("."c).Select(Function(p) cb.QuoteIdentifier(p.Trim())))
-    End Function
-    ''' <summary>
     ''' Returns every row of wc_tabelav whose wc_campowherev column equals wn_valorwherev. The table
     ''' and column names are bracketed by identificador_sql, and the value is sent as a parameter.
     ''' </summary>

@@ -1,0 +1,62 @@
+' Stand-in host for the maker's administration server (/SyteLioADM/Service.asmx, licence, data-centre
+' address and FIPE vehicle lookup) and for the program's own data web service
+' (/SyteLio650/ServiceSyteLio.asmx), both SOAP 1.1 over HTTP on this machine only.
+'
+' mono WebServices.exe [endereco] [conexao]
+'   endereco  host:porta where both services listen; default 127.0.0.1:8090 (src/App.config,
+'             ip_validacao_autorun, points the program here)
+'   conexao   SQL Server connection string the data web service runs on, in direct mode. Without
+'             it only the administration server is hosted.
+Module Programa
+
+    Public wc_endereco As String = "127.0.0.1:8090"
+
+    Function Main(ByVal args() As String) As Integer
+        If args.Length > 0 Then wc_endereco = args(0)
+        Dim wc_conexao As String = ""
+        If args.Length > 1 Then wc_conexao = args(1)
+
+        Dim hosts As New List(Of ServiceHost)
+
+        Dim hostAdm As New ServiceHost(GetType(ServiceAdm), New Uri("http://" & wc_endereco & "/SyteLioADM/Service.asmx"))
+        hostAdm.AddServiceEndpoint(GetType(webAdmSyteLio.ServiceSoap), binding_soap(), "")
+        hosts.Add(hostAdm)
+
+        If wc_conexao <> "" Then
+            ' The program's state as its start leaves it in direct mode (carrega_parametros_locais,
+            ' tipo_conexao 0); webservicelocal then runs every operation on this connection.
+            wc_tipoacesso = "D"
+            wc_cnDireta = wc_conexao
+            wc_wregcliente = ""
+            cn.ConnectionString = wc_conexao
+
+            Dim hostWeb As New ServiceHost(GetType(ServiceSyteLio), New Uri("http://" & wc_endereco & "/SyteLio650/ServiceSyteLio.asmx"))
+            hostWeb.AddServiceEndpoint(GetType(webSyteLio.ServiceSoap), binding_soap(), "")
+            hosts.Add(hostWeb)
+        End If
+
+        For Each host As ServiceHost In hosts
+            host.Open()
+            Console.WriteLine("WebServices: " & host.BaseAddresses(0).ToString)
+        Next
+        Console.WriteLine("WebServices: pronto")
+        Console.Out.Flush()
+
+        Threading.Thread.Sleep(Threading.Timeout.Infinite)
+        Return 0
+    End Function
+
+    Private Function binding_soap() As BasicHttpBinding
+        ' SOAP 1.1 without security, as the ASMX services the clients were generated from; the data
+        ' web service carries whole tables, so the size limits are lifted as in src/App.config.
+        Dim binding As New BasicHttpBinding(BasicHttpSecurityMode.None)
+        binding.MaxReceivedMessageSize = Integer.MaxValue
+        binding.MaxBufferSize = Integer.MaxValue
+        binding.MaxBufferPoolSize = Integer.MaxValue
+        binding.ReaderQuotas = System.Xml.XmlDictionaryReaderQuotas.Max
+        binding.SendTimeout = New TimeSpan(0, 10, 0)
+        binding.ReceiveTimeout = New TimeSpan(0, 10, 0)
+        Return binding
+    End Function
+
+End Module
