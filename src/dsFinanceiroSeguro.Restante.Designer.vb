@@ -48,14 +48,6 @@ Partial Public Class dsFinanceiroSeguro
             Me(Me.tablebaixa_comissao.codcliColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function Ischave_propostaNull() As Boolean
-            Return Me.IsNull(Me.tablebaixa_comissao.chave_propostaColumn)
-        End Function
-
-        Public Sub Setchave_propostaNull()
-            Me(Me.tablebaixa_comissao.chave_propostaColumn) = Global.System.Convert.DBNull
-        End Sub
-
     End Class
 
     Partial Public Class estorna_comissaoRow
@@ -66,14 +58,6 @@ Partial Public Class dsFinanceiroSeguro
 
         Public Sub SetcodcliNull()
             Me(Me.tableestorna_comissao.codcliColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function Ischave_propostaNull() As Boolean
-            Return Me.IsNull(Me.tableestorna_comissao.chave_propostaColumn)
-        End Function
-
-        Public Sub Setchave_propostaNull()
-            Me(Me.tableestorna_comissao.chave_propostaColumn) = Global.System.Convert.DBNull
         End Sub
 
     End Class

@@ -29,6 +29,8 @@ Partial Public Class dsImporta
 
     Private tableinternet As internetDataTable
 
+    Private tablelista_arquivos As lista_arquivosDataTable
+
     Public Sub New()
         MyBase.New()
         Me.DataSetName = "dsImporta"
@@ -52,7 +54,16 @@ Partial Public Class dsImporta
         MyBase.Tables.Add(Me.tablefones)
         Me.tableinternet = New internetDataTable()
         MyBase.Tables.Add(Me.tableinternet)
+        Me.tablelista_arquivos = New lista_arquivosDataTable()
+        MyBase.Tables.Add(Me.tablelista_arquivos)
     End Sub
+
+    <Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>
+    Public ReadOnly Property lista_arquivos() As lista_arquivosDataTable
+        Get
+            Return Me.tablelista_arquivos
+        End Get
+    End Property
 
     <Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>
     Public ReadOnly Property seguro() As seguroDataTable
@@ -284,6 +295,19 @@ Partial Public Class dsImporta
         Public Sub New()
             MyBase.New("internet")
             Me.Columns.Add("email", GetType(String))
+        End Sub
+    End Class
+
+    ''' <summary>
+    ''' The PDF files of a folder offered for import or for the digital folder.
+    ''' </summary>
+    Partial Public Class lista_arquivosDataTable
+        Inherits Global.System.Data.DataTable
+
+        Public Sub New()
+            MyBase.New("lista_arquivos")
+            Me.Columns.Add("arquivo", GetType(String))
+            Me.Columns.Add("data", GetType(Date))
         End Sub
     End Class
 

@@ -39,6 +39,12 @@ Partial Public Class dsRetornoWeb
             Me.Columns.Add("codigo", GetType(Integer))
             Me.Columns.Add("codigo2", GetType(Integer))
         End Sub
+
+        Default Public ReadOnly Property Item(ByVal index As Integer) As Global.System.Data.DataRow
+            Get
+                Return Me.Rows(index)
+            End Get
+        End Property
     End Class
 
 End Class

@@ -510,14 +510,6 @@ Partial Public Class dsSeguro
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddcoberturasRow(ByVal chaveitem As Integer, ByVal descricao As String, ByVal valorsegurado As Decimal, ByVal contribuicao As String, ByVal franquia As Decimal, ByVal chave As Integer, ByVal ativo As Boolean, ByVal cod_ramo As Integer, ByVal franquia_padrao As Decimal, ByVal id_importacao As Integer, ByVal is_padrao As Decimal, ByVal obs_padrao As String, ByVal ordem As Integer, ByVal premio_padrao As Decimal, ByVal uso_padrao As Boolean) As coberturasRow
-            Dim rowcoberturasRow As coberturasRow = CType(Me.NewRow,coberturasRow)
-            Dim columnValuesArray() As Object = New Object() {chaveitem, descricao, valorsegurado, contribuicao, franquia, chave, ativo, cod_ramo, franquia_padrao, id_importacao, is_padrao, obs_padrao, ordem, premio_padrao, uso_padrao}
-            rowcoberturasRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowcoberturasRow)
-            Return rowcoberturasRow
-        End Function
-
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As coberturasDataTable = CType(MyBase.Clone,coberturasDataTable)
             cln.InitVars
@@ -609,10 +601,6 @@ Partial Public Class dsSeguro
         Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleting(e)
             RaiseEvent coberturasRowDeleting(Me, New coberturasRowChangeEvent(CType(e.Row,coberturasRow), e.Action))
-        End Sub
-
-        Public Sub RemovecoberturasRow(ByVal row As coberturasRow)
-            Me.Rows.Remove(row)
         End Sub
 
     End Class
@@ -822,52 +810,12 @@ Partial Public Class dsSeguro
             End Set
         End Property
 
-        Public Function IschaveitemNull() As Boolean
-            Return Me.IsNull(Me.tablecoberturas.chaveitemColumn)
-        End Function
-
-        Public Sub SetchaveitemNull()
-            Me(Me.tablecoberturas.chaveitemColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsdescricaoNull() As Boolean
             Return Me.IsNull(Me.tablecoberturas.descricaoColumn)
         End Function
 
         Public Sub SetdescricaoNull()
             Me(Me.tablecoberturas.descricaoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsvalorseguradoNull() As Boolean
-            Return Me.IsNull(Me.tablecoberturas.valorseguradoColumn)
-        End Function
-
-        Public Sub SetvalorseguradoNull()
-            Me(Me.tablecoberturas.valorseguradoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IscontribuicaoNull() As Boolean
-            Return Me.IsNull(Me.tablecoberturas.contribuicaoColumn)
-        End Function
-
-        Public Sub SetcontribuicaoNull()
-            Me(Me.tablecoberturas.contribuicaoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsfranquiaNull() As Boolean
-            Return Me.IsNull(Me.tablecoberturas.franquiaColumn)
-        End Function
-
-        Public Sub SetfranquiaNull()
-            Me(Me.tablecoberturas.franquiaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IschaveNull() As Boolean
-            Return Me.IsNull(Me.tablecoberturas.chaveColumn)
-        End Function
-
-        Public Sub SetchaveNull()
-            Me(Me.tablecoberturas.chaveColumn) = Global.System.Convert.DBNull
         End Sub
 
         Public Function IsativoNull() As Boolean
@@ -886,14 +834,6 @@ Partial Public Class dsSeguro
             Me(Me.tablecoberturas.cod_ramoColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function Isfranquia_padraoNull() As Boolean
-            Return Me.IsNull(Me.tablecoberturas.franquia_padraoColumn)
-        End Function
-
-        Public Sub Setfranquia_padraoNull()
-            Me(Me.tablecoberturas.franquia_padraoColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function Isid_importacaoNull() As Boolean
             Return Me.IsNull(Me.tablecoberturas.id_importacaoColumn)
         End Function
@@ -902,44 +842,12 @@ Partial Public Class dsSeguro
             Me(Me.tablecoberturas.id_importacaoColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function Isis_padraoNull() As Boolean
-            Return Me.IsNull(Me.tablecoberturas.is_padraoColumn)
-        End Function
-
-        Public Sub Setis_padraoNull()
-            Me(Me.tablecoberturas.is_padraoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function Isobs_padraoNull() As Boolean
-            Return Me.IsNull(Me.tablecoberturas.obs_padraoColumn)
-        End Function
-
-        Public Sub Setobs_padraoNull()
-            Me(Me.tablecoberturas.obs_padraoColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsordemNull() As Boolean
             Return Me.IsNull(Me.tablecoberturas.ordemColumn)
         End Function
 
         Public Sub SetordemNull()
             Me(Me.tablecoberturas.ordemColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function Ispremio_padraoNull() As Boolean
-            Return Me.IsNull(Me.tablecoberturas.premio_padraoColumn)
-        End Function
-
-        Public Sub Setpremio_padraoNull()
-            Me(Me.tablecoberturas.premio_padraoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function Isuso_padraoNull() As Boolean
-            Return Me.IsNull(Me.tablecoberturas.uso_padraoColumn)
-        End Function
-
-        Public Sub Setuso_padraoNull()
-            Me(Me.tablecoberturas.uso_padraoColumn) = Global.System.Convert.DBNull
         End Sub
 
         Public Property itensRow() As itensRow
@@ -1100,14 +1008,6 @@ Partial Public Class dsSeguro
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddclausulasRow(ByVal chaveitem As Integer, ByVal chave As Integer, ByVal ativo As Boolean, ByVal cod_ramo As Integer, ByVal descricao As String, ByVal obs_padrao As String, ByVal ordem As Integer, ByVal uso_padrao As Boolean) As clausulasRow
-            Dim rowclausulasRow As clausulasRow = CType(Me.NewRow,clausulasRow)
-            Dim columnValuesArray() As Object = New Object() {chaveitem, chave, ativo, cod_ramo, descricao, obs_padrao, ordem, uso_padrao}
-            rowclausulasRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowclausulasRow)
-            Return rowclausulasRow
-        End Function
-
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As clausulasDataTable = CType(MyBase.Clone,clausulasDataTable)
             cln.InitVars
@@ -1178,10 +1078,6 @@ Partial Public Class dsSeguro
         Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleting(e)
             RaiseEvent clausulasRowDeleting(Me, New clausulasRowChangeEvent(CType(e.Row,clausulasRow), e.Action))
-        End Sub
-
-        Public Sub RemoveclausulasRow(ByVal row As clausulasRow)
-            Me.Rows.Remove(row)
         End Sub
 
     End Class
@@ -1300,22 +1196,6 @@ Partial Public Class dsSeguro
             End Set
         End Property
 
-        Public Function IschaveitemNull() As Boolean
-            Return Me.IsNull(Me.tableclausulas.chaveitemColumn)
-        End Function
-
-        Public Sub SetchaveitemNull()
-            Me(Me.tableclausulas.chaveitemColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IschaveNull() As Boolean
-            Return Me.IsNull(Me.tableclausulas.chaveColumn)
-        End Function
-
-        Public Sub SetchaveNull()
-            Me(Me.tableclausulas.chaveColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsativoNull() As Boolean
             Return Me.IsNull(Me.tableclausulas.ativoColumn)
         End Function
@@ -1340,28 +1220,12 @@ Partial Public Class dsSeguro
             Me(Me.tableclausulas.descricaoColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function Isobs_padraoNull() As Boolean
-            Return Me.IsNull(Me.tableclausulas.obs_padraoColumn)
-        End Function
-
-        Public Sub Setobs_padraoNull()
-            Me(Me.tableclausulas.obs_padraoColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsordemNull() As Boolean
             Return Me.IsNull(Me.tableclausulas.ordemColumn)
         End Function
 
         Public Sub SetordemNull()
             Me(Me.tableclausulas.ordemColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function Isuso_padraoNull() As Boolean
-            Return Me.IsNull(Me.tableclausulas.uso_padraoColumn)
-        End Function
-
-        Public Sub Setuso_padraoNull()
-            Me(Me.tableclausulas.uso_padraoColumn) = Global.System.Convert.DBNull
         End Sub
 
         Public Property itensRow() As itensRow
@@ -1546,14 +1410,6 @@ Partial Public Class dsSeguro
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddcapaRow(ByVal vigencia As String, ByVal emissao As String, ByVal tipoproposta As String, ByVal produtor As String, ByVal seguradora As String, ByVal nproposta As String, ByVal napolice As String, ByVal nendosso As String, ByVal descricaogrupo As String, ByVal nomecliente As String, ByVal cpfcnpj As String) As capaRow
-            Dim rowcapaRow As capaRow = CType(Me.NewRow,capaRow)
-            Dim columnValuesArray() As Object = New Object() {vigencia, emissao, tipoproposta, produtor, seguradora, nproposta, napolice, nendosso, descricaogrupo, nomecliente, cpfcnpj}
-            rowcapaRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowcapaRow)
-            Return rowcapaRow
-        End Function
-
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As capaDataTable = CType(MyBase.Clone,capaDataTable)
             cln.InitVars
@@ -1633,10 +1489,6 @@ Partial Public Class dsSeguro
         Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleting(e)
             RaiseEvent capaRowDeleting(Me, New capaRowChangeEvent(CType(e.Row,capaRow), e.Action))
-        End Sub
-
-        Public Sub RemovecapaRow(ByVal row As capaRow)
-            Me.Rows.Remove(row)
         End Sub
 
     End Class
@@ -1802,22 +1654,6 @@ Partial Public Class dsSeguro
             Me(Me.tablecapa.vigenciaColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IsemissaoNull() As Boolean
-            Return Me.IsNull(Me.tablecapa.emissaoColumn)
-        End Function
-
-        Public Sub SetemissaoNull()
-            Me(Me.tablecapa.emissaoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IstipopropostaNull() As Boolean
-            Return Me.IsNull(Me.tablecapa.tipopropostaColumn)
-        End Function
-
-        Public Sub SettipopropostaNull()
-            Me(Me.tablecapa.tipopropostaColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsprodutorNull() As Boolean
             Return Me.IsNull(Me.tablecapa.produtorColumn)
         End Function
@@ -1856,22 +1692,6 @@ Partial Public Class dsSeguro
 
         Public Sub SetnendossoNull()
             Me(Me.tablecapa.nendossoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsdescricaogrupoNull() As Boolean
-            Return Me.IsNull(Me.tablecapa.descricaogrupoColumn)
-        End Function
-
-        Public Sub SetdescricaogrupoNull()
-            Me(Me.tablecapa.descricaogrupoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsnomeclienteNull() As Boolean
-            Return Me.IsNull(Me.tablecapa.nomeclienteColumn)
-        End Function
-
-        Public Sub SetnomeclienteNull()
-            Me(Me.tablecapa.nomeclienteColumn) = Global.System.Convert.DBNull
         End Sub
 
         Public Function IscpfcnpjNull() As Boolean
@@ -2071,14 +1891,6 @@ Partial Public Class dsSeguro
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddclientepfRow(ByVal renda As String, ByVal profissao As String, ByVal tipodoc As String, ByVal nascimento As Date, ByVal documento As String, ByVal emissao As String, ByVal orgao As String, ByVal sexo As String, ByVal ecivil As String, ByVal cnh As String, ByVal validade As String, ByVal categoria As String, ByVal primeiracnh As String) As clientepfRow
-            Dim rowclientepfRow As clientepfRow = CType(Me.NewRow,clientepfRow)
-            Dim columnValuesArray() As Object = New Object() {renda, profissao, tipodoc, nascimento, documento, emissao, orgao, sexo, ecivil, cnh, validade, categoria, primeiracnh}
-            rowclientepfRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowclientepfRow)
-            Return rowclientepfRow
-        End Function
-
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As clientepfDataTable = CType(MyBase.Clone,clientepfDataTable)
             cln.InitVars
@@ -2164,10 +1976,6 @@ Partial Public Class dsSeguro
         Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleting(e)
             RaiseEvent clientepfRowDeleting(Me, New clientepfRowChangeEvent(CType(e.Row,clientepfRow), e.Action))
-        End Sub
-
-        Public Sub RemoveclientepfRow(ByVal row As clientepfRow)
-            Me.Rows.Remove(row)
         End Sub
 
     End Class
@@ -2351,30 +2159,6 @@ Partial Public Class dsSeguro
             End Set
         End Property
 
-        Public Function IsrendaNull() As Boolean
-            Return Me.IsNull(Me.tableclientepf.rendaColumn)
-        End Function
-
-        Public Sub SetrendaNull()
-            Me(Me.tableclientepf.rendaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsprofissaoNull() As Boolean
-            Return Me.IsNull(Me.tableclientepf.profissaoColumn)
-        End Function
-
-        Public Sub SetprofissaoNull()
-            Me(Me.tableclientepf.profissaoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IstipodocNull() As Boolean
-            Return Me.IsNull(Me.tableclientepf.tipodocColumn)
-        End Function
-
-        Public Sub SettipodocNull()
-            Me(Me.tableclientepf.tipodocColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsnascimentoNull() As Boolean
             Return Me.IsNull(Me.tableclientepf.nascimentoColumn)
         End Function
@@ -2391,68 +2175,12 @@ Partial Public Class dsSeguro
             Me(Me.tableclientepf.documentoColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IsemissaoNull() As Boolean
-            Return Me.IsNull(Me.tableclientepf.emissaoColumn)
-        End Function
-
-        Public Sub SetemissaoNull()
-            Me(Me.tableclientepf.emissaoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsorgaoNull() As Boolean
-            Return Me.IsNull(Me.tableclientepf.orgaoColumn)
-        End Function
-
-        Public Sub SetorgaoNull()
-            Me(Me.tableclientepf.orgaoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IssexoNull() As Boolean
-            Return Me.IsNull(Me.tableclientepf.sexoColumn)
-        End Function
-
-        Public Sub SetsexoNull()
-            Me(Me.tableclientepf.sexoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsecivilNull() As Boolean
-            Return Me.IsNull(Me.tableclientepf.ecivilColumn)
-        End Function
-
-        Public Sub SetecivilNull()
-            Me(Me.tableclientepf.ecivilColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IscnhNull() As Boolean
-            Return Me.IsNull(Me.tableclientepf.cnhColumn)
-        End Function
-
-        Public Sub SetcnhNull()
-            Me(Me.tableclientepf.cnhColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsvalidadeNull() As Boolean
             Return Me.IsNull(Me.tableclientepf.validadeColumn)
         End Function
 
         Public Sub SetvalidadeNull()
             Me(Me.tableclientepf.validadeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IscategoriaNull() As Boolean
-            Return Me.IsNull(Me.tableclientepf.categoriaColumn)
-        End Function
-
-        Public Sub SetcategoriaNull()
-            Me(Me.tableclientepf.categoriaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsprimeiracnhNull() As Boolean
-            Return Me.IsNull(Me.tableclientepf.primeiracnhColumn)
-        End Function
-
-        Public Sub SetprimeiracnhNull()
-            Me(Me.tableclientepf.primeiracnhColumn) = Global.System.Convert.DBNull
         End Sub
 
     End Class
@@ -2548,14 +2276,6 @@ Partial Public Class dsSeguro
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddclientepjRow(ByVal contato As String) As clientepjRow
-            Dim rowclientepjRow As clientepjRow = CType(Me.NewRow,clientepjRow)
-            Dim columnValuesArray() As Object = New Object() {contato}
-            rowclientepjRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowclientepjRow)
-            Return rowclientepjRow
-        End Function
-
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As clientepjDataTable = CType(MyBase.Clone,clientepjDataTable)
             cln.InitVars
@@ -2605,10 +2325,6 @@ Partial Public Class dsSeguro
         Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleting(e)
             RaiseEvent clientepjRowDeleting(Me, New clientepjRowChangeEvent(CType(e.Row,clientepjRow), e.Action))
-        End Sub
-
-        Public Sub RemoveclientepjRow(ByVal row As clientepjRow)
-            Me.Rows.Remove(row)
         End Sub
 
     End Class
@@ -2745,14 +2461,6 @@ Partial Public Class dsSeguro
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddcontatosRow(ByVal literal As String, ByVal descricao As String) As contatosRow
-            Dim rowcontatosRow As contatosRow = CType(Me.NewRow,contatosRow)
-            Dim columnValuesArray() As Object = New Object() {literal, descricao}
-            rowcontatosRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowcontatosRow)
-            Return rowcontatosRow
-        End Function
-
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As contatosDataTable = CType(MyBase.Clone,contatosDataTable)
             cln.InitVars
@@ -2805,10 +2513,6 @@ Partial Public Class dsSeguro
         Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleting(e)
             RaiseEvent contatosRowDeleting(Me, New contatosRowChangeEvent(CType(e.Row,contatosRow), e.Action))
-        End Sub
-
-        Public Sub RemovecontatosRow(ByVal row As contatosRow)
-            Me.Rows.Remove(row)
         End Sub
 
     End Class
@@ -2982,14 +2686,6 @@ Partial Public Class dsSeguro
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddparcelasRow(ByVal parcela As Integer, ByVal vencimento As String, ByVal valor As Integer, ByVal forma As String) As parcelasRow
-            Dim rowparcelasRow As parcelasRow = CType(Me.NewRow,parcelasRow)
-            Dim columnValuesArray() As Object = New Object() {parcela, vencimento, valor, forma}
-            rowparcelasRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowparcelasRow)
-            Return rowparcelasRow
-        End Function
-
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As parcelasDataTable = CType(MyBase.Clone,parcelasDataTable)
             cln.InitVars
@@ -3048,10 +2744,6 @@ Partial Public Class dsSeguro
         Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleting(e)
             RaiseEvent parcelasRowDeleting(Me, New parcelasRowChangeEvent(CType(e.Row,parcelasRow), e.Action))
-        End Sub
-
-        Public Sub RemoveparcelasRow(ByVal row As parcelasRow)
-            Me.Rows.Remove(row)
         End Sub
 
     End Class
@@ -3323,14 +3015,6 @@ Partial Public Class dsSeguro
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddpremiosRow(ByVal premioliquido As Decimal, ByVal ca As String, ByVal adicional As Decimal, ByVal iof As Decimal, ByVal fga As Decimal, ByVal premiototal As String, ByVal desconto As Decimal, ByVal comissaotrab As Decimal, ByVal imposto As String, ByVal parcelas As String, ByVal comissaototal As String) As premiosRow
-            Dim rowpremiosRow As premiosRow = CType(Me.NewRow,premiosRow)
-            Dim columnValuesArray() As Object = New Object() {premioliquido, ca, adicional, iof, fga, premiototal, desconto, comissaotrab, imposto, parcelas, comissaototal}
-            rowpremiosRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowpremiosRow)
-            Return rowpremiosRow
-        End Function
-
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As premiosDataTable = CType(MyBase.Clone,premiosDataTable)
             cln.InitVars
@@ -3410,10 +3094,6 @@ Partial Public Class dsSeguro
         Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleting(e)
             RaiseEvent premiosRowDeleting(Me, New premiosRowChangeEvent(CType(e.Row,premiosRow), e.Action))
-        End Sub
-
-        Public Sub RemovepremiosRow(ByVal row As premiosRow)
-            Me.Rows.Remove(row)
         End Sub
 
     End Class
@@ -3579,14 +3259,6 @@ Partial Public Class dsSeguro
             Me(Me.tablepremios.premioliquidoColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IscaNull() As Boolean
-            Return Me.IsNull(Me.tablepremios.caColumn)
-        End Function
-
-        Public Sub SetcaNull()
-            Me(Me.tablepremios.caColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsadicionalNull() As Boolean
             Return Me.IsNull(Me.tablepremios.adicionalColumn)
         End Function
@@ -3603,22 +3275,6 @@ Partial Public Class dsSeguro
             Me(Me.tablepremios.iofColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IsfgaNull() As Boolean
-            Return Me.IsNull(Me.tablepremios.fgaColumn)
-        End Function
-
-        Public Sub SetfgaNull()
-            Me(Me.tablepremios.fgaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IspremiototalNull() As Boolean
-            Return Me.IsNull(Me.tablepremios.premiototalColumn)
-        End Function
-
-        Public Sub SetpremiototalNull()
-            Me(Me.tablepremios.premiototalColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsdescontoNull() As Boolean
             Return Me.IsNull(Me.tablepremios.descontoColumn)
         End Function
@@ -3633,30 +3289,6 @@ Partial Public Class dsSeguro
 
         Public Sub SetcomissaotrabNull()
             Me(Me.tablepremios.comissaotrabColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsimpostoNull() As Boolean
-            Return Me.IsNull(Me.tablepremios.impostoColumn)
-        End Function
-
-        Public Sub SetimpostoNull()
-            Me(Me.tablepremios.impostoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsparcelasNull() As Boolean
-            Return Me.IsNull(Me.tablepremios.parcelasColumn)
-        End Function
-
-        Public Sub SetparcelasNull()
-            Me(Me.tablepremios.parcelasColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IscomissaototalNull() As Boolean
-            Return Me.IsNull(Me.tablepremios.comissaototalColumn)
-        End Function
-
-        Public Sub SetcomissaototalNull()
-            Me(Me.tablepremios.comissaototalColumn) = Global.System.Convert.DBNull
         End Sub
 
     End Class
@@ -3744,14 +3376,6 @@ Partial Public Class dsSeguro
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddcomissoesRow() As comissoesRow
-            Dim rowcomissoesRow As comissoesRow = CType(Me.NewRow,comissoesRow)
-            Dim columnValuesArray() As Object = New Object() {}
-            rowcomissoesRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowcomissoesRow)
-            Return rowcomissoesRow
-        End Function
-
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As comissoesDataTable = CType(MyBase.Clone,comissoesDataTable)
             cln.InitVars
@@ -3798,10 +3422,6 @@ Partial Public Class dsSeguro
         Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleting(e)
             RaiseEvent comissoesRowDeleting(Me, New comissoesRowChangeEvent(CType(e.Row,comissoesRow), e.Action))
-        End Sub
-
-        Public Sub RemovecomissoesRow(ByVal row As comissoesRow)
-            Me.Rows.Remove(row)
         End Sub
 
     End Class
@@ -3917,14 +3537,6 @@ Partial Public Class dsSeguro
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddextrapropostaRow(ByVal descricao As String, ByVal literal As String) As extrapropostaRow
-            Dim rowextrapropostaRow As extrapropostaRow = CType(Me.NewRow,extrapropostaRow)
-            Dim columnValuesArray() As Object = New Object() {descricao, literal}
-            rowextrapropostaRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowextrapropostaRow)
-            Return rowextrapropostaRow
-        End Function
-
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As extrapropostaDataTable = CType(MyBase.Clone,extrapropostaDataTable)
             cln.InitVars
@@ -3977,10 +3589,6 @@ Partial Public Class dsSeguro
         Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleting(e)
             RaiseEvent extrapropostaRowDeleting(Me, New extrapropostaRowChangeEvent(CType(e.Row,extrapropostaRow), e.Action))
-        End Sub
-
-        Public Sub RemoveextrapropostaRow(ByVal row As extrapropostaRow)
-            Me.Rows.Remove(row)
         End Sub
 
     End Class
@@ -4130,14 +3738,6 @@ Partial Public Class dsSeguro
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddobspropostaRow(ByVal descricao As String) As obspropostaRow
-            Dim rowobspropostaRow As obspropostaRow = CType(Me.NewRow,obspropostaRow)
-            Dim columnValuesArray() As Object = New Object() {descricao}
-            rowobspropostaRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowobspropostaRow)
-            Return rowobspropostaRow
-        End Function
-
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As obspropostaDataTable = CType(MyBase.Clone,obspropostaDataTable)
             cln.InitVars
@@ -4187,10 +3787,6 @@ Partial Public Class dsSeguro
         Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleting(e)
             RaiseEvent obspropostaRowDeleting(Me, New obspropostaRowChangeEvent(CType(e.Row,obspropostaRow), e.Action))
-        End Sub
-
-        Public Sub RemoveobspropostaRow(ByVal row As obspropostaRow)
-            Me.Rows.Remove(row)
         End Sub
 
     End Class
@@ -4585,244 +4181,12 @@ Partial Public Class dsSeguro
             End Set
         End Property
 
-        Public Function IsnitemNull() As Boolean
-            Return Me.IsNull(Me.tableitens.nitemColumn)
-        End Function
-
-        Public Sub SetnitemNull()
-            Me(Me.tableitens.nitemColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsanofabNull() As Boolean
-            Return Me.IsNull(Me.tableitens.anofabColumn)
-        End Function
-
-        Public Sub SetanofabNull()
-            Me(Me.tableitens.anofabColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsanomodNull() As Boolean
-            Return Me.IsNull(Me.tableitens.anomodColumn)
-        End Function
-
-        Public Sub SetanomodNull()
-            Me(Me.tableitens.anomodColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsdescrNull() As Boolean
-            Return Me.IsNull(Me.tableitens.descrColumn)
-        End Function
-
-        Public Sub SetdescrNull()
-            Me(Me.tableitens.descrColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsplacaNull() As Boolean
-            Return Me.IsNull(Me.tableitens.placaColumn)
-        End Function
-
-        Public Sub SetplacaNull()
-            Me(Me.tableitens.placaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IschassiNull() As Boolean
-            Return Me.IsNull(Me.tableitens.chassiColumn)
-        End Function
-
-        Public Sub SetchassiNull()
-            Me(Me.tableitens.chassiColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsrenavamNull() As Boolean
-            Return Me.IsNull(Me.tableitens.renavamColumn)
-        End Function
-
-        Public Sub SetrenavamNull()
-            Me(Me.tableitens.renavamColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsciNull() As Boolean
-            Return Me.IsNull(Me.tableitens.ciColumn)
-        End Function
-
-        Public Sub SetciNull()
-            Me(Me.tableitens.ciColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsbonusNull() As Boolean
-            Return Me.IsNull(Me.tableitens.bonusColumn)
-        End Function
-
-        Public Sub SetbonusNull()
-            Me(Me.tableitens.bonusColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IscombustivelNull() As Boolean
-            Return Me.IsNull(Me.tableitens.combustivelColumn)
-        End Function
-
-        Public Sub SetcombustivelNull()
-            Me(Me.tableitens.combustivelColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IscorNull() As Boolean
-            Return Me.IsNull(Me.tableitens.corColumn)
-        End Function
-
-        Public Sub SetcorNull()
-            Me(Me.tableitens.corColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IspassageirosNull() As Boolean
-            Return Me.IsNull(Me.tableitens.passageirosColumn)
-        End Function
-
-        Public Sub SetpassageirosNull()
-            Me(Me.tableitens.passageirosColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsusoNull() As Boolean
-            Return Me.IsNull(Me.tableitens.usoColumn)
-        End Function
-
-        Public Sub SetusoNull()
-            Me(Me.tableitens.usoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IstipofranquiaNull() As Boolean
-            Return Me.IsNull(Me.tableitens.tipofranquiaColumn)
-        End Function
-
-        Public Sub SettipofranquiaNull()
-            Me(Me.tableitens.tipofranquiaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsvlfranquiaNull() As Boolean
-            Return Me.IsNull(Me.tableitens.vlfranquiaColumn)
-        End Function
-
-        Public Sub SetvlfranquiaNull()
-            Me(Me.tableitens.vlfranquiaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IskitgasNull() As Boolean
-            Return Me.IsNull(Me.tableitens.kitgasColumn)
-        End Function
-
-        Public Sub SetkitgasNull()
-            Me(Me.tableitens.kitgasColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsrastreadorNull() As Boolean
-            Return Me.IsNull(Me.tableitens.rastreadorColumn)
-        End Function
-
-        Public Sub SetrastreadorNull()
-            Me(Me.tableitens.rastreadorColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IslicenciamentoNull() As Boolean
-            Return Me.IsNull(Me.tableitens.licenciamentoColumn)
-        End Function
-
-        Public Sub SetlicenciamentoNull()
-            Me(Me.tableitens.licenciamentoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsblindadoNull() As Boolean
-            Return Me.IsNull(Me.tableitens.blindadoColumn)
-        End Function
-
-        Public Sub SetblindadoNull()
-            Me(Me.tableitens.blindadoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IschaveitemNull() As Boolean
-            Return Me.IsNull(Me.tableitens.chaveitemColumn)
-        End Function
-
-        Public Sub SetchaveitemNull()
-            Me(Me.tableitens.chaveitemColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IscodigofipeNull() As Boolean
-            Return Me.IsNull(Me.tableitens.codigofipeColumn)
-        End Function
-
-        Public Sub SetcodigofipeNull()
-            Me(Me.tableitens.codigofipeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IstitularNull() As Boolean
-            Return Me.IsNull(Me.tableitens.titularColumn)
-        End Function
-
-        Public Sub SettitularNull()
-            Me(Me.tableitens.titularColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IssexoNull() As Boolean
-            Return Me.IsNull(Me.tableitens.sexoColumn)
-        End Function
-
-        Public Sub SetsexoNull()
-            Me(Me.tableitens.sexoColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsnascimentoNull() As Boolean
             Return Me.IsNull(Me.tableitens.nascimentoColumn)
         End Function
 
         Public Sub SetnascimentoNull()
             Me(Me.tableitens.nascimentoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsecivilNull() As Boolean
-            Return Me.IsNull(Me.tableitens.ecivilColumn)
-        End Function
-
-        Public Sub SetecivilNull()
-            Me(Me.tableitens.ecivilColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsdtinclusaoNull() As Boolean
-            Return Me.IsNull(Me.tableitens.dtinclusaoColumn)
-        End Function
-
-        Public Sub SetdtinclusaoNull()
-            Me(Me.tableitens.dtinclusaoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsdtinicioNull() As Boolean
-            Return Me.IsNull(Me.tableitens.dtinicioColumn)
-        End Function
-
-        Public Sub SetdtinicioNull()
-            Me(Me.tableitens.dtinicioColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsmaeNull() As Boolean
-            Return Me.IsNull(Me.tableitens.maeColumn)
-        End Function
-
-        Public Sub SetmaeNull()
-            Me(Me.tableitens.maeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function Isstring1Null() As Boolean
-            Return Me.IsNull(Me.tableitens.string1Column)
-        End Function
-
-        Public Sub Setstring1Null()
-            Me(Me.tableitens.string1Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsdtfinalNull() As Boolean
-            Return Me.IsNull(Me.tableitens.dtfinalColumn)
-        End Function
-
-        Public Sub SetdtfinalNull()
-            Me(Me.tableitens.dtfinalColumn) = Global.System.Convert.DBNull
         End Sub
 
         Public Function IscpfNull() As Boolean
@@ -4841,62 +4205,6 @@ Partial Public Class dsSeguro
             Me(Me.tableitens.rgColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IsrgemissaoNull() As Boolean
-            Return Me.IsNull(Me.tableitens.rgemissaoColumn)
-        End Function
-
-        Public Sub SetrgemissaoNull()
-            Me(Me.tableitens.rgemissaoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsrgorgaoNull() As Boolean
-            Return Me.IsNull(Me.tableitens.rgorgaoColumn)
-        End Function
-
-        Public Sub SetrgorgaoNull()
-            Me(Me.tableitens.rgorgaoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IstipoconsorcioNull() As Boolean
-            Return Me.IsNull(Me.tableitens.tipoconsorcioColumn)
-        End Function
-
-        Public Sub SettipoconsorcioNull()
-            Me(Me.tableitens.tipoconsorcioColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsgrupoNull() As Boolean
-            Return Me.IsNull(Me.tableitens.grupoColumn)
-        End Function
-
-        Public Sub SetgrupoNull()
-            Me(Me.tableitens.grupoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IscotaNull() As Boolean
-            Return Me.IsNull(Me.tableitens.cotaColumn)
-        End Function
-
-        Public Sub SetcotaNull()
-            Me(Me.tableitens.cotaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsprazoNull() As Boolean
-            Return Me.IsNull(Me.tableitens.prazoColumn)
-        End Function
-
-        Public Sub SetprazoNull()
-            Me(Me.tableitens.prazoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsindiceNull() As Boolean
-            Return Me.IsNull(Me.tableitens.indiceColumn)
-        End Function
-
-        Public Sub SetindiceNull()
-            Me(Me.tableitens.indiceColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsvalorNull() As Boolean
             Return Me.IsNull(Me.tableitens.valorColumn)
         End Function
@@ -4904,150 +4212,6 @@ Partial Public Class dsSeguro
         Public Sub SetvalorNull()
             Me(Me.tableitens.valorColumn) = Global.System.Convert.DBNull
         End Sub
-
-        Public Function IsbemNull() As Boolean
-            Return Me.IsNull(Me.tableitens.bemColumn)
-        End Function
-
-        Public Sub SetbemNull()
-            Me(Me.tableitens.bemColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsprodutoNull() As Boolean
-            Return Me.IsNull(Me.tableitens.produtoColumn)
-        End Function
-
-        Public Sub SetprodutoNull()
-            Me(Me.tableitens.produtoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IscartaoNull() As Boolean
-            Return Me.IsNull(Me.tableitens.cartaoColumn)
-        End Function
-
-        Public Sub SetcartaoNull()
-            Me(Me.tableitens.cartaoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsvalormensalNull() As Boolean
-            Return Me.IsNull(Me.tableitens.valormensalColumn)
-        End Function
-
-        Public Sub SetvalormensalNull()
-            Me(Me.tableitens.valormensalColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function GetcoberturasRows() As coberturasRow()
-            If (Me.Table.ChildRelations("itens_coberturas") Is Nothing) Then
-                Return New coberturasRow(-1) {}
-            Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("itens_coberturas")),coberturasRow())
-            End If
-        End Function
-
-        Public Function GetclausulasRows() As clausulasRow()
-            If (Me.Table.ChildRelations("itens_clausulas") Is Nothing) Then
-                Return New clausulasRow(-1) {}
-            Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("itens_clausulas")),clausulasRow())
-            End If
-        End Function
-
-        Public Function GetcondutoresRows() As condutoresRow()
-            If (Me.Table.ChildRelations("itens_condutores") Is Nothing) Then
-                Return New condutoresRow(-1) {}
-            Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("itens_condutores")),condutoresRow())
-            End If
-        End Function
-
-        Public Function GetperfilRows() As perfilRow()
-            If (Me.Table.ChildRelations("itens_perfil") Is Nothing) Then
-                Return New perfilRow(-1) {}
-            Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("itens_perfil")),perfilRow())
-            End If
-        End Function
-
-        Public Function GetacessoriosRows() As acessoriosRow()
-            If (Me.Table.ChildRelations("itens_acessorios") Is Nothing) Then
-                Return New acessoriosRow(-1) {}
-            Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("itens_acessorios")),acessoriosRow())
-            End If
-        End Function
-
-        Public Function GetextraitemRows() As extraitemRow()
-            If (Me.Table.ChildRelations("itens_extraitem") Is Nothing) Then
-                Return New extraitemRow(-1) {}
-            Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("itens_extraitem")),extraitemRow())
-            End If
-        End Function
-
-        Public Function GetobsitemRows() As obsitemRow()
-            If (Me.Table.ChildRelations("itens_obsitem") Is Nothing) Then
-                Return New obsitemRow(-1) {}
-            Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("itens_obsitem")),obsitemRow())
-            End If
-        End Function
-
-        Public Function GetdependentesRows() As dependentesRow()
-            If (Me.Table.ChildRelations("dependentes_itens") Is Nothing) Then
-                Return New dependentesRow(-1) {}
-            Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("dependentes_itens")),dependentesRow())
-            End If
-        End Function
-
-        Public Function GetalteracoesRows() As alteracoesRow()
-            If (Me.Table.ChildRelations("alteracoes_itens") Is Nothing) Then
-                Return New alteracoesRow(-1) {}
-            Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("alteracoes_itens")),alteracoesRow())
-            End If
-        End Function
-
-        Public Function GetbeneficiariosRows() As beneficiariosRow()
-            If (Me.Table.ChildRelations("beneficiarios_itens") Is Nothing) Then
-                Return New beneficiariosRow(-1) {}
-            Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("beneficiarios_itens")),beneficiariosRow())
-            End If
-        End Function
-
-        Public Function GetlocadorRows() As locadorRow()
-            If (Me.Table.ChildRelations("itens_locador") Is Nothing) Then
-                Return New locadorRow(-1) {}
-            Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("itens_locador")),locadorRow())
-            End If
-        End Function
-
-        Public Function GetlocatarioRows() As locatarioRow()
-            If (Me.Table.ChildRelations("itens_locatario") Is Nothing) Then
-                Return New locatarioRow(-1) {}
-            Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("itens_locatario")),locatarioRow())
-            End If
-        End Function
-
-        Public Function GetimobiliariaRows() As imobiliariaRow()
-            If (Me.Table.ChildRelations("itens_imobiliaria") Is Nothing) Then
-                Return New imobiliariaRow(-1) {}
-            Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("itens_imobiliaria")),imobiliariaRow())
-            End If
-        End Function
-
-        Public Function GetacompanhanteRows() As acompanhanteRow()
-            If (Me.Table.ChildRelations("itens_acompanhante") Is Nothing) Then
-                Return New acompanhanteRow(-1) {}
-            Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("itens_acompanhante")),acompanhanteRow())
-            End If
-        End Function
 
     End Class
 
@@ -5142,14 +4306,6 @@ Partial Public Class dsSeguro
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddcondutoresRow(ByVal chaveitem As Integer) As condutoresRow
-            Dim rowcondutoresRow As condutoresRow = CType(Me.NewRow,condutoresRow)
-            Dim columnValuesArray() As Object = New Object() {chaveitem}
-            rowcondutoresRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowcondutoresRow)
-            Return rowcondutoresRow
-        End Function
-
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As condutoresDataTable = CType(MyBase.Clone,condutoresDataTable)
             cln.InitVars
@@ -5201,10 +4357,6 @@ Partial Public Class dsSeguro
             RaiseEvent condutoresRowDeleting(Me, New condutoresRowChangeEvent(CType(e.Row,condutoresRow), e.Action))
         End Sub
 
-        Public Sub RemovecondutoresRow(ByVal row As condutoresRow)
-            Me.Rows.Remove(row)
-        End Sub
-
     End Class
 
     Partial Public Class condutoresRow
@@ -5229,14 +4381,6 @@ Partial Public Class dsSeguro
                 Me(Me.tablecondutores.chaveitemColumn) = value
             End Set
         End Property
-
-        Public Function IschaveitemNull() As Boolean
-            Return Me.IsNull(Me.tablecondutores.chaveitemColumn)
-        End Function
-
-        Public Sub SetchaveitemNull()
-            Me(Me.tablecondutores.chaveitemColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Property itensRow() As itensRow
             Get
@@ -5340,14 +4484,6 @@ Partial Public Class dsSeguro
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddperfilRow(ByVal chaveitem As Integer) As perfilRow
-            Dim rowperfilRow As perfilRow = CType(Me.NewRow,perfilRow)
-            Dim columnValuesArray() As Object = New Object() {chaveitem}
-            rowperfilRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowperfilRow)
-            Return rowperfilRow
-        End Function
-
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As perfilDataTable = CType(MyBase.Clone,perfilDataTable)
             cln.InitVars
@@ -5399,10 +4535,6 @@ Partial Public Class dsSeguro
             RaiseEvent perfilRowDeleting(Me, New perfilRowChangeEvent(CType(e.Row,perfilRow), e.Action))
         End Sub
 
-        Public Sub RemoveperfilRow(ByVal row As perfilRow)
-            Me.Rows.Remove(row)
-        End Sub
-
     End Class
 
     Partial Public Class perfilRow
@@ -5427,14 +4559,6 @@ Partial Public Class dsSeguro
                 Me(Me.tableperfil.chaveitemColumn) = value
             End Set
         End Property
-
-        Public Function IschaveitemNull() As Boolean
-            Return Me.IsNull(Me.tableperfil.chaveitemColumn)
-        End Function
-
-        Public Sub SetchaveitemNull()
-            Me(Me.tableperfil.chaveitemColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Property itensRow() As itensRow
             Get
@@ -5562,14 +4686,6 @@ Partial Public Class dsSeguro
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddacessoriosRow(ByVal chaveitem As Integer, ByVal chave As Integer, ByVal chavetipo As Integer, ByVal descricao As String) As acessoriosRow
-            Dim rowacessoriosRow As acessoriosRow = CType(Me.NewRow,acessoriosRow)
-            Dim columnValuesArray() As Object = New Object() {chaveitem, chave, chavetipo, descricao}
-            rowacessoriosRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowacessoriosRow)
-            Return rowacessoriosRow
-        End Function
-
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As acessoriosDataTable = CType(MyBase.Clone,acessoriosDataTable)
             cln.InitVars
@@ -5628,10 +4744,6 @@ Partial Public Class dsSeguro
         Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleting(e)
             RaiseEvent acessoriosRowDeleting(Me, New acessoriosRowChangeEvent(CType(e.Row,acessoriosRow), e.Action))
-        End Sub
-
-        Public Sub RemoveacessoriosRow(ByVal row As acessoriosRow)
-            Me.Rows.Remove(row)
         End Sub
 
     End Class
@@ -5697,30 +4809,6 @@ Partial Public Class dsSeguro
                 Me(Me.tableacessorios.descricaoColumn) = value
             End Set
         End Property
-
-        Public Function IschaveitemNull() As Boolean
-            Return Me.IsNull(Me.tableacessorios.chaveitemColumn)
-        End Function
-
-        Public Sub SetchaveitemNull()
-            Me(Me.tableacessorios.chaveitemColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IschaveNull() As Boolean
-            Return Me.IsNull(Me.tableacessorios.chaveColumn)
-        End Function
-
-        Public Sub SetchaveNull()
-            Me(Me.tableacessorios.chaveColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IschavetipoNull() As Boolean
-            Return Me.IsNull(Me.tableacessorios.chavetipoColumn)
-        End Function
-
-        Public Sub SetchavetipoNull()
-            Me(Me.tableacessorios.chavetipoColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsdescricaoNull() As Boolean
             Return Me.IsNull(Me.tableacessorios.descricaoColumn)
@@ -5832,14 +4920,6 @@ Partial Public Class dsSeguro
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddextraitemRow(ByVal chaveitem As Integer) As extraitemRow
-            Dim rowextraitemRow As extraitemRow = CType(Me.NewRow,extraitemRow)
-            Dim columnValuesArray() As Object = New Object() {chaveitem}
-            rowextraitemRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowextraitemRow)
-            Return rowextraitemRow
-        End Function
-
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As extraitemDataTable = CType(MyBase.Clone,extraitemDataTable)
             cln.InitVars
@@ -5891,10 +4971,6 @@ Partial Public Class dsSeguro
             RaiseEvent extraitemRowDeleting(Me, New extraitemRowChangeEvent(CType(e.Row,extraitemRow), e.Action))
         End Sub
 
-        Public Sub RemoveextraitemRow(ByVal row As extraitemRow)
-            Me.Rows.Remove(row)
-        End Sub
-
     End Class
 
     Partial Public Class extraitemRow
@@ -5919,14 +4995,6 @@ Partial Public Class dsSeguro
                 Me(Me.tableextraitem.chaveitemColumn) = value
             End Set
         End Property
-
-        Public Function IschaveitemNull() As Boolean
-            Return Me.IsNull(Me.tableextraitem.chaveitemColumn)
-        End Function
-
-        Public Sub SetchaveitemNull()
-            Me(Me.tableextraitem.chaveitemColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Property itensRow() As itensRow
             Get
@@ -6030,14 +5098,6 @@ Partial Public Class dsSeguro
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddobsitemRow(ByVal chaveitem As Integer) As obsitemRow
-            Dim rowobsitemRow As obsitemRow = CType(Me.NewRow,obsitemRow)
-            Dim columnValuesArray() As Object = New Object() {chaveitem}
-            rowobsitemRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowobsitemRow)
-            Return rowobsitemRow
-        End Function
-
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As obsitemDataTable = CType(MyBase.Clone,obsitemDataTable)
             cln.InitVars
@@ -6089,10 +5149,6 @@ Partial Public Class dsSeguro
             RaiseEvent obsitemRowDeleting(Me, New obsitemRowChangeEvent(CType(e.Row,obsitemRow), e.Action))
         End Sub
 
-        Public Sub RemoveobsitemRow(ByVal row As obsitemRow)
-            Me.Rows.Remove(row)
-        End Sub
-
     End Class
 
     Partial Public Class obsitemRow
@@ -6117,14 +5173,6 @@ Partial Public Class dsSeguro
                 Me(Me.tableobsitem.chaveitemColumn) = value
             End Set
         End Property
-
-        Public Function IschaveitemNull() As Boolean
-            Return Me.IsNull(Me.tableobsitem.chaveitemColumn)
-        End Function
-
-        Public Sub SetchaveitemNull()
-            Me(Me.tableobsitem.chaveitemColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Property itensRow() As itensRow
             Get
@@ -6244,14 +5292,6 @@ Partial Public Class dsSeguro
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddassinaRow(ByVal local As String, ByVal data As Date, ByVal cliente As String) As assinaRow
-            Dim rowassinaRow As assinaRow = CType(Me.NewRow,assinaRow)
-            Dim columnValuesArray() As Object = New Object() {local, data, cliente}
-            rowassinaRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowassinaRow)
-            Return rowassinaRow
-        End Function
-
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As assinaDataTable = CType(MyBase.Clone,assinaDataTable)
             cln.InitVars
@@ -6309,10 +5349,6 @@ Partial Public Class dsSeguro
             RaiseEvent assinaRowDeleting(Me, New assinaRowChangeEvent(CType(e.Row,assinaRow), e.Action))
         End Sub
 
-        Public Sub RemoveassinaRow(ByVal row As assinaRow)
-            Me.Rows.Remove(row)
-        End Sub
-
     End Class
 
     Partial Public Class assinaRow
@@ -6364,28 +5400,12 @@ Partial Public Class dsSeguro
             End Set
         End Property
 
-        Public Function IslocalNull() As Boolean
-            Return Me.IsNull(Me.tableassina.localColumn)
-        End Function
-
-        Public Sub SetlocalNull()
-            Me(Me.tableassina.localColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsdataNull() As Boolean
             Return Me.IsNull(Me.tableassina.dataColumn)
         End Function
 
         Public Sub SetdataNull()
             Me(Me.tableassina.dataColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsclienteNull() As Boolean
-            Return Me.IsNull(Me.tableassina.clienteColumn)
-        End Function
-
-        Public Sub SetclienteNull()
-            Me(Me.tableassina.clienteColumn) = Global.System.Convert.DBNull
         End Sub
 
     End Class
@@ -6497,14 +5517,6 @@ Partial Public Class dsSeguro
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddcomissoespessoasRow(ByVal parcela As Integer, ByVal vencimento As String, ByVal valor As Integer) As comissoespessoasRow
-            Dim rowcomissoespessoasRow As comissoespessoasRow = CType(Me.NewRow,comissoespessoasRow)
-            Dim columnValuesArray() As Object = New Object() {parcela, vencimento, valor}
-            rowcomissoespessoasRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowcomissoespessoasRow)
-            Return rowcomissoespessoasRow
-        End Function
-
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As comissoespessoasDataTable = CType(MyBase.Clone,comissoespessoasDataTable)
             cln.InitVars
@@ -6560,10 +5572,6 @@ Partial Public Class dsSeguro
         Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleting(e)
             RaiseEvent comissoespessoasRowDeleting(Me, New comissoespessoasRowChangeEvent(CType(e.Row,comissoespessoasRow), e.Action))
-        End Sub
-
-        Public Sub RemovecomissoespessoasRow(ByVal row As comissoespessoasRow)
-            Me.Rows.Remove(row)
         End Sub
 
     End Class
@@ -6734,14 +5742,6 @@ Partial Public Class dsSeguro
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AdddependentesRow(ByVal chaveitem As Integer) As dependentesRow
-            Dim rowdependentesRow As dependentesRow = CType(Me.NewRow,dependentesRow)
-            Dim columnValuesArray() As Object = New Object() {chaveitem}
-            rowdependentesRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowdependentesRow)
-            Return rowdependentesRow
-        End Function
-
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As dependentesDataTable = CType(MyBase.Clone,dependentesDataTable)
             cln.InitVars
@@ -6793,10 +5793,6 @@ Partial Public Class dsSeguro
             RaiseEvent dependentesRowDeleting(Me, New dependentesRowChangeEvent(CType(e.Row,dependentesRow), e.Action))
         End Sub
 
-        Public Sub RemovedependentesRow(ByVal row As dependentesRow)
-            Me.Rows.Remove(row)
-        End Sub
-
     End Class
 
     Partial Public Class dependentesRow
@@ -6821,14 +5817,6 @@ Partial Public Class dsSeguro
                 Me(Me.tabledependentes.chaveitemColumn) = value
             End Set
         End Property
-
-        Public Function IschaveitemNull() As Boolean
-            Return Me.IsNull(Me.tabledependentes.chaveitemColumn)
-        End Function
-
-        Public Sub SetchaveitemNull()
-            Me(Me.tabledependentes.chaveitemColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Property itensRow() As itensRow
             Get
@@ -6932,14 +5920,6 @@ Partial Public Class dsSeguro
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddalteracoesRow(ByVal chaveitem As Integer) As alteracoesRow
-            Dim rowalteracoesRow As alteracoesRow = CType(Me.NewRow,alteracoesRow)
-            Dim columnValuesArray() As Object = New Object() {chaveitem}
-            rowalteracoesRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowalteracoesRow)
-            Return rowalteracoesRow
-        End Function
-
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As alteracoesDataTable = CType(MyBase.Clone,alteracoesDataTable)
             cln.InitVars
@@ -6991,10 +5971,6 @@ Partial Public Class dsSeguro
             RaiseEvent alteracoesRowDeleting(Me, New alteracoesRowChangeEvent(CType(e.Row,alteracoesRow), e.Action))
         End Sub
 
-        Public Sub RemovealteracoesRow(ByVal row As alteracoesRow)
-            Me.Rows.Remove(row)
-        End Sub
-
     End Class
 
     Partial Public Class alteracoesRow
@@ -7019,14 +5995,6 @@ Partial Public Class dsSeguro
                 Me(Me.tablealteracoes.chaveitemColumn) = value
             End Set
         End Property
-
-        Public Function IschaveitemNull() As Boolean
-            Return Me.IsNull(Me.tablealteracoes.chaveitemColumn)
-        End Function
-
-        Public Sub SetchaveitemNull()
-            Me(Me.tablealteracoes.chaveitemColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Property itensRow() As itensRow
             Get
@@ -7130,14 +6098,6 @@ Partial Public Class dsSeguro
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddbeneficiariosRow(ByVal chaveitem As Integer) As beneficiariosRow
-            Dim rowbeneficiariosRow As beneficiariosRow = CType(Me.NewRow,beneficiariosRow)
-            Dim columnValuesArray() As Object = New Object() {chaveitem}
-            rowbeneficiariosRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowbeneficiariosRow)
-            Return rowbeneficiariosRow
-        End Function
-
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As beneficiariosDataTable = CType(MyBase.Clone,beneficiariosDataTable)
             cln.InitVars
@@ -7189,10 +6149,6 @@ Partial Public Class dsSeguro
             RaiseEvent beneficiariosRowDeleting(Me, New beneficiariosRowChangeEvent(CType(e.Row,beneficiariosRow), e.Action))
         End Sub
 
-        Public Sub RemovebeneficiariosRow(ByVal row As beneficiariosRow)
-            Me.Rows.Remove(row)
-        End Sub
-
     End Class
 
     Partial Public Class beneficiariosRow
@@ -7217,14 +6173,6 @@ Partial Public Class dsSeguro
                 Me(Me.tablebeneficiarios.chaveitemColumn) = value
             End Set
         End Property
-
-        Public Function IschaveitemNull() As Boolean
-            Return Me.IsNull(Me.tablebeneficiarios.chaveitemColumn)
-        End Function
-
-        Public Sub SetchaveitemNull()
-            Me(Me.tablebeneficiarios.chaveitemColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Property itensRow() As itensRow
             Get
@@ -7328,14 +6276,6 @@ Partial Public Class dsSeguro
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddlocadorRow(ByVal chaveitem As Integer) As locadorRow
-            Dim rowlocadorRow As locadorRow = CType(Me.NewRow,locadorRow)
-            Dim columnValuesArray() As Object = New Object() {chaveitem}
-            rowlocadorRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowlocadorRow)
-            Return rowlocadorRow
-        End Function
-
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As locadorDataTable = CType(MyBase.Clone,locadorDataTable)
             cln.InitVars
@@ -7387,10 +6327,6 @@ Partial Public Class dsSeguro
             RaiseEvent locadorRowDeleting(Me, New locadorRowChangeEvent(CType(e.Row,locadorRow), e.Action))
         End Sub
 
-        Public Sub RemovelocadorRow(ByVal row As locadorRow)
-            Me.Rows.Remove(row)
-        End Sub
-
     End Class
 
     Partial Public Class locadorRow
@@ -7415,14 +6351,6 @@ Partial Public Class dsSeguro
                 Me(Me.tablelocador.chaveitemColumn) = value
             End Set
         End Property
-
-        Public Function IschaveitemNull() As Boolean
-            Return Me.IsNull(Me.tablelocador.chaveitemColumn)
-        End Function
-
-        Public Sub SetchaveitemNull()
-            Me(Me.tablelocador.chaveitemColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Property itensRow() As itensRow
             Get
@@ -7526,14 +6454,6 @@ Partial Public Class dsSeguro
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddimobiliariaRow(ByVal chaveitem As Integer) As imobiliariaRow
-            Dim rowimobiliariaRow As imobiliariaRow = CType(Me.NewRow,imobiliariaRow)
-            Dim columnValuesArray() As Object = New Object() {chaveitem}
-            rowimobiliariaRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowimobiliariaRow)
-            Return rowimobiliariaRow
-        End Function
-
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As imobiliariaDataTable = CType(MyBase.Clone,imobiliariaDataTable)
             cln.InitVars
@@ -7585,10 +6505,6 @@ Partial Public Class dsSeguro
             RaiseEvent imobiliariaRowDeleting(Me, New imobiliariaRowChangeEvent(CType(e.Row,imobiliariaRow), e.Action))
         End Sub
 
-        Public Sub RemoveimobiliariaRow(ByVal row As imobiliariaRow)
-            Me.Rows.Remove(row)
-        End Sub
-
     End Class
 
     Partial Public Class imobiliariaRow
@@ -7613,14 +6529,6 @@ Partial Public Class dsSeguro
                 Me(Me.tableimobiliaria.chaveitemColumn) = value
             End Set
         End Property
-
-        Public Function IschaveitemNull() As Boolean
-            Return Me.IsNull(Me.tableimobiliaria.chaveitemColumn)
-        End Function
-
-        Public Sub SetchaveitemNull()
-            Me(Me.tableimobiliaria.chaveitemColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Property itensRow() As itensRow
             Get
@@ -7724,14 +6632,6 @@ Partial Public Class dsSeguro
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddlocatarioRow(ByVal chaveitem As Integer) As locatarioRow
-            Dim rowlocatarioRow As locatarioRow = CType(Me.NewRow,locatarioRow)
-            Dim columnValuesArray() As Object = New Object() {chaveitem}
-            rowlocatarioRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowlocatarioRow)
-            Return rowlocatarioRow
-        End Function
-
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As locatarioDataTable = CType(MyBase.Clone,locatarioDataTable)
             cln.InitVars
@@ -7783,10 +6683,6 @@ Partial Public Class dsSeguro
             RaiseEvent locatarioRowDeleting(Me, New locatarioRowChangeEvent(CType(e.Row,locatarioRow), e.Action))
         End Sub
 
-        Public Sub RemovelocatarioRow(ByVal row As locatarioRow)
-            Me.Rows.Remove(row)
-        End Sub
-
     End Class
 
     Partial Public Class locatarioRow
@@ -7811,14 +6707,6 @@ Partial Public Class dsSeguro
                 Me(Me.tablelocatario.chaveitemColumn) = value
             End Set
         End Property
-
-        Public Function IschaveitemNull() As Boolean
-            Return Me.IsNull(Me.tablelocatario.chaveitemColumn)
-        End Function
-
-        Public Sub SetchaveitemNull()
-            Me(Me.tablelocatario.chaveitemColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Property itensRow() As itensRow
             Get
@@ -7922,14 +6810,6 @@ Partial Public Class dsSeguro
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddacompanhanteRow(ByVal chaveitem As Integer) As acompanhanteRow
-            Dim rowacompanhanteRow As acompanhanteRow = CType(Me.NewRow,acompanhanteRow)
-            Dim columnValuesArray() As Object = New Object() {chaveitem}
-            rowacompanhanteRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowacompanhanteRow)
-            Return rowacompanhanteRow
-        End Function
-
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As acompanhanteDataTable = CType(MyBase.Clone,acompanhanteDataTable)
             cln.InitVars
@@ -7981,10 +6861,6 @@ Partial Public Class dsSeguro
             RaiseEvent acompanhanteRowDeleting(Me, New acompanhanteRowChangeEvent(CType(e.Row,acompanhanteRow), e.Action))
         End Sub
 
-        Public Sub RemoveacompanhanteRow(ByVal row As acompanhanteRow)
-            Me.Rows.Remove(row)
-        End Sub
-
     End Class
 
     Partial Public Class acompanhanteRow
@@ -8009,14 +6885,6 @@ Partial Public Class dsSeguro
                 Me(Me.tableacompanhante.chaveitemColumn) = value
             End Set
         End Property
-
-        Public Function IschaveitemNull() As Boolean
-            Return Me.IsNull(Me.tableacompanhante.chaveitemColumn)
-        End Function
-
-        Public Sub SetchaveitemNull()
-            Me(Me.tableacompanhante.chaveitemColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Property itensRow() As itensRow
             Get

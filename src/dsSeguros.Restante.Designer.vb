@@ -250,14 +250,6 @@ Partial Public Class dsSeguros
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function Addseg_pastaRow(ByVal chave As Integer, ByVal cod_ramo As Integer, ByVal codcli As Integer) As seg_pastaRow
-            Dim rowseg_pastaRow As seg_pastaRow = CType(Me.NewRow,seg_pastaRow)
-            Dim columnValuesArray() As Object = New Object() {chave, cod_ramo, codcli}
-            rowseg_pastaRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowseg_pastaRow)
-            Return rowseg_pastaRow
-        End Function
-
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As seg_pastaDataTable = CType(MyBase.Clone,seg_pastaDataTable)
             cln.InitVars
@@ -315,10 +307,6 @@ Partial Public Class dsSeguros
             RaiseEvent seg_pastaRowDeleting(Me, New seg_pastaRowChangeEvent(CType(e.Row,seg_pastaRow), e.Action))
         End Sub
 
-        Public Sub Removeseg_pastaRow(ByVal row As seg_pastaRow)
-            Me.Rows.Remove(row)
-        End Sub
-
     End Class
 
     Partial Public Class seg_pastaRow
@@ -370,14 +358,6 @@ Partial Public Class dsSeguros
             End Set
         End Property
 
-        Public Function IschaveNull() As Boolean
-            Return Me.IsNull(Me.tableseg_pasta.chaveColumn)
-        End Function
-
-        Public Sub SetchaveNull()
-            Me(Me.tableseg_pasta.chaveColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function Iscod_ramoNull() As Boolean
             Return Me.IsNull(Me.tableseg_pasta.cod_ramoColumn)
         End Function
@@ -393,14 +373,6 @@ Partial Public Class dsSeguros
         Public Sub SetcodcliNull()
             Me(Me.tableseg_pasta.codcliColumn) = Global.System.Convert.DBNull
         End Sub
-
-        Public Function Getseg_propostaRows() As seg_propostaRow()
-            If (Me.Table.ChildRelations("NVRI_SEGPROPOSTA_PASTA_RE_NVRF") Is Nothing) Then
-                Return New seg_propostaRow(-1) {}
-            Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("NVRI_SEGPROPOSTA_PASTA_RE_NVRF")),seg_propostaRow())
-            End If
-        End Function
 
     End Class
 
@@ -773,14 +745,6 @@ Partial Public Class dsSeguros
         Public Overloads Sub Addarquivo_de_segurosRow(ByVal row As arquivo_de_segurosRow)
             Me.Rows.Add(row)
         End Sub
-
-        Public Overloads Function Addarquivo_de_segurosRow(ByVal chavepasta As Integer, ByVal cod_seguradora As Integer, ByVal cod_produto As Integer, ByVal cod_produtor As Integer, ByVal cod_tipoproposta As Integer, ByVal cod_tipoendosso As Integer, ByVal cod_status As Integer, ByVal descricaoseguro As String, ByVal cmp_endosso As String, ByVal renovar As Boolean, ByVal dtcadastro As Date, ByVal dtemissao As Date, ByVal dtiniciovig As Date, ByVal dtfinalvig As Date, ByVal nproposta As String, ByVal napolice As String, ByVal nendosso As String, ByVal emitido As Boolean, ByVal bloqueio As Boolean, ByVal atual As Boolean, ByVal obs As String, ByVal cod_ramo As Integer, ByVal nome_cliente As String, ByVal descricao_ramo As String, ByVal descricao_seguradora As String, ByVal descricao_produto As String, ByVal nome_produtor As String, ByVal gerarnome As Boolean, ByVal chaveorigem As Integer, ByVal numeropasta As String, ByVal qtdsinistros As Integer, ByVal qtdsinistrosefeito As Integer, ByVal motivoinativo As String, ByVal vencido As String, ByVal cod_statusprospect As Integer) As arquivo_de_segurosRow
-            Dim rowarquivo_de_segurosRow As arquivo_de_segurosRow = CType(Me.NewRow,arquivo_de_segurosRow)
-            Dim columnValuesArray() As Object = New Object() {Nothing, chavepasta, cod_seguradora, cod_produto, cod_produtor, cod_tipoproposta, cod_tipoendosso, cod_status, descricaoseguro, cmp_endosso, renovar, dtcadastro, dtemissao, dtiniciovig, dtfinalvig, nproposta, napolice, nendosso, emitido, bloqueio, atual, obs, cod_ramo, nome_cliente, descricao_ramo, descricao_seguradora, descricao_produto, nome_produtor, gerarnome, chaveorigem, numeropasta, qtdsinistros, qtdsinistrosefeito, motivoinativo, vencido, cod_statusprospect}
-            rowarquivo_de_segurosRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowarquivo_de_segurosRow)
-            Return rowarquivo_de_segurosRow
-        End Function
 
         Public Function FindBychave(ByVal chave As Integer) As arquivo_de_segurosRow
             Return CType(Me.Rows.Find(New Object() {chave}),arquivo_de_segurosRow)
@@ -1272,14 +1236,6 @@ Partial Public Class dsSeguros
             End Set
         End Property
 
-        Public Function IschavepastaNull() As Boolean
-            Return Me.IsNull(Me.tablearquivo_de_seguros.chavepastaColumn)
-        End Function
-
-        Public Sub SetchavepastaNull()
-            Me(Me.tablearquivo_de_seguros.chavepastaColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function Iscod_seguradoraNull() As Boolean
             Return Me.IsNull(Me.tablearquivo_de_seguros.cod_seguradoraColumn)
         End Function
@@ -1416,22 +1372,6 @@ Partial Public Class dsSeguros
             Me(Me.tablearquivo_de_seguros.emitidoColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IsbloqueioNull() As Boolean
-            Return Me.IsNull(Me.tablearquivo_de_seguros.bloqueioColumn)
-        End Function
-
-        Public Sub SetbloqueioNull()
-            Me(Me.tablearquivo_de_seguros.bloqueioColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsatualNull() As Boolean
-            Return Me.IsNull(Me.tablearquivo_de_seguros.atualColumn)
-        End Function
-
-        Public Sub SetatualNull()
-            Me(Me.tablearquivo_de_seguros.atualColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsobsNull() As Boolean
             Return Me.IsNull(Me.tablearquivo_de_seguros.obsColumn)
         End Function
@@ -1456,14 +1396,6 @@ Partial Public Class dsSeguros
             Me(Me.tablearquivo_de_seguros.nome_clienteColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function Isdescricao_ramoNull() As Boolean
-            Return Me.IsNull(Me.tablearquivo_de_seguros.descricao_ramoColumn)
-        End Function
-
-        Public Sub Setdescricao_ramoNull()
-            Me(Me.tablearquivo_de_seguros.descricao_ramoColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function Isdescricao_seguradoraNull() As Boolean
             Return Me.IsNull(Me.tablearquivo_de_seguros.descricao_seguradoraColumn)
         End Function
@@ -1472,29 +1404,9 @@ Partial Public Class dsSeguros
             Me(Me.tablearquivo_de_seguros.descricao_seguradoraColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function Isdescricao_produtoNull() As Boolean
-            Return Me.IsNull(Me.tablearquivo_de_seguros.descricao_produtoColumn)
-        End Function
-
-        Public Sub Setdescricao_produtoNull()
-            Me(Me.tablearquivo_de_seguros.descricao_produtoColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function Isnome_produtorNull() As Boolean
             Return Me.IsNull(Me.tablearquivo_de_seguros.nome_produtorColumn)
         End Function
-
-        Public Sub Setnome_produtorNull()
-            Me(Me.tablearquivo_de_seguros.nome_produtorColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsgerarnomeNull() As Boolean
-            Return Me.IsNull(Me.tablearquivo_de_seguros.gerarnomeColumn)
-        End Function
-
-        Public Sub SetgerarnomeNull()
-            Me(Me.tablearquivo_de_seguros.gerarnomeColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IschaveorigemNull() As Boolean
             Return Me.IsNull(Me.tablearquivo_de_seguros.chaveorigemColumn)
@@ -1534,22 +1446,6 @@ Partial Public Class dsSeguros
 
         Public Sub SetmotivoinativoNull()
             Me(Me.tablearquivo_de_seguros.motivoinativoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsvencidoNull() As Boolean
-            Return Me.IsNull(Me.tablearquivo_de_seguros.vencidoColumn)
-        End Function
-
-        Public Sub SetvencidoNull()
-            Me(Me.tablearquivo_de_seguros.vencidoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function Iscod_statusprospectNull() As Boolean
-            Return Me.IsNull(Me.tablearquivo_de_seguros.cod_statusprospectColumn)
-        End Function
-
-        Public Sub Setcod_statusprospectNull()
-            Me(Me.tablearquivo_de_seguros.cod_statusprospectColumn) = Global.System.Convert.DBNull
         End Sub
 
     End Class
@@ -1627,10 +1523,6 @@ Partial Public Class dsSeguros
             RaiseEvent a_tipopropostaRowDeleting(Me, New a_tipopropostaRowChangeEvent(CType(e.Row,a_tipopropostaRow), e.Action))
         End Sub
 
-        Public Sub Removea_tipopropostaRow(ByVal row As a_tipopropostaRow)
-            Me.Rows.Remove(row)
-        End Sub
-
     End Class
 
     Partial Public Class a_tipopropostaRow
@@ -1685,22 +1577,6 @@ Partial Public Class dsSeguros
         Public Sub SetdescricaoNull()
             Me(Me.tablea_tipoproposta.descricaoColumn) = Global.System.Convert.DBNull
         End Sub
-
-        Public Function IsendossoNull() As Boolean
-            Return Me.IsNull(Me.tablea_tipoproposta.endossoColumn)
-        End Function
-
-        Public Sub SetendossoNull()
-            Me(Me.tablea_tipoproposta.endossoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function Getseg_propostaRows() As seg_propostaRow()
-            If (Me.Table.ChildRelations("NVRI_SEGPROPOSTA_TIPOPROPOSTA_RE_NVRF") Is Nothing) Then
-                Return New seg_propostaRow(-1) {}
-            Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("NVRI_SEGPROPOSTA_TIPOPROPOSTA_RE_NVRF")),seg_propostaRow())
-            End If
-        End Function
 
     End Class
 
@@ -1819,14 +1695,6 @@ Partial Public Class dsSeguros
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function Adda_tipoendossoRow(ByVal codigo As Integer, ByVal cancela As Boolean, ByVal cod_ramo As Integer, ByVal descricao As String) As a_tipoendossoRow
-            Dim rowa_tipoendossoRow As a_tipoendossoRow = CType(Me.NewRow,a_tipoendossoRow)
-            Dim columnValuesArray() As Object = New Object() {codigo, cancela, cod_ramo, descricao}
-            rowa_tipoendossoRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowa_tipoendossoRow)
-            Return rowa_tipoendossoRow
-        End Function
-
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As a_tipoendossoDataTable = CType(MyBase.Clone,a_tipoendossoDataTable)
             cln.InitVars
@@ -1885,10 +1753,6 @@ Partial Public Class dsSeguros
         Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleting(e)
             RaiseEvent a_tipoendossoRowDeleting(Me, New a_tipoendossoRowChangeEvent(CType(e.Row,a_tipoendossoRow), e.Action))
-        End Sub
-
-        Public Sub Removea_tipoendossoRow(ByVal row As a_tipoendossoRow)
-            Me.Rows.Remove(row)
         End Sub
 
     End Class
@@ -1963,14 +1827,6 @@ Partial Public Class dsSeguros
             Me(Me.tablea_tipoendosso.codigoColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IscancelaNull() As Boolean
-            Return Me.IsNull(Me.tablea_tipoendosso.cancelaColumn)
-        End Function
-
-        Public Sub SetcancelaNull()
-            Me(Me.tablea_tipoendosso.cancelaColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function Iscod_ramoNull() As Boolean
             Return Me.IsNull(Me.tablea_tipoendosso.cod_ramoColumn)
         End Function
@@ -1986,14 +1842,6 @@ Partial Public Class dsSeguros
         Public Sub SetdescricaoNull()
             Me(Me.tablea_tipoendosso.descricaoColumn) = Global.System.Convert.DBNull
         End Sub
-
-        Public Function Getseg_propostaRows() As seg_propostaRow()
-            If (Me.Table.ChildRelations("NVRI_SEGPROPOSTA_TIPOENDOSSO_RE_NVRF") Is Nothing) Then
-                Return New seg_propostaRow(-1) {}
-            Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("NVRI_SEGPROPOSTA_TIPOENDOSSO_RE_NVRF")),seg_propostaRow())
-            End If
-        End Function
 
     End Class
 
@@ -2096,14 +1944,6 @@ Partial Public Class dsSeguros
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function Adda_statuspropostaRow(ByVal codigo As Integer, ByVal descricao As String) As a_statuspropostaRow
-            Dim rowa_statuspropostaRow As a_statuspropostaRow = CType(Me.NewRow,a_statuspropostaRow)
-            Dim columnValuesArray() As Object = New Object() {codigo, descricao}
-            rowa_statuspropostaRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowa_statuspropostaRow)
-            Return rowa_statuspropostaRow
-        End Function
-
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As a_statuspropostaDataTable = CType(MyBase.Clone,a_statuspropostaDataTable)
             cln.InitVars
@@ -2156,10 +1996,6 @@ Partial Public Class dsSeguros
         Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleting(e)
             RaiseEvent a_statuspropostaRowDeleting(Me, New a_statuspropostaRowChangeEvent(CType(e.Row,a_statuspropostaRow), e.Action))
-        End Sub
-
-        Public Sub Removea_statuspropostaRow(ByVal row As a_statuspropostaRow)
-            Me.Rows.Remove(row)
         End Sub
 
     End Class
@@ -2215,14 +2051,6 @@ Partial Public Class dsSeguros
         Public Sub SetdescricaoNull()
             Me(Me.tablea_statusproposta.descricaoColumn) = Global.System.Convert.DBNull
         End Sub
-
-        Public Function Getseg_propostaRows() As seg_propostaRow()
-            If (Me.Table.ChildRelations("NVRI_SEGPROPOSTA_STATUSPROPOSTA_RE_NVRF") Is Nothing) Then
-                Return New seg_propostaRow(-1) {}
-            Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("NVRI_SEGPROPOSTA_STATUSPROPOSTA_RE_NVRF")),seg_propostaRow())
-            End If
-        End Function
 
     End Class
 
@@ -2770,14 +2598,6 @@ Partial Public Class dsSeguros
             End Set
         End Property
 
-        Public Function IschavepastaNull() As Boolean
-            Return Me.IsNull(Me.tableseg_proposta.chavepastaColumn)
-        End Function
-
-        Public Sub SetchavepastaNull()
-            Me(Me.tableseg_proposta.chavepastaColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function Iscod_seguradoraNull() As Boolean
             Return Me.IsNull(Me.tableseg_proposta.cod_seguradoraColumn)
         End Function
@@ -2914,22 +2734,6 @@ Partial Public Class dsSeguros
             Me(Me.tableseg_proposta.emitidoColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IsbloqueioNull() As Boolean
-            Return Me.IsNull(Me.tableseg_proposta.bloqueioColumn)
-        End Function
-
-        Public Sub SetbloqueioNull()
-            Me(Me.tableseg_proposta.bloqueioColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsatualNull() As Boolean
-            Return Me.IsNull(Me.tableseg_proposta.atualColumn)
-        End Function
-
-        Public Sub SetatualNull()
-            Me(Me.tableseg_proposta.atualColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsobsNull() As Boolean
             Return Me.IsNull(Me.tableseg_proposta.obsColumn)
         End Function
@@ -2938,28 +2742,12 @@ Partial Public Class dsSeguros
             Me(Me.tableseg_proposta.obsColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IsgerarnomeNull() As Boolean
-            Return Me.IsNull(Me.tableseg_proposta.gerarnomeColumn)
-        End Function
-
-        Public Sub SetgerarnomeNull()
-            Me(Me.tableseg_proposta.gerarnomeColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IschaveorigemNull() As Boolean
             Return Me.IsNull(Me.tableseg_proposta.chaveorigemColumn)
         End Function
 
         Public Sub SetchaveorigemNull()
             Me(Me.tableseg_proposta.chaveorigemColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsdtprospeccaoNull() As Boolean
-            Return Me.IsNull(Me.tableseg_proposta.dtprospeccaoColumn)
-        End Function
-
-        Public Sub SetdtprospeccaoNull()
-            Me(Me.tableseg_proposta.dtprospeccaoColumn) = Global.System.Convert.DBNull
         End Sub
 
         Public Function Iscod_grupoNull() As Boolean
@@ -3021,14 +2809,6 @@ Partial Public Class dsSeguros
                 Me.SetParentRow(value, Me.Table.ParentRelations("NVRI_SEGPROPOSTA_TIPOPROPOSTA_RE_NVRF"))
             End Set
         End Property
-
-        Public Function Getseg_itensRows() As seg_itensRow()
-            If (Me.Table.ChildRelations("NVRI_SEGITENS_PROPOSTA_RE_NVRF") Is Nothing) Then
-                Return New seg_itensRow(-1) {}
-            Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("NVRI_SEGITENS_PROPOSTA_RE_NVRF")),seg_itensRow())
-            End If
-        End Function
 
     End Class
 
@@ -3136,14 +2916,6 @@ Partial Public Class dsSeguros
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function Addseg_itensRow(ByVal chave As Integer, ByVal chaveproposta As Integer, ByVal nitem As Integer, ByVal descricaoseguro As String, ByVal ativo As Boolean) As seg_itensRow
-            Dim rowseg_itensRow As seg_itensRow = CType(Me.NewRow,seg_itensRow)
-            Dim columnValuesArray() As Object = New Object() {chave, chaveproposta, nitem, descricaoseguro, ativo}
-            rowseg_itensRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowseg_itensRow)
-            Return rowseg_itensRow
-        End Function
-
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As seg_itensDataTable = CType(MyBase.Clone,seg_itensDataTable)
             cln.InitVars
@@ -3205,10 +2977,6 @@ Partial Public Class dsSeguros
         Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleting(e)
             RaiseEvent seg_itensRowDeleting(Me, New seg_itensRowChangeEvent(CType(e.Row,seg_itensRow), e.Action))
-        End Sub
-
-        Public Sub Removeseg_itensRow(ByVal row As seg_itensRow)
-            Me.Rows.Remove(row)
         End Sub
 
     End Class
@@ -3288,28 +3056,12 @@ Partial Public Class dsSeguros
             End Set
         End Property
 
-        Public Function IschaveNull() As Boolean
-            Return Me.IsNull(Me.tableseg_itens.chaveColumn)
-        End Function
-
-        Public Sub SetchaveNull()
-            Me(Me.tableseg_itens.chaveColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IschavepropostaNull() As Boolean
             Return Me.IsNull(Me.tableseg_itens.chavepropostaColumn)
         End Function
 
         Public Sub SetchavepropostaNull()
             Me(Me.tableseg_itens.chavepropostaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsnitemNull() As Boolean
-            Return Me.IsNull(Me.tableseg_itens.nitemColumn)
-        End Function
-
-        Public Sub SetnitemNull()
-            Me(Me.tableseg_itens.nitemColumn) = Global.System.Convert.DBNull
         End Sub
 
         Public Function IsdescricaoseguroNull() As Boolean
@@ -3336,22 +3088,6 @@ Partial Public Class dsSeguros
                 Me.SetParentRow(value, Me.Table.ParentRelations("NVRI_SEGITENS_PROPOSTA_RE_NVRF"))
             End Set
         End Property
-
-        Public Function Getseg_itenscoberturaRows() As seg_itenscoberturaRow()
-            If (Me.Table.ChildRelations("NVRI_SEGITENSCOBERTURA_ITEM_RE_NVRF") Is Nothing) Then
-                Return New seg_itenscoberturaRow(-1) {}
-            Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("NVRI_SEGITENSCOBERTURA_ITEM_RE_NVRF")),seg_itenscoberturaRow())
-            End If
-        End Function
-
-        Public Function Getseg_itensclausulaRows() As seg_itensclausulaRow()
-            If (Me.Table.ChildRelations("NVRI_SEGITENSCLAUSULA_ITEM_RE_NVRF") Is Nothing) Then
-                Return New seg_itensclausulaRow(-1) {}
-            Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("NVRI_SEGITENSCLAUSULA_ITEM_RE_NVRF")),seg_itensclausulaRow())
-            End If
-        End Function
 
     End Class
 
@@ -3526,14 +3262,6 @@ Partial Public Class dsSeguros
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddcoberturasRow(ByVal chave As Integer, ByVal ativo As Boolean, ByVal cod_ramo As Integer, ByVal descricao As String, ByVal franquia_padrao As Decimal, ByVal id_importacao As Integer, ByVal is_padrao As Decimal, ByVal obs_padrao As String, ByVal ordem As Integer, ByVal premio_padrao As Decimal, ByVal uso_padrao As Boolean) As coberturasRow
-            Dim rowcoberturasRow As coberturasRow = CType(Me.NewRow,coberturasRow)
-            Dim columnValuesArray() As Object = New Object() {chave, ativo, cod_ramo, descricao, franquia_padrao, id_importacao, is_padrao, obs_padrao, ordem, premio_padrao, uso_padrao}
-            rowcoberturasRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowcoberturasRow)
-            Return rowcoberturasRow
-        End Function
-
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As coberturasDataTable = CType(MyBase.Clone,coberturasDataTable)
             cln.InitVars
@@ -3613,10 +3341,6 @@ Partial Public Class dsSeguros
         Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleting(e)
             RaiseEvent coberturasRowDeleting(Me, New coberturasRowChangeEvent(CType(e.Row,coberturasRow), e.Action))
-        End Sub
-
-        Public Sub RemovecoberturasRow(ByVal row As coberturasRow)
-            Me.Rows.Remove(row)
         End Sub
 
     End Class
@@ -3774,14 +3498,6 @@ Partial Public Class dsSeguros
             End Set
         End Property
 
-        Public Function IschaveNull() As Boolean
-            Return Me.IsNull(Me.tablecoberturas.chaveColumn)
-        End Function
-
-        Public Sub SetchaveNull()
-            Me(Me.tablecoberturas.chaveColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsativoNull() As Boolean
             Return Me.IsNull(Me.tablecoberturas.ativoColumn)
         End Function
@@ -3806,14 +3522,6 @@ Partial Public Class dsSeguros
             Me(Me.tablecoberturas.descricaoColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function Isfranquia_padraoNull() As Boolean
-            Return Me.IsNull(Me.tablecoberturas.franquia_padraoColumn)
-        End Function
-
-        Public Sub Setfranquia_padraoNull()
-            Me(Me.tablecoberturas.franquia_padraoColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function Isid_importacaoNull() As Boolean
             Return Me.IsNull(Me.tablecoberturas.id_importacaoColumn)
         End Function
@@ -3822,44 +3530,12 @@ Partial Public Class dsSeguros
             Me(Me.tablecoberturas.id_importacaoColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function Isis_padraoNull() As Boolean
-            Return Me.IsNull(Me.tablecoberturas.is_padraoColumn)
-        End Function
-
-        Public Sub Setis_padraoNull()
-            Me(Me.tablecoberturas.is_padraoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function Isobs_padraoNull() As Boolean
-            Return Me.IsNull(Me.tablecoberturas.obs_padraoColumn)
-        End Function
-
-        Public Sub Setobs_padraoNull()
-            Me(Me.tablecoberturas.obs_padraoColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsordemNull() As Boolean
             Return Me.IsNull(Me.tablecoberturas.ordemColumn)
         End Function
 
         Public Sub SetordemNull()
             Me(Me.tablecoberturas.ordemColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function Ispremio_padraoNull() As Boolean
-            Return Me.IsNull(Me.tablecoberturas.premio_padraoColumn)
-        End Function
-
-        Public Sub Setpremio_padraoNull()
-            Me(Me.tablecoberturas.premio_padraoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function Isuso_padraoNull() As Boolean
-            Return Me.IsNull(Me.tablecoberturas.uso_padraoColumn)
-        End Function
-
-        Public Sub Setuso_padraoNull()
-            Me(Me.tablecoberturas.uso_padraoColumn) = Global.System.Convert.DBNull
         End Sub
 
     End Class
@@ -4003,14 +3679,6 @@ Partial Public Class dsSeguros
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function Addseg_itenscoberturaRow(ByVal chave As Integer, ByVal chavecobertura As Integer, ByVal chaveitem As Integer, ByVal franquia As Decimal, ByVal obs As String, ByVal premio As Decimal, ByVal valoris As Decimal) As seg_itenscoberturaRow
-            Dim rowseg_itenscoberturaRow As seg_itenscoberturaRow = CType(Me.NewRow,seg_itenscoberturaRow)
-            Dim columnValuesArray() As Object = New Object() {chave, chavecobertura, chaveitem, franquia, obs, premio, valoris}
-            rowseg_itenscoberturaRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowseg_itenscoberturaRow)
-            Return rowseg_itenscoberturaRow
-        End Function
-
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As seg_itenscoberturaDataTable = CType(MyBase.Clone,seg_itenscoberturaDataTable)
             cln.InitVars
@@ -4078,10 +3746,6 @@ Partial Public Class dsSeguros
         Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleting(e)
             RaiseEvent seg_itenscoberturaRowDeleting(Me, New seg_itenscoberturaRowChangeEvent(CType(e.Row,seg_itenscoberturaRow), e.Action))
-        End Sub
-
-        Public Sub Removeseg_itenscoberturaRow(ByVal row As seg_itenscoberturaRow)
-            Me.Rows.Remove(row)
         End Sub
 
     End Class
@@ -4187,60 +3851,12 @@ Partial Public Class dsSeguros
             End Set
         End Property
 
-        Public Function IschaveNull() As Boolean
-            Return Me.IsNull(Me.tableseg_itenscobertura.chaveColumn)
-        End Function
-
-        Public Sub SetchaveNull()
-            Me(Me.tableseg_itenscobertura.chaveColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IschavecoberturaNull() As Boolean
-            Return Me.IsNull(Me.tableseg_itenscobertura.chavecoberturaColumn)
-        End Function
-
-        Public Sub SetchavecoberturaNull()
-            Me(Me.tableseg_itenscobertura.chavecoberturaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IschaveitemNull() As Boolean
-            Return Me.IsNull(Me.tableseg_itenscobertura.chaveitemColumn)
-        End Function
-
-        Public Sub SetchaveitemNull()
-            Me(Me.tableseg_itenscobertura.chaveitemColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsfranquiaNull() As Boolean
-            Return Me.IsNull(Me.tableseg_itenscobertura.franquiaColumn)
-        End Function
-
-        Public Sub SetfranquiaNull()
-            Me(Me.tableseg_itenscobertura.franquiaColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsobsNull() As Boolean
             Return Me.IsNull(Me.tableseg_itenscobertura.obsColumn)
         End Function
 
         Public Sub SetobsNull()
             Me(Me.tableseg_itenscobertura.obsColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IspremioNull() As Boolean
-            Return Me.IsNull(Me.tableseg_itenscobertura.premioColumn)
-        End Function
-
-        Public Sub SetpremioNull()
-            Me(Me.tableseg_itenscobertura.premioColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsvalorisNull() As Boolean
-            Return Me.IsNull(Me.tableseg_itenscobertura.valorisColumn)
-        End Function
-
-        Public Sub SetvalorisNull()
-            Me(Me.tableseg_itenscobertura.valorisColumn) = Global.System.Convert.DBNull
         End Sub
 
         Public Property seg_itensRow() As seg_itensRow
@@ -4393,14 +4009,6 @@ Partial Public Class dsSeguros
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddclausulasRow(ByVal chave As Integer, ByVal ativo As Boolean, ByVal cod_ramo As Integer, ByVal descricao As String, ByVal obs_padrao As String, ByVal ordem As Integer, ByVal uso_padrao As Boolean) As clausulasRow
-            Dim rowclausulasRow As clausulasRow = CType(Me.NewRow,clausulasRow)
-            Dim columnValuesArray() As Object = New Object() {chave, ativo, cod_ramo, descricao, obs_padrao, ordem, uso_padrao}
-            rowclausulasRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowclausulasRow)
-            Return rowclausulasRow
-        End Function
-
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As clausulasDataTable = CType(MyBase.Clone,clausulasDataTable)
             cln.InitVars
@@ -4468,10 +4076,6 @@ Partial Public Class dsSeguros
         Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleting(e)
             RaiseEvent clausulasRowDeleting(Me, New clausulasRowChangeEvent(CType(e.Row,clausulasRow), e.Action))
-        End Sub
-
-        Public Sub RemoveclausulasRow(ByVal row As clausulasRow)
-            Me.Rows.Remove(row)
         End Sub
 
     End Class
@@ -4577,14 +4181,6 @@ Partial Public Class dsSeguros
             End Set
         End Property
 
-        Public Function IschaveNull() As Boolean
-            Return Me.IsNull(Me.tableclausulas.chaveColumn)
-        End Function
-
-        Public Sub SetchaveNull()
-            Me(Me.tableclausulas.chaveColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsativoNull() As Boolean
             Return Me.IsNull(Me.tableclausulas.ativoColumn)
         End Function
@@ -4609,28 +4205,12 @@ Partial Public Class dsSeguros
             Me(Me.tableclausulas.descricaoColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function Isobs_padraoNull() As Boolean
-            Return Me.IsNull(Me.tableclausulas.obs_padraoColumn)
-        End Function
-
-        Public Sub Setobs_padraoNull()
-            Me(Me.tableclausulas.obs_padraoColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsordemNull() As Boolean
             Return Me.IsNull(Me.tableclausulas.ordemColumn)
         End Function
 
         Public Sub SetordemNull()
             Me(Me.tableclausulas.ordemColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function Isuso_padraoNull() As Boolean
-            Return Me.IsNull(Me.tableclausulas.uso_padraoColumn)
-        End Function
-
-        Public Sub Setuso_padraoNull()
-            Me(Me.tableclausulas.uso_padraoColumn) = Global.System.Convert.DBNull
         End Sub
 
     End Class
@@ -4750,14 +4330,6 @@ Partial Public Class dsSeguros
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function Addseg_itensclausulaRow(ByVal chave As Integer, ByVal chaveclausula As Integer, ByVal chaveitem As Integer, ByVal obs As String) As seg_itensclausulaRow
-            Dim rowseg_itensclausulaRow As seg_itensclausulaRow = CType(Me.NewRow,seg_itensclausulaRow)
-            Dim columnValuesArray() As Object = New Object() {chave, chaveclausula, chaveitem, obs}
-            rowseg_itensclausulaRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowseg_itensclausulaRow)
-            Return rowseg_itensclausulaRow
-        End Function
-
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As seg_itensclausulaDataTable = CType(MyBase.Clone,seg_itensclausulaDataTable)
             cln.InitVars
@@ -4816,10 +4388,6 @@ Partial Public Class dsSeguros
         Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleting(e)
             RaiseEvent seg_itensclausulaRowDeleting(Me, New seg_itensclausulaRowChangeEvent(CType(e.Row,seg_itensclausulaRow), e.Action))
-        End Sub
-
-        Public Sub Removeseg_itensclausulaRow(ByVal row As seg_itensclausulaRow)
-            Me.Rows.Remove(row)
         End Sub
 
     End Class
@@ -4885,30 +4453,6 @@ Partial Public Class dsSeguros
                 Me(Me.tableseg_itensclausula.obsColumn) = value
             End Set
         End Property
-
-        Public Function IschaveNull() As Boolean
-            Return Me.IsNull(Me.tableseg_itensclausula.chaveColumn)
-        End Function
-
-        Public Sub SetchaveNull()
-            Me(Me.tableseg_itensclausula.chaveColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IschaveclausulaNull() As Boolean
-            Return Me.IsNull(Me.tableseg_itensclausula.chaveclausulaColumn)
-        End Function
-
-        Public Sub SetchaveclausulaNull()
-            Me(Me.tableseg_itensclausula.chaveclausulaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IschaveitemNull() As Boolean
-            Return Me.IsNull(Me.tableseg_itensclausula.chaveitemColumn)
-        End Function
-
-        Public Sub SetchaveitemNull()
-            Me(Me.tableseg_itensclausula.chaveitemColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsobsNull() As Boolean
             Return Me.IsNull(Me.tableseg_itensclausula.obsColumn)
@@ -5028,14 +4572,6 @@ Partial Public Class dsSeguros
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function Adda_truefalseRow(ByVal codigo As Boolean, ByVal descricao As String) As a_truefalseRow
-            Dim rowa_truefalseRow As a_truefalseRow = CType(Me.NewRow,a_truefalseRow)
-            Dim columnValuesArray() As Object = New Object() {codigo, descricao}
-            rowa_truefalseRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowa_truefalseRow)
-            Return rowa_truefalseRow
-        End Function
-
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As a_truefalseDataTable = CType(MyBase.Clone,a_truefalseDataTable)
             cln.InitVars
@@ -5088,10 +4624,6 @@ Partial Public Class dsSeguros
         Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleting(e)
             RaiseEvent a_truefalseRowDeleting(Me, New a_truefalseRowChangeEvent(CType(e.Row,a_truefalseRow), e.Action))
-        End Sub
-
-        Public Sub Removea_truefalseRow(ByVal row As a_truefalseRow)
-            Me.Rows.Remove(row)
         End Sub
 
     End Class
@@ -5249,14 +4781,6 @@ Partial Public Class dsSeguros
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function Addseg_grupoRow(ByVal codigo As Integer, ByVal descricao As String) As seg_grupoRow
-            Dim rowseg_grupoRow As seg_grupoRow = CType(Me.NewRow,seg_grupoRow)
-            Dim columnValuesArray() As Object = New Object() {codigo, descricao}
-            rowseg_grupoRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowseg_grupoRow)
-            Return rowseg_grupoRow
-        End Function
-
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As seg_grupoDataTable = CType(MyBase.Clone,seg_grupoDataTable)
             cln.InitVars
@@ -5309,10 +4833,6 @@ Partial Public Class dsSeguros
         Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleting(e)
             RaiseEvent seg_grupoRowDeleting(Me, New seg_grupoRowChangeEvent(CType(e.Row,seg_grupoRow), e.Action))
-        End Sub
-
-        Public Sub Removeseg_grupoRow(ByVal row As seg_grupoRow)
-            Me.Rows.Remove(row)
         End Sub
 
     End Class
@@ -5502,14 +5022,6 @@ Partial Public Class dsSeguros
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddtodositensRow(ByVal descricaoseguro As String, ByVal nproposta As String, ByVal napolice As String, ByVal descricao_ramo As String, ByVal nitem As Integer, ByVal descricaoitem As String) As todositensRow
-            Dim rowtodositensRow As todositensRow = CType(Me.NewRow,todositensRow)
-            Dim columnValuesArray() As Object = New Object() {descricaoseguro, nproposta, napolice, descricao_ramo, nitem, descricaoitem}
-            rowtodositensRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowtodositensRow)
-            Return rowtodositensRow
-        End Function
-
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As todositensDataTable = CType(MyBase.Clone,todositensDataTable)
             cln.InitVars
@@ -5574,10 +5086,6 @@ Partial Public Class dsSeguros
         Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleting(e)
             RaiseEvent todositensRowDeleting(Me, New todositensRowChangeEvent(CType(e.Row,todositensRow), e.Action))
-        End Sub
-
-        Public Sub RemovetodositensRow(ByVal row As todositensRow)
-            Me.Rows.Remove(row)
         End Sub
 
     End Class
@@ -5694,30 +5202,6 @@ Partial Public Class dsSeguros
             Me(Me.tabletodositens.napoliceColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function Isdescricao_ramoNull() As Boolean
-            Return Me.IsNull(Me.tabletodositens.descricao_ramoColumn)
-        End Function
-
-        Public Sub Setdescricao_ramoNull()
-            Me(Me.tabletodositens.descricao_ramoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsnitemNull() As Boolean
-            Return Me.IsNull(Me.tabletodositens.nitemColumn)
-        End Function
-
-        Public Sub SetnitemNull()
-            Me(Me.tabletodositens.nitemColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsdescricaoitemNull() As Boolean
-            Return Me.IsNull(Me.tabletodositens.descricaoitemColumn)
-        End Function
-
-        Public Sub SetdescricaoitemNull()
-            Me(Me.tabletodositens.descricaoitemColumn) = Global.System.Convert.DBNull
-        End Sub
-
     End Class
 
     Partial Public Class todositensRowChangeEvent
@@ -5819,14 +5303,6 @@ Partial Public Class dsSeguros
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function Addseguradora_produtoRow(ByVal descricao_completa As String, ByVal codigo As Integer) As seguradora_produtoRow
-            Dim rowseguradora_produtoRow As seguradora_produtoRow = CType(Me.NewRow,seguradora_produtoRow)
-            Dim columnValuesArray() As Object = New Object() {descricao_completa, codigo}
-            rowseguradora_produtoRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowseguradora_produtoRow)
-            Return rowseguradora_produtoRow
-        End Function
-
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As seguradora_produtoDataTable = CType(MyBase.Clone,seguradora_produtoDataTable)
             cln.InitVars
@@ -5881,10 +5357,6 @@ Partial Public Class dsSeguros
             RaiseEvent seguradora_produtoRowDeleting(Me, New seguradora_produtoRowChangeEvent(CType(e.Row,seguradora_produtoRow), e.Action))
         End Sub
 
-        Public Sub Removeseguradora_produtoRow(ByVal row As seguradora_produtoRow)
-            Me.Rows.Remove(row)
-        End Sub
-
     End Class
 
     Partial Public Class seguradora_produtoRow
@@ -5922,14 +5394,6 @@ Partial Public Class dsSeguros
                 Me(Me.tableseguradora_produto.codigoColumn) = value
             End Set
         End Property
-
-        Public Function Isdescricao_completaNull() As Boolean
-            Return Me.IsNull(Me.tableseguradora_produto.descricao_completaColumn)
-        End Function
-
-        Public Sub Setdescricao_completaNull()
-            Me(Me.tableseguradora_produto.descricao_completaColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IscodigoNull() As Boolean
             Return Me.IsNull(Me.tableseguradora_produto.codigoColumn)

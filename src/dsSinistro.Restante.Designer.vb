@@ -580,76 +580,12 @@ Partial Public Class dsSinistro
             End Set
         End Property
 
-        Public Function IschaveitemNull() As Boolean
-            Return Me.IsNull(Me.tablesinistros.chaveitemColumn)
-        End Function
-
-        Public Sub SetchaveitemNull()
-            Me(Me.tablesinistros.chaveitemColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function Iscod_statusNull() As Boolean
             Return Me.IsNull(Me.tablesinistros.cod_statusColumn)
         End Function
 
         Public Sub Setcod_statusNull()
             Me(Me.tablesinistros.cod_statusColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function Iscod_naturezaNull() As Boolean
-            Return Me.IsNull(Me.tablesinistros.cod_naturezaColumn)
-        End Function
-
-        Public Sub Setcod_naturezaNull()
-            Me(Me.tablesinistros.cod_naturezaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function Iscod_guinchoNull() As Boolean
-            Return Me.IsNull(Me.tablesinistros.cod_guinchoColumn)
-        End Function
-
-        Public Sub Setcod_guinchoNull()
-            Me(Me.tablesinistros.cod_guinchoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function Iscod_culpaNull() As Boolean
-            Return Me.IsNull(Me.tablesinistros.cod_culpaColumn)
-        End Function
-
-        Public Sub Setcod_culpaNull()
-            Me(Me.tablesinistros.cod_culpaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function Iscod_relcondutorNull() As Boolean
-            Return Me.IsNull(Me.tablesinistros.cod_relcondutorColumn)
-        End Function
-
-        Public Sub Setcod_relcondutorNull()
-            Me(Me.tablesinistros.cod_relcondutorColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function Iscod_clicondutorNull() As Boolean
-            Return Me.IsNull(Me.tablesinistros.cod_clicondutorColumn)
-        End Function
-
-        Public Sub Setcod_clicondutorNull()
-            Me(Me.tablesinistros.cod_clicondutorColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function Iscod_tipooficinaNull() As Boolean
-            Return Me.IsNull(Me.tablesinistros.cod_tipooficinaColumn)
-        End Function
-
-        Public Sub Setcod_tipooficinaNull()
-            Me(Me.tablesinistros.cod_tipooficinaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function Iscod_clioficinaNull() As Boolean
-            Return Me.IsNull(Me.tablesinistros.cod_clioficinaColumn)
-        End Function
-
-        Public Sub Setcod_clioficinaNull()
-            Me(Me.tablesinistros.cod_clioficinaColumn) = Global.System.Convert.DBNull
         End Sub
 
         Public Function IsdtcadastroNull() As Boolean
@@ -660,70 +596,6 @@ Partial Public Class dsSinistro
             Me(Me.tablesinistros.dtcadastroColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IsdtavisoNull() As Boolean
-            Return Me.IsNull(Me.tablesinistros.dtavisoColumn)
-        End Function
-
-        Public Sub SetdtavisoNull()
-            Me(Me.tablesinistros.dtavisoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsdtsinistroNull() As Boolean
-            Return Me.IsNull(Me.tablesinistros.dtsinistroColumn)
-        End Function
-
-        Public Sub SetdtsinistroNull()
-            Me(Me.tablesinistros.dtsinistroColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IshrsinistroNull() As Boolean
-            Return Me.IsNull(Me.tablesinistros.hrsinistroColumn)
-        End Function
-
-        Public Sub SethrsinistroNull()
-            Me(Me.tablesinistros.hrsinistroColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsnboNull() As Boolean
-            Return Me.IsNull(Me.tablesinistros.nboColumn)
-        End Function
-
-        Public Sub SetnboNull()
-            Me(Me.tablesinistros.nboColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IslocalboNull() As Boolean
-            Return Me.IsNull(Me.tablesinistros.localboColumn)
-        End Function
-
-        Public Sub SetlocalboNull()
-            Me(Me.tablesinistros.localboColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsnavisoNull() As Boolean
-            Return Me.IsNull(Me.tablesinistros.navisoColumn)
-        End Function
-
-        Public Sub SetnavisoNull()
-            Me(Me.tablesinistros.navisoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsnvistoriaNull() As Boolean
-            Return Me.IsNull(Me.tablesinistros.nvistoriaColumn)
-        End Function
-
-        Public Sub SetnvistoriaNull()
-            Me(Me.tablesinistros.nvistoriaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IslocalsinistroNull() As Boolean
-            Return Me.IsNull(Me.tablesinistros.localsinistroColumn)
-        End Function
-
-        Public Sub SetlocalsinistroNull()
-            Me(Me.tablesinistros.localsinistroColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsdescricaoNull() As Boolean
             Return Me.IsNull(Me.tablesinistros.descricaoColumn)
         End Function
@@ -732,68 +604,12 @@ Partial Public Class dsSinistro
             Me(Me.tablesinistros.descricaoColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IsdanosNull() As Boolean
-            Return Me.IsNull(Me.tablesinistros.danosColumn)
-        End Function
-
-        Public Sub SetdanosNull()
-            Me(Me.tablesinistros.danosColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsobsNull() As Boolean
             Return Me.IsNull(Me.tablesinistros.obsColumn)
         End Function
 
         Public Sub SetobsNull()
             Me(Me.tablesinistros.obsColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsvltotalNull() As Boolean
-            Return Me.IsNull(Me.tablesinistros.vltotalColumn)
-        End Function
-
-        Public Sub SetvltotalNull()
-            Me(Me.tablesinistros.vltotalColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsvlcobertoNull() As Boolean
-            Return Me.IsNull(Me.tablesinistros.vlcobertoColumn)
-        End Function
-
-        Public Sub SetvlcobertoNull()
-            Me(Me.tablesinistros.vlcobertoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsvlfranquiaNull() As Boolean
-            Return Me.IsNull(Me.tablesinistros.vlfranquiaColumn)
-        End Function
-
-        Public Sub SetvlfranquiaNull()
-            Me(Me.tablesinistros.vlfranquiaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsvlindenizadoNull() As Boolean
-            Return Me.IsNull(Me.tablesinistros.vlindenizadoColumn)
-        End Function
-
-        Public Sub SetvlindenizadoNull()
-            Me(Me.tablesinistros.vlindenizadoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsvlparticularNull() As Boolean
-            Return Me.IsNull(Me.tablesinistros.vlparticularColumn)
-        End Function
-
-        Public Sub SetvlparticularNull()
-            Me(Me.tablesinistros.vlparticularColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsvlterceirosNull() As Boolean
-            Return Me.IsNull(Me.tablesinistros.vlterceirosColumn)
-        End Function
-
-        Public Sub SetvlterceirosNull()
-            Me(Me.tablesinistros.vlterceirosColumn) = Global.System.Convert.DBNull
         End Sub
 
         Public Function IsdescricaoseguroNull() As Boolean
@@ -836,52 +652,12 @@ Partial Public Class dsSinistro
             Me(Me.tablesinistros.ramo_descricaoColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function Isseguradora_descricaoNull() As Boolean
-            Return Me.IsNull(Me.tablesinistros.seguradora_descricaoColumn)
-        End Function
-
-        Public Sub Setseguradora_descricaoNull()
-            Me(Me.tablesinistros.seguradora_descricaoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function Isprodutor_descricaoNull() As Boolean
-            Return Me.IsNull(Me.tablesinistros.produtor_descricaoColumn)
-        End Function
-
-        Public Sub Setprodutor_descricaoNull()
-            Me(Me.tablesinistros.produtor_descricaoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function Isnatureza_descricaoNull() As Boolean
-            Return Me.IsNull(Me.tablesinistros.natureza_descricaoColumn)
-        End Function
-
-        Public Sub Setnatureza_descricaoNull()
-            Me(Me.tablesinistros.natureza_descricaoColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function Isstatus_descricaoNull() As Boolean
             Return Me.IsNull(Me.tablesinistros.status_descricaoColumn)
         End Function
 
         Public Sub Setstatus_descricaoNull()
             Me(Me.tablesinistros.status_descricaoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsinformacondutorNull() As Boolean
-            Return Me.IsNull(Me.tablesinistros.informacondutorColumn)
-        End Function
-
-        Public Sub SetinformacondutorNull()
-            Me(Me.tablesinistros.informacondutorColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsinformaoficinaNull() As Boolean
-            Return Me.IsNull(Me.tablesinistros.informaoficinaColumn)
-        End Function
-
-        Public Sub SetinformaoficinaNull()
-            Me(Me.tablesinistros.informaoficinaColumn) = Global.System.Convert.DBNull
         End Sub
 
         Public Function Iscliente_nomeNull() As Boolean
@@ -900,52 +676,12 @@ Partial Public Class dsSinistro
             Me(Me.tablesinistros.chavepropostaColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function Iscliente_codcliNull() As Boolean
-            Return Me.IsNull(Me.tablesinistros.cliente_codcliColumn)
-        End Function
-
-        Public Sub Setcliente_codcliNull()
-            Me(Me.tablesinistros.cliente_codcliColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function Iscod_grupoNull() As Boolean
             Return Me.IsNull(Me.tablesinistros.cod_grupoColumn)
         End Function
 
         Public Sub Setcod_grupoNull()
             Me(Me.tablesinistros.cod_grupoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsadvogadoNull() As Boolean
-            Return Me.IsNull(Me.tablesinistros.advogadoColumn)
-        End Function
-
-        Public Sub SetadvogadoNull()
-            Me(Me.tablesinistros.advogadoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsreclamanteNull() As Boolean
-            Return Me.IsNull(Me.tablesinistros.reclamanteColumn)
-        End Function
-
-        Public Sub SetreclamanteNull()
-            Me(Me.tablesinistros.reclamanteColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsvaloracaoNull() As Boolean
-            Return Me.IsNull(Me.tablesinistros.valoracaoColumn)
-        End Function
-
-        Public Sub SetvaloracaoNull()
-            Me(Me.tablesinistros.valoracaoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsmotivorecusaNull() As Boolean
-            Return Me.IsNull(Me.tablesinistros.motivorecusaColumn)
-        End Function
-
-        Public Sub SetmotivorecusaNull()
-            Me(Me.tablesinistros.motivorecusaColumn) = Global.System.Convert.DBNull
         End Sub
 
         Public Function IscodpessoaNull() As Boolean
@@ -998,14 +734,6 @@ Partial Public Class dsSinistro
         Public Overloads Sub Addsinistro_naturezaRow(ByVal row As sinistro_naturezaRow)
             Me.Rows.Add(row)
         End Sub
-
-        Public Overloads Function Addsinistro_naturezaRow(ByVal codigo As Integer, ByVal descricao As String, ByVal codigo_tipo As Integer) As sinistro_naturezaRow
-            Dim rowsinistro_naturezaRow As sinistro_naturezaRow = CType(Me.NewRow,sinistro_naturezaRow)
-            Dim columnValuesArray() As Object = New Object() {codigo, descricao, codigo_tipo}
-            rowsinistro_naturezaRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowsinistro_naturezaRow)
-            Return rowsinistro_naturezaRow
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As sinistro_naturezaDataTable = CType(MyBase.Clone,sinistro_naturezaDataTable)
@@ -1062,10 +790,6 @@ Partial Public Class dsSinistro
         Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleting(e)
             RaiseEvent sinistro_naturezaRowDeleting(Me, New sinistro_naturezaRowChangeEvent(CType(e.Row,sinistro_naturezaRow), e.Action))
-        End Sub
-
-        Public Sub Removesinistro_naturezaRow(ByVal row As sinistro_naturezaRow)
-            Me.Rows.Remove(row)
         End Sub
 
     End Class
@@ -1133,14 +857,6 @@ Partial Public Class dsSinistro
 
         Public Sub SetdescricaoNull()
             Me(Me.tablesinistro_natureza.descricaoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function Iscodigo_tipoNull() As Boolean
-            Return Me.IsNull(Me.tablesinistro_natureza.codigo_tipoColumn)
-        End Function
-
-        Public Sub Setcodigo_tipoNull()
-            Me(Me.tablesinistro_natureza.codigo_tipoColumn) = Global.System.Convert.DBNull
         End Sub
 
     End Class
@@ -1244,14 +960,6 @@ Partial Public Class dsSinistro
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function Addsinistro_statusRow(ByVal codigo As Integer, ByVal descricao As String) As sinistro_statusRow
-            Dim rowsinistro_statusRow As sinistro_statusRow = CType(Me.NewRow,sinistro_statusRow)
-            Dim columnValuesArray() As Object = New Object() {codigo, descricao}
-            rowsinistro_statusRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowsinistro_statusRow)
-            Return rowsinistro_statusRow
-        End Function
-
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As sinistro_statusDataTable = CType(MyBase.Clone,sinistro_statusDataTable)
             cln.InitVars
@@ -1304,10 +1012,6 @@ Partial Public Class dsSinistro
         Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleting(e)
             RaiseEvent sinistro_statusRowDeleting(Me, New sinistro_statusRowChangeEvent(CType(e.Row,sinistro_statusRow), e.Action))
-        End Sub
-
-        Public Sub Removesinistro_statusRow(ByVal row As sinistro_statusRow)
-            Me.Rows.Remove(row)
         End Sub
 
     End Class
@@ -1363,14 +1067,6 @@ Partial Public Class dsSinistro
         Public Sub SetdescricaoNull()
             Me(Me.tablesinistro_status.descricaoColumn) = Global.System.Convert.DBNull
         End Sub
-
-        Public Function Getsinistro_terceiroRows() As sinistro_terceiroRow()
-            If (Me.Table.ChildRelations("FK__sinistro___cod_s__3FF073BA") Is Nothing) Then
-                Return New sinistro_terceiroRow(-1) {}
-            Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("FK__sinistro___cod_s__3FF073BA")),sinistro_terceiroRow())
-            End If
-        End Function
 
     End Class
 
@@ -1473,14 +1169,6 @@ Partial Public Class dsSinistro
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function Addsinistro_guinchoRow(ByVal codigo As Integer, ByVal descricao As String) As sinistro_guinchoRow
-            Dim rowsinistro_guinchoRow As sinistro_guinchoRow = CType(Me.NewRow,sinistro_guinchoRow)
-            Dim columnValuesArray() As Object = New Object() {codigo, descricao}
-            rowsinistro_guinchoRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowsinistro_guinchoRow)
-            Return rowsinistro_guinchoRow
-        End Function
-
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As sinistro_guinchoDataTable = CType(MyBase.Clone,sinistro_guinchoDataTable)
             cln.InitVars
@@ -1533,10 +1221,6 @@ Partial Public Class dsSinistro
         Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleting(e)
             RaiseEvent sinistro_guinchoRowDeleting(Me, New sinistro_guinchoRowChangeEvent(CType(e.Row,sinistro_guinchoRow), e.Action))
-        End Sub
-
-        Public Sub Removesinistro_guinchoRow(ByVal row As sinistro_guinchoRow)
-            Me.Rows.Remove(row)
         End Sub
 
     End Class
@@ -1694,14 +1378,6 @@ Partial Public Class dsSinistro
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function Addsinistro_culpaRow(ByVal codigo As Integer, ByVal descricao As String) As sinistro_culpaRow
-            Dim rowsinistro_culpaRow As sinistro_culpaRow = CType(Me.NewRow,sinistro_culpaRow)
-            Dim columnValuesArray() As Object = New Object() {codigo, descricao}
-            rowsinistro_culpaRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowsinistro_culpaRow)
-            Return rowsinistro_culpaRow
-        End Function
-
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As sinistro_culpaDataTable = CType(MyBase.Clone,sinistro_culpaDataTable)
             cln.InitVars
@@ -1754,10 +1430,6 @@ Partial Public Class dsSinistro
         Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleting(e)
             RaiseEvent sinistro_culpaRowDeleting(Me, New sinistro_culpaRowChangeEvent(CType(e.Row,sinistro_culpaRow), e.Action))
-        End Sub
-
-        Public Sub Removesinistro_culpaRow(ByVal row As sinistro_culpaRow)
-            Me.Rows.Remove(row)
         End Sub
 
     End Class
@@ -1971,14 +1643,6 @@ Partial Public Class dsSinistro
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function Addsinistro_prejuizoRow(ByVal codigo As Integer, ByVal cod_cobertura As Integer, ByVal cod_processo As Integer, ByVal vlcoberto As Decimal, ByVal vlfranquia As Decimal, ByVal vlindenizado As Decimal, ByVal vlparticular As Decimal, ByVal vlterceiros As Decimal, ByVal vltotal As Decimal) As sinistro_prejuizoRow
-            Dim rowsinistro_prejuizoRow As sinistro_prejuizoRow = CType(Me.NewRow,sinistro_prejuizoRow)
-            Dim columnValuesArray() As Object = New Object() {codigo, cod_cobertura, cod_processo, vlcoberto, vlfranquia, vlindenizado, vlparticular, vlterceiros, vltotal}
-            rowsinistro_prejuizoRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowsinistro_prejuizoRow)
-            Return rowsinistro_prejuizoRow
-        End Function
-
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As sinistro_prejuizoDataTable = CType(MyBase.Clone,sinistro_prejuizoDataTable)
             cln.InitVars
@@ -2052,10 +1716,6 @@ Partial Public Class dsSinistro
         Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleting(e)
             RaiseEvent sinistro_prejuizoRowDeleting(Me, New sinistro_prejuizoRowChangeEvent(CType(e.Row,sinistro_prejuizoRow), e.Action))
-        End Sub
-
-        Public Sub Removesinistro_prejuizoRow(ByVal row As sinistro_prejuizoRow)
-            Me.Rows.Remove(row)
         End Sub
 
     End Class
@@ -2193,70 +1853,6 @@ Partial Public Class dsSinistro
 
         Public Sub SetcodigoNull()
             Me(Me.tablesinistro_prejuizo.codigoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function Iscod_coberturaNull() As Boolean
-            Return Me.IsNull(Me.tablesinistro_prejuizo.cod_coberturaColumn)
-        End Function
-
-        Public Sub Setcod_coberturaNull()
-            Me(Me.tablesinistro_prejuizo.cod_coberturaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function Iscod_processoNull() As Boolean
-            Return Me.IsNull(Me.tablesinistro_prejuizo.cod_processoColumn)
-        End Function
-
-        Public Sub Setcod_processoNull()
-            Me(Me.tablesinistro_prejuizo.cod_processoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsvlcobertoNull() As Boolean
-            Return Me.IsNull(Me.tablesinistro_prejuizo.vlcobertoColumn)
-        End Function
-
-        Public Sub SetvlcobertoNull()
-            Me(Me.tablesinistro_prejuizo.vlcobertoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsvlfranquiaNull() As Boolean
-            Return Me.IsNull(Me.tablesinistro_prejuizo.vlfranquiaColumn)
-        End Function
-
-        Public Sub SetvlfranquiaNull()
-            Me(Me.tablesinistro_prejuizo.vlfranquiaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsvlindenizadoNull() As Boolean
-            Return Me.IsNull(Me.tablesinistro_prejuizo.vlindenizadoColumn)
-        End Function
-
-        Public Sub SetvlindenizadoNull()
-            Me(Me.tablesinistro_prejuizo.vlindenizadoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsvlparticularNull() As Boolean
-            Return Me.IsNull(Me.tablesinistro_prejuizo.vlparticularColumn)
-        End Function
-
-        Public Sub SetvlparticularNull()
-            Me(Me.tablesinistro_prejuizo.vlparticularColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsvlterceirosNull() As Boolean
-            Return Me.IsNull(Me.tablesinistro_prejuizo.vlterceirosColumn)
-        End Function
-
-        Public Sub SetvlterceirosNull()
-            Me(Me.tablesinistro_prejuizo.vlterceirosColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsvltotalNull() As Boolean
-            Return Me.IsNull(Me.tablesinistro_prejuizo.vltotalColumn)
-        End Function
-
-        Public Sub SetvltotalNull()
-            Me(Me.tablesinistro_prejuizo.vltotalColumn) = Global.System.Convert.DBNull
         End Sub
 
     End Class
@@ -2432,14 +2028,6 @@ Partial Public Class dsSinistro
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddcoberturasRow(ByVal chave As Integer, ByVal ativo As Boolean, ByVal cod_ramo As Integer, ByVal descricao As String, ByVal franquia_padrao As Decimal, ByVal id_importacao As Integer, ByVal is_padrao As Decimal, ByVal obs_padrao As String, ByVal ordem As Integer, ByVal premio_padrao As Decimal, ByVal uso_padrao As Boolean) As coberturasRow
-            Dim rowcoberturasRow As coberturasRow = CType(Me.NewRow,coberturasRow)
-            Dim columnValuesArray() As Object = New Object() {chave, ativo, cod_ramo, descricao, franquia_padrao, id_importacao, is_padrao, obs_padrao, ordem, premio_padrao, uso_padrao}
-            rowcoberturasRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowcoberturasRow)
-            Return rowcoberturasRow
-        End Function
-
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As coberturasDataTable = CType(MyBase.Clone,coberturasDataTable)
             cln.InitVars
@@ -2519,10 +2107,6 @@ Partial Public Class dsSinistro
         Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleting(e)
             RaiseEvent coberturasRowDeleting(Me, New coberturasRowChangeEvent(CType(e.Row,coberturasRow), e.Action))
-        End Sub
-
-        Public Sub RemovecoberturasRow(ByVal row As coberturasRow)
-            Me.Rows.Remove(row)
         End Sub
 
     End Class
@@ -2680,14 +2264,6 @@ Partial Public Class dsSinistro
             End Set
         End Property
 
-        Public Function IschaveNull() As Boolean
-            Return Me.IsNull(Me.tablecoberturas.chaveColumn)
-        End Function
-
-        Public Sub SetchaveNull()
-            Me(Me.tablecoberturas.chaveColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsativoNull() As Boolean
             Return Me.IsNull(Me.tablecoberturas.ativoColumn)
         End Function
@@ -2712,14 +2288,6 @@ Partial Public Class dsSinistro
             Me(Me.tablecoberturas.descricaoColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function Isfranquia_padraoNull() As Boolean
-            Return Me.IsNull(Me.tablecoberturas.franquia_padraoColumn)
-        End Function
-
-        Public Sub Setfranquia_padraoNull()
-            Me(Me.tablecoberturas.franquia_padraoColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function Isid_importacaoNull() As Boolean
             Return Me.IsNull(Me.tablecoberturas.id_importacaoColumn)
         End Function
@@ -2728,44 +2296,12 @@ Partial Public Class dsSinistro
             Me(Me.tablecoberturas.id_importacaoColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function Isis_padraoNull() As Boolean
-            Return Me.IsNull(Me.tablecoberturas.is_padraoColumn)
-        End Function
-
-        Public Sub Setis_padraoNull()
-            Me(Me.tablecoberturas.is_padraoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function Isobs_padraoNull() As Boolean
-            Return Me.IsNull(Me.tablecoberturas.obs_padraoColumn)
-        End Function
-
-        Public Sub Setobs_padraoNull()
-            Me(Me.tablecoberturas.obs_padraoColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsordemNull() As Boolean
             Return Me.IsNull(Me.tablecoberturas.ordemColumn)
         End Function
 
         Public Sub SetordemNull()
             Me(Me.tablecoberturas.ordemColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function Ispremio_padraoNull() As Boolean
-            Return Me.IsNull(Me.tablecoberturas.premio_padraoColumn)
-        End Function
-
-        Public Sub Setpremio_padraoNull()
-            Me(Me.tablecoberturas.premio_padraoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function Isuso_padraoNull() As Boolean
-            Return Me.IsNull(Me.tablecoberturas.uso_padraoColumn)
-        End Function
-
-        Public Sub Setuso_padraoNull()
-            Me(Me.tablecoberturas.uso_padraoColumn) = Global.System.Convert.DBNull
         End Sub
 
     End Class
@@ -2869,14 +2405,6 @@ Partial Public Class dsSinistro
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function Addsinistro_oficinatipoRow(ByVal codigo As Integer, ByVal descricao As String) As sinistro_oficinatipoRow
-            Dim rowsinistro_oficinatipoRow As sinistro_oficinatipoRow = CType(Me.NewRow,sinistro_oficinatipoRow)
-            Dim columnValuesArray() As Object = New Object() {codigo, descricao}
-            rowsinistro_oficinatipoRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowsinistro_oficinatipoRow)
-            Return rowsinistro_oficinatipoRow
-        End Function
-
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As sinistro_oficinatipoDataTable = CType(MyBase.Clone,sinistro_oficinatipoDataTable)
             cln.InitVars
@@ -2929,10 +2457,6 @@ Partial Public Class dsSinistro
         Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleting(e)
             RaiseEvent sinistro_oficinatipoRowDeleting(Me, New sinistro_oficinatipoRowChangeEvent(CType(e.Row,sinistro_oficinatipoRow), e.Action))
-        End Sub
-
-        Public Sub Removesinistro_oficinatipoRow(ByVal row As sinistro_oficinatipoRow)
-            Me.Rows.Remove(row)
         End Sub
 
     End Class
@@ -2988,14 +2512,6 @@ Partial Public Class dsSinistro
         Public Sub SetdescricaoNull()
             Me(Me.tablesinistro_oficinatipo.descricaoColumn) = Global.System.Convert.DBNull
         End Sub
-
-        Public Function Getsinistro_terceiroRows() As sinistro_terceiroRow()
-            If (Me.Table.ChildRelations("FK__sinistro___cod_t__40E497F3") Is Nothing) Then
-                Return New sinistro_terceiroRow(-1) {}
-            Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("FK__sinistro___cod_t__40E497F3")),sinistro_terceiroRow())
-            End If
-        End Function
 
     End Class
 
@@ -3234,14 +2750,6 @@ Partial Public Class dsSinistro
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function Addsinistro_terceiroRow(ByVal cod_status As Integer, ByVal cod_tipooficina As Integer, ByVal codigo As Integer, ByVal cnpj As String, ByVal cod_clioficina As Integer, ByVal cod_cor As Integer, ByVal cod_processo As Integer, ByVal cod_seguradora As Integer, ByVal codpessoa As Integer, ByVal cpf As String, ByVal danos As String, ByVal descricao As String, ByVal fones As String, ByVal informaoficina As Boolean, ByVal infoseguradora As Boolean, ByVal naviso As String, ByVal nome As String, ByVal placa As String, ByVal veiculo As String) As sinistro_terceiroRow
-            Dim rowsinistro_terceiroRow As sinistro_terceiroRow = CType(Me.NewRow,sinistro_terceiroRow)
-            Dim columnValuesArray() As Object = New Object() {cod_status, cod_tipooficina, codigo, cnpj, cod_clioficina, cod_cor, cod_processo, cod_seguradora, codpessoa, cpf, danos, descricao, fones, informaoficina, infoseguradora, naviso, nome, placa, veiculo}
-            rowsinistro_terceiroRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowsinistro_terceiroRow)
-            Return rowsinistro_terceiroRow
-        End Function
-
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As sinistro_terceiroDataTable = CType(MyBase.Clone,sinistro_terceiroDataTable)
             cln.InitVars
@@ -3345,10 +2853,6 @@ Partial Public Class dsSinistro
         Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleting(e)
             RaiseEvent sinistro_terceiroRowDeleting(Me, New sinistro_terceiroRowChangeEvent(CType(e.Row,sinistro_terceiroRow), e.Action))
-        End Sub
-
-        Public Sub Removesinistro_terceiroRow(ByVal row As sinistro_terceiroRow)
-            Me.Rows.Remove(row)
         End Sub
 
     End Class
@@ -3618,14 +3122,6 @@ Partial Public Class dsSinistro
             Me(Me.tablesinistro_terceiro.cod_statusColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function Iscod_tipooficinaNull() As Boolean
-            Return Me.IsNull(Me.tablesinistro_terceiro.cod_tipooficinaColumn)
-        End Function
-
-        Public Sub Setcod_tipooficinaNull()
-            Me(Me.tablesinistro_terceiro.cod_tipooficinaColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IscodigoNull() As Boolean
             Return Me.IsNull(Me.tablesinistro_terceiro.codigoColumn)
         End Function
@@ -3640,30 +3136,6 @@ Partial Public Class dsSinistro
 
         Public Sub SetcnpjNull()
             Me(Me.tablesinistro_terceiro.cnpjColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function Iscod_clioficinaNull() As Boolean
-            Return Me.IsNull(Me.tablesinistro_terceiro.cod_clioficinaColumn)
-        End Function
-
-        Public Sub Setcod_clioficinaNull()
-            Me(Me.tablesinistro_terceiro.cod_clioficinaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function Iscod_corNull() As Boolean
-            Return Me.IsNull(Me.tablesinistro_terceiro.cod_corColumn)
-        End Function
-
-        Public Sub Setcod_corNull()
-            Me(Me.tablesinistro_terceiro.cod_corColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function Iscod_processoNull() As Boolean
-            Return Me.IsNull(Me.tablesinistro_terceiro.cod_processoColumn)
-        End Function
-
-        Public Sub Setcod_processoNull()
-            Me(Me.tablesinistro_terceiro.cod_processoColumn) = Global.System.Convert.DBNull
         End Sub
 
         Public Function Iscod_seguradoraNull() As Boolean
@@ -3690,14 +3162,6 @@ Partial Public Class dsSinistro
             Me(Me.tablesinistro_terceiro.cpfColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IsdanosNull() As Boolean
-            Return Me.IsNull(Me.tablesinistro_terceiro.danosColumn)
-        End Function
-
-        Public Sub SetdanosNull()
-            Me(Me.tablesinistro_terceiro.danosColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsdescricaoNull() As Boolean
             Return Me.IsNull(Me.tablesinistro_terceiro.descricaoColumn)
         End Function
@@ -3714,30 +3178,6 @@ Partial Public Class dsSinistro
             Me(Me.tablesinistro_terceiro.fonesColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IsinformaoficinaNull() As Boolean
-            Return Me.IsNull(Me.tablesinistro_terceiro.informaoficinaColumn)
-        End Function
-
-        Public Sub SetinformaoficinaNull()
-            Me(Me.tablesinistro_terceiro.informaoficinaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsinfoseguradoraNull() As Boolean
-            Return Me.IsNull(Me.tablesinistro_terceiro.infoseguradoraColumn)
-        End Function
-
-        Public Sub SetinfoseguradoraNull()
-            Me(Me.tablesinistro_terceiro.infoseguradoraColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsnavisoNull() As Boolean
-            Return Me.IsNull(Me.tablesinistro_terceiro.navisoColumn)
-        End Function
-
-        Public Sub SetnavisoNull()
-            Me(Me.tablesinistro_terceiro.navisoColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsnomeNull() As Boolean
             Return Me.IsNull(Me.tablesinistro_terceiro.nomeColumn)
         End Function
@@ -3745,40 +3185,6 @@ Partial Public Class dsSinistro
         Public Sub SetnomeNull()
             Me(Me.tablesinistro_terceiro.nomeColumn) = Global.System.Convert.DBNull
         End Sub
-
-        Public Function IsplacaNull() As Boolean
-            Return Me.IsNull(Me.tablesinistro_terceiro.placaColumn)
-        End Function
-
-        Public Sub SetplacaNull()
-            Me(Me.tablesinistro_terceiro.placaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsveiculoNull() As Boolean
-            Return Me.IsNull(Me.tablesinistro_terceiro.veiculoColumn)
-        End Function
-
-        Public Sub SetveiculoNull()
-            Me(Me.tablesinistro_terceiro.veiculoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Property sinistro_statusRow() As sinistro_statusRow
-            Get
-                Return CType(Me.GetParentRow(Me.Table.ParentRelations("FK__sinistro___cod_s__3FF073BA")),sinistro_statusRow)
-            End Get
-            Set
-                Me.SetParentRow(value, Me.Table.ParentRelations("FK__sinistro___cod_s__3FF073BA"))
-            End Set
-        End Property
-
-        Public Property sinistro_oficinatipoRow() As sinistro_oficinatipoRow
-            Get
-                Return CType(Me.GetParentRow(Me.Table.ParentRelations("FK__sinistro___cod_t__40E497F3")),sinistro_oficinatipoRow)
-            End Get
-            Set
-                Me.SetParentRow(value, Me.Table.ParentRelations("FK__sinistro___cod_t__40E497F3"))
-            End Set
-        End Property
 
     End Class
 
@@ -3921,14 +3327,6 @@ Partial Public Class dsSinistro
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function Addsinistro_historicoRow(ByVal codigo As Integer, ByVal cod_processo As Integer, ByVal cod_usuario As Integer, ByVal descricao As String, ByVal dtmovimento As Date, ByVal hrmovimento As String, ByVal codterceiro As Integer) As sinistro_historicoRow
-            Dim rowsinistro_historicoRow As sinistro_historicoRow = CType(Me.NewRow,sinistro_historicoRow)
-            Dim columnValuesArray() As Object = New Object() {codigo, cod_processo, cod_usuario, descricao, dtmovimento, hrmovimento, codterceiro}
-            rowsinistro_historicoRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowsinistro_historicoRow)
-            Return rowsinistro_historicoRow
-        End Function
-
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As sinistro_historicoDataTable = CType(MyBase.Clone,sinistro_historicoDataTable)
             cln.InitVars
@@ -3996,10 +3394,6 @@ Partial Public Class dsSinistro
         Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleting(e)
             RaiseEvent sinistro_historicoRowDeleting(Me, New sinistro_historicoRowChangeEvent(CType(e.Row,sinistro_historicoRow), e.Action))
-        End Sub
-
-        Public Sub Removesinistro_historicoRow(ByVal row As sinistro_historicoRow)
-            Me.Rows.Remove(row)
         End Sub
 
     End Class
@@ -4113,14 +3507,6 @@ Partial Public Class dsSinistro
             Me(Me.tablesinistro_historico.codigoColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function Iscod_processoNull() As Boolean
-            Return Me.IsNull(Me.tablesinistro_historico.cod_processoColumn)
-        End Function
-
-        Public Sub Setcod_processoNull()
-            Me(Me.tablesinistro_historico.cod_processoColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function Iscod_usuarioNull() As Boolean
             Return Me.IsNull(Me.tablesinistro_historico.cod_usuarioColumn)
         End Function
@@ -4151,14 +3537,6 @@ Partial Public Class dsSinistro
 
         Public Sub SethrmovimentoNull()
             Me(Me.tablesinistro_historico.hrmovimentoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IscodterceiroNull() As Boolean
-            Return Me.IsNull(Me.tablesinistro_historico.codterceiroColumn)
-        End Function
-
-        Public Sub SetcodterceiroNull()
-            Me(Me.tablesinistro_historico.codterceiroColumn) = Global.System.Convert.DBNull
         End Sub
 
     End Class
@@ -4614,14 +3992,6 @@ Partial Public Class dsSinistro
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddcabecRow(ByVal nomecliente As String, ByVal vigencia As String, ByVal proposta As String, ByVal apolice As String, ByVal endosso As Boolean, ByVal item As String, ByVal bonus As Integer, ByVal seguradora As String, ByVal franquia As Decimal, ByVal veiculo As String, ByVal placa As String, ByVal chassi As String, ByVal obs As String, ByVal nomeoficina As String, ByVal contatooficina As String, ByVal enderecooficina As String, ByVal fonesoficina As String, ByVal emailoficina As String, ByVal nomecondutor As String, ByVal relacaosegurado As String, ByVal numerocnh As String, ByVal validadecnh As String, ByVal categoriacnh As String, ByVal nascimento As Date, ByVal estadocivil As String, ByVal sexo As String, ByVal mskcpf As String, ByVal numdoc As String, ByVal emissaorg As String, ByVal orgaorg As String, ByVal fonescondutor As String, ByVal endcondutor As String, ByVal dataaviso As Date, ByVal numeroaviso As String, ByVal numerovistoria As String, ByVal naturezasinistro As String, ByVal statusprocesso As String, ByVal datasinistro As Date, ByVal horasinistro As String, ByVal numerobo As String, ByVal localbo As String, ByVal culpado As String, ByVal guincho As String, ByVal localsinistro As String, ByVal descricaosinistro As String, ByVal danoscausados As String) As cabecRow
-            Dim rowcabecRow As cabecRow = CType(Me.NewRow,cabecRow)
-            Dim columnValuesArray() As Object = New Object() {nomecliente, vigencia, proposta, apolice, endosso, item, bonus, seguradora, franquia, veiculo, placa, chassi, obs, nomeoficina, contatooficina, enderecooficina, fonesoficina, emailoficina, nomecondutor, relacaosegurado, numerocnh, validadecnh, categoriacnh, nascimento, estadocivil, sexo, mskcpf, numdoc, emissaorg, orgaorg, fonescondutor, endcondutor, dataaviso, numeroaviso, numerovistoria, naturezasinistro, statusprocesso, datasinistro, horasinistro, numerobo, localbo, culpado, guincho, localsinistro, descricaosinistro, danoscausados}
-            rowcabecRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowcabecRow)
-            Return rowcabecRow
-        End Function
-
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As cabecDataTable = CType(MyBase.Clone,cabecDataTable)
             cln.InitVars
@@ -4806,10 +4176,6 @@ Partial Public Class dsSinistro
         Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleting(e)
             RaiseEvent cabecRowDeleting(Me, New cabecRowChangeEvent(CType(e.Row,cabecRow), e.Action))
-        End Sub
-
-        Public Sub RemovecabecRow(ByVal row As cabecRow)
-            Me.Rows.Remove(row)
         End Sub
 
     End Class
@@ -5422,14 +4788,6 @@ Partial Public Class dsSinistro
             End Set
         End Property
 
-        Public Function IsnomeclienteNull() As Boolean
-            Return Me.IsNull(Me.tablecabec.nomeclienteColumn)
-        End Function
-
-        Public Sub SetnomeclienteNull()
-            Me(Me.tablecabec.nomeclienteColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsvigenciaNull() As Boolean
             Return Me.IsNull(Me.tablecabec.vigenciaColumn)
         End Function
@@ -5454,68 +4812,12 @@ Partial Public Class dsSinistro
             Me(Me.tablecabec.apoliceColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IsendossoNull() As Boolean
-            Return Me.IsNull(Me.tablecabec.endossoColumn)
-        End Function
-
-        Public Sub SetendossoNull()
-            Me(Me.tablecabec.endossoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsitemNull() As Boolean
-            Return Me.IsNull(Me.tablecabec.itemColumn)
-        End Function
-
-        Public Sub SetitemNull()
-            Me(Me.tablecabec.itemColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsbonusNull() As Boolean
-            Return Me.IsNull(Me.tablecabec.bonusColumn)
-        End Function
-
-        Public Sub SetbonusNull()
-            Me(Me.tablecabec.bonusColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsseguradoraNull() As Boolean
             Return Me.IsNull(Me.tablecabec.seguradoraColumn)
         End Function
 
         Public Sub SetseguradoraNull()
             Me(Me.tablecabec.seguradoraColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsfranquiaNull() As Boolean
-            Return Me.IsNull(Me.tablecabec.franquiaColumn)
-        End Function
-
-        Public Sub SetfranquiaNull()
-            Me(Me.tablecabec.franquiaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsveiculoNull() As Boolean
-            Return Me.IsNull(Me.tablecabec.veiculoColumn)
-        End Function
-
-        Public Sub SetveiculoNull()
-            Me(Me.tablecabec.veiculoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsplacaNull() As Boolean
-            Return Me.IsNull(Me.tablecabec.placaColumn)
-        End Function
-
-        Public Sub SetplacaNull()
-            Me(Me.tablecabec.placaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IschassiNull() As Boolean
-            Return Me.IsNull(Me.tablecabec.chassiColumn)
-        End Function
-
-        Public Sub SetchassiNull()
-            Me(Me.tablecabec.chassiColumn) = Global.System.Convert.DBNull
         End Sub
 
         Public Function IsobsNull() As Boolean
@@ -5526,268 +4828,12 @@ Partial Public Class dsSinistro
             Me(Me.tablecabec.obsColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IsnomeoficinaNull() As Boolean
-            Return Me.IsNull(Me.tablecabec.nomeoficinaColumn)
-        End Function
-
-        Public Sub SetnomeoficinaNull()
-            Me(Me.tablecabec.nomeoficinaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IscontatooficinaNull() As Boolean
-            Return Me.IsNull(Me.tablecabec.contatooficinaColumn)
-        End Function
-
-        Public Sub SetcontatooficinaNull()
-            Me(Me.tablecabec.contatooficinaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsenderecooficinaNull() As Boolean
-            Return Me.IsNull(Me.tablecabec.enderecooficinaColumn)
-        End Function
-
-        Public Sub SetenderecooficinaNull()
-            Me(Me.tablecabec.enderecooficinaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsfonesoficinaNull() As Boolean
-            Return Me.IsNull(Me.tablecabec.fonesoficinaColumn)
-        End Function
-
-        Public Sub SetfonesoficinaNull()
-            Me(Me.tablecabec.fonesoficinaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsemailoficinaNull() As Boolean
-            Return Me.IsNull(Me.tablecabec.emailoficinaColumn)
-        End Function
-
-        Public Sub SetemailoficinaNull()
-            Me(Me.tablecabec.emailoficinaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsnomecondutorNull() As Boolean
-            Return Me.IsNull(Me.tablecabec.nomecondutorColumn)
-        End Function
-
-        Public Sub SetnomecondutorNull()
-            Me(Me.tablecabec.nomecondutorColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsrelacaoseguradoNull() As Boolean
-            Return Me.IsNull(Me.tablecabec.relacaoseguradoColumn)
-        End Function
-
-        Public Sub SetrelacaoseguradoNull()
-            Me(Me.tablecabec.relacaoseguradoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsnumerocnhNull() As Boolean
-            Return Me.IsNull(Me.tablecabec.numerocnhColumn)
-        End Function
-
-        Public Sub SetnumerocnhNull()
-            Me(Me.tablecabec.numerocnhColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsvalidadecnhNull() As Boolean
-            Return Me.IsNull(Me.tablecabec.validadecnhColumn)
-        End Function
-
-        Public Sub SetvalidadecnhNull()
-            Me(Me.tablecabec.validadecnhColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IscategoriacnhNull() As Boolean
-            Return Me.IsNull(Me.tablecabec.categoriacnhColumn)
-        End Function
-
-        Public Sub SetcategoriacnhNull()
-            Me(Me.tablecabec.categoriacnhColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsnascimentoNull() As Boolean
             Return Me.IsNull(Me.tablecabec.nascimentoColumn)
         End Function
 
         Public Sub SetnascimentoNull()
             Me(Me.tablecabec.nascimentoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsestadocivilNull() As Boolean
-            Return Me.IsNull(Me.tablecabec.estadocivilColumn)
-        End Function
-
-        Public Sub SetestadocivilNull()
-            Me(Me.tablecabec.estadocivilColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IssexoNull() As Boolean
-            Return Me.IsNull(Me.tablecabec.sexoColumn)
-        End Function
-
-        Public Sub SetsexoNull()
-            Me(Me.tablecabec.sexoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsmskcpfNull() As Boolean
-            Return Me.IsNull(Me.tablecabec.mskcpfColumn)
-        End Function
-
-        Public Sub SetmskcpfNull()
-            Me(Me.tablecabec.mskcpfColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsnumdocNull() As Boolean
-            Return Me.IsNull(Me.tablecabec.numdocColumn)
-        End Function
-
-        Public Sub SetnumdocNull()
-            Me(Me.tablecabec.numdocColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsemissaorgNull() As Boolean
-            Return Me.IsNull(Me.tablecabec.emissaorgColumn)
-        End Function
-
-        Public Sub SetemissaorgNull()
-            Me(Me.tablecabec.emissaorgColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsorgaorgNull() As Boolean
-            Return Me.IsNull(Me.tablecabec.orgaorgColumn)
-        End Function
-
-        Public Sub SetorgaorgNull()
-            Me(Me.tablecabec.orgaorgColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsfonescondutorNull() As Boolean
-            Return Me.IsNull(Me.tablecabec.fonescondutorColumn)
-        End Function
-
-        Public Sub SetfonescondutorNull()
-            Me(Me.tablecabec.fonescondutorColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsendcondutorNull() As Boolean
-            Return Me.IsNull(Me.tablecabec.endcondutorColumn)
-        End Function
-
-        Public Sub SetendcondutorNull()
-            Me(Me.tablecabec.endcondutorColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsdataavisoNull() As Boolean
-            Return Me.IsNull(Me.tablecabec.dataavisoColumn)
-        End Function
-
-        Public Sub SetdataavisoNull()
-            Me(Me.tablecabec.dataavisoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsnumeroavisoNull() As Boolean
-            Return Me.IsNull(Me.tablecabec.numeroavisoColumn)
-        End Function
-
-        Public Sub SetnumeroavisoNull()
-            Me(Me.tablecabec.numeroavisoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsnumerovistoriaNull() As Boolean
-            Return Me.IsNull(Me.tablecabec.numerovistoriaColumn)
-        End Function
-
-        Public Sub SetnumerovistoriaNull()
-            Me(Me.tablecabec.numerovistoriaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsnaturezasinistroNull() As Boolean
-            Return Me.IsNull(Me.tablecabec.naturezasinistroColumn)
-        End Function
-
-        Public Sub SetnaturezasinistroNull()
-            Me(Me.tablecabec.naturezasinistroColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsstatusprocessoNull() As Boolean
-            Return Me.IsNull(Me.tablecabec.statusprocessoColumn)
-        End Function
-
-        Public Sub SetstatusprocessoNull()
-            Me(Me.tablecabec.statusprocessoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsdatasinistroNull() As Boolean
-            Return Me.IsNull(Me.tablecabec.datasinistroColumn)
-        End Function
-
-        Public Sub SetdatasinistroNull()
-            Me(Me.tablecabec.datasinistroColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IshorasinistroNull() As Boolean
-            Return Me.IsNull(Me.tablecabec.horasinistroColumn)
-        End Function
-
-        Public Sub SethorasinistroNull()
-            Me(Me.tablecabec.horasinistroColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsnumeroboNull() As Boolean
-            Return Me.IsNull(Me.tablecabec.numeroboColumn)
-        End Function
-
-        Public Sub SetnumeroboNull()
-            Me(Me.tablecabec.numeroboColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IslocalboNull() As Boolean
-            Return Me.IsNull(Me.tablecabec.localboColumn)
-        End Function
-
-        Public Sub SetlocalboNull()
-            Me(Me.tablecabec.localboColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsculpadoNull() As Boolean
-            Return Me.IsNull(Me.tablecabec.culpadoColumn)
-        End Function
-
-        Public Sub SetculpadoNull()
-            Me(Me.tablecabec.culpadoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsguinchoNull() As Boolean
-            Return Me.IsNull(Me.tablecabec.guinchoColumn)
-        End Function
-
-        Public Sub SetguinchoNull()
-            Me(Me.tablecabec.guinchoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IslocalsinistroNull() As Boolean
-            Return Me.IsNull(Me.tablecabec.localsinistroColumn)
-        End Function
-
-        Public Sub SetlocalsinistroNull()
-            Me(Me.tablecabec.localsinistroColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsdescricaosinistroNull() As Boolean
-            Return Me.IsNull(Me.tablecabec.descricaosinistroColumn)
-        End Function
-
-        Public Sub SetdescricaosinistroNull()
-            Me(Me.tablecabec.descricaosinistroColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsdanoscausadosNull() As Boolean
-            Return Me.IsNull(Me.tablecabec.danoscausadosColumn)
-        End Function
-
-        Public Sub SetdanoscausadosNull()
-            Me(Me.tablecabec.danoscausadosColumn) = Global.System.Convert.DBNull
         End Sub
 
     End Class
@@ -5907,14 +4953,6 @@ Partial Public Class dsSinistro
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function Addsinistro_coberturasRow(ByVal nomecobertura As String, ByVal valorsegurado As Decimal, ByVal franquia As Decimal, ByVal prejuizo As String) As sinistro_coberturasRow
-            Dim rowsinistro_coberturasRow As sinistro_coberturasRow = CType(Me.NewRow,sinistro_coberturasRow)
-            Dim columnValuesArray() As Object = New Object() {nomecobertura, valorsegurado, franquia, prejuizo}
-            rowsinistro_coberturasRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowsinistro_coberturasRow)
-            Return rowsinistro_coberturasRow
-        End Function
-
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As sinistro_coberturasDataTable = CType(MyBase.Clone,sinistro_coberturasDataTable)
             cln.InitVars
@@ -5973,10 +5011,6 @@ Partial Public Class dsSinistro
         Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleting(e)
             RaiseEvent sinistro_coberturasRowDeleting(Me, New sinistro_coberturasRowChangeEvent(CType(e.Row,sinistro_coberturasRow), e.Action))
-        End Sub
-
-        Public Sub Removesinistro_coberturasRow(ByVal row As sinistro_coberturasRow)
-            Me.Rows.Remove(row)
         End Sub
 
     End Class
@@ -6042,38 +5076,6 @@ Partial Public Class dsSinistro
                 Me(Me.tablesinistro_coberturas.prejuizoColumn) = value
             End Set
         End Property
-
-        Public Function IsnomecoberturaNull() As Boolean
-            Return Me.IsNull(Me.tablesinistro_coberturas.nomecoberturaColumn)
-        End Function
-
-        Public Sub SetnomecoberturaNull()
-            Me(Me.tablesinistro_coberturas.nomecoberturaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsvalorseguradoNull() As Boolean
-            Return Me.IsNull(Me.tablesinistro_coberturas.valorseguradoColumn)
-        End Function
-
-        Public Sub SetvalorseguradoNull()
-            Me(Me.tablesinistro_coberturas.valorseguradoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsfranquiaNull() As Boolean
-            Return Me.IsNull(Me.tablesinistro_coberturas.franquiaColumn)
-        End Function
-
-        Public Sub SetfranquiaNull()
-            Me(Me.tablesinistro_coberturas.franquiaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsprejuizoNull() As Boolean
-            Return Me.IsNull(Me.tablesinistro_coberturas.prejuizoColumn)
-        End Function
-
-        Public Sub SetprejuizoNull()
-            Me(Me.tablesinistro_coberturas.prejuizoColumn) = Global.System.Convert.DBNull
-        End Sub
 
     End Class
 
@@ -6232,14 +5234,6 @@ Partial Public Class dsSinistro
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function Addsinistro_terceirosRow(ByVal nome As String, ByVal veiculo As String, ByVal fones As String, ByVal seguradora As String, ByVal aviso As String, ByVal status As Integer, ByVal descricao As String, ByVal danos As String, ByVal oficina As String) As sinistro_terceirosRow
-            Dim rowsinistro_terceirosRow As sinistro_terceirosRow = CType(Me.NewRow,sinistro_terceirosRow)
-            Dim columnValuesArray() As Object = New Object() {nome, veiculo, fones, seguradora, aviso, status, descricao, danos, oficina}
-            rowsinistro_terceirosRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowsinistro_terceirosRow)
-            Return rowsinistro_terceirosRow
-        End Function
-
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As sinistro_terceirosDataTable = CType(MyBase.Clone,sinistro_terceirosDataTable)
             cln.InitVars
@@ -6313,10 +5307,6 @@ Partial Public Class dsSinistro
         Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleting(e)
             RaiseEvent sinistro_terceirosRowDeleting(Me, New sinistro_terceirosRowChangeEvent(CType(e.Row,sinistro_terceirosRow), e.Action))
-        End Sub
-
-        Public Sub Removesinistro_terceirosRow(ByVal row As sinistro_terceirosRow)
-            Me.Rows.Remove(row)
         End Sub
 
     End Class
@@ -6456,14 +5446,6 @@ Partial Public Class dsSinistro
             Me(Me.tablesinistro_terceiros.nomeColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IsveiculoNull() As Boolean
-            Return Me.IsNull(Me.tablesinistro_terceiros.veiculoColumn)
-        End Function
-
-        Public Sub SetveiculoNull()
-            Me(Me.tablesinistro_terceiros.veiculoColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsfonesNull() As Boolean
             Return Me.IsNull(Me.tablesinistro_terceiros.fonesColumn)
         End Function
@@ -6480,14 +5462,6 @@ Partial Public Class dsSinistro
             Me(Me.tablesinistro_terceiros.seguradoraColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IsavisoNull() As Boolean
-            Return Me.IsNull(Me.tablesinistro_terceiros.avisoColumn)
-        End Function
-
-        Public Sub SetavisoNull()
-            Me(Me.tablesinistro_terceiros.avisoColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsstatusNull() As Boolean
             Return Me.IsNull(Me.tablesinistro_terceiros.statusColumn)
         End Function
@@ -6502,22 +5476,6 @@ Partial Public Class dsSinistro
 
         Public Sub SetdescricaoNull()
             Me(Me.tablesinistro_terceiros.descricaoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsdanosNull() As Boolean
-            Return Me.IsNull(Me.tablesinistro_terceiros.danosColumn)
-        End Function
-
-        Public Sub SetdanosNull()
-            Me(Me.tablesinistro_terceiros.danosColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsoficinaNull() As Boolean
-            Return Me.IsNull(Me.tablesinistro_terceiros.oficinaColumn)
-        End Function
-
-        Public Sub SetoficinaNull()
-            Me(Me.tablesinistro_terceiros.oficinaColumn) = Global.System.Convert.DBNull
         End Sub
 
     End Class
@@ -6629,14 +5587,6 @@ Partial Public Class dsSinistro
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function Addhistorico_seguradoRow(ByVal data As Date, ByVal hora As String, ByVal descricao As String) As historico_seguradoRow
-            Dim rowhistorico_seguradoRow As historico_seguradoRow = CType(Me.NewRow,historico_seguradoRow)
-            Dim columnValuesArray() As Object = New Object() {data, hora, descricao}
-            rowhistorico_seguradoRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowhistorico_seguradoRow)
-            Return rowhistorico_seguradoRow
-        End Function
-
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As historico_seguradoDataTable = CType(MyBase.Clone,historico_seguradoDataTable)
             cln.InitVars
@@ -6692,10 +5642,6 @@ Partial Public Class dsSinistro
         Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleting(e)
             RaiseEvent historico_seguradoRowDeleting(Me, New historico_seguradoRowChangeEvent(CType(e.Row,historico_seguradoRow), e.Action))
-        End Sub
-
-        Public Sub Removehistorico_seguradoRow(ByVal row As historico_seguradoRow)
-            Me.Rows.Remove(row)
         End Sub
 
     End Class
@@ -6882,14 +5828,6 @@ Partial Public Class dsSinistro
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function Addhistorico_terceiroRow(ByVal data As Date, ByVal hora As String, ByVal descricao As String) As historico_terceiroRow
-            Dim rowhistorico_terceiroRow As historico_terceiroRow = CType(Me.NewRow,historico_terceiroRow)
-            Dim columnValuesArray() As Object = New Object() {data, hora, descricao}
-            rowhistorico_terceiroRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowhistorico_terceiroRow)
-            Return rowhistorico_terceiroRow
-        End Function
-
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As historico_terceiroDataTable = CType(MyBase.Clone,historico_terceiroDataTable)
             cln.InitVars
@@ -6945,10 +5883,6 @@ Partial Public Class dsSinistro
         Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleting(e)
             RaiseEvent historico_terceiroRowDeleting(Me, New historico_terceiroRowChangeEvent(CType(e.Row,historico_terceiroRow), e.Action))
-        End Sub
-
-        Public Sub Removehistorico_terceiroRow(ByVal row As historico_terceiroRow)
-            Me.Rows.Remove(row)
         End Sub
 
     End Class
@@ -7127,14 +6061,6 @@ Partial Public Class dsSinistro
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function Addescolhe_terceiroRow(ByVal nome As String, ByVal codigo As Integer) As escolhe_terceiroRow
-            Dim rowescolhe_terceiroRow As escolhe_terceiroRow = CType(Me.NewRow,escolhe_terceiroRow)
-            Dim columnValuesArray() As Object = New Object() {nome, codigo}
-            rowescolhe_terceiroRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowescolhe_terceiroRow)
-            Return rowescolhe_terceiroRow
-        End Function
-
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As escolhe_terceiroDataTable = CType(MyBase.Clone,escolhe_terceiroDataTable)
             cln.InitVars
@@ -7187,10 +6113,6 @@ Partial Public Class dsSinistro
         Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleting(e)
             RaiseEvent escolhe_terceiroRowDeleting(Me, New escolhe_terceiroRowChangeEvent(CType(e.Row,escolhe_terceiroRow), e.Action))
-        End Sub
-
-        Public Sub Removeescolhe_terceiroRow(ByVal row As escolhe_terceiroRow)
-            Me.Rows.Remove(row)
         End Sub
 
     End Class

@@ -1,7 +1,6 @@
 Imports DevExpress.XtraEditors
 Imports DevExpress.XtraEditors.Repository
 
-<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
 Partial Public Class frmComissoesProdutor
     Inherits DevExpress.XtraEditors.XtraForm
 

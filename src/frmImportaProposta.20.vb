@@ -1,5 +1,5 @@
 Imports System.Data.SqlClient
-Imports System.Runtime.InteropServices.ComTypes.IStream
+Imports IStream = System.Runtime.InteropServices.ComTypes.IStream
 Imports DevExpress.XtraExport.Xls
 Partial Public Class frmImportaProposta
     Inherits DevExpress.XtraEditors.XtraForm

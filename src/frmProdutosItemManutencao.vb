@@ -29,7 +29,7 @@ Public Class frmProdutosItemManutencao
     Private Sub cmdConfirma_Click(sender As Object, e As EventArgs) Handles cmdConfirma.Click
 
         If consiste_campos() = False Then Exit Sub
-        If confirma("Salvar", "Pode salvar produto ?") = False Then Exit Sub
+        If confirma("Salvar", "Pode salvar produto ?", True) = False Then Exit Sub
         Dim wjanela As Boolean = True
         Dim tb_result As New DataTable
         If wc_tipoacesso = "D" Then

@@ -21,8 +21,8 @@ Partial Class rptPropostaRE
     Private WithEvents XrTableCell13 As DevExpress.XtraReports.UI.XRTableCell
     Private WithEvents XrTableCell15 As DevExpress.XtraReports.UI.XRTableCell
     Private WithEvents XrTableCell22 As DevExpress.XtraReports.UI.XRTableCell
-    Private WithEvents cellCNH As DevExpress.XtraReports.UI.XRTableCell
-    Private WithEvents cellValidadeCNH As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents cellCNH As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents cellValidadeCNH As DevExpress.XtraReports.UI.XRTableCell
     Friend WithEvents DetailReport1 As DevExpress.XtraReports.UI.DetailReportBand
     Friend WithEvents Detail2 As DevExpress.XtraReports.UI.DetailBand
     Private WithEvents XrTable3 As DevExpress.XtraReports.UI.XRTable
@@ -93,7 +93,7 @@ Partial Class rptPropostaRE
     Private WithEvents XrTable15 As DevExpress.XtraReports.UI.XRTable
     Private WithEvents XrTableRow35 As DevExpress.XtraReports.UI.XRTableRow
     Private WithEvents XrTableCell134 As DevExpress.XtraReports.UI.XRTableCell
-    Private WithEvents lblCorretora As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblCorretora As DevExpress.XtraReports.UI.XRLabel
     Private WithEvents XrTable18 As DevExpress.XtraReports.UI.XRTable
     Private WithEvents XrTableRow26 As DevExpress.XtraReports.UI.XRTableRow
     Private WithEvents XrTableCell85 As DevExpress.XtraReports.UI.XRTableCell
@@ -105,7 +105,7 @@ Partial Class rptPropostaRE
     Private WithEvents XrTable21 As DevExpress.XtraReports.UI.XRTable
     Private WithEvents XrTableRow45 As DevExpress.XtraReports.UI.XRTableRow
     Private WithEvents XrTableCell187 As DevExpress.XtraReports.UI.XRTableCell
-    Private WithEvents cellCI As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents cellCI As DevExpress.XtraReports.UI.XRTableCell
     Private WithEvents XrTableRow38 As DevExpress.XtraReports.UI.XRTableRow
     Private WithEvents XrTableCell98 As DevExpress.XtraReports.UI.XRTableCell
     Private WithEvents XrTableCell149 As DevExpress.XtraReports.UI.XRTableCell
@@ -149,8 +149,8 @@ Partial Class rptPropostaRE
     Private WithEvents XrTableCell122 As DevExpress.XtraReports.UI.XRTableCell
     Private WithEvents XrTableCell18 As DevExpress.XtraReports.UI.XRTableCell
     Private WithEvents XrTableCell126 As DevExpress.XtraReports.UI.XRTableCell
-    Private WithEvents XrLabel1 As DevExpress.XtraReports.UI.XRLabel
-    Private WithEvents pctLogo As DevExpress.XtraReports.UI.XRPictureBox
+    Friend WithEvents XrLabel1 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents pctLogo As DevExpress.XtraReports.UI.XRPictureBox
     Private WithEvents XrTable28 As DevExpress.XtraReports.UI.XRTable
     Private WithEvents XrTableRow51 As DevExpress.XtraReports.UI.XRTableRow
     Private WithEvents XrTableCell129 As DevExpress.XtraReports.UI.XRTableCell
@@ -182,13 +182,13 @@ Partial Class rptPropostaRE
     Private WithEvents XrTableCell29 As DevExpress.XtraReports.UI.XRTableCell
     Private WithEvents XrTableCell1 As DevExpress.XtraReports.UI.XRTableCell
     Private WithEvents XrTableCell51 As DevExpress.XtraReports.UI.XRTableCell
-    Private WithEvents cellIOF As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents cellIOF As DevExpress.XtraReports.UI.XRTableCell
     Private WithEvents XrTableCell59 As DevExpress.XtraReports.UI.XRTableCell
-    Private WithEvents celCab1 As DevExpress.XtraReports.UI.XRTableCell
-    Private WithEvents celCab2 As DevExpress.XtraReports.UI.XRTableCell
-    Private WithEvents celCab3 As DevExpress.XtraReports.UI.XRTableCell
-    Private WithEvents celCab4 As DevExpress.XtraReports.UI.XRTableCell
-    Private WithEvents celCab5 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents celCab1 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents celCab2 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents celCab3 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents celCab4 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents celCab5 As DevExpress.XtraReports.UI.XRTableCell
     Private WithEvents XrTable7 As DevExpress.XtraReports.UI.XRTable
     Private WithEvents XrTableRow17 As DevExpress.XtraReports.UI.XRTableRow
     Private WithEvents XrTableCell63 As DevExpress.XtraReports.UI.XRTableCell
@@ -196,11 +196,11 @@ Partial Class rptPropostaRE
     Private WithEvents XrTableCell67 As DevExpress.XtraReports.UI.XRTableCell
     Private WithEvents XrTableCell71 As DevExpress.XtraReports.UI.XRTableCell
     Private WithEvents XrTableCell72 As DevExpress.XtraReports.UI.XRTableCell
-    Private WithEvents celDet1 As DevExpress.XtraReports.UI.XRTableCell
-    Private WithEvents celDet2 As DevExpress.XtraReports.UI.XRTableCell
-    Private WithEvents celDet3 As DevExpress.XtraReports.UI.XRTableCell
-    Private WithEvents celDet4 As DevExpress.XtraReports.UI.XRTableCell
-    Private WithEvents celDet5 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents celDet1 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents celDet2 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents celDet3 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents celDet4 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents celDet5 As DevExpress.XtraReports.UI.XRTableCell
     Private WithEvents XrTableCell60 As DevExpress.XtraReports.UI.XRTableCell
     Private WithEvents XrTableCell62 As DevExpress.XtraReports.UI.XRTableCell
     Private WithEvents XrTableCell64 As DevExpress.XtraReports.UI.XRTableCell
@@ -209,8 +209,8 @@ Partial Class rptPropostaRE
     Private WithEvents XrTableCell24 As DevExpress.XtraReports.UI.XRTableCell
     Private WithEvents XrTableCell30 As DevExpress.XtraReports.UI.XRTableCell
     Private WithEvents XrTableRow55 As DevExpress.XtraReports.UI.XRTableRow
-    Private WithEvents lblSeguro As DevExpress.XtraReports.UI.XRTableCell
-    Private WithEvents lblItens As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents lblSeguro As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents lblItens As DevExpress.XtraReports.UI.XRTableCell
     Private WithEvents XrTableRow11 As DevExpress.XtraReports.UI.XRTableRow
     Private WithEvents XrTableCell31 As DevExpress.XtraReports.UI.XRTableCell
     Private WithEvents XrTableCell38 As DevExpress.XtraReports.UI.XRTableCell
@@ -235,12 +235,12 @@ Partial Class rptPropostaRE
     Private WithEvents XrTableCell141 As DevExpress.XtraReports.UI.XRTableCell
     Private WithEvents XrTableRow9 As DevExpress.XtraReports.UI.XRTableRow
     Private WithEvents XrTableCell41 As DevExpress.XtraReports.UI.XRTableCell
-    Private WithEvents cellCPF As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents cellCPF As DevExpress.XtraReports.UI.XRTableCell
     Private WithEvents XrTableRow1 As DevExpress.XtraReports.UI.XRTableRow
     Private WithEvents XrTableCell49 As DevExpress.XtraReports.UI.XRTableCell
     Private WithEvents XrTableCell52 As DevExpress.XtraReports.UI.XRTableCell
-    Private WithEvents cellFGA2 As DevExpress.XtraReports.UI.XRTableCell
-    Private WithEvents cellFGA1 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents cellFGA2 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents cellFGA1 As DevExpress.XtraReports.UI.XRTableCell
     Private WithEvents XrTable14 As DevExpress.XtraReports.UI.XRTable
     Private WithEvents XrTableRow16 As DevExpress.XtraReports.UI.XRTableRow
     Private WithEvents XrTableCell20 As DevExpress.XtraReports.UI.XRTableCell

@@ -14,11 +14,6 @@ Namespace DevExpress.XtraCharts
     Public Enum ViewType
         Bar = 0
         Line = 1
-        Pie = 2
-        Pie3D = 3
-        StackedBar = 4
-        Area = 5
-        Point = 6
     End Enum
 
     Public Enum SortingMode
@@ -30,37 +25,26 @@ Namespace DevExpress.XtraCharts
     Public Enum SeriesPointKey
         Argument = 0
         Value_1 = 1
-        Value_2 = 2
     End Enum
 
     Public Enum PieSeriesLabelPosition
-        Inside = 0
-        Outside = 1
-        TwoColumns = 2
-        Radial = 3
-        Tangent = 4
+        Outside = 0
+        TwoColumns = 1
     End Enum
 
     Public Enum ResolveOverlappingMode
         None = 0
         [Default] = 1
-        HideOverlapped = 2
-        JustifyAroundPoint = 3
-        JustifyAllAroundPoint = 4
     End Enum
 
     Public Enum LegendMarkerMode
         Marker = 0
-        CheckBox = 1
-        MarkerAndCheckBox = 2
-        None = 3
+        MarkerAndCheckBox = 1
     End Enum
 
     Public Enum FillMode
         Empty = 0
         Solid = 1
-        Gradient = 2
-        Hatch = 3
     End Enum
 
     ''' <summary>Settings objects the designer creates and initializes.</summary>
@@ -78,7 +62,6 @@ Namespace DevExpress.XtraCharts
 
     Partial Public Class BorderOptions
         Public Property Visibility As DefaultBoolean = DefaultBoolean.Default
-        Public Property Color As Color
     End Class
 
     Partial Public Class SeriesLabelBase
@@ -88,7 +71,6 @@ Namespace DevExpress.XtraCharts
         Public Property LineVisibility As DefaultBoolean = DefaultBoolean.Default
         Public Property LineLength As Integer = 10
         Public ReadOnly Property FillStyle As New FillStyle
-        Public ReadOnly Property Border As New BorderOptions
     End Class
 
     Partial Public Class PieSeriesLabel
@@ -107,7 +89,6 @@ Namespace DevExpress.XtraCharts
 
     Partial Public Class SeriesViewBase
         Inherits ChartElement
-        Public Property Color As Color = Color.Empty
     End Class
     Partial Public Class PieSeriesView
         Inherits SeriesViewBase
@@ -143,7 +124,6 @@ Namespace DevExpress.XtraCharts
         Public Property Enabled As Boolean
         Public Property Count As Integer = 5
         Public Property OthersArgument As String = ""
-        Public Property ShowOthers As Boolean = True
     End Class
 
     ''' <summary>One computed point: the argument shown and its value.</summary>
@@ -179,8 +159,6 @@ Namespace DevExpress.XtraCharts
         Public Sub ChangeView(type As ViewType)
             Select Case type
                 Case ViewType.Line : View = New LineSeriesView
-                Case ViewType.Pie : View = New PieSeriesView
-                Case ViewType.Pie3D : View = New Pie3DSeriesView
                 Case Else : View = New SideBySideBarSeriesView
             End Select
         End Sub
@@ -196,12 +174,6 @@ Namespace DevExpress.XtraCharts
         Inherits SeriesBase
         Friend Chart As ChartControl
         Private _visible As Boolean = True
-        Public Sub New()
-        End Sub
-        Public Sub New(name As String, type As ViewType)
-            Me.Name = name
-            ChangeView(type)
-        End Sub
         Public Property Name As String = ""
         Public Property SeriesID As Integer
         Public Property DataSource As Object
@@ -246,7 +218,7 @@ Namespace DevExpress.XtraCharts
                 Dim ordered = pts.OrderByDescending(Function(p) p.Value).ToList()
                 Dim top = ordered.Take(TopNOptions.Count).ToList()
                 Dim kept = pts.Where(Function(p) top.Contains(p)).ToList()
-                If TopNOptions.ShowOthers Then kept.Add(New SeriesPoint(TopNOptions.OthersArgument, ordered.Skip(TopNOptions.Count).Sum(Function(p) p.Value)))
+                kept.Add(New SeriesPoint(TopNOptions.OthersArgument, ordered.Skip(TopNOptions.Count).Sum(Function(p) p.Value)))
                 pts = kept
             End If
             Return pts
@@ -286,14 +258,10 @@ Namespace DevExpress.XtraCharts
         Public Property Text As String = ""
         Public Property TitleID As Integer
         Public Property Visibility As DefaultBoolean = DefaultBoolean.Default
-        Public Property TextColor As Color = Color.Empty
-        Public Property Font As Font
+        Friend ReadOnly Property Font As Font
             Get
                 Return _font
             End Get
-            Set(value As Font)
-                If value IsNot Nothing Then _font = value
-            End Set
         End Property
         Public Property DXFont As DevExpress.Drawing.DXFont
             Get
@@ -334,7 +302,6 @@ Namespace DevExpress.XtraCharts.Printing
     Public Enum PrintSizeMode
         None = 0
         Stretch = 1
-        Zoom = 2
     End Enum
 
 End Namespace

@@ -31,7 +31,6 @@ Namespace DevExpress.XtraCharts
         Public ReadOnly Property OptionsPrint As New ChartOptionsPrint
         Public ReadOnly Property BorderOptions As New BorderOptions
         Public Property AppearanceNameSerializable As String = ""
-        Public Property PaletteName As String = ""
         Public Property Diagram As Diagram
         Public Property DataSource As Object
             Get
@@ -51,10 +50,6 @@ Namespace DevExpress.XtraCharts
                 If value IsNot Nothing Then Series.AddRange(value)
             End Set
         End Property
-
-        Public Sub RefreshData()
-            Invalidate()
-        End Sub
 
         Private Sub Watch(src As Object)
             Dim bl = TryCast(src, IBindingList)
@@ -95,8 +90,8 @@ Namespace DevExpress.XtraCharts
             For Each t In Titles
                 If t.Visibility = DefaultBoolean.False OrElse t.Text = "" Then Continue For
                 Dim sz = g.MeasureString(t.Text, t.Font, bounds.Width)
-                Using sf As New StringFormat With {.Alignment = StringAlignment.Center}, br As New SolidBrush(If(t.TextColor.IsEmpty, Color.Black, t.TextColor))
-                    g.DrawString(t.Text, t.Font, br, New RectangleF(bounds.Left, top, bounds.Width, sz.Height), sf)
+                Using sf As New StringFormat With {.Alignment = StringAlignment.Center}
+                    g.DrawString(t.Text, t.Font, Brushes.Black, New RectangleF(bounds.Left, top, bounds.Width, sz.Height), sf)
                 End Using
                 top += CInt(sz.Height) + 4
             Next
@@ -145,8 +140,7 @@ Namespace DevExpress.XtraCharts
             End If
         End Sub
 
-        Private Function SeriesColor(s As Series, index As Integer) As Color
-            If Not s.View.Color.IsEmpty Then Return s.View.Color
+        Private Shared Function SeriesColor(s As Series, index As Integer) As Color
             Return Palette(index Mod Palette.Length)
         End Function
 

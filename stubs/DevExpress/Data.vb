@@ -43,8 +43,4 @@ Namespace DevExpress.Data.Mask
         Inherits MaskManager
     End Class
 
-    Partial Public Class NumericMaskManager
-        Inherits MaskManager
-    End Class
-
 End Namespace

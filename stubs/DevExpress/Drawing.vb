@@ -34,7 +34,6 @@ Namespace DevExpress.Drawing
         Public ReadOnly Property Size As Single
         Public ReadOnly Property Style As DXFontStyle
         Public ReadOnly Property Unit As DXGraphicsUnit
-        Public ReadOnly Property AdditionalProperties As DXFontAdditionalProperty()
         Public Sub New(name As String, size As Single)
             Me.New(name, size, DXFontStyle.Regular, DXGraphicsUnit.Point)
         End Sub
@@ -43,7 +42,6 @@ Namespace DevExpress.Drawing
         End Sub
         Public Sub New(name As String, size As Single, style As DXFontStyle, unit As DXGraphicsUnit, ParamArray additionalProperties As DXFontAdditionalProperty())
             Me.Name = name : Me.Size = size : Me.Style = style : Me.Unit = unit
-            Me.AdditionalProperties = If(additionalProperties, New DXFontAdditionalProperty() {})
         End Sub
         Public Sub New(name As String, size As Single, style As FontStyle)
             Me.New(name, size, CType(style, DXFontStyle), DXGraphicsUnit.Point)

@@ -7,6 +7,23 @@ Namespace DevExpress.XtraEditors
 
     Partial Public Class XtraForm
         Inherits Form
+        ''' <summary>The designer's stored background image and layout, shown as the form's own.</summary>
+        Public Property BackgroundImageStore As Image
+            Get
+                Return BackgroundImage
+            End Get
+            Set(value As Image)
+                BackgroundImage = value
+            End Set
+        End Property
+        Public Property BackgroundImageLayoutStore As ImageLayout
+            Get
+                Return BackgroundImageLayout
+            End Get
+            Set(value As ImageLayout)
+                BackgroundImageLayout = value
+            End Set
+        End Property
         Public ReadOnly Property Appearance As New AppearanceObject
         Public ReadOnly Property IconOptions As FormIconOptions
         Public Sub New()
@@ -73,7 +90,7 @@ Namespace DevExpress.XtraEditors
             Return New RepositoryItem
         End Function
 
-        Public ReadOnly Property PropertiesBase As RepositoryItem
+        Protected ReadOnly Property PropertiesBase As RepositoryItem
             Get
                 Return _props
             End Get
@@ -157,10 +174,7 @@ Namespace DevExpress.XtraEditors
         End Sub
 
 
-        Public Property ToolTip As String = ""
-        Public Property SuperTip As SuperToolTip
         Public Property EnterMoveNextControl As Boolean
-        Public Overridable Property BorderStyle As BorderStyles = BorderStyles.Default
 
         Protected Friend ReadOnly Property IsLoading As Boolean
             Get

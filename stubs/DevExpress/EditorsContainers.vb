@@ -130,10 +130,7 @@ Namespace DevExpress.XtraEditors
     Partial Public Class ImageOptions
         Public Property Image As Image
         Public Property SvgImage As DevExpress.Utils.Svg.SvgImage
-        Public Property SvgImageSize As Size
         Public Property SvgImageColorizationMode As SvgImageColorizationMode
-        Public Property ImageIndex As Integer = -1
-        Public Property Images As Object
         Public Property AllowGlyphSkinning As DefaultBoolean = DefaultBoolean.Default
     End Class
 
@@ -158,9 +155,7 @@ Namespace DevExpress.XtraEditors
         Public ReadOnly Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel
         Public Property ButtonStyle As BorderStyles = BorderStyles.Default
         Public Property ToolTip As String = ""
-        Public Property SuperTip As SuperToolTip
         Public Property AllowFocus As Boolean = True
-        Public Property PaintStyle As Integer
         Public Property ImageLocation As ImageLocation
             Get
                 Return ImageOptions.Location
@@ -241,8 +236,6 @@ Namespace DevExpress.XtraEditors
         Public Property CustomHeaderButtonsLocation As GroupElementLocation = GroupElementLocation.Default
         Public Property GroupStyle As Integer
         Public Event CustomButtonClick(sender As Object, e As DevExpress.XtraBars.Docking2010.BaseButtonEventArgs)
-        Public Event CustomButtonChecked(sender As Object, e As DevExpress.XtraBars.Docking2010.BaseButtonEventArgs)
-        Public Event CustomButtonUnchecked(sender As Object, e As DevExpress.XtraBars.Docking2010.BaseButtonEventArgs)
 
         Public Sub New()
             CustomHeaderButtons = New BaseButtonCollection(AddressOf HeaderChanged)
@@ -387,21 +380,10 @@ Namespace DevExpress.XtraEditors
             Next
         End Sub
 
-        ''' <summary>Presses a header button: toggles it when it is a check button, then raises CustomButtonClick.</summary>
-        Public Sub PerformButtonClick(button As IBaseButton)
-            Dim p = button.Properties
-            If p.Style = ButtonStyleCheck Then
-                p.Checked = Not p.Checked
-                If p.Checked Then
-                    RaiseEvent CustomButtonChecked(Me, New DevExpress.XtraBars.Docking2010.BaseButtonEventArgs(button))
-                Else
-                    RaiseEvent CustomButtonUnchecked(Me, New DevExpress.XtraBars.Docking2010.BaseButtonEventArgs(button))
-                End If
-            End If
+        ''' <summary>Presses a header button: raises CustomButtonClick.</summary>
+        Friend Sub PerformButtonClick(button As IBaseButton)
             RaiseEvent CustomButtonClick(Me, New DevExpress.XtraBars.Docking2010.BaseButtonEventArgs(button))
         End Sub
-
-        Private Const ButtonStyleCheck As Integer = 1
     End Class
 
     Partial Public Class XtraScrollableControl
@@ -429,7 +411,6 @@ Namespace DevExpress.XtraEditors
         Public ReadOnly Property Panel2 As SplitGroupPanel
         Public ReadOnly Property Appearance As New AppearanceObject
         Public ReadOnly Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel
-        Public Property FixedPanel As SplitFixedPanel = SplitFixedPanel.Panel1
         Public Sub New()
             _split = New SplitContainer With {.Dock = DockStyle.Fill, .Orientation = Orientation.Vertical}
             Panel1 = New SplitGroupPanel With {.Dock = DockStyle.Fill}
@@ -437,9 +418,7 @@ Namespace DevExpress.XtraEditors
             _split.Panel1.Controls.Add(Panel1)
             _split.Panel2.Controls.Add(Panel2)
             Controls.Add(_split)
-            AddHandler _split.SplitterMoved, Sub(s, e)
-                                                 _position = If(FixedPanel = SplitFixedPanel.Panel2, If(Horizontal, _split.Width, _split.Height) - _split.SplitterDistance, _split.SplitterDistance)
-                                             End Sub
+            AddHandler _split.SplitterMoved, Sub(s, e) _position = _split.SplitterDistance
             AddHandler _split.SizeChanged, Sub(s, e) ApplyPosition()
         End Sub
         Public Property Horizontal As Boolean
@@ -462,8 +441,7 @@ Namespace DevExpress.XtraEditors
         End Property
         Private Sub ApplyPosition()
             Dim total = If(Horizontal, _split.Width, _split.Height)
-            Dim d = If(FixedPanel = SplitFixedPanel.Panel2, total - _position, _position)
-            d = Math.Max(_split.Panel1MinSize, Math.Min(d, total - _split.Panel2MinSize - _split.SplitterWidth))
+            Dim d = Math.Max(_split.Panel1MinSize, Math.Min(_position, total - _split.Panel2MinSize - _split.SplitterWidth))
             If d > 0 AndAlso d <> _split.SplitterDistance Then
                 Try
                     _split.SplitterDistance = d
@@ -487,12 +465,6 @@ Namespace DevExpress.XtraEditors
         End Sub
     End Class
 
-    Public Enum SplitFixedPanel
-        None = 0
-        Panel1 = 1
-        Panel2 = 2
-    End Enum
-
     Partial Public Class FormatConditionRuleBase
         Public ReadOnly Property Appearance As New AppearanceObject
     End Class
@@ -513,7 +485,6 @@ Namespace DevExpress.XtraEditors
 
     Partial Public Class WindowsFormsSettings
         Public Shared Property CompactUIMode As DefaultBoolean = DefaultBoolean.Default
-        Public Shared Property DefaultFont As Font
     End Class
 
 End Namespace
@@ -525,14 +496,9 @@ Namespace DevExpress.XtraEditors.ButtonPanel
         Private _caption As String = ""
         Private _enabled As Boolean = True
         Private _visible As Boolean = True
-        Private _checked As Boolean
         Friend Changed As Action
         Public Property Tag As Object
         Public Property ToolTip As String = ""
-        Public Property Style As Integer
-        Public Property GroupIndex As Integer = -1
-        Public Property Width As Integer = -1
-        Public Property Image As Image
         Public Property Caption As String
             Get
                 Return _caption
@@ -555,14 +521,6 @@ Namespace DevExpress.XtraEditors.ButtonPanel
             End Get
             Set(value As Boolean)
                 _visible = value : Notify()
-            End Set
-        End Property
-        Public Property Checked As Boolean
-            Get
-                Return _checked
-            End Get
-            Set(value As Boolean)
-                _checked = value : Notify()
             End Set
         End Property
         Private Sub Notify()
@@ -603,7 +561,6 @@ Namespace DevExpress.XtraEditors.ButtonsPanelControl
     Partial Public Class ButtonImageOptions
         Public Property Image As Image
         Public Property SvgImage As DevExpress.Utils.Svg.SvgImage
-        Public Property SvgImageSize As Size
         Public Property SvgImageColorizationMode As SvgImageColorizationMode
     End Class
 
@@ -612,57 +569,15 @@ Namespace DevExpress.XtraEditors.ButtonsPanelControl
         Implements DevExpress.XtraEditors.ButtonPanel.IBaseButton
         Private ReadOnly _props As New DevExpress.XtraEditors.ButtonPanel.BaseButtonProperties
         Public ReadOnly Property ImageOptions As ButtonImageOptions
-        Public Sub New()
-            ImageOptions = New ButtonImageOptions
-        End Sub
-        Public Sub New(caption As String)
-            Me.New()
-            _props.Caption = caption
-        End Sub
         Public Sub New(caption As String, useCaptionImage As Boolean, imageOptions As ButtonImageOptions, style As Object, toolTip As String, width As Integer,
                        enabled As Boolean, superTip As SuperToolTip, useCaption As Boolean, checked As Boolean, visible As Boolean, tag As Object, groupIndex As Integer)
             Me.ImageOptions = If(imageOptions, New ButtonImageOptions)
-            _props.Caption = caption : _props.ToolTip = If(toolTip, "") : _props.Width = width : _props.Enabled = enabled
-_props.Checked = checked : _props.Visible = visible : _props.Tag = tag : _props.GroupIndex = groupIndex
-            _props.Image = Me.ImageOptions.Image
-            _props.Style = If(style IsNot Nothing AndAlso style.ToString() = "CheckButton", 1, 0)
+            _props.Caption = caption : _props.ToolTip = If(toolTip, "") : _props.Enabled = enabled : _props.Visible = visible : _props.Tag = tag
         End Sub
         Public ReadOnly Property Properties As DevExpress.XtraEditors.ButtonPanel.BaseButtonProperties Implements DevExpress.XtraEditors.ButtonPanel.IBaseButton.Properties
             Get
                 Return _props
             End Get
-        End Property
-        Public Property Caption As String
-            Get
-                Return _props.Caption
-            End Get
-            Set(value As String)
-                _props.Caption = value
-            End Set
-        End Property
-        Public Property Enabled As Boolean
-            Get
-                Return _props.Enabled
-            End Get
-            Set(value As Boolean)
-                _props.Enabled = value
-            End Set
-        End Property
-        Public Property Visible As Boolean
-            Get
-                Return _props.Visible
-            End Get
-            Set(value As Boolean)
-                _props.Visible = value
-            End Set
-        End Property
-        Public Property Tag As Object
-            Get
-                Return _props.Tag
-            End Get
-            Set(value As Object)
-                _props.Tag = value
-            End Set
         End Property
     End Class
 

@@ -221,12 +221,13 @@ Namespace DevExpress.XtraEditors
             End Try
         End Function
         Protected Overrides Function TryParseText(text As String, ByRef value As Object) As Boolean
-            Return ParseNumber(text, value)
+            Return ParseNumber(text, value, Properties.AllowNullInput = DefaultBoolean.True)
         End Function
-        Friend Shared Function ParseNumber(text As String, ByRef value As Object) As Boolean
+        ''' <summary>Reads a number as typed; empty text gives 0, or Nothing when null input is allowed.</summary>
+        Friend Shared Function ParseNumber(text As String, ByRef value As Object, allowNull As Boolean) As Boolean
             Dim t = text.Trim().Replace(CultureInfo.CurrentCulture.NumberFormat.CurrencySymbol, "").Trim()
             If t = "" Then
-                value = Nothing
+                value = If(allowNull, Nothing, CObj(0D))
                 Return True
             End If
             Dim d As Decimal
@@ -285,7 +286,7 @@ Namespace DevExpress.XtraEditors
             End If
         End Sub
         Protected Overrides Function TryParseText(text As String, ByRef value As Object) As Boolean
-            Return CalcEdit.ParseNumber(text, value)
+            Return CalcEdit.ParseNumber(text, value, Properties.AllowNullInput = DefaultBoolean.True)
         End Function
         Protected Overrides Sub OnBoxLeave()
             If EditValue IsNot Nothing AndAlso Not IsDBNull(EditValue) Then
@@ -465,10 +466,26 @@ Namespace DevExpress.XtraEditors
             End Get
         End Property
 
-
-        ''' <summary>Fills the list from DataSource and selects the row of EditValue.</summary>
+        ''' <summary>Refills the list from DataSource once the current changes are done (a table filled row by row refills once).</summary>
         Protected Friend Overrides Sub OnPropertiesChanged()
             MyBase.OnPropertiesChanged()
+            _combo.Enabled = Not Properties.ReadOnly
+            If Not IsHandleCreated Then Return
+            If _refillPosted Then Return
+            _refillPosted = True
+            BeginInvoke(New MethodInvoker(AddressOf RefillList))
+        End Sub
+
+        Private _refillPosted As Boolean
+
+        Protected Overrides Sub OnHandleCreated(e As EventArgs)
+            MyBase.OnHandleCreated(e)
+            RefillList()
+        End Sub
+
+        ''' <summary>Fills the list from DataSource and selects the row of EditValue.</summary>
+        Private Sub RefillList()
+            _refillPosted = False
             Dim p = Properties
             _updating = True
             Try
@@ -483,7 +500,6 @@ Namespace DevExpress.XtraEditors
             Finally
                 _updating = False
             End Try
-            _combo.Enabled = Not p.ReadOnly
             UpdateDisplay()
         End Sub
 
@@ -546,16 +562,6 @@ Namespace DevExpress.XtraEditors
             End Set
         End Property
 
-
-
-        Public Overrides Sub ShowPopup()
-            If _combo.IsHandleCreated Then _combo.DroppedDown = True
-        End Sub
-        Public Overrides Sub ClosePopup()
-            If _combo.IsHandleCreated AndAlso _combo.DroppedDown Then
-                _combo.DroppedDown = False
-            End If
-        End Sub
     End Class
 
     Partial Public Class LookUpEdit
@@ -1040,6 +1046,7 @@ Namespace DevExpress.XtraEditors
                 Case PictureSizeMode.Zoom, PictureSizeMode.Squeeze : _pic.SizeMode = PictureBoxSizeMode.Zoom
                 Case Else : _pic.SizeMode = PictureBoxSizeMode.CenterImage
             End Select
+            _pic.BorderStyle = If(Properties.BorderStyle = BorderStyles.NoBorder, Windows.Forms.BorderStyle.None, Windows.Forms.BorderStyle.FixedSingle)
         End Sub
     End Class
 

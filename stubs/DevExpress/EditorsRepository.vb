@@ -64,7 +64,7 @@ Namespace DevExpress.XtraEditors.Repository
             OnChanged()
         End Sub
         ''' <summary>Raised by the editor when one of its buttons is pressed.</summary>
-        Public Sub RaiseButtonClick(sender As Object, e As ButtonPressedEventArgs)
+        Friend Sub RaiseButtonClick(sender As Object, e As ButtonPressedEventArgs)
             RaiseEvent ButtonClick(sender, e)
         End Sub
         Public Sub RaiseClick(sender As Object, e As EventArgs)
@@ -86,7 +86,8 @@ Namespace DevExpress.XtraEditors.Repository
         Private _displayMember As String = ""
         Private _valueMember As String = ""
         Private _list As IList
-        Private _listChanged As ListChangedEventHandler = Sub(s, e) OnChanged()
+        Private _index As Dictionary(Of String, Integer)
+        Private _listChanged As ListChangedEventHandler = Sub(s, e) ListChanged()
         Public Property DropDownRows As Integer = 7
         Public Property PopupWidth As Integer
         Public Property DataSource As Object
@@ -95,7 +96,7 @@ Namespace DevExpress.XtraEditors.Repository
             End Get
             Set(value As Object)
                 If TypeOf _list Is IBindingList Then RemoveHandler DirectCast(_list, IBindingList).ListChanged, _listChanged
-                _dataSource = value : _list = Nothing
+                _dataSource = value : _list = Nothing : _index = Nothing
                 If TypeOf List Is IBindingList Then AddHandler DirectCast(_list, IBindingList).ListChanged, _listChanged
                 OnChanged()
             End Set
@@ -113,12 +114,12 @@ Namespace DevExpress.XtraEditors.Repository
                 Return _valueMember
             End Get
             Set(value As String)
-                _valueMember = If(value, "") : OnChanged()
+                _valueMember = If(value, "") : _index = Nothing : OnChanged()
             End Set
         End Property
 
         ''' <summary>The rows of DataSource as a list (a DataTable gives its default view).</summary>
-        Public ReadOnly Property List As IList
+        Friend ReadOnly Property List As IList
             Get
                 If _list Is Nothing AndAlso _dataSource IsNot Nothing Then
                     Try
@@ -132,12 +133,12 @@ Namespace DevExpress.XtraEditors.Repository
             End Get
         End Property
 
-        Public Function RowCount() As Integer
+        Friend Function RowCount() As Integer
             Dim l = List
             Return If(l Is Nothing, 0, l.Count)
         End Function
 
-        Public Function GetRowValue(index As Integer, member As String) As Object
+        Friend Function GetRowValue(index As Integer, member As String) As Object
             Dim l = List
             If l Is Nothing OrElse index < 0 OrElse index >= l.Count Then Return Nothing
             Dim row = l(index)
@@ -151,21 +152,35 @@ Namespace DevExpress.XtraEditors.Repository
             Return If(pd Is Nothing, Nothing, pd.GetValue(row))
         End Function
 
-        Public Function GetKeyValue(index As Integer) As Object
+        Friend Function GetKeyValue(index As Integer) As Object
             Return GetRowValue(index, If(_valueMember <> "", _valueMember, _displayMember))
         End Function
 
-        ''' <summary>Index of the row whose ValueMember equals the value; -1 when none.</summary>
-        Public Function FindRowByKey(value As Object) As Integer
+        Private Sub ListChanged()
+            _index = Nothing
+            OnChanged()
+        End Sub
+
+        ''' <summary>Index of the row whose ValueMember equals the value (numbers compare by value); -1 when none.</summary>
+        Friend Function FindRowByKey(value As Object) As Integer
             If value Is Nothing OrElse IsDBNull(value) Then Return -1
-            Dim n = RowCount()
-            For i = 0 To n - 1
-                If KeysEqual(GetKeyValue(i), value) Then Return i
-            Next
-            Return -1
+            If _index Is Nothing Then
+                _index = New Dictionary(Of String, Integer)
+                For i = RowCount() - 1 To 0 Step -1
+                    Dim k = GetKeyValue(i)
+                    If k IsNot Nothing AndAlso Not IsDBNull(k) Then _index(KeyText(k)) = i
+                Next
+            End If
+            Dim r As Integer
+            Return If(_index.TryGetValue(KeyText(value), r), r, -1)
         End Function
 
-        Public Function FindRowByDisplayText(text As String) As Integer
+        Private Shared Function KeyText(v As Object) As String
+            If IsNumeric(v) AndAlso Not TypeOf v Is String Then Return Convert.ToDecimal(v).ToString("G29", Globalization.CultureInfo.InvariantCulture)
+            Return Convert.ToString(v)
+        End Function
+
+        Friend Function FindRowByDisplayText(text As String) As Integer
             Dim n = RowCount()
             For i = 0 To n - 1
                 If String.Equals(Convert.ToString(GetRowValue(i, _displayMember)), text, StringComparison.CurrentCultureIgnoreCase) Then Return i
@@ -180,9 +195,6 @@ Namespace DevExpress.XtraEditors.Repository
             Return String.Equals(Convert.ToString(a), Convert.ToString(b))
         End Function
 
-
-
-
         Public Overrides Function GetDisplayText(value As Object) As String
             If value Is Nothing OrElse IsDBNull(value) Then Return NullText
             Dim i = FindRowByKey(value)
@@ -194,9 +206,6 @@ Namespace DevExpress.XtraEditors.Repository
     Partial Public Class RepositoryItemLookUpEdit
         Inherits RepositoryItemLookUpEditBase
         Public ReadOnly Property Columns As New LookUpColumnInfoCollection
-        Public Sub New()
-            NullText = "[EditValue is null]"
-        End Sub
     End Class
 
     Partial Public Class RepositoryItemSearchLookUpEdit
@@ -440,10 +449,8 @@ Namespace DevExpress.XtraEditors.Controls
     Partial Public Class EditorButtonImageOptions
         Public Property Image As Image
         Public Property SvgImage As DevExpress.Utils.Svg.SvgImage
-        Public Property SvgImageSize As Size
         Public Property Location As ImageLocation
         Public Property AllowGlyphSkinning As DefaultBoolean = DefaultBoolean.Default
-        Public Property ImageIndex As Integer = -1
     End Class
 
     ''' <summary>A button of a ButtonEdit (and of the editors built on it).</summary>
@@ -456,9 +463,7 @@ Namespace DevExpress.XtraEditors.Controls
         Public Property Width As Integer = -1
         Public Property Tag As Object
         Public Property ToolTip As String = ""
-        Public Property SuperTip As SuperToolTip
         Public Property ToolTipAnchor As ToolTipAnchor
-        Public Property Shortcut As KeyShortcut = KeyShortcut.Empty
         Public ReadOnly Property ImageOptions As EditorButtonImageOptions
         Public ReadOnly Property Appearance As New SerializableAppearanceObject
         Public ReadOnly Property AppearanceHovered As New SerializableAppearanceObject
@@ -472,15 +477,19 @@ Namespace DevExpress.XtraEditors.Controls
             ImageOptions = New EditorButtonImageOptions
         End Sub
         Public Sub New(kind As ButtonPredefines, caption As String, width As Integer, enabled As Boolean, visible As Boolean, isLeft As Boolean,
+                       imageLocation As DevExpress.XtraEditors.ImageLocation, image As Image, shortcut As KeyShortcut, appearance As AppearanceObject,
+                       toolTip As String, tag As Object, superTip As SuperToolTip, enableImageTransparency As Boolean)
+            Me.New(kind, caption, width, enabled, visible, isLeft, Nothing, shortcut, appearance, Nothing, Nothing, Nothing, toolTip, tag, superTip, Nothing)
+        End Sub
+        Public Sub New(kind As ButtonPredefines, caption As String, width As Integer, enabled As Boolean, visible As Boolean, isLeft As Boolean,
                        imageOptions As EditorButtonImageOptions, shortcut As KeyShortcut, appearance As AppearanceObject, appearanceHovered As AppearanceObject,
                        appearancePressed As AppearanceObject, appearanceDisabled As AppearanceObject, toolTip As String, tag As Object, superTip As SuperToolTip,
                        toolTipAnchor As ToolTipAnchor)
             Me.Kind = kind : _caption = If(caption, "") : Me.Width = width : _enabled = enabled : _visible = visible
             Me.ImageOptions = If(imageOptions, New EditorButtonImageOptions)
-            Me.Shortcut = If(shortcut, KeyShortcut.Empty)
             Me.Appearance.Assign(appearance) : Me.AppearanceHovered.Assign(appearanceHovered)
             Me.AppearancePressed.Assign(appearancePressed) : Me.AppearanceDisabled.Assign(appearanceDisabled)
-            Me.ToolTip = If(toolTip, "") : Me.Tag = tag : Me.SuperTip = superTip : Me.ToolTipAnchor = toolTipAnchor
+            Me.ToolTip = If(toolTip, "") : Me.Tag = tag : Me.ToolTipAnchor = toolTipAnchor
         End Sub
         Public Property Caption As String
             Get
@@ -512,7 +521,7 @@ Namespace DevExpress.XtraEditors.Controls
             End Get
         End Property
         ''' <summary>Buttons of the drop-down kinds open the editor's list instead of raising ButtonClick on their own.</summary>
-        Public ReadOnly Property IsDropDownKind As Boolean
+        Friend ReadOnly Property IsDropDownKind As Boolean
             Get
                 Return Kind = ButtonPredefines.Combo OrElse Kind = ButtonPredefines.DropDown
             End Get
@@ -654,7 +663,7 @@ Namespace DevExpress.XtraEditors.Controls
             Next
             _owner.ItemsChanged()
         End Sub
-        Public Function GetItemIndexByValue(value As Object) As Integer
+        Friend Function GetItemIndexByValue(value As Object) As Integer
             For i = 0 To Count - 1
                 If Object.Equals(Me(i).Value, value) Then Return i
             Next

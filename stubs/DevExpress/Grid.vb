@@ -165,6 +165,13 @@ Namespace DevExpress.XtraGrid
             Return c.ColumnEdit Is Nothing AndAlso v.GetColumnType(c) Is GetType(Boolean)
         End Function
 
+        ''' <summary>The list of a lookup column's editor (Nothing for other columns).</summary>
+        Private Shared Function LookupSource(c As GridColumn) As Object
+            Dim lk = TryCast(c.ColumnEdit, DevExpress.XtraEditors.Repository.RepositoryItemLookUpEditBase)
+            If lk Is Nothing OrElse lk.DataSource Is Nothing OrElse lk.ValueMember = "" Then Return Nothing
+            Return lk.DataSource
+        End Function
+
         Private Function GridViewOf(v As ColumnView) As GridView
             Return TryCast(v, GridView)
         End Function
@@ -184,17 +191,28 @@ Namespace DevExpress.XtraGrid
                 Dim gv = GridViewOf(v)
                 Dim cols = v.VisibleColumns
                 Dim editable = v.OptionsBehavior.Editable AndAlso Not v.OptionsBehavior.ReadOnly
-                Dim key = String.Join("|", cols.Select(Function(c) c.GetHashCode() & ":" & c.GetCaption() & ":" & c.OptionsColumn.AllowEdit & c.OptionsColumn.ReadOnly & IsCheckColumn(c, v))) & editable
+                Dim key = String.Join("|", cols.Select(Function(c) c.GetHashCode() & ":" & c.GetCaption() & ":" & c.OptionsColumn.AllowEdit & c.OptionsColumn.ReadOnly & IsCheckColumn(c, v) & ":" & If(LookupSource(c) Is Nothing, 0, LookupSource(c).GetHashCode()))) & editable
                 If key <> _layoutKey Then
                     RowCount = 0
                     Columns.Clear()
                     For Each c In cols
-                        Dim dc As DataGridViewColumn = If(IsCheckColumn(c, v), CType(New DataGridViewCheckBoxColumn(), DataGridViewColumn), New DataGridViewTextBoxColumn())
+                        Dim ro = Not editable OrElse Not c.OptionsColumn.AllowEdit OrElse c.OptionsColumn.ReadOnly
+                        Dim lk = TryCast(c.ColumnEdit, DevExpress.XtraEditors.Repository.RepositoryItemLookUpEditBase)
+                        Dim dc As DataGridViewColumn
+                        If IsCheckColumn(c, v) Then
+                            dc = New DataGridViewCheckBoxColumn()
+                        ElseIf Not ro AndAlso LookupSource(c) IsNot Nothing Then
+                            dc = New DataGridViewComboBoxColumn With {.CellTemplate = New LookupComboCell(), .DataSource = lk.DataSource, .ValueMember = lk.ValueMember, .DisplayMember = lk.DisplayMember,
+                                .DisplayStyle = DataGridViewComboBoxDisplayStyle.Nothing, .FlatStyle = FlatStyle.Flat}
+                        Else
+                            dc = New DataGridViewTextBoxColumn()
+                            If TypeOf c.ColumnEdit Is DevExpress.XtraEditors.Repository.RepositoryItemMemoEdit Then dc.DefaultCellStyle.WrapMode = DataGridViewTriState.True
+                        End If
                         dc.Name = If(c.Name <> "", c.Name, c.FieldName)
                         dc.HeaderText = c.GetCaption()
                         dc.Width = Math.Max(c.Width, 20)
                         dc.SortMode = DataGridViewColumnSortMode.Programmatic
-                        dc.ReadOnly = Not editable OrElse Not c.OptionsColumn.AllowEdit OrElse c.OptionsColumn.ReadOnly
+                        dc.ReadOnly = ro
                         dc.Tag = c
                         If c.AppearanceCell.Options.UseTextOptions Then
                             Select Case c.AppearanceCell.TextOptions.HAlignment.ToString()
@@ -310,8 +328,6 @@ Namespace DevExpress.XtraGrid
             Dim h = HandleOfRow(e.RowIndex)
             If h = InvalidRowHandle Then Return
             If h < 0 Then
-                Dim gv = GridViewOf(v)
-                If e.ColumnIndex = 0 AndAlso gv IsNot Nothing AndAlso Not isCheck Then e.Value = New String(" "c, 3 * v.GetRowLevel(h)) & If(gv.GetRowExpanded(h), "▼ ", "► ") & gv.GetGroupRowDisplayText(h)
                 If isCheck Then e.Value = False
                 Return
             End If
@@ -347,7 +363,7 @@ Namespace DevExpress.XtraGrid
                 End If
                 Return
             End If
-            If TypeOf Columns(e.ColumnIndex) Is DataGridViewTextBoxColumn Then
+            If TypeOf Columns(e.ColumnIndex) Is DataGridViewTextBoxColumn OrElse TypeOf Columns(e.ColumnIndex) Is DataGridViewComboBoxColumn Then
                 e.Value = ColumnView.GetDisplayText(c, v.GetRowCellValue(h, c))
                 e.FormattingApplied = True
             End If
@@ -446,6 +462,71 @@ Namespace DevExpress.XtraGrid
             If a.Options.UseFont Then style.Font = a.Font
         End Sub
 
+        ''' <summary>The text of a group row (drawn across the whole row).</summary>
+        Private Function GroupRowText(h As Integer) As String
+            Dim gv = TryCast(_main, GridView)
+            If gv Is Nothing Then Return ""
+            Return New String(" "c, 4 * gv.GetRowLevel(h)) & If(gv.GetRowExpanded(h), "[-] ", "[+] ") & gv.GetGroupRowDisplayText(h)
+        End Function
+
+        Private Function IsGroupRowIndex(row As Integer) As Boolean
+            If row < FilterOffset OrElse IsFooterRow(row) Then Return False
+            Dim h = HandleOfRow(row)
+            Return h < 0 AndAlso h <> InvalidRowHandle
+        End Function
+
+        Protected Overrides Sub OnCellPainting(e As DataGridViewCellPaintingEventArgs)
+            MyBase.OnCellPainting(e)
+            If e.RowIndex < 0 OrElse e.ColumnIndex < 0 OrElse Not IsGroupRowIndex(e.RowIndex) Then Return
+            Dim sel = Rows(e.RowIndex).Selected
+            Using b As New SolidBrush(If(sel, SystemColors.Highlight, Color.WhiteSmoke))
+                e.Graphics.FillRectangle(b, e.CellBounds)
+            End Using
+            e.Graphics.DrawLine(Pens.Silver, e.CellBounds.Left, e.CellBounds.Bottom - 1, e.CellBounds.Right, e.CellBounds.Bottom - 1)
+            e.Handled = True
+        End Sub
+
+        Protected Overrides Sub OnRowPostPaint(e As DataGridViewRowPostPaintEventArgs)
+            MyBase.OnRowPostPaint(e)
+            If Not IsGroupRowIndex(e.RowIndex) Then Return
+            Dim x = e.RowBounds.Left + If(RowHeadersVisible, RowHeadersWidth, 0) - HorizontalScrollingOffset
+            Dim r As New Rectangle(x + 2, e.RowBounds.Top, Math.Max(e.RowBounds.Right - x - 2, 10), e.RowBounds.Height)
+            Dim sel = Rows(e.RowIndex).Selected
+            Using fb As New Font(Font, FontStyle.Bold)
+                TextRenderer.DrawText(e.Graphics, GroupRowText(HandleOfRow(e.RowIndex)), fb, r, If(sel, SystemColors.HighlightText, Color.Navy), TextFormatFlags.Left Or TextFormatFlags.VerticalCenter Or TextFormatFlags.NoPrefix Or TextFormatFlags.EndEllipsis)
+            End Using
+        End Sub
+
+        Protected Overrides Sub OnCellParsing(e As DataGridViewCellParsingEventArgs)
+            MyBase.OnCellParsing(e)
+            If e.ParsingApplied OrElse e.ColumnIndex < 0 OrElse Not TypeOf Columns(e.ColumnIndex) Is DataGridViewComboBoxColumn Then Return
+            Dim found As Boolean
+            Dim key = LookupKey(TryCast(Columns(e.ColumnIndex).Tag, GridColumn), e.Value, found)
+            If found Then
+                e.Value = key
+                e.ParsingApplied = True
+            End If
+        End Sub
+
+        ''' <summary>The key (ValueMember) of the lookup column's entry whose text (DisplayMember) is the given one.</summary>
+        Friend Shared Function LookupKey(c As GridColumn, text As Object, ByRef found As Boolean) As Object
+            found = False
+            Dim lk = If(c Is Nothing, Nothing, TryCast(c.ColumnEdit, DevExpress.XtraEditors.Repository.RepositoryItemLookUpEditBase))
+            If lk Is Nothing Then Return Nothing
+            Dim list = TryCast(ListBindingHelper.GetList(lk.DataSource), IList)
+            If list Is Nothing Then Return Nothing
+            Dim props = ListBindingHelper.GetListItemProperties(list)
+            Dim pd = props.Find(lk.DisplayMember, True), pv = props.Find(lk.ValueMember, True)
+            If pd Is Nothing OrElse pv Is Nothing Then Return Nothing
+            For Each entry As Object In list
+                If String.Equals(Convert.ToString(pd.GetValue(entry)), Convert.ToString(text), StringComparison.CurrentCultureIgnoreCase) Then
+                    found = True
+                    Return pv.GetValue(entry)
+                End If
+            Next
+            Return Nothing
+        End Function
+
         Protected Overrides Sub OnCellBeginEdit(e As DataGridViewCellCancelEventArgs)
             If e.RowIndex < FilterOffset Then
                 If TypeOf Columns(e.ColumnIndex) Is DataGridViewCheckBoxColumn Then e.Cancel = True
@@ -496,7 +577,23 @@ Namespace DevExpress.XtraGrid
 
         Protected Overrides Sub OnCurrentCellDirtyStateChanged(e As EventArgs)
             MyBase.OnCurrentCellDirtyStateChanged(e)
-            If IsCurrentCellDirty AndAlso TypeOf CurrentCell Is DataGridViewCheckBoxCell Then CommitEdit(DataGridViewDataErrorContexts.Commit)
+            If IsCurrentCellDirty AndAlso (TypeOf CurrentCell Is DataGridViewCheckBoxCell OrElse TypeOf CurrentCell Is DataGridViewComboBoxCell) Then
+                Dim c = TryCast(Columns(CurrentCell.ColumnIndex).Tag, GridColumn)
+                If c IsNot Nothing AndAlso c.ColumnEdit IsNot Nothing AndAlso CurrentCell.RowIndex >= FilterOffset Then c.ColumnEdit.RaiseEditValueChanged(EditingControl)
+                CommitEdit(DataGridViewDataErrorContexts.Commit)
+            End If
+        End Sub
+
+        Protected Overrides Sub OnCellContentClick(e As DataGridViewCellEventArgs)
+            MyBase.OnCellContentClick(e)
+            ColumnEditClick(e)
+        End Sub
+
+        Private Sub ColumnEditClick(e As DataGridViewCellEventArgs)
+            If e.ColumnIndex < 0 OrElse e.RowIndex < FilterOffset OrElse HandleOfRow(e.RowIndex) < 0 Then Return
+            Dim c = TryCast(Columns(e.ColumnIndex).Tag, GridColumn)
+            Dim be = If(c Is Nothing, Nothing, TryCast(c.ColumnEdit, DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit))
+            If be IsNot Nothing Then be.RaiseClick(Me, EventArgs.Empty)
         End Sub
 
         Friend Sub CommitCellEdit()
@@ -710,6 +807,18 @@ Namespace DevExpress.XtraGrid
                     e.HasMorePages = row < v.RowCount
                 End Sub
             Return doc
+        End Function
+    End Class
+
+    ''' <summary>A combo cell of a lookup column: the chosen text goes back as its key.</summary>
+    Friend Class LookupComboCell
+        Inherits DataGridViewComboBoxCell
+        Public Overrides Function ParseFormattedValue(formattedValue As Object, cellStyle As DataGridViewCellStyle, formattedValueTypeConverter As TypeConverter, valueTypeConverter As TypeConverter) As Object
+            Dim found As Boolean
+            Dim key = GridControl.LookupKey(TryCast(OwningColumn.Tag, GridColumn), formattedValue, found)
+            If found Then Return key
+            If formattedValue Is Nothing OrElse Convert.ToString(formattedValue) = "" Then Return DBNull.Value
+            Return MyBase.ParseFormattedValue(formattedValue, cellStyle, formattedValueTypeConverter, valueTypeConverter)
         End Function
     End Class
 

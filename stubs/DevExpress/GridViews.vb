@@ -257,7 +257,7 @@ Namespace DevExpress.XtraGrid.Views.Base
         Private Sub OnListChanged(sender As Object, e As ListChangedEventArgs)
             If e.ListChangedType = ListChangedType.Reset Then _resetFocus = True
             If e.ListChangedType = ListChangedType.ItemAdded AndAlso _rows.Count = 0 Then _resetFocus = True
-            If e.ListChangedType = ListChangedType.PropertyDescriptorAdded OrElse e.ListChangedType = ListChangedType.PropertyDescriptorDeleted OrElse e.ListChangedType = ListChangedType.PropertyDescriptorChanged Then
+            If e.ListChangedType = ListChangedType.Reset OrElse e.ListChangedType = ListChangedType.PropertyDescriptorAdded OrElse e.ListChangedType = ListChangedType.PropertyDescriptorDeleted OrElse e.ListChangedType = ListChangedType.PropertyDescriptorChanged Then
                 _props = ListBindingHelper.GetListItemProperties(_list)
                 _scratch.Clear()
             End If
@@ -299,6 +299,7 @@ Namespace DevExpress.XtraGrid.Views.Base
         Protected Overrides Sub OnEndInit()
             NormalizeVisibleIndexes()
             If GridControl IsNot Nothing AndAlso GridControl.MainView Is Me AndAlso _list Is Nothing Then Rebind()
+            If Columns.Count = 0 AndAlso _list IsNot Nothing Then PopulateColumns()
             InvalidateData()
         End Sub
 
@@ -613,13 +614,13 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         Friend Shared Function GetDisplayText(col As GridColumn, v As Object) As String
             If v Is Nothing OrElse IsDBNull(v) Then Return ""
-            If col.ColumnEdit IsNot Nothing Then
+            Dim fmt = col.DisplayFormat.FormatString
+            If col.ColumnEdit IsNot Nothing AndAlso (fmt = "" OrElse col.ColumnEdit.GetType().Name Like "*LookUp*" OrElse col.ColumnEdit.GetType().Name Like "*ComboBox*") Then
                 Try
                     Return col.ColumnEdit.GetDisplayText(v)
                 Catch
                 End Try
             End If
-            Dim fmt = col.DisplayFormat.FormatString
             If fmt <> "" Then
                 Try
                     If fmt.Contains("{") Then Return String.Format(fmt, v)

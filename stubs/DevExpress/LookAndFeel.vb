@@ -1,31 +1,17 @@
 ' Stand-in for the DevExpress LookAndFeel controls used by SyteLio (see README).
 Namespace DevExpress.LookAndFeel
 
-    Public Enum LookAndFeelStyle
-        Flat = 0
-        UltraFlat = 1
-        Style3D = 2
-        Office2003 = 3
-        Skin = 4
-    End Enum
-
+    ''' <summary>The chosen skin name (stored only; the controls keep their WinForms look).</summary>
     Partial Public Class UserLookAndFeel
+        Private _skinName As String = ""
         Public Shared ReadOnly Property [Default] As New UserLookAndFeel
-        Public Property SkinName As String = ""
-        Public Property Style As LookAndFeelStyle = LookAndFeelStyle.Skin
-        Public Property ActiveSkinName As String
+        Public ReadOnly Property ActiveSkinName As String
             Get
-                Return SkinName
+                Return _skinName
             End Get
-            Set(value As String)
-                SkinName = value
-            End Set
         End Property
         Public Sub SetSkinStyle(skinName As String)
-            Me.SkinName = skinName
-        End Sub
-        Public Sub SetSkinStyle(skinName As String, palette As String)
-            Me.SkinName = skinName
+            _skinName = If(skinName, "")
         End Sub
     End Class
 

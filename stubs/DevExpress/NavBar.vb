@@ -109,9 +109,10 @@ Namespace DevExpress.XtraNavBar
                     If g.ControlContainer IsNot Nothing Then g.ControlContainer.Visible = False
                     If Not g.Visible OrElse collapsed Then Continue For
                     Dim header As New Label With {.Text = g.Caption, .AutoSize = False, .TextAlign = ContentAlignment.MiddleLeft,
-                        .BackColor = Color.FromArgb(220, 220, 220), .Cursor = Cursors.Hand, .Padding = New Padding(4, 0, 0, 0)}
+                        .BackColor = Color.FromArgb(220, 220, 220), .Cursor = Cursors.Hand}
                     header.Font = If(Appearance.GroupHeader.Options.UseFont, Appearance.GroupHeader.Font, New Font(Font, FontStyle.Bold))
                     header.SetBounds(0, y, w, 24)
+                    header.Text = " " & g.Caption
                     Dim grp = g
                     AddHandler header.Click, Sub() grp.Expanded = Not grp.Expanded
                     AddGenerated(header)
@@ -128,11 +129,11 @@ Namespace DevExpress.XtraNavBar
                     For Each l In g.ItemLinks
                         If l.Item Is Nothing OrElse Not l.Item.Visible OrElse Not l.Visible Then Continue For
                         Dim lnk As New LinkLabel With {.Text = l.Item.Caption, .AutoSize = False, .TextAlign = ContentAlignment.MiddleLeft,
-                            .Enabled = l.Item.Enabled AndAlso l.Enabled, .LinkBehavior = LinkBehavior.HoverUnderline, .Padding = New Padding(12, 0, 0, 0)}
+                            .Enabled = l.Item.Enabled AndAlso l.Enabled, .LinkBehavior = LinkBehavior.HoverUnderline}
                         If Appearance.Item.Options.UseFont Then lnk.Font = Appearance.Item.Font
                         If l.Item.Appearance.Options.UseFont Then lnk.Font = l.Item.Appearance.Font
                         If l.Item.Appearance.Options.UseForeColor Then lnk.LinkColor = l.Item.Appearance.ForeColor
-                        lnk.SetBounds(0, y, w, 24)
+                        lnk.SetBounds(12, y, Math.Max(w - 12, 8), 24)
                         Dim link = l
                         AddHandler lnk.LinkClicked, Sub() link.PerformClick()
                         AddGenerated(lnk)

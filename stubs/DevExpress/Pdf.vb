@@ -7,12 +7,10 @@ Namespace DevExpress.Pdf
 
     Partial Public Class PdfPasswordRequestedEventArgs
         Inherits EventArgs
-        Public Sub New(fileName As String, attempt As Integer)
+        Public Sub New(fileName As String)
             Me.FileName = fileName
-            Me.PasswordRequestsCount = attempt
         End Sub
         Public ReadOnly Property FileName As String
-        Public ReadOnly Property PasswordRequestsCount As Integer
         Public Property PasswordString As String
     End Class
 
@@ -104,7 +102,6 @@ Namespace DevExpress.XtraPdfViewer
         Public Property ZoomMode As PdfZoomMode = PdfZoomMode.PageLevel
         Public Property NavigationPaneInitialVisibility As PdfNavigationPaneVisibility
         Public Property DetachStreamAfterLoadComplete As Boolean
-        Public Property DocumentFilePath As String = ""
         Public Property ZoomFactor As Single
             Get
                 Return _zoom
@@ -115,12 +112,7 @@ Namespace DevExpress.XtraPdfViewer
                 _box.Font = New Font(Font.FontFamily, Math.Max(4.0F, Font.Size * value / 100))
             End Set
         End Property
-        Public ReadOnly Property PageCount As Integer
-            Get
-                Return _pages.Count
-            End Get
-        End Property
-        Public ReadOnly Property DocumentText As String
+        Private ReadOnly Property DocumentText As String
             Get
                 Return String.Join(vbCrLf, _pages)
             End Get
@@ -139,7 +131,6 @@ Namespace DevExpress.XtraPdfViewer
 
         Private Sub LoadDocument(bytes As Byte(), path As String)
             Dim password As String = Nothing
-            Dim attempt = 0
             Do
                 Dim needs = False
                 Dim pages = DevExpress.Pdf.PdfText.Extract(bytes, password, needs)
@@ -147,22 +138,14 @@ Namespace DevExpress.XtraPdfViewer
                     _pages = pages
                     Exit Do
                 End If
-                attempt += 1
-                Dim e As New DevExpress.Pdf.PdfPasswordRequestedEventArgs(path, attempt)
+                Dim e As New DevExpress.Pdf.PdfPasswordRequestedEventArgs(path)
                 RaiseEvent PasswordRequested(Me, e)
                 If String.IsNullOrEmpty(e.PasswordString) Then Throw New UnauthorizedAccessException("The document is protected by a password.")
                 password = e.PasswordString
             Loop
-            DocumentFilePath = path
             _selected = False
             _box.Text = String.Join(vbCrLf & New String("-"c, 40) & vbCrLf, _pages)
             _box.Select(0, 0)
-        End Sub
-
-        Public Sub CloseDocument()
-            _pages = New List(Of String)
-            _box.Clear()
-            DocumentFilePath = ""
         End Sub
 
         Public Sub SelectAllText()

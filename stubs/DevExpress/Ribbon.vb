@@ -395,3 +395,12 @@ Namespace DevExpress.XtraBars.Ribbon.Internal
     End Class
 
 End Namespace
+
+Namespace DevExpress.XtraBars.Ribbon
+
+    Partial Public Class RibbonControl
+        ''' <summary>The page the program brings forward (after login); the strip shows every page's menu.</summary>
+        Public Property SelectedPage As RibbonPage
+    End Class
+
+End Namespace

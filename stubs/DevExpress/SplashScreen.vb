@@ -53,11 +53,6 @@ Namespace DevExpress.XtraWaitForm
             StartPosition = FormStartPosition.CenterScreen
             ShowInTaskbar = False
         End Sub
-        Public Overridable Sub SetCaption(caption As String)
-            Text = caption
-        End Sub
-        Public Overridable Sub SetDescription(description As String)
-        End Sub
     End Class
 
 End Namespace

@@ -18,6 +18,7 @@ Namespace DevExpress.XtraTab
         Private _syncing As Boolean
         Private _showHeader As DefaultBoolean = DefaultBoolean.Default
         Private _prev As XtraTabPage
+        Private _wanted As XtraTabPage
         Private _defaultItemSize As Size
         Public ReadOnly Property AppearancePage As New PageAppearance
         Public Shadows ReadOnly Property Appearance As New AppearanceObject
@@ -42,8 +43,14 @@ Namespace DevExpress.XtraTab
                 Return TryCast(SelectedTab, XtraTabPage)
             End Get
             Set(value As XtraTabPage)
-                If value Is Nothing OrElse Not value.PageVisible OrElse Not MyBase.TabPages.Contains(value) Then Return
+                If value Is Nothing OrElse Not value.PageVisible Then Return
+                If Not MyBase.TabPages.Contains(value) Then
+                    _wanted = value
+                    Return
+                End If
+                _wanted = Nothing
                 SelectedTab = value
+                FirePageChanged()
             End Set
         End Property
 
@@ -94,10 +101,14 @@ Namespace DevExpress.XtraTab
                     Next
                     If sel IsNot Nothing AndAlso wanted.Contains(sel) Then SelectedTab = sel
                 End If
+                If _wanted IsNot Nothing AndAlso wanted.Contains(_wanted) Then
+                    SelectedTab = _wanted
+                    _wanted = Nothing
+                End If
             Finally
                 _syncing = False
             End Try
-            If SelectedTab IsNot sel Then FirePageChanged()
+            FirePageChanged()
         End Sub
 
         Protected Overrides Sub OnSelecting(e As TabControlCancelEventArgs)

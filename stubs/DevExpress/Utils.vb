@@ -114,11 +114,6 @@ Namespace DevExpress.Utils
             Options.UseFont = source.Options.UseFont : Options.UseForeColor = source.Options.UseForeColor : Options.UseBackColor = source.Options.UseBackColor
             OnChanged()
         End Sub
-        Public Sub Reset()
-            _font = Nothing : _foreColor = Color.Empty : _backColor = Color.Empty : _borderColor = Color.Empty
-            Options.UseFont = False : Options.UseForeColor = False : Options.UseBackColor = False : Options.UseBorderColor = False
-            OnChanged()
-        End Sub
     End Class
 
     Partial Public Class SerializableAppearanceObject
@@ -127,24 +122,14 @@ Namespace DevExpress.Utils
 
     Partial Public Class AppearanceDefault
         Inherits AppearanceObject
-        Public Sub New()
-        End Sub
-        Public Sub New(foreColor As Color, backColor As Color)
-            Me.ForeColor = foreColor : Me.BackColor = backColor
-        End Sub
-        Public Sub New(foreColor As Color, backColor As Color, font As Font)
-            Me.New(foreColor, backColor)
-            Me.Font = font
-        End Sub
     End Class
 
     Partial Public Class FormatInfo
         Public Property FormatType As FormatType = FormatType.None
         Public Property FormatString As String = ""
-        Public Property Format As IFormatProvider
         Public Function GetDisplayText(value As Object) As String
             If value Is Nothing OrElse IsDBNull(value) Then Return ""
-            If FormatString <> "" AndAlso TypeOf value Is IFormattable Then Return DirectCast(value, IFormattable).ToString(FormatString, Format)
+            If FormatString <> "" AndAlso TypeOf value Is IFormattable Then Return DirectCast(value, IFormattable).ToString(FormatString, Nothing)
             Return value.ToString()
         End Function
     End Class
@@ -180,23 +165,14 @@ Namespace DevExpress.Utils
     End Class
 
     Partial Public Class SuperToolTip
-        Public ReadOnly Property Items As New List(Of Object)
     End Class
 
     Partial Public Class ToolTipController
         Inherits System.ComponentModel.Component
-        Private ReadOnly _tip As New ToolTip
         Public Sub New()
         End Sub
         Public Sub New(container As System.ComponentModel.IContainer)
             container.Add(Me)
-        End Sub
-        Public Sub SetToolTip(control As Control, text As String)
-            _tip.SetToolTip(control, text)
-        End Sub
-        Protected Overrides Sub Dispose(disposing As Boolean)
-            If disposing Then _tip.Dispose()
-            MyBase.Dispose(disposing)
         End Sub
     End Class
 

@@ -48,8 +48,10 @@ Module Programa
 
     Private Function binding_soap() As BasicHttpBinding
         ' SOAP 1.1 without security, as the ASMX services the clients were generated from; the data
-        ' web service carries whole tables, so the size limits are lifted as in src/App.config.
+        ' web service carries whole tables, so the size limits are lifted as in src/App.config. Exact
+        ' host matching makes the listener take only the address given, not every interface.
         Dim binding As New BasicHttpBinding(BasicHttpSecurityMode.None)
+        binding.HostNameComparisonMode = HostNameComparisonMode.Exact
         binding.MaxReceivedMessageSize = Integer.MaxValue
         binding.MaxBufferSize = Integer.MaxValue
         binding.MaxBufferPoolSize = Integer.MaxValue

@@ -1,0 +1,80 @@
+Imports System.Data.SqlClient
+
+''' <summary>The program's database on the SQL Server stand-in, through the program's own code.</summary>
+Public Class DatabaseTests
+
+    <Fact>
+    Public Sub Connection_form_creates_the_database_and_saves_the_connection()
+        Dim pasta = PastaComBanco()
+        Assert.True(File.Exists(Path.Combine(pasta, "parametros.xml")))
+        Using c As New SqlConnection("User ID=sa;PWD=" & SenhaSa & ";Initial Catalog=DBLOCAL;Data Source=127.0.0.1,1433")
+            c.Open()
+            Dim versao = New SqlCommand("select versaoservidor from parametros_sistema", c).ExecuteScalar()
+            Assert.Equal("6.50", versao)
+            Assert.Equal(0, New SqlCommand("select count(*) from controle", c).ExecuteScalar())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Connection_form_with_a_wrong_password_shows_the_login_failure()
+        IniciarSqlServer()
+        NewDataFolder()
+        Dim mensagens As New List(Of String)
+        Ui.Run(Sub() frmConfiguraConexao.ShowDialog(),
+               Function(f)
+                   If TypeOf f Is frmConfiguraConexao Then
+                       Dim conexao = DirectCast(f, frmConfiguraConexao)
+                       conexao.wc_senhabanco = "errada"
+                       conexao.txtServidor.Text = "127.0.0.1"
+                       conexao.cmdConfirma.PerformClick()
+                   Else
+                       mensagens.Add(wc_mensagem_corpo)
+                   End If
+                   Return True
+               End Function)
+        Assert.Contains(mensagens, Function(m) m.Contains("Login failed for user 'sa'"))
+        Assert.False(File.Exists("parametros.xml"))
+    End Sub
+
+    <Fact>
+    Public Sub Start_reads_the_startup_tables_and_stops_at_the_licence()
+        Dim vistos = AtrasDaLicenca()
+        Assert.Contains("frmControleLicenca", vistos)
+        Assert.Equal("D", wc_tipoacesso)
+        Assert.Equal(0, frmInicial.dsInicial.Tables("controle").Rows.Count)
+        Assert.Equal("ADMINISTRADOR", frmInicial.dsInicial.Tables("usuarios").Rows(0)("nome"))
+    End Sub
+
+    <Fact>
+    Public Sub Login_reads_the_user_with_typed_values()
+        AtrasDaLicenca()
+        Dim ds = webservicelocal.frmPrincipal_validar_usuario_acesso(wc_wregcliente, "ADMINISTRADOR", stUsuario.maquina, False)
+        With ds.Tables("retorno").Rows(0)
+            Assert.Equal(1, .Item("codigo"))
+            Assert.Equal(True, .Item("ativo"))
+            Assert.Equal(criptografa("123", strzeron(1, 4)), .Item("senhacripto"))
+            Assert.IsType(Of TimeSpan)(.Item("horaincial"))
+            Assert.IsType(Of DateTime)(.Item("horaatual"))
+            Assert.Equal("", .Item("seriemaquina"))
+        End With
+    End Sub
+
+    <Fact>
+    Public Sub Saving_a_repeated_employee_name_gives_the_stored_message_and_saves_nothing()
+        AtrasDaLicenca()
+        Dim ficha = webservicelocal.frmFichaFuncionario_carregarficha(wc_wregcliente, 0).Tables("func_cadastro")
+        ficha.Rows.Add(ficha.NewRow())
+        ficha.Rows(0)("nome") = "FUNCIONARIO REPETIDO"
+        Dim primeiro = webservicelocal.frmFichaFuncionario_Salvar(wc_wregcliente, 0, ficha)
+        Assert.True(primeiro.Rows(0)("vf"), primeiro.Rows(0)("mensagem").ToString)
+        Dim segundo = webservicelocal.frmFichaFuncionario_Salvar(wc_wregcliente, 0, ficha)
+        Assert.False(segundo.Rows(0)("vf"))
+        Using c As New SqlConnection(wc_cnDireta)
+            c.Open()
+            Dim esperado = New SqlCommand("select mensagem from mensagem_erro where restricao='FUNCCADASTRO_NOME_UN'", c).ExecuteScalar()
+            Assert.Equal(esperado, segundo.Rows(0)("mensagem"))
+            Assert.Equal(1, New SqlCommand("select count(*) from func_cadastro where nome='FUNCIONARIO REPETIDO'", c).ExecuteScalar())
+        End Using
+    End Sub
+
+End Class

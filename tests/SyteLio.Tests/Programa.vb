@@ -1,0 +1,83 @@
+Imports System.Net.Sockets
+
+''' <summary>
+''' The program as a new user starts it: the SQL Server stand-in running, the database created through the
+''' connection form, and then the state that a successful start and login leave (tests begin behind the
+''' licence, which stays in force).
+''' </summary>
+Public Module Programa
+
+    ''' <summary>The password the connection form sends for sa (wc_senhabanco), the stand-in's login.</summary>
+    Public Const SenhaSa As String = "<SENHA_BANCO>"
+
+    Private servidor As Process
+    Private pastaDados As String
+    Public VistosNaCriacao As List(Of String)
+
+    ''' <summary>Starts the SQL Server stand-in on 127.0.0.1:1433 once for the whole run.</summary>
+    Public Sub IniciarSqlServer()
+        If servidor IsNot Nothing Then Return
+        Dim pastaSql As String = Path.Combine(Path.GetTempPath(), "sytelio-sql-" & Guid.NewGuid().ToString("N"))
+        Dim exe As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "SqlServer.exe")
+        servidor = Process.Start(New ProcessStartInfo("mono", """" & exe & """ """ & pastaSql & """ """ & SenhaSa & """") With {.UseShellExecute = False})
+        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub()
+                                                            If Not servidor.HasExited Then servidor.Kill()
+                                                        End Sub
+        For i As Integer = 1 To 100
+            Try
+                Using c As New TcpClient("127.0.0.1", 1433)
+                    Return
+                End Using
+            Catch ex As SocketException
+                Threading.Thread.Sleep(200)
+            End Try
+        Next
+        Throw New Exception("The SQL Server stand-in did not start.")
+    End Sub
+
+    ''' <summary>
+    ''' The data folder whose parametros.xml the connection form wrote after creating the database, as a new
+    ''' user does it: local server 127.0.0.1, confirm.
+    ''' </summary>
+    Public Function PastaComBanco() As String
+        IniciarSqlServer()
+        If pastaDados Is Nothing Then
+            pastaDados = NewDataFolder()
+            VistosNaCriacao = Ui.Run(Sub() frmConfiguraConexao.ShowDialog(),
+                                     Function(f)
+                                         If TypeOf f Is frmConfiguraConexao Then
+                                             Dim conexao = DirectCast(f, frmConfiguraConexao)
+                                             conexao.txtServidor.Text = "127.0.0.1"
+                                             conexao.cmdConfirma.PerformClick()
+                                             Return False
+                                         End If
+                                         Return True
+                                     End Function)
+            File.WriteAllText(Path.Combine(pastaDados, "config.xml"), "<?xml version=""1.0"" standalone=""yes""?><dsLocal xmlns=""http://tempuri.org/dsLocal.xsd""><config><usuario>ADMINISTRADOR</usuario><verificarSQL>N</verificarSQL></config></dsLocal>")
+        End If
+        Directory.SetCurrentDirectory(pastaDados)
+        Return pastaDados
+    End Function
+
+    ''' <summary>
+    ''' The program's start on the created database (it stops at the licence form, which no test passes),
+    ''' then the login's state for ADMINISTRADOR: where tests and tries begin.
+    ''' </summary>
+    Public Function AtrasDaLicenca() As List(Of String)
+        PastaComBanco()
+        Dim vistos = Ui.Run(Sub() frmInicial.carrega_parametros_locais())
+        With stUsuario
+            .codigo = 1
+            .cod_tipo = 1
+            .descricao = "ADMINISTRADOR"
+            .adm = "S"
+            .vercomissao = True
+            .verrateio = True
+            .pastadigital = True
+        End With
+        stLogin.usuario = "ADMINISTRADOR"
+        stLogin.confirma = True
+        Return vistos
+    End Function
+
+End Module
