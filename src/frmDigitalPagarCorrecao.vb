@@ -5,9 +5,10 @@ Public Class frmDigitalPagarCorrecao
 
     Dim tbDigital As New DataTable
     Dim tbExtensao As New DataTable
-    Dim cnMDB As New OleDbConnection
+    Dim cnMDB As OleDbConnection = nova_conexao_mdb()
 
     Private Sub frmDigitalPagarCorrecao_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        If Not conexao_mdb_disponivel(cnMDB) Then Me.Dispose() : Exit Sub
 
         cnMDB.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Jet OLEDB:Database Password=<database-password>;Data Source=c:\lixo\sfdb.mdb"
 

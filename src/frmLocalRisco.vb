@@ -1,3 +1,4 @@
+Imports DevExpress.XtraGrid.Columns
 Imports DevExpress.XtraGrid
 Imports SyteLio.webSyteLio
 Imports SyteLio.dsSegurosRE

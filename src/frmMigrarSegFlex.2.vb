@@ -7,6 +7,7 @@ Partial Class frmMigrarSegFlex
 
 
     Private Sub frmMigrarSegFlex_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        If Not conexao_mdb_disponivel(cnMDB) Then Me.Dispose() : Exit Sub
         ' Migration only runs into a server database with no clients. If the server can't be
         ' reached or already has clients, the form disposes itself before any table is registered.
         If verifica_banco_vazio() = False Then

@@ -10,7 +10,7 @@ Partial Public Class frmMigrarSegFlex
     ''' <summary>
     ''' No connection string is set here, so one must be assigned before Open.
     ''' </summary>
-    Private cnMDB As New OleDbConnection
+    Private cnMDB As OleDbConnection = nova_conexao_mdb()
     Private wc_errocarregaMDB As String
 
     Private tbProdutosCadastrados As New DataTable("produtos")

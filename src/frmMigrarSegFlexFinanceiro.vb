@@ -12,7 +12,7 @@ Public Class frmMigrarSegFlexFinanceiro
     ''' <summary>
     ''' The connection string is rebuilt from lblEscolhido.Text before each use.
     ''' </summary>
-    Dim cnMDB As New OleDbConnection
+    Dim cnMDB As OleDbConnection = nova_conexao_mdb()
     ''' <summary>
     ''' Error text from the last failed correction or load of the legacy file.
     ''' </summary>
@@ -24,6 +24,7 @@ Public Class frmMigrarSegFlexFinanceiro
     Dim wn_produtorcorretora As Integer = 1
 
     Private Sub frmMigrarSegFlexFinanceiro_Load(sender As Object, e As EventArgs) Handles Me.Load
+        If Not conexao_mdb_disponivel(cnMDB) Then Me.Dispose() : Exit Sub
 
         ' Dispose inside Load closes the form before any control below is set up.
         If verifica_banco_vazio() = False Then

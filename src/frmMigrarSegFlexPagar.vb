@@ -11,7 +11,7 @@ Imports DevExpress.XtraBars
 
 Public Class frmMigrarSegFlexPagar
     Dim ds As New DataSet
-    Dim cnMDB As New OleDbConnection
+    Dim cnMDB As OleDbConnection = nova_conexao_mdb()
     Dim wc_errocarregaMDB As String
     Dim wn_produtorcorretora As Integer = 1
 
@@ -24,6 +24,7 @@ Public Class frmMigrarSegFlexPagar
     Dim wc_documento As String
 
     Private Sub frmMigrarSegFlexPagar_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        If Not conexao_mdb_disponivel(cnMDB) Then Me.Dispose() : Exit Sub
         ' The form closes immediately when the server is unreachable or payables already exist.
         If verifica_banco_vazio() = False Then
             Me.Dispose()

@@ -72,6 +72,8 @@ Public Module Servidor
         Next
     End Sub
 
+    ' Mono.Data.Sqlite sets the journal mode on each open (Delete unless told), which needs the file
+    ' to itself: Wal here keeps a login from waiting on the sessions that have the database open.
     Public Function AbrirArquivo(nome As String) As SqliteConnection
         Dim con As New SqliteConnection("Data Source=" & Arquivo(nome) & ";Version=3;Journal Mode=Wal")
         con.Open()

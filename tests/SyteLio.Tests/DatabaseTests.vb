@@ -20,7 +20,7 @@ Public Class DatabaseTests
         IniciarSqlServer()
         NewDataFolder()
         Dim mensagens As New List(Of String)
-        Ui.Run(Sub() frmConfiguraConexao.ShowDialog(),
+        Ui.Run(Sub() Formularios.frmConfiguraConexao.ShowDialog(),
                Function(f)
                    If TypeOf f Is frmConfiguraConexao Then
                        Dim conexao = DirectCast(f, frmConfiguraConexao)
@@ -41,8 +41,8 @@ Public Class DatabaseTests
         Dim vistos = AtrasDaLicenca()
         Assert.Contains("frmControleLicenca", vistos)
         Assert.Equal("D", wc_tipoacesso)
-        Assert.Equal(0, frmInicial.dsInicial.Tables("controle").Rows.Count)
-        Assert.Equal("ADMINISTRADOR", frmInicial.dsInicial.Tables("usuarios").Rows(0)("nome"))
+        Assert.Equal(0, Formularios.frmInicial.dsInicial.Tables("controle").Rows.Count)
+        Assert.Equal("ADMINISTRADOR", Formularios.frmInicial.dsInicial.Tables("usuarios").Rows(0)("nome"))
     End Sub
 
     <Fact>
@@ -52,7 +52,7 @@ Public Class DatabaseTests
         With ds.Tables("retorno").Rows(0)
             Assert.Equal(1, .Item("codigo"))
             Assert.Equal(True, .Item("ativo"))
-            Assert.Equal(criptografa("123", strzeron(1, 4)), .Item("senhacripto"))
+            Assert.Equal(Senhas.criptografa("123", strzeron(1, 4)), .Item("senhacripto"))
             Assert.IsType(Of TimeSpan)(.Item("horaincial"))
             Assert.IsType(Of DateTime)(.Item("horaatual"))
             Assert.Equal("", .Item("seriemaquina"))

@@ -10,6 +10,13 @@ Public Module Programa
     ''' <summary>The password the connection form sends for sa (wc_senhabanco), the stand-in's login.</summary>
     Public Const SenhaSa As String = "<SENHA_BANCO>"
 
+    ''' <summary>The program's default form instances (My.Forms), which its own code uses.</summary>
+    Friend ReadOnly Property Formularios As SyteLio.My.MyProject.MyForms
+        Get
+            Return SyteLio.My.MyProject.Forms
+        End Get
+    End Property
+
     Private servidor As Process
     Private pastaDados As String
     Public VistosNaCriacao As List(Of String)
@@ -23,16 +30,35 @@ Public Module Programa
         AddHandler AppDomain.CurrentDomain.ProcessExit, Sub()
                                                             If Not servidor.HasExited Then servidor.Kill()
                                                         End Sub
-        For i As Integer = 1 To 100
+        EsperarPorta(1433)
+    End Sub
+
+    Private webServices As Process
+
+    ''' <summary>Starts the web services stand-in on 127.0.0.1:8090 (App.config points the program there), on the created database.</summary>
+    Public Sub IniciarWebServices()
+        PastaComBanco()
+        If webServices IsNot Nothing Then Return
+        Dim exe As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "WebServices.exe")
+        Dim conexao As String = "User ID=sa;PWD=" & SenhaSa & ";Initial Catalog=DBLOCAL;MultipleActiveResultSets=True;Connect Timeout=20;Data Source=127.0.0.1,1433"
+        webServices = Process.Start(New ProcessStartInfo("mono", """" & exe & """ 127.0.0.1:8090 """ & conexao & """") With {.UseShellExecute = False})
+        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub()
+                                                            If Not webServices.HasExited Then webServices.Kill()
+                                                        End Sub
+        EsperarPorta(8090)
+    End Sub
+
+    Private Sub EsperarPorta(ByVal porta As Integer)
+        For i As Integer = 1 To 150
             Try
-                Using c As New TcpClient("127.0.0.1", 1433)
+                Using c As New TcpClient("127.0.0.1", porta)
                     Return
                 End Using
             Catch ex As SocketException
                 Threading.Thread.Sleep(200)
             End Try
         Next
-        Throw New Exception("The SQL Server stand-in did not start.")
+        Throw New Exception("Nothing answers on port " & porta & ".")
     End Sub
 
     ''' <summary>
@@ -43,7 +69,7 @@ Public Module Programa
         IniciarSqlServer()
         If pastaDados Is Nothing Then
             pastaDados = NewDataFolder()
-            VistosNaCriacao = Ui.Run(Sub() frmConfiguraConexao.ShowDialog(),
+            VistosNaCriacao = Ui.Run(Sub() Formularios.frmConfiguraConexao.ShowDialog(),
                                      Function(f)
                                          If TypeOf f Is frmConfiguraConexao Then
                                              Dim conexao = DirectCast(f, frmConfiguraConexao)
@@ -65,7 +91,7 @@ Public Module Programa
     ''' </summary>
     Public Function AtrasDaLicenca() As List(Of String)
         PastaComBanco()
-        Dim vistos = Ui.Run(Sub() frmInicial.carrega_parametros_locais())
+        Dim vistos = Ui.Run(Sub() Formularios.frmInicial.carrega_parametros_locais())
         With stUsuario
             .codigo = 1
             .cod_tipo = 1
