@@ -26,7 +26,8 @@ Public Class DatabaseTests
                        Dim conexao = DirectCast(f, frmConfiguraConexao)
                        conexao.wc_senhabanco = "errada"
                        conexao.txtServidor.Text = "127.0.0.1"
-                       conexao.cmdConfirma.PerformClick()
+                       Clicar(conexao.cmdConfirma, Sub() conexao.Dispose())
+                       Return False
                    Else
                        mensagens.Add(wc_mensagem_corpo)
                    End If
@@ -41,8 +42,14 @@ Public Class DatabaseTests
         Dim vistos = AtrasDaLicenca()
         Assert.Contains("frmControleLicenca", vistos)
         Assert.Equal("D", wc_tipoacesso)
-        Assert.Equal(0, Formularios.frmInicial.dsInicial.Tables("controle").Rows.Count)
-        Assert.Equal("ADMINISTRADOR", Formularios.frmInicial.dsInicial.Tables("usuarios").Rows(0)("nome"))
+        Dim licencas As Integer = -1
+        Dim usuario As String = ""
+        Ui.Run(Sub()
+                   licencas = Formularios.frmInicial.dsInicial.Tables("controle").Rows.Count
+                   usuario = Formularios.frmInicial.dsInicial.Tables("usuarios").Rows(0)("nome")
+               End Sub)
+        Assert.Equal(0, licencas)
+        Assert.Equal("ADMINISTRADOR", usuario)
     End Sub
 
     <Fact>

@@ -1,48 +1,95 @@
 Imports System.Threading
 
 ''' <summary>
-''' Runs the program's code as its own start does: on one STA thread with a message loop, in a data folder
-''' as working folder. The program's modal windows are answered by a timer on that thread, which records
-''' each form it sees and closes it (or lets the test act on it first).
+''' Runs the program's code as its own start does: on one STA thread with a message loop (the program's
+''' default form instances belong to that thread), in a data folder as working folder. The program's modal
+''' windows are answered by a timer on that thread, which records each form it sees and closes it (or lets
+''' the test act on it first); exceptions its forms raise are recorded too.
 ''' </summary>
 Public Module Ui
 
+    Private programa As Thread
+    Private alvo As Control
+    Private responder As Func(Of Form, Boolean)
+    Private vistos As List(Of String)
+    Private tratados As HashSet(Of Form)
+    Private erro As Exception
+
+    Private Sub Iniciar()
+        If programa IsNot Nothing Then Return
+        Dim pronto As New ManualResetEvent(False)
+        programa = New Thread(Sub()
+                                  Application.SetUnhandledExceptionMode(UnhandledExceptionMode.CatchException)
+                                  AddHandler Application.ThreadException, Sub(s, e)
+                                                                              If erro Is Nothing Then erro = e.Exception
+                                                                          End Sub
+                                  alvo = New Control()
+                                  alvo.CreateControl()
+                                  Dim timer As New System.Windows.Forms.Timer With {.Interval = 150}
+                                  AddHandler timer.Tick, AddressOf Vigiar
+                                  timer.Start()
+                                  pronto.Set()
+                                  Application.Run()
+                              End Sub) With {.IsBackground = True}
+        programa.SetApartmentState(ApartmentState.STA)
+        programa.Start()
+        pronto.WaitOne()
+    End Sub
+
+    Private Sub Vigiar(sender As Object, e As EventArgs)
+        If vistos Is Nothing Then Return
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If f.Visible AndAlso f.Modal AndAlso Not tratados.Contains(f) Then
+                tratados.Add(f)
+                vistos.Add(f.GetType().Name)
+                Dim fechar As Boolean = True
+                Try
+                    If responder IsNot Nothing Then fechar = responder(f)
+                Catch ex As Exception
+                    If erro Is Nothing Then erro = ex
+                End Try
+                If fechar AndAlso Not f.IsDisposed Then f.Close()
+            End If
+        Next
+    End Sub
+
+    ''' <summary>Runs body on the program's thread; answer acts on each modal form (True: then close it).</summary>
     Public Function Run(ByVal body As Action, Optional ByVal answer As Func(Of Form, Boolean) = Nothing, Optional ByVal seconds As Integer = 120) As List(Of String)
-        Dim seen As New List(Of String)
-        Dim erro As Exception = Nothing
-        Dim t As New Thread(Sub()
-                                Dim handled As New HashSet(Of Form)
-                                Dim timer As New System.Windows.Forms.Timer With {.Interval = 150}
-                                AddHandler timer.Tick, Sub()
-                                                           For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                                               If f.Visible AndAlso f.Modal AndAlso Not handled.Contains(f) Then
-                                                                   handled.Add(f)
-                                                                   seen.Add(f.GetType().Name)
-                                                                   Dim fechar As Boolean = True
-                                                                   Try
-                                                                       If answer IsNot Nothing Then fechar = answer(f)
-                                                                   Catch ex As Exception
-                                                                       If erro Is Nothing Then erro = ex
-                                                                   End Try
-                                                                   If fechar AndAlso Not f.IsDisposed Then f.Close()
-                                                               End If
-                                                           Next
-                                                       End Sub
-                                timer.Start()
-                                Try
-                                    body()
-                                Catch ex As Exception
-                                    If erro Is Nothing Then erro = ex
-                                Finally
-                                    timer.Stop()
-                                End Try
-                            End Sub)
-        t.SetApartmentState(ApartmentState.STA)
-        t.Start()
-        If Not t.Join(seconds * 1000) Then Throw New TimeoutException("The program's code did not return; forms seen: " & String.Join(", ", seen))
-        If erro IsNot Nothing Then Throw New Exception("Forms seen: " & String.Join(", ", seen), erro)
-        Return seen
+        Iniciar()
+        Dim fim As New ManualResetEvent(False)
+        Dim lista As New List(Of String)
+        alvo.Invoke(Sub()
+                        responder = answer
+                        vistos = lista
+                        tratados = New HashSet(Of Form)
+                        erro = Nothing
+                    End Sub)
+        alvo.BeginInvoke(Sub()
+                             Try
+                                 body()
+                             Catch ex As Exception
+                                 If erro Is Nothing Then erro = ex
+                             Finally
+                                 fim.Set()
+                             End Try
+                         End Sub)
+        If Not fim.WaitOne(seconds * 1000) Then Throw New TimeoutException("The program's code did not return; forms seen: " & String.Join(", ", lista))
+        Dim falha As Exception = Nothing
+        alvo.Invoke(Sub()
+                        falha = erro
+                        vistos = Nothing
+                    End Sub)
+        If falha IsNot Nothing Then Throw New Exception("Forms seen: " & String.Join(", ", lista), falha)
+        Return lista
     End Function
+
+    ''' <summary>Clicks a button of a form the answer is acting on, after the answer returns.</summary>
+    Public Sub Clicar(ByVal botao As Control, Optional ByVal depois As Action = Nothing)
+        botao.BeginInvoke(Sub()
+                              DirectCast(botao, Button).PerformClick()
+                              If depois IsNot Nothing Then depois()
+                          End Sub)
+    End Sub
 
     ''' <summary>A new, empty data folder made the working folder, with the folders the program writes into.</summary>
     Public Function NewDataFolder() As String

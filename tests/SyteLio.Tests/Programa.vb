@@ -74,7 +74,7 @@ Public Module Programa
                                          If TypeOf f Is frmConfiguraConexao Then
                                              Dim conexao = DirectCast(f, frmConfiguraConexao)
                                              conexao.txtServidor.Text = "127.0.0.1"
-                                             conexao.cmdConfirma.PerformClick()
+                                             Clicar(conexao.cmdConfirma)
                                              Return False
                                          End If
                                          Return True
@@ -85,13 +85,17 @@ Public Module Programa
         Return pastaDados
     End Function
 
+    Private vistosNaPartida As List(Of String)
+
     ''' <summary>
     ''' The program's start on the created database (it stops at the licence form, which no test passes),
     ''' then the login's state for ADMINISTRADOR: where tests and tries begin.
     ''' </summary>
     Public Function AtrasDaLicenca() As List(Of String)
         PastaComBanco()
-        Dim vistos = Ui.Run(Sub() Formularios.frmInicial.carrega_parametros_locais())
+        ' The start reads parametros.xml into the program's dataset once per process, as the program does.
+        If vistosNaPartida Is Nothing Then vistosNaPartida = Ui.Run(Sub() Formularios.frmInicial.carrega_parametros_locais())
+        Dim vistos = vistosNaPartida
         With stUsuario
             .codigo = 1
             .cod_tipo = 1
