@@ -71,7 +71,8 @@ Public Class DatabaseTests
         AtrasDaLicenca()
         Dim ficha = webservicelocal.frmFichaFuncionario_carregarficha(wc_wregcliente, 0).Tables("func_cadastro")
         ficha.Rows.Add(ficha.NewRow())
-        ficha.Rows(0)("nome") = "FUNCIONARIO REPETIDO"
+        Dim nome As String = "FUNCIONARIO " & Guid.NewGuid().ToString("N").Substring(0, 8)
+        ficha.Rows(0)("nome") = nome
         Dim primeiro = webservicelocal.frmFichaFuncionario_Salvar(wc_wregcliente, 0, ficha)
         Assert.True(primeiro.Rows(0)("vf"), primeiro.Rows(0)("mensagem").ToString)
         Dim segundo = webservicelocal.frmFichaFuncionario_Salvar(wc_wregcliente, 0, ficha)
@@ -80,7 +81,9 @@ Public Class DatabaseTests
             c.Open()
             Dim esperado = New SqlCommand("select mensagem from mensagem_erro where restricao='FUNCCADASTRO_NOME_UN'", c).ExecuteScalar()
             Assert.Equal(esperado, segundo.Rows(0)("mensagem"))
-            Assert.Equal(1, New SqlCommand("select count(*) from func_cadastro where nome='FUNCIONARIO REPETIDO'", c).ExecuteScalar())
+            Dim conta As New SqlCommand("select count(*) from func_cadastro where nome=@pnome", c)
+            conta.Parameters.AddWithValue("pnome", nome)
+            Assert.Equal(1, conta.ExecuteScalar())
         End Using
     End Sub
 

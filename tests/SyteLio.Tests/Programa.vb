@@ -31,6 +31,8 @@ Public Module Programa
                                                             If Not servidor.HasExited Then servidor.Kill()
                                                         End Sub
         EsperarPorta(1433)
+        Threading.Thread.Sleep(300)
+        If servidor.HasExited Then Throw New Exception("The SQL Server stand-in could not start (is port 1433 taken?).")
     End Sub
 
     Private webServices As Process
@@ -46,6 +48,8 @@ Public Module Programa
                                                             If Not webServices.HasExited Then webServices.Kill()
                                                         End Sub
         EsperarPorta(8090)
+        Threading.Thread.Sleep(300)
+        If webServices.HasExited Then Throw New Exception("The web services stand-in could not start (is port 8090 taken?).")
     End Sub
 
     Private Sub EsperarPorta(ByVal porta As Integer)
