@@ -10,8 +10,8 @@ Partial Public Class frmPropostasGeral
     ''' They stay Nothing until some code assigns them. Any code holding a reference to the form can
     ''' replace them, so a reader must not assume they still point to what this form loaded.
     ''' </summary>
-    Public dsTabelas As DataSet
-    Public tbPropostas As DataTable
+    Public dsTabelas As New DataSet
+    Public tbPropostas As New DataTable
 
     ''' <summary>
     ''' Dim at class level declares a Private field. It starts as False for every new instance of

@@ -28,14 +28,14 @@ Partial Public Class frmSinistroAcompanhamento
     ''' It is Nothing until something assigns it. Reading its rows before then raises a
     ''' NullReferenceException.
     ''' </summary>
-    Public tbSinistros As DataTable
+    Public tbSinistros As New DataTable
     ''' <summary>
     ''' These tables are Private, so only this class can assign them. Like every reference field,
     ''' each starts as Nothing and must be assigned before its rows are read.
     ''' </summary>
-    Private tbStatus As DataTable
-    Private tbGrupo As DataTable
-    Private tbPessoa As DataTable
+    Private tbStatus As New DataTable
+    Private tbGrupo As New DataTable
+    Private tbPessoa As New DataTable
 
     ''' <summary>
     ''' A Boolean field starts as False. Code that reads it before any assignment gets False, not an
