@@ -87,4 +87,38 @@ Public Class DatabaseTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub Client_print_list_filters_by_extra_field_and_missing_email_and_takes_the_main_address()
+        AtrasDaLicenca()
+        Dim nome As String = "CLIENTE IMPRESSAO " & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Using c As New SqlConnection(wc_cnDireta)
+            c.Open()
+            Dim cmd As New SqlCommand("insert into clientes (nome,codtipo,codstatus,email) values (@pnome,1,1,NULL)", c)
+            cmd.Parameters.AddWithValue("pnome", nome)
+            cmd.ExecuteNonQuery()
+            cmd = New SqlCommand("select codcli from clientes where nome=@pnome", c)
+            cmd.Parameters.AddWithValue("pnome", nome)
+            Dim codcli As Integer = cmd.ExecuteScalar()
+            For Each endereco In {"RUA DE ENTREGA|0", "RUA PRINCIPAL|1"}
+                cmd = New SqlCommand("insert into clientes_enderecos (codcli,endereco,bairro,cidade,estado,cep,padrao) values (@pcodcli,@pendereco,'CENTRO','CAMPINAS','SP','13000000',@ppadrao)", c)
+                cmd.Parameters.AddWithValue("pcodcli", codcli)
+                cmd.Parameters.AddWithValue("pendereco", endereco.Split("|"c)(0))
+                cmd.Parameters.AddWithValue("ppadrao", endereco.Split("|"c)(1) = "1")
+                cmd.ExecuteNonQuery()
+            Next
+            cmd = New SqlCommand("insert into clientes_campos (codcli,descricao) values (@pcodcli,'CLIENTE VIP')", c)
+            cmd.Parameters.AddWithValue("pcodcli", codcli)
+            cmd.ExecuteNonQuery()
+        End Using
+        ' Extra field 1 (description like '%' + text + '%'), clients without e-mail (isnull), the address by top 1.
+        Dim lista = webservicelocal.frmImpCliente_carregar(wc_wregcliente, 0, 0, Today, Today, 0, 0, 0, 0, 0, 0, 0, 0, 1, "VIP",
+                                                            Today, Today, False, 0, 0, 0, 0, Today, Today, True)
+        Dim linhas = lista.Rows.Cast(Of DataRow)().Where(Function(r) r("nome").ToString = nome).ToList()
+        Assert.Single(linhas)
+        Assert.Equal("RUA PRINCIPAL", linhas(0)("endereco"))
+        Dim semFiltro = webservicelocal.frmImpCliente_carregar(wc_wregcliente, 0, 0, Today, Today, 0, 0, 0, 0, 0, 0, 0, 0, 1, "NINGUEM",
+                                                                Today, Today, False, 0, 0, 0, 0, Today, Today, True)
+        Assert.DoesNotContain(semFiltro.Rows.Cast(Of DataRow)(), Function(r) r("nome").ToString = nome)
+    End Sub
+
 End Class
