@@ -38,4 +38,68 @@ Public Class WebServicesTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub Auto_item_FIPE_search_finds_a_vehicle_by_part_of_its_name()
+        AtrasDaLicenca()
+        IniciarWebServices()
+        stFIPE.descricao = "msi"
+        stFIPE.confirma = False
+        Dim encontrados As Integer = 0
+        Dim vistos = Ui.Run(Sub() Formularios.frmFIPE.ShowDialog(),
+                            Function(f)
+                                If TypeOf f Is frmFIPE Then
+                                    Dim fipe = DirectCast(f, frmFIPE)
+                                    encontrados = fipe.GridView1.RowCount
+                                    fipe.seleciona_veiculo()
+                                End If
+                                Return True
+                            End Function)
+        Assert.Contains("frmFIPE", vistos)
+        Assert.Equal(1, encontrados)
+        Assert.True(stFIPE.confirma)
+        Assert.Equal("VOLKSWAGEN GOL 1.6 MSI FLEX 4P", stFIPE.descricao)
+        Assert.Equal(1, stFIPE.tipo)
+    End Sub
+
+    <Fact>
+    Public Sub Web_access_start_reads_its_tables_through_the_web_service_and_stops_at_the_licence()
+        AtrasDaLicenca()
+        IniciarWebServices()
+        Dim pastaDireta = PastaComBanco()
+        Dim pasta = NewDataFolder()
+        File.Copy(Path.Combine(pastaDireta, "config.xml"), Path.Combine(pasta, "config.xml"))
+        File.WriteAllText(Path.Combine(pasta, "chaveadm.txt"), "CHAVE DE TESTE" & vbLf)
+        Dim registro As Integer = Enumerable.Range(4040001, 100000).First(Function(n) Valida_Modulo_11_Geral(n.ToString, 4, 3))
+        Dim tipo As String = ""
+        Dim vistos As List(Of String) = Nothing
+        Try
+            Ui.Run(Sub() Formularios.frmConfiguraConexao.ShowDialog(),
+                   Function(f)
+                       If TypeOf f Is frmConfiguraConexao Then
+                           Dim conexao = DirectCast(f, frmConfiguraConexao)
+                           conexao.RadioGroup1.EditValue = "N"
+                           conexao.txtRegistro.Text = registro.ToString
+                           conexao.txtWeb.Text = ((registro - 4040000) * 3).ToString
+                           Clicar(conexao.cmdConfirma)
+                           Return False
+                       End If
+                       Return True
+                   End Function)
+            Assert.True(File.Exists(Path.Combine(pasta, "parametros.xml")))
+            vistos = Ui.Run(Sub()
+                                ' A new main window reads the new parametros.xml, as a new start of the program would.
+                                Dim inicial As New frmInicial
+                                inicial.carrega_parametros_locais()
+                                tipo = wc_tipoacesso
+                            End Sub)
+        Finally
+            wc_tipoacesso = "D"
+            cn.ConnectionString = wc_cnDireta
+            Directory.SetCurrentDirectory(pastaDireta)
+        End Try
+        Assert.Equal("W", tipo)
+        Assert.Contains("frmControleLicenca", vistos)
+        Assert.DoesNotContain("frmMensagem", vistos)
+    End Sub
+
 End Class
