@@ -7,6 +7,17 @@ Namespace DevExpress.XtraEditors
 
     Partial Public Class XtraForm
         Inherits Form
+        ''' <summary>
+        ''' A form that disposes itself while loading (the program's forms do so when their data cannot load)
+        ''' ends the dialog as cancelled.
+        ''' </summary>
+        Public Shadows Function ShowDialog() As DialogResult
+            Try
+                Return MyBase.ShowDialog()
+            Catch ex As ObjectDisposedException When IsDisposed
+                Return DialogResult.Cancel
+            End Try
+        End Function
         ''' <summary>The designer's stored background image and layout, shown as the form's own.</summary>
         Public Property BackgroundImageStore As Image
             Get

@@ -1,5 +1,7 @@
 Imports System.Threading
 
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' Runs the program's code as its own start does: on one STA thread with a message loop (the program's
 ''' default form instances belong to that thread), in a data folder as working folder. The program's modal

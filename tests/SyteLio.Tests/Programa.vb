@@ -90,6 +90,7 @@ Public Module Programa
     End Function
 
     Private vistosNaPartida As List(Of String)
+    Private partida As String()
 
     ''' <summary>
     ''' The program's start on the created database (it stops at the licence form, which no test passes),
@@ -98,7 +99,17 @@ Public Module Programa
     Public Function AtrasDaLicenca() As List(Of String)
         PastaComBanco()
         ' The start reads parametros.xml into the program's dataset once per process, as the program does.
-        If vistosNaPartida Is Nothing Then vistosNaPartida = Ui.Run(Sub() Formularios.frmInicial.carrega_parametros_locais())
+        If vistosNaPartida Is Nothing Then
+            vistosNaPartida = Ui.Run(Sub() Formularios.frmInicial.carrega_parametros_locais())
+            partida = {wc_tipoacesso, wc_cnDireta, wc_wregcliente, wc_cnWebAutorun, wc_cnWeb}
+        End If
+        ' Other tests start the program on other folders: the state this start left is put back.
+        wc_tipoacesso = partida(0)
+        wc_cnDireta = partida(1)
+        wc_wregcliente = partida(2)
+        wc_cnWebAutorun = partida(3)
+        wc_cnWeb = partida(4)
+        cn.ConnectionString = wc_cnDireta
         Dim vistos = vistosNaPartida
         With stUsuario
             .codigo = 1
