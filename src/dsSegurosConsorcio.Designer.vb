@@ -72,7 +72,7 @@ Partial Public Class dsSegurosConsorcio
             Me.Columns.Add("tipo_consorcio", GetType(String))
             Me.Columns.Add("grupo", GetType(String))
             Me.Columns.Add("cota", GetType(String))
-            Me.Columns.Add("prazo", GetType(Integer))
+            Me.Columns.Add("prazo", GetType(String))
             Me.Columns.Add("indice", GetType(String))
             Me.Columns.Add("bemreferencia", GetType(String))
             Me.Columns.Add("valorcredito", GetType(Decimal))
@@ -105,7 +105,7 @@ Partial Public Class dsSegurosConsorcio
             Me.Columns.Add("grupo", GetType(String))
             Me.Columns.Add("indice", GetType(String))
             Me.Columns.Add("observacoes", GetType(String))
-            Me.Columns.Add("prazo", GetType(Integer))
+            Me.Columns.Add("prazo", GetType(String))
             Me.Columns.Add("produto", GetType(String))
             Me.Columns.Add("valorcredito", GetType(Decimal))
         End Sub
