@@ -83,7 +83,7 @@ Public Module Programa
                                          End If
                                          Return True
                                      End Function)
-            File.WriteAllText(Path.Combine(pastaDados, "config.xml"), "<?xml version=""1.0"" standalone=""yes""?><dsLocal xmlns=""http://tempuri.org/dsLocal.xsd""><config><usuario>ADMINISTRADOR</usuario><verificarSQL>N</verificarSQL></config></dsLocal>")
+            File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "config.xml"), Path.Combine(pastaDados, "config.xml"))
         End If
         Directory.SetCurrentDirectory(pastaDados)
         Return pastaDados
