@@ -1,0 +1,109 @@
+Imports System.Data.SqlClient
+
+''' <summary>The client record and the forms it opens, opened as the program opens them, behind the licence.</summary>
+Public Class ClientesTests
+
+    ''' <summary>A client as a user would have registered it, with one address, phone, e-mail, bank account and card.</summary>
+    Private Function ClienteCompleto(Optional ByVal codtipo As Integer = 1) As Integer
+        Dim nome As String = "CLIENTE FICHA " & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Using c As New SqlConnection(wc_cnDireta)
+            c.Open()
+            ' The client's producer, registered first as the user does.
+            Dim cmd As New SqlCommand("if not exists (select codprod from produtores where nome='PRODUTOR DA FICHA') insert into produtores (nome,email,cod_status,cod_padrao) values ('PRODUTOR DA FICHA','',1,0)", c)
+            cmd.ExecuteNonQuery()
+            cmd = New SqlCommand("insert into clientes (nome,codigocliente,codpessoa,cpf,cnpj,codtipo,codstatus,datacadastro,email,fonesms,codprodutor) select @pnome,'',1,'','',@pcodtipo,1,@pdata,'ficha@exemplo.com.br','',codprod from produtores where nome='PRODUTOR DA FICHA'", c)
+            cmd.Parameters.AddWithValue("pnome", nome)
+            cmd.Parameters.AddWithValue("pdata", Today)
+            cmd.Parameters.AddWithValue("pcodtipo", codtipo)
+            cmd.ExecuteNonQuery()
+            cmd = New SqlCommand("select codcli from clientes where nome=@pnome", c)
+            cmd.Parameters.AddWithValue("pnome", nome)
+            Dim codcli As Integer = cmd.ExecuteScalar()
+            For Each texto In {"insert into clientes_enderecos (codcli,codtipoendereco,tipologradouro,logradouro,numero,complemento,endereco,bairro,cidade,estado,cep,padrao) values (@pcodcli,1,'RUA','UM','10','','RUA UM, 10','CENTRO','CAMPINAS','SP','13000000',1)",
+                             "insert into clientes_fones (codcli,codtipofone,fone,obs) values (@pcodcli,3,'(19) 99876-5432','')",
+                             "insert into clientes_internet (codcli,codtipointernet,internet,obs) values (@pcodcli,1,'ficha@exemplo.com.br','')",
+                             "insert into clientes_contas (codcli,codpessoa,codbanco,agencia,conta,cpfcnpj,obs) values (@pcodcli,1,1,'0001','12345-6','','')",
+                             "insert into clientes_cartoes (codcli,codbandeira,ncartao,nomeimpresso,validade,obs) values (@pcodcli,1,'4111','CLIENTE FICHA','12/2030','')"}
+                cmd = New SqlCommand(texto, c)
+                cmd.Parameters.AddWithValue("pcodcli", codcli)
+                cmd.ExecuteNonQuery()
+            Next
+            Return codcli
+        End Using
+    End Function
+
+    ''' <summary>Clicks the buttons of a form left open, each in its own run; returns the forms each click opened (which are closed).</summary>
+    Private Function Clicando(ByVal f As Form, ByVal ParamArray botoes As String()) As List(Of String)
+        Dim vistos As New List(Of String)
+        Try
+            For Each nome In botoes
+                vistos.AddRange(Ui.Run(Sub()
+                                           Dim botao = DirectCast(f.Controls.Find(nome, True).Single(), Button)
+                                           ' The user first brings the button's tab to the front.
+                                           Dim pai As Control = botao.Parent
+                                           While pai IsNot Nothing
+                                               If TypeOf pai Is TabPage Then DirectCast(pai.Parent, TabControl).SelectedTab = DirectCast(pai, TabPage)
+                                               pai = pai.Parent
+                                           End While
+                                           botao.PerformClick()
+                                       End Sub))
+            Next
+        Finally
+            Ui.Run(Sub()
+                       f.Close()
+                       stFormulario.janelassimultaneas = False
+                   End Sub)
+        End Try
+        Return vistos
+    End Function
+
+    <Fact>
+    Public Sub Client_record_opens_with_its_addresses_phones_internet_accounts_and_cards()
+        AtrasDaLicenca()
+        Dim codcli = ClienteCompleto()
+        Dim ficha As frmClientes = Nothing
+        ' The record opens as a window beside the main one (a user setting), so it stays open for each button.
+        Ui.Run(Sub()
+                   stFormulario.janelassimultaneas = True
+                   stCliente.codcli = codcli
+                   stCliente.codtipo = 1
+                   stCliente.confirma = False
+                   stCliente.operacao = "A"
+                   stCliente.botaosalvar = True
+                   stCliente.sairdireto = False
+                   Formularios.frmClientes.Dispose()
+                   abrir_form(Formularios.frmClientes, False)
+                   ficha = Formularios.frmClientes
+               End Sub)
+        Dim vistos = Clicando(ficha, "SimpleButton4", "SimpleButton3", "SimpleButton13", "SimpleButton12", "SimpleButton16", "SimpleButton15",
+                              "SimpleButton7", "SimpleButton6", "SimpleButton10", "SimpleButton9")
+        Assert.Equal({"frmEndereco", "frmEndereco", "frmFone", "frmFone", "frmInternet", "frmInternet",
+                      "frmContaBancaria", "frmContaBancaria", "frmCartaoCredito", "frmCartaoCredito"}, vistos)
+    End Sub
+
+    <Fact>
+    Public Sub Client_relationships_open_with_the_type_choice_and_the_related_person_summary()
+        AtrasDaLicenca()
+        Dim codcli = ClienteCompleto()
+        Dim conjuge = ClienteCompleto(3)
+        Using c As New SqlConnection(wc_cnDireta)
+            c.Open()
+            Dim cmd As New SqlCommand("insert into clientes_relacao (codcli,codclirelacao,codtiporelacao) values (@pcodcli,@pcodclirelacao,1)", c)
+            cmd.Parameters.AddWithValue("pcodcli", codcli)
+            cmd.Parameters.AddWithValue("pcodclirelacao", conjuge)
+            cmd.ExecuteNonQuery()
+        End Using
+        Dim relacoes As frmRelacionamentos = Nothing
+        Ui.Run(Sub()
+                   stFormulario.janelassimultaneas = True
+                   stCliente.codclirelaciona = codcli
+                   stCliente.nome = "CLIENTE FICHA"
+                   abrir_form(Formularios.frmRelacionamentos, False)
+                   relacoes = Formularios.frmRelacionamentos
+               End Sub)
+        Assert.Equal(1, relacoes.tbRelacoes.Rows.Count)
+        Dim vistos = Clicando(relacoes, "cmdIncluir", "cmdAlterar", "cmdVerCadastro")
+        Assert.Equal({"frmRelacionamentosEscolher", "frmRelacionamentosEscolher", "frmClientesResumo"}, vistos)
+    End Sub
+
+End Class
