@@ -106,4 +106,22 @@ Public Class ClientesTests
         Assert.Equal({"frmRelacionamentosEscolher", "frmRelacionamentosEscolher", "frmClientesResumo"}, vistos)
     End Sub
 
+    <Fact>
+    Public Sub New_ticket_for_a_client_opens_with_the_client_named()
+        AtrasDaLicenca()
+        Dim codcli = ClienteCompleto()
+        Dim vistos = Ui.Run(Sub()
+                                stFormulario.janelassimultaneas = False
+                                stChamado.confirma = False
+                                stChamado.nomeform = "frmInicial"
+                                stChamado.descricao = "CLIENTE: CLIENTE FICHA"
+                                stChamado.cod_tipo = 4
+                                stChamado.cod_cliente = codcli
+                                stChamado.descricao_tipo = "CLIENTE"
+                                abrir_form(Formularios.frmChamadosIncluir, False)
+                            End Sub)
+        Assert.Equal({"frmChamadosIncluir"}, vistos)
+        Assert.False(stChamado.confirma)
+    End Sub
+
 End Class
