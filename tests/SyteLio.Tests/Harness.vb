@@ -40,6 +40,8 @@ Public Module Ui
 
     Private Sub Vigiar(sender As Object, e As EventArgs)
         If vistos Is Nothing Then Return
+        ' A form closed and shown again (the same default instance) is answered again.
+        tratados.RemoveWhere(Function(f) f.IsDisposed OrElse Not f.Visible)
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If f.Visible AndAlso f.Modal AndAlso Not tratados.Contains(f) Then
                 tratados.Add(f)
