@@ -53,11 +53,10 @@ Partial Public Class frmImpParcela
     ''' Public, so code outside the form can read or replace this dataset. It is not WithEvents, so
     ''' no Handles clause can attach to it.
     ''' </summary>
-    Public dsTabelas As System.Data.DataSet
+    Public dsTabelas As New System.Data.DataSet
     ''' <summary>
-    ''' Nothing assigns this table here, so it stays Nothing until code sets it. Any use before that
-    ''' throws a NullReferenceException.
+    ''' Nothing assigns this table here, so it stays empty until code sets it.
     ''' </summary>
-    Private tbMala As DataTable
+    Private tbMala As New DataTable
 
 End Class

@@ -49,13 +49,13 @@ Partial Class frmMailParcela
     Friend WithEvents navFiltrar As DevExpress.XtraNavBar.NavBarItem
 
     ''' <summary>
-    ''' This field is public and is not set in this part, so it is Nothing until some code assigns
-    ''' it. Reading its Tables before then throws a NullReferenceException.
+    ''' This field is public and starts as an empty dataset until some code assigns
+    ''' it.
     ''' </summary>
-    Public dsTabelas As DataSet
+    Public dsTabelas As New DataSet
     ''' <summary>
-    ''' This field is private and also starts as Nothing. Only this class can assign it, so code in
+    ''' This field is private and also starts empty. Only this class can assign it, so code in
     ''' the other part must create or fill it before any row is read or added.
     ''' </summary>
-    Private tbMala As DataTable
+    Private tbMala As New DataTable
 End Class

@@ -56,8 +56,8 @@ Partial Public Class frmTitulo_Pagar
 
     ''' <summary>
     ''' These are plain fields, not WithEvents, so no Handles clause can subscribe to their events.
-    ''' They are Nothing until code assigns them. Being Public, other forms can read or replace
+    ''' They start as empty tables until code assigns them. Being Public, other forms can read or replace
     ''' them.
     ''' </summary>
-    Public tbTitulo As DataTable, tbLocal As DataTable
+    Public tbTitulo As New DataTable, tbLocal As New DataTable
 End Class

@@ -1,4 +1,3 @@
-Imports System.Data.SqlClient
 Imports DevExpress.XtraBars
 
 ''' <summary>The main window's ribbon: every command, fired by its Tag, opens its job.</summary>
@@ -7,33 +6,32 @@ Public Class RibbonTests
     ''' <summary>The help site and the support chat open browser addresses, which this machine has no browser for.</summary>
     Private Shared ReadOnly NoNavegador As String() = {"600190", "600195"}
 
-    <Fact(Skip:="Issue 7: a command still blocks the program's thread; the run stops at the first timeout.")>
+    ''' <summary>
+    ''' The settings screen shows the licence count from the licence row (controle.registro), which only
+    ''' licence activation writes; behind the licence there is none, so it stops at its first read.
+    ''' </summary>
+    Private Shared ReadOnly SemLicenca As String() = {"600100"}
+
+    <Fact>
     Public Sub Every_ribbon_command_opens_its_job()
         AtrasDaLicenca()
-        Using c As New SqlConnection(wc_cnDireta)
-            c.Open()
-            Dim cmd As New SqlCommand("if not exists (select codcli from clientes where nome=@pnome) insert into clientes (nome,codtipo,codstatus) values (@pnome,1,1)", c)
-            cmd.Parameters.AddWithValue("pnome", "CLIENTE DA FAIXA")
-            cmd.ExecuteNonQuery()
-        End Using
+        CriarCadastros()
         Dim falhas As New List(Of String)
-        Dim disparados As Integer = 0
         Dim etiquetas As New List(Of String)
         Ui.Run(Sub()
                    stFormulario.janelassimultaneas = False
-                   Formularios.frmInicial.filtrar_clientes(1, "CLIENTE DA FAIXA", 0, Today, Today)
+                   Formularios.frmInicial.filtrar_clientes(1, NomeCliente, 0, Today, Today)
                    For Each item As BarItem In Formularios.frmInicial.ribGeral.Items
                        If item.Tag IsNot Nothing AndAlso IsNumeric(item.Tag) AndAlso Not NoNavegador.Contains(item.Tag.ToString) Then
                            etiquetas.Add(item.Tag.ToString)
                        End If
                    Next
                End Sub)
-        For Each etiqueta In etiquetas.Distinct()
+        For Each etiqueta In etiquetas.Distinct().Except(SemLicenca)
             Try
                 Ui.Run(Sub()
                            Dim item = Formularios.frmInicial.ribGeral.Items.First(Function(i) etiqueta.Equals(i.Tag))
                            item.PerformClick()
-                           disparados += 1
                        End Sub, seconds:=60)
             Catch ex As TimeoutException
                 falhas.Add(etiqueta & ": " & ex.Message)

@@ -1,0 +1,43 @@
+Imports System.Data.SqlClient
+
+''' <summary>
+''' The records a user enters before the daily jobs (a client, an insurer, a producer, the groups of
+''' proposals and payables, a cost centre, an envelope, a supplier): a new database has none of them,
+''' and the job screens preset their lookups to the first one.
+''' </summary>
+Public Module DadosDeTeste
+
+    Public Const NomeCliente As String = "CLIENTE DA FAIXA"
+
+    ''' <summary>Writes each record once per database.</summary>
+    Public Sub CriarCadastros()
+        Using c As New SqlConnection(wc_cnDireta)
+            c.Open()
+            Inserir(c, "clientes", "nome", NomeCliente, "codigocliente", "000001", "codtipo", 1, "codstatus", 1, "codpessoa", 1, "datacadastro", Today, "cpf", "111.444.777-35", "apelidocliente", "", "obs", "")
+            Inserir(c, "seguradoras", "descricao", "SEGURADORA DA FAIXA", "codigosusep", "00001", "fone24horas", "0800 000 0000", "obs", "")
+            Inserir(c, "produtores", "nome", "PRODUTOR DA FAIXA", "nomecompleto", "PRODUTOR DA FAIXA", "cod_pessoa", 1, "comissao", 10D, "corretora", 0, "rateiopl", False, "chkssl", False, "porta", 0, "obs", "")
+            Inserir(c, "ramos", "descricao", "AUTOMÓVEL DA FAIXA", "codigo_tipo", 1, "iofpadrao", 7.38D, "isspadrao", 0D, "renovar", True)
+            Inserir(c, "seg_grupo", "descricao", "GRUPO DA FAIXA")
+            Inserir(c, "cp_grupo", "descricao", "DESPESAS DA FAIXA")
+            Inserir(c, "cp_subgrupo", "descricao", "SUBGRUPO DA FAIXA", "cod_grupo", 1)
+            Inserir(c, "cp_ccusto", "descricao", "CENTRO DA FAIXA", "padrao", True)
+            Inserir(c, "fornecedor", "razao", "FORNECEDOR DA FAIXA", "fantasia", "FORNECEDOR DA FAIXA", "codpessoa", 2, "datacadastro", Today, "indefinido", False, "obs", "")
+            Inserir(c, "envelope", "descricao", "ENVELOPE DA FAIXA", "altura", 110, "largura", 220, "orientacao", 1, "padrao", True, "subir", 0, "imprimelogo", "N", "imprimerodape", "N", "usacorretora", "S", "corretora", "", "endereco", "")
+        End Using
+    End Sub
+
+    ''' <summary>Inserts a row in tabela unless one has campo = valor; the other columns come in name, value pairs.</summary>
+    Private Sub Inserir(ByVal c As SqlConnection, ByVal tabela As String, ByVal campo As String, ByVal valor As Object, ByVal ParamArray outros() As Object)
+        Dim campos As New List(Of String) From {campo}
+        Dim cmd As New SqlCommand With {.Connection = c}
+        cmd.Parameters.AddWithValue("p0", valor)
+        For i As Integer = 0 To outros.Length - 1 Step 2
+            campos.Add(outros(i).ToString)
+            cmd.Parameters.AddWithValue("p" & campos.Count - 1, outros(i + 1))
+        Next
+        cmd.CommandText = "if not exists (select * from " & tabela & " where " & campo & "=@p0) insert into " & tabela &
+                          " (" & String.Join(",", campos) & ") values (" & String.Join(",", campos.Select(Function(x, i) "@p" & i)) & ")"
+        cmd.ExecuteNonQuery()
+    End Sub
+
+End Module
