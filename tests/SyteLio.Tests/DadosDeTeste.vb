@@ -8,6 +8,7 @@ Imports System.Data.SqlClient
 Public Module DadosDeTeste
 
     Public Const NomeCliente As String = "CLIENTE DA FAIXA"
+    Public Const NomeRamo As String = "AUTOMÓVEL DA FAIXA"
 
     ''' <summary>Writes each record once per database.</summary>
     Public Sub CriarCadastros()
@@ -16,13 +17,23 @@ Public Module DadosDeTeste
             Inserir(c, "clientes", "nome", NomeCliente, "codigocliente", "000001", "codtipo", 1, "codstatus", 1, "codpessoa", 1, "datacadastro", Today, "cpf", "111.444.777-35", "apelidocliente", "", "obs", "")
             Inserir(c, "seguradoras", "descricao", "SEGURADORA DA FAIXA", "codigosusep", "00001", "fone24horas", "0800 000 0000", "obs", "")
             Inserir(c, "produtores", "nome", "PRODUTOR DA FAIXA", "nomecompleto", "PRODUTOR DA FAIXA", "cod_pessoa", 1, "comissao", 10D, "corretora", 0, "rateiopl", False, "chkssl", False, "porta", 0, "obs", "")
-            Inserir(c, "ramos", "descricao", "AUTOMÓVEL DA FAIXA", "codigo_tipo", 1, "iofpadrao", 7.38D, "isspadrao", 0D, "renovar", True)
+            Inserir(c, "ramos", "descricao", NomeRamo, "codigo_tipo", 1, "iofpadrao", 7.38D, "isspadrao", 0D, "renovar", True)
             Inserir(c, "seg_grupo", "descricao", "GRUPO DA FAIXA")
             Inserir(c, "cp_grupo", "descricao", "DESPESAS DA FAIXA")
             Inserir(c, "cp_subgrupo", "descricao", "SUBGRUPO DA FAIXA", "cod_grupo", 1)
             Inserir(c, "cp_ccusto", "descricao", "CENTRO DA FAIXA", "padrao", True)
             Inserir(c, "fornecedor", "razao", "FORNECEDOR DA FAIXA", "fantasia", "FORNECEDOR DA FAIXA", "codpessoa", 2, "datacadastro", Today, "indefinido", False, "obs", "")
             Inserir(c, "envelope", "descricao", "ENVELOPE DA FAIXA", "altura", 110, "largura", 220, "orientacao", 1, "padrao", True, "subir", 0, "imprimelogo", "N", "imprimerodape", "N", "usacorretora", "S", "corretora", "", "endereco", "")
+        End Using
+    End Sub
+
+    ''' <summary>Removes the branch again: other tests give each branch type their own branch when it has none.</summary>
+    Public Sub ExcluirRamo()
+        Using c As New SqlConnection(wc_cnDireta)
+            c.Open()
+            Dim cmd As New SqlCommand("delete from ramos where descricao=@pdescricao", c)
+            cmd.Parameters.AddWithValue("pdescricao", NomeRamo)
+            cmd.ExecuteNonQuery()
         End Using
     End Sub
 

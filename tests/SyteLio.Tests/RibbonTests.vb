@@ -27,19 +27,23 @@ Public Class RibbonTests
                        End If
                    Next
                End Sub)
-        For Each etiqueta In etiquetas.Distinct().Except(SemLicenca)
-            Try
-                Ui.Run(Sub()
-                           Dim item = Formularios.frmInicial.ribGeral.Items.First(Function(i) etiqueta.Equals(i.Tag))
-                           item.PerformClick()
-                       End Sub, seconds:=60)
-            Catch ex As TimeoutException
-                falhas.Add(etiqueta & ": " & ex.Message)
-                Exit For
-            Catch ex As Exception
-                falhas.Add(etiqueta & ": " & If(ex.InnerException, ex).Message)
-            End Try
-        Next
+        Try
+            For Each etiqueta In etiquetas.Distinct().Except(SemLicenca)
+                Try
+                    Ui.Run(Sub()
+                               Dim item = Formularios.frmInicial.ribGeral.Items.First(Function(i) etiqueta.Equals(i.Tag))
+                               item.PerformClick()
+                           End Sub, seconds:=60)
+                Catch ex As TimeoutException
+                    falhas.Add(etiqueta & ": " & ex.Message)
+                    Exit For
+                Catch ex As Exception
+                    falhas.Add(etiqueta & ": " & If(ex.InnerException, ex).Message)
+                End Try
+            Next
+        Finally
+            ExcluirRamo()
+        End Try
         Assert.True(etiquetas.Count >= 150, "ribbon commands found: " & etiquetas.Count)
         Assert.Empty(falhas)
     End Sub
