@@ -18,6 +18,7 @@ Public Module Programa
     End Property
 
     Private servidor As Process
+    Private webServices As Process
     Private pastaDados As String
     Public VistosNaCriacao As List(Of String)
 
@@ -25,45 +26,37 @@ Public Module Programa
     Public Sub IniciarSqlServer()
         If servidor IsNot Nothing Then Return
         Dim pastaSql As String = Path.Combine(Path.GetTempPath(), "sytelio-sql-" & Guid.NewGuid().ToString("N"))
-        Dim exe As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "SqlServer.exe")
-        servidor = Process.Start(New ProcessStartInfo("mono", """" & exe & """ """ & pastaSql & """ """ & SenhaSa & """") With {.UseShellExecute = False})
-        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub()
-                                                            If Not servidor.HasExited Then servidor.Kill()
-                                                        End Sub
-        EsperarPorta(1433)
-        Threading.Thread.Sleep(300)
-        If servidor.HasExited Then Throw New Exception("The SQL Server stand-in could not start (is port 1433 taken?).")
+        servidor = Iniciar("SqlServer.exe", """" & pastaSql & """ """ & SenhaSa & """", 1433)
     End Sub
-
-    Private webServices As Process
 
     ''' <summary>Starts the web services stand-in on 127.0.0.1:8090 (App.config points the program there), on the created database.</summary>
     Public Sub IniciarWebServices()
         PastaComBanco()
         If webServices IsNot Nothing Then Return
-        Dim exe As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "WebServices.exe")
         Dim conexao As String = "User ID=sa;PWD=" & SenhaSa & ";Initial Catalog=DBLOCAL;MultipleActiveResultSets=True;Connect Timeout=20;Data Source=127.0.0.1,1433"
-        webServices = Process.Start(New ProcessStartInfo("mono", """" & exe & """ 127.0.0.1:8090 """ & conexao & """") With {.UseShellExecute = False})
-        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub()
-                                                            If Not webServices.HasExited Then webServices.Kill()
-                                                        End Sub
-        EsperarPorta(8090)
-        Threading.Thread.Sleep(300)
-        If webServices.HasExited Then Throw New Exception("The web services stand-in could not start (is port 8090 taken?).")
+        webServices = Iniciar("WebServices.exe", "127.0.0.1:8090 """ & conexao & """", 8090)
     End Sub
 
-    Private Sub EsperarPorta(ByVal porta As Integer)
+    ''' <summary>Starts a stand-in beside the tests under mono and waits until it answers on its port.</summary>
+    Private Function Iniciar(ByVal exe As String, ByVal argumentos As String, ByVal porta As Integer) As Process
+        Dim caminho As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, exe)
+        Dim processo = Process.Start(New ProcessStartInfo("mono", """" & caminho & """ " & argumentos) With {.UseShellExecute = False})
+        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub()
+                                                            If Not processo.HasExited Then processo.Kill()
+                                                        End Sub
         For i As Integer = 1 To 150
             Try
                 Using c As New TcpClient("127.0.0.1", porta)
-                    Return
                 End Using
+                Threading.Thread.Sleep(300)
+                If processo.HasExited Then Throw New Exception(exe & " could not start (is port " & porta & " taken?).")
+                Return processo
             Catch ex As SocketException
                 Threading.Thread.Sleep(200)
             End Try
         Next
         Throw New Exception("Nothing answers on port " & porta & ".")
-    End Sub
+    End Function
 
     ''' <summary>
     ''' The data folder whose parametros.xml the connection form wrote after creating the database, as a new
