@@ -1457,6 +1457,8 @@ Partial Public Class dsSeguro
             MyBase.Columns.Add(Me.columnnomecliente)
             Me.columncpfcnpj = New Global.System.Data.DataColumn("cpfcnpj", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columncpfcnpj)
+            ' The sheet's cover also keeps the branch name apart (frmImprimeFichaAuto.monta_parte_comum).
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("ramo", GetType(String), Nothing, Global.System.Data.MappingType.Element))
         End Sub
 
         Public Function NewcapaRow() As capaRow
@@ -1924,7 +1926,7 @@ Partial Public Class dsSeguro
             MyBase.Columns.Add(Me.columnprofissao)
             Me.columntipodoc = New Global.System.Data.DataColumn("tipodoc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columntipodoc)
-            Me.columnnascimento = New Global.System.Data.DataColumn("nascimento", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnnascimento = New Global.System.Data.DataColumn("nascimento", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnnascimento)
             Me.columndocumento = New Global.System.Data.DataColumn("documento", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columndocumento)
@@ -2029,10 +2031,10 @@ Partial Public Class dsSeguro
             End Set
         End Property
 
-        Public Property nascimento() As Date
+        Public Property nascimento() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableclientepf.nascimentoColumn),Date)
+                    Return CType(Me(Me.tableclientepf.nascimentoColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("O valor da coluna 'nascimento' na tabela 'clientepf' é DBNull.", e)
                 End Try
@@ -5311,7 +5313,7 @@ Partial Public Class dsSeguro
         Private Sub InitClass()
             Me.columnlocal = New Global.System.Data.DataColumn("local", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnlocal)
-            Me.columndata = New Global.System.Data.DataColumn("data", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            Me.columndata = New Global.System.Data.DataColumn("data", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columndata)
             Me.columncliente = New Global.System.Data.DataColumn("cliente", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columncliente)
@@ -5374,10 +5376,10 @@ Partial Public Class dsSeguro
             End Set
         End Property
 
-        Public Property data() As Date
+        Public Property data() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableassina.dataColumn),Date)
+                    Return CType(Me(Me.tableassina.dataColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("O valor da coluna 'data' na tabela 'assina' é DBNull.", e)
                 End Try
