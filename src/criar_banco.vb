@@ -709,7 +709,7 @@ Module criar_banco
         c.Add("INSERT INTO produtores_tipopix (codigo,descricao) VALUES (2,'CELULAR')")
         c.Add("INSERT INTO produtores_tipopix (codigo,descricao) VALUES (3,'E-MAIL')")
         ' The broker itself, the default producer that new clients take (cod_padrao 1).
-        c.Add("INSERT INTO produtores (nome,nomecompleto,cod_padrao,corretora,cod_status,cod_pessoa,comissao) VALUES ('CORRETORA','CORRETORA DE SEGUROS',1,1,1,2,0)")
+        c.Add("INSERT INTO produtores (nome,nomecompleto,cod_padrao,corretora,cod_status,cod_pessoa,comissao,rateiopl,obs,docrecibo,usuarioalternativo) VALUES ('CORRETORA','CORRETORA DE SEGUROS',1,1,1,2,0,0,'','','')")
         c.Add("INSERT INTO mensagem_erro (restricao,mensagem) VALUES ('ACESSOPERSONALIZADO_USUARIO_RE','USUÁRIO NÃO PODE SER EXCLUÍDO, POIS TEM MENU PERSONALIZADO CONFIGURADO.')")
         c.Add("INSERT INTO mensagem_erro (restricao,mensagem) VALUES ('CHHISTORICOFINANCEIRO_CODPROPOSTA_RE','PROPOSTA NÃO PODE SER EXCLUÍDA, POIS TEM HISTÓRICO FINANCEIRO CADASTRADO.')")
         c.Add("INSERT INTO mensagem_erro (restricao,mensagem) VALUES ('CHHISTORICOFINANCEIRO_USUARIO_RE','USUÁRIO NÃO PODE SER EXCLUÍDO, POIS TEM HISTÓRICO FINANCEIRO CADASTRADO.')")
