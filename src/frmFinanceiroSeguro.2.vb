@@ -21,7 +21,7 @@ Partial Public Class frmFinanceiroSeguro
         End Get
     End Property
 
-    Private Sub frmFinanceiroSeguro_Load(sender As Object, e As EventArgs)
+    Private Sub frmFinanceiroSeguro_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         If VariaveisPublicas.stRegiao.codigo = 2 Then GridView1.Columns("iof").Caption = VariaveisPublicas.stRegiao.literal_iof
         ' Each grid's layout is stored under the form name plus a digit, so the four keys must
         ' stay distinct.

@@ -22,10 +22,10 @@ Partial Public Class frmFinanceiroSeguro
     Friend WithEvents BarButtonItem3 As DevExpress.XtraBars.BarButtonItem
 
     ''' <summary>
-    ''' Plain field, not WithEvents, so no Handles clause can attach to this DataSet. It stays
-    ''' Nothing until something assigns it, so readers must check for Nothing first.
+    ''' Plain field, not WithEvents, so no Handles clause can attach to this DataSet. The load
+    ''' creates its empty tables before the service's dataset replaces it.
     ''' </summary>
-    Public dsFinanceiroWeb As System.Data.DataSet
+    Public dsFinanceiroWeb As New System.Data.DataSet
 
 
     ''' <summary>

@@ -55,10 +55,9 @@ Partial Public Class frmFinanceiroSeguroGrade
     ''' </summary>
     Public wn_valcomissao As Single
     ''' <summary>
-    ''' This field starts as Nothing, so it must be assigned a DataTable before any rows or columns
-    ''' are read or added.
+    ''' The grade's commission per instalment; the load adds its columns.
     ''' </summary>
-    Dim tbComissao As DataTable
+    Dim tbComissao As New DataTable
 
     ''' <summary>
     ''' This value equals the Win32 class style CS_NOCLOSE. When it is ORed into

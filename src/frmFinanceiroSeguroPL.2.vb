@@ -17,7 +17,7 @@ Partial Public Class frmFinanceiroSeguroPL
         End Get
     End Property
 
-    Private Sub frmFinanceiroSeguroPL_Load(sender As Object, e As EventArgs)
+    Private Sub frmFinanceiroSeguroPL_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         Rotinas.mascara_cpf_cnpj(txtCPF1)
         Rotinas.mascara_cpf_cnpj(txtCNPJ1)

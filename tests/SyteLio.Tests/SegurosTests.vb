@@ -12,9 +12,14 @@ Public Class SegurosTests
     Friend Shared Sub Cadastros()
         Using c As New SqlConnection(wc_cnDireta)
             c.Open()
-            Dim cmd As New SqlCommand("if not exists (select codprod from produtores where nome=@pnome) insert into produtores (nome,cod_status,corretora) values (@pnome,1,1)", c)
-            cmd.Parameters.AddWithValue("pnome", "CORRETORA DOS TESTES")
-            cmd.ExecuteNonQuery()
+            Dim cmd As SqlCommand
+            For Each produtor In {"CORRETORA DOS TESTES", "PRODUTOR DOS TESTES"}
+                cmd = New SqlCommand("if not exists (select codprod from produtores where nome=@pnome) insert into produtores (nome,cod_status,corretora,comissao,rateiopl) values (@pnome,1,@pcorretora,@pcomissao,0)", c)
+                cmd.Parameters.AddWithValue("pnome", produtor)
+                cmd.Parameters.AddWithValue("pcorretora", If(produtor.StartsWith("CORRETORA"), 1, 0))
+                cmd.Parameters.AddWithValue("pcomissao", If(produtor.StartsWith("CORRETORA"), 10, 5))
+                cmd.ExecuteNonQuery()
+            Next
             cmd = New SqlCommand("if not exists (select codcli from clientes where nome=@pnome) insert into clientes (nome,codigocliente,codtipo,codstatus,codpessoa,codtipodoc,codsexo,codecivil,codprofissao,codatividade,codrenda,rg_numero,rg_orgao,cnh_numero,cnh_categoria,cpf,cnpj,cod_intermedio,codprodutor) select @pnome,'SEG001',1,1,1,1,1,1,1,1,1,'','','','','','',1,codprod from produtores where nome='CORRETORA DOS TESTES'", c)
             cmd.Parameters.AddWithValue("pnome", Cliente)
             cmd.ExecuteNonQuery()
@@ -39,6 +44,10 @@ Public Class SegurosTests
                     cmd.ExecuteNonQuery()
                 Next
             Next
+            ' A commission grade of each branch at the insurer, paid in one instalment.
+            cmd = New SqlCommand("insert into grade (cod_ramo,cod_seguradora,descricao) select r.codigo,s.codigo,'GRADE DOS TESTES' from ramos r, seguradoras s where r.descricao like 'RAMO %' and s.descricao='SEGURADORA DOS TESTES' and not exists (select codigo from grade g where g.cod_ramo=r.codigo); " &
+                                 "insert into grade_comissao (cod_grade,comissao,nparcela) select codigo,10,1 from grade g where descricao='GRADE DOS TESTES' and not exists (select cod_grade from grade_comissao c where c.cod_grade=g.codigo)", c)
+            cmd.ExecuteNonQuery()
             ' The auto items' driver profile: a questionnaire with a free-text question and a single-choice one.
             cmd = New SqlCommand("if not exists (select chave from perfil_qcabec) begin " &
                                  "insert into perfil_qcabec (descricao) values ('QUESTIONARIO DOS TESTES'); " &
@@ -115,7 +124,7 @@ Public Class SegurosTests
 
     Private Shared ReadOnly excecoes As New List(Of String)
 
-    ''' <summary>Acts on a form after the answer returns; an exception closes the form and is kept.</summary>
+    ''' <summary>Acts on a form after the answer returns; an exception is kept and closes the form.</summary>
     Friend Shared Sub Depois(ByVal f As Form, ByVal acao As Action)
         f.BeginInvoke(Sub()
                           ' A form that closed itself while loading is not acted on.
@@ -124,7 +133,7 @@ Public Class SegurosTests
                               acao()
                           Catch ex As Exception
                               excecoes.Add(f.Name & ": " & ex.ToString)
-                              f.Dispose()
+                              f.Close()
                           End Try
                       End Sub)
     End Sub
