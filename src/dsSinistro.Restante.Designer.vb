@@ -4060,15 +4060,15 @@ Partial Public Class dsSinistro
             MyBase.Columns.Add(Me.columnproposta)
             Me.columnapolice = New Global.System.Data.DataColumn("apolice", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnapolice)
-            Me.columnendosso = New Global.System.Data.DataColumn("endosso", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnendosso = New Global.System.Data.DataColumn("endosso", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnendosso)
             Me.columnitem = New Global.System.Data.DataColumn("item", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnitem)
-            Me.columnbonus = New Global.System.Data.DataColumn("bonus", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnbonus = New Global.System.Data.DataColumn("bonus", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnbonus)
             Me.columnseguradora = New Global.System.Data.DataColumn("seguradora", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnseguradora)
-            Me.columnfranquia = New Global.System.Data.DataColumn("franquia", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnfranquia = New Global.System.Data.DataColumn("franquia", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnfranquia)
             Me.columnveiculo = New Global.System.Data.DataColumn("veiculo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnveiculo)
@@ -4098,7 +4098,7 @@ Partial Public Class dsSinistro
             MyBase.Columns.Add(Me.columnvalidadecnh)
             Me.columncategoriacnh = New Global.System.Data.DataColumn("categoriacnh", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columncategoriacnh)
-            Me.columnnascimento = New Global.System.Data.DataColumn("nascimento", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnnascimento = New Global.System.Data.DataColumn("nascimento", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnnascimento)
             Me.columnestadocivil = New Global.System.Data.DataColumn("estadocivil", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnestadocivil)
@@ -4116,7 +4116,7 @@ Partial Public Class dsSinistro
             MyBase.Columns.Add(Me.columnfonescondutor)
             Me.columnendcondutor = New Global.System.Data.DataColumn("endcondutor", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnendcondutor)
-            Me.columndataaviso = New Global.System.Data.DataColumn("dataaviso", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            Me.columndataaviso = New Global.System.Data.DataColumn("dataaviso", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columndataaviso)
             Me.columnnumeroaviso = New Global.System.Data.DataColumn("numeroaviso", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnnumeroaviso)
@@ -4126,7 +4126,7 @@ Partial Public Class dsSinistro
             MyBase.Columns.Add(Me.columnnaturezasinistro)
             Me.columnstatusprocesso = New Global.System.Data.DataColumn("statusprocesso", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnstatusprocesso)
-            Me.columndatasinistro = New Global.System.Data.DataColumn("datasinistro", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            Me.columndatasinistro = New Global.System.Data.DataColumn("datasinistro", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columndatasinistro)
             Me.columnhorasinistro = New Global.System.Data.DataColumn("horasinistro", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnhorasinistro)
@@ -4242,10 +4242,10 @@ Partial Public Class dsSinistro
             End Set
         End Property
 
-        Public Property endosso() As Boolean
+        Public Property endosso() As String
             Get
                 Try 
-                    Return CType(Me(Me.tablecabec.endossoColumn),Boolean)
+                    Return CType(Me(Me.tablecabec.endossoColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("O valor da coluna 'endosso' na tabela 'cabec' é DBNull.", e)
                 End Try
@@ -4268,10 +4268,10 @@ Partial Public Class dsSinistro
             End Set
         End Property
 
-        Public Property bonus() As Integer
+        Public Property bonus() As String
             Get
                 Try 
-                    Return CType(Me(Me.tablecabec.bonusColumn),Integer)
+                    Return CType(Me(Me.tablecabec.bonusColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("O valor da coluna 'bonus' na tabela 'cabec' é DBNull.", e)
                 End Try
@@ -4294,10 +4294,10 @@ Partial Public Class dsSinistro
             End Set
         End Property
 
-        Public Property franquia() As Decimal
+        Public Property franquia() As String
             Get
                 Try 
-                    Return CType(Me(Me.tablecabec.franquiaColumn),Decimal)
+                    Return CType(Me(Me.tablecabec.franquiaColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("O valor da coluna 'franquia' na tabela 'cabec' é DBNull.", e)
                 End Try
@@ -4489,10 +4489,10 @@ Partial Public Class dsSinistro
             End Set
         End Property
 
-        Public Property nascimento() As Date
+        Public Property nascimento() As String
             Get
                 Try 
-                    Return CType(Me(Me.tablecabec.nascimentoColumn),Date)
+                    Return CType(Me(Me.tablecabec.nascimentoColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("O valor da coluna 'nascimento' na tabela 'cabec' é DBNull.", e)
                 End Try
@@ -4606,10 +4606,10 @@ Partial Public Class dsSinistro
             End Set
         End Property
 
-        Public Property dataaviso() As Date
+        Public Property dataaviso() As String
             Get
                 Try 
-                    Return CType(Me(Me.tablecabec.dataavisoColumn),Date)
+                    Return CType(Me(Me.tablecabec.dataavisoColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("O valor da coluna 'dataaviso' na tabela 'cabec' é DBNull.", e)
                 End Try
@@ -4671,10 +4671,10 @@ Partial Public Class dsSinistro
             End Set
         End Property
 
-        Public Property datasinistro() As Date
+        Public Property datasinistro() As String
             Get
                 Try 
-                    Return CType(Me(Me.tablecabec.datasinistroColumn),Date)
+                    Return CType(Me(Me.tablecabec.datasinistroColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("O valor da coluna 'datasinistro' na tabela 'cabec' é DBNull.", e)
                 End Try

@@ -9,7 +9,7 @@ Imports DevExpress.XtraRichEdit.API.Native
 Partial Public Class frmSinistroProcesso
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private Sub frmSinistroProcesso_Load(sender As Object, e As System.EventArgs)
+    Private Sub frmSinistroProcesso_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
         ' If loading fails the form is disposed, but the save-button check after this If block
         ' still runs.
         If carrega_dataset_sinistro(stSinistro.codigo, stSinistro.codigoitem) = False Then

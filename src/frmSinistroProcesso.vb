@@ -64,10 +64,10 @@ Partial Public Class frmSinistroProcesso
 
     ''' <summary>
     ''' Declared Public as a plain DataSet, unlike the Friend controls and the typed DsSinistro
-    ''' field, so it is reachable from outside the assembly and holds Nothing until some code
-    ''' assigns it.
+    ''' field, so it is reachable from outside the assembly; the load clears it before the
+    ''' service's dataset replaces it.
     ''' </summary>
-    Public dsTabelasSinistro As System.Data.DataSet
+    Public dsTabelasSinistro As New System.Data.DataSet
     ''' <summary>
     ''' An Integer field starts at 0 until assigned, so reading it before anything sets it yields 0
     ''' rather than an error.

@@ -44,6 +44,9 @@ Public Class SegurosTests
                     cmd.ExecuteNonQuery()
                 Next
             Next
+            ' A standard coverage of each branch, which new items take.
+            cmd = New SqlCommand("insert into coberturas (ativo,cod_ramo,descricao,franquia_padrao,is_padrao,obs_padrao,ordem,premio_padrao,uso_padrao) select 1,r.codigo,'COBERTURA BASICA',500,50000,'',1,800,1 from ramos r where r.descricao like 'RAMO %' and not exists (select chave from coberturas c where c.cod_ramo=r.codigo)", c)
+            cmd.ExecuteNonQuery()
             ' A commission grade of each branch at the insurer, paid in one instalment.
             cmd = New SqlCommand("insert into grade (cod_ramo,cod_seguradora,descricao) select r.codigo,s.codigo,'GRADE DOS TESTES' from ramos r, seguradoras s where r.descricao like 'RAMO %' and s.descricao='SEGURADORA DOS TESTES' and not exists (select codigo from grade g where g.cod_ramo=r.codigo); " &
                                  "insert into grade_comissao (cod_grade,comissao,nparcela) select codigo,10,1 from grade g where descricao='GRADE DOS TESTES' and not exists (select cod_grade from grade_comissao c where c.cod_grade=g.codigo)", c)
@@ -63,6 +66,14 @@ Public Class SegurosTests
 
     ''' <summary>Opens the client's policy folder as the main window's command 100110 does for the selected client.</summary>
     Friend Shared Sub AbrirPasta()
+        SelecionarCliente()
+        stPasta.layout = "PADRAO"
+        Formularios.frmPastas.Dispose()
+        abrir_form(Formularios.frmPastas, False)
+    End Sub
+
+    ''' <summary>The client selected in the main window's list, its windows opening beside the main one.</summary>
+    Friend Shared Sub SelecionarCliente()
         stFormulario.janelassimultaneas = True
         ' The client is the one selected in the main window's list (searched by its code), which the folder's forms read.
         Formularios.frmInicial.filtrar_clientes(20, "SEG001", 0, Today, Today)
@@ -77,9 +88,6 @@ Public Class SegurosTests
             End Using
         End Using
         stCliente.nome = Cliente
-        stPasta.layout = "PADRAO"
-        Formularios.frmPastas.Dispose()
-        abrir_form(Formularios.frmPastas, False)
     End Sub
 
     ''' <summary>The fields each item form requires before it saves, by branch type: table, then name and value pairs.</summary>

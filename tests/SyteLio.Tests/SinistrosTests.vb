@@ -1,0 +1,73 @@
+Imports System.Data.SqlClient
+
+''' <summary>A client's claims, opened from the main window's command 100210 as the program opens them, behind the licence.</summary>
+Public Class SinistrosTests
+
+    <Fact>
+    Public Sub Client_claims_register_a_claim_of_each_policy_and_open_its_forms()
+        SegurosTests.PropostasComItens()
+        ' The claim natures a broker registers for each kind of branch.
+        Using c As New SqlConnection(wc_cnDireta)
+            c.Open()
+            For tipo As Integer = 1 To 8
+                Dim cmd As New SqlCommand("if not exists (select codigo from sinistro_natureza where codigo_tipo=@ptipo) insert into sinistro_natureza (codigo_tipo,descricao) values (@ptipo,'COLISAO')", c)
+                cmd.Parameters.AddWithValue("ptipo", tipo)
+                cmd.ExecuteNonQuery()
+            Next
+        End Using
+        Dim falhas As New List(Of String)
+        Dim seguro As String = ""
+        Dim acoes As New Dictionary(Of String, Action(Of Form)) From {
+            {"frmPastas", Sub(f)
+                              ' The policy the claim is for, chosen in the folder.
+                              Dim pasta = DirectCast(f, frmPastas)
+                              For h As Integer = 0 To pasta.GridView2.RowCount - 1
+                                  Dim i = pasta.GridView2.GetDataSourceRowIndex(h)
+                                  If i >= 0 AndAlso pasta.tbArquivoDeSeguros.Rows(i)("descricaoseguro").ToString = seguro Then pasta.GridView2.FocusedRowHandle = h
+                              Next
+                              SegurosTests.Acionar(f, "cmdSelecionar")
+                          End Sub},
+            {"frmSinistroProcesso", Sub(f)
+                                        ' Losses, for a vehicle also driver, workshop and a third party, then the claim is saved; opened again it only leaves.
+                                        If stSinistro.codigo = 0 Then
+                                            SegurosTests.Acionar(f, "SimpleButton4")
+                                            If seguro = "SEGURO 1" Then SegurosTests.Acionar(f, "SimpleButton6", "SimpleButton5", "SimpleButton10")
+                                            SegurosTests.Acionar(f, "navSalvar")
+                                        Else
+                                            SegurosTests.Acionar(f, "navSair")
+                                        End If
+                                        If Not f.IsDisposed Then f.Close()
+                                    End Sub},
+            {"frmSinistroHistorico", Sub(f) SegurosTests.Acionar(f, "navIncluir", "navImprimir", "navSair")},
+            {"frmSinistroHistoricoTerceiro", Sub(f) SegurosTests.Acionar(f, "navIncluir", "navImprimir", "navSair")},
+            {"frmOpcoesImpressaoSinistro", Sub(f) SegurosTests.Acionar(f, "cmdConfirma")}}
+        Dim sinistros As frmSinistrosCliente = Nothing
+        Dim vistos = Ui.Run(Sub()
+                                SegurosTests.SelecionarCliente()
+                                Formularios.frmSinistrosCliente.Dispose()
+                                abrir_form(Formularios.frmSinistrosCliente, False)
+                                sinistros = Formularios.frmSinistrosCliente
+                            End Sub)
+        ' An auto claim and a property one: each has its own notice.
+        For Each s In {"SEGURO 1", "SEGURO 2"}
+            seguro = s
+            vistos.AddRange(SegurosTests.Rodar(Sub() SegurosTests.Acionar(sinistros, "navIncluir"), acoes, falhas))
+        Next
+        vistos.AddRange(SegurosTests.Rodar(Sub()
+                                               For h As Integer = 0 To sinistros.GridView1.RowCount - 1
+                                                   sinistros.GridView1.FocusedRowHandle = h
+                                                   SegurosTests.Acionar(sinistros, "navAlterar", "navHistorico", "navHistoricoTerceiro", "navImprimirAviso")
+                                               Next
+                                           End Sub, acoes, falhas))
+        Ui.Run(Sub() sinistros.Dispose())
+        Dim previas = SegurosTests.Previas()
+        Assert.True(falhas.Count = 0, String.Join(vbLf, falhas) & vbLf & String.Join(", ", vistos))
+        For Each item In {"frmSinistroProcesso", "frmSinistroCoberturas", "frmRelacionamentosEscolher", "frmTipoOficinaEscolher", "frmSinistroTerceiros",
+                          "frmSinistroHistorico", "frmSinistroHistoricoManutencao", "frmSinistroHistoricoTerceiro", "frmSinistroHistoricoTerceiroManutencao", "frmOpcoesImpressaoSinistro"}
+            Assert.Contains(item, vistos)
+        Next
+        ' Both histories of each claim, and the claim notice of a vehicle and of a property.
+        Assert.Equal({"rptHistoricoSinistro", "rptHistoricoSinistro", "rptAvisoSinistroAuto", "rptHistoricoSinistro", "rptHistoricoSinistro", "rptAvisoSinistroRE"}, previas)
+    End Sub
+
+End Class
