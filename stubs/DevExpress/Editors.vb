@@ -7,17 +7,41 @@ Namespace DevExpress.XtraEditors
 
     Partial Public Class XtraForm
         Inherits Form
+        Private _emDialogo As Boolean
+        Private _descartar As Boolean
         ''' <summary>
-        ''' A form that disposes itself while loading (the program's forms do so when their data cannot load)
-        ''' ends the dialog as cancelled.
+        ''' A form that disposes itself while shown as a dialog (the program's forms do so in Load when their data
+        ''' cannot load, and in a button click to close) ends the dialog as cancelled, as in .NET, and is disposed
+        ''' once the dialog has returned. Mono's dialog loop does not end for a disposed form: disposed in Load, it
+        ''' throws and leaves a quit message for the thread's main loop; disposed later, it leaves the forms it
+        ''' disabled disabled.
         ''' </summary>
         Public Shadows Function ShowDialog() As DialogResult
+            _emDialogo = True
             Try
                 Return MyBase.ShowDialog()
-            Catch ex As ObjectDisposedException When IsDisposed
-                Return DialogResult.Cancel
+            Finally
+                _emDialogo = False
+                If _descartar Then
+                    _descartar = False
+                    Dispose()
+                End If
             End Try
         End Function
+        Protected Overrides Sub Dispose(disposing As Boolean)
+            If disposing AndAlso _emDialogo Then
+                _descartar = True
+                DialogResult = If(DialogResult = DialogResult.None, DialogResult.Cancel, DialogResult)
+                Hide()
+                Return
+            End If
+            MyBase.Dispose(disposing)
+        End Sub
+        Protected Overrides Sub OnVisibleChanged(e As EventArgs)
+            MyBase.OnVisibleChanged(e)
+            ' Disposed in Load, the form is shown by the dialog loop after Load returns: hidden again at once.
+            If _descartar AndAlso Visible Then Hide()
+        End Sub
         ''' <summary>The designer's stored background image and layout, shown as the form's own.</summary>
         Public Property BackgroundImageStore As Image
             Get
