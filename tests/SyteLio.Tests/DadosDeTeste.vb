@@ -2,8 +2,8 @@ Imports System.Data.SqlClient
 
 ''' <summary>
 ''' The records a user enters before the daily jobs (a client, an insurer, a producer, the groups of
-''' proposals and payables, a cost centre, an envelope, a supplier): a new database has none of them,
-''' and the job screens preset their lookups to the first one.
+''' proposals and payables, a cost centre, an envelope, a supplier, a client extra field): a new database
+''' has none of them, and the job screens preset their lookups to the first one.
 ''' </summary>
 Public Module DadosDeTeste
 
@@ -24,6 +24,30 @@ Public Module DadosDeTeste
             Inserir(c, "cp_ccusto", "descricao", "CENTRO DA FAIXA", "padrao", True)
             Inserir(c, "fornecedor", "razao", "FORNECEDOR DA FAIXA", "fantasia", "FORNECEDOR DA FAIXA", "codpessoa", 2, "datacadastro", Today, "indefinido", False, "obs", "")
             Inserir(c, "envelope", "descricao", "ENVELOPE DA FAIXA", "altura", 110, "largura", 220, "orientacao", 1, "padrao", True, "subir", 0, "imprimelogo", "N", "imprimerodape", "N", "usacorretora", "S", "corretora", "", "endereco", "")
+            Inserir(c, "a_camposcliente", "descricao", "TIME DO CORAÇÃO", "codpessoa", 0, "codtipo", 1, "ordem", 1)
+        End Using
+    End Sub
+
+    Public Const NomeUsuario As String = "GERENTE DA FAIXA"
+    Public Const SenhaUsuario As String = "Faixa#2026"
+
+    ''' <summary>
+    ''' What a new office registers before its daily logins: this computer, authorised (support registers it at
+    ''' the first login), and a user of the administrator type with a password of its own (the administrator's
+    ''' first password must be changed at login).
+    ''' </summary>
+    Public Sub CriarUsuarioEComputador()
+        Using c As New SqlConnection(wc_cnDireta)
+            c.Open()
+            Inserir(c, "computadores", "nome", stUsuario.maquina, "serie", stUsuario.serie, "autorizado", True)
+            Inserir(c, "usuarios", "nome", NomeUsuario, "ativo", True, "cod_tipo", 1, "cod_produtor", 0, "adm", "S", "vercomissao", True, "verrateio", True, "senha", "")
+            Dim cmd As New SqlCommand("select codigo from usuarios where nome=@pnome", c)
+            cmd.Parameters.AddWithValue("pnome", NomeUsuario)
+            Dim codigo As Integer = cmd.ExecuteScalar()
+            cmd = New SqlCommand("update usuarios set senha=@psenha where codigo=@pcodigo", c)
+            cmd.Parameters.AddWithValue("psenha", Senhas.criptografa(SenhaUsuario, strzeron(codigo, 4)))
+            cmd.Parameters.AddWithValue("pcodigo", codigo)
+            cmd.ExecuteNonQuery()
         End Using
     End Sub
 

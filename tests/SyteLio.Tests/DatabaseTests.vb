@@ -62,7 +62,7 @@ Public Class DatabaseTests
             Assert.Equal(Senhas.criptografa("123", strzeron(1, 4)), .Item("senhacripto"))
             Assert.IsType(Of TimeSpan)(.Item("horaincial"))
             Assert.IsType(Of DateTime)(.Item("horaatual"))
-            Assert.Equal("", .Item("seriemaquina"))
+            Assert.IsType(Of String)(.Item("seriemaquina"))
         End With
     End Sub
 

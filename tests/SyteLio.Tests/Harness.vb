@@ -43,7 +43,8 @@ Public Module Ui
         ' A form closed and shown again (the same default instance) is answered again.
         tratados.RemoveWhere(Function(f) f.IsDisposed OrElse Not f.Visible)
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            If f.Visible AndAlso f.Modal AndAlso Not tratados.Contains(f) Then
+            ' A dialog that opens another one while loading is disabled under it, and answered once it is back.
+            If f.Visible AndAlso f.Modal AndAlso f.Enabled AndAlso Not tratados.Contains(f) Then
                 tratados.Add(f)
                 vistos.Add(f.GetType().Name)
                 Dim fechar As Boolean = True

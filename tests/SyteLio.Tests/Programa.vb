@@ -118,4 +118,41 @@ Public Module Programa
         Return vistos
     End Function
 
+    ''' <summary>
+    ''' The main window as the start leaves it after a login (behind the licence): the start's steps past the
+    ''' licence (client type filter), the rest of the window's Load (grid layout, background image), the login
+    ''' form answered for the user DadosDeTeste registers, the screen built for that user; then the client list
+    ''' loaded by its reload button's routines and the client named selected in it.
+    ''' </summary>
+    Public Function TelaInicialAposLogin(ByVal cliente As String) As List(Of String)
+        AtrasDaLicenca()
+        CriarUsuarioEComputador()
+        Return Ui.Run(Sub()
+                          With Formularios.frmInicial
+                              .inicializa_combo_tipo_cliente()
+                              .inicializa_variavies_tipo()
+                              carregar_layout_grid(.GridView1, .Name)
+                              .carregar_imagem_corretor()
+                              stLogin.confirma = False
+                              Formularios.frmUsuarioSenha1.ShowDialog()
+                              If Not stLogin.confirma Then Throw New Exception("The login was refused.")
+                              .montagem_tela()
+                              .inicializa_variavies_tipo()
+                              .filtrar_clientes(21, "", 0, Today, Today)
+                              Dim linha = .dsInicial.Tables("clientes").Rows.IndexOf(.dsInicial.Tables("clientes").Select("nome='" & cliente & "'").First())
+                              .GridView1.FocusedRowHandle = .GridView1.GetRowHandle(linha)
+                          End With
+                      End Sub,
+                      Function(f)
+                          If TypeOf f Is frmUsuarioSenha1 Then
+                              Dim login = DirectCast(f, frmUsuarioSenha1)
+                              login.cmbUsuarios.Text = NomeUsuario
+                              login.txtSenha.Text = SenhaUsuario
+                              Clicar(login.SimpleButton1)
+                              Return False
+                          End If
+                          Return True
+                      End Function)
+    End Function
+
 End Module

@@ -1,6 +1,9 @@
 Imports DevExpress.XtraBars
 
-''' <summary>The main window's ribbon: every command, fired by its Tag, opens its job.</summary>
+''' <summary>
+''' The main window's ribbon, as the start leaves the window after a login with a client selected in its list:
+''' every command, fired by its Tag, opens its job.
+''' </summary>
 Public Class RibbonTests
 
     ''' <summary>The help site and the support chat open browser addresses, which this machine has no browser for.</summary>
@@ -16,11 +19,11 @@ Public Class RibbonTests
     Public Sub Every_ribbon_command_opens_its_job()
         AtrasDaLicenca()
         CriarCadastros()
+        TelaInicialAposLogin(NomeCliente)
         Dim falhas As New List(Of String)
         Dim etiquetas As New List(Of String)
         Ui.Run(Sub()
                    stFormulario.janelassimultaneas = False
-                   Formularios.frmInicial.filtrar_clientes(1, NomeCliente, 0, Today, Today)
                    For Each item As BarItem In Formularios.frmInicial.ribGeral.Items
                        If item.Tag IsNot Nothing AndAlso IsNumeric(item.Tag) AndAlso Not NoNavegador.Contains(item.Tag.ToString) Then
                            etiquetas.Add(item.Tag.ToString)
@@ -30,10 +33,15 @@ Public Class RibbonTests
         Try
             For Each etiqueta In etiquetas.Distinct().Except(SemLicenca)
                 Try
+                    ' A command on the selected client finds it: otherwise the main window says none is selected.
                     Ui.Run(Sub()
                                Dim item = Formularios.frmInicial.ribGeral.Items.First(Function(i) etiqueta.Equals(i.Tag))
                                item.PerformClick()
-                           End Sub, seconds:=60)
+                           End Sub,
+                           Function(f)
+                               If TypeOf f Is frmMensagem AndAlso wc_mensagem_corpo.StartsWith("Selecione um cliente") Then falhas.Add(etiqueta & ": " & wc_mensagem_corpo)
+                               Return True
+                           End Function, seconds:=60)
                 Catch ex As TimeoutException
                     falhas.Add(etiqueta & ": " & ex.Message)
                     Exit For
@@ -45,7 +53,7 @@ Public Class RibbonTests
             ExcluirRamo()
         End Try
         Assert.True(etiquetas.Count >= 150, "ribbon commands found: " & etiquetas.Count)
-        Assert.Empty(falhas)
+        Assert.True(falhas.Count = 0, String.Join(vbLf, falhas))
     End Sub
 
 End Class
