@@ -18,24 +18,46 @@ Public Class WebServicesTests
     End Sub
 
     <Fact>
-    Public Sub Web_mode_saves_what_direct_mode_reads()
+    Public Sub Web_mode_phone_book_saves_an_entry_that_direct_mode_reads()
         AtrasDaLicenca()
         IniciarWebServices()
-        Dim direta = wc_cnDireta
+        Dim nome As String = "CONTATO PELA WEB " & Guid.NewGuid().ToString("N").Substring(0, 6).ToUpper()
+        Dim listados As Integer = -1
+        Dim vistos As List(Of String) = Nothing
         Try
             wc_tipoacesso = "W"
             wc_cnWeb = "http://127.0.0.1:8090/SyteLio650/ServiceSyteLio.asmx"
-            Dim salvo As DataTable = criar_obj_web(0).frmAgendaFoneSalvar(wc_wregcliente, 0, "CONTATO PELA WEB", "JOANA", "11 5555-0101", "")
-            Assert.True(salvo.Rows(0)("vf"), salvo.Rows(0)("mensagem").ToString)
-            Dim pelaWeb As DataTable = criar_obj_web(0).carrega_cadastro_padrao(wc_wregcliente, "agenda_fone", "nome", "")
-            wc_tipoacesso = "D"
-            Dim direto = webservicelocal.carrega_cadastro_padrao(wc_wregcliente, "agenda_fone", "nome", "")
-            Assert.Contains(direto.Rows.Cast(Of DataRow), Function(r) r("nome").ToString = "CONTATO PELA WEB")
-            Assert.Equal(direto.Rows.Count, pelaWeb.Rows.Count)
+            ' Command 100300 opens the phone book; Incluir opens the entry form, whose confirmation saves it.
+            vistos = Ui.Run(Sub()
+                                stFormulario.janelassimultaneas = False
+                                Formularios.frmInicial.ribGeral.Items.First(Function(i) "100300".Equals(i.Tag)).PerformClick()
+                            End Sub,
+                            Function(f)
+                                If TypeOf f Is frmAgendaFone Then
+                                    Dim agenda = DirectCast(f, frmAgendaFone)
+                                    agenda.BeginInvoke(Sub()
+                                                           agenda.navIncluir.Links(0).PerformClick()
+                                                           listados = agenda.tbFones.Select("nome='" & nome & "'").Length
+                                                           agenda.Close()
+                                                       End Sub)
+                                    Return False
+                                ElseIf TypeOf f Is frmAgendaFoneManutencao Then
+                                    Dim entrada = DirectCast(f, frmAgendaFoneManutencao)
+                                    entrada.txtNome.Text = nome
+                                    entrada.txtContato.Text = "JOANA"
+                                    entrada.txtFones.Text = "11 5555-0101"
+                                    Clicar(entrada.cmdConfirma)
+                                    Return False
+                                End If
+                                Return True
+                            End Function)
         Finally
             wc_tipoacesso = "D"
-            wc_cnDireta = direta
         End Try
+        Assert.Equal({"frmAgendaFone", "frmAgendaFoneManutencao"}, vistos)
+        Assert.Equal(1, listados)
+        Dim direto = webservicelocal.carrega_cadastro_padrao(wc_wregcliente, "agenda_fone", "nome", "")
+        Assert.Single(direto.Select("nome='" & nome & "' and fones='11 5555-0101'"))
     End Sub
 
     <Fact>
