@@ -115,6 +115,12 @@ Public Module Programa
         End With
         stLogin.usuario = "ADMINISTRADOR"
         stLogin.confirma = True
+        ' The main window's start reads the region (1 on a new database) and its document and currency names.
+        stRegiao.codigo = 1
+        stRegiao.literal_cpf = "CPF"
+        stRegiao.literal_cnpj = "CNPJ"
+        stRegiao.literal_moeda = "R$"
+        stRegiao.literal_iof = "IOF"
         Return vistos
     End Function
 
