@@ -26,10 +26,6 @@ Public Class SegurosTests
             cmd = New SqlCommand("if not exists (select codigo from seguradoras where descricao=@pdescricao) insert into seguradoras (descricao) values (@pdescricao)", c)
             cmd.Parameters.AddWithValue("pdescricao", "SEGURADORA DOS TESTES")
             cmd.ExecuteNonQuery()
-            ' An auto item asks the insurers' profile questionnaire: the broker registers one first.
-            cmd = New SqlCommand("if not exists (select chave from perfil_qcabec) insert into perfil_qcabec (descricao) values (@pdescricao)", c)
-            cmd.Parameters.AddWithValue("pdescricao", "QUESTIONÁRIO DOS TESTES")
-            cmd.ExecuteNonQuery()
             For tipo As Integer = 1 To 8
                 cmd = New SqlCommand("if not exists (select codigo from ramos where codigo_tipo=@ptipo) begin " &
                                      "insert into ramos (codigo_tipo,descricao,iofpadrao,isspadrao,renovar) values (@ptipo,@pdescricao,0,0,0); " &
