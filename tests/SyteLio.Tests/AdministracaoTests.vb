@@ -1,0 +1,72 @@
+Imports System.Data.SqlClient
+
+''' <summary>The administration area: users, access control, personal menus, computers, the maintenance area and the support screens, behind the licence.</summary>
+Public Class AdministracaoTests
+
+    Private Const Usuario As String = "USUÁRIO DA ADMINISTRAÇÃO"
+
+    ''' <summary>A user of type USUÁRIO (access control configures only those) and a personal menu, as the administrator registers them.</summary>
+    Private Shared Sub Registros()
+        Using c As New SqlConnection(wc_cnDireta)
+            c.Open()
+            Dim cmd As New SqlCommand("if not exists (select * from usuarios where nome=@pnome) insert into usuarios (nome,senha,ativo,cod_tipo,cod_produtor,adm) select @pnome,'',1,2,codprod,'N' from produtores where cod_padrao=1; " &
+                                      "if not exists (select * from acesso_personalizado where descricao=@pmenu) insert into acesso_personalizado (descricao,padrao) values (@pmenu,0); " &
+                                      "select codigo from usuarios where nome=@pnome", c)
+            cmd.Parameters.AddWithValue("pnome", Usuario)
+            cmd.Parameters.AddWithValue("pmenu", "MENU DA ADMINISTRAÇÃO")
+            Dim codigo As Integer = cmd.ExecuteScalar()
+            ' A new user's password is 123, kept as the user form keeps it.
+            cmd = New SqlCommand("update usuarios set senha=@psenha where codigo=@pcodigo", c)
+            cmd.Parameters.AddWithValue("psenha", Senhas.criptografa("123", strzeron(codigo, 4)))
+            cmd.Parameters.AddWithValue("pcodigo", codigo)
+            cmd.ExecuteNonQuery()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Administration_screens_open_their_forms_and_the_support_gate_stays_shut()
+        AtrasDaLicenca()
+        Registros()
+        Dim falhas As New List(Of String)
+        Dim mensagens As New List(Of String)
+        Dim vistos As New List(Of String)
+        vistos.AddRange(Abrindo(Sub() abrir_form(Formularios.frmUsuarios, False), "frmUsuarios", {"navNovoUsuario", "navAlteraUsuario", "navAlterarSenha", "navAlterarSenhaWEB"}, falhas, mensagens))
+        ' Access control on the user of type USUÁRIO; its routines screen reads the user from the list, which stays open.
+        vistos.AddRange(Abrindo(Sub() abrir_form(Formularios.frmControleAcesso, False), "frmControleAcesso", {"navCopiarAcesso", "navConfigurar"}, falhas, mensagens,
+                                Sub(f)
+                                    Dim acesso = DirectCast(f, frmControleAcesso)
+                                    acesso.GridView1.FocusedRowHandle = acesso.tbusuario.Rows.IndexOf(acesso.tbusuario.Select("nome='" & Usuario & "'")(0))
+                                End Sub, manter:=True))
+        ' The options of a routine that has some (the policy folder, 100110), marked to allow as the user marks it.
+        vistos.AddRange(Abrindo(Sub() abrir_form(Formularios.frmControleAcessoPrincipal, False), "frmControleAcessoPrincipal", {"navConfigurar"}, falhas, mensagens,
+                                Sub(f)
+                                    Dim principal = DirectCast(f, frmControleAcessoPrincipal)
+                                    Dim rotina = principal.tbAcessoPrincipal.Select("codigo=100110")(0)
+                                    rotina("permitir") = True
+                                    principal.GridView1.FocusedRowHandle = principal.tbAcessoPrincipal.Rows.IndexOf(rotina)
+                                End Sub))
+        Ui.Run(Sub() Formularios.frmControleAcesso.Dispose())
+        vistos.AddRange(Abrindo(Sub() abrir_form(Formularios.frmCriarMenuPersonalizado, False), "frmCriarMenuPersonalizado", {"navIncluir", "navStatus", "navOrdenar"}, falhas, mensagens,
+                                Sub(f)
+                                    Dim menu = DirectCast(f, frmCriarMenuPersonalizado)
+                                    menu.GridView1.FocusedRowHandle = menu.tbMenu.Rows.IndexOf(menu.tbMenu.Select("descricao='MENU DA ADMINISTRAÇÃO'")(0))
+                                End Sub))
+        vistos.AddRange(Abrindo(Sub() abrir_form(Formularios.frmComputadores, False), "frmComputadores", {"navIncluir"}, falhas, mensagens))
+        ' The maintenance area lies behind the support sign-in, which refuses; it is opened directly, as design.md says.
+        vistos.AddRange(Abrindo(Sub() abrir_form(Formularios.frmAreaManutencao, False), "frmAreaManutencao", {"SimpleButton10"}, falhas, mensagens))
+        ' An unknown computer at login: registering it asks the support sign-in, which refuses.
+        vistos.AddRange(Abrindo(Sub()
+                                    wc_mensagem_corpo = "Computador não cadastrado"
+                                    wc_mensagem_titulo = "Computador"
+                                    stAdmAutorun.confirma = False
+                                    abrir_form(Formularios.frmConfirmaSuporte, False)
+                                End Sub, "frmConfirmaSuporte", {"SimpleButton2"}, falhas, mensagens))
+        Assert.False(stAdmAutorun.confirma)
+        Dim esperados = {"frmUsuariosNovo", "frmUsuariosSenha", "frmUsuariosSenhaWEB", "frmControleAcessoCopiar", "frmControleAcessoPrincipal",
+                         "frmControleAcessoOpcao", "frmCriarMenuPersonalizadoManutencao", "frmCriarMenuPersonalizadoOrdenar",
+                         "frmComputadoresManutencao", "testedata", "frmAdmAutorun"}
+        Dim faltam = esperados.Where(Function(e) Not vistos.Contains(e)).ToList()
+        Assert.True(falhas.Count = 0 AndAlso faltam.Count = 0, "not opened: " & String.Join(", ", faltam) & vbLf & String.Join(vbLf, falhas) & vbLf & "seen: " & String.Join(", ", vistos) & vbLf & "messages: " & String.Join(" | ", mensagens))
+    End Sub
+
+End Class

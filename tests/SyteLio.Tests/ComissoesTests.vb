@@ -1,0 +1,68 @@
+Imports System.Data.SqlClient
+
+''' <summary>The commissions area: write-off, producer statement, payments to producers and the producer's bank data open their forms, behind the licence.</summary>
+Public Class ComissoesTests
+
+    <Fact>
+    Public Sub Commission_screens_open_their_forms()
+        AtrasDaLicenca()
+        CriarCadastros()
+        ' The commission screens need no branch; other tests give each branch type its own.
+        ExcluirRamo()
+        Dim codprod As Integer
+        Using c As New SqlConnection(wc_cnDireta)
+            c.Open()
+            codprod = New SqlCommand("select codprod from produtores where cod_padrao=1", c).ExecuteScalar()
+        End Using
+        ' A free commission to write off, one written off (in the statement) and a payment, saved by the program's own routines.
+        Assert.True(webservicelocal.frmLancaComissaoLivre_Salvar(wc_wregcliente, codprod, Today, 100, "COMISSÃO LIVRE A BAIXAR", False, 1).Rows(0)("vf"))
+        Assert.True(webservicelocal.frmLancaComissaoLivre_Salvar(wc_wregcliente, codprod, Today, 50, "COMISSÃO LIVRE BAIXADA", True, 1).Rows(0)("vf"))
+        Assert.True(webservicelocal.frmPagarProdutor_Confirma(wc_wregcliente, codprod, "PAGAMENTO DA FAIXA", 10, 1).Rows(0)("vf"))
+        Dim falhas As New List(Of String)
+        Dim mensagens As New List(Of String)
+        Dim vistos As New List(Of String)
+        ' The write-off's filter writes its open dates as Brazilian date text ("31/12/2050"): the program runs
+        ' on a pt-BR machine. The culture flows from here into the program's thread with each call.
+        Dim cultura = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("pt-BR")
+        Try
+            ' Write-off: all insurers, this month, the commission marked.
+            vistos.AddRange(Abrindo(Sub() Comando("200100"), "frmBaixaComisao", {"cmdAlterarData", "cmdCancelar", "cmdBaixarMarcados", "cmdBaixar"}, falhas, mensagens,
+                                    Sub(f)
+                                        Dim baixa = DirectCast(f, frmBaixaComisao)
+                                        baixa.radioSeguradora.EditValue = 2
+                                        baixa.SimpleButton5.PerformClick()
+                                        baixa.tbComissoes.Rows(0)("chkbaixa") = True
+                                        baixa.GridView1.FocusedRowHandle = 0
+                                    End Sub))
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = cultura
+        End Try
+        ' The producer's statement and payments, filtered on the broker.
+        vistos.AddRange(Abrindo(Sub() Comando("200120"), "frmContaCorrenteProdutor", {"cmdNovo", "cmdEditarADM", "cmdRecibo"}, falhas, mensagens,
+                                Sub(f)
+                                    Dim extrato = DirectCast(f, frmContaCorrenteProdutor)
+                                    extrato.lookProdutor.EditValue = codprod
+                                    extrato.SimpleButton5.PerformClick()
+                                    extrato.GridView1.FocusedRowHandle = 0
+                                End Sub))
+        vistos.AddRange(Abrindo(Sub() Comando("200130"), "frmPagamentosProdutores", {"cmdPagar", "cmdEditar", "cmdRecibo", "cmdReciboGeral"}, falhas, mensagens,
+                                Sub(f)
+                                    Dim pagamentos = DirectCast(f, frmPagamentosProdutores)
+                                    pagamentos.lookProdutor.EditValue = codprod
+                                    pagamentos.SimpleButton5.PerformClick()
+                                    pagamentos.GridView1.FocusedRowHandle = 0
+                                End Sub))
+        ' The producer commissions report's bank data button, as its handler opens it.
+        vistos.AddRange(Ui.Run(Sub()
+                                   stFormulario.janelassimultaneas = False
+                                   stVar.codigo = codprod
+                                   Formularios.frmComissoesProdutorDadosBancarios.ShowDialog()
+                               End Sub))
+        Dim esperados = {"frmPegaDataUnica", "frmMotivoCancelamento", "frmPegaDataBaixa", "frmBaixaComissaoBaixar", "frmExtratoProdutorLancar",
+                         "frmDataRecibo2", "frmPagarProdutor", "frmPagamentoProdutorEditar", "frmReciboPagamentoComissao", "frmComissoesProdutorDadosBancarios"}
+        Dim faltam = esperados.Where(Function(e) Not vistos.Contains(e)).ToList()
+        Assert.True(falhas.Count = 0 AndAlso faltam.Count = 0, "not opened: " & String.Join(", ", faltam) & vbLf & String.Join(vbLf, falhas) & vbLf & "seen: " & String.Join(", ", vistos) & vbLf & "messages: " & String.Join(" | ", mensagens))
+    End Sub
+
+End Class
