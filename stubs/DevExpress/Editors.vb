@@ -9,6 +9,7 @@ Namespace DevExpress.XtraEditors
         Inherits Form
         Private _emDialogo As Boolean
         Private _descartar As Boolean
+        Private _mostrando As Boolean
         ''' <summary>
         ''' A form that disposes itself while shown as a dialog (the program's forms do so in Load when their data
         ''' cannot load, and in a button click to close) ends the dialog as cancelled, as in .NET, and is disposed
@@ -29,6 +30,10 @@ Namespace DevExpress.XtraEditors
             End Try
         End Function
         Protected Overrides Sub Dispose(disposing As Boolean)
+            If disposing AndAlso _mostrando Then
+                _descartar = True
+                Return
+            End If
             If disposing AndAlso _emDialogo Then
                 _descartar = True
                 DialogResult = If(DialogResult = DialogResult.None, DialogResult.Cancel, DialogResult)
@@ -41,6 +46,27 @@ Namespace DevExpress.XtraEditors
             MyBase.OnVisibleChanged(e)
             ' Disposed in Load, the form is shown by the dialog loop after Load returns: hidden again at once.
             If _descartar AndAlso Visible Then Hide()
+        End Sub
+        ''' <summary>
+        ''' A form shown (not as a dialog) that disposes itself in Load, as the main window does when the program's
+        ''' start stops, is disposed once it is shown: in .NET the program then ends quietly; Mono would go on
+        ''' showing the disposed form and throw.
+        ''' </summary>
+        Protected Overrides Sub SetVisibleCore(value As Boolean)
+            If Not value OrElse _emDialogo Then
+                MyBase.SetVisibleCore(value)
+                Return
+            End If
+            _mostrando = True
+            Try
+                MyBase.SetVisibleCore(value)
+            Finally
+                _mostrando = False
+                If _descartar Then
+                    _descartar = False
+                    Dispose()
+                End If
+            End Try
         End Sub
         ''' <summary>The designer's stored background image and layout, shown as the form's own.</summary>
         Public Property BackgroundImageStore As Image
