@@ -305,6 +305,44 @@ Public Class SegurosTests
         Next
     End Sub
 
+    ''' <summary>Runs the main window's command of this tag, as its ribbon does.</summary>
+    Friend Shared Sub Comando(ByVal etiqueta As String)
+        Formularios.frmInicial.ribGeral.Items.First(Function(i) etiqueta.Equals(i.Tag)).PerformClick()
+    End Sub
+
+    ''' <summary>The general proposals query of the main window, searched for this month's policies, with the first policy focused.</summary>
+    Friend Shared Function ConsultarPropostas() As frmPropostasGeral
+        SelecionarCliente()
+        Comando("400100")
+        Dim consulta = Formularios.frmPropostasGeral
+        ' Registered this month, renewable or not.
+        consulta.rCadastro1.Checked = True
+        consulta.rVigencia2.Checked = False
+        consulta.radioRenova.EditValue = 0
+        Acionar(consulta, "SimpleButton1")
+        consulta.GridView1.FocusedRowHandle = 0
+        Return consulta
+    End Function
+
+    <Fact>
+    Public Sub Proposals_query_lists_the_policies_and_opens_their_commands()
+        PropostasComItens()
+        Dim falhas As New List(Of String)
+        Dim acoes As New Dictionary(Of String, Action(Of Form)) From {
+            {"frmDuplica", Sub(f) f.Close()}}
+        Dim consulta As frmPropostasGeral = Nothing
+        Dim vistos = Rodar(Sub() consulta = ConsultarPropostas(), acoes, falhas)
+        vistos.AddRange(Rodar(Sub() Acionar(consulta, "cmdProposta", "cmdFinanceiro", "cmdRenovar", "cmdStatus", "cmdFichas"), acoes, falhas))
+        Ui.Run(Sub()
+                   consulta.Dispose()
+                   Comando("400115")
+                   Acionar(Formularios.frmPropostasLocalRisco, "SimpleButton1")
+                   Formularios.frmPropostasLocalRisco.Dispose()
+               End Sub)
+        Assert.True(falhas.Count = 0, String.Join(vbLf, falhas) & vbLf & String.Join(", ", vistos))
+        Assert.Equal({"frmCapaProposta", "frmFinanceiroSeguro", "frmDuplica", "frmAlteraStatusProposta", "frmImprimeFichaAuto"}, vistos)
+    End Sub
+
     <Fact>
     Public Sub Folder_commands_open_their_forms_on_existing_policies()
         PropostasComItens()

@@ -60,10 +60,20 @@ Public Class SinistrosTests
                                                Next
                                            End Sub, acoes, falhas))
         Ui.Run(Sub() sinistros.Dispose())
+        ' The claims of a policy from the proposals query, and its claim process from there.
+        acoes("frmSinistrosProposta") = Sub(f) SegurosTests.Acionar(f, "navAlterar", "navSair")
+        vistos.AddRange(SegurosTests.Rodar(Sub()
+                                               Dim consulta = SegurosTests.ConsultarPropostas()
+                                               For h As Integer = 0 To consulta.GridView1.RowCount - 1
+                                                   If consulta.tbPropostas.Rows(consulta.GridView1.GetDataSourceRowIndex(h))("qtdsinitros") > 0 Then consulta.GridView1.FocusedRowHandle = h
+                                               Next
+                                               SegurosTests.Acionar(consulta, "cmdSinistros")
+                                               consulta.Dispose()
+                                           End Sub, acoes, falhas))
         Dim previas = SegurosTests.Previas()
         Assert.True(falhas.Count = 0, String.Join(vbLf, falhas) & vbLf & String.Join(", ", vistos))
         For Each item In {"frmSinistroProcesso", "frmSinistroCoberturas", "frmRelacionamentosEscolher", "frmTipoOficinaEscolher", "frmSinistroTerceiros",
-                          "frmSinistroHistorico", "frmSinistroHistoricoManutencao", "frmSinistroHistoricoTerceiro", "frmSinistroHistoricoTerceiroManutencao", "frmOpcoesImpressaoSinistro"}
+                          "frmSinistroHistorico", "frmSinistroHistoricoManutencao", "frmSinistroHistoricoTerceiro", "frmSinistroHistoricoTerceiroManutencao", "frmOpcoesImpressaoSinistro", "frmSinistrosProposta"}
             Assert.Contains(item, vistos)
         Next
         ' Both histories of each claim, and the claim notice of a vehicle and of a property.
