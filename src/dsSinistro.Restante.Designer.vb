@@ -5267,7 +5267,7 @@ Partial Public Class dsSinistro
             MyBase.Columns.Add(Me.columnseguradora)
             Me.columnaviso = New Global.System.Data.DataColumn("aviso", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnaviso)
-            Me.columnstatus = New Global.System.Data.DataColumn("status", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnstatus = New Global.System.Data.DataColumn("status", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnstatus)
             Me.columndescricao = New Global.System.Data.DataColumn("descricao", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columndescricao)
@@ -5386,10 +5386,10 @@ Partial Public Class dsSinistro
             End Set
         End Property
 
-        Public Property status() As Integer
+        Public Property status() As String
             Get
                 Try 
-                    Return CType(Me(Me.tablesinistro_terceiros.statusColumn),Integer)
+                    Return CType(Me(Me.tablesinistro_terceiros.statusColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("O valor da coluna 'status' na tabela 'sinistro_terceiros' é DBNull.", e)
                 End Try

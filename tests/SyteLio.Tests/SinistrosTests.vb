@@ -38,6 +38,10 @@ Public Class SinistrosTests
                                         End If
                                         If Not f.IsDisposed Then f.Close()
                                     End Sub},
+            {"frmSinistroTerceiros", Sub(f)
+                                         DirectCast(f, frmSinistroTerceiros).txtNome.Text = "TERCEIRO DO SINISTRO"
+                                         SegurosTests.Acionar(f, "cmdConfirma")
+                                     End Sub},
             {"frmSinistroHistorico", Sub(f) SegurosTests.Acionar(f, "navIncluir", "navImprimir", "navSair")},
             {"frmSinistroHistoricoTerceiro", Sub(f) SegurosTests.Acionar(f, "navIncluir", "navImprimir", "navSair")},
             {"frmOpcoesImpressaoSinistro", Sub(f) SegurosTests.Acionar(f, "cmdConfirma")}}
@@ -70,14 +74,31 @@ Public Class SinistrosTests
                                                SegurosTests.Acionar(consulta, "cmdSinistros")
                                                consulta.Dispose()
                                            End Sub, acoes, falhas))
+        ' The claims follow-up of the main window (command 100280), all dates, on its first claim. Its search writes
+        ' the all-dates bounds as day/month text (CDate("31/12/2060")), read as a Brazilian computer reads dates.
+        vistos.AddRange(SegurosTests.Rodar(Sub()
+                                               Dim cultura = Threading.Thread.CurrentThread.CurrentCulture
+                                               Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("pt-BR")
+                                               SegurosTests.Comando("100280")
+                                               Dim acompanhamento = Formularios.frmSinistroAcompanhamento
+                                               SegurosTests.Acionar(acompanhamento, "SimpleButton5")
+                                               acompanhamento.GridView1.FocusedRowHandle = 0
+                                               SegurosTests.Acionar(acompanhamento, "cmdAlterar", "cmdProposta", "cmdExcluirTerceiro", "cmdHistoricoSegurado", "cmdHistoricoTerceiro", "cmdImpAviso")
+                                               acompanhamento.Dispose()
+                                               Threading.Thread.CurrentThread.CurrentCulture = cultura
+                                           End Sub, acoes, falhas))
         Dim previas = SegurosTests.Previas()
         Assert.True(falhas.Count = 0, String.Join(vbLf, falhas) & vbLf & String.Join(", ", vistos))
         For Each item In {"frmSinistroProcesso", "frmSinistroCoberturas", "frmRelacionamentosEscolher", "frmTipoOficinaEscolher", "frmSinistroTerceiros",
                           "frmSinistroHistorico", "frmSinistroHistoricoManutencao", "frmSinistroHistoricoTerceiro", "frmSinistroHistoricoTerceiroManutencao", "frmOpcoesImpressaoSinistro", "frmSinistrosProposta"}
             Assert.Contains(item, vistos)
         Next
+        Assert.Contains("frmSinistroExcluirTerceiro", vistos)
+        Assert.Equal(3, vistos.Where(Function(v) v = "frmOpcoesImpressaoSinistro").Count())
         ' Both histories of each claim, and the claim notice of a vehicle and of a property.
-        Assert.Equal({"rptHistoricoSinistro", "rptHistoricoSinistro", "rptAvisoSinistroAuto", "rptHistoricoSinistro", "rptHistoricoSinistro", "rptAvisoSinistroRE"}, previas)
+        Assert.Equal(6, previas.Where(Function(v) v = "rptHistoricoSinistro").Count())
+        Assert.Contains("rptAvisoSinistroAuto", previas)
+        Assert.Contains("rptAvisoSinistroRE", previas)
     End Sub
 
 End Class
