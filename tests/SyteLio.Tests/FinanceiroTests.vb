@@ -1,9 +1,20 @@
+Imports System.Data.SqlClient
+
 ''' <summary>A policy's finance, opened from the client's policy folder as the program opens it, behind the licence.</summary>
 Public Class FinanceiroTests
 
     <Fact>
     Public Sub Policy_finance_launches_a_premium_and_opens_every_command()
         SegurosTests.PropostasComItens()
+        ' The client's bank account and card, registered on the client's record.
+        Using c As New SqlConnection(wc_cnDireta)
+            c.Open()
+            For Each texto In {"insert into clientes_contas (codcli,codpessoa,codbanco,agencia,conta,cpfcnpj,obs) select codcli,1,1,'0001','12345-6','','' from clientes c where codigocliente='SEG001' and not exists (select chave from clientes_contas k where k.codcli=c.codcli)",
+                               "insert into clientes_cartoes (codcli,codbandeira,ncartao,nomeimpresso,validade,obs) select codcli,1,'4111','CLIENTE DOS SEGUROS','12/2030','' from clientes c where codigocliente='SEG001' and not exists (select codcli from clientes_cartoes k where k.codcli=c.codcli)"}
+                Dim cmd As New SqlCommand(texto, c)
+                cmd.ExecuteNonQuery()
+            Next
+        End Using
         Dim falhas As New List(Of String)
         Dim acoes As New Dictionary(Of String, Action(Of Form)) From {
             {"frmFinanceiroSeguro", Sub(f)
@@ -39,6 +50,15 @@ Public Class FinanceiroTests
                                             If stFinanceiro.reciboparcela Then SegurosTests.Acionar(f, "navRecibo")
                                             SegurosTests.Acionar(f, "navSair")
                                         End Sub},
+            {"frmAlteraParcela", Sub(f)
+                                     ' The instalment paid by account debit, then by card: each lists the client's own.
+                                     Dim parcela = DirectCast(f, frmAlteraParcela)
+                                     For Each forma In {"B", "C"}
+                                         parcela.cmbForma1.EditValue = Formularios.frmFinanceiroSeguro.dsFinanceiroWeb.Tables("seg_formapag").Select("tipodado='" & forma & "'")(0)("codigo")
+                                         SegurosTests.Acionar(f, "cmdBuscar1")
+                                     Next
+                                     f.Close()
+                                 End Sub},
             {"frmReciboParcela", Sub(f) SegurosTests.Acionar(f, "cmdConfirma", "cmdCancela")},
             {"frmHistoricoFinanceiroIncluir", Sub(f)
                                                   DirectCast(f, frmHistoricoFinanceiroIncluir).RichTextBox1.Text = "CLIENTE PEDIU BOLETO POR E-MAIL"
@@ -54,6 +74,16 @@ Public Class FinanceiroTests
         acoes("frmFinanceiroSeguro") = Sub(f) SegurosTests.Acionar(f, "cmdReciboParcela", "cmdAlteraParcelaCliente", "cmdAlteraDataProducao", "cmdAlteraParcelaComissao", "cmdAlteraParcelaMultipla", "cmdSair1")
         vistos.AddRange(SegurosTests.Rodar(Sub() Formularios.frmPastas.cmdFinanceiro2.PerformClick(), acoes, falhas))
         Ui.Run(Sub() Formularios.frmPastas.Dispose())
+        ' The clients' instalments of the main window (command 400125), and a policy's finance from there.
+        acoes("frmFinanceiroSeguro") = Sub(f) SegurosTests.Acionar(f, "cmdSair1")
+        vistos.AddRange(SegurosTests.Rodar(Sub()
+                                               SegurosTests.Comando("400125")
+                                               Dim parcelas = Formularios.frmParcelasCliente
+                                               SegurosTests.Acionar(parcelas, "SimpleButton1")
+                                               parcelas.GridView1.FocusedRowHandle = 0
+                                               SegurosTests.Acionar(parcelas, "cmdFinanceiroProposta", "cmdAlteraVencimento")
+                                               parcelas.Dispose()
+                                           End Sub, acoes, falhas))
         Dim previas = SegurosTests.Previas()
         ' After a save the screen reloads its dataset into binding sources chained by relation, which Mono's
         ' CurrencyManager refuses ("list position"); the launch is saved and the screen opens with it again.
@@ -62,7 +92,8 @@ Public Class FinanceiroTests
         For Each item In {"frmFinanceiroSeguroPL", "frmSelecionarProdutor", "frmRateioComissaoTrabalhada", "frmImportaProposta", "frmFinanceiroSeguroFatura",
                           "frmFinanceiroSeguroGrade", "frmFinanceiroSeguroExtra", "frmFinanceiroSeguroParcelasCliente", "frmCalculadoraPremioRestituicao",
                           "frmHistoricoFinanceiro", "frmHistoricoFinanceiroIncluir", "frmHistoricoFinanceiroAlterar", "frmAlteraParcelaCliente", "frmReciboParcela",
-                          "frmAlteraParcela", "frmAlteraDataProducao", "frmAlteraParcelaComissao"}
+                          "frmAlteraParcela", "frmContasCliente", "frmCartoesCliente", "frmAlteraDataProducao", "frmAlteraParcelaComissao",
+                          "frmParcelasClienteDataNumero"}
             Assert.Contains(item, vistos)
         Next
         ' The instalment receipt.
