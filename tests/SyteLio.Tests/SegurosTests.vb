@@ -344,6 +344,29 @@ Public Class SegurosTests
     End Sub
 
     <Fact>
+    Public Sub Branches_and_their_extra_cover_and_item_fields_open_their_forms()
+        PropostasComItens()
+        Dim falhas As New List(Of String)
+        Dim acoes As New Dictionary(Of String, Action(Of Form)) From {
+            {"frmRamos", Sub(f)
+                             ' A branch added and changed, then chosen for its extra fields.
+                             Dim ramos = DirectCast(f, frmRamos)
+                             ramos.GridView1.FocusedRowHandle = ramos.tbRamos.Rows.IndexOf(ramos.tbRamos.Select("descricao='RAMO 1'")(0))
+                             Acionar(f, "navIncluir", "navAlterar", "navSelecionar")
+                         End Sub},
+            {"frmRamosManutencao", Sub(f) Acionar(f, "cmdCancela")},
+            {"frmCamposCapaItemManutencao", Sub(f) Acionar(f, "cmdCancela")},
+            {"frmCamposCapaItem", Sub(f) Acionar(f, "navIncluir", "navSair")}}
+        Dim vistos As New List(Of String)
+        For Each etiqueta In {"500320", "500330"}
+            vistos.AddRange(Rodar(Sub() Comando(etiqueta), acoes, falhas))
+        Next
+        Assert.True(falhas.Count = 0, String.Join(vbLf, falhas) & vbLf & String.Join(", ", vistos))
+        Assert.Equal({"frmRamos", "frmRamosManutencao", "frmRamosManutencao", "frmCamposCapaItem", "frmCamposCapaItemManutencao",
+                      "frmRamos", "frmRamosManutencao", "frmRamosManutencao", "frmCamposCapaItem", "frmCamposCapaItemManutencao"}, vistos.Where(Function(v) v <> "frmConfirma"))
+    End Sub
+
+    <Fact>
     Public Sub Folder_commands_open_their_forms_on_existing_policies()
         PropostasComItens()
         Dim falhas As New List(Of String)
