@@ -4,14 +4,15 @@ Imports System.Data.SqlClient
 Public Class ClientesTests
 
     ''' <summary>A client as a user would have registered it, with one address, phone, e-mail, bank account and card.</summary>
-    Private Function ClienteCompleto(Optional ByVal codtipo As Integer = 1) As Integer
+    Friend Shared Function ClienteCompleto(Optional ByVal codtipo As Integer = 1) As Integer
         Dim nome As String = "CLIENTE FICHA " & Guid.NewGuid().ToString("N").Substring(0, 8)
         Using c As New SqlConnection(wc_cnDireta)
             c.Open()
             ' The client's producer, registered first as the user does.
             Dim cmd As New SqlCommand("if not exists (select codprod from produtores where nome='PRODUTOR DA FICHA') insert into produtores (nome,email,cod_status,cod_padrao) values ('PRODUTOR DA FICHA','',1,0)", c)
             cmd.ExecuteNonQuery()
-            cmd = New SqlCommand("insert into clientes (nome,codigocliente,codpessoa,cpf,cnpj,codtipo,codstatus,datacadastro,email,fonesms,codprodutor) select @pnome,'',1,'','',@pcodtipo,1,@pdata,'ficha@exemplo.com.br','',codprod from produtores where nome='PRODUTOR DA FICHA'", c)
+            cmd = New SqlCommand("insert into clientes (nome,codigocliente,codpessoa,cpf,cnpj,codtipo,codstatus,datacadastro,email,fonesms,codprodutor,codtipodoc,rg_numero,rg_orgao,obs,contato,codsexo,codecivil,codprofissao,codatividade,codrenda,fantasia,cod_intermedio,apelidocliente) " &
+                                 "select @pnome,'',1,'','',@pcodtipo,1,@pdata,'ficha@exemplo.com.br','',codprod,1,'','','','',1,1,1,1,1,'',1,'' from produtores where nome='PRODUTOR DA FICHA'", c)
             cmd.Parameters.AddWithValue("pnome", nome)
             cmd.Parameters.AddWithValue("pdata", Today)
             cmd.Parameters.AddWithValue("pcodtipo", codtipo)
@@ -31,6 +32,24 @@ Public Class ClientesTests
             Return codcli
         End Using
     End Function
+
+    ''' <summary>Finds the client by name in the main window's quick search, as the user does before a client command.</summary>
+    Friend Shared Sub SelecionarCliente(ByVal codcli As Integer)
+        Dim nome As String
+        Using c As New SqlConnection(wc_cnDireta)
+            c.Open()
+            Dim cmd As New SqlCommand("select nome from clientes where codcli=@pcodcli", c)
+            cmd.Parameters.AddWithValue("pcodcli", codcli)
+            nome = cmd.ExecuteScalar()
+        End Using
+        ' The start builds the list's client-type filter after the licence; the search button takes the types checked in it, then searches by name.
+        Ui.Run(Sub()
+                   Formularios.frmInicial.inicializa_combo_tipo_cliente()
+                   Formularios.frmInicial.ButtonEdit1.Text = nome
+                   Formularios.frmInicial.inicializa_variavies_tipo()
+                   Formularios.frmInicial.filtrar_clientes(1, nome, 0, Today, Today)
+               End Sub)
+    End Sub
 
     ''' <summary>Clicks the buttons of a form left open, each in its own run; returns the forms each click opened (which are closed).</summary>
     Private Function Clicando(ByVal f As Form, ByVal ParamArray botoes As String()) As List(Of String)
