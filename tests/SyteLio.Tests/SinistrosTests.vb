@@ -45,15 +45,35 @@ Public Class SinistrosTests
             {"frmSinistroHistorico", Sub(f) SegurosTests.Acionar(f, "navIncluir", "navImprimir", "navSair")},
             {"frmSinistroHistoricoTerceiro", Sub(f) SegurosTests.Acionar(f, "navIncluir", "navImprimir", "navSair")},
             {"frmOpcoesImpressaoSinistro", Sub(f) SegurosTests.Acionar(f, "cmdConfirma")}}
+        ' The property-description policy gets a second item, duplicated in its cover; its claim first asks which item.
+        acoes("frmCapaProposta") = Sub(f)
+                                       DirectCast(f, frmCapaProposta).GridView1.FocusedRowHandle = 0
+                                       SegurosTests.Acionar(f, "cmdDuplicarItem", "cmdSair1")
+                                   End Sub
+        acoes("frmSinistrosSelecionaItem") = Sub(f)
+                                                 DirectCast(f, frmSinistrosSelecionaItem).GridView1.FocusedRowHandle = 0
+                                                 SegurosTests.Acionar(f, "navSelecionar")
+                                             End Sub
+        Dim vistos = Ui.Run(Sub() SegurosTests.AbrirPasta())
+        vistos.AddRange(SegurosTests.Rodar(Sub()
+                                               Dim pasta = Formularios.frmPastas
+                                               For h As Integer = 0 To pasta.GridView2.RowCount - 1
+                                                   Dim i = pasta.GridView2.GetDataSourceRowIndex(h)
+                                                   If i >= 0 AndAlso pasta.tbArquivoDeSeguros.Rows(i)("descricaoseguro").ToString = "SEGURO 3" Then pasta.GridView2.FocusedRowHandle = h
+                                               Next
+                                               SegurosTests.Acionar(pasta, "cmdAlterarSeguro2")
+                                               pasta.Dispose()
+                                           End Sub, acoes, falhas))
+        acoes.Remove("frmCapaProposta")
         Dim sinistros As frmSinistrosCliente = Nothing
-        Dim vistos = Ui.Run(Sub()
+        vistos.AddRange(Ui.Run(Sub()
                                 SegurosTests.SelecionarCliente()
                                 Formularios.frmSinistrosCliente.Dispose()
                                 abrir_form(Formularios.frmSinistrosCliente, False)
                                 sinistros = Formularios.frmSinistrosCliente
-                            End Sub)
-        ' An auto claim and a property one: each has its own notice.
-        For Each s In {"SEGURO 1", "SEGURO 2"}
+                            End Sub))
+        ' An auto claim and property ones: each has its own notice.
+        For Each s In {"SEGURO 1", "SEGURO 2", "SEGURO 3"}
             seguro = s
             vistos.AddRange(SegurosTests.Rodar(Sub() SegurosTests.Acionar(sinistros, "navIncluir"), acoes, falhas))
         Next
@@ -90,13 +110,13 @@ Public Class SinistrosTests
         Dim previas = SegurosTests.Previas()
         Assert.True(falhas.Count = 0, String.Join(vbLf, falhas) & vbLf & String.Join(", ", vistos))
         For Each item In {"frmSinistroProcesso", "frmSinistroCoberturas", "frmRelacionamentosEscolher", "frmTipoOficinaEscolher", "frmSinistroTerceiros",
-                          "frmSinistroHistorico", "frmSinistroHistoricoManutencao", "frmSinistroHistoricoTerceiro", "frmSinistroHistoricoTerceiroManutencao", "frmOpcoesImpressaoSinistro", "frmSinistrosProposta"}
+                          "frmSinistroHistorico", "frmSinistroHistoricoManutencao", "frmSinistroHistoricoTerceiro", "frmSinistroHistoricoTerceiroManutencao", "frmOpcoesImpressaoSinistro", "frmSinistrosProposta", "frmSinistrosSelecionaItem"}
             Assert.Contains(item, vistos)
         Next
         Assert.Contains("frmSinistroExcluirTerceiro", vistos)
-        Assert.Equal(3, vistos.Where(Function(v) v = "frmOpcoesImpressaoSinistro").Count())
+        Assert.Equal(4, vistos.Where(Function(v) v = "frmOpcoesImpressaoSinistro").Count())
         ' Both histories of each claim, and the claim notice of a vehicle and of a property.
-        Assert.Equal(6, previas.Where(Function(v) v = "rptHistoricoSinistro").Count())
+        Assert.Equal(8, previas.Where(Function(v) v = "rptHistoricoSinistro").Count())
         Assert.Contains("rptAvisoSinistroAuto", previas)
         Assert.Contains("rptAvisoSinistroRE", previas)
     End Sub
