@@ -390,7 +390,7 @@ Public Class SegurosTests
         vistos.AddRange(Rodar(Sub()
                                   pasta.GridView2.FocusedRowHandle = 0
                                   Acionar(pasta, "cmdBloquearProposta2", "cmdAlterarStatus2", "cmdPadraoCobertura", "cmdTodosItens", "cmdRecibos", "cmdSalvarCopia2",
-                                          "cmdTransferirRamo", "cmdRenovarSeguro2", "cmdEndossarSeguro2", "cmdCancelarSeguro2",
+                                          "cmdTransferirCliente", "cmdTransferirRamo", "cmdRenovarSeguro2", "cmdEndossarSeguro2", "cmdCancelarSeguro2",
                                           "cmdSelecionarTipoProposta", "cmdPropostaAntiga2", "cmdSelecionarTipoProposta")
                               End Sub, acoes, falhas))
         Ui.Run(Sub() pasta.Dispose())
@@ -400,7 +400,7 @@ Public Class SegurosTests
         Assert.True(previas.Count = 9, String.Join(", ", previas))
         For Each item In {"frmResumoAuto", "frmResumoLocal", "frmResumoDescricao", "frmResumoPessoas", "frmResumoAluguel", "frmResumoViagem", "frmResumoConsorcio", "frmResumoPrevidencia",
                           "frmImprimeFichaAuto", "frmAlteraBloqueioProposta", "frmAlteraStatusProposta", "frmPadronizarCoberturasClausulas", "frmTodosItens",
-                          "frmImprimeRecibo", "frmDuplicaIdentica", "frmRamos", "frmDuplica", "frmCapaProposta"}
+                          "frmImprimeRecibo", "frmDuplicaIdentica", "frmBuscarCadastro", "frmRamos", "frmDuplica", "frmCapaProposta"}
             Assert.Contains(item, vistos)
         Next
         Assert.Equal(4, vistos.Where(Function(v) v = "frmCapaProposta").Count())
