@@ -28,6 +28,9 @@ Public Module Janelas
                         End Function
         Try
             vistos.AddRange(Ui.Run(Sub()
+                                       ' A screen another test left closed but not disposed (the harness closes, the user's Sair disposes) starts anew.
+                                       Dim anterior = GetType(SyteLio.My.MyProject.MyForms).GetProperty(tela)
+                                       If anterior IsNot Nothing Then DirectCast(anterior.GetValue(Formularios), Form).Dispose()
                                        stFormulario.janelassimultaneas = True
                                        abrir()
                                        f = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(x) x.GetType().Name = tela AndAlso x.Visible)

@@ -46,8 +46,12 @@ Public Class TabelasTests
                           If TypeOf f Is frmRamos Then
                               Dim ramos = DirectCast(f, frmRamos)
                               f.BeginInvoke(Sub()
-                                                ramos.GridView1.FocusedRowHandle = ramos.tbRamos.Rows.IndexOf(ramos.tbRamos.Select("descricao='" & NomeRamo & "'")(0))
-                                                ramos.navSelecionar.Links(0).PerformClick()
+                                                Try
+                                                    ramos.GridView1.FocusedRowHandle = ramos.tbRamos.Rows.IndexOf(ramos.tbRamos.Select("descricao='" & NomeRamo & "'")(0))
+                                                    ramos.navSelecionar.Links(0).PerformClick()
+                                                Finally
+                                                    If Not ramos.IsDisposed Then ramos.Dispose()
+                                                End Try
                                             End Sub)
                               Return False
                           End If
@@ -101,7 +105,21 @@ Public Class TabelasTests
                 cmd.ExecuteNonQuery()
             End Using
             vistos.AddRange(Abrindo(Sub() abrir_form(Formularios.frmCamposCapaItem, False), "frmCamposCapaItem", incluirAlterar, falhas, mensagens))
-            vistos.AddRange(EscolherRamo("500340"))
+            ' The importers' coverages: the ribbon's branch list there holds the branches of the type of branch code 1
+            ' (a fixed code, which other tests' branches may or may not hold); the form opens on the branch picked.
+            Dim codramo As Integer
+            Using c As New SqlConnection(wc_cnDireta)
+                c.Open()
+                Dim cmd As New SqlCommand("select codigo from ramos where descricao=@pdescricao", c)
+                cmd.Parameters.AddWithValue("pdescricao", NomeRamo)
+                codramo = cmd.ExecuteScalar()
+            End Using
+            vistos.AddRange(Ui.Run(Sub()
+                                       stFormulario.janelassimultaneas = False
+                                       stRamo.codigo = codramo
+                                       stRamo.descricao = NomeRamo
+                                       Formularios.frmImportaRCoberturas.ShowDialog()
+                                   End Sub))
             ' Franchise types change only in region 2 (the ribbon says so elsewhere); the screen itself opens its form.
             vistos.AddRange(Abrindo(Sub() abrir_form(Formularios.frmTipoFranquia, False), "frmTipoFranquia", incluirAlterar, falhas, mensagens))
         Finally

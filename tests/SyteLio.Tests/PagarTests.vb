@@ -1,0 +1,87 @@
+Imports System.Data.SqlClient
+
+''' <summary>The payables and NFS-e areas: each screen, opened as its ribbon command opens it, opens its record forms.</summary>
+Public Class PagarTests
+
+    ''' <summary>A service provider, with the taker and the service a receipt needs, as their screens save them.</summary>
+    Private Shared Sub CadastrarPrestador(ByVal razao As String)
+        Using c As New SqlConnection(wc_cnDireta)
+            c.Open()
+            Dim cmd As New SqlCommand("insert into nfe_prestadores (razao,cod_pessoa,cnpj,cpf,serie,ultimo_recibo,tipologradouro,logradouro,numero,complemento,bairro,cidade,cidade_emissao,estado,cep) values (@prazao,2,'11.222.333/0001-81','','1',0,'RUA','UM','1','','CENTRO','CAMPINAS','CAMPINAS','SP','13000-000'); " &
+                                      "if not exists (select * from nfe_tomadores) insert into nfe_tomadores (razao,cod_pessoa,cnpj,cpf,tipologradouro,logradouro,numero,complemento,bairro,cidade,estado,cep) values ('TOMADOR DA FAIXA',2,'11.444.777/0001-61','','RUA','DOIS','2','','CENTRO','CAMPINAS','SP','13000-000'); " &
+                                      "if not exists (select * from nfe_codigoservico) insert into nfe_codigoservico (descricao) values ('CORRETAGEM DE SEGUROS')", c)
+            cmd.Parameters.AddWithValue("prazao", razao)
+            cmd.ExecuteNonQuery()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Payables_and_NFSe_screens_open_their_forms()
+        AtrasDaLicenca()
+        CriarCadastros()
+        ' These screens need no branch; other tests give each branch type its own.
+        ExcluirRamo()
+        Dim codcc, codfornecedor As Integer
+        Using c As New SqlConnection(wc_cnDireta)
+            c.Open()
+            Dim cmd As New SqlCommand("if not exists (select * from cp_contacorrente where descricao=@pconta) insert into cp_contacorrente (descricao) values (@pconta); " &
+                                      "if not exists (select * from cp_localtitulo where descricao=@plocal) insert into cp_localtitulo (descricao,padrao) values (@plocal,1); " &
+                                      "select codigo from cp_contacorrente where descricao=@pconta", c)
+            cmd.Parameters.AddWithValue("pconta", "CONTA DA FAIXA")
+            cmd.Parameters.AddWithValue("plocal", "LOCAL DA FAIXA")
+            codcc = cmd.ExecuteScalar()
+            codfornecedor = New SqlCommand("select codigo from fornecedor where razao='FORNECEDOR DA FAIXA'", c).ExecuteScalar()
+        End Using
+        ' A launch on the bank account, by the program's own routine.
+        Assert.True(webservicelocal.frmContaCorrente_Lancar(wc_wregcliente, codcc, "LANÇAMENTO DA FAIXA", "D", 10D, 1).Rows(0)("vf"))
+        Dim falhas As New List(Of String)
+        Dim mensagens As New List(Of String)
+        Dim vistos As New List(Of String)
+        Dim incluirAlterar = {"navIncluir", "navAlterar"}
+        For Each t In {Tuple.Create("200240", "frmCP_SubgrupoConta", incluirAlterar),
+                       Tuple.Create("200250", "frmCP_Ccusto", incluirAlterar),
+                       Tuple.Create("200280", "frmCP_LocalTitulo", incluirAlterar),
+                       Tuple.Create("200290", "frmFornecedor", {"navIncluir", "navEditar"}),
+                       Tuple.Create("200400", "frmNFE_Prestadores", incluirAlterar),
+                       Tuple.Create("200410", "frmNFE_Tomadores", incluirAlterar),
+                       Tuple.Create("200450", "frmImpostos", {"navIncluir"})}
+            Dim etiqueta = t.Item1
+            vistos.AddRange(Abrindo(Sub() Comando(etiqueta), t.Item2, t.Item3, falhas, mensagens))
+        Next
+        ' A receipt (RPS) goes straight to its form for the only provider, through the provider choice for two.
+        For Each prestador In {"PRESTADOR DA FAIXA", "OUTRO PRESTADOR DA FAIXA"}
+            CadastrarPrestador(prestador)
+            vistos.AddRange(Abrindo(Sub() Comando("200440"), "frmNFE_RPS", {"navIncluir"}, falhas, mensagens))
+        Next
+        ' The bank-account statement on the account with its launch.
+        vistos.AddRange(Abrindo(Sub() Comando("200220"), "frmContaCorrente", {"navNovo", "navLancamentoADM", "navEditarADM"}, falhas, mensagens,
+                                Sub(f)
+                                    Dim extrato = DirectCast(f, frmContaCorrente)
+                                    extrato.lookConta.EditValue = codcc
+                                    extrato.filtrar_extrato()
+                                    extrato.GridView1.FocusedRowHandle = 0
+                                End Sub))
+        ' A new bill in instalments, single or paid, as the bills screen opens it after the supplier is picked.
+        For Each lancar In {"frmNotasLancar", "frmNotasLancarUnica", "frmNotasLancarPaga"}
+            Dim nome = lancar
+            vistos.AddRange(Ui.Run(Sub()
+                                       stFormulario.janelassimultaneas = False
+                                       stPagarNota.codigofornecedor = codfornecedor
+                                       stPagarNota.codnota = 0
+                                       stPagarNota.confirma = 0
+                                       stPagarNota.exibirsalvar = True
+                                       stPagarNota.nomeform = "frmNotas"
+                                       DirectCast(GetType(SyteLio.My.MyProject.MyForms).GetProperty(nome).GetValue(Formularios), Form).ShowDialog()
+                                   End Sub, Function(f)
+                                                If TypeOf f Is frmMensagem Then mensagens.Add(f.GetType().Name & ": " & wc_mensagem_corpo)
+                                                Return True
+                                            End Function))
+        Next
+        Dim esperados = {"frmCP_SubgrupoManutencao", "frmCP_CcustoManutencao", "frmCP_LocalTituloManutencao", "frmFornecedorManutencao",
+                         "frmEnderecoNFE", "frmNFE_RPSManutencao", "frmNFE_PrestadorSelecionar", "frmImpostosManutencao", "frmContaCorrenteLancar",
+                         "frmContaCorrenteLancarADM", "frmContaCorrenteEditarADM", "frmNotasLancar", "frmNotasLancarUnica", "frmNotasLancarPaga"}
+        Dim faltam = esperados.Where(Function(e) Not vistos.Contains(e)).ToList()
+        Assert.True(falhas.Count = 0 AndAlso faltam.Count = 0, "not opened: " & String.Join(", ", faltam) & vbLf & String.Join(vbLf, falhas) & vbLf & "seen: " & String.Join(", ", vistos) & vbLf & "messages: " & String.Join(" | ", mensagens))
+    End Sub
+
+End Class
