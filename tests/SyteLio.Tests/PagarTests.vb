@@ -61,6 +61,33 @@ Public Class PagarTests
                                     extrato.filtrar_extrato()
                                     extrato.GridView1.FocusedRowHandle = 0
                                 End Sub))
+        ' An open title of a bill, and the open titles screen on it; its filter writes its open dates as Brazilian
+        ' date text ("31/12/2050"): the program runs on a pt-BR machine, a culture that flows from here into its thread.
+        Using c As New SqlConnection(wc_cnDireta)
+            c.Open()
+            Dim cmd As New SqlCommand("insert into cp_nota (automatico,cod_ccusto,cod_fornecedor,cod_grupo,cod_subgrupo,cod_usuario,dtemissao,dtlanca,nota,obs,vlbruto,vldesconto,vlliquido) " &
+                                      "select 'N',(select max(codigo) from cp_ccusto),@pfornecedor,(select max(codigo) from cp_grupo),(select max(codigo) from cp_subgrupo),1,@phoje,@phoje,'NOTA DA FAIXA','',10,0,10; " &
+                                      "insert into cp_titulo (cod_cc,cod_formapagto,cod_local,cod_nota,cod_status,documento,dtvencimento,nparcela,titulo,vldesconto,vljuros,vloriginal,vlpago) " &
+                                      "select @pconta,0,(select max(codigo) from cp_localtitulo),max(codigo),1,'',@phoje,1,'1/1',0,0,10,0 from cp_nota", c)
+            cmd.Parameters.AddWithValue("pfornecedor", codfornecedor)
+            cmd.Parameters.AddWithValue("pconta", codcc)
+            cmd.Parameters.AddWithValue("phoje", Today)
+            cmd.ExecuteNonQuery()
+        End Using
+        Dim cultura = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("pt-BR")
+        Try
+            vistos.AddRange(Abrindo(Sub() Comando("200160"), "frmTitulo_Pagar", {"cmdEditarTitulo", "cmdAlterarLocal", "cmdVerLancamento", "cmdRecibo", "cmdBaixar"}, falhas, mensagens,
+                                    Sub(f)
+                                        Dim titulos = DirectCast(f, frmTitulo_Pagar)
+                                        titulos.radioFornecedor.EditValue = 2
+                                        titulos.radioVence.EditValue = 1
+                                        titulos.SimpleButton5.PerformClick()
+                                        titulos.GridView1.FocusedRowHandle = 0
+                                    End Sub))
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = cultura
+        End Try
         ' A new bill in instalments, single or paid, as the bills screen opens it after the supplier is picked.
         For Each lancar In {"frmNotasLancar", "frmNotasLancarUnica", "frmNotasLancarPaga"}
             Dim nome = lancar
@@ -79,7 +106,8 @@ Public Class PagarTests
         Next
         Dim esperados = {"frmCP_SubgrupoManutencao", "frmCP_CcustoManutencao", "frmCP_LocalTituloManutencao", "frmFornecedorManutencao",
                          "frmEnderecoNFE", "frmNFE_RPSManutencao", "frmNFE_PrestadorSelecionar", "frmImpostosManutencao", "frmContaCorrenteLancar",
-                         "frmContaCorrenteLancarADM", "frmContaCorrenteEditarADM", "frmNotasLancar", "frmNotasLancarUnica", "frmNotasLancarPaga"}
+                         "frmContaCorrenteLancarADM", "frmContaCorrenteEditarADM", "frmTitulo_Editar", "frmCP_LocalTituloSelecionar", "frmCP_ReciboPagamento",
+                         "frmTitulo_Pagar_Unico", "frmNotasLancar", "frmNotasLancarUnica", "frmNotasLancarPaga"}
         Dim faltam = esperados.Where(Function(e) Not vistos.Contains(e)).ToList()
         Assert.True(falhas.Count = 0 AndAlso faltam.Count = 0, "not opened: " & String.Join(", ", faltam) & vbLf & String.Join(vbLf, falhas) & vbLf & "seen: " & String.Join(", ", vistos) & vbLf & "messages: " & String.Join(" | ", mensagens))
     End Sub
