@@ -9,8 +9,18 @@ Public Class FormulariosAvulsosTests
         Dim falhas As New List(Of String)
         Dim mensagens As New List(Of String)
         Dim vistos As New List(Of String)
+        ' The digital folder's update and mass deletion open once the folders are configured (the server's and this machine's).
+        Dim servidor = Path.Combine(Path.GetTempPath(), "sytelio-digital-" & Guid.NewGuid().ToString("N"))
+        Dim local = servidor & "-local"
+        Directory.CreateDirectory(servidor)
+        Directory.CreateDirectory(local)
+        Dim antes = stDigital
+        stDigital.pastadigitalservidor = servidor
+        stDigital.pastadigitallocal = local
+        stDigital.pastadigital = servidor
+        stDigital.local = False
         ' Each as its one caller opens it (the default instance, shown as a dialog), or as nothing does.
-        For Each nome In {"frmProducaoDetalhadaFatura", "frmDataRecibo", "frmPegaData",
+        For Each nome In {"frmDigitalAtualiza", "frmDigitalExclusaoLote", "frmProducaoDetalhadaFatura", "frmDataRecibo", "frmPegaData",
                           "frmPegaDataCompleta", "frmLink", "frmChat", "frmTesteLogo", "frmSenhaAutorun", "frmAdmAutorunLogin"}
             Dim n = nome
             Try
@@ -27,7 +37,8 @@ Public Class FormulariosAvulsosTests
                 falhas.Add(n & ": " & If(ex.InnerException, ex).ToString)
             End Try
         Next
-        Dim esperados = {"frmProducaoDetalhadaFatura", "frmDataRecibo", "frmPegaData", "frmPegaDataCompleta", "frmLink", "frmChat", "frmTesteLogo",
+        stDigital = antes
+        Dim esperados = {"frmDigitalAtualiza", "frmDigitalExclusaoLote", "frmProducaoDetalhadaFatura", "frmDataRecibo", "frmPegaData", "frmPegaDataCompleta", "frmLink", "frmChat", "frmTesteLogo",
                          "frmSenhaAutorun", "frmAdmAutorunLogin"}
         Dim faltam = esperados.Where(Function(e) Not vistos.Contains(e)).ToList()
         Assert.True(falhas.Count = 0 AndAlso faltam.Count = 0, "not opened: " & String.Join(", ", faltam) & vbLf & String.Join(vbLf, falhas) & vbLf & "seen: " & String.Join(", ", vistos) & vbLf & "messages: " & String.Join(" | ", mensagens))
