@@ -8,11 +8,6 @@ Imports DevExpress.XtraNavBar
 ''' </summary>
 Public Module Janelas
 
-    ''' <summary>The ribbon command with this Tag, fired as the main window fires it.</summary>
-    Public Sub Comando(ByVal etiqueta As String)
-        Formularios.frmInicial.ribGeral.Items.First(Function(i) etiqueta.Equals(i.Tag)).PerformClick()
-    End Sub
-
     ''' <summary>
     ''' Runs abrir, which opens the screen tela; clicks botoes on it; returns the forms seen. Exceptions go into
     ''' falhas, the text of the messages shown into mensagens. With manter the screen stays open for the forms

@@ -82,6 +82,17 @@ Public Module Programa
         Return pastaDados
     End Function
 
+    ''' <summary>The main window's ribbon command with this Tag, fired as the main window fires it.</summary>
+    Public Sub Comando(ByVal etiqueta As String)
+        Formularios.frmInicial.ribGeral.Items.First(Function(i) etiqueta.Equals(i.Tag)).PerformClick()
+    End Sub
+
+    ''' <summary>Fires the ribbon command with that Tag; returns the form it left open.</summary>
+    Public Function Comando(Of T As Form)(ByVal etiqueta As String, ByVal aberto As Func(Of T)) As T
+        Comando(etiqueta)
+        Return aberto()
+    End Function
+
     Private vistosNaPartida As List(Of String)
     Private partida As String()
 

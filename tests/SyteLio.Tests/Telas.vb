@@ -111,12 +111,6 @@ Public Module Telas
         Return vistos
     End Function
 
-    ''' <summary>Fires the main window's ribbon command with that Tag, as the user does; returns the form it left open.</summary>
-    Public Function Comando(Of T As Form)(ByVal etiqueta As String, ByVal aberto As Func(Of T)) As T
-        Formularios.frmInicial.ribGeral.Items.First(Function(i) etiqueta.Equals(i.Tag)).PerformClick()
-        Return aberto()
-    End Function
-
     ''' <summary>The digital folder set up once as the user does it (command 600120): a folder of the data folder as the server's.</summary>
     Public Sub PastaDigital()
         Dim pasta As String = Path.Combine(PastaComBanco(), "digital")
