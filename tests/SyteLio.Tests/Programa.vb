@@ -114,6 +114,8 @@ Public Module Programa
         wc_cnWebAutorun = partida(3)
         wc_cnWeb = partida(4)
         cn.ConnectionString = wc_cnDireta
+        ' Forms open as dialogs (the user setting of windows beside the main one is off) until a test turns it on.
+        stFormulario.janelassimultaneas = False
         Dim vistos = vistosNaPartida
         With stUsuario
             .codigo = 1
