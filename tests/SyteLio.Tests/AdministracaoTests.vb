@@ -26,6 +26,7 @@ Public Class AdministracaoTests
     <Fact>
     Public Sub Administration_screens_open_their_forms_and_the_support_gate_stays_shut()
         AtrasDaLicenca()
+        CriarUsuarioEComputador()
         Registros()
         Dim falhas As New List(Of String)
         Dim mensagens As New List(Of String)
@@ -51,7 +52,9 @@ Public Class AdministracaoTests
                                     Dim menu = DirectCast(f, frmCriarMenuPersonalizado)
                                     menu.GridView1.FocusedRowHandle = menu.tbMenu.Rows.IndexOf(menu.tbMenu.Select("descricao='MENU DA ADMINISTRAÇÃO'")(0))
                                 End Sub))
+        ' A new computer: the licence's machine limit (which only the licence server raises) is already taken by this registered one.
         vistos.AddRange(Abrindo(Sub() abrir_form(Formularios.frmComputadores, False), "frmComputadores", {"navIncluir"}, falhas, mensagens))
+        Assert.Contains(mensagens, Function(m) m.Contains("limite máximo de computadores"))
         ' The maintenance area lies behind the support sign-in, which refuses; it is opened directly, as design.md says.
         vistos.AddRange(Abrindo(Sub() abrir_form(Formularios.frmAreaManutencao, False), "frmAreaManutencao", {"SimpleButton10"}, falhas, mensagens))
         ' An unknown computer at login: registering it asks the support sign-in, which refuses.
@@ -64,7 +67,7 @@ Public Class AdministracaoTests
         Assert.False(stAdmAutorun.confirma)
         Dim esperados = {"frmUsuariosNovo", "frmUsuariosSenha", "frmUsuariosSenhaWEB", "frmControleAcessoCopiar", "frmControleAcessoPrincipal",
                          "frmControleAcessoOpcao", "frmCriarMenuPersonalizadoManutencao", "frmCriarMenuPersonalizadoOrdenar",
-                         "frmComputadoresManutencao", "testedata", "frmAdmAutorun"}
+                         "testedata", "frmAdmAutorun"}
         Dim faltam = esperados.Where(Function(e) Not vistos.Contains(e)).ToList()
         Assert.True(falhas.Count = 0 AndAlso faltam.Count = 0, "not opened: " & String.Join(", ", faltam) & vbLf & String.Join(vbLf, falhas) & vbLf & "seen: " & String.Join(", ", vistos) & vbLf & "messages: " & String.Join(" | ", mensagens))
     End Sub

@@ -28,9 +28,8 @@ Public Class MigracaoTests
                                End Function))
         ' The program still answers.
         Assert.Equal({"frmCores"}, Ui.Run(Sub() Comando("600125")))
-        For Each migracao In {"frmMigrarSegFlex", "frmMigrarSegFlexFinanceiro", "frmMigrarSegFlexPagar", "frmMigrarSegFlexFuso", "frmDigitalPagarCorrecao"}
-            Assert.Contains(migracao, vistos)
-        Next
+        ' Each Access migration closes itself before it shows; the time-zone fix reads no Access file and opens.
+        Assert.Contains("frmMigrarSegFlexFuso", vistos)
         Assert.Equal(4, mensagens.Where(Function(m) m.Contains("OleDb")).Count())
     End Sub
 

@@ -20,12 +20,15 @@ Public Class TabelasTests
                  "insert into perfil_respostas (chave_pergunta,resposta) select max(chave),'RESPOSTA DA TABELA' from perfil_perguntas")
     End Sub
 
-    ''' <summary>Removes the branch of people again with what hangs on it: other tests give each branch type its own branch when it has none.</summary>
-    Private Shared Sub ExcluirRamoPessoas()
+    ''' <summary>Removes the branch of people again with what hangs on it (other tests give each branch type its own branch when it has none), and the questionnaire and question (other tests answer the profile).</summary>
+    Private Shared Sub ExcluirRegistros()
         Executar("delete from produtos_item where cod_ramo in (select codigo from ramos where descricao=@pramo)",
                  "delete from grade where cod_ramo in (select codigo from ramos where descricao=@pramo)",
                  "delete from com_calculocabec where cod_ramo in (select codigo from ramos where descricao=@pramo)",
-                 "delete from ramos where descricao=@pramo")
+                 "delete from ramos where descricao=@pramo",
+                 "delete from perfil_respostas where resposta='RESPOSTA DA TABELA'",
+                 "delete from perfil_perguntas where pergunta='PERGUNTA DA TABELA'",
+                 "delete from perfil_qcabec where descricao='QUESTIONÁRIO DA TABELA'")
     End Sub
 
     Private Shared Sub Executar(ByVal ParamArray comandos As String())
@@ -123,7 +126,7 @@ Public Class TabelasTests
             ' Franchise types change only in region 2 (the ribbon says so elsewhere); the screen itself opens its form.
             vistos.AddRange(Abrindo(Sub() abrir_form(Formularios.frmTipoFranquia, False), "frmTipoFranquia", incluirAlterar, falhas, mensagens))
         Finally
-            ExcluirRamoPessoas()
+            ExcluirRegistros()
             ExcluirRamo()
         End Try
         Dim esperados = {"frmCadastroPadraoManutencao", "frmBancosManutencao", "frmFaixaRendaManutencao", "frmSeguradorasManutencao",
