@@ -7,28 +7,30 @@ Public Class TabelasTests
 
     ''' <summary>
     ''' A record in each table whose screen has one to change: a branch of people (product items take only
-    ''' those), its product item, a commission grid and configuration, a questionnaire, a single-choice question
-    ''' with its answer.
+    ''' those), its product item, a commission grid and configuration, and the driver profile questionnaire
+    ''' (as the policy tests register it: a free-text question and a single-choice one with its answers).
     ''' </summary>
     Private Shared Sub Registros()
         Executar("if not exists (select * from ramos where descricao=@pramo) insert into ramos (codigo_tipo,descricao,iofpadrao,isspadrao,renovar) values (4,@pramo,0,0,0)",
                  "insert into produtos_item (cod_ramo,cod_seguradora,descricao) select r.codigo,s.codigo,'ITEM DA TABELA' from ramos r, seguradoras s where r.descricao=@pramo and s.descricao='SEGURADORA DA FAIXA'",
                  "insert into grade (cod_ramo,cod_seguradora,descricao) select r.codigo,s.codigo,'GRADE DA TABELA' from ramos r, seguradoras s where r.descricao=@pramo and s.descricao='SEGURADORA DA FAIXA'",
                  "insert into com_calculocabec (cod_tipo,cod_seguradora,cod_ramo,cod_produto,comissaobase,custoapolice,configurado,ca_primeira,esgotamentodif,pliquidadif,tipodesconto) select 1,s.codigo,r.codigo,0,10,0,0,'N','N','N','N' from ramos r, seguradoras s where r.descricao=@pramo and s.descricao='SEGURADORA DA FAIXA'",
-                 "insert into perfil_qcabec (descricao) values ('QUESTIONÁRIO DA TABELA')",
-                 "insert into perfil_perguntas (chave_status,chave_tipo,pergunta) values (1,3,'PERGUNTA DA TABELA')",
-                 "insert into perfil_respostas (chave_pergunta,resposta) select max(chave),'RESPOSTA DA TABELA' from perfil_perguntas")
+                 "if not exists (select chave from perfil_qcabec) begin " &
+                 "insert into perfil_qcabec (descricao) values ('QUESTIONARIO DOS TESTES'); " &
+                 "insert into perfil_perguntas (chave_tipo,chave_status,pergunta) values (1,1,'PROFISSAO DO CONDUTOR'); " &
+                 "insert into perfil_qitens (chave_pergunta,chave_qcabec,ordem) values (scope_identity(),1,1); " &
+                 "insert into perfil_perguntas (chave_tipo,chave_status,pergunta) values (3,1,'GARAGEM NA RESIDENCIA'); " &
+                 "insert into perfil_qitens (chave_pergunta,chave_qcabec,ordem) values (scope_identity(),1,2); " &
+                 "insert into perfil_respostas (chave_pergunta,resposta) values (2,'SIM'); " &
+                 "insert into perfil_respostas (chave_pergunta,resposta) values (2,'NAO') end")
     End Sub
 
-    ''' <summary>Removes the branch of people again with what hangs on it (other tests give each branch type its own branch when it has none), and the questionnaire and question (other tests answer the profile).</summary>
-    Private Shared Sub ExcluirRegistros()
+    ''' <summary>Removes the branch of people again with what hangs on it: other tests give each branch type its own branch when it has none.</summary>
+    Private Shared Sub ExcluirRamoPessoas()
         Executar("delete from produtos_item where cod_ramo in (select codigo from ramos where descricao=@pramo)",
                  "delete from grade where cod_ramo in (select codigo from ramos where descricao=@pramo)",
                  "delete from com_calculocabec where cod_ramo in (select codigo from ramos where descricao=@pramo)",
-                 "delete from ramos where descricao=@pramo",
-                 "delete from perfil_respostas where resposta='RESPOSTA DA TABELA'",
-                 "delete from perfil_perguntas where pergunta='PERGUNTA DA TABELA'",
-                 "delete from perfil_qcabec where descricao='QUESTIONÁRIO DA TABELA'")
+                 "delete from ramos where descricao=@pramo")
     End Sub
 
     Private Shared Sub Executar(ByVal ParamArray comandos As String())
@@ -85,13 +87,18 @@ Public Class TabelasTests
                            Tuple.Create("500350", "frmImportaRFormas", New String() {}),
                            Tuple.Create("500360", "frmImportaRSeguradoras", New String() {}),
                            Tuple.Create("500370", "frmQuestionarioPerfil", {"navIncluir", "navAlterar", "navPerguntas"}),
-                           Tuple.Create("500380", "frmPerfilPerguntasRespostas", {"navIncluir", "navAlterar", "navIncluirReposta", "navAlterarReposta"}),
                            Tuple.Create("500390", "frmConfiguraComissao", {"navIncluir", "navAlterar", "navParcelas"}),
                            Tuple.Create("500395", "frmGrade", {"navIncluir", "navAlterar", "navParcelas"}),
                            Tuple.Create("500420", "frmDigitalTipoDocumento", incluirAlterar)}
                 Dim etiqueta = t.Item1
                 vistos.AddRange(Abrindo(Sub() Comando(etiqueta), t.Item2, t.Item3, falhas, mensagens))
             Next
+            ' The questions and answers, on the single-choice question (free text has no answers to choose).
+            vistos.AddRange(Abrindo(Sub() Comando("500380"), "frmPerfilPerguntasRespostas", {"navIncluir", "navAlterar", "navIncluirReposta", "navAlterarReposta"}, falhas, mensagens,
+                                    Sub(f)
+                                        Dim perguntas = DirectCast(f, frmPerfilPerguntasRespostas)
+                                        perguntas.GridView1.FocusedRowHandle = perguntas.ds.Tables("perguntas").Rows.IndexOf(perguntas.ds.Tables("perguntas").Select("chave_tipo=3")(0))
+                                    End Sub))
             ' The insurers' list and the screens behind a branch pick are modal in the ribbon; here they open
             ' beside the main window, on the branch the pick left.
             vistos.AddRange(Abrindo(Sub() abrir_form(Formularios.frmSeguradoras, False), "frmSeguradoras", {"navIncluir", "navAlterar", "navConsultar"}, falhas, mensagens))
@@ -126,7 +133,7 @@ Public Class TabelasTests
             ' Franchise types change only in region 2 (the ribbon says so elsewhere); the screen itself opens its form.
             vistos.AddRange(Abrindo(Sub() abrir_form(Formularios.frmTipoFranquia, False), "frmTipoFranquia", incluirAlterar, falhas, mensagens))
         Finally
-            ExcluirRegistros()
+            ExcluirRamoPessoas()
             ExcluirRamo()
         End Try
         Dim esperados = {"frmCadastroPadraoManutencao", "frmBancosManutencao", "frmFaixaRendaManutencao", "frmSeguradorasManutencao",
