@@ -21,23 +21,15 @@ Public Class ComissoesTests
         Dim falhas As New List(Of String)
         Dim mensagens As New List(Of String)
         Dim vistos As New List(Of String)
-        ' The write-off's filter writes its open dates as Brazilian date text ("31/12/2050"): the program runs
-        ' on a pt-BR machine. The culture flows from here into the program's thread with each call.
-        Dim cultura = Threading.Thread.CurrentThread.CurrentCulture
-        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("pt-BR")
-        Try
-            ' Write-off: all insurers, this month, the commission marked.
-            vistos.AddRange(Abrindo(Sub() Comando("200100"), "frmBaixaComisao", {"cmdAlterarData", "cmdCancelar", "cmdBaixarMarcados", "cmdBaixar"}, falhas, mensagens,
-                                    Sub(f)
-                                        Dim baixa = DirectCast(f, frmBaixaComisao)
-                                        baixa.radioSeguradora.EditValue = 2
-                                        baixa.SimpleButton5.PerformClick()
-                                        baixa.tbComissoes.Rows(0)("chkbaixa") = True
-                                        baixa.GridView1.FocusedRowHandle = 0
-                                    End Sub))
-        Finally
-            Threading.Thread.CurrentThread.CurrentCulture = cultura
-        End Try
+        ' Write-off: all insurers, this month, the commission marked.
+        vistos.AddRange(Abrindo(Sub() Comando("200100"), "frmBaixaComisao", {"cmdAlterarData", "cmdCancelar", "cmdBaixarMarcados", "cmdBaixar"}, falhas, mensagens,
+                                Sub(f)
+                                    Dim baixa = DirectCast(f, frmBaixaComisao)
+                                    baixa.radioSeguradora.EditValue = 2
+                                    baixa.SimpleButton5.PerformClick()
+                                    baixa.tbComissoes.Rows(0)("chkbaixa") = True
+                                    baixa.GridView1.FocusedRowHandle = 0
+                                End Sub))
         ' The producer's statement and payments, filtered on the broker.
         vistos.AddRange(Abrindo(Sub() Comando("200120"), "frmContaCorrenteProdutor", {"cmdNovo", "cmdEditarADM", "cmdRecibo"}, falhas, mensagens,
                                 Sub(f)

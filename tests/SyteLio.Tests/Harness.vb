@@ -61,6 +61,9 @@ Public Module Ui
     ''' <summary>Runs body on the program's thread; answer acts on each modal form (True: then close it).</summary>
     Public Function Run(ByVal body As Action, Optional ByVal answer As Func(Of Form, Boolean) = Nothing, Optional ByVal seconds As Integer = 120) As List(Of String)
         Iniciar()
+        ' The program runs on a Brazilian (pt-BR) machine: its screens write dates as "31/12/2050" text. The test's
+        ' culture flows into the program's thread with each call.
+        Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("pt-BR")
         Dim fim As New ManualResetEvent(False)
         Dim lista As New List(Of String)
         alvo.Invoke(Sub()

@@ -61,8 +61,7 @@ Public Class PagarTests
                                     extrato.filtrar_extrato()
                                     extrato.GridView1.FocusedRowHandle = 0
                                 End Sub))
-        ' An open title of a bill, and the open titles screen on it; its filter writes its open dates as Brazilian
-        ' date text ("31/12/2050"): the program runs on a pt-BR machine, a culture that flows from here into its thread.
+        ' An open title of a bill, and the open titles screen on it.
         Using c As New SqlConnection(wc_cnDireta)
             c.Open()
             Dim cmd As New SqlCommand("insert into cp_nota (automatico,cod_ccusto,cod_fornecedor,cod_grupo,cod_subgrupo,cod_usuario,dtemissao,dtlanca,nota,obs,vlbruto,vldesconto,vlliquido) " &
@@ -74,20 +73,14 @@ Public Class PagarTests
             cmd.Parameters.AddWithValue("phoje", Today)
             cmd.ExecuteNonQuery()
         End Using
-        Dim cultura = Threading.Thread.CurrentThread.CurrentCulture
-        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("pt-BR")
-        Try
-            vistos.AddRange(Abrindo(Sub() Comando("200160"), "frmTitulo_Pagar", {"cmdEditarTitulo", "cmdAlterarLocal", "cmdVerLancamento", "cmdRecibo", "cmdBaixar"}, falhas, mensagens,
-                                    Sub(f)
-                                        Dim titulos = DirectCast(f, frmTitulo_Pagar)
-                                        titulos.radioFornecedor.EditValue = 2
-                                        titulos.radioVence.EditValue = 1
-                                        titulos.SimpleButton5.PerformClick()
-                                        titulos.GridView1.FocusedRowHandle = 0
-                                    End Sub))
-        Finally
-            Threading.Thread.CurrentThread.CurrentCulture = cultura
-        End Try
+        vistos.AddRange(Abrindo(Sub() Comando("200160"), "frmTitulo_Pagar", {"cmdEditarTitulo", "cmdAlterarLocal", "cmdVerLancamento", "cmdRecibo", "cmdBaixar"}, falhas, mensagens,
+                                Sub(f)
+                                    Dim titulos = DirectCast(f, frmTitulo_Pagar)
+                                    titulos.radioFornecedor.EditValue = 2
+                                    titulos.radioVence.EditValue = 1
+                                    titulos.SimpleButton5.PerformClick()
+                                    titulos.GridView1.FocusedRowHandle = 0
+                                End Sub))
         ' A new bill in instalments, single or paid, as the bills screen opens it after the supplier is picked.
         For Each lancar In {"frmNotasLancar", "frmNotasLancarUnica", "frmNotasLancarPaga"}
             Dim nome = lancar
