@@ -123,6 +123,6 @@ Partial Class frmTitulo_Pagos
     Friend WithEvents tilPrincipal As DevExpress.XtraBars.Ribbon.RibbonPageGroup
     Friend WithEvents ribG3 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
 
-    Public tbTitulo As System.Data.DataTable
+    Public tbTitulo As New System.Data.DataTable
 
 End Class

@@ -7,7 +7,7 @@ Partial Public Class frmTitulo_Pagos
     ''' Starts with the date filter on for the current month and the supplier filter off. The
     ''' controls are enabled to match the radio values set here.
     ''' </summary>
-    Private Sub frmTitulo_Pagos_Load(sender As Object, e As EventArgs)
+    Private Sub frmTitulo_Pagos_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         carregar_layout_grid(GridView1, Me.Name)
         tbTitulo.Rows.Clear()
 

@@ -77,7 +77,7 @@ Public Class FinanceiroTests
         ' The clients' instalments of the main window (command 400125), and a policy's finance from there.
         acoes("frmFinanceiroSeguro") = Sub(f) SegurosTests.Acionar(f, "cmdSair1")
         vistos.AddRange(SegurosTests.Rodar(Sub()
-                                               SegurosTests.Comando("400125")
+                                               Comando("400125")
                                                Dim parcelas = Formularios.frmParcelasCliente
                                                SegurosTests.Acionar(parcelas, "SimpleButton1")
                                                parcelas.GridView1.FocusedRowHandle = 0

@@ -305,11 +305,6 @@ Public Class SegurosTests
         Next
     End Sub
 
-    ''' <summary>Runs the main window's command of this tag, as its ribbon does.</summary>
-    Friend Shared Sub Comando(ByVal etiqueta As String)
-        Formularios.frmInicial.ribGeral.Items.First(Function(i) etiqueta.Equals(i.Tag)).PerformClick()
-    End Sub
-
     ''' <summary>The general proposals query of the main window, searched for this month's policies, with the first policy focused.</summary>
     Friend Shared Function ConsultarPropostas() As frmPropostasGeral
         SelecionarCliente()

@@ -94,18 +94,14 @@ Public Class SinistrosTests
                                                SegurosTests.Acionar(consulta, "cmdSinistros")
                                                consulta.Dispose()
                                            End Sub, acoes, falhas))
-        ' The claims follow-up of the main window (command 100280), all dates, on its first claim. Its search writes
-        ' the all-dates bounds as day/month text (CDate("31/12/2060")), read as a Brazilian computer reads dates.
+        ' The claims follow-up of the main window (command 100280), all dates, on its first claim.
         vistos.AddRange(SegurosTests.Rodar(Sub()
-                                               Dim cultura = Threading.Thread.CurrentThread.CurrentCulture
-                                               Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("pt-BR")
-                                               SegurosTests.Comando("100280")
+                                               Comando("100280")
                                                Dim acompanhamento = Formularios.frmSinistroAcompanhamento
                                                SegurosTests.Acionar(acompanhamento, "SimpleButton5")
                                                acompanhamento.GridView1.FocusedRowHandle = 0
                                                SegurosTests.Acionar(acompanhamento, "cmdAlterar", "cmdProposta", "cmdExcluirTerceiro", "cmdHistoricoSegurado", "cmdHistoricoTerceiro", "cmdImpAviso")
                                                acompanhamento.Dispose()
-                                               Threading.Thread.CurrentThread.CurrentCulture = cultura
                                            End Sub, acoes, falhas))
         Dim previas = SegurosTests.Previas()
         Assert.True(falhas.Count = 0, String.Join(vbLf, falhas) & vbLf & String.Join(", ", vistos))
