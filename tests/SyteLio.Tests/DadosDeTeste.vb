@@ -10,6 +10,16 @@ Public Module DadosDeTeste
     Public Const NomeCliente As String = "CLIENTE DA FAIXA"
     Public Const NomeRamo As String = "AUTOMÓVEL DA FAIXA"
 
+    ''' <summary>The auto items' driver profile, registered once: a questionnaire with a free-text question and a single-choice one with its answers.</summary>
+    Public Const QuestionarioPerfil As String = "if not exists (select chave from perfil_qcabec) begin " &
+                                                "insert into perfil_qcabec (descricao) values ('QUESTIONARIO DOS TESTES'); " &
+                                                "insert into perfil_perguntas (chave_tipo,chave_status,pergunta) values (1,1,'PROFISSAO DO CONDUTOR'); " &
+                                                "insert into perfil_qitens (chave_pergunta,chave_qcabec,ordem) values (scope_identity(),1,1); " &
+                                                "insert into perfil_perguntas (chave_tipo,chave_status,pergunta) values (3,1,'GARAGEM NA RESIDENCIA'); " &
+                                                "insert into perfil_qitens (chave_pergunta,chave_qcabec,ordem) values (scope_identity(),1,2); " &
+                                                "insert into perfil_respostas (chave_pergunta,resposta) values (2,'SIM'); " &
+                                                "insert into perfil_respostas (chave_pergunta,resposta) values (2,'NAO') end"
+
     ''' <summary>Writes each record once per database.</summary>
     Public Sub CriarCadastros()
         Using c As New SqlConnection(wc_cnDireta)

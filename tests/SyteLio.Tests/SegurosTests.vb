@@ -52,14 +52,7 @@ Public Class SegurosTests
                                  "insert into grade_comissao (cod_grade,comissao,nparcela) select codigo,10,1 from grade g where descricao='GRADE DOS TESTES' and not exists (select cod_grade from grade_comissao c where c.cod_grade=g.codigo)", c)
             cmd.ExecuteNonQuery()
             ' The auto items' driver profile: a questionnaire with a free-text question and a single-choice one.
-            cmd = New SqlCommand("if not exists (select chave from perfil_qcabec) begin " &
-                                 "insert into perfil_qcabec (descricao) values ('QUESTIONARIO DOS TESTES'); " &
-                                 "insert into perfil_perguntas (chave_tipo,chave_status,pergunta) values (1,1,'PROFISSAO DO CONDUTOR'); " &
-                                 "insert into perfil_qitens (chave_pergunta,chave_qcabec,ordem) values (scope_identity(),1,1); " &
-                                 "insert into perfil_perguntas (chave_tipo,chave_status,pergunta) values (3,1,'GARAGEM NA RESIDENCIA'); " &
-                                 "insert into perfil_qitens (chave_pergunta,chave_qcabec,ordem) values (scope_identity(),1,2); " &
-                                 "insert into perfil_respostas (chave_pergunta,resposta) values (2,'SIM'); " &
-                                 "insert into perfil_respostas (chave_pergunta,resposta) values (2,'NAO') end", c)
+            cmd = New SqlCommand(QuestionarioPerfil, c)
             cmd.ExecuteNonQuery()
         End Using
     End Sub

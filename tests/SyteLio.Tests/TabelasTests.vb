@@ -8,21 +8,14 @@ Public Class TabelasTests
     ''' <summary>
     ''' A record in each table whose screen has one to change: a branch of people (product items take only
     ''' those), its product item, a commission grid and configuration, and the driver profile questionnaire
-    ''' (as the policy tests register it: a free-text question and a single-choice one with its answers).
+    ''' (DadosDeTeste.QuestionarioPerfil).
     ''' </summary>
     Private Shared Sub Registros()
         Executar("if not exists (select * from ramos where descricao=@pramo) insert into ramos (codigo_tipo,descricao,iofpadrao,isspadrao,renovar) values (4,@pramo,0,0,0)",
                  "insert into produtos_item (cod_ramo,cod_seguradora,descricao) select r.codigo,s.codigo,'ITEM DA TABELA' from ramos r, seguradoras s where r.descricao=@pramo and s.descricao='SEGURADORA DA FAIXA'",
                  "insert into grade (cod_ramo,cod_seguradora,descricao) select r.codigo,s.codigo,'GRADE DA TABELA' from ramos r, seguradoras s where r.descricao=@pramo and s.descricao='SEGURADORA DA FAIXA'",
                  "insert into com_calculocabec (cod_tipo,cod_seguradora,cod_ramo,cod_produto,comissaobase,custoapolice,configurado,ca_primeira,esgotamentodif,pliquidadif,tipodesconto) select 1,s.codigo,r.codigo,0,10,0,0,'N','N','N','N' from ramos r, seguradoras s where r.descricao=@pramo and s.descricao='SEGURADORA DA FAIXA'",
-                 "if not exists (select chave from perfil_qcabec) begin " &
-                 "insert into perfil_qcabec (descricao) values ('QUESTIONARIO DOS TESTES'); " &
-                 "insert into perfil_perguntas (chave_tipo,chave_status,pergunta) values (1,1,'PROFISSAO DO CONDUTOR'); " &
-                 "insert into perfil_qitens (chave_pergunta,chave_qcabec,ordem) values (scope_identity(),1,1); " &
-                 "insert into perfil_perguntas (chave_tipo,chave_status,pergunta) values (3,1,'GARAGEM NA RESIDENCIA'); " &
-                 "insert into perfil_qitens (chave_pergunta,chave_qcabec,ordem) values (scope_identity(),1,2); " &
-                 "insert into perfil_respostas (chave_pergunta,resposta) values (2,'SIM'); " &
-                 "insert into perfil_respostas (chave_pergunta,resposta) values (2,'NAO') end")
+                 QuestionarioPerfil)
     End Sub
 
     ''' <summary>Removes the branch of people again with what hangs on it: other tests give each branch type its own branch when it has none.</summary>
