@@ -102,6 +102,15 @@ Public Module Programa
         FuncoesSqlite.Registrar()
         Servidor.AbrirArquivo("master").Dispose()
 
+        ' Started by the tests (SYTELIO_PAI, the test process's id): it ends when that process has ended.
+        Dim pai As String = Environment.GetEnvironmentVariable("SYTELIO_PAI")
+        If pai IsNot Nothing Then
+            Dim vigia As New Thread(Sub()
+                                        Do While Directory.Exists("/proc/" & pai) : Thread.Sleep(1000) : Loop
+                                        Environment.Exit(0)
+                                    End Sub) With {.IsBackground = True}
+            vigia.Start()
+        End If
         Dim ouvinte As New TcpListener(endereco, porta)
         ouvinte.Start()
         Console.WriteLine("SQL Server stand-in listening on " & endereco.ToString() & ":" & porta & ", data in " & Servidor.Pasta)

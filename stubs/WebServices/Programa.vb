@@ -42,6 +42,15 @@ Module Programa
         Console.WriteLine("WebServices: pronto")
         Console.Out.Flush()
 
+        ' Started by the tests (SYTELIO_PAI, the test process's id): it ends when that process has ended.
+        Dim pai As String = Environment.GetEnvironmentVariable("SYTELIO_PAI")
+        If pai IsNot Nothing Then
+            Dim vigia As New Threading.Thread(Sub()
+                                        Do While Directory.Exists("/proc/" & pai) : Threading.Thread.Sleep(1000) : Loop
+                                        Environment.Exit(0)
+                                    End Sub) With {.IsBackground = True}
+            vigia.Start()
+        End If
         Threading.Thread.Sleep(Threading.Timeout.Infinite)
         Return 0
     End Function

@@ -40,10 +40,10 @@ Public Module Programa
     ''' <summary>Starts a stand-in beside the tests under mono and waits until it answers on its port.</summary>
     Private Function Iniciar(ByVal exe As String, ByVal argumentos As String, ByVal porta As Integer) As Process
         Dim caminho As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, exe)
-        Dim processo = Process.Start(New ProcessStartInfo("mono", """" & caminho & """ " & argumentos) With {.UseShellExecute = False})
-        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub()
-                                                            If Not processo.HasExited Then processo.Kill()
-                                                        End Sub
+        Dim inicio As New ProcessStartInfo("mono", """" & caminho & """ " & argumentos) With {.UseShellExecute = False}
+        ' The stand-in ends when this test process has ended (the test host may end without running exit handlers).
+        inicio.EnvironmentVariables("SYTELIO_PAI") = Process.GetCurrentProcess().Id.ToString
+        Dim processo = Process.Start(inicio)
         For i As Integer = 1 To 150
             Try
                 Using c As New TcpClient("127.0.0.1", porta)
