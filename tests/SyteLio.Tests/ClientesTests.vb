@@ -143,4 +143,52 @@ Public Class ClientesTests
         Assert.False(stChamado.confirma)
     End Sub
 
+    <Fact>
+    Public Sub Client_commands_of_the_main_window_open_their_forms_for_the_selected_client()
+        AtrasDaLicenca()
+        CriarCadastros()
+        Dim codcli = ClienteCompleto()
+        SelecionarCliente(codcli)
+        ' An extra field of every client, as the extra fields table (500190) saves it, and the client named as another's spouse (a link).
+        Using c As New SqlConnection(wc_cnDireta)
+            c.Open()
+            Dim cmd As New SqlCommand("insert into clientes_relacao (codcli,codclirelacao,codtiporelacao) values (@pcodcli,@pcodclirelacao,1)", c)
+            cmd.Parameters.AddWithValue("pcodcli", ClienteCompleto())
+            cmd.Parameters.AddWithValue("pcodclirelacao", codcli)
+            cmd.ExecuteNonQuery()
+            cmd = New SqlCommand("if not exists (select * from a_camposcliente where descricao=@pdescricao) insert into a_camposcliente (descricao,codtipo,codpessoa,ordem) values (@pdescricao,1,0,1)", c)
+            cmd.Parameters.AddWithValue("pdescricao", "COMO CONHECEU A CORRETORA")
+            cmd.ExecuteNonQuery()
+        End Using
+        stFormulario.janelassimultaneas = False
+        Dim falhas As New List(Of String)
+        Dim vistos As New List(Of String)
+        ' Score, envelope address, extra fields, record print (all policies), links, registration date, blank envelope.
+        Dentro("frmImpressaoFichaOpcoes") = {Sub(f As frmImpressaoFichaOpcoes) f.SimpleButton2.PerformClick()}
+        For Each etiqueta In {"100140", "100180", "100200", "100235", "100237", "100238", "300190"}
+            vistos.AddRange(Dialogo(falhas, Sub() Comando(Of Form)(etiqueta, Function() Nothing)))
+            If etiqueta = "100235" Then Dentro.Clear()
+        Next
+        ' The main window's detailed search, WhatsApp phone, the client list's double click and the version label.
+        vistos.AddRange(Dialogo(falhas, Sub() Clicado(Formularios.frmInicial.SimpleButton35)))
+        vistos.AddRange(Dialogo(falhas, Sub() Clicado(Formularios.frmInicial.SimpleButton4)))
+        vistos.AddRange(Dialogo(falhas, Sub() Clicado(Formularios.frmInicial.GridControl1, "OnDoubleClick")))
+        vistos.AddRange(Dialogo(falhas, Sub() Clicado(Formularios.frmInicial.lblVersao)))
+        ' The tables of extra fields and statuses of clients.
+        vistos.AddRange(Passos(falhas, Function() Comando(Of frmCamposCliente)("500190", Function() Formularios.frmCamposCliente),
+                               Sub(f) Clique(f.navIncluir)))
+        vistos.AddRange(Passos(falhas, Function() Comando(Of frmStatusCliente)("500192", Function() Formularios.frmStatusCliente),
+                               Sub(f) Clique(f.navIncluir)))
+        ' The client types the search took stay with the main window: put back as the start left them, for the tests after.
+        Ui.Run(Sub()
+                   For i As Integer = 1 To 7
+                       GetType(frmInicial).GetField("wn_codtipo" & i, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(Formularios.frmInicial, 0)
+                   Next
+               End Sub)
+        Assert.True(falhas.Count = 0, String.Join(vbLf, falhas) & vbLf & String.Join(vbLf, Mensagens))
+        Assert.Equal({"frmScore", "frmSelecionarEndereco", "frmCamposExtras", "frmImpressaoFichaOpcoes", "frmVerificarVinculosCliente", "frmAlteraDataCadastroCliente",
+                      "frmEnvelopeSelecao", "frmBuscaDetalhadaCliente", "frmPedirTelefone", "frmClientesResumo", "frmInfoConexao",
+                      "frmCamposClienteManutencao", "frmStatusClienteManutencao"}, vistos)
+    End Sub
+
 End Class

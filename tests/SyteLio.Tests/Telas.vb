@@ -135,8 +135,8 @@ Public Module Telas
     End Sub
 
     ''' <summary>A click on a button of the main window, which the tests never show (PerformClick needs a shown button).</summary>
-    Public Sub Clicado(ByVal botao As Control)
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(botao, {EventArgs.Empty})
+    Public Sub Clicado(ByVal botao As Control, Optional ByVal evento As String = "OnClick")
+        GetType(Control).GetMethod(evento, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(botao, {EventArgs.Empty})
     End Sub
 
     ''' <summary>A click on the first button of a group's caption bar.</summary>
