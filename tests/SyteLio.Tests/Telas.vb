@@ -117,7 +117,7 @@ Public Module Telas
         Return aberto()
     End Function
 
-    ''' <summary>The digital folder set up once as the user does it (command 600120): a folder of the data folder as the server's.</summary>
+    ''' <summary>The digital folder set up once as the user does it (command 600120): a folder of the data folder as the server's and the local one (one machine).</summary>
     Public Sub PastaDigital()
         Dim pasta As String = Path.Combine(PastaComBanco(), "digital")
         If Directory.Exists(pasta) Then Return
@@ -127,6 +127,7 @@ Public Module Telas
                    If TypeOf f Is frmDigitalPastas Then
                        Dim pastas = DirectCast(f, frmDigitalPastas)
                        pastas.txtServidor.Text = pasta
+                       pastas.txtLocal.Text = pasta
                        Clicar(pastas.cmdConfirma)
                        Return False
                    End If
