@@ -11,15 +11,16 @@ Public Module Janelas
     ''' <summary>
     ''' Runs abrir, which opens the screen tela; clicks botoes on it; returns the forms seen. Exceptions go into
     ''' falhas, the text of the messages shown into mensagens. With manter the screen stays open for the forms
-    ''' that read it; the caller closes it.
+    ''' that read it; the caller closes it. agir acts on a form first, as the user does (False: it stays open).
     ''' </summary>
     Public Function Abrindo(ByVal abrir As Action, ByVal tela As String, ByVal botoes As String(), ByVal falhas As List(Of String),
-                            ByVal mensagens As List(Of String), Optional ByVal selecionar As Action(Of Form) = Nothing, Optional ByVal manter As Boolean = False) As List(Of String)
+                            ByVal mensagens As List(Of String), Optional ByVal selecionar As Action(Of Form) = Nothing, Optional ByVal manter As Boolean = False,
+                            Optional ByVal agir As Func(Of Form, Boolean) = Nothing) As List(Of String)
         Dim vistos As New List(Of String)
         Dim f As Form = Nothing
         Dim responder = Function(x As Form)
                             If TypeOf x Is frmMensagem OrElse TypeOf x Is frmConfirma Then mensagens.Add(x.GetType().Name & ": " & wc_mensagem_corpo)
-                            Return True
+                            Return agir Is Nothing OrElse agir(x)
                         End Function
         Try
             vistos.AddRange(Ui.Run(Sub()

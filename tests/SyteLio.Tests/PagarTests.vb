@@ -71,7 +71,9 @@ Public Class PagarTests
             cmd.Parameters.AddWithValue("pfornecedor", codfornecedor)
             cmd.Parameters.AddWithValue("pconta", codcc)
             cmd.Parameters.AddWithValue("phoje", Today)
-            cmd.ExecuteNonQuery()
+            For i = 1 To 3
+                cmd.ExecuteNonQuery()
+            Next
         End Using
         vistos.AddRange(Abrindo(Sub() Comando("200160"), "frmTitulo_Pagar", {"cmdEditarTitulo", "cmdAlterarLocal", "cmdVerLancamento", "cmdRecibo", "cmdBaixar"}, falhas, mensagens,
                                 Sub(f)
@@ -80,6 +82,39 @@ Public Class PagarTests
                                     titulos.radioVence.EditValue = 1
                                     titulos.SimpleButton5.PerformClick()
                                     titulos.GridView1.FocusedRowHandle = 0
+                                End Sub))
+        ' Several titles marked and paid at once, from the account with cash; then the paid titles screen on this month.
+        vistos.AddRange(Abrindo(Sub() Comando("200160"), "frmTitulo_Pagar", {"cmdBaixar"}, falhas, mensagens,
+                                Sub(f)
+                                    Dim titulos = DirectCast(f, frmTitulo_Pagar)
+                                    titulos.radioFornecedor.EditValue = 2
+                                    titulos.radioVence.EditValue = 1
+                                    titulos.SimpleButton5.PerformClick()
+                                    titulos.GridView1.SelectAll()
+                                End Sub, agir:=Function(x)
+                                                   If TypeOf x Is frmTitulo_Pagar_Multiplo Then
+                                                       Dim baixa = DirectCast(x, frmTitulo_Pagar_Multiplo)
+                                                       baixa.LookUpEdit3.EditValue = codcc
+                                                       baixa.LookUpEdit4.EditValue = 1
+                                                       Clicar(baixa.cmdConfirma)
+                                                   ElseIf TypeOf x Is frmConfirma Then
+                                                       Clicar(DirectCast(x, frmConfirma).SimpleButton2)
+                                                   End If
+                                                   Return Not (TypeOf x Is frmTitulo_Pagar_Multiplo OrElse TypeOf x Is frmConfirma)
+                                               End Function))
+        vistos.AddRange(Abrindo(Sub() Comando("200170"), "frmTitulo_Pagos", {"cmdRecibo", "cmdChamado", "cmdBaixar"}, falhas, mensagens,
+                                Sub(f)
+                                    Dim pagos = DirectCast(f, frmTitulo_Pagos)
+                                    pagos.SimpleButton5.PerformClick()
+                                    pagos.GridView1.FocusedRowHandle = 0
+                                End Sub))
+        ' A payment on the account statement shows its paid title.
+        vistos.AddRange(Abrindo(Sub() Comando("200220"), "frmContaCorrente", {"navVerLancamento"}, falhas, mensagens,
+                                Sub(f)
+                                    Dim extrato = DirectCast(f, frmContaCorrente)
+                                    extrato.lookConta.EditValue = codcc
+                                    extrato.filtrar_extrato()
+                                    extrato.GridView1.FocusedRowHandle = Enumerable.Range(0, extrato.GridView1.RowCount).First(Function(h) Not IsDBNull(extrato.GridView1.GetRowCellValue(h, "cod_titulo")))
                                 End Sub))
         ' A new bill in instalments, single or paid, as the bills screen opens it after the supplier is picked.
         For Each lancar In {"frmNotasLancar", "frmNotasLancarUnica", "frmNotasLancarPaga"}
@@ -100,7 +135,7 @@ Public Class PagarTests
         Dim esperados = {"frmCP_SubgrupoManutencao", "frmCP_CcustoManutencao", "frmCP_LocalTituloManutencao", "frmFornecedorManutencao",
                          "frmEnderecoNFE", "frmNFE_RPSManutencao", "frmNFE_PrestadorSelecionar", "frmImpostosManutencao", "frmContaCorrenteLancar",
                          "frmContaCorrenteLancarADM", "frmContaCorrenteEditarADM", "frmTitulo_Editar", "frmCP_LocalTituloSelecionar", "frmCP_ReciboPagamento",
-                         "frmTitulo_Pagar_Unico", "frmNotasLancar", "frmNotasLancarUnica", "frmNotasLancarPaga"}
+                         "frmTitulo_Pagar_Unico", "frmTitulo_Pagar_Multiplo", "frmChamadosIncluir", "frmConsultaTituloPago", "frmNotasLancar", "frmNotasLancarUnica", "frmNotasLancarPaga"}
         Dim faltam = esperados.Where(Function(e) Not vistos.Contains(e)).ToList()
         Assert.True(falhas.Count = 0 AndAlso faltam.Count = 0, "not opened: " & String.Join(", ", faltam) & vbLf & String.Join(vbLf, falhas) & vbLf & "seen: " & String.Join(", ", vistos) & vbLf & "messages: " & String.Join(" | ", mensagens))
     End Sub
