@@ -36,6 +36,9 @@ Public Class ComunicacaoTests
                                    End Sub,
                                    Sub(f) Clique(f.navEnviar),
                                    Sub(f) Clique(f.navImprimir)))
+            ' The history before three months ago purged.
+            Dentro("frmMailLimpa") = {Sub(f As frmMailLimpa) f.cmdConfirma.PerformClick()}
+            Dentro("frmConfirma") = {Sub(f As frmConfirma) f.SimpleButton2.PerformClick()}
             vistos.AddRange(Dialogo(falhas, Sub() Comando("300110")))
         Finally
             ' The branch goes again: other tests give each branch type a branch of their own when it has none.
@@ -43,7 +46,7 @@ Public Class ComunicacaoTests
         End Try
         Assert.True(falhas.Count = 0, String.Join(vbLf, falhas) & vbLf & String.Join(vbLf, Mensagens))
         Assert.Equal({"frmMailTextoManutencao", "frmMailTextoManutencao", "frmMailRemetenteTexto", "frmConfirma", "frmMensagem", "frmListaEmail", "PrintPreviewWindow",
-                      "frmMailMarcar", "frmMailDetalhes", "frmMailOpcoes", "PrintPreviewWindow", "frmMailLimpa"}, vistos)
+                      "frmMailMarcar", "frmMailDetalhes", "frmMailOpcoes", "PrintPreviewWindow", "frmMailLimpa", "frmConfirma"}, vistos)
     End Sub
 
     <Fact>
