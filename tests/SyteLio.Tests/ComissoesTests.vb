@@ -30,6 +30,26 @@ Public Class ComissoesTests
                                     baixa.tbComissoes.Rows(0)("chkbaixa") = True
                                     baixa.GridView1.FocusedRowHandle = 0
                                 End Sub))
+        ' An invoice commission of a policy (launch type 3), adjusted before its write-off when the user's settings ask for it.
+        Using c As New SqlConnection(wc_cnDireta)
+            c.Open()
+            Dim cmd As New SqlCommand("insert into com_cabec (cod_tipolanca,cod_proposta,premioliquido,parcelacalculo,comissaotrab,impostoretido,valorcomissao,qtd_comissao,qtd_parcelas,obs,dtproducao,lancamentoconfirmado) values (3,0,1000,1000,10,0,100,1,1,'FATURA DA FAIXA',@phoje,1); " &
+                                      "insert into com_parcelas (automatica,cod_cabec,cod_proposta,cod_status,dtprevista,faturaseguradora,nparcela,vlprevisto,vlrecebe) select 0,max(codigo),0,1,@phoje,'',1,100,0 from com_cabec; " &
+                                      "insert into com_rateio (cod_cabec,cod_parcela,cod_produtor,cod_proposta,rateio,vlprevisto,vlrecebido) select (select max(codigo) from com_cabec),max(codigo),@pprod,0,100,100,0 from com_parcelas; " &
+                                      "insert into seg_parcelas (cod_cabec,cod_proposta,cod_status,nparcela,dtvencimento,valor) select max(codigo),0,1,1,@phoje,1000 from com_cabec", c)
+            cmd.Parameters.AddWithValue("phoje", Today)
+            cmd.Parameters.AddWithValue("pprod", codprod)
+            cmd.ExecuteNonQuery()
+        End Using
+        stBaixaComissao.usarajuste = True
+        vistos.AddRange(Abrindo(Sub() Comando("200100"), "frmBaixaComisao", {"cmdBaixar"}, falhas, mensagens,
+                                Sub(f)
+                                    Dim baixa = DirectCast(f, frmBaixaComisao)
+                                    baixa.radioSeguradora.EditValue = 2
+                                    baixa.SimpleButton5.PerformClick()
+                                    baixa.GridView1.FocusedRowHandle = Enumerable.Range(0, baixa.GridView1.RowCount).First(Function(h) baixa.GridView1.GetRowCellValue(h, "cod_tipolanca") = 3)
+                                End Sub))
+        stBaixaComissao.usarajuste = False
         ' The producer's statement and payments, filtered on the broker.
         vistos.AddRange(Abrindo(Sub() Comando("200120"), "frmContaCorrenteProdutor", {"cmdNovo", "cmdEditarADM", "cmdRecibo"}, falhas, mensagens,
                                 Sub(f)
@@ -51,7 +71,7 @@ Public Class ComissoesTests
                                    stVar.codigo = codprod
                                    Formularios.frmComissoesProdutorDadosBancarios.ShowDialog()
                                End Sub))
-        Dim esperados = {"frmPegaDataUnica", "frmMotivoCancelamento", "frmPegaDataBaixa", "frmBaixaComissaoBaixar", "frmExtratoProdutorLancar",
+        Dim esperados = {"frmPegaDataUnica", "frmMotivoCancelamento", "frmPegaDataBaixa", "frmBaixaComissaoBaixar", "frmBaixaComissaoAjusteFatura", "frmExtratoProdutorLancar",
                          "frmDataRecibo2", "frmPagarProdutor", "frmPagamentoProdutorEditar", "frmReciboPagamentoComissao", "frmComissoesProdutorDadosBancarios"}
         Dim faltam = esperados.Where(Function(e) Not vistos.Contains(e)).ToList()
         Assert.True(falhas.Count = 0 AndAlso faltam.Count = 0, "not opened: " & String.Join(", ", faltam) & vbLf & String.Join(vbLf, falhas) & vbLf & "seen: " & String.Join(", ", vistos) & vbLf & "messages: " & String.Join(" | ", mensagens))
