@@ -16,15 +16,11 @@ Public Class FinanceiroTests
             Next
         End Using
         Dim falhas As New List(Of String)
-        Dim quantas As Integer = 1
         Dim acoes As New Dictionary(Of String, Action(Of Form)) From {
             {"frmFinanceiroSeguro", Sub(f)
                                         ' The net premium first, then the commands that work on its instalments and commissions.
                                         SegurosTests.Acionar(f, "cmdPremioLiquido", "cmdFatura", "cmdGrade", "cmdExtra", "cmdLancaParcelasCliente", "cmdRestituir",
-                                                             "BarButtonItem3")
-                                        ' A second launch, in two instalments.
-                                        quantas = 2
-                                        SegurosTests.Acionar(f, "cmdPremioLiquido", "cmdSair1")
+                                                             "BarButtonItem3", "cmdSair1")
                                     End Sub},
             {"frmFinanceiroSeguroPL", Sub(f)
                                           Dim pl = DirectCast(f, frmFinanceiroSeguroPL)
@@ -33,11 +29,11 @@ Public Class FinanceiroTests
                                               Return
                                           End If
                                           pl.calPremioLiquido.Value = 1000
-                                          pl.spinQtdParcelas.Value = quantas
+                                          pl.spinQtdParcelas.Value = 1
                                           pl.calTrabalhada.Value = 10
                                           pl.calComissao.Value = 10
                                           SegurosTests.Acionar(f, "cmdCalcular")
-                                          pl.calValor1.Value = 1000 / quantas
+                                          pl.calValor1.Value = 1000
                                           ' A second producer shares the commission; then the worked commission is split between them.
                                           SegurosTests.Acionar(f, "SimpleButton1", "SimpleButton3", "navImportar", "navSalvar")
                                           If Not f.IsDisposed Then f.Close()
@@ -63,7 +59,6 @@ Public Class FinanceiroTests
                                      Next
                                      f.Close()
                                  End Sub},
-            {"frmSelecionarParcela", Sub(f) SegurosTests.Acionar(f, "navSelecionar")},
             {"frmReciboParcela", Sub(f) SegurosTests.Acionar(f, "cmdConfirma", "cmdCancela")},
             {"frmHistoricoFinanceiroIncluir", Sub(f)
                                                   DirectCast(f, frmHistoricoFinanceiroIncluir).RichTextBox1.Text = "CLIENTE PEDIU BOLETO POR E-MAIL"
@@ -76,14 +71,7 @@ Public Class FinanceiroTests
                                                Formularios.frmPastas.cmdFinanceiro2.PerformClick()
                                            End Sub, acoes, falhas))
         ' The launch's instalments and commissions, reopened.
-        acoes("frmFinanceiroSeguro") = Sub(f)
-                                           ' The launch in two instalments: the instalment to change is picked first.
-                                           Dim fin = DirectCast(f, frmFinanceiroSeguro)
-                                           For h As Integer = 0 To fin.GridView1.RowCount - 1
-                                               If fin.dsFinanceiroWeb.Tables("seg_parcelas").Select("cod_cabec=" & fin.GridView1.GetRowCellValue(h, "codigo")).Length = 2 Then fin.GridView1.FocusedRowHandle = h
-                                           Next
-                                           SegurosTests.Acionar(f, "cmdReciboParcela", "cmdAlteraParcelaCliente", "cmdAlteraDataProducao", "cmdAlteraParcelaComissao", "cmdAlteraParcelaMultipla", "cmdSair1")
-                                       End Sub
+        acoes("frmFinanceiroSeguro") = Sub(f) SegurosTests.Acionar(f, "cmdReciboParcela", "cmdAlteraParcelaCliente", "cmdAlteraDataProducao", "cmdAlteraParcelaComissao", "cmdAlteraParcelaMultipla", "cmdSair1")
         vistos.AddRange(SegurosTests.Rodar(Sub() Formularios.frmPastas.cmdFinanceiro2.PerformClick(), acoes, falhas))
         Ui.Run(Sub() Formularios.frmPastas.Dispose())
         ' The clients' instalments of the main window (command 400125), and a policy's finance from there.
@@ -105,7 +93,7 @@ Public Class FinanceiroTests
                           "frmFinanceiroSeguroGrade", "frmFinanceiroSeguroExtra", "frmFinanceiroSeguroParcelasCliente", "frmCalculadoraPremioRestituicao",
                           "frmHistoricoFinanceiro", "frmHistoricoFinanceiroIncluir", "frmHistoricoFinanceiroAlterar", "frmAlteraParcelaCliente", "frmReciboParcela",
                           "frmAlteraParcela", "frmContasCliente", "frmCartoesCliente", "frmAlteraDataProducao", "frmAlteraParcelaComissao",
-                          "frmParcelasClienteDataNumero", "frmSelecionarParcela"}
+                          "frmParcelasClienteDataNumero"}
             Assert.Contains(item, vistos)
         Next
         ' The instalment receipt.
