@@ -1,10 +1,10 @@
 Imports System.Data.SqlClient
 
-''' <summary>The print central: the four selections mark their records and send them to it, or print letters; it prints envelopes and labels.</summary>
+''' <summary>The print central's selections of policies, auto items and instalments mark their records and send them to it, or print letters (the clients' selection and the print central's envelopes and labels: ComunicacaoTests).</summary>
 Public Class ImpressaoTests
 
     <Fact>
-    Public Sub Print_central_selections_send_and_print()
+    Public Sub Print_central_selections_of_policies_items_and_instalments_send_and_print()
         ' The registers (among them the envelope the print central prints on), without their branch, and the policies.
         AtrasDaLicenca()
         CriarCadastros()
@@ -30,8 +30,7 @@ Public Class ImpressaoTests
                       If TypeOf x Is frmConfirma Then Clicar(DirectCast(x, frmConfirma).SimpleButton2)
                       Return Not TypeOf x Is frmConfirma
                   End Function
-        For Each t In {Tuple.Create("300175", "frmImpCliente"), Tuple.Create("300176", "frmImpCapaProposta"),
-                       Tuple.Create("300177", "frmImpItemAuto"), Tuple.Create("300178", "frmImpParcela")}
+        For Each t In {Tuple.Create("300176", "frmImpCapaProposta"), Tuple.Create("300177", "frmImpItemAuto"), Tuple.Create("300178", "frmImpParcela")}
             Dim etiqueta = t.Item1
             ' The user filters as the records stand: no renewal period, any policy status, private persons' cars.
             vistos.AddRange(Abrindo(Sub() Comando(etiqueta), t.Item2, {"navFiltrar", "navMarcar", "navEnviar", "navCarta"}, falhas, mensagens,
@@ -44,10 +43,9 @@ Public Class ImpressaoTests
                                         End If
                                     End Sub, agir:=sim))
         Next
-        vistos.AddRange(Abrindo(Sub() Comando("300174"), "frmPainelImpressao", {"navMarcar", "navEnvelope", "navEtiqueta"}, falhas, mensagens))
-        Dim faltam = {"frmMailRemetenteTexto", "frmEnvelopeVarios", "frmSelecionaEtiqueta"}.Where(Function(e) Not vistos.Contains(e)).ToList()
+        Dim faltam = {"frmMailRemetenteTexto"}.Where(Function(e) Not vistos.Contains(e)).ToList()
         ' Each selection sent its marked record and opened its letter.
-        Assert.True(falhas.Count = 0 AndAlso faltam.Count = 0 AndAlso vistos.Where(Function(v) v = "frmMailRemetenteTexto").Count = 4 AndAlso mensagens.Where(Function(m) m.StartsWith("frmConfirma: Confirma envio de ")).Count = 4, "not opened: " & String.Join(", ", faltam) & vbLf & String.Join(vbLf, falhas) & vbLf & "seen: " & String.Join(", ", vistos) & vbLf & "messages: " & String.Join(" | ", mensagens))
+        Assert.True(falhas.Count = 0 AndAlso faltam.Count = 0 AndAlso vistos.Where(Function(v) v = "frmMailRemetenteTexto").Count = 3 AndAlso mensagens.Where(Function(m) m.StartsWith("frmConfirma: Confirma envio de ")).Count = 3, "not opened: " & String.Join(", ", faltam) & vbLf & String.Join(vbLf, falhas) & vbLf & "seen: " & String.Join(", ", vistos) & vbLf & "messages: " & String.Join(" | ", mensagens))
     End Sub
 
 End Class
