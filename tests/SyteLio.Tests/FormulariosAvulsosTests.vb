@@ -21,7 +21,7 @@ Public Class FormulariosAvulsosTests
         stDigital.local = False
         ' Each as its one caller opens it (the default instance, shown as a dialog), or as nothing does.
         For Each nome In {"frmDigitalAtualiza", "frmDigitalExclusaoLote", "frmProducaoDetalhadaFatura", "frmDataRecibo", "frmPegaData",
-                          "frmPegaDataCompleta", "frmLink", "frmChat", "frmTesteLogo", "frmSenhaAutorun", "frmAdmAutorunLogin"}
+                          "frmPegaDataCompleta", "frmLink", "frmChat", "frmTesteLogo", "frmSenhaAutorun", "frmAdmAutorunLogin", "frmImportacoesAntigas"}
             Dim n = nome
             Try
                 vistos.AddRange(Ui.Run(Sub()
@@ -39,7 +39,7 @@ Public Class FormulariosAvulsosTests
         Next
         stDigital = antes
         Dim esperados = {"frmDigitalAtualiza", "frmDigitalExclusaoLote", "frmProducaoDetalhadaFatura", "frmDataRecibo", "frmPegaData", "frmPegaDataCompleta", "frmLink", "frmChat", "frmTesteLogo",
-                         "frmSenhaAutorun", "frmAdmAutorunLogin"}
+                         "frmSenhaAutorun", "frmAdmAutorunLogin", "frmImportacoesAntigas"}
         Dim faltam = esperados.Where(Function(e) Not vistos.Contains(e)).ToList()
         Assert.True(falhas.Count = 0 AndAlso faltam.Count = 0, "not opened: " & String.Join(", ", faltam) & vbLf & String.Join(vbLf, falhas) & vbLf & "seen: " & String.Join(", ", vistos) & vbLf & "messages: " & String.Join(" | ", mensagens))
     End Sub
