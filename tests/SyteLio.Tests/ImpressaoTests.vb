@@ -10,14 +10,14 @@ Public Class ImpressaoTests
         CriarCadastros()
         ExcluirRamo()
         SegurosTests.PropostasComItens()
-        ' The policy client's address, as the client's record saves it, and an open instalment due tomorrow on its last policy.
+        ' The policy client's address, as the client's record saves it, and an open instalment due tomorrow on its last policy (outside its finance's launches, which other tests change).
         Using c As New SqlConnection(wc_cnDireta)
             c.Open()
             Dim cmd As New SqlCommand("insert into clientes_enderecos (codcli,codtipoendereco,tipologradouro,logradouro,numero,complemento,endereco,bairro,cidade,estado,cep,padrao) " &
                                       "select codcli,1,'RUA','DOIS','20','','RUA DOIS, 20','CENTRO','CAMPINAS','SP','13000000',1 from clientes c where codigocliente='SEG001' and not exists (select chave from clientes_enderecos e where e.codcli=c.codcli)", c)
             cmd.ExecuteNonQuery()
-            cmd = New SqlCommand("insert into seg_parcelas (cod_proposta,cod_formapagto,cod_status,nparcela,dtvencimento,valor,cod_pessoa,agencia,conta,cpfcnpj,ncartao,obscartao,validade) " &
-                                 "select max(p.chave),(select min(codigo) from seg_formapag),1,1,@pvence,100,1,'','','','','','' from seg_proposta p inner join seg_pasta s on p.chavepasta=s.chave inner join clientes c on s.codcli=c.codcli " &
+            cmd = New SqlCommand("insert into seg_parcelas (cod_proposta,cod_cabec,cod_formapagto,cod_status,nparcela,dtvencimento,valor,cod_pessoa,agencia,conta,cpfcnpj,ncartao,obscartao,validade) " &
+                                 "select max(p.chave),0,(select min(codigo) from seg_formapag),1,1,@pvence,100,1,'','','','','','' from seg_proposta p inner join seg_pasta s on p.chavepasta=s.chave inner join clientes c on s.codcli=c.codcli " &
                                  "where c.codigocliente='SEG001'", c)
             cmd.Parameters.AddWithValue("pvence", Today.AddDays(1))
             cmd.ExecuteNonQuery()
