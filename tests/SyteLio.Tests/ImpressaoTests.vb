@@ -10,7 +10,7 @@ Public Class ImpressaoTests
         CriarCadastros()
         ExcluirRamo()
         SegurosTests.PropostasComItens()
-        ' The policy client's address, as the client's record saves it, and an open instalment due tomorrow on its last policy (outside its finance's launches, which other tests change).
+        ' The policy client's address, as the client's record saves it, and an open instalment due tomorrow on its last policy.
         Using c As New SqlConnection(wc_cnDireta)
             c.Open()
             Dim cmd As New SqlCommand("insert into clientes_enderecos (codcli,codtipoendereco,tipologradouro,logradouro,numero,complemento,endereco,bairro,cidade,estado,cep,padrao) " &
@@ -30,19 +30,27 @@ Public Class ImpressaoTests
                       If TypeOf x Is frmConfirma Then Clicar(DirectCast(x, frmConfirma).SimpleButton2)
                       Return Not TypeOf x Is frmConfirma
                   End Function
-        For Each t In {Tuple.Create("300176", "frmImpCapaProposta"), Tuple.Create("300177", "frmImpItemAuto"), Tuple.Create("300178", "frmImpParcela")}
-            Dim etiqueta = t.Item1
-            ' The user filters as the records stand: no renewal period, any policy status, private persons' cars.
-            vistos.AddRange(Abrindo(Sub() Comando(etiqueta), t.Item2, {"navFiltrar", "navMarcar", "navEnviar", "navCarta"}, falhas, mensagens,
-                                    Sub(f)
-                                        If TypeOf f Is frmImpCapaProposta Then DirectCast(f, frmImpCapaProposta).rVigencia.Checked = False
-                                        If TypeOf f Is frmImpParcela Then DirectCast(f, frmImpParcela).rStatus.Checked = False
-                                        If TypeOf f Is frmImpItemAuto Then
-                                            DirectCast(f, frmImpItemAuto).rStatus.Checked = False
-                                            DirectCast(f, frmImpItemAuto).rPessoa.Checked = True
-                                        End If
-                                    End Sub, agir:=sim))
-        Next
+        Try
+            For Each t In {Tuple.Create("300176", "frmImpCapaProposta"), Tuple.Create("300177", "frmImpItemAuto"), Tuple.Create("300178", "frmImpParcela")}
+                Dim etiqueta = t.Item1
+                ' The user filters as the records stand: no renewal period, any policy status, private persons' cars.
+                vistos.AddRange(Abrindo(Sub() Comando(etiqueta), t.Item2, {"navFiltrar", "navMarcar", "navEnviar", "navCarta"}, falhas, mensagens,
+                                        Sub(f)
+                                            If TypeOf f Is frmImpCapaProposta Then DirectCast(f, frmImpCapaProposta).rVigencia.Checked = False
+                                            If TypeOf f Is frmImpParcela Then DirectCast(f, frmImpParcela).rStatus.Checked = False
+                                            If TypeOf f Is frmImpItemAuto Then
+                                                DirectCast(f, frmImpItemAuto).rStatus.Checked = False
+                                                DirectCast(f, frmImpItemAuto).rPessoa.Checked = True
+                                            End If
+                                        End Sub, agir:=sim))
+            Next
+        Finally
+            ' The instalment goes again: it belongs to no launch of the policy's finance, which other tests open.
+            Using c As New SqlConnection(wc_cnDireta)
+                c.Open()
+                Call New SqlCommand("delete from seg_parcelas where cod_cabec=0", c).ExecuteNonQuery()
+            End Using
+        End Try
         Dim faltam = {"frmMailRemetenteTexto"}.Where(Function(e) Not vistos.Contains(e)).ToList()
         ' Each selection sent its marked record and opened its letter.
         Assert.True(falhas.Count = 0 AndAlso faltam.Count = 0 AndAlso vistos.Where(Function(v) v = "frmMailRemetenteTexto").Count = 3 AndAlso mensagens.Where(Function(m) m.StartsWith("frmConfirma: Confirma envio de ")).Count = 3, "not opened: " & String.Join(", ", faltam) & vbLf & String.Join(vbLf, falhas) & vbLf & "seen: " & String.Join(", ", vistos) & vbLf & "messages: " & String.Join(" | ", mensagens))
