@@ -23,10 +23,7 @@ Namespace DevExpress.XtraEditors
                 Return MyBase.ShowDialog()
             Finally
                 _emDialogo = False
-                If _descartar Then
-                    _descartar = False
-                    Dispose()
-                End If
+                DescartarAdiado()
             End Try
         End Function
         Protected Overrides Sub Dispose(disposing As Boolean)
@@ -41,6 +38,12 @@ Namespace DevExpress.XtraEditors
                 Return
             End If
             MyBase.Dispose(disposing)
+        End Sub
+        ''' <summary>Disposes the form now if it asked to be disposed while it was being shown.</summary>
+        Private Sub DescartarAdiado()
+            If Not _descartar Then Return
+            _descartar = False
+            Dispose()
         End Sub
         Protected Overrides Sub OnVisibleChanged(e As EventArgs)
             MyBase.OnVisibleChanged(e)
@@ -62,10 +65,7 @@ Namespace DevExpress.XtraEditors
                 MyBase.SetVisibleCore(value)
             Finally
                 _mostrando = False
-                If _descartar Then
-                    _descartar = False
-                    Dispose()
-                End If
+                DescartarAdiado()
             End Try
         End Sub
         ''' <summary>The designer's stored background image and layout, shown as the form's own.</summary>
