@@ -38,7 +38,7 @@ Module RotinasWeb
             If wc_cep.Length <> 8 Then Return False
 
             ' URL da API
-            Dim url As String = "https://viacep.com.br/ws/" & wc_cep & "/json/"
+            Dim url As String = If(System.Configuration.ConfigurationManager.AppSettings("servidor_cep"), "https://viacep.com.br/ws/") & wc_cep & "/json/"
 
             ' Cria a requisição
             Dim request = DirectCast(HttpWebRequest.Create(url), HttpWebRequest)
