@@ -16,6 +16,7 @@ Public Module Ui
     Private vistos As List(Of String)
     Private tratados As HashSet(Of Form)
     Private erro As Exception
+    Private comErro As Boolean
 
     Private Sub Iniciar()
         If programa IsNot Nothing Then Return
@@ -40,13 +41,26 @@ Public Module Ui
 
     Private Sub Vigiar(sender As Object, e As EventArgs)
         If vistos Is Nothing Then Return
-        ' A form closed and shown again (the same default instance) is answered again.
         tratados.RemoveWhere(Function(f) f.IsDisposed OrElse Not f.Visible)
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             ' A dialog that opens another one while loading is disabled under it, and answered once it is back.
             If f.Visible AndAlso f.Modal AndAlso f.Enabled AndAlso Not tratados.Contains(f) Then
-                tratados.Add(f)
+                Dim forma As Form = f
+                tratados.Add(forma)
+                ' A form closed and shown again (the same default instance) is answered again, also when both
+                ' happen between two ticks.
+                Dim oculto As EventHandler = Nothing
+                oculto = Sub(s, a)
+                             If forma.Visible Then Return
+                             tratados.Remove(forma)
+                             RemoveHandler forma.VisibleChanged, oculto
+                         End Sub
+                AddHandler forma.VisibleChanged, oculto
                 vistos.Add(f.GetType().Name)
+                ' The program's error box (erro_comum) fails the run unless the test expects it.
+                If TypeOf f Is frmMensagem AndAlso DirectCast(f, frmMensagem).LabelControl2.Text = "Erro" AndAlso Not comErro AndAlso erro Is Nothing Then
+                    erro = New Exception("The program showed its error box: " & DirectCast(f, frmMensagem).LabelControl1.Text)
+                End If
                 Dim fechar As Boolean = True
                 Try
                     If responder IsNot Nothing Then fechar = responder(f)
@@ -58,8 +72,11 @@ Public Module Ui
         Next
     End Sub
 
-    ''' <summary>Runs body on the program's thread; answer acts on each modal form (True: then close it).</summary>
-    Public Function Run(ByVal body As Action, Optional ByVal answer As Func(Of Form, Boolean) = Nothing, Optional ByVal seconds As Integer = 120) As List(Of String)
+    ''' <summary>
+    ''' Runs body on the program's thread; answer acts on each modal form (True: then close it). The program's
+    ''' error box fails the run unless erroEsperado says the test expects it.
+    ''' </summary>
+    Public Function Run(ByVal body As Action, Optional ByVal answer As Func(Of Form, Boolean) = Nothing, Optional ByVal seconds As Integer = 120, Optional ByVal erroEsperado As Boolean = False) As List(Of String)
         Iniciar()
         ' The program runs on a Brazilian (pt-BR) machine: its screens write dates as "31/12/2050" text. The test's
         ' culture flows into the program's thread with each call.
@@ -71,6 +88,7 @@ Public Module Ui
                         vistos = lista
                         tratados = New HashSet(Of Form)
                         erro = Nothing
+                        comErro = erroEsperado
                     End Sub)
         alvo.BeginInvoke(Sub()
                              Try
