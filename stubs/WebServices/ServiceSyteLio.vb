@@ -2,7 +2,8 @@
 ' webSyteLio.ServiceSoap). Each operation is answered by the program's webservicelocal routine of
 ' the same name, which runs in direct mode against the SQL connection the host was started with.
 ' Written mechanically from src/webSyteLio/ServiceSoap.vb. testar_conexao and testevalor_salvar,
-' which have no webservicelocal routine, are in ServiceSyteLio.2.vb.
+' which have no webservicelocal routine, and the two licence operations, which it refuses, are in
+' ServiceSyteLio.2.vb.
 
 <ServiceBehavior(IncludeExceptionDetailInFaults:=True)>
 Partial Public Class ServiceSyteLio
@@ -952,10 +953,6 @@ Partial Public Class ServiceSyteLio
         Return webservicelocal.atualiza_versao_sistema(wc_registro, wn_versaoexe, wn_versaosql, wc_versaoexe, wc_nomebanco)
     End Function
 
-    Public Function frmControleLicenca_GravaLocal(ByVal wc_registro As String, ByVal wn_codigocliente As Integer, ByVal wc_registrocliente As String, ByVal wc_licenca As String, ByVal wc_maquina As String, ByVal wc_serie As String, ByVal wl_incluircomputador As Boolean) As System.Data.DataTable Implements webSyteLio.ServiceSoap.frmControleLicenca_GravaLocal
-        Return webservicelocal.frmControleLicenca_GravaLocal(wc_registro, wn_codigocliente, wc_registrocliente, wc_licenca, wc_maquina, wc_serie, wl_incluircomputador)
-    End Function
-
     Public Function dsLogin_controle(ByVal wc_registro As String) As System.Data.DataTable Implements webSyteLio.ServiceSoap.dsLogin_controle
         Return webservicelocal.dsLogin_controle(wc_registro)
     End Function
@@ -966,10 +963,6 @@ Partial Public Class ServiceSyteLio
 
     Public Function frmPrincipal_validar_usuario_acesso(ByVal wc_registro As String, ByVal wc_usuario As String, ByVal wc_maquina As String, ByVal wl_avisochamadoinicial As Boolean) As System.Data.DataSet Implements webSyteLio.ServiceSoap.frmPrincipal_validar_usuario_acesso
         Return webservicelocal.frmPrincipal_validar_usuario_acesso(wc_registro, wc_usuario, wc_maquina, wl_avisochamadoinicial)
-    End Function
-
-    Public Function frmPrincipal_atualiza_data_webservice(ByVal wc_registro As String, ByVal wc_chave As String, ByVal wc_versaocorreta As String, ByVal wc_link As String, ByVal wn_limitemaquinas As Integer) As System.Data.DataTable Implements webSyteLio.ServiceSoap.frmPrincipal_atualiza_data_webservice
-        Return webservicelocal.frmPrincipal_atualiza_data_webservice(wc_registro, wc_chave, wc_versaocorreta, wc_link, wn_limitemaquinas)
     End Function
 
     Public Function frmPrincipal_Dataset_Inicial(ByVal wc_registro As String) As System.Data.DataSet Implements webSyteLio.ServiceSoap.frmPrincipal_Dataset_Inicial

@@ -2,7 +2,7 @@
 Public Class WebServicesTests
 
     <Fact>
-    Public Sub Licence_activation_is_refused()
+    Public Sub Licence_activation_is_refused_by_the_licence_server_and_by_the_data_web_service()
         AtrasDaLicenca()
         IniciarWebServices()
         Dim gravou As Boolean = True
@@ -14,6 +14,27 @@ Public Class WebServicesTests
         ' The refusal's text is shown in a message box; an unreachable server would show frmMensagem.
         Assert.NotEmpty(vistos)
         Assert.DoesNotContain("frmMensagem", vistos)
+        ' In web mode the licence is stored through the data web service, which refuses it: its text in the error box.
+        Dim datada As Boolean = True
+        Dim recusa As String = ""
+        Try
+            wc_tipoacesso = "W"
+            wc_cnWeb = "http://127.0.0.1:8090/SyteLio650/ServiceSyteLio.asmx"
+            vistos = Ui.Run(Sub()
+                                Dim licenca As New frmControleLicenca
+                                gravou = licenca.grava_local(123, "4040123", "ABCDEFGHIJ", True)
+                                datada = licenca.atualiza_data_webservice_registro("6971", "6.50", "", 10)
+                            End Sub, Function(f)
+                                         recusa = wc_mensagem_titulo & ": " & wc_mensagem_corpo
+                                         Return True
+                                     End Function, erroEsperado:=True)
+        Finally
+            wc_tipoacesso = "D"
+        End Try
+        Assert.False(gravou)
+        Assert.False(datada)
+        Assert.Equal({"frmMensagem"}, vistos)
+        Assert.StartsWith("Erro: Licença não liberada", recusa)
         Assert.Equal(0, webservicelocal.frmPrincipal_Dataset_Inicial(wc_wregcliente).Tables("controle").Rows.Count)
     End Sub
 
