@@ -190,8 +190,7 @@ Namespace DevExpress.XtraScheduler
                         g.FillRectangle(b, r)
                     End Using
                     g.DrawRectangle(If(a Is _selected, Pens.Black, SystemPens.ControlDark), r)
-                    Dim txt = If(a.AllDay, a.Subject, a.Start.ToString("HH:mm") & " " & a.Subject)
-                    If _view = SchedulerViewType.Day AndAlso a.Location <> "" Then txt &= " (" & a.Location & ")"
+                    Dim txt = AppointmentText(a)
                     Using sf As New StringFormat With {.FormatFlags = StringFormatFlags.NoWrap, .Trimming = StringTrimming.EllipsisCharacter}
                         g.DrawString(txt, aptFont, Brushes.Black, New RectangleF(r.X + 2, r.Y + 1, r.Width - 4, r.Height - 1), sf)
                     End Using
@@ -200,6 +199,12 @@ Namespace DevExpress.XtraScheduler
                 Next
             Next
         End Sub
+
+        Private Function AppointmentText(a As Appointment) As String
+            Dim txt = If(a.AllDay, a.Subject, a.Start.ToString("HH:mm") & " " & a.Subject)
+            If _view = SchedulerViewType.Day AndAlso a.Location <> "" Then txt &= " (" & a.Location & ")"
+            Return txt
+        End Function
 
         Private Function AppointmentAt(p As Point) As Appointment
             For Each kv In _aptRects
@@ -272,13 +277,45 @@ Namespace DevExpress.XtraScheduler
             Invalidate()
         End Sub
 
-        ''' <summary>Previews the visible period as a landscape page.</summary>
+        ''' <summary>
+        ''' Previews the visible period as a landscape page in the view's print style (its fonts and margins): the
+        ''' period's title, then a cell a day (a grid of weeks for the month) with its appointments as text.
+        ''' </summary>
         Public Sub ShowPrintPreview()
-            Dim link As New DevExpress.XtraPrinting.PrintableComponentLink(New DevExpress.XtraPrinting.PrintingSystem())
-            link.Component = Me
-            link.Landscape = True
+            Dim style As DevExpress.XtraScheduler.Printing.SchedulerPrintStyle
+            Select Case _view
+                Case SchedulerViewType.Day : style = PrintStyles.OfType(Of DevExpress.XtraScheduler.Printing.DailyPrintStyle)().FirstOrDefault()
+                Case SchedulerViewType.Month : style = PrintStyles.OfType(Of DevExpress.XtraScheduler.Printing.MonthlyPrintStyle)().FirstOrDefault()
+                Case Else : style = PrintStyles.OfType(Of DevExpress.XtraScheduler.Printing.WeeklyPrintStyle)().FirstOrDefault()
+            End Select
+            If style Is Nothing Then style = New DevExpress.XtraScheduler.Printing.SchedulerPrintStyle()
+            Dim m = style.PageSettings.Margins
+            Dim link As New DevExpress.XtraPrinting.PrintableComponentLink(New DevExpress.XtraPrinting.PrintingSystem()) With {
+                .Landscape = True, .Margins = New System.Drawing.Printing.Margins(m.Left, m.Right, m.Top, m.Bottom)}
+            ' A landscape letter page is 1100 x 850 hundredths of an inch; the areas are drawn in pixels (96 an inch).
+            AddHandler link.CreateReportHeaderArea, Sub(s, e) PrintPeriod(e.Graph, (1100 - m.Left - m.Right) * 96 \ 100, (850 - m.Top - m.Bottom) * 96 \ 100, style.HeadingsFont, style.AppointmentFont)
             link.CreateDocument()
             link.ShowPreview()
+        End Sub
+
+        ''' <summary>Draws the visible period as Render lays it out, in bricks of text.</summary>
+        Private Sub PrintPeriod(g As DevExpress.XtraPrinting.BrickGraphics, width As Integer, height As Integer, headFont As Font, aptFont As Font)
+            Dim days = VisibleDays()
+            Dim headH = headFont.Height + 8
+            g.DrawString(PeriodText(days), Color.Black, New RectangleF(0, 0, width, headH), DevExpress.XtraPrinting.BorderSide.None).FontOverride = headFont
+            Dim cols = If(_view = SchedulerViewType.Month, 7, days.Count)
+            Dim rows = If(_view = SchedulerViewType.Month, 6, 1)
+            Dim cw = width / cols, ch = (height - headH) / rows
+            Dim capH = headFont.Height + 4
+            For i = 0 To days.Count - 1
+                Dim d = days(i)
+                Dim cell As New RectangleF(CSng((i Mod cols) * cw), CSng(headH + (i \ cols) * ch), CSng(cw), CSng(ch))
+                g.DrawRect(cell, DevExpress.XtraPrinting.BorderSide.All, Color.Transparent, Color.Gray)
+                Dim caption = If(_view = SchedulerViewType.Month, d.Day.ToString(), d.ToString("ddd dd/MM"))
+                g.DrawString(caption, Color.Black, New RectangleF(cell.X + 2, cell.Y + 2, cell.Width - 4, capH), DevExpress.XtraPrinting.BorderSide.None).FontOverride = headFont
+                Dim texts = GetAppointments(d).Select(Function(a) AppointmentText(a))
+                g.DrawString(String.Join(vbCrLf, texts), Color.Black, New RectangleF(cell.X + 2, cell.Y + capH + 2, cell.Width - 4, cell.Height - capH - 4), DevExpress.XtraPrinting.BorderSide.None).FontOverride = aptFont
+            Next
         End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
