@@ -15,27 +15,32 @@ Public Class ImpressoraTests
         Return New String(texto.Where(Function(c) Not Char.IsWhiteSpace(c)).ToArray())
     End Function
 
-    ''' <summary>Runs imprimir; returns the text (spaces left out) of the PDFs it printed, once as many as expected came out.</summary>
-    Private Shared Function Impresso(ByVal imprimir As Action, Optional ByVal esperados As Integer = 1) As String
+    ''' <summary>
+    ''' Runs imprimir, then waits (up to a minute) until the PDFs printed since then hold every text expected (spaces left
+    ''' out); returns whether they do, and their text in texto. Other jobs of the user may print beside them.
+    ''' </summary>
+    Private Shared Function Impresso(ByVal imprimir As Action, ByRef texto As String, ByVal ParamArray esperados As String()) As Boolean
         Directory.CreateDirectory(PastaPdf)
         Dim antes = Directory.GetFiles(PastaPdf, "*.pdf")
         imprimir()
-        Dim textos As New List(Of String)
+        Dim lido As String = ""
         For i As Integer = 1 To 120
-            textos.Clear()
-            Try
-                For Each arquivo In Directory.GetFiles(PastaPdf, "*.pdf").Except(antes)
+            Dim textos As New List(Of String)
+            For Each arquivo In Directory.GetFiles(PastaPdf, "*.pdf").Except(antes)
+                Try
                     Using doc = PdfDocument.Open(arquivo)
                         textos.Add(String.Concat(doc.GetPages().Select(Function(p) p.Text)))
                     End Using
-                Next
-                If textos.Count >= esperados Then Exit For
-            Catch ex As Exception
-                ' A PDF the printer is still writing.
-            End Try
+                Catch ex As Exception
+                    ' A PDF the printer is still writing.
+                End Try
+            Next
+            lido = Sem(String.Join(vbLf, textos))
+            If esperados.All(Function(e) lido.Contains(Sem(e))) Then Exit For
             Threading.Thread.Sleep(500)
         Next
-        Return Sem(String.Join(vbLf, textos))
+        texto = lido
+        Return esperados.All(Function(e) lido.Contains(Sem(e)))
     End Function
 
     ''' <summary>Answers the printer dialog with OK, on the printer it offers (the default one); other forms as Telas does.</summary>
@@ -83,15 +88,88 @@ Public Class ImpressoraTests
                End Sub)
         Dim vistos As New List(Of String)
         ' The agenda's options, "Imprimir": its print preview, printed.
-        Dim texto = Impresso(Sub()
+        Dim texto As String = Nothing
+        Dim saiu = Impresso(Sub()
                                  vistos.AddRange(Ui.Run(Sub() Clicado(Formularios.frmInicial.cmdOpcoesAgenda),
                                                         Function(f)
                                                             If TypeOf f Is frmAgendaOpcoes Then Clique(DirectCast(f, frmAgendaOpcoes).navImprimir)
                                                             Return NaImpressora(f)
                                                         End Function))
                                  vistos.AddRange(ImprimirPrevia())
-                             End Sub)
-        Assert.True(texto.Contains(Sem("10:00 VISITA 10 " & marca)) AndAlso texto.Contains(Sem("15:00 VISITA 15 " & marca)), texto & vbLf & String.Join(", ", vistos) & vbLf & String.Join(vbLf, Mensagens))
+                             End Sub, texto, "10:00 VISITA 10 " & marca, "15:00 VISITA 15 " & marca)
+        Assert.True(saiu, texto & vbLf & String.Join(", ", vistos) & vbLf & String.Join(vbLf, Mensagens))
+    End Sub
+
+    <Fact>
+    Public Sub Proposals_query_prints_the_sheets_of_its_two_filtered_policies_to_the_printer()
+        SegurosTests.PropostasComItens()
+        Dim consulta As frmPropostasGeral = Nothing
+        ' This month's policies, the grid filtered by the user to two of them.
+        Ui.Run(Sub()
+                   consulta = SegurosTests.ConsultarPropostas()
+                   consulta.GridView1.ActiveFilterString = "[descricaoseguro] In ('SEGURO 2', 'SEGURO 3')"
+               End Sub)
+        Dim vistos As New List(Of String)
+        ' "Fichas": the sheet options confirmed, the printer chosen in the printer dialog; a sheet a policy.
+        Dim texto As String = Nothing
+        Dim saiu = Impresso(Sub()
+                                 vistos.AddRange(Ui.Run(Sub() SegurosTests.Acionar(consulta, "cmdFichas"),
+                                                        Function(f)
+                                                            If Not TypeOf f Is frmImprimeFichaAuto Then Return NaImpressora(f)
+                                                            Clicar(DirectCast(f, frmImprimeFichaAuto).cmdConfirma, Sub() f.Close())
+                                                            Return False
+                                                        End Function))
+                                 Ui.Run(Sub() consulta.Dispose())
+                             End Sub, texto, "FICHA DO SEGURO", "SEGURO 2", "SEGURO 3")
+        Assert.True(saiu, texto & vbLf & String.Join(", ", vistos) & vbLf & String.Join(vbLf, Mensagens))
+    End Sub
+
+    <Fact>
+    Public Sub Client_record_preview_prints_the_client_with_its_print_button()
+        AtrasDaLicenca()
+        Dim codcli = ClientesTests.ClienteCompleto()
+        ClientesTests.SelecionarCliente(codcli)
+        Dim nome As String = Nothing
+        Using c As New SqlConnection(wc_cnDireta)
+            c.Open()
+            nome = New SqlCommand("select nome from clientes where codcli=" & codcli, c).ExecuteScalar()
+        End Using
+        Dim vistos As New List(Of String)
+        ' The client's record print (command 100235), with all the policies; its preview printed.
+        Dim texto As String = Nothing
+        Dim saiu = Impresso(Sub()
+                                 vistos.AddRange(Ui.Run(Sub() Comando("100235"),
+                                                        Function(f)
+                                                            If Not TypeOf f Is frmImpressaoFichaOpcoes Then Return NaImpressora(f)
+                                                            Clicar(DirectCast(f, frmImpressaoFichaOpcoes).SimpleButton2)
+                                                            Return False
+                                                        End Function))
+                                 vistos.AddRange(ImprimirPrevia())
+                             End Sub, texto, "FICHA CADASTRAL DO CLIENTE", nome, "(19) 99876-5432", "CAMPINAS")
+        Assert.True(saiu, texto & vbLf & String.Join(", ", vistos) & vbLf & String.Join(vbLf, Mensagens))
+    End Sub
+
+    <Fact>
+    Public Sub Rps_list_prints_its_group_captions_and_every_receipt()
+        AtrasDaLicenca()
+        Dim numero = New Random().Next(100000, 999999)
+        Dim pt As New Globalization.CultureInfo("pt-BR")
+        ' A provider's receipts of two months, as the RPS form saves them.
+        Executar("if not exists (select * from nfe_prestadores where razao=@prazao) insert into nfe_prestadores (razao,cnpj,serie,ultimo_recibo) values (@prazao,'',1,0)", "prazao", "PRESTADOR DA LISTAGEM")
+        For Each mes In {1, 2}
+            Executar("insert into nfe_rps (anoref,mesref,cod_prestador,cod_servico,cod_tomador,dtemissao,nrps,serie,valor) select 2025,@pmes,chave,1,1,@pdata,@pnrps,'1',150 from nfe_prestadores where razao=@prazao",
+                     "pmes", mes, "pdata", New Date(2025, mes, 10), "pnrps", numero + mes, "prazao", "PRESTADOR DA LISTAGEM")
+        Next
+        Dim falhas As New List(Of String)
+        Dim vistos As New List(Of String)
+        ' The RPS list's "Imprimir Listagem", its month groups collapsed as the list opens; its preview printed. The list
+        ' writes the receipt numbers with thousands separators.
+        Dim texto As String = Nothing
+        Dim saiu = Impresso(Sub()
+                                 vistos.AddRange(Abrindo(Sub() Comando("200440"), "frmNFE_RPS", {"navImpListagem"}, falhas, Mensagens))
+                                 vistos.AddRange(ImprimirPrevia())
+                             End Sub, texto, "Prestador: PRESTADOR DA LISTAGEM", "Mês Referência: 1", (numero + 1).ToString("N0", pt), "Mês Referência: 2", (numero + 2).ToString("N0", pt))
+        Assert.True(falhas.Count = 0 AndAlso saiu, texto & vbLf & String.Join(vbLf, falhas) & vbLf & String.Join(", ", vistos))
     End Sub
 
 End Class
