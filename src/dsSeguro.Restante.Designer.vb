@@ -543,11 +543,11 @@ Partial Public Class dsSeguro
             MyBase.Columns.Add(Me.columnchaveitem)
             Me.columndescricao = New Global.System.Data.DataColumn("descricao", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columndescricao)
-            Me.columnvalorsegurado = New Global.System.Data.DataColumn("valorsegurado", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnvalorsegurado = New Global.System.Data.DataColumn("valorsegurado", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnvalorsegurado)
             Me.columncontribuicao = New Global.System.Data.DataColumn("contribuicao", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columncontribuicao)
-            Me.columnfranquia = New Global.System.Data.DataColumn("franquia", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnfranquia = New Global.System.Data.DataColumn("franquia", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnfranquia)
             Me.columnchave = New Global.System.Data.DataColumn("chave", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnchave)
@@ -2710,7 +2710,7 @@ Partial Public Class dsSeguro
             MyBase.Columns.Add(Me.columnparcela)
             Me.columnvencimento = New Global.System.Data.DataColumn("vencimento", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnvencimento)
-            Me.columnvalor = New Global.System.Data.DataColumn("valor", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnvalor = New Global.System.Data.DataColumn("valor", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnvalor)
             Me.columnforma = New Global.System.Data.DataColumn("forma", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnforma)
@@ -3042,21 +3042,21 @@ Partial Public Class dsSeguro
         End Sub
 
         Private Sub InitClass()
-            Me.columnpremioliquido = New Global.System.Data.DataColumn("premioliquido", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnpremioliquido = New Global.System.Data.DataColumn("premioliquido", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnpremioliquido)
             Me.columnca = New Global.System.Data.DataColumn("ca", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnca)
-            Me.columnadicional = New Global.System.Data.DataColumn("adicional", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnadicional = New Global.System.Data.DataColumn("adicional", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnadicional)
-            Me.columniof = New Global.System.Data.DataColumn("iof", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            Me.columniof = New Global.System.Data.DataColumn("iof", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columniof)
-            Me.columnfga = New Global.System.Data.DataColumn("fga", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnfga = New Global.System.Data.DataColumn("fga", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnfga)
             Me.columnpremiototal = New Global.System.Data.DataColumn("premiototal", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnpremiototal)
-            Me.columndesconto = New Global.System.Data.DataColumn("desconto", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            Me.columndesconto = New Global.System.Data.DataColumn("desconto", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columndesconto)
-            Me.columncomissaotrab = New Global.System.Data.DataColumn("comissaotrab", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            Me.columncomissaotrab = New Global.System.Data.DataColumn("comissaotrab", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columncomissaotrab)
             Me.columnimposto = New Global.System.Data.DataColumn("imposto", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnimposto)
@@ -4325,6 +4325,9 @@ Partial Public Class dsSeguro
         Private Sub InitClass()
             Me.columnchaveitem = New Global.System.Data.DataColumn("chaveitem", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnchaveitem)
+            For Each nome In New String() {"cnh1", "cpf", "ecivil", "nascimento", "nome", "profissao", "relacao", "rg", "sexo"}
+                MyBase.Columns.Add(New Global.System.Data.DataColumn(nome, GetType(String), Nothing, Global.System.Data.MappingType.Element))
+            Next
         End Sub
 
         Public Function NewcondutoresRow() As condutoresRow
@@ -4503,6 +4506,9 @@ Partial Public Class dsSeguro
         Private Sub InitClass()
             Me.columnchaveitem = New Global.System.Data.DataColumn("chaveitem", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnchaveitem)
+            For Each nome In New String() {"pergunta", "resposta"}
+                MyBase.Columns.Add(New Global.System.Data.DataColumn(nome, GetType(String), Nothing, Global.System.Data.MappingType.Element))
+            Next
         End Sub
 
         Public Function NewperfilRow() As perfilRow
@@ -4714,6 +4720,9 @@ Partial Public Class dsSeguro
             MyBase.Columns.Add(Me.columnchavetipo)
             Me.columndescricao = New Global.System.Data.DataColumn("descricao", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columndescricao)
+            For Each nome In New String() {"acessorio", "grupo", "valorsegurado"}
+                MyBase.Columns.Add(New Global.System.Data.DataColumn(nome, GetType(String), Nothing, Global.System.Data.MappingType.Element))
+            Next
         End Sub
 
         Public Function NewacessoriosRow() As acessoriosRow
@@ -4939,6 +4948,9 @@ Partial Public Class dsSeguro
         Private Sub InitClass()
             Me.columnchaveitem = New Global.System.Data.DataColumn("chaveitem", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnchaveitem)
+            For Each nome In New String() {"descricao", "literal"}
+                MyBase.Columns.Add(New Global.System.Data.DataColumn(nome, GetType(String), Nothing, Global.System.Data.MappingType.Element))
+            Next
         End Sub
 
         Public Function NewextraitemRow() As extraitemRow
@@ -5117,6 +5129,9 @@ Partial Public Class dsSeguro
         Private Sub InitClass()
             Me.columnchaveitem = New Global.System.Data.DataColumn("chaveitem", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnchaveitem)
+            For Each nome In New String() {"descricao"}
+                MyBase.Columns.Add(New Global.System.Data.DataColumn(nome, GetType(String), Nothing, Global.System.Data.MappingType.Element))
+            Next
         End Sub
 
         Public Function NewobsitemRow() As obsitemRow
@@ -5540,7 +5555,7 @@ Partial Public Class dsSeguro
             MyBase.Columns.Add(Me.columnparcela)
             Me.columnvencimento = New Global.System.Data.DataColumn("vencimento", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnvencimento)
-            Me.columnvalor = New Global.System.Data.DataColumn("valor", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnvalor = New Global.System.Data.DataColumn("valor", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnvalor)
         End Sub
 
@@ -5761,6 +5776,9 @@ Partial Public Class dsSeguro
         Private Sub InitClass()
             Me.columnchaveitem = New Global.System.Data.DataColumn("chaveitem", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnchaveitem)
+            For Each nome In New String() {"cartao", "dependente", "dtinclusao", "dtiniciovig", "ecivil", "nascimento", "relacao", "sexo", "valormensal"}
+                MyBase.Columns.Add(New Global.System.Data.DataColumn(nome, GetType(String), Nothing, Global.System.Data.MappingType.Element))
+            Next
         End Sub
 
         Public Function NewdependentesRow() As dependentesRow
@@ -5939,6 +5957,9 @@ Partial Public Class dsSeguro
         Private Sub InitClass()
             Me.columnchaveitem = New Global.System.Data.DataColumn("chaveitem", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnchaveitem)
+            For Each nome In New String() {"datamovimento", "descricaomovimento"}
+                MyBase.Columns.Add(New Global.System.Data.DataColumn(nome, GetType(String), Nothing, Global.System.Data.MappingType.Element))
+            Next
         End Sub
 
         Public Function NewalteracoesRow() As alteracoesRow
@@ -6117,6 +6138,9 @@ Partial Public Class dsSeguro
         Private Sub InitClass()
             Me.columnchaveitem = New Global.System.Data.DataColumn("chaveitem", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnchaveitem)
+            For Each nome In New String() {"beneficiario", "nascimento", "percentual", "relacao"}
+                MyBase.Columns.Add(New Global.System.Data.DataColumn(nome, GetType(String), Nothing, Global.System.Data.MappingType.Element))
+            Next
         End Sub
 
         Public Function NewbeneficiariosRow() As beneficiariosRow
@@ -6295,6 +6319,9 @@ Partial Public Class dsSeguro
         Private Sub InitClass()
             Me.columnchaveitem = New Global.System.Data.DataColumn("chaveitem", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnchaveitem)
+            For Each nome In New String() {"cpfcnpj", "nome"}
+                MyBase.Columns.Add(New Global.System.Data.DataColumn(nome, GetType(String), Nothing, Global.System.Data.MappingType.Element))
+            Next
         End Sub
 
         Public Function NewlocadorRow() As locadorRow
@@ -6473,6 +6500,9 @@ Partial Public Class dsSeguro
         Private Sub InitClass()
             Me.columnchaveitem = New Global.System.Data.DataColumn("chaveitem", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnchaveitem)
+            For Each nome In New String() {"cpfcnpj", "nome"}
+                MyBase.Columns.Add(New Global.System.Data.DataColumn(nome, GetType(String), Nothing, Global.System.Data.MappingType.Element))
+            Next
         End Sub
 
         Public Function NewimobiliariaRow() As imobiliariaRow
@@ -6651,6 +6681,9 @@ Partial Public Class dsSeguro
         Private Sub InitClass()
             Me.columnchaveitem = New Global.System.Data.DataColumn("chaveitem", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnchaveitem)
+            For Each nome In New String() {"cpfcnpj", "nome"}
+                MyBase.Columns.Add(New Global.System.Data.DataColumn(nome, GetType(String), Nothing, Global.System.Data.MappingType.Element))
+            Next
         End Sub
 
         Public Function NewlocatarioRow() As locatarioRow
@@ -6829,6 +6862,9 @@ Partial Public Class dsSeguro
         Private Sub InitClass()
             Me.columnchaveitem = New Global.System.Data.DataColumn("chaveitem", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnchaveitem)
+            For Each nome In New String() {"cpf", "ecivil", "mae", "nascimento", "nome", "relacao", "rg", "rgemissao", "rgorgao", "sexo"}
+                MyBase.Columns.Add(New Global.System.Data.DataColumn(nome, GetType(String), Nothing, Global.System.Data.MappingType.Element))
+            Next
         End Sub
 
         Public Function NewacompanhanteRow() As acompanhanteRow

@@ -686,6 +686,7 @@ Partial Class rptAvisoSinistroRE
         Me.detailCoberturas.Dpi = 254.0!
         Me.detailCoberturas.Level = 0
         Me.detailCoberturas.Name = "detailCoberturas"
+        Me.detailCoberturas.ReportPrintOptions.PrintOnEmptyDataSource = False
         '
         'GroupHeader1
         '
@@ -763,6 +764,7 @@ Partial Class rptAvisoSinistroRE
         Me.detailHSegurado.Dpi = 254.0!
         Me.detailHSegurado.Level = 1
         Me.detailHSegurado.Name = "detailHSegurado"
+        Me.detailHSegurado.ReportPrintOptions.PrintOnEmptyDataSource = False
         '
         'GroupHeader2
         '
@@ -831,6 +833,7 @@ Partial Class rptAvisoSinistroRE
         Me.detailHTerceiro.Dpi = 254.0!
         Me.detailHTerceiro.Level = 2
         Me.detailHTerceiro.Name = "detailHTerceiro"
+        Me.detailHTerceiro.ReportPrintOptions.PrintOnEmptyDataSource = False
         '
         'GroupHeader3
         '

@@ -19,9 +19,6 @@ Class rptComissoesRecebidasValores
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Detail = New DevExpress.XtraReports.UI.DetailBand()
-        Dim XrSummaryTotal As DevExpress.XtraReports.UI.XRSummary = New DevExpress.XtraReports.UI.XRSummary()
-        lblTotalTitulo = New DevExpress.XtraReports.UI.XRLabel()
-        lblTotal = New DevExpress.XtraReports.UI.XRLabel()
         XrTable2 = New DevExpress.XtraReports.UI.XRTable()
         XrTableRow2 = New DevExpress.XtraReports.UI.XRTableRow()
         XrTableCell7 = New DevExpress.XtraReports.UI.XRTableCell()
@@ -34,6 +31,7 @@ Class rptComissoesRecebidasValores
         XrTableCell12 = New DevExpress.XtraReports.UI.XRTableCell()
         XrTableCell17 = New DevExpress.XtraReports.UI.XRTableCell()
         XrTableCell18 = New DevExpress.XtraReports.UI.XRTableCell()
+        XrTableCell35 = New DevExpress.XtraReports.UI.XRTableCell()
         PageHeader = New DevExpress.XtraReports.UI.PageHeaderBand()
         pctLogo = New DevExpress.XtraReports.UI.XRPictureBox()
         XrPageInfo1 = New DevExpress.XtraReports.UI.XRPageInfo()
@@ -49,6 +47,7 @@ Class rptComissoesRecebidasValores
         XrTableCell15 = New DevExpress.XtraReports.UI.XRTableCell()
         XrTableCell6 = New DevExpress.XtraReports.UI.XRTableCell()
         XrTableCell3 = New DevExpress.XtraReports.UI.XRTableCell()
+        XrTableCell36 = New DevExpress.XtraReports.UI.XRTableCell()
         lblDataHora = New DevExpress.XtraReports.UI.XRLabel()
         lblCorretora = New DevExpress.XtraReports.UI.XRLabel()
         lblTitulo = New DevExpress.XtraReports.UI.XRLabel()
@@ -124,7 +123,7 @@ Class rptComissoesRecebidasValores
         '
         'XrTableRow2
         '
-        XrTableRow2.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {XrTableCell7, xrDetalheMovimento, XrTableCell8, XrTableCell16, XrTableCell9, XrTableCell10, XrTableCell11, XrTableCell12, XrTableCell17, XrTableCell18})
+        XrTableRow2.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {XrTableCell7, xrDetalheMovimento, XrTableCell12, XrTableCell10, XrTableCell17, XrTableCell18, XrTableCell8, XrTableCell16, XrTableCell9, XrTableCell11, XrTableCell35})
         XrTableRow2.Dpi = 254.0F
         XrTableRow2.Name = "XrTableRow2"
         XrTableRow2.Weight = 1.0R
@@ -136,9 +135,8 @@ Class rptComissoesRecebidasValores
         XrTableCell7.Name = "XrTableCell7"
         XrTableCell7.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0F)
         XrTableCell7.StylePriority.UseTextAlignment = False
-        XrTableCell7.Text = "Vencimento"
         XrTableCell7.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
-        XrTableCell7.Weight = 0.07675597393193338R
+        XrTableCell7.Weight = 0.07R
         '
         'xrDetalheMovimento
         '
@@ -149,38 +147,35 @@ Class rptComissoesRecebidasValores
         xrDetalheMovimento.StylePriority.UsePadding = False
         xrDetalheMovimento.StylePriority.UseTextAlignment = False
         xrDetalheMovimento.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
-        xrDetalheMovimento.Weight = 0.07675597423507524R
+        xrDetalheMovimento.Weight = 0.07R
         '
         'XrTableCell8
         '
-        XrTableCell8.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "comissoesrecebidasgeral.vlprevisto")})
+        XrTableCell8.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "comissoesrecebidasgeral.vl1")})
         XrTableCell8.Dpi = 254.0F
         XrTableCell8.Name = "XrTableCell8"
         XrTableCell8.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0F)
         XrTableCell8.StylePriority.UseTextAlignment = False
-        XrTableCell8.Text = "Ramo"
         XrTableCell8.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
-        XrTableCell8.Weight = 0.0760318612918255R
+        XrTableCell8.Weight = 0.07R
         '
         'XrTableCell16
         '
-        XrTableCell16.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "comissoesrecebidasgeral.vlrecebido")})
+        XrTableCell16.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "comissoesrecebidasgeral.vl2")})
         XrTableCell16.Dpi = 254.0F
         XrTableCell16.Name = "XrTableCell16"
         XrTableCell16.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0F)
         XrTableCell16.StylePriority.UseTextAlignment = False
-        XrTableCell16.Text = "XrTableCell16"
         XrTableCell16.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
-        XrTableCell16.Weight = 0.07603186129182649R
+        XrTableCell16.Weight = 0.05R
         '
         'XrTableCell9
         '
-        XrTableCell9.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "comissoesrecebidasgeral.ramo")})
+        XrTableCell9.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "comissoesrecebidasgeral.vl3")})
         XrTableCell9.Dpi = 254.0F
         XrTableCell9.Name = "XrTableCell9"
         XrTableCell9.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0F)
-        XrTableCell9.Text = "Seguradora"
-        XrTableCell9.Weight = 0.09051412024676761R
+        XrTableCell9.Weight = 0.07R
         '
         'XrTableCell10
         '
@@ -188,17 +183,15 @@ Class rptComissoesRecebidasValores
         XrTableCell10.Dpi = 254.0F
         XrTableCell10.Name = "XrTableCell10"
         XrTableCell10.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0F)
-        XrTableCell10.Text = "Cliente"
-        XrTableCell10.Weight = 0.10137580957447566R
+        XrTableCell10.Weight = 0.09R
         '
         'XrTableCell11
         '
-        XrTableCell11.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "comissoesrecebidasgeral.apolice")})
+        XrTableCell11.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "comissoesrecebidasgeral.vl4")})
         XrTableCell11.Dpi = 254.0F
         XrTableCell11.Name = "XrTableCell11"
         XrTableCell11.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0F)
-        XrTableCell11.Text = "Descrição"
-        XrTableCell11.Weight = 0.08327299066212764R
+        XrTableCell11.Weight = 0.07R
         '
         'XrTableCell12
         '
@@ -207,9 +200,8 @@ Class rptComissoesRecebidasValores
         XrTableCell12.Name = "XrTableCell12"
         XrTableCell12.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0F)
         XrTableCell12.StylePriority.UseTextAlignment = False
-        XrTableCell12.Text = "Produtor"
         XrTableCell12.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
-        XrTableCell12.Weight = 0.030774800840801884R
+        XrTableCell12.Weight = 0.03R
         '
         'XrTableCell17
         '
@@ -217,8 +209,7 @@ Class rptComissoesRecebidasValores
         XrTableCell17.Dpi = 254.0F
         XrTableCell17.Name = "XrTableCell17"
         XrTableCell17.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0F)
-        XrTableCell17.Text = "XrTableCell17"
-        XrTableCell17.Weight = 0.18102824096279696R
+        XrTableCell17.Weight = 0.15R
         '
         'XrTableCell18
         '
@@ -226,8 +217,17 @@ Class rptComissoesRecebidasValores
         XrTableCell18.Dpi = 254.0F
         XrTableCell18.Name = "XrTableCell18"
         XrTableCell18.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0F)
-        XrTableCell18.Text = "XrTableCell18"
-        XrTableCell18.Weight = 0.2081824545335059R
+        XrTableCell18.Weight = 0.17R
+        '
+        'XrTableCell35
+        '
+        XrTableCell35.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "comissoesrecebidasgeral.vl5")})
+        XrTableCell35.Dpi = 254.0F
+        XrTableCell35.Name = "XrTableCell35"
+        XrTableCell35.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0F)
+        XrTableCell35.StylePriority.UseTextAlignment = False
+        XrTableCell35.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
+        XrTableCell35.Weight = 0.07R
         '
         'PageHeader
         '
@@ -274,7 +274,7 @@ Class rptComissoesRecebidasValores
         '
         'XrTableRow1
         '
-        XrTableRow1.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {XrTableCell4, xrCabecMovimento, XrTableCell14, XrTableCell2, XrTableCell1, XrTableCell5, XrTableCell13, XrTableCell15, XrTableCell6, XrTableCell3})
+        XrTableRow1.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {XrTableCell4, xrCabecMovimento, XrTableCell15, XrTableCell5, XrTableCell6, XrTableCell3, XrTableCell14, XrTableCell2, XrTableCell1, XrTableCell13, XrTableCell36})
         XrTableRow1.Dpi = 254.0F
         XrTableRow1.Name = "XrTableRow1"
         XrTableRow1.Weight = 1.0R
@@ -287,7 +287,7 @@ Class rptComissoesRecebidasValores
         XrTableCell4.StylePriority.UseTextAlignment = False
         XrTableCell4.Text = "Data do Recebimento"
         XrTableCell4.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
-        XrTableCell4.Weight = 0.07675597393193338R
+        XrTableCell4.Weight = 0.07R
         '
         'xrCabecMovimento
         '
@@ -298,7 +298,7 @@ Class rptComissoesRecebidasValores
         xrCabecMovimento.StylePriority.UseTextAlignment = False
         xrCabecMovimento.Text = "Data do Movimento"
         xrCabecMovimento.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
-        xrCabecMovimento.Weight = 0.07675597393193338R
+        xrCabecMovimento.Weight = 0.07R
         '
         'XrTableCell14
         '
@@ -306,9 +306,9 @@ Class rptComissoesRecebidasValores
         XrTableCell14.Name = "XrTableCell14"
         XrTableCell14.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0F)
         XrTableCell14.StylePriority.UseTextAlignment = False
-        XrTableCell14.Text = "Valor Previsto"
+        XrTableCell14.Text = "Base"
         XrTableCell14.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
-        XrTableCell14.Weight = 0.0760318609703114R
+        XrTableCell14.Weight = 0.07R
         '
         'XrTableCell2
         '
@@ -316,17 +316,17 @@ Class rptComissoesRecebidasValores
         XrTableCell2.Name = "XrTableCell2"
         XrTableCell2.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0F)
         XrTableCell2.StylePriority.UseTextAlignment = False
-        XrTableCell2.Text = "Recebido Bruto"
+        XrTableCell2.Text = "%"
         XrTableCell2.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
-        XrTableCell2.Weight = 0.07603186097031137R
+        XrTableCell2.Weight = 0.05R
         '
         'XrTableCell1
         '
         XrTableCell1.Dpi = 254.0F
         XrTableCell1.Name = "XrTableCell1"
         XrTableCell1.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0F)
-        XrTableCell1.Text = "Ramo"
-        XrTableCell1.Weight = 0.09051412020275164R
+        XrTableCell1.Text = "Comissão"
+        XrTableCell1.Weight = 0.07R
         '
         'XrTableCell5
         '
@@ -334,15 +334,15 @@ Class rptComissoesRecebidasValores
         XrTableCell5.Name = "XrTableCell5"
         XrTableCell5.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0F)
         XrTableCell5.Text = "Seguradora"
-        XrTableCell5.Weight = 0.10137581462708183R
+        XrTableCell5.Weight = 0.09R
         '
         'XrTableCell13
         '
         XrTableCell13.Dpi = 254.0F
         XrTableCell13.Name = "XrTableCell13"
         XrTableCell13.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0F)
-        XrTableCell13.Text = "Apólice"
-        XrTableCell13.Weight = 0.08327299058653152R
+        XrTableCell13.Text = "Descontos"
+        XrTableCell13.Weight = 0.07R
         '
         'XrTableCell15
         '
@@ -350,7 +350,7 @@ Class rptComissoesRecebidasValores
         XrTableCell15.Name = "XrTableCell15"
         XrTableCell15.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0F)
         XrTableCell15.Text = "Parc"
-        XrTableCell15.Weight = 0.030774800868935553R
+        XrTableCell15.Weight = 0.03R
         '
         'XrTableCell6
         '
@@ -358,7 +358,7 @@ Class rptComissoesRecebidasValores
         XrTableCell6.Name = "XrTableCell6"
         XrTableCell6.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0F)
         XrTableCell6.Text = "Cliente"
-        XrTableCell6.Weight = 0.18102824040550325R
+        XrTableCell6.Weight = 0.15R
         '
         'XrTableCell3
         '
@@ -366,7 +366,17 @@ Class rptComissoesRecebidasValores
         XrTableCell3.Name = "XrTableCell3"
         XrTableCell3.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0F)
         XrTableCell3.Text = "Descrição do Seguro"
-        XrTableCell3.Weight = 0.20818247646632873R
+        XrTableCell3.Weight = 0.17R
+        '
+        'XrTableCell36
+        '
+        XrTableCell36.Dpi = 254.0F
+        XrTableCell36.Name = "XrTableCell36"
+        XrTableCell36.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0F)
+        XrTableCell36.StylePriority.UseTextAlignment = False
+        XrTableCell36.Text = "Líquido"
+        XrTableCell36.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
+        XrTableCell36.Weight = 0.07R
         '
         'lblDataHora
         '
@@ -467,38 +477,9 @@ Class rptComissoesRecebidasValores
         XrLine2.Name = "XrLine2"
         XrLine2.SizeF = New Drawing.SizeF(1101.0F, 11.0F)
         '
-        'lblTotalTitulo
-        '
-        lblTotalTitulo.Dpi = 254.0F
-        lblTotalTitulo.Font = New DevExpress.Drawing.DXFont("Tahoma", 8.25F, DevExpress.Drawing.DXFontStyle.Bold, DevExpress.Drawing.DXGraphicsUnit.Point, New DevExpress.Drawing.DXFontAdditionalProperty() {New DevExpress.Drawing.DXFontAdditionalProperty("GdiCharSet", CType(0, Byte))})
-        lblTotalTitulo.LocationFloat = New DevExpress.Utils.PointFloat(1900.0F, 0.0F)
-        lblTotalTitulo.Name = "lblTotalTitulo"
-        lblTotalTitulo.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0F)
-        lblTotalTitulo.SizeF = New Drawing.SizeF(500.0F, 55.0F)
-        lblTotalTitulo.StylePriority.UseFont = False
-        lblTotalTitulo.StylePriority.UseTextAlignment = False
-        lblTotalTitulo.Text = "Total recebido:"
-        lblTotalTitulo.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
-        '
-        'lblTotal
-        '
-        lblTotal.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "comissoesrecebidasgeral.vlrecebido")})
-        lblTotal.Dpi = 254.0F
-        lblTotal.Font = New DevExpress.Drawing.DXFont("Tahoma", 8.25F, DevExpress.Drawing.DXFontStyle.Bold, DevExpress.Drawing.DXGraphicsUnit.Point, New DevExpress.Drawing.DXFontAdditionalProperty() {New DevExpress.Drawing.DXFontAdditionalProperty("GdiCharSet", CType(0, Byte))})
-        lblTotal.LocationFloat = New DevExpress.Utils.PointFloat(2400.0F, 0.0F)
-        lblTotal.Name = "lblTotal"
-        lblTotal.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0F)
-        lblTotal.SizeF = New Drawing.SizeF(362.0F, 55.0F)
-        lblTotal.StylePriority.UseFont = False
-        lblTotal.StylePriority.UseTextAlignment = False
-        XrSummaryTotal.FormatString = "{0:n2}"
-        XrSummaryTotal.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
-        lblTotal.Summary = XrSummaryTotal
-        lblTotal.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
-        '
         'GroupFooter1
         '
-        GroupFooter1.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {lblTotalTitulo, lblTotal, fraContaCorrente, XrLine2, XrLabel4, XrLabel3, XrLabel2, lblTexto})
+        GroupFooter1.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {fraContaCorrente, XrLine2, XrLabel4, XrLabel3, XrLabel2, lblTexto})
         GroupFooter1.Dpi = 254.0F
         GroupFooter1.HeightF = 577.0F
         GroupFooter1.Name = "GroupFooter1"
@@ -805,6 +786,8 @@ Class rptComissoesRecebidasValores
     Friend WithEvents XrTableCell17 As DevExpress.XtraReports.UI.XRTableCell
     Friend WithEvents XrTableCell18 As DevExpress.XtraReports.UI.XRTableCell
     Friend WithEvents XrTableCell16 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents XrTableCell35 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents XrTableCell36 As DevExpress.XtraReports.UI.XRTableCell
     Friend WithEvents XrTableCell2 As DevExpress.XtraReports.UI.XRTableCell
     Friend WithEvents XrTableCell7 As DevExpress.XtraReports.UI.XRTableCell
     Friend WithEvents lblTexto As DevExpress.XtraReports.UI.XRLabel
@@ -846,6 +829,4 @@ Class rptComissoesRecebidasValores
     Friend WithEvents XrTableRow8 As DevExpress.XtraReports.UI.XRTableRow
     Friend WithEvents XrTableCell29 As DevExpress.XtraReports.UI.XRTableCell
     Friend WithEvents XrTableCell30 As DevExpress.XtraReports.UI.XRTableCell
-    Friend WithEvents lblTotalTitulo As DevExpress.XtraReports.UI.XRLabel
-    Friend WithEvents lblTotal As DevExpress.XtraReports.UI.XRLabel
 End Class

@@ -722,7 +722,22 @@ Namespace DevExpress.XtraReports.UI
     Partial Public Class XtraReportBase
         Inherits Band
         Private _bands As BandCollection
+        Private _dataSource As Object
+        ' A report given another data source has its detail reports that read the old one (the designer's
+        ' dataset component) read the new one, as the program relies on when it sets only the report's.
         Public Property DataSource As Object
+            Get
+                Return _dataSource
+            End Get
+            Set(value As Object)
+                Dim old = _dataSource
+                _dataSource = value
+                If old Is Nothing OrElse old Is value Then Return
+                For Each sb In Bands.OfType(Of DetailReportBand)()
+                    If sb.DataSource Is old Then sb.DataSource = value
+                Next
+            End Set
+        End Property
         Public Property DataMember As String = ""
         Public Property DataAdapter As Object
         Public Property FilterString As String = ""
