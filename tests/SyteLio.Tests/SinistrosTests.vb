@@ -79,6 +79,8 @@ Public Class SinistrosTests
         Next
         vistos.AddRange(SegurosTests.Rodar(Sub()
                                                For h As Integer = 0 To sinistros.GridView1.RowCount - 1
+                                                   ' The claim the report tests enter (their own notice number) is theirs.
+                                                   If sinistros.tbSinistros.Rows(sinistros.GridView1.GetDataSourceRowIndex(h))("naviso").ToString = Aviso Then Continue For
                                                    sinistros.GridView1.FocusedRowHandle = h
                                                    SegurosTests.Acionar(sinistros, "navAlterar", "navHistorico", "navHistoricoTerceiro", "navImprimirAviso")
                                                Next
@@ -99,7 +101,7 @@ Public Class SinistrosTests
                                                Comando("100280")
                                                Dim acompanhamento = Formularios.frmSinistroAcompanhamento
                                                SegurosTests.Acionar(acompanhamento, "SimpleButton5")
-                                               acompanhamento.GridView1.FocusedRowHandle = 0
+                                               acompanhamento.GridView1.FocusedRowHandle = Enumerable.Range(0, acompanhamento.GridView1.RowCount).First(Function(h) acompanhamento.tbSinistros.Rows(acompanhamento.GridView1.GetDataSourceRowIndex(h))("naviso").ToString <> Aviso)
                                                SegurosTests.Acionar(acompanhamento, "cmdAlterar", "cmdProposta", "cmdExcluirTerceiro", "cmdHistoricoSegurado", "cmdHistoricoTerceiro", "cmdImpAviso")
                                                acompanhamento.Dispose()
                                            End Sub, acoes, falhas))
