@@ -128,6 +128,13 @@ Partial Public Class dsImporta
         End Get
     End Property
 
+    ''' <summary>An import's text columns start empty, as the screens that take it over read them (Trim, UCase, = "").</summary>
+    Private Shared Sub textos_vazios(ByVal tabela As DataTable, ByVal ParamArray exceto As String())
+        For Each coluna As DataColumn In tabela.Columns
+            If coluna.DataType Is GetType(String) AndAlso Not exceto.Contains(coluna.ColumnName) Then coluna.DefaultValue = ""
+        Next
+    End Sub
+
     ''' <summary>
     ''' The policy or proposal read from the document.
     ''' </summary>
@@ -162,6 +169,11 @@ Partial Public Class dsImporta
             Me.Columns.Add("codigofipe", GetType(Integer))
             Me.Columns.Add("codigofipestring", GetType(String))
             Me.Columns.Add("blindadovf", GetType(Boolean))
+            ' Readers compare renavam = "", tipouso = "TAXI" and codigofipe = 0, take CInt of tipofranquia and
+            ' Trim or UCase the numbers and description; a null codigofipestring means "take codigofipe".
+            textos_vazios(Me, "codigofipestring")
+            Me.Columns("codigofipe").DefaultValue = 0
+            Me.Columns("tipofranquia").DefaultValue = 0
         End Sub
     End Class
 
@@ -193,6 +205,10 @@ Partial Public Class dsImporta
             Me.Columns.Add("descontocorretor", GetType(Decimal))
             Me.Columns.Add("premiorebradesco", GetType(Decimal))
             Me.Columns.Add("tipoclientebradesco", GetType(String))
+            ' The premium screen puts each value into its calculators.
+            For Each nome In {"premioliquido", "adicional", "custoapolice", "iof", "descontocorretor"}
+                Me.Columns(nome).DefaultValue = 0
+            Next
         End Sub
     End Class
 
@@ -228,6 +244,11 @@ Partial Public Class dsImporta
             Me.Columns.Add("codbandeira", GetType(Integer))
             Me.Columns.Add("ncartao", GetType(String))
             Me.Columns.Add("validadecartao", GetType(String))
+            ' The premium screen fills the bank fields when codbanco <> 0, the card fields when codbandeira <> 0,
+            ' and compares every field of two instalments.
+            textos_vazios(Me)
+            Me.Columns("codbanco").DefaultValue = "0"
+            Me.Columns("codbandeira").DefaultValue = 0
         End Sub
     End Class
 
@@ -251,6 +272,10 @@ Partial Public Class dsImporta
             Me.Columns.Add("sexo", GetType(String))
             Me.Columns.Add("nascimento", GetType(Date))
             Me.Columns.Add("ecivil", GetType(Integer))
+            ' The client screen takes the first letter of sexo, UCase of the texts, and leaves the marital
+            ' status as it is for ecivil -1.
+            textos_vazios(Me)
+            Me.Columns("ecivil").DefaultValue = -1
         End Sub
     End Class
 
@@ -270,6 +295,7 @@ Partial Public Class dsImporta
             Me.Columns.Add("cidade", GetType(String))
             Me.Columns.Add("estado", GetType(String))
             Me.Columns.Add("cep", GetType(String))
+            textos_vazios(Me)
         End Sub
     End Class
 
@@ -283,6 +309,7 @@ Partial Public Class dsImporta
             MyBase.New("fones")
             Me.Columns.Add("tipo", GetType(Integer))
             Me.Columns.Add("numero", GetType(String))
+            textos_vazios(Me)
         End Sub
     End Class
 
@@ -295,6 +322,7 @@ Partial Public Class dsImporta
         Public Sub New()
             MyBase.New("internet")
             Me.Columns.Add("email", GetType(String))
+            textos_vazios(Me)
         End Sub
     End Class
 
