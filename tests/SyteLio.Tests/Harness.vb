@@ -1,6 +1,22 @@
 Imports System.Threading
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+<Assembly: Brasileiro>
+
+''' <summary>
+''' Each test runs in the Brazilian (pt-BR) culture of the user's machine, from before its code is compiled: the
+''' program's modules, which the runtime may set up then, make their tables in that culture (they read "45000,00"
+''' as 45000, as on that machine).
+''' </summary>
+<AttributeUsage(AttributeTargets.Assembly)>
+Public Class BrasileiroAttribute
+    Inherits Sdk.BeforeAfterTestAttribute
+
+    Public Overrides Sub Before(ByVal metodo As Reflection.MethodInfo)
+        Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("pt-BR")
+    End Sub
+
+End Class
 
 ''' <summary>
 ''' Runs the program's code as its own start does: on one STA thread with a message loop (the program's
@@ -22,6 +38,7 @@ Public Module Ui
         If programa IsNot Nothing Then Return
         Dim pronto As New ManualResetEvent(False)
         programa = New Thread(Sub()
+                                  Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("pt-BR")
                                   Application.SetUnhandledExceptionMode(UnhandledExceptionMode.CatchException)
                                   AddHandler Application.ThreadException, Sub(s, e)
                                                                               If erro Is Nothing Then erro = e.Exception
