@@ -1,7 +1,7 @@
+Imports System.Data.SqlClient
 Imports System.Reflection
 Imports UglyToad.PdfPig.Content
 Imports UglyToad.PdfPig.Core
-Imports UglyToad.PdfPig.Fonts.Standard14Fonts
 Imports UglyToad.PdfPig.Writer
 
 ''' <summary>A proposal PDF imported into an existing policy's cover, as the cover's Import command opens it, behind the licence.</summary>
@@ -10,7 +10,8 @@ Public Class ImportacaoTests
     ''' <summary>A one-page PDF with these lines, as a user keeps documents in the default folder.</summary>
     Private Shared Sub EscreverPdf(ByVal arquivo As String, ByVal ParamArray linhas As String())
         Dim documento As New PdfDocumentBuilder()
-        Dim fonte = documento.AddStandard14Font(Standard14Font.Helvetica)
+        ' A TrueType font (Debian's fonts-dejavu-core, which fontconfig brings) writes the layouts' accented labels.
+        Dim fonte = documento.AddTrueTypeFont(File.ReadAllBytes("/usr/share/fonts/truetype/dejavu/DejaVuSans.ttf"))
         Dim pagina = documento.AddPage(PageSize.A4)
         For i As Integer = 0 To linhas.Length - 1
             pagina.AddText(linhas(i), 11, New PdfPoint(40, 780 - 16 * i), fonte)
@@ -53,6 +54,121 @@ Public Class ImportacaoTests
         Assert.Equal({"messages: frmMensagem: O documento escolhido não pode ser importado."}, falhas)
         Assert.Equal({"frmCapaProposta", "frmImportaProposta", "frmImportaVerTexto"}, vistos.Take(3))
         Assert.Contains("SEGURADO: CLIENTE DOS SEGUROS", texto)
+    End Sub
+
+    Private Const Segurada As String = "MARIA DAS IMPORTACOES"
+
+    ''' <summary>A proposal of the Porto 2026 auto layout, as its parsers read it: a woman insured, a car, four coverages, four instalments.</summary>
+    Private Shared ReadOnly Porto As String() = {
+        "Proposta de Seguro Auto", "Porto Seguro Cia de Seguros Gerais 61.198.164/0001-60", "Segurado(a)", Segurada, "Nascimento CPF",
+        "15/05/1980 123.456.789-09", "Sexo Profissão", "FEMININO PROFESSORA", "Endereço residencial", "Rua das Flores, 120", "Complemento", "-",
+        "CEP", "01234-567", "UF", "SP", "Bairro", "CENTRO", "Cidade", "SAO PAULO", "E-mail", "maria@importacoes.com.br", "Telefone Tipo",
+        "Celular: (11) 98888-7777", "Veículo", "001367-6 VOLKSWAGEN GOL 1.0 FLEX 4P", "Vigência", "Das 24h do dia 01/03/2026 até as 24h do dia 01/03/2027",
+        "Tipo de Operação", "SEGURO NOVO", "Segmento Origem do bônus", "Classe de Bônus", "Classe 5", "Numero da proposta 7770001", "Proposta Apólice", "-",
+        "Combustível", "GASOLINA/ALCOOL", "ABC1D23", "Placa", "9BWZZZ377VT004251", "Ano fabricação modelo", "2020 2021", "Código FIPE Zero km", "Código",
+        "0053406 N", "Lotação", "5", "Blindado", "NAO", "Kit gás", "NAO", "Portas", "Portas 4",
+        "Coberturas e serviços automóvel", "Cobertura", "COMPREENSIVA", "Valor", "45000,00 Franquia R$ 2500,00 (Normal)",
+        "RCF-V Danos Materiais R$ 100000,00", "RCF-V Danos Corporais R$ 200000,00", "Acidentes Pessoais Passageiros R$ 10000,00",
+        "Forma de pagamento", "Código", "11 DEBITO EM CONTA COLETIVO", "1200,00 R$ 84,00 R$ 0,00 R$ 0,00 4x R$ 321,00 R$ 1284,00"}
+
+    ''' <summary>A proposal of Suhai's auto layout: the same insured, another car and its comprehensive coverage.</summary>
+    Private Shared ReadOnly Suhai As String() = {
+        "Proposta de Seguro Auto Suhai", "Suhai Seguradora S.A. CNPJ 16825255000123", Segurada, "Tipo de Pessoa", "FISICA", "Marca/Modelo do Veículo",
+        "VOLKSWAGEN/GOL 1.0 FLEX", "Vigência: das 24h de 10/04/2026 às 24h de 10/04/2027", "Classe Bônus", "3", "Proposta: 5550001", "0053406 Código FIPE",
+        "Ano Fabricação/Modelo", "2019/2020", "Chassi", "9BWZZZ377VT004252", "Placa", "XYZ9A87", "Zero KM", "NAO", "COBERTURAS CONTRATADAS",
+        "Colisão/Danos Compreensiva", "Valor 55000,00 V.M.R 100%", "DADOS DO PERFIL"}
+
+    ''' <summary>The broker's tables an import reads: the insurers by SUSEP code, an auto branch with their products, its coverages by import id; the insured.</summary>
+    Private Shared Sub CadastrosDaImportacao()
+        SegurosTests.Cadastros()
+        Using c As New SqlConnection(wc_cnDireta)
+            c.Open()
+            ' The program writes a new insurer's SUSEP code as '00000' (the import compares every insurer's code).
+            For Each texto In {"update seguradoras set codigosusep='00000' where codigosusep is null",
+                               "insert into seguradoras (descricao,codigosusep) select 'PORTO SEGURO','05886' where not exists (select codigo from seguradoras where codigosusep='05886')",
+                               "insert into seguradoras (descricao,codigosusep) select 'SUHAI SEGURADORA','04952' where not exists (select codigo from seguradoras where codigosusep='04952')",
+                               "insert into ramos (codigo_tipo,descricao,iofpadrao,isspadrao,renovar) select 1,'AUTO DAS IMPORTACOES',0,0,0 where not exists (select codigo from ramos where descricao='AUTO DAS IMPORTACOES')",
+                               "insert into produtos (cod_ramo,cod_seguradora,descricao) select r.codigo,s.codigo,'AUTO ' + s.descricao from ramos r, seguradoras s where r.descricao='AUTO DAS IMPORTACOES' and s.codigosusep in ('05886','04952') and not exists (select codigo from produtos p where p.cod_ramo=r.codigo and p.cod_seguradora=s.codigo)",
+                               "insert into coberturas (ativo,cod_ramo,descricao,franquia_padrao,id_importacao,is_padrao,obs_padrao,ordem,premio_padrao,uso_padrao) select 1,r.codigo,d.descricao,0,d.id,0,'',d.id,0,0 from ramos r, (select 'COMPREENSIVA' descricao,1 id union select 'RCF DANOS MATERIAIS',5 union select 'RCF DANOS CORPORAIS',6 union select 'APP',7) d where r.descricao='AUTO DAS IMPORTACOES' and not exists (select chave from coberturas c where c.cod_ramo=r.codigo)",
+                               "insert into clientes (nome,codigocliente,codtipo,codstatus,codpessoa,codtipodoc,codsexo,codecivil,codprofissao,codatividade,codrenda,rg_numero,rg_orgao,cnh_numero,cnh_categoria,cpf,cnpj,cod_intermedio,codprodutor) select '" & Segurada & "','IMP001',1,1,1,1,1,1,1,1,1,'','','','','','',1,codprod from produtores where nome='CORRETORA DOS TESTES' and not exists (select codcli from clientes where codigocliente='IMP001')"}
+                Dim cmd As New SqlCommand(texto, c)
+                cmd.ExecuteNonQuery()
+            Next
+        End Using
+    End Sub
+
+    ''' <summary>The insured's policy folder, opened as the main window's command does for the client selected in its list.</summary>
+    Private Shared Sub AbrirPastaDaSegurada()
+        stFormulario.janelassimultaneas = True
+        Formularios.frmInicial.filtrar_clientes(20, "IMP001", 0, Today, Today)
+        Using c As New SqlConnection(wc_cnDireta)
+            c.Open()
+            stCliente.codcli = New SqlCommand("select codcli from clientes where codigocliente='IMP001'", c).ExecuteScalar()
+        End Using
+        stCliente.codtipo = 1
+        stCliente.nome = Segurada
+        stPasta.layout = "PADRAO"
+        Formularios.frmPastas.Dispose()
+        abrir_form(Formularios.frmPastas, False)
+    End Sub
+
+    ''' <summary>The import form answered as the user does: the PDF of the default folder chosen in its list, then imported.</summary>
+    Private Shared Sub Importar(ByVal f As Form)
+        Dim importa = DirectCast(f, frmImportaProposta)
+        importa.GridView1.FocusedRowHandle = 0
+        GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(importa.GridControl1, {EventArgs.Empty})
+        SegurosTests.Acionar(f, "navImportar")
+    End Sub
+
+    <Fact>
+    Public Sub Proposal_import_of_Porto_and_Suhai_pdfs_saves_the_cover_and_the_item_with_its_coverages()
+        AtrasDaLicenca()
+        CadastrosDaImportacao()
+        Dim falhas As New List(Of String)
+        For Each documento In {Porto, Suhai}
+            Dim pasta = Path.Combine(Path.GetTempPath(), "sytelio-importar-" & Guid.NewGuid().ToString("N"))
+            Directory.CreateDirectory(pasta)
+            EscreverPdf(Path.Combine(pasta, "proposta.pdf"), documento)
+            stDigital.pastapadrao = pasta
+            ' A new policy of the auto branch, its cover filled by the import.
+            Dim acoes As New Dictionary(Of String, Action(Of Form)) From {
+                {"frmRamos", Sub(f)
+                                 Dim ramos = DirectCast(f, frmRamos)
+                                 ramos.GridView1.FocusedRowHandle = ramos.tbRamos.Rows.IndexOf(ramos.tbRamos.Select("descricao='AUTO DAS IMPORTACOES'")(0))
+                                 SegurosTests.Acionar(f, "navSelecionar")
+                             End Sub},
+                {"frmCapaProposta", Sub(f) SegurosTests.Acionar(f, "cmdImportar", "cmdSair1")},
+                {"frmImportaProposta", AddressOf Importar}}
+            Ui.Run(Sub() AbrirPastaDaSegurada())
+            SegurosTests.Rodar(Sub() Formularios.frmPastas.cmdNovoSeguro2.PerformClick(), acoes, falhas)
+            Ui.Run(Sub() Formularios.frmPastas.Dispose())
+            stDigital.pastapadrao = ""
+            Directory.Delete(pasta, True)
+        Next
+        Assert.True(falhas.Count = 0, String.Join(vbLf, falhas))
+        Using c As New SqlConnection(wc_cnDireta)
+            c.Open()
+            Dim ler = Function(sql As String, nproposta As String) As String
+                          Dim cmd As New SqlCommand(sql, c)
+                          cmd.Parameters.AddWithValue("pnproposta", nproposta)
+                          Dim linhas As New List(Of String)
+                          Using r = cmd.ExecuteReader()
+                              While r.Read()
+                                  linhas.Add(String.Join("|", Enumerable.Range(0, r.FieldCount).Select(Function(i) If(TypeOf r(i) Is Date, CDate(r(i)).ToString("yyyy-MM-dd"), Convert.ToString(r(i), Globalization.CultureInfo.InvariantCulture)))))
+                              End While
+                          End Using
+                          Return String.Join(";", linhas)
+                      End Function
+            Const Capa = "select s.codigosusep,p.dtiniciovig,p.dtfinalvig,p.cod_tipoproposta from seg_proposta p inner join seguradoras s on s.codigo=p.cod_seguradora inner join seg_pasta a on a.chave=p.chavepasta inner join clientes c on c.codcli=a.codcli where c.codigocliente='IMP001' and p.nproposta=@pnproposta"
+            Const Item = "select i.descricaoseguro,a.descricao,a.anofab,a.anomod,a.placa,a.chassi,a.renavam,a.combustivel,a.bonus from seg_itens i inner join seg_itensauto a on a.chaveitem=i.chave inner join seg_proposta p on p.chave=i.chaveproposta where p.nproposta=@pnproposta"
+            Const Coberturas = "select c.descricao,k.valoris from seg_itenscobertura k inner join coberturas c on c.chave=k.chavecobertura inner join seg_itens i on i.chave=k.chaveitem inner join seg_proposta p on p.chave=i.chaveproposta where p.nproposta=@pnproposta order by c.ordem"
+            Assert.Equal("05886|2026-03-01|2027-03-01|1", ler(Capa, "7770001"))
+            Assert.Equal("VOLKSWAGEN GOL 1.0 FLEX 4P - 2020/2021 - ABC-1D23|VOLKSWAGEN GOL 1.0 FLEX 4P|2020|2021|ABC-1D23|9BWZZZ377VT004251||8|5", ler(Item, "7770001"))
+            Assert.Equal("COMPREENSIVA|45000.00;RCF DANOS MATERIAIS|100000.00;RCF DANOS CORPORAIS|200000.00;APP|10000.00", ler(Coberturas, "7770001"))
+            Assert.Equal("04952|2026-04-10|2027-04-10|1", ler(Capa, "5550001"))
+            Assert.Equal("VOLKSWAGEN GOL 1.0 FLEX - 2019/2020 - XYZ-9A87|VOLKSWAGEN GOL 1.0 FLEX|2019|2020|XYZ-9A87|9BWZZZ377VT004252||8|3", ler(Item, "5550001"))
+            Assert.Equal("COMPREENSIVA|55000.00", ler(Coberturas, "5550001"))
+        End Using
     End Sub
 
 End Class
