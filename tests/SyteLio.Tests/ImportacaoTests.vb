@@ -78,7 +78,7 @@ Public Class ImportacaoTests
         "Ano Fabricação/Modelo", "2019/2020", "Chassi", "9BWZZZ377VT004252", "Placa", "XYZ9A87", "Zero KM", "NAO", "COBERTURAS CONTRATADAS",
         "Colisão/Danos Compreensiva", "Valor 55000,00 V.M.R 100%", "DADOS DO PERFIL"}
 
-    ''' <summary>The broker's tables an import reads: the insurers by SUSEP code, an auto branch with their products, its coverages by import id; the insured.</summary>
+    ''' <summary>The broker's tables an import reads: the insurers by SUSEP code, an auto branch with their products, its coverages and the boleto payment by import id; the insured.</summary>
     Private Shared Sub CadastrosDaImportacao()
         SegurosTests.Cadastros()
         Using c As New SqlConnection(wc_cnDireta)
@@ -90,7 +90,9 @@ Public Class ImportacaoTests
                                "insert into ramos (codigo_tipo,descricao,iofpadrao,isspadrao,renovar) select 1,'AUTO DAS IMPORTACOES',0,0,0 where not exists (select codigo from ramos where descricao='AUTO DAS IMPORTACOES')",
                                "insert into produtos (cod_ramo,cod_seguradora,descricao) select r.codigo,s.codigo,'AUTO ' + s.descricao from ramos r, seguradoras s where r.descricao='AUTO DAS IMPORTACOES' and s.codigosusep in ('05886','04952') and not exists (select codigo from produtos p where p.cod_ramo=r.codigo and p.cod_seguradora=s.codigo)",
                                "insert into coberturas (ativo,cod_ramo,descricao,franquia_padrao,id_importacao,is_padrao,obs_padrao,ordem,premio_padrao,uso_padrao) select 1,r.codigo,d.descricao,0,d.id,0,'',d.id,0,0 from ramos r, (select 'COMPREENSIVA' descricao,1 id union select 'RCF DANOS MATERIAIS',5 union select 'RCF DANOS CORPORAIS',6 union select 'APP',7) d where r.descricao='AUTO DAS IMPORTACOES' and not exists (select chave from coberturas c where c.cod_ramo=r.codigo)",
-                               "insert into clientes (nome,codigocliente,codtipo,codstatus,codpessoa,codtipodoc,codsexo,codecivil,codprofissao,codatividade,codrenda,rg_numero,rg_orgao,cnh_numero,cnh_categoria,cpf,cnpj,cod_intermedio,codprodutor) select '" & Segurada & "','IMP001',1,1,1,1,1,1,1,1,1,'','','','','','',1,codprod from produtores where nome='CORRETORA DOS TESTES' and not exists (select codcli from clientes where codigocliente='IMP001')"}
+                               "update seg_formapag set id_importacao=3 where descricao='BOLETO'",
+                               "insert into clientes (nome,codigocliente,codpessoa,cpf,cnpj,codtipo,codstatus,datacadastro,email,fonesms,codprodutor,codtipodoc,rg_numero,rg_orgao,cnh_numero,cnh_categoria,obs,contato,codsexo,codecivil,codprofissao,codatividade,codrenda,fantasia,cod_intermedio,apelidocliente) " &
+                               "select '" & Segurada & "','IMP001',1,'','',1,1,getdate(),'','',codprod,1,'','','','','','',1,1,1,1,1,'',1,'' from produtores where nome='CORRETORA DOS TESTES' and not exists (select codcli from clientes where codigocliente='IMP001')"}
                 Dim cmd As New SqlCommand(texto, c)
                 cmd.ExecuteNonQuery()
             Next
@@ -121,7 +123,7 @@ Public Class ImportacaoTests
     End Sub
 
     <Fact>
-    Public Sub Proposal_import_of_Porto_and_Suhai_pdfs_saves_the_cover_and_the_item_with_its_coverages()
+    Public Sub Proposal_import_of_Porto_and_Suhai_pdfs_saves_the_cover_the_item_with_its_coverages_the_premium_launch_and_the_client()
         AtrasDaLicenca()
         CadastrosDaImportacao()
         Dim falhas As New List(Of String)
@@ -145,12 +147,50 @@ Public Class ImportacaoTests
             stDigital.pastapadrao = ""
             Directory.Delete(pasta, True)
         Next
+        ' The Porto policy's premium launch: its premium and instalments imported from the same PDF, then its commission given and calculated.
+        Dim pastaPorto = Path.Combine(Path.GetTempPath(), "sytelio-importar-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(pastaPorto)
+        EscreverPdf(Path.Combine(pastaPorto, "proposta.pdf"), Porto)
+        stDigital.pastapadrao = pastaPorto
+        Dim financeiro As New Dictionary(Of String, Action(Of Form)) From {
+            {"frmFinanceiroSeguro", Sub(f) SegurosTests.Acionar(f, "cmdPremioLiquido", "cmdSair1")},
+            {"frmFinanceiroSeguroPL", Sub(f)
+                                          Dim pl = DirectCast(f, frmFinanceiroSeguroPL)
+                                          SegurosTests.Acionar(f, "navImportar")
+                                          pl.calTrabalhada.Value = 10
+                                          pl.calComissao.Value = 10
+                                          SegurosTests.Acionar(f, "cmdCalcular", "navSalvar")
+                                          If Not f.IsDisposed Then f.Close()
+                                      End Sub},
+            {"frmImportaProposta", AddressOf Importar}}
+        Ui.Run(Sub() AbrirPastaDaSegurada())
+        SegurosTests.Rodar(Sub()
+                               Dim grade = Formularios.frmPastas.GridView2
+                               grade.FocusedRowHandle = Enumerable.Range(0, grade.RowCount).First(Function(h) "7770001".Equals(grade.GetRowCellValue(h, "nproposta")))
+                               Formularios.frmPastas.cmdFinanceiro2.PerformClick()
+                           End Sub, financeiro, falhas)
+        Ui.Run(Sub() Formularios.frmPastas.Dispose())
+        ' The insured's record completed from the same PDF and saved.
+        Ui.Run(Sub()
+                   stCliente.operacao = "A"
+                   stCliente.botaosalvar = True
+                   stCliente.sairdireto = False
+                   Formularios.frmClientes.Dispose()
+                   abrir_form(Formularios.frmClientes, False)
+               End Sub)
+        SegurosTests.Rodar(Sub() SegurosTests.Acionar(Formularios.frmClientes, "navImportar", "navSalvar"), New Dictionary(Of String, Action(Of Form)) From {{"frmImportaProposta", AddressOf Importar}}, falhas)
+        Ui.Run(Sub()
+                   If Not Formularios.frmClientes.IsDisposed Then Formularios.frmClientes.Dispose()
+                   stFormulario.janelassimultaneas = False
+               End Sub)
+        stDigital.pastapadrao = ""
+        Directory.Delete(pastaPorto, True)
         Assert.True(falhas.Count = 0, String.Join(vbLf, falhas))
         Using c As New SqlConnection(wc_cnDireta)
             c.Open()
-            Dim ler = Function(sql As String, nproposta As String) As String
+            Dim ler = Function(sql As String, valor As String) As String
                           Dim cmd As New SqlCommand(sql, c)
-                          cmd.Parameters.AddWithValue("pnproposta", nproposta)
+                          cmd.Parameters.AddWithValue("pvalor", valor)
                           Dim linhas As New List(Of String)
                           Using r = cmd.ExecuteReader()
                               While r.Read()
@@ -159,15 +199,21 @@ Public Class ImportacaoTests
                           End Using
                           Return String.Join(";", linhas)
                       End Function
-            Const Capa = "select s.codigosusep,p.dtiniciovig,p.dtfinalvig,p.cod_tipoproposta from seg_proposta p inner join seguradoras s on s.codigo=p.cod_seguradora inner join seg_pasta a on a.chave=p.chavepasta inner join clientes c on c.codcli=a.codcli where c.codigocliente='IMP001' and p.nproposta=@pnproposta"
-            Const Item = "select i.descricaoseguro,a.descricao,a.anofab,a.anomod,a.placa,a.chassi,a.renavam,a.combustivel,a.bonus from seg_itens i inner join seg_itensauto a on a.chaveitem=i.chave inner join seg_proposta p on p.chave=i.chaveproposta where p.nproposta=@pnproposta"
-            Const Coberturas = "select c.descricao,k.valoris from seg_itenscobertura k inner join coberturas c on c.chave=k.chavecobertura inner join seg_itens i on i.chave=k.chaveitem inner join seg_proposta p on p.chave=i.chaveproposta where p.nproposta=@pnproposta order by c.ordem"
+            Const Capa = "select s.codigosusep,p.dtiniciovig,p.dtfinalvig,p.cod_tipoproposta from seg_proposta p inner join seguradoras s on s.codigo=p.cod_seguradora inner join seg_pasta a on a.chave=p.chavepasta inner join clientes c on c.codcli=a.codcli where c.codigocliente='IMP001' and p.nproposta=@pvalor"
+            Const Item = "select i.descricaoseguro,a.descricao,a.anofab,a.anomod,a.placa,a.chassi,a.renavam,a.combustivel,a.bonus from seg_itens i inner join seg_itensauto a on a.chaveitem=i.chave inner join seg_proposta p on p.chave=i.chaveproposta where p.nproposta=@pvalor"
+            Const Coberturas = "select c.descricao,k.valoris from seg_itenscobertura k inner join coberturas c on c.chave=k.chavecobertura inner join seg_itens i on i.chave=k.chaveitem inner join seg_proposta p on p.chave=i.chaveproposta where p.nproposta=@pvalor order by c.ordem"
             Assert.Equal("05886|2026-03-01|2027-03-01|1", ler(Capa, "7770001"))
             Assert.Equal("VOLKSWAGEN GOL 1.0 FLEX 4P - 2020/2021 - ABC-1D23|VOLKSWAGEN GOL 1.0 FLEX 4P|2020|2021|ABC-1D23|9BWZZZ377VT004251||8|5", ler(Item, "7770001"))
             Assert.Equal("COMPREENSIVA|45000.00;RCF DANOS MATERIAIS|100000.00;RCF DANOS CORPORAIS|200000.00;APP|10000.00", ler(Coberturas, "7770001"))
             Assert.Equal("04952|2026-04-10|2027-04-10|1", ler(Capa, "5550001"))
             Assert.Equal("VOLKSWAGEN GOL 1.0 FLEX - 2019/2020 - XYZ-9A87|VOLKSWAGEN GOL 1.0 FLEX|2019|2020|XYZ-9A87|9BWZZZ377VT004252||8|3", ler(Item, "5550001"))
             Assert.Equal("COMPREENSIVA|55000.00", ler(Coberturas, "5550001"))
+            Assert.Equal("FEMININO|1980-05-15|123.456.789-09|RUA|DAS FLORES|120|01234-567|CENTRO|SAO PAULO|SP|(11) 98888-7777|maria@importacoes.com.br",
+                         ler("select s.descricao,c.nascimento,c.cpf,e.tipologradouro,e.logradouro,e.numero,e.cep,e.bairro,e.cidade,e.estado,f.fone,i.internet from clientes c inner join a_sexo s on s.codigo=c.codsexo " &
+                             "inner join clientes_enderecos e on e.codcli=c.codcli inner join clientes_fones f on f.codcli=c.codcli inner join clientes_internet i on i.codcli=c.codcli where c.nome=@pvalor", Segurada))
+            Assert.Equal("1200.00|84.00|0.00|4", ler("select l.premioliquido,l.iof,l.adicional,l.qtd_parcelas from com_cabec l inner join seg_proposta p on p.chave=l.cod_proposta where p.nproposta=@pvalor", "7770001"))
+            Assert.Equal("1|2026-03-01|321.00;2|2026-04-01|321.00;3|2026-05-01|321.00;4|2026-06-01|321.00",
+                         ler("select k.nparcela,k.dtvencimento,k.valor from seg_parcelas k inner join seg_proposta p on p.chave=k.cod_proposta where p.nproposta=@pvalor order by k.nparcela", "7770001"))
         End Using
     End Sub
 
