@@ -71,12 +71,14 @@ Public Class ImportacaoTests
         "RCF-V Danos Materiais R$ 100000,00", "RCF-V Danos Corporais R$ 200000,00", "Acidentes Pessoais Passageiros R$ 10000,00",
         "Forma de pagamento", "Código", "11 DEBITO EM CONTA COLETIVO", "1200,00 R$ 84,00 R$ 0,00 R$ 0,00 4x R$ 321,00 R$ 1284,00"}
 
-    ''' <summary>A proposal of Suhai's auto layout: the same insured, another car and its comprehensive coverage.</summary>
+    ''' <summary>A proposal of Suhai's auto layout: the same insured, another car, its comprehensive coverage, three instalments.</summary>
     Private Shared ReadOnly Suhai As String() = {
         "Proposta de Seguro Auto Suhai", "Suhai Seguradora S.A. CNPJ 16825255000123", Segurada, "Tipo de Pessoa", "FISICA", "Marca/Modelo do Veículo",
-        "VOLKSWAGEN/GOL 1.0 FLEX", "Vigência: das 24h de 10/04/2026 às 24h de 10/04/2027", "Classe Bônus", "3", "Proposta: 5550001", "0053406 Código FIPE",
-        "Ano Fabricação/Modelo", "2019/2020", "Chassi", "9BWZZZ377VT004252", "Placa", "XYZ9A87", "Zero KM", "NAO", "COBERTURAS CONTRATADAS",
-        "Colisão/Danos Compreensiva", "Valor 55000,00 V.M.R 100%", "DADOS DO PERFIL"}
+        "VOLKSWAGEN/GOL 1.0 FLEX", "Vigência: das 24h de 10/04/2026 às 24h de 10/04/2027", "Início 10/04/2026", "Classe Bônus", "3", "Proposta: 5550001",
+        "0053406 Código FIPE", "Ano Fabricação/Modelo", "2019/2020", "Chassi", "9BWZZZ377VT004252", "Placa", "XYZ9A87", "Zero KM", "NAO",
+        "COBERTURAS CONTRATADAS", "Colisão/Danos Compreensiva", "Valor 55000,00 V.M.R 100%", "DADOS DO PERFIL", "DEMONSTRATIVO DO PRÊMIO", "Prêmio Líquido",
+        "900,00", "Adicional", "0,00", "IOF", "66,42", "Prêmio Total", "966,42", "Forma de Pagamento", "Boleto", "Vencimento", "Dia 10", "Nº Parcelas", "3",
+        "Valor da Parcela", "322,14"}
 
     ''' <summary>The broker's tables an import reads: the insurers by SUSEP code, an auto branch with their products, its coverages and the boleto payment by import id; the insured.</summary>
     Private Shared Sub CadastrosDaImportacao()
@@ -127,31 +129,24 @@ Public Class ImportacaoTests
         AtrasDaLicenca()
         CadastrosDaImportacao()
         Dim falhas As New List(Of String)
-        For Each documento In {Porto, Suhai}
-            Dim pasta = Path.Combine(Path.GetTempPath(), "sytelio-importar-" & Guid.NewGuid().ToString("N"))
-            Directory.CreateDirectory(pasta)
-            EscreverPdf(Path.Combine(pasta, "proposta.pdf"), documento)
-            stDigital.pastapadrao = pasta
-            ' A new policy of the auto branch, its cover filled by the import.
-            Dim acoes As New Dictionary(Of String, Action(Of Form)) From {
-                {"frmRamos", Sub(f)
-                                 Dim ramos = DirectCast(f, frmRamos)
-                                 ramos.GridView1.FocusedRowHandle = ramos.tbRamos.Rows.IndexOf(ramos.tbRamos.Select("descricao='AUTO DAS IMPORTACOES'")(0))
-                                 SegurosTests.Acionar(f, "navSelecionar")
-                             End Sub},
-                {"frmCapaProposta", Sub(f) SegurosTests.Acionar(f, "cmdImportar", "cmdSair1")},
-                {"frmImportaProposta", AddressOf Importar}}
-            Ui.Run(Sub() AbrirPastaDaSegurada())
-            SegurosTests.Rodar(Sub() Formularios.frmPastas.cmdNovoSeguro2.PerformClick(), acoes, falhas)
-            Ui.Run(Sub() Formularios.frmPastas.Dispose())
-            stDigital.pastapadrao = ""
-            Directory.Delete(pasta, True)
-        Next
-        ' The Porto policy's premium launch: its premium and instalments imported from the same PDF, then its commission given and calculated.
-        Dim pastaPorto = Path.Combine(Path.GetTempPath(), "sytelio-importar-" & Guid.NewGuid().ToString("N"))
-        Directory.CreateDirectory(pastaPorto)
-        EscreverPdf(Path.Combine(pastaPorto, "proposta.pdf"), Porto)
-        stDigital.pastapadrao = pastaPorto
+        Dim documentos As New Dictionary(Of String, String()) From {{"7770001", Porto}, {"5550001", Suhai}}
+        ' Each PDF alone in the default folder of the digital archive, where the import form lists it.
+        Dim pastas = documentos.ToDictionary(Function(d) d.Key, Function(d)
+                                                                     Dim pasta = Path.Combine(Path.GetTempPath(), "sytelio-importar-" & Guid.NewGuid().ToString("N"))
+                                                                     Directory.CreateDirectory(pasta)
+                                                                     EscreverPdf(Path.Combine(pasta, "proposta.pdf"), d.Value)
+                                                                     Return pasta
+                                                                 End Function)
+        ' A new policy of the auto branch, its cover filled by the import.
+        Dim novaApolice As New Dictionary(Of String, Action(Of Form)) From {
+            {"frmRamos", Sub(f)
+                             Dim ramos = DirectCast(f, frmRamos)
+                             ramos.GridView1.FocusedRowHandle = ramos.tbRamos.Rows.IndexOf(ramos.tbRamos.Select("descricao='AUTO DAS IMPORTACOES'")(0))
+                             SegurosTests.Acionar(f, "navSelecionar")
+                         End Sub},
+            {"frmCapaProposta", Sub(f) SegurosTests.Acionar(f, "cmdImportar", "cmdSair1")},
+            {"frmImportaProposta", AddressOf Importar}}
+        ' Then its premium launch: premium and instalments imported from the same PDF, then its commission given and calculated.
         Dim financeiro As New Dictionary(Of String, Action(Of Form)) From {
             {"frmFinanceiroSeguro", Sub(f) SegurosTests.Acionar(f, "cmdPremioLiquido", "cmdSair1")},
             {"frmFinanceiroSeguroPL", Sub(f)
@@ -163,14 +158,19 @@ Public Class ImportacaoTests
                                           If Not f.IsDisposed Then f.Close()
                                       End Sub},
             {"frmImportaProposta", AddressOf Importar}}
-        Ui.Run(Sub() AbrirPastaDaSegurada())
-        SegurosTests.Rodar(Sub()
-                               Dim grade = Formularios.frmPastas.GridView2
-                               grade.FocusedRowHandle = Enumerable.Range(0, grade.RowCount).First(Function(h) "7770001".Equals(grade.GetRowCellValue(h, "nproposta")))
-                               Formularios.frmPastas.cmdFinanceiro2.PerformClick()
-                           End Sub, financeiro, falhas)
-        Ui.Run(Sub() Formularios.frmPastas.Dispose())
-        ' The insured's record completed from the same PDF and saved.
+        For Each nproposta In documentos.Keys
+            stDigital.pastapadrao = pastas(nproposta)
+            Ui.Run(Sub() AbrirPastaDaSegurada())
+            SegurosTests.Rodar(Sub() Formularios.frmPastas.cmdNovoSeguro2.PerformClick(), novaApolice, falhas)
+            SegurosTests.Rodar(Sub()
+                                   Dim grade = Formularios.frmPastas.GridView2
+                                   grade.FocusedRowHandle = Enumerable.Range(0, grade.RowCount).First(Function(h) nproposta.Equals(grade.GetRowCellValue(h, "nproposta")))
+                                   Formularios.frmPastas.cmdFinanceiro2.PerformClick()
+                               End Sub, financeiro, falhas)
+            Ui.Run(Sub() Formularios.frmPastas.Dispose())
+        Next
+        ' The insured's record completed from the Porto PDF and saved (Suhai's gives only a CEP, looked up online).
+        stDigital.pastapadrao = pastas("7770001")
         Ui.Run(Sub()
                    stCliente.operacao = "A"
                    stCliente.botaosalvar = True
@@ -184,7 +184,9 @@ Public Class ImportacaoTests
                    stFormulario.janelassimultaneas = False
                End Sub)
         stDigital.pastapadrao = ""
-        Directory.Delete(pastaPorto, True)
+        For Each pasta In pastas.Values
+            Directory.Delete(pasta, True)
+        Next
         Assert.True(falhas.Count = 0, String.Join(vbLf, falhas))
         Using c As New SqlConnection(wc_cnDireta)
             c.Open()
@@ -211,9 +213,12 @@ Public Class ImportacaoTests
             Assert.Equal("FEMININO|1980-05-15|123.456.789-09|RUA|DAS FLORES|120|01234-567|CENTRO|SAO PAULO|SP|(11) 98888-7777|maria@importacoes.com.br",
                          ler("select s.descricao,c.nascimento,c.cpf,e.tipologradouro,e.logradouro,e.numero,e.cep,e.bairro,e.cidade,e.estado,f.fone,i.internet from clientes c inner join a_sexo s on s.codigo=c.codsexo " &
                              "inner join clientes_enderecos e on e.codcli=c.codcli inner join clientes_fones f on f.codcli=c.codcli inner join clientes_internet i on i.codcli=c.codcli where c.nome=@pvalor", Segurada))
-            Assert.Equal("1200.00|84.00|0.00|4", ler("select l.premioliquido,l.iof,l.adicional,l.qtd_parcelas from com_cabec l inner join seg_proposta p on p.chave=l.cod_proposta where p.nproposta=@pvalor", "7770001"))
-            Assert.Equal("1|2026-03-01|321.00;2|2026-04-01|321.00;3|2026-05-01|321.00;4|2026-06-01|321.00",
-                         ler("select k.nparcela,k.dtvencimento,k.valor from seg_parcelas k inner join seg_proposta p on p.chave=k.cod_proposta where p.nproposta=@pvalor order by k.nparcela", "7770001"))
+            Const Lancamento = "select l.premioliquido,l.iof,l.adicional,l.qtd_parcelas from com_cabec l inner join seg_proposta p on p.chave=l.cod_proposta where p.nproposta=@pvalor"
+            Assert.Equal("1200.00|84.00|0.00|4", ler(Lancamento, "7770001"))
+            Const Parcelas = "select k.nparcela,k.dtvencimento,k.valor from seg_parcelas k inner join seg_proposta p on p.chave=k.cod_proposta where p.nproposta=@pvalor order by k.nparcela"
+            Assert.Equal("1|2026-03-01|321.00;2|2026-04-01|321.00;3|2026-05-01|321.00;4|2026-06-01|321.00", ler(Parcelas, "7770001"))
+            Assert.Equal("900.00|66.42|0.00|3", ler(Lancamento, "5550001"))
+            Assert.Equal("1|2026-04-10|322.14;2|2026-05-10|322.14;3|2026-06-10|322.14", ler(Parcelas, "5550001"))
         End Using
     End Sub
 
