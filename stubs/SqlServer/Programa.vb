@@ -72,6 +72,26 @@ Public Module Servidor
         Next
     End Sub
 
+    ' BACKUP DATABASE: the database's SQLite file, written whole (VACUUM INTO, which also takes what
+    ' is still in its WAL) to the file named, replaced if there. A Windows path's backslashes are
+    ' this system's separators.
+    Public Sub CopiarBanco(nome As String, destino As String)
+        Dim n = NomeBanco(nome)
+        If n Is Nothing Then
+            Throw New ErroSql(911, "Database '" & nome & "' does not exist. Make sure that the name is entered correctly.")
+        End If
+        destino = destino.Replace("\"c, Path.DirectorySeparatorChar)
+        Try
+            If File.Exists(destino) Then File.Delete(destino)
+            Using con = AbrirArquivo(n), cmd As New SqliteCommand("VACUUM INTO @destino", con)
+                cmd.Parameters.Add(New SqliteParameter("@destino", destino))
+                cmd.ExecuteNonQuery()
+            End Using
+        Catch ex As Exception When TypeOf ex Is IOException OrElse TypeOf ex Is UnauthorizedAccessException OrElse TypeOf ex Is SqliteException
+            Throw New ErroSql(3201, "Cannot open backup device '" & destino & "'. Operating system error 3(" & ex.Message & ").")
+        End Try
+    End Sub
+
     ' Mono.Data.Sqlite sets the journal mode on each open (Delete unless told), which needs the file
     ' to itself: Wal here keeps a login from waiting on the sessions that have the database open.
     Public Function AbrirArquivo(nome As String) As SqliteConnection

@@ -216,6 +216,14 @@ Partial Public Class Sessao
             Servidor.ApagarBanco(tk(2).Valor)
             Return Nothing
         End If
+        If t0.E("BACKUP") AndAlso t1 IsNot Nothing AndAlso t1.E("DATABASE") Then
+            ' BACKUP DATABASE name TO DISK = 'file' [WITH INIT]: name and file as literals or parameters.
+            Dim valor = Function(t As Token) If(t.Tipo = TipoToken.Parametro, Convert.ToString(valores(t.Valor.ToLowerInvariant())), t.Valor)
+            Dim disco = tk.FindIndex(Function(t) t.E("DISK"))
+            If disco < 0 OrElse disco + 2 >= tk.Count Then Throw New ErroSql(102, "Incorrect syntax near 'BACKUP'.", 15)
+            Servidor.CopiarBanco(valor(tk(2)), valor(tk(disco + 2)))
+            Return Nothing
+        End If
         Try
             If t0.E("CREATE") AndAlso t1 IsNot Nothing AndAlso t1.E("TABLE") Then
                 CriarTabela(tk)

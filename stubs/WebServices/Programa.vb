@@ -1,12 +1,16 @@
 ' Stand-in host for the maker's administration server (/SyteLioADM/Service.asmx, licence, data-centre
 ' address and FIPE vehicle lookup) and for the program's own data web service
-' (/SyteLio650/ServiceSyteLio.asmx), both SOAP 1.1 over HTTP on this machine only.
+' (/SyteLio650/ServiceSyteLio.asmx), both SOAP 1.1 over HTTP on this machine only; beside them, on
+' the same address, plain HTTP for the CEP service (/ws/, ServicoCep) and Google Drive
+' (ServicoGoogleDrive).
 '
-' mono WebServices.exe [endereco] [conexao]
-'   endereco  host:porta where both services listen; default 127.0.0.1:8090 (src/App.config,
-'             ip_validacao_autorun, points the program here)
+' mono WebServices.exe [endereco] [conexao] [pasta do drive]
+'   endereco  host:porta where the services listen; default 127.0.0.1:8090 (src/App.config,
+'             ip_validacao_autorun, servidor_cep and googledrive_servidor, points the program here)
 '   conexao   SQL Server connection string the data web service runs on, in direct mode. Without
 '             it only the administration server is hosted.
+'   pasta do drive  the folder the Drive stand-in keeps its files in; default "drive" in the
+'             folder it starts from
 Module Programa
 
     Public wc_endereco As String = "127.0.0.1:8090"
@@ -39,6 +43,20 @@ Module Programa
             host.Open()
             Console.WriteLine("WebServices: " & host.BaseAddresses(0).ToString)
         Next
+
+        ServicoGoogleDrive.Pasta = Path.GetFullPath(If(args.Length > 2, args(2), "drive"))
+        Directory.CreateDirectory(ServicoGoogleDrive.Pasta)
+        Dim ouvinte As New Net.HttpListener()
+        ouvinte.Prefixes.Add("http://" & wc_endereco & "/")
+        ouvinte.Start()
+        Dim atendente As New Threading.Thread(Sub()
+                                                  Do
+                                                      Dim ctx As Net.HttpListenerContext = ouvinte.GetContext()
+                                                      Threading.ThreadPool.QueueUserWorkItem(Sub() atender_http(ctx))
+                                                  Loop
+                                              End Sub) With {.IsBackground = True}
+        atendente.Start()
+        Console.WriteLine("WebServices: http://" & wc_endereco & "/ws/ (CEP), Google Drive em " & ServicoGoogleDrive.Pasta)
         Console.WriteLine("WebServices: pronto")
         Console.Out.Flush()
 
@@ -54,6 +72,27 @@ Module Programa
         Threading.Thread.Sleep(Threading.Timeout.Infinite)
         Return 0
     End Function
+
+    ' The plain HTTP stand-ins: CEP lookups under /ws/, the rest Google Drive's.
+    Private Sub atender_http(ByVal ctx As Net.HttpListenerContext)
+        Try
+            Dim caminho As String = ctx.Request.Url.AbsolutePath
+            If caminho.StartsWith("/ws/") AndAlso ctx.Request.HttpMethod = "GET" Then
+                Dim endereco As String = ServicoCep.Responder(caminho.Substring(4))
+                ServicoGoogleDrive.Responder(ctx, If(endereco Is Nothing, 400, 200), If(endereco, ""))
+            ElseIf Not ServicoGoogleDrive.Atender(ctx) Then
+                ctx.Response.StatusCode = 404
+                ctx.Response.Close()
+            End If
+        Catch ex As Exception
+            Console.Error.WriteLine("WebServices: " & ex.ToString)
+            Try
+                ctx.Response.StatusCode = 500
+                ctx.Response.Close()
+            Catch
+            End Try
+        End Try
+    End Sub
 
     Private Function binding_soap() As BasicHttpBinding
         ' SOAP 1.1 without security, as the ASMX services the clients were generated from; the data
