@@ -47,4 +47,82 @@ Public Class DigitalTests
                       "frmDigitalIncluirLote"}, vistos)
     End Sub
 
+    ''' <summary>
+    ''' The online folder's sign-in as a user's first one leaves it in the data folder: the client secret (googledrive.json)
+    ''' and the stored token, whose access has run out and whose refresh token gets a new one.
+    ''' </summary>
+    Private Shared Sub ContaGoogleDrive()
+        Dim pasta As String = PastaComBanco()
+        File.WriteAllText(Path.Combine(pasta, "googledrive.json"), "{""installed"":{""client_id"":""sytelio-local"",""client_secret"":""segredo-local""}}")
+        Directory.CreateDirectory(Path.Combine(pasta, "googledrive"))
+        File.WriteAllText(Path.Combine(pasta, "googledrive", "Google.Apis.Auth.OAuth2.Responses.TokenResponse-user"),
+                          "{""access_token"":""VENCIDO"",""token_type"":""Bearer"",""expires_in"":3600,""refresh_token"":""RENOVACAO-DOS-TESTES"",""Issued"":""2020-01-01T00:00:00Z"",""IssuedUtc"":""2020-01-01T00:00:00Z""}")
+    End Sub
+
+    <Fact>
+    Public Sub Online_digital_folder_stores_views_and_deletes_a_client_document()
+        AtrasDaLicenca()
+        IniciarWebServices()
+        PastaDigital()
+        ContaGoogleDrive()
+        ClientesTests.SelecionarCliente(ClientesTests.ClienteCompleto())
+        Dim arquivo As String = Path.Combine(PastaComBanco(), "documento-online.png")
+        Using imagem As New Drawing.Bitmap(30, 30)
+            imagem.Save(arquivo, Drawing.Imaging.ImageFormat.Png)
+        End Using
+        ' The Drive stand-in keeps its files in "drive" of the folder it started from.
+        Dim drive As String = Path.Combine(PastaComBanco(), "drive")
+        Dim tempdigital As String = Path.Combine(PastaComBanco(), "tempdigital")
+        Dim nome As String = ""
+        Dim guardado As String = ""
+        Dim metadados As String = ""
+        Dim bytes As Byte() = {}
+        Dim baixados As String() = {}
+        Dim falhas As New List(Of String)
+        Mensagens.Clear()
+        Try
+            ' The online folder, as the start reads it from parametros_sistema (arquivosonline, pasta_google).
+            stDigital.arquivosonline = True
+            stDigital.pasta_google = "PASTA-DA-CORRETORA"
+            stDigital.autenticacaoefetuada = False
+            Dentro("frmDigitalIncluir") = {Sub(f As frmDigitalIncluir)
+                                               f.lblEscolhido.Text = arquivo
+                                               f.TextEdit1.Text = "DOCUMENTO NA PASTA ONLINE"
+                                               Clique(f.navConfirma)
+                                           End Sub}
+            Passos(falhas, Function() Comando(Of frmDigital)("100120", Function() Formularios.frmDigital),
+                   Sub(f) Clique(f.navIncluir),
+                   Sub(f)
+                       nome = f.tbDigital.Rows(0)("nomearquivo")
+                       guardado = Directory.GetFiles(drive, "*.json").First(Function(j) File.ReadAllText(j).Contains("""" & nome & """"))
+                       metadados = File.ReadAllText(guardado)
+                       bytes = File.ReadAllBytes(Path.ChangeExtension(guardado, Nothing))
+                       For Each velho In Directory.GetFiles(tempdigital)
+                           File.Delete(velho)
+                       Next
+                       ' Visualizar downloads the file, then hands it to the system's file opener (none here: the program shows its error).
+                       f.GridView1.FocusedRowHandle = 0
+                       Clique(f.navVisualizar)
+                       baixados = Directory.GetFiles(tempdigital, "Digital*.PNG")
+                   End Sub,
+                   Sub(f)
+                       Dentro("frmConfirma") = {Sub(c As frmConfirma) c.SimpleButton2.PerformClick()}
+                       Clique(f.navExcluir)
+                   End Sub)
+        Finally
+            stDigital.arquivosonline = False
+            stDigital.pasta_google = ""
+        End Try
+        ' The stand-in kept the document's bytes under its stored name in the office's folder; viewing downloaded them into tempdigital.
+        Assert.True(falhas.Count = 0, String.Join(vbLf, falhas) & vbLf & String.Join(vbLf, Mensagens))
+        Assert.Contains("PASTA-DA-CORRETORA", metadados)
+        Assert.Equal(File.ReadAllBytes(arquivo), bytes)
+        Assert.Single(baixados)
+        Assert.Equal(bytes, File.ReadAllBytes(baixados(0)))
+        ' Deleting it removed the record and the stored file.
+        Assert.False(File.Exists(guardado))
+        Assert.False(File.Exists(Path.ChangeExtension(guardado, Nothing)))
+        Assert.Equal(0, Formularios.frmDigital.tbDigital.Rows.Count)
+    End Sub
+
 End Class
