@@ -88,7 +88,7 @@ Public Module Servidor
                 cmd.ExecuteNonQuery()
             End Using
         Catch ex As Exception When TypeOf ex Is IOException OrElse TypeOf ex Is UnauthorizedAccessException OrElse TypeOf ex Is SqliteException
-            Throw New ErroSql(3201, "Cannot open backup device '" & destino & "'. Operating system error 3(" & ex.Message & ").")
+            Throw New ErroSql(3201, "Cannot open backup device '" & destino & "'. Operating system error 3(The system cannot find the path specified.).")
         End Try
     End Sub
 
