@@ -13,7 +13,8 @@ Imports Google.Apis.Util.Store
 ''' routines find, download and delete the folder's files by their stored name.
 ''' The client secret is read from googledrive.json in the data folder and the user's token is kept
 ''' in its googledrive folder. The appSettings key googledrive_servidor, when present, gives the
-''' base address of the Drive server (authorization, token and API under it).
+''' root address of the Drive server (authorization, token and API under it; the client sends
+''' uploads to upload/drive/v3/ under the host's root whatever the path).
 ''' </summary>
 Module RotinasGoogleDrive
 
