@@ -1,8 +1,8 @@
 Imports System.Data.SqlClient
 ''' <summary>
 ''' Backup of the local database (direct access only, menu 600160 and the days-without-backup
-''' frame): BACKUP DATABASE into the chosen folder on the shared connection cn, then
-''' parametros_sistema.databackup takes today and the main window's warning is refreshed. A failed
+''' frame): BACKUP DATABASE into the chosen folder on the shared connection cn (closed again, as
+''' the other users of cn leave it), then parametros_sistema.databackup takes today and the main window's warning is refreshed. A failed
 ''' command is reported with erro_comum, as the other raw SQL screens do.
 ''' </summary>
 Public Class frmBackup
@@ -49,8 +49,10 @@ Public Class frmBackup
             abrir_cnSQL(cn)
             cms.ExecuteNonQuery()
             cmd.ExecuteNonQuery()
+            fechar_cn(cn)
             fechar_aguardando()
         Catch ex As Exception
+            fechar_cn(cn)
             fechar_aguardando()
             erro_comum(Err.Description)
             Exit Sub

@@ -5,6 +5,8 @@ Partial Public Class AdministracaoTests
     <Fact>
     Public Sub Backup_writes_the_database_to_a_file_and_keeps_its_date()
         AtrasDaLicenca()
+        ' The database's name as this start read it from parametros.xml (a test starting the program on another folder changes it).
+        wc_nomebanco = New SqlConnectionStringBuilder(wc_cnDireta).InitialCatalog
         Using c As New SqlConnection(wc_cnDireta)
             c.Open()
             Dim cmd As New SqlCommand("update parametros_sistema set databackup=@pdata", c)
