@@ -1,12 +1,13 @@
 ' Stand-in host for the maker's administration server (/SyteLioADM/Service.asmx, licence, data-centre
 ' address and FIPE vehicle lookup) and for the program's own data web service
-' (/SyteLio650/ServiceSyteLio.asmx), both SOAP 1.1 over HTTP on this machine only; beside them, on
-' the same address, plain HTTP for the CEP service (/ws/, ServicoCep) and Google Drive
-' (ServicoGoogleDrive).
+' (/SyteLio650/ServiceSyteLio.asmx), both SOAP 1.1 over HTTP on this machine only; and, on the next
+' port (Mono's WCF host stalls when another HTTP listener shares its port), plain HTTP for the CEP
+' service (/ws/, ServicoCep) and Google Drive (ServicoGoogleDrive).
 '
 ' mono WebServices.exe [endereco] [conexao] [pasta do drive]
-'   endereco  host:porta where the services listen; default 127.0.0.1:8090 (src/App.config,
-'             ip_validacao_autorun, servidor_cep and googledrive_servidor, points the program here)
+'   endereco  host:porta where the SOAP services listen; default 127.0.0.1:8090 (src/App.config,
+'             ip_validacao_autorun, points the program here). The CEP service and Google Drive
+'             listen on porta + 1, 127.0.0.1:8091 (servidor_cep, googledrive_servidor).
 '   conexao   SQL Server connection string the data web service runs on, in direct mode. Without
 '             it only the administration server is hosted.
 '   pasta do drive  the folder the Drive stand-in keeps its files in; default "drive" in the
@@ -19,6 +20,22 @@ Module Programa
         If args.Length > 0 Then wc_endereco = args(0)
         Dim wc_conexao As String = ""
         If args.Length > 1 Then wc_conexao = args(1)
+
+        ' The plain HTTP stand-ins first: they answer once the SOAP port, which the tests wait for, does.
+        ServicoGoogleDrive.Pasta = Path.GetFullPath(If(args.Length > 2, args(2), "drive"))
+        Directory.CreateDirectory(ServicoGoogleDrive.Pasta)
+        Dim ouvinte As New Net.HttpListener()
+        Dim wc_enderecohttp As String = wc_endereco.Substring(0, wc_endereco.LastIndexOf(":"c) + 1) & (CInt(wc_endereco.Substring(wc_endereco.LastIndexOf(":"c) + 1)) + 1)
+        ouvinte.Prefixes.Add("http://" & wc_enderecohttp & "/")
+        ouvinte.Start()
+        Dim atendente As New Threading.Thread(Sub()
+                                                  Do
+                                                      Dim ctx As Net.HttpListenerContext = ouvinte.GetContext()
+                                                      Threading.ThreadPool.QueueUserWorkItem(Sub() atender_http(ctx))
+                                                  Loop
+                                              End Sub) With {.IsBackground = True}
+        atendente.Start()
+        Console.WriteLine("WebServices: http://" & wc_enderecohttp & "/ws/ (CEP), http://" & wc_enderecohttp & "/ (Google Drive, em " & ServicoGoogleDrive.Pasta & ")")
 
         Dim hosts As New List(Of ServiceHost)
 
@@ -44,19 +61,6 @@ Module Programa
             Console.WriteLine("WebServices: " & host.BaseAddresses(0).ToString)
         Next
 
-        ServicoGoogleDrive.Pasta = Path.GetFullPath(If(args.Length > 2, args(2), "drive"))
-        Directory.CreateDirectory(ServicoGoogleDrive.Pasta)
-        Dim ouvinte As New Net.HttpListener()
-        ouvinte.Prefixes.Add("http://" & wc_endereco & "/")
-        ouvinte.Start()
-        Dim atendente As New Threading.Thread(Sub()
-                                                  Do
-                                                      Dim ctx As Net.HttpListenerContext = ouvinte.GetContext()
-                                                      Threading.ThreadPool.QueueUserWorkItem(Sub() atender_http(ctx))
-                                                  Loop
-                                              End Sub) With {.IsBackground = True}
-        atendente.Start()
-        Console.WriteLine("WebServices: http://" & wc_endereco & "/ws/ (CEP), Google Drive em " & ServicoGoogleDrive.Pasta)
         Console.WriteLine("WebServices: pronto")
         Console.Out.Flush()
 

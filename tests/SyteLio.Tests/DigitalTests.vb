@@ -78,43 +78,48 @@ Public Class DigitalTests
         Dim metadados As String = ""
         Dim bytes As Byte() = {}
         Dim baixados As String() = {}
-        Dim falhas As New List(Of String)
         Mensagens.Clear()
+        Dim digital As frmDigital = Nothing
         Try
             ' The online folder, as the start reads it from parametros_sistema (arquivosonline, pasta_google).
             stDigital.arquivosonline = True
             stDigital.pasta_google = "PASTA-DA-CORRETORA"
             stDigital.autenticacaoefetuada = False
+            Ui.Run(Sub()
+                       stFormulario.janelassimultaneas = True
+                       digital = Comando(Of frmDigital)("100120", Function() Formularios.frmDigital)
+                   End Sub, AddressOf Responder)
             Dentro("frmDigitalIncluir") = {Sub(f As frmDigitalIncluir)
                                                f.lblEscolhido.Text = arquivo
                                                f.TextEdit1.Text = "DOCUMENTO NA PASTA ONLINE"
                                                Clique(f.navConfirma)
                                            End Sub}
-            Passos(falhas, Function() Comando(Of frmDigital)("100120", Function() Formularios.frmDigital),
-                   Sub(f) Clique(f.navIncluir),
-                   Sub(f)
-                       nome = f.tbDigital.Rows(0)("nomearquivo")
-                       guardado = Directory.GetFiles(drive, "*.json").First(Function(j) File.ReadAllText(j).Contains("""" & nome & """"))
-                       metadados = File.ReadAllText(guardado)
-                       bytes = File.ReadAllBytes(Path.ChangeExtension(guardado, Nothing))
-                       For Each velho In Directory.GetFiles(tempdigital)
-                           File.Delete(velho)
-                       Next
-                       ' Visualizar downloads the file, then hands it to the system's file opener (none here: the program shows its error).
-                       f.GridView1.FocusedRowHandle = 0
-                       Clique(f.navVisualizar)
-                       baixados = Directory.GetFiles(tempdigital, "Digital*.PNG")
-                   End Sub,
-                   Sub(f)
-                       Dentro("frmConfirma") = {Sub(c As frmConfirma) c.SimpleButton2.PerformClick()}
-                       Clique(f.navExcluir)
-                   End Sub)
+            Ui.Run(Sub() Clique(digital.navIncluir), AddressOf Responder)
+            nome = digital.tbDigital.Rows(0)("nomearquivo")
+            guardado = Directory.GetFiles(drive, "*.json").First(Function(j) File.ReadAllText(j).Contains("""" & nome & """"))
+            metadados = File.ReadAllText(guardado)
+            bytes = File.ReadAllBytes(Path.ChangeExtension(guardado, Nothing))
+            For Each velho In Directory.GetFiles(tempdigital)
+                File.Delete(velho)
+            Next
+            ' Visualizar downloads the file, then hands it to the system's file opener: none here, and the program shows its error box.
+            Ui.Run(Sub()
+                       digital.GridView1.FocusedRowHandle = 0
+                       Clique(digital.navVisualizar)
+                   End Sub, AddressOf Responder, erroEsperado:=True)
+            baixados = Directory.GetFiles(tempdigital, "Digital*.PNG")
+            Dentro("frmConfirma") = {Sub(c As frmConfirma) c.SimpleButton2.PerformClick()}
+            Ui.Run(Sub() Clique(digital.navExcluir), AddressOf Responder)
         Finally
+            Dentro.Clear()
+            Ui.Run(Sub()
+                       If digital IsNot Nothing Then digital.Dispose()
+                       stFormulario.janelassimultaneas = False
+                   End Sub)
             stDigital.arquivosonline = False
             stDigital.pasta_google = ""
         End Try
         ' The stand-in kept the document's bytes under its stored name in the office's folder; viewing downloaded them into tempdigital.
-        Assert.True(falhas.Count = 0, String.Join(vbLf, falhas) & vbLf & String.Join(vbLf, Mensagens))
         Assert.Contains("PASTA-DA-CORRETORA", metadados)
         Assert.Equal(File.ReadAllBytes(arquivo), bytes)
         Assert.Single(baixados)
@@ -122,7 +127,7 @@ Public Class DigitalTests
         ' Deleting it removed the record and the stored file.
         Assert.False(File.Exists(guardado))
         Assert.False(File.Exists(Path.ChangeExtension(guardado, Nothing)))
-        Assert.Equal(0, Formularios.frmDigital.tbDigital.Rows.Count)
+        Assert.Equal(0, digital.tbDigital.Rows.Count)
     End Sub
 
 End Class
