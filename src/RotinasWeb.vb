@@ -259,7 +259,10 @@ Module RotinasWeb
                 wc_htm = .Item("htm")
                 ' The HTML is added as an alternate view rather than as Body, so that images can
                 ' be linked to this view further down. Passing Nothing for the encoding leaves the
-                ' choice to the framework.
+                ' choice to the framework. The empty body goes first as a plain-text part: without
+                ' a body Mono sends the HTML view alone, dropping its linked images, and writes the
+                ' views before the attachments without their multipart header.
+                mail.Body = ""
                 view = AlternateView.CreateAlternateViewFromString(wc_htm, Nothing, System.Net.Mime.MediaTypeNames.Text.Html)
                 mail.AlternateViews.Add(view)
 

@@ -228,8 +228,8 @@ Public Class frmMailDigital
             Dim xImgLogo As Byte() = dsEnvioMail.Tables("parametros").Rows(0)("logo_email")
             Dim xImgArq As MemoryStream = New MemoryStream(xImgLogo)
             Dim xImagem As Bitmap = New Bitmap(xImgArq)
-            xImagem.Save(CurDir() & "\logo.jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
-            wc_arqlogo = CurDir() & "\logo.jpg"
+            xImagem.Save(Path.Combine(CurDir(), "logo.jpg"), System.Drawing.Imaging.ImageFormat.Jpeg)
+            wc_arqlogo = Path.Combine(CurDir(), "logo.jpg")
         Catch ex As Exception
             wc_arqlogo = ""
         End Try
@@ -243,7 +243,7 @@ Public Class frmMailDigital
                     Dim xImgLogoProd As Byte() = wc_logoprodutor
                     Dim xImgArqProd As MemoryStream = New MemoryStream(xImgLogoProd)
                     Dim xImagemProd As Bitmap = New Bitmap(xImgArqProd)
-                    xImagemProd.Save(CurDir() & "\Temp\lp" & strzeron(wn_produtoremail, 5) & ".jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
+                    xImagemProd.Save(Path.Combine(CurDir(), "Temp", "lp" & strzeron(wn_produtoremail, 5) & ".jpg"), System.Drawing.Imaging.ImageFormat.Jpeg)
                     wc_lp = CurDir() & "\Temp\lp" & strzeron(wn_produtoremail, 5) & ".jpg"
                 Catch ex As Exception
 

@@ -192,8 +192,8 @@ Public Class frmPainelEnvio
             Dim mbytes() As Byte = dsEnvioMail.Tables("parametros").Rows(0)("logo_email")
             Dim ms As New System.IO.MemoryStream(mbytes)
             Dim mbitmap As System.Drawing.Bitmap = New System.Drawing.Bitmap(CType(ms, System.IO.Stream))
-            mbitmap.Save(CurDir() & "\logo.jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
-            _logo = CurDir() & "\logo.jpg"
+            mbitmap.Save(IO.Path.Combine(CurDir(), "logo.jpg"), System.Drawing.Imaging.ImageFormat.Jpeg)
+            _logo = IO.Path.Combine(CurDir(), "logo.jpg")
         Catch ex As Exception
             _logo = ""
         End Try
@@ -211,7 +211,7 @@ Public Class frmPainelEnvio
                                 Dim mbytes() As Byte = .Item("logo_email")
                                 Dim ms As New System.IO.MemoryStream(mbytes)
                                 Dim mbitmap As System.Drawing.Bitmap = New System.Drawing.Bitmap(CType(ms, System.IO.Stream))
-                                mbitmap.Save(CurDir() & "\Temp\lp" & strzeron(.Item("codprod"), 5) & ".jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
+                                mbitmap.Save(IO.Path.Combine(CurDir(), "Temp", "lp" & strzeron(.Item("codprod"), 5) & ".jpg"), System.Drawing.Imaging.ImageFormat.Jpeg)
                             Catch ex As Exception
                             End Try
                         End If
