@@ -4,8 +4,8 @@ Partial Public Class ComunicacaoTests
 
     ''' <summary>
     ''' A local SMTP server, Debian's python3-aiosmtpd, on 127.0.0.1 and a free port: it keeps each message it
-    ''' receives in a mail folder. The brokerage's sender address and SMTP account (parametros, parametros_email)
-    ''' point at it.
+    ''' receives in a mail folder. With apontar the brokerage's sender address and SMTP account (parametros,
+    ''' parametros_email) point at it.
     ''' </summary>
     Friend Class ServidorSmtp
         Implements IDisposable
@@ -14,7 +14,7 @@ Partial Public Class ComunicacaoTests
         Private ReadOnly pasta As String = Path.Combine(Path.GetTempPath(), "sytelio-smtp-" & Guid.NewGuid().ToString("N"))
         Private ReadOnly processo As Process
 
-        Public Sub New()
+        Public Sub New(Optional ByVal apontar As Boolean = True)
             Dim livre As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
             livre.Start()
             Porta = DirectCast(livre.LocalEndpoint, Net.IPEndPoint).Port
@@ -29,6 +29,7 @@ Partial Public Class ComunicacaoTests
                     Threading.Thread.Sleep(100)
                 End Try
             Next
+            If Not apontar Then Return
             Using c As New SqlConnection(wc_cnDireta)
                 c.Open()
                 Dim cmd As New SqlCommand("update parametros_email set smtp='127.0.0.1',porta=@pporta,usuario='envio@corretora.exemplo.com.br',senha='Envio#2026',usuarioalternativo='',chkssl=0,chkcopia=0,chkconfirmacao=0", c)
