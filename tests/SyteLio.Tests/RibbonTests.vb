@@ -9,12 +9,6 @@ Public Class RibbonTests
     ''' <summary>The help site and the support chat open browser addresses, which this machine has no browser for.</summary>
     Private Shared ReadOnly NoNavegador As String() = {"600190", "600195"}
 
-    ''' <summary>
-    ''' The settings screen shows the licence count from the licence row (controle.registro), which only
-    ''' licence activation writes; behind the licence there is none, so it stops at its first read.
-    ''' </summary>
-    Private Shared ReadOnly SemLicenca As String() = {"600100"}
-
     <Fact>
     Public Sub Every_ribbon_command_opens_its_job()
         AtrasDaLicenca()
@@ -31,8 +25,10 @@ Public Class RibbonTests
                        End If
                    Next
                End Sub)
+        ' The settings screen shows the licence count from the licence row a licensed start has.
+        ConfiguracoesTests.ComLicenca()
         Try
-            For Each etiqueta In etiquetas.Distinct().Except(SemLicenca)
+            For Each etiqueta In etiquetas.Distinct()
                 Try
                     ' A command on the selected client finds it: otherwise the main window says none is selected.
                     Ui.Run(Sub()
@@ -62,6 +58,7 @@ Public Class RibbonTests
             Next
         Finally
             ExcluirRamo()
+            ConfiguracoesTests.SemLicenca()
         End Try
         Assert.True(etiquetas.Count >= 150, "ribbon commands found: " & etiquetas.Count)
         Assert.True(falhas.Count = 0, String.Join(vbLf, falhas))
