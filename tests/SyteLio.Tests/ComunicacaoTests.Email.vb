@@ -68,12 +68,14 @@ Partial Public Class ComunicacaoTests
         DigitalTests.TextoDeEmail()
         Dim marca As String = Guid.NewGuid().ToString("N").Substring(0, 8)
         Dim destinos = {"um-" & marca & "@exemplo.com.br", "dois-" & marca & "@exemplo.com.br"}
+        Dim corretora As String
         Using c As New SqlConnection(wc_cnDireta)
             c.Open()
             ' The brokerage's e-mail logo, as the settings save it.
             Dim cmd As New SqlCommand("update parametros set logo_email=@plogo", c)
             cmd.Parameters.AddWithValue("plogo", File.ReadAllBytes(Imagem("logo-email.png", 300, 100)))
             cmd.ExecuteNonQuery()
+            corretora = New SqlCommand("select nome from parametros", c).ExecuteScalar()
         End Using
         ' Two clients' e-mails queued in the central as a mailing queues them: the first text, sent by the brokerage.
         Dim fila As New DataTable("envio")
@@ -132,7 +134,7 @@ Partial Public Class ComunicacaoTests
                 Dim mensagem = recebidas.Single(Function(m) m.To.Mailboxes.Single().Address = destino)
                 Assert.Equal("SEUS DOCUMENTOS", mensagem.Subject)
                 Assert.Equal("contato@corretora.exemplo.com.br", mensagem.From.Mailboxes.Single().Address)
-                For Each trecho In {"DOCUMENTOS DO SEGURO", "CLIENTE " & destino, "Seguem os documentos pedidos.", "CORRETORA DE SEGUROS",
+                For Each trecho In {"DOCUMENTOS DO SEGURO", "CLIENTE " & destino, "Seguem os documentos pedidos.", "<b>" & corretora & "</b>",
                                     "src='cid:banner' width=' 800' height=' 200'", "src='cid:logocorretora' width=' 200' height=' 67'"}
                     Assert.Contains(trecho, mensagem.HtmlBody)
                 Next
