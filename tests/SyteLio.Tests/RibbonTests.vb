@@ -14,7 +14,8 @@ Public Class RibbonTests
         AtrasDaLicenca()
         CriarCadastros()
         TelaInicialAposLogin(NomeCliente)
-        Dim pastaDigital As New DirectoryInfo(Path.Combine(PastaComBanco(), "digital"))
+        ' The digital folder's commands find it set up, as the user sets it up first.
+        PastaDigital()
         Dim falhas As New List(Of String)
         Dim etiquetas As New List(Of String)
         Ui.Run(Sub()
@@ -37,16 +38,6 @@ Public Class RibbonTests
                            End Sub,
                            Function(f)
                                If TypeOf f Is frmMensagem AndAlso wc_mensagem_corpo.StartsWith("Selecione um cliente") Then falhas.Add(etiqueta & ": " & wc_mensagem_corpo)
-                               ' The first command of the digital folder asks for it to be set up: the user does so.
-                               If TypeOf f Is frmConfirma AndAlso wc_mensagem_titulo = "Pasta Digital" Then
-                                   Clicar(DirectCast(f, frmConfirma).SimpleButton2)
-                                   Return False
-                               ElseIf TypeOf f Is frmDigitalPastas AndAlso Not pastaDigital.Exists Then
-                                   pastaDigital.Create()
-                                   DirectCast(f, frmDigitalPastas).txtServidor.Text = pastaDigital.FullName
-                                   Clicar(DirectCast(f, frmDigitalPastas).cmdConfirma)
-                                   Return False
-                               End If
                                Return True
                            End Function, seconds:=60)
                 Catch ex As TimeoutException
