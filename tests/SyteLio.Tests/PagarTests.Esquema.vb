@@ -1,0 +1,90 @@
+Imports System.Data.SqlClient
+
+Partial Public Class PagarTests
+
+    ''' <summary>The focused row of a list form's grid moved to the row of its table whose column holds valor.</summary>
+    Friend Shared Sub Focar(ByVal grade As DevExpress.XtraGrid.Views.Grid.GridView, ByVal tabela As DataTable, ByVal coluna As String, ByVal valor As String)
+        Dim linha = tabela.Rows.IndexOf(tabela.Select(coluna & "='" & valor & "'")(0))
+        For h As Integer = 0 To grade.RowCount - 1
+            If grade.GetDataSourceRowIndex(h) = linha Then grade.FocusedRowHandle = h
+        Next
+    End Sub
+
+    ''' <summary>A step in a dialog: the confirmation answered yes.</summary>
+    Private Shared ReadOnly Sim As Action(Of Form)() = {Sub(f) DirectCast(f, frmConfirma).SimpleButton2.PerformClick()}
+
+    <Fact>
+    Public Sub New_supplier_cost_centre_and_title_location_are_saved_edited_and_made_default()
+        AtrasDaLicenca()
+        CriarCadastros()
+        Dim falhas As New List(Of String)
+        Mensagens.Clear()
+        ' A supplier registered, then edited from the list (both read its indefinido flag).
+        Dim passosFornecedor As Action(Of Form)() = {Sub(f)
+                                                         Dim m = DirectCast(f, frmFornecedorManutencao)
+                                                         If stFornecedor.operacao = "I" Then
+                                                             m.txtFantasia.Text = "FORNECEDOR DO ESQUEMA"
+                                                             m.txtRazao.Text = "FORNECEDOR DO ESQUEMA LTDA"
+                                                             m.txtCNPJ.Text = "11.222.333/0001-81"
+                                                         Else
+                                                             m.txtContato.Text = "CONTATO ALTERADO"
+                                                         End If
+                                                         m.cmdSalvar.PerformClick()
+                                                     End Sub}
+        Passos(falhas, Function() Comando(Of frmFornecedor)("200290", Function() Formularios.frmFornecedor),
+               Sub(f)
+                   Dentro("frmFornecedorManutencao") = passosFornecedor
+                   Dentro("frmConfirma") = Sim
+                   Clique(f.navIncluir)
+               End Sub,
+               Sub(f)
+                   Dentro("frmFornecedorManutencao") = passosFornecedor
+                   Dentro("frmConfirma") = Sim
+                   Focar(f.GridView1, f.tbfornecedor, "fantasia", "FORNECEDOR DO ESQUEMA")
+                   Clique(f.navEditar)
+               End Sub)
+        ' A cost centre made the default: the defaults there are taken off first (the screen allows one).
+        Dim custos As DataTable = Nothing
+        Passos(falhas, Function() Comando(Of frmCP_Ccusto)("200250", Function() Formularios.frmCP_Ccusto),
+               Sub(f)
+                   Dentro("frmCP_CcustoManutencao") = {Sub(m)
+                                                           DirectCast(m, frmCP_CcustoManutencao).txtDescricao.Text = "CENTRO DO ESQUEMA"
+                                                           DirectCast(m, frmCP_CcustoManutencao).cmdConfirma.PerformClick()
+                                                       End Sub}
+                   Clique(f.navIncluir)
+               End Sub,
+               Sub(f)
+                   For Each padrao In f.tbCusto.Select("padrao=1")
+                       Focar(f.GridView1, f.tbCusto, "codigo", padrao("codigo"))
+                       Clique(f.navPadrao)
+                   Next
+                   Focar(f.GridView1, f.tbCusto, "descricao", "CENTRO DO ESQUEMA")
+                   Clique(f.navPadrao)
+                   custos = f.tbCusto.Copy()
+               End Sub)
+        ' A new title location, whose default is refused while another location holds it.
+        Passos(falhas, Function() Comando(Of frmCP_LocalTitulo)("200280", Function() Formularios.frmCP_LocalTitulo),
+               Sub(f)
+                   Dentro("frmCP_LocalTituloManutencao") = {Sub(m)
+                                                                DirectCast(m, frmCP_LocalTituloManutencao).txtDescricao.Text = "LOCAL DO ESQUEMA"
+                                                                DirectCast(m, frmCP_LocalTituloManutencao).cmdConfirma.PerformClick()
+                                                            End Sub}
+                   Clique(f.navIncluir)
+               End Sub,
+               Sub(f)
+                   Focar(f.GridView1, f.tbLocal, "descricao", "LOCAL DO ESQUEMA")
+                   Clique(f.navPadrao)
+               End Sub)
+        Assert.True(falhas.Count = 0, String.Join(vbLf, falhas))
+        Using c As New SqlConnection(wc_cnDireta)
+            c.Open()
+            Dim cmd As New SqlCommand("select contato from fornecedor where fantasia='FORNECEDOR DO ESQUEMA' and indefinido=0", c)
+            Assert.Equal("CONTATO ALTERADO", cmd.ExecuteScalar())
+            cmd = New SqlCommand("select count(*) from cp_localtitulo where descricao='LOCAL DO ESQUEMA' and padrao=0", c)
+            Assert.Equal(1, cmd.ExecuteScalar())
+        End Using
+        Assert.Equal({"CENTRO DO ESQUEMA"}, custos.Select("padrao=1").Select(Function(r) r("descricao").ToString()))
+        Assert.Equal({"frmMensagem: Já existe um padrão definido. Remova o padrão antes de selecionar outro."}, Mensagens.Where(Function(m) m.StartsWith("frmMensagem")))
+    End Sub
+
+End Class
