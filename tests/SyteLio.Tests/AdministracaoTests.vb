@@ -72,4 +72,32 @@ Public Class AdministracaoTests
         Assert.True(falhas.Count = 0 AndAlso faltam.Count = 0, "not opened: " & String.Join(", ", faltam) & vbLf & String.Join(vbLf, falhas) & vbLf & "seen: " & String.Join(", ", vistos) & vbLf & "messages: " & String.Join(" | ", mensagens))
     End Sub
 
+    <Fact>
+    Public Sub A_user_of_type_USUARIO_is_granted_a_client_command_and_the_login_reads_it()
+        AtrasDaLicenca()
+        CriarUsuarioEComputador()
+        Registros()
+        Dim falhas As New List(Of String)
+        Mensagens.Clear()
+        ' The client's personal documents (100120), allowed and saved in the routines screen of access control.
+        Dentro("frmControleAcessoPrincipal") = {Sub(f)
+                                                    Dim principal = DirectCast(f, frmControleAcessoPrincipal)
+                                                    Dim rotina = principal.tbAcessoPrincipal.Select("codigo=100120")(0)
+                                                    rotina("permitir") = True
+                                                    Clique(principal.navSalvar)
+                                                End Sub}
+        Dentro("frmConfirma") = {Sub(f) DirectCast(f, frmConfirma).SimpleButton2.PerformClick()}
+        Passos(falhas, Function()
+                           abrir_form(Formularios.frmControleAcesso, False)
+                           Return Formularios.frmControleAcesso
+                       End Function,
+               Sub(f)
+                   PagarTests.Focar(f.GridView1, f.tbusuario, "nome", Usuario)
+                   Clique(f.navConfigurar)
+               End Sub)
+        Assert.True(falhas.Count = 0, String.Join(vbLf, falhas) & vbLf & String.Join(vbLf, Mensagens))
+        Dim login = webservicelocal.frmPrincipal_validar_usuario_acesso(wc_wregcliente, Usuario, stUsuario.maquina, False)
+        Assert.Contains(login.Tables("acesso_usuario_principal").Rows.Cast(Of DataRow)(), Function(r) r("cod_principal") = 100120)
+    End Sub
+
 End Class
