@@ -32,7 +32,7 @@ Public Class DatabaseTests
                        mensagens.Add(wc_mensagem_corpo)
                    End If
                    Return True
-               End Function)
+               End Function, erroEsperado:=True)
         Assert.Contains(mensagens, Function(m) m.Contains("Login failed for user 'sa'"))
         Assert.False(File.Exists("parametros.xml"))
     End Sub
