@@ -1,3 +1,5 @@
+Imports System.Data.SqlClient
+
 Partial Public Class ClientesTests
 
     <Fact>
@@ -13,6 +15,13 @@ Partial Public Class ClientesTests
         Dim chamados As DataTable = Nothing
         Passos(falhas, Function() Comando(Of frmChamados)("100150", Function() Formularios.frmChamados),
                Sub(f) chamados = f.tbChamados.Copy())
+        ' The ticket goes again: the ticket screen's test works on the first ticket listed.
+        Using c As New SqlConnection(wc_cnDireta)
+            c.Open()
+            Dim cmd As New SqlCommand("delete from ch_cabec where cod_cliente=@pcodcli", c)
+            cmd.Parameters.AddWithValue("pcodcli", codcli)
+            cmd.ExecuteNonQuery()
+        End Using
         Assert.True(falhas.Count = 0, String.Join(vbLf, falhas) & vbLf & String.Join(vbLf, Mensagens))
         Dim linha = Assert.Single(chamados.Select("cod_cliente=" & codcli))
         Assert.Equal("CLIENTE", linha("tipo_descricao"))
