@@ -6,6 +6,8 @@ Partial Public Class ComunicacaoTests
     Public Sub New_envelope_is_made_the_default_and_the_former_default_made_it_again()
         AtrasDaLicenca()
         CriarCadastros()
+        ' The envelopes need no branch; other tests give each branch type its own.
+        ExcluirRamo()
         Dim falhas As New List(Of String)
         Mensagens.Clear()
         Dentro("frmEnvelopesManutencao") = {Sub(f)

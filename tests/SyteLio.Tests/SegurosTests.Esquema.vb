@@ -52,16 +52,22 @@ Partial Public Class SegurosTests
                    f.SimpleButton1.PerformClick()
                    dependentes = f.DsConsultas1.vidasfaixaetaria.Copy()
                End Sub)
-        Assert.True(falhas.Count = 0, String.Join(vbLf, falhas))
+        ' What was saved is read, then goes again: other tests print the shared policy.
+        Dim salvos As New List(Of String)
         Using c As New SqlConnection(wc_cnDireta)
             c.Open()
-            Dim cmd As New SqlCommand("select count(*) from seg_itensbeneficiario where nome='BENEFICIÁRIA DO ESQUEMA' and codsexo=3 and ativo=1", c)
-            Assert.Equal(1, cmd.ExecuteScalar())
-            cmd.CommandText = "select count(*) from seg_itensdependente where nome='DEPENDENTE DO ESQUEMA' and codsexo=3"
-            Assert.Equal(1, cmd.ExecuteScalar())
-            cmd.CommandText = "select count(*) from seg_itensmovimento where descricao='ALTERAÇÃO DO ESQUEMA'"
-            Assert.Equal(1, cmd.ExecuteScalar())
+            For Each tabela In {"seg_itensbeneficiario", "seg_itensdependente", "seg_itensmovimento"}
+                Dim campos = If(tabela = "seg_itensmovimento", "descricao,0", "nome,codsexo")
+                Using r = New SqlCommand("select " & campos & " from " & tabela & " where " & campos.Split(","c)(0) & " like '%DO ESQUEMA'", c).ExecuteReader()
+                    While r.Read()
+                        salvos.Add(r(0) & "|" & r(1))
+                    End While
+                End Using
+                Call New SqlCommand("delete from " & tabela & " where " & campos.Split(","c)(0) & " like '%DO ESQUEMA'", c).ExecuteNonQuery()
+            Next
         End Using
+        Assert.True(falhas.Count = 0, String.Join(vbLf, falhas))
+        Assert.Equal({"BENEFICIÁRIA DO ESQUEMA|3", "DEPENDENTE DO ESQUEMA|3", "ALTERAÇÃO DO ESQUEMA|0"}, salvos)
         ' The women picked as FEMININO are counted as such (other tests may give the client more dependants).
         Assert.True(CInt(dependentes.Compute("sum(feminino)", "")) >= 1)
     End Sub

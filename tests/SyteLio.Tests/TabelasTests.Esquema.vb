@@ -31,23 +31,27 @@ Partial Public Class TabelasTests
         CriarCadastros()
         Dim falhas As New List(Of String)
         Mensagens.Clear()
-        EscolherRamo("500230")
-        IncluirEDesativar(Of frmCoberturas)(falhas, "frmCoberturasManutencao", "COBERTURA DO ESQUEMA", Function(f) f.tbCoberturas)
-        EscolherRamo("500240")
-        IncluirEDesativar(Of frmClausulas)(falhas, "frmClausulasManutencao", "CLÁUSULA DO ESQUEMA", Function(f) f.tbClausulas)
-        EscolherRamo("500320")
-        Passos(falhas, Function()
-                           abrir_form(Formularios.frmCamposCapaItem, False)
-                           Return Formularios.frmCamposCapaItem
-                       End Function,
-               Sub(f)
-                   Dentro("frmCamposCapaItemManutencao") = {Sub(m)
-                                                                DirectCast(m, frmCamposCapaItemManutencao).TextEdit1.Text = "CAMPO DO ESQUEMA"
-                                                                DirectCast(m, frmCamposCapaItemManutencao).cmdConfirma.PerformClick()
-                                                            End Sub}
-                   Dentro("frmConfirma") = Sim
-                   Clique(f.navIncluir)
-               End Sub)
+        Try
+            EscolherRamo("500230")
+            IncluirEDesativar(Of frmCoberturas)(falhas, "frmCoberturasManutencao", "COBERTURA DO ESQUEMA", Function(f) f.tbCoberturas)
+            EscolherRamo("500240")
+            IncluirEDesativar(Of frmClausulas)(falhas, "frmClausulasManutencao", "CLÁUSULA DO ESQUEMA", Function(f) f.tbClausulas)
+            EscolherRamo("500320")
+            Passos(falhas, Function()
+                               abrir_form(Formularios.frmCamposCapaItem, False)
+                               Return Formularios.frmCamposCapaItem
+                           End Function,
+                   Sub(f)
+                       Dentro("frmCamposCapaItemManutencao") = {Sub(m)
+                                                                    DirectCast(m, frmCamposCapaItemManutencao).TextEdit1.Text = "CAMPO DO ESQUEMA"
+                                                                    DirectCast(m, frmCamposCapaItemManutencao).cmdConfirma.PerformClick()
+                                                                End Sub}
+                       Dentro("frmConfirma") = Sim
+                       Clique(f.navIncluir)
+                   End Sub)
+        Finally
+            ExcluirRamo()
+        End Try
         ' A receipt template added; on the screen opened again, its title changed.
         Dim passosRecibo As Action(Of Form)() = {Sub(m)
                                                      Dim recibo = DirectCast(m, frmCadastroRecibosManutencao)
