@@ -169,6 +169,8 @@ Public Class ImpressoraTests
                                  vistos.AddRange(Abrindo(Sub() Comando("200440"), "frmNFE_RPS", {"navImpListagem"}, falhas, Mensagens))
                                  vistos.AddRange(ImprimirPrevia())
                              End Sub, texto, "Prestador: PRESTADOR DA LISTAGEM", "Mês Referência: 1", (numero + 1).ToString("N0", pt), "Mês Referência: 2", (numero + 2).ToString("N0", pt))
+        ' The provider goes again: the payables test counts the providers its receipts choose from.
+        Executar("delete from nfe_rps where cod_prestador in (select chave from nfe_prestadores where razao=@prazao); delete from nfe_prestadores where razao=@prazao", "prazao", "PRESTADOR DA LISTAGEM")
         Assert.True(falhas.Count = 0 AndAlso saiu, texto & vbLf & String.Join(vbLf, falhas) & vbLf & String.Join(", ", vistos))
     End Sub
 

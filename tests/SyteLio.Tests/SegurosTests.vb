@@ -45,7 +45,7 @@ Public Class SegurosTests
                 Next
             Next
             ' A standard coverage of each branch, which new items take.
-            cmd = New SqlCommand("insert into coberturas (ativo,cod_ramo,descricao,franquia_padrao,is_padrao,obs_padrao,ordem,premio_padrao,uso_padrao) select 1,r.codigo,'COBERTURA BASICA',500,50000,'',1,800,1 from ramos r where r.descricao like 'RAMO %' and not exists (select chave from coberturas c where c.cod_ramo=r.codigo)", c)
+            cmd = New SqlCommand("insert into coberturas (ativo,cod_ramo,descricao,franquia_padrao,is_padrao,obs_padrao,ordem,premio_padrao,uso_padrao) select 'S',r.codigo,'COBERTURA BASICA',500,50000,'',1,800,1 from ramos r where r.descricao like 'RAMO %' and not exists (select chave from coberturas c where c.cod_ramo=r.codigo)", c)
             cmd.ExecuteNonQuery()
             ' A commission grade of each branch at the insurer, paid in one instalment.
             cmd = New SqlCommand("insert into grade (cod_ramo,cod_seguradora,descricao) select r.codigo,s.codigo,'GRADE DOS TESTES' from ramos r, seguradoras s where r.descricao like 'RAMO %' and s.descricao='SEGURADORA DOS TESTES' and not exists (select codigo from grade g where g.cod_ramo=r.codigo); " &
