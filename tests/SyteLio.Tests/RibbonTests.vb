@@ -9,18 +9,13 @@ Public Class RibbonTests
     ''' <summary>The help site and the support chat open browser addresses, which this machine has no browser for.</summary>
     Private Shared ReadOnly NoNavegador As String() = {"600190", "600195"}
 
-    ''' <summary>
-    ''' The settings screen shows the licence count from the licence row (controle.registro), which only
-    ''' licence activation writes; behind the licence there is none, so it stops at its first read.
-    ''' </summary>
-    Private Shared ReadOnly SemLicenca As String() = {"600100"}
-
     <Fact>
     Public Sub Every_ribbon_command_opens_its_job()
         AtrasDaLicenca()
         CriarCadastros()
         TelaInicialAposLogin(NomeCliente)
-        Dim pastaDigital As New DirectoryInfo(Path.Combine(PastaComBanco(), "digital"))
+        ' The digital folder's commands find it set up, as the user sets it up first.
+        PastaDigital()
         Dim falhas As New List(Of String)
         Dim etiquetas As New List(Of String)
         Ui.Run(Sub()
@@ -31,8 +26,10 @@ Public Class RibbonTests
                        End If
                    Next
                End Sub)
+        ' The settings screen shows the licence count from the licence row a licensed start has.
+        ConfiguracoesTests.ComLicenca()
         Try
-            For Each etiqueta In etiquetas.Distinct().Except(SemLicenca)
+            For Each etiqueta In etiquetas.Distinct()
                 Try
                     ' A command on the selected client finds it: otherwise the main window says none is selected.
                     Ui.Run(Sub()
@@ -41,16 +38,6 @@ Public Class RibbonTests
                            End Sub,
                            Function(f)
                                If TypeOf f Is frmMensagem AndAlso wc_mensagem_corpo.StartsWith("Selecione um cliente") Then falhas.Add(etiqueta & ": " & wc_mensagem_corpo)
-                               ' The first command of the digital folder asks for it to be set up: the user does so.
-                               If TypeOf f Is frmConfirma AndAlso wc_mensagem_titulo = "Pasta Digital" Then
-                                   Clicar(DirectCast(f, frmConfirma).SimpleButton2)
-                                   Return False
-                               ElseIf TypeOf f Is frmDigitalPastas AndAlso Not pastaDigital.Exists Then
-                                   pastaDigital.Create()
-                                   DirectCast(f, frmDigitalPastas).txtServidor.Text = pastaDigital.FullName
-                                   Clicar(DirectCast(f, frmDigitalPastas).cmdConfirma)
-                                   Return False
-                               End If
                                Return True
                            End Function, seconds:=60)
                 Catch ex As TimeoutException
@@ -62,6 +49,7 @@ Public Class RibbonTests
             Next
         Finally
             ExcluirRamo()
+            ConfiguracoesTests.SemLicenca()
         End Try
         Assert.True(etiquetas.Count >= 150, "ribbon commands found: " & etiquetas.Count)
         Assert.True(falhas.Count = 0, String.Join(vbLf, falhas))
