@@ -87,8 +87,8 @@ Public Class ImportacaoTests
             c.Open()
             ' The program writes a new insurer's SUSEP code as '00000' (the import compares every insurer's code).
             For Each texto In {"update seguradoras set codigosusep='00000' where codigosusep is null",
-                               "insert into seguradoras (descricao,codigosusep) select 'PORTO SEGURO','05886' where not exists (select codigo from seguradoras where codigosusep='05886')",
-                               "insert into seguradoras (descricao,codigosusep) select 'SUHAI SEGURADORA','04952' where not exists (select codigo from seguradoras where codigosusep='04952')",
+                               "insert into seguradoras (descricao,codigosusep,obs,fone24horas) select 'PORTO SEGURO','05886','','' where not exists (select codigo from seguradoras where codigosusep='05886')",
+                               "insert into seguradoras (descricao,codigosusep,obs,fone24horas) select 'SUHAI SEGURADORA','04952','','' where not exists (select codigo from seguradoras where codigosusep='04952')",
                                "insert into ramos (codigo_tipo,descricao,iofpadrao,isspadrao,renovar) select 1,'AUTO DAS IMPORTACOES',0,0,0 where not exists (select codigo from ramos where descricao='AUTO DAS IMPORTACOES')",
                                "insert into produtos (cod_ramo,cod_seguradora,descricao) select r.codigo,s.codigo,'AUTO ' + s.descricao from ramos r, seguradoras s where r.descricao='AUTO DAS IMPORTACOES' and s.codigosusep in ('05886','04952') and not exists (select codigo from produtos p where p.cod_ramo=r.codigo and p.cod_seguradora=s.codigo)",
                                "insert into coberturas (ativo,cod_ramo,descricao,franquia_padrao,id_importacao,is_padrao,obs_padrao,ordem,premio_padrao,uso_padrao) select 1,r.codigo,d.descricao,0,d.id,0,'',d.id,0,0 from ramos r, (select 'COMPREENSIVA' descricao,1 id union select 'RCF DANOS MATERIAIS',5 union select 'RCF DANOS CORPORAIS',6 union select 'APP',7) d where r.descricao='AUTO DAS IMPORTACOES' and not exists (select chave from coberturas c where c.cod_ramo=r.codigo)",
