@@ -4,7 +4,7 @@ Imports UglyToad.PdfPig.Content
 Imports UglyToad.PdfPig.Core
 Imports UglyToad.PdfPig.Writer
 
-''' <summary>A proposal PDF imported into an existing policy's cover, as the cover's Import command opens it, behind the licence.</summary>
+''' <summary>Insurers' proposal PDFs imported as the policy cover's, the premium launch's and the client record's Import commands open them, behind the licence.</summary>
 Public Class ImportacaoTests
 
     ''' <summary>A one-page PDF with these lines, as a user keeps documents in the default folder.</summary>
@@ -91,7 +91,7 @@ Public Class ImportacaoTests
                                "insert into seguradoras (descricao,codigosusep,obs,fone24horas) select 'SUHAI SEGURADORA','04952','','' where not exists (select codigo from seguradoras where codigosusep='04952')",
                                "insert into ramos (codigo_tipo,descricao,iofpadrao,isspadrao,renovar) select 1,'AUTO DAS IMPORTACOES',0,0,0 where not exists (select codigo from ramos where descricao='AUTO DAS IMPORTACOES')",
                                "insert into produtos (cod_ramo,cod_seguradora,descricao) select r.codigo,s.codigo,'AUTO ' + s.descricao from ramos r, seguradoras s where r.descricao='AUTO DAS IMPORTACOES' and s.codigosusep in ('05886','04952') and not exists (select codigo from produtos p where p.cod_ramo=r.codigo and p.cod_seguradora=s.codigo)",
-                               "insert into coberturas (ativo,cod_ramo,descricao,franquia_padrao,id_importacao,is_padrao,obs_padrao,ordem,premio_padrao,uso_padrao) select 1,r.codigo,d.descricao,0,d.id,0,'',d.id,0,0 from ramos r, (select 'COMPREENSIVA' descricao,1 id union select 'RCF DANOS MATERIAIS',5 union select 'RCF DANOS CORPORAIS',6 union select 'APP',7) d where r.descricao='AUTO DAS IMPORTACOES' and not exists (select chave from coberturas c where c.cod_ramo=r.codigo)",
+                               "insert into coberturas (ativo,cod_ramo,descricao,franquia_padrao,id_importacao,is_padrao,obs_padrao,ordem,premio_padrao,uso_padrao) select 'S',r.codigo,d.descricao,0,d.id,0,'',d.id,0,0 from ramos r, (select 'COMPREENSIVA' descricao,1 id union select 'RCF DANOS MATERIAIS',5 union select 'RCF DANOS CORPORAIS',6 union select 'APP',7) d where r.descricao='AUTO DAS IMPORTACOES' and not exists (select chave from coberturas c where c.cod_ramo=r.codigo)",
                                "update seg_formapag set id_importacao=3 where descricao='BOLETO'",
                                "insert into clientes (nome,codigocliente,codpessoa,cpf,cnpj,codtipo,codstatus,datacadastro,email,fonesms,codprodutor,codtipodoc,rg_numero,rg_orgao,cnh_numero,cnh_categoria,obs,contato,codsexo,codecivil,codprofissao,codatividade,codrenda,fantasia,cod_intermedio,apelidocliente) " &
                                "select '" & Segurada & "','IMP001',1,'','',1,1,getdate(),'','',codprod,1,'','','','','','',1,1,1,1,1,'',1,'' from produtores where nome='CORRETORA DOS TESTES' and not exists (select codcli from clientes where codigocliente='IMP001')"}
