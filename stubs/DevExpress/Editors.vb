@@ -95,6 +95,37 @@ Namespace DevExpress.XtraEditors
             If Appearance.Options.UseFont Then Font = Appearance.Font
             MyBase.OnHandleCreated(e)
         End Sub
+        ''' <summary>
+        ''' The bound controls show their current row again when code changes it, as in .NET (a Load that adds the new
+        ''' row and then fills its defaults shows them): Mono's CurrencyManager does so only while a control edits it.
+        ''' </summary>
+        Protected Overrides Sub OnLoad(e As EventArgs)
+            SeguirLinhas(Me)
+            MyBase.OnLoad(e)
+            SeguirLinhas(Me)
+        End Sub
+        Private ReadOnly _seguidos As New HashSet(Of CurrencyManager)
+        Private _lendoLinha As Boolean
+        Private Sub SeguirLinhas(c As Control)
+            For Each b As Binding In c.DataBindings
+                Dim m = TryCast(b.BindingManagerBase, CurrencyManager)
+                If m IsNot Nothing AndAlso _seguidos.Add(m) Then AddHandler m.ListChanged, Sub(s, a) LerLinha(m, a)
+            Next
+            For Each filho As Control In c.Controls
+                SeguirLinhas(filho)
+            Next
+        End Sub
+        Private Sub LerLinha(m As CurrencyManager, a As System.ComponentModel.ListChangedEventArgs)
+            If _lendoLinha OrElse a.ListChangedType <> System.ComponentModel.ListChangedType.ItemChanged OrElse a.NewIndex <> m.Position Then Return
+            _lendoLinha = True
+            Try
+                For Each b As Binding In m.Bindings
+                    b.ReadValue()
+                Next
+            Finally
+                _lendoLinha = False
+            End Try
+        End Sub
     End Class
 
     ''' <summary>The form's icon settings; they act on the form itself.</summary>
