@@ -230,16 +230,21 @@ Partial Public Class frmFinanceiroSeguro
             dsFinanceiroWeb.Relations.Add("Rateio", dsFinanceiroWeb.Tables("com_parcelas").Columns("codigo"), dsFinanceiroWeb.Tables("com_rateio").Columns("cod_parcela"))
             dsFinanceiroWeb.Relations.Add("ParcelasCliente", dsFinanceiroWeb.Tables("com_cabec").Columns("codigo"), dsFinanceiroWeb.Tables("seg_parcelas").Columns("cod_cabec"))
 
+            ' Under Mono a source chained to ComcabecBindingSource reads its current row while it is given a
+            ' new list, before it has one ("list position"): the chained sources are rebound first, and the
+            ' client instalments' source is chained again once the launches are in.
+            SegparcelasBindingSource.DataSource = Nothing
             ComstatusBindingSource.DataSource = dsFinanceiroWeb.Tables("com_status")
             ProdutoresBindingSource.DataSource = dsFinanceiroWeb.Tables("produtores")
             ComtipolancaBindingSource.DataSource = dsFinanceiroWeb.Tables("com_tipolanca")
             ComdcBindingSource.DataSource = dsFinanceiroWeb.Tables("com_dc")
-            ComcabecBindingSource.DataSource = dsFinanceiroWeb.Tables("com_cabec")
-            CABECPARCELASBindingSource.DataSource = dsFinanceiroWeb.Tables("com_parcelas")
             PARCELASRATEIOBindingSource.DataSource = dsFinanceiroWeb.Tables("com_rateio")
+            CABECPARCELASBindingSource.DataSource = dsFinanceiroWeb.Tables("com_parcelas")
+            ComcabecBindingSource.DataSource = dsFinanceiroWeb.Tables("com_cabec")
 
             ' This data member must match the ParcelasCliente relation name added above.
             SegparcelasBindingSource.DataMember = "ParcelasCliente"
+            SegparcelasBindingSource.DataSource = ComcabecBindingSource
 
             Return True
 

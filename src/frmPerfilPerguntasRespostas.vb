@@ -56,7 +56,10 @@ Public Class frmPerfilPerguntasRespostas
                 ds.Relations.Add(wdr_pergrespostas)
 
                 ' Each load replaces ds with the table set returned by the service, so every
-                ' binding source is pointed again at the new tables.
+                ' binding source is pointed again at the new tables. Under Mono the answers' source,
+                ' chained to the questions' one, reads its current row while it is given a new list,
+                ' before it has one ("list position"): it is chained again once the questions are in.
+                PerguntasRespostasBindingSource.DataSource = Nothing
                 PerfilperguntasBindingSource.DataSource = ds.Tables("perguntas")
                 respostasBindingSource.DataSource = ds.Tables("respostas")
                 PerfilstatusBindingSource.DataSource = ds.Tables("status")
@@ -64,6 +67,7 @@ Public Class frmPerfilPerguntasRespostas
                 ' DataMember is assigned again so the answer grid follows the relation in the new
                 ' table set.
                 PerguntasRespostasBindingSource.DataMember = "PerguntasRespostas"
+                PerguntasRespostasBindingSource.DataSource = PerfilperguntasBindingSource
 
             End If
 

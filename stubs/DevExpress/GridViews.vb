@@ -313,6 +313,9 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         Friend Sub EnsureData()
             If _cm Is Nothing AndAlso Not _building AndAlso GridControl IsNot Nothing AndAlso GridControl.MainView Is Me AndAlso GridControl.DataSource IsNot Nothing AndAlso GridControl.BindingContext IsNot _boundContext Then Rebind()
+            ' A list that changed its length unannounced (a chained source given another list) is read again, so
+            ' no row past its end is shown.
+            If _list IsNot Nothing AndAlso _list.Count <> _lastListCount Then _dirty = True
             If _dirty AndAlso Not _building Then Rebuild()
         End Sub
 
