@@ -96,8 +96,9 @@ Namespace DevExpress.XtraEditors
             MyBase.OnHandleCreated(e)
         End Sub
         ''' <summary>
-        ''' The bound controls show their current row again when code changes it, as in .NET (a Load that adds the new
-        ''' row and then fills its defaults shows them): Mono's CurrencyManager does so only while a control edits it.
+        ''' The controls bound to a field of the current row show it again when code changes it, as in .NET (a Load that
+        ''' adds the new row and then fills its defaults shows them): Mono's CurrencyManager does so only while a control
+        ''' edits the row. The other controls keep what the user typed.
         ''' </summary>
         Protected Overrides Sub OnLoad(e As EventArgs)
             SeguirLinhas(Me)
@@ -120,7 +121,7 @@ Namespace DevExpress.XtraEditors
             _lendoLinha = True
             Try
                 For Each b As Binding In m.Bindings
-                    b.ReadValue()
+                    If a.PropertyDescriptor Is Nothing OrElse String.Equals(a.PropertyDescriptor.Name, b.BindingMemberInfo.BindingField, StringComparison.OrdinalIgnoreCase) Then b.ReadValue()
                 Next
             Finally
                 _lendoLinha = False
