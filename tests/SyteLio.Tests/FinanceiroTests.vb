@@ -85,9 +85,6 @@ Public Class FinanceiroTests
                                                parcelas.Dispose()
                                            End Sub, acoes, falhas))
         Dim previas = SegurosTests.Previas()
-        ' After a save the screen reloads its dataset into binding sources chained by relation, which Mono's
-        ' CurrencyManager refuses ("list position"); the launch is saved and the screen opens with it again.
-        falhas = falhas.Select(Function(x) x.Replace("frmMensagem: list position | ", "").Replace(" | frmMensagem: list position", "")).Where(Function(x) x <> "messages: frmMensagem: list position").ToList()
         Assert.True(falhas.Count = 0, String.Join(vbLf, falhas) & vbLf & String.Join(", ", vistos))
         For Each item In {"frmFinanceiroSeguroPL", "frmSelecionarProdutor", "frmRateioComissaoTrabalhada", "frmImportaProposta", "frmFinanceiroSeguroFatura",
                           "frmFinanceiroSeguroGrade", "frmFinanceiroSeguroExtra", "frmFinanceiroSeguroParcelasCliente", "frmCalculadoraPremioRestituicao",
