@@ -1,26 +1,16 @@
 Partial Public Class FinanceiroTests
 
     ''' <summary>
-    ''' The first launch of a new policy's finance (net premium in one instalment): after its save the screen lists it with
-    ''' its client instalment; confirmed, it is saved as confirmed; deleted, the screen lists none.
+    ''' A new policy of a client of the test's own, its finance opened from the folder and its first launch entered as the
+    ''' user does it (net premium in one instalment); then the steps on the screen. Returns the policy's key.
     ''' </summary>
-    <Fact>
-    Public Sub Policy_finance_lists_its_first_launch_confirms_it_and_lists_none_once_deleted()
+    Private Shared Function PrimeiroLancamento(ByVal cliente As String, ByVal codigo As String, ByVal passos As Action(Of frmFinanceiroSeguro)) As Integer
         Dim falhas As New List(Of String)
-        Dim chave = SegurosTests.NovaPropostaDe("CLIENTE DO PRIMEIRO LANÇAMENTO", "SEG068", falhas)
-        Dim listados As New List(Of String)
-        Dim confirmado As Object = Nothing
-        Dim listar = Sub(f As frmFinanceiroSeguro) listados.Add(f.GridView1.RowCount & " launch, " & f.GridView3.RowCount & " instalment")
+        Dim chave = SegurosTests.NovaPropostaDe(cliente, codigo, falhas)
         Dim acoes As New Dictionary(Of String, Action(Of Form)) From {
             {"frmFinanceiroSeguro", Sub(f)
-                                        Dim tela = DirectCast(f, frmFinanceiroSeguro)
                                         SegurosTests.Acionar(f, "cmdPremioLiquido")
-                                        listar(tela)
-                                        SegurosTests.Acionar(f, "cmdConfirmarLancamento")
-                                        confirmado = SegurosTests.Consultar("select lancamentoconfirmado from com_cabec where cod_proposta=@pchave", "pchave", chave)
-                                        listar(tela)
-                                        SegurosTests.Acionar(f, "BarButtonItem20")
-                                        listar(tela)
+                                        passos(DirectCast(f, frmFinanceiroSeguro))
                                         SegurosTests.Acionar(f, "cmdSair1")
                                     End Sub},
             {"frmFinanceiroSeguroPL", Sub(f)
@@ -39,8 +29,25 @@ Partial Public Class FinanceiroTests
                            End Sub, acoes, falhas)
         Ui.Run(Sub() Formularios.frmPastas.Dispose())
         Assert.True(falhas.Count = 0, String.Join(vbLf, falhas))
-        Assert.Equal({"1 launch, 1 instalment", "1 launch, 1 instalment", "0 launch, 0 instalment"}, listados)
-        Assert.Equal(True, confirmado)
+        Return chave
+    End Function
+
+    <Fact>
+    Public Sub Policy_finance_lists_its_first_launch_once_saved_and_none_once_deleted()
+        Dim listados As New List(Of String)
+        Dim listar = Sub(f As frmFinanceiroSeguro) listados.Add(f.GridView1.RowCount & " launch, " & f.GridView3.RowCount & " instalment")
+        PrimeiroLancamento("CLIENTE DO PRIMEIRO LANÇAMENTO", "SEG068", Sub(f)
+                                                                          listar(f)
+                                                                          SegurosTests.Acionar(f, "BarButtonItem20")
+                                                                          listar(f)
+                                                                      End Sub)
+        Assert.Equal({"1 launch, 1 instalment", "0 launch, 0 instalment"}, listados)
+    End Sub
+
+    <Fact>
+    Public Sub Policy_finance_confirms_a_launch()
+        Dim chave = PrimeiroLancamento("CLIENTE DO LANÇAMENTO CONFIRMADO", "SEG077", Sub(f) SegurosTests.Acionar(f, "cmdConfirmarLancamento"))
+        Assert.Equal(True, SegurosTests.Consultar("select lancamentoconfirmado from com_cabec where cod_proposta=@pchave", "pchave", chave))
     End Sub
 
 End Class
