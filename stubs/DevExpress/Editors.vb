@@ -106,7 +106,7 @@ Namespace DevExpress.XtraEditors
             SeguirLinhas(Me)
         End Sub
         Private ReadOnly _seguidos As New HashSet(Of CurrencyManager)
-        Private _lendoLinha As Boolean
+        Private _lendoLinha As Integer
         Private Sub SeguirLinhas(c As Control)
             For Each b As Binding In c.DataBindings
                 Dim m = TryCast(b.BindingManagerBase, CurrencyManager)
@@ -117,14 +117,15 @@ Namespace DevExpress.XtraEditors
             Next
         End Sub
         Private Sub LerLinha(m As CurrencyManager, a As System.ComponentModel.ListChangedEventArgs)
-            If _lendoLinha OrElse a.ListChangedType <> System.ComponentModel.ListChangedType.ItemChanged OrElse a.NewIndex <> m.Position Then Return
-            _lendoLinha = True
+            ' A field a control's change event sets in turn is shown too, a few levels deep.
+            If _lendoLinha > 3 OrElse a.ListChangedType <> System.ComponentModel.ListChangedType.ItemChanged OrElse a.NewIndex <> m.Position Then Return
+            _lendoLinha += 1
             Try
                 For Each b As Binding In m.Bindings
                     If a.PropertyDescriptor Is Nothing OrElse String.Equals(a.PropertyDescriptor.Name, b.BindingMemberInfo.BindingField, StringComparison.OrdinalIgnoreCase) Then b.ReadValue()
                 Next
             Finally
-                _lendoLinha = False
+                _lendoLinha -= 1
             End Try
         End Sub
     End Class
