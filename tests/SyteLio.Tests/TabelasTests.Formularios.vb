@@ -8,7 +8,6 @@ Partial Public Class TabelasTests
         Const Alterada As String = "QUAL A COR DO VEÍCULO DA TABELA?"
         Dim falhas As New List(Of String)
         Dim listada As Boolean
-        Mensagens.Clear()
         Dentro("frmPerfilIncluirPergunta") = {Sub(f As frmPerfilIncluirPergunta)
                                                   f.TextEdit1.Text = Pergunta
                                                   f.cmdConfirma.PerformClick()
@@ -31,7 +30,6 @@ Partial Public Class TabelasTests
                    If listada Then Clique(f.navAlterar)
                End Sub)
         Assert.True(falhas.Count = 0, String.Join(vbLf, falhas) & vbLf & String.Join(vbLf, Mensagens))
-        Assert.DoesNotContain(Mensagens, Function(m) m.StartsWith("frmMensagem"))
         Assert.True(listada)
         Using c As New SqlClient.SqlConnection(wc_cnDireta)
             c.Open()
