@@ -1,12 +1,17 @@
 ' Stand-in host for the maker's administration server (/SyteLioADM/Service.asmx, licence, data-centre
 ' address and FIPE vehicle lookup) and for the program's own data web service
-' (/SyteLio650/ServiceSyteLio.asmx), both SOAP 1.1 over HTTP on this machine only.
+' (/SyteLio650/ServiceSyteLio.asmx), both SOAP 1.1 over HTTP on this machine only; and, on the next
+' port (Mono's WCF host stalls when another HTTP listener shares its port), plain HTTP for the CEP
+' service (/ws/, ServicoCep) and Google Drive (ServicoGoogleDrive).
 '
-' mono WebServices.exe [endereco] [conexao]
-'   endereco  host:porta where both services listen; default 127.0.0.1:8090 (src/App.config,
-'             ip_validacao_autorun, points the program here)
+' mono WebServices.exe [endereco] [conexao] [pasta do drive]
+'   endereco  host:porta where the SOAP services listen; default 127.0.0.1:8090 (src/App.config,
+'             ip_validacao_autorun, points the program here). The CEP service and Google Drive
+'             listen on porta + 1, 127.0.0.1:8091 (servidor_cep, googledrive_servidor).
 '   conexao   SQL Server connection string the data web service runs on, in direct mode. Without
 '             it only the administration server is hosted.
+'   pasta do drive  the folder the Drive stand-in keeps its files in; default "drive" in the
+'             folder it starts from
 Module Programa
 
     Public wc_endereco As String = "127.0.0.1:8090"
@@ -15,6 +20,22 @@ Module Programa
         If args.Length > 0 Then wc_endereco = args(0)
         Dim wc_conexao As String = ""
         If args.Length > 1 Then wc_conexao = args(1)
+
+        ' The plain HTTP stand-ins first: they answer once the SOAP port, which the tests wait for, does.
+        ServicoGoogleDrive.Pasta = Path.GetFullPath(If(args.Length > 2, args(2), "drive"))
+        Directory.CreateDirectory(ServicoGoogleDrive.Pasta)
+        Dim ouvinte As New Net.HttpListener()
+        Dim wc_enderecohttp As String = wc_endereco.Substring(0, wc_endereco.LastIndexOf(":"c) + 1) & (CInt(wc_endereco.Substring(wc_endereco.LastIndexOf(":"c) + 1)) + 1)
+        ouvinte.Prefixes.Add("http://" & wc_enderecohttp & "/")
+        ouvinte.Start()
+        Dim atendente As New Threading.Thread(Sub()
+                                                  Do
+                                                      Dim ctx As Net.HttpListenerContext = ouvinte.GetContext()
+                                                      Threading.ThreadPool.QueueUserWorkItem(Sub() atender_http(ctx))
+                                                  Loop
+                                              End Sub) With {.IsBackground = True}
+        atendente.Start()
+        Console.WriteLine("WebServices: http://" & wc_enderecohttp & "/ws/ (CEP), http://" & wc_enderecohttp & "/ (Google Drive, em " & ServicoGoogleDrive.Pasta & ")")
 
         Dim hosts As New List(Of ServiceHost)
 
@@ -39,6 +60,7 @@ Module Programa
             host.Open()
             Console.WriteLine("WebServices: " & host.BaseAddresses(0).ToString)
         Next
+
         Console.WriteLine("WebServices: pronto")
         Console.Out.Flush()
 
@@ -54,6 +76,27 @@ Module Programa
         Threading.Thread.Sleep(Threading.Timeout.Infinite)
         Return 0
     End Function
+
+    ' The plain HTTP stand-ins: CEP lookups under /ws/, the rest Google Drive's.
+    Private Sub atender_http(ByVal ctx As Net.HttpListenerContext)
+        Try
+            Dim caminho As String = ctx.Request.Url.AbsolutePath
+            If caminho.StartsWith("/ws/") AndAlso ctx.Request.HttpMethod = "GET" Then
+                Dim endereco As String = ServicoCep.Responder(caminho.Substring(4))
+                ServicoGoogleDrive.Responder(ctx, If(endereco Is Nothing, 400, 200), If(endereco, ""))
+            ElseIf Not ServicoGoogleDrive.Atender(ctx) Then
+                ctx.Response.StatusCode = 404
+                ctx.Response.Close()
+            End If
+        Catch ex As Exception
+            Console.Error.WriteLine("WebServices: " & ex.ToString)
+            Try
+                ctx.Response.StatusCode = 500
+                ctx.Response.Close()
+            Catch
+            End Try
+        End Try
+    End Sub
 
     Private Function binding_soap() As BasicHttpBinding
         ' SOAP 1.1 without security, as the ASMX services the clients were generated from; the data
