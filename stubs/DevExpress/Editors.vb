@@ -95,6 +95,39 @@ Namespace DevExpress.XtraEditors
             If Appearance.Options.UseFont Then Font = Appearance.Font
             MyBase.OnHandleCreated(e)
         End Sub
+        ''' <summary>
+        ''' The controls bound to a field of the current row show it again when code changes it, as in .NET (a Load that
+        ''' adds the new row and then fills its defaults shows them): Mono's CurrencyManager does so only while a control
+        ''' edits the row. The other controls keep what the user typed.
+        ''' </summary>
+        Protected Overrides Sub OnLoad(e As EventArgs)
+            SeguirLinhas(Me)
+            MyBase.OnLoad(e)
+            SeguirLinhas(Me)
+        End Sub
+        Private ReadOnly _seguidos As New HashSet(Of CurrencyManager)
+        Private _lendoLinha As Integer
+        Private Sub SeguirLinhas(c As Control)
+            For Each b As Binding In c.DataBindings
+                Dim m = TryCast(b.BindingManagerBase, CurrencyManager)
+                If m IsNot Nothing AndAlso _seguidos.Add(m) Then AddHandler m.ListChanged, Sub(s, a) LerLinha(m, a)
+            Next
+            For Each filho As Control In c.Controls
+                SeguirLinhas(filho)
+            Next
+        End Sub
+        Private Sub LerLinha(m As CurrencyManager, a As System.ComponentModel.ListChangedEventArgs)
+            ' A field a control's change event sets in turn is shown too, a few levels deep.
+            If _lendoLinha > 3 OrElse a.ListChangedType <> System.ComponentModel.ListChangedType.ItemChanged OrElse a.NewIndex <> m.Position Then Return
+            _lendoLinha += 1
+            Try
+                For Each b As Binding In m.Bindings
+                    If a.PropertyDescriptor Is Nothing OrElse String.Equals(a.PropertyDescriptor.Name, b.BindingMemberInfo.BindingField, StringComparison.OrdinalIgnoreCase) Then b.ReadValue()
+                Next
+            Finally
+                _lendoLinha -= 1
+            End Try
+        End Sub
     End Class
 
     ''' <summary>The form's icon settings; they act on the form itself.</summary>
