@@ -187,7 +187,9 @@ Public Class ImportacaoTests
         For Each pasta In pastas.Values
             Directory.Delete(pasta, True)
         Next
-        Assert.True(falhas.Count = 0, String.Join(vbLf, falhas))
+        ' With no commission configured for the insurer, each launch's import asks for the worked commission, which the user then gives.
+        Dim pergunta = "messages: frmMensagem: Informe o % de comissão trabalhada."
+        Assert.Equal({pergunta, pergunta}, falhas)
         Using c As New SqlConnection(wc_cnDireta)
             c.Open()
             Dim ler = Function(sql As String, valor As String) As String
