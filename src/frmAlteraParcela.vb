@@ -287,6 +287,8 @@ Public Class frmAlteraParcela
             Exit Sub
         End If
         tbParcelas = loop12(tbParcelas, "dtvencimento", "dtpagamento", "", "", "")
+        ' The save clears the fields of the other payment kinds by the kind chosen now, not the one loaded.
+        wc_tipodado = find_dataset(frmFinanceiroSeguro.dsFinanceiroWeb.Tables("seg_formapag"), "codigo", "tipodado", CInt(tbParcelas.Rows(0).Item("cod_formapagto")))
         '
         Dim wl_retorno As Boolean = True
         Dim wserviceSoap As webSyteLio.ServiceSoapClient

@@ -191,7 +191,8 @@ Public Class frmBuscarCadastro
         frmClientes.ShowDialog()
 
         If stCliente.confirma Then
-            ' Search type 23 with the new code lists the customer just saved.
+            ' Search type 23 with the new code lists the customer just saved, within the types checked.
+            inicializa_variavies_tipo()
             filtrar_clientes(23, "", stCliente.codcli, Today, Today)
         End If
 

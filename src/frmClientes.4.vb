@@ -340,11 +340,12 @@ Partial Public Class frmClientes
         Dim wl_cartao As Boolean = False
 
         wl_cliente = verifica_alteracao_tb(tbCliente, dsClienteWeb.Tables("clientes"))
-        wl_endereco = verifica_alteracao_tb(tbEndereco, dsClienteWeb.Tables("clientes_enderecos"))
-        wl_fone = verifica_alteracao_tb(tbFone, dsClienteWeb.Tables("clientes_fones"))
-        wl_internet = verifica_alteracao_tb(tbInternet, dsClienteWeb.Tables("clientes_internet"))
-        wl_conta = verifica_alteracao_tb(tbConta, dsClienteWeb.Tables("clientes_contas"))
-        wl_cartao = verifica_alteracao_tb(tbCartao, dsClienteWeb.Tables("clientes_cartoes"))
+        ' A copy (operacao D) is a new client: its sub-tables go with it as shown, changed or not.
+        wl_endereco = stCliente.operacao = "D" OrElse verifica_alteracao_tb(tbEndereco, dsClienteWeb.Tables("clientes_enderecos"))
+        wl_fone = stCliente.operacao = "D" OrElse verifica_alteracao_tb(tbFone, dsClienteWeb.Tables("clientes_fones"))
+        wl_internet = stCliente.operacao = "D" OrElse verifica_alteracao_tb(tbInternet, dsClienteWeb.Tables("clientes_internet"))
+        wl_conta = stCliente.operacao = "D" OrElse verifica_alteracao_tb(tbConta, dsClienteWeb.Tables("clientes_contas"))
+        wl_cartao = stCliente.operacao = "D" OrElse verifica_alteracao_tb(tbCartao, dsClienteWeb.Tables("clientes_cartoes"))
 
         ' A save with no changes closes the form without contacting the service.
         If Not wl_cliente And Not wl_endereco And Not wl_fone And Not wl_internet And Not wl_conta And Not wl_cartao Then

@@ -26,10 +26,10 @@ Public Class frmDigitalAtualiza
         Try
             Dim dirInfoOrigem As New IO.DirectoryInfo(stDigital.pastadigitalservidor)
             For Each f As IO.FileSystemInfo In dirInfoOrigem.GetFileSystemInfos("*")
-                ' Equality, not a flag test: only entries whose attributes are exactly Archive are
-                ' listed, so folders and files that are also read-only, hidden or lack the Archive
-                ' bit are skipped.
-                If f.Attributes = IO.FileAttributes.Archive Then
+                ' Equality, not a flag test: only entries whose attributes are exactly Archive or
+                ' Normal (a plain file without the Archive bit, as Mono gives every file) are listed,
+                ' so folders and files that are also read-only or hidden are skipped.
+                If f.Attributes = IO.FileAttributes.Archive OrElse f.Attributes = IO.FileAttributes.Normal Then
                     ds.Tables("origem").Rows.Add()
                     With ds.Tables("origem").Rows(ds.Tables("origem").Rows.Count - 1)
                         .Item("arquivo") = f.Name

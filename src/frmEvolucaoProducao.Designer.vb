@@ -996,7 +996,7 @@ Partial Class frmEvolucaoProducao
         Me.Name = "frmEvolucaoProducao"
         Me.ShowInTaskbar = False
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "Evolução Parcelas"
+        Me.Text = "Evolução da Produção"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         CType(Me.EvolucaoProducaoBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DsConsultas, System.ComponentModel.ISupportInitialize).EndInit()

@@ -195,6 +195,13 @@ Public Class frmEvolucaoProducao
     End Sub
 
 
+    Private Sub optTipo_SelectedIndexChanged(sender As Object, e As EventArgs) Handles optTipo.SelectedIndexChanged
+        ' Quantidade counts proposals alone (seg_proposta, without their launches), so the query
+        ' has no production date for it: Produção is not offered then and Emissão takes its place.
+        optData.Properties.Items(0).Enabled = optTipo.EditValue <> 3
+        If optTipo.EditValue = 3 AndAlso optData.EditValue = 1 Then optData.EditValue = 2
+    End Sub
+
     Private Sub optComparar_SelectedIndexChanged(sender As Object, e As EventArgs) Handles optComparar.SelectedIndexChanged
         ' The cases match the RadioGroupItem values 0 to 3. Each case sets all six flags, so the
         ' result never depends on the previous selection. The column field names and series names
