@@ -191,4 +191,117 @@ Public Class ClientesTests
                       "frmCamposClienteManutencao", "frmStatusClienteManutencao"}, vistos)
     End Sub
 
+    ''' <summary>The sub-records of the client (one of each) whose name is given, counted in their tables.</summary>
+    Private Shared Function SubRegistros(ByVal nome As String) As String
+        Using c As New SqlConnection(wc_cnDireta)
+            c.Open()
+            Dim contagens As New List(Of String)
+            For Each tabela In {"clientes_enderecos", "clientes_fones", "clientes_internet", "clientes_contas", "clientes_cartoes"}
+                Dim cmd As New SqlCommand("select count(*) from " & tabela & " t inner join clientes c on t.codcli=c.codcli where c.nome=@pnome", c)
+                cmd.Parameters.AddWithValue("pnome", nome)
+                contagens.Add(tabela & " " & cmd.ExecuteScalar())
+            Next
+            Return String.Join(", ", contagens)
+        End Using
+    End Function
+
+    ''' <summary>The main window's Duplicar Cliente (100239) on the selected client: the copy, given its own name, is saved with the sub-records it shows.</summary>
+    <Fact>
+    Public Sub Duplicated_client_is_saved_with_the_addresses_phones_internet_accounts_and_cards_it_shows()
+        AtrasDaLicenca()
+        Dim codcli = ClienteCompleto()
+        SelecionarCliente(codcli)
+        Dim nome As String = "CLIENTE DUPLICADO " & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim mensagens As New List(Of String)
+        Dim vistos = Ui.Run(Sub()
+                                stFormulario.janelassimultaneas = False
+                                Comando("100239")
+                            End Sub,
+                            Function(f)
+                                If TypeOf f Is frmClientes Then
+                                    Dim ficha = DirectCast(f, frmClientes)
+                                    ' The name typed in, and the user moves on to the next field.
+                                    ficha.TextEdit1.Focus()
+                                    ficha.TextEdit1.Text = nome
+                                    ficha.txtCodigoCliente.Focus()
+                                    ' A record the save refused stays open: closed, the test goes on to its checks.
+                                    f.BeginInvoke(Sub()
+                                                      Clique(ficha.navSalvar)
+                                                      If Not f.IsDisposed Then f.Close()
+                                                  End Sub)
+                                    Return False
+                                End If
+                                If TypeOf f Is frmMensagem Then mensagens.Add(wc_mensagem_corpo)
+                                Return True
+                            End Function)
+        Assert.Equal({"frmClientes"}, vistos)
+        Assert.True(mensagens.Count = 0, String.Join(" | ", mensagens))
+        Assert.Equal("clientes_enderecos 1, clientes_fones 1, clientes_internet 1, clientes_contas 1, clientes_cartoes 1", SubRegistros(nome))
+    End Sub
+
+    ''' <summary>
+    ''' Relationships (100170): Incluir, the relation type confirmed, then in the client search a new person
+    ''' registered (Novo Cadastro): the search lists the person, who is picked and related to the client.
+    ''' </summary>
+    <Fact>
+    Public Sub Person_registered_from_the_relationship_search_is_listed_and_related()
+        AtrasDaLicenca()
+        Dim codcli = ClienteCompleto()
+        Dim nome As String = "CONJUGE NOVO " & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim listados As New List(Of String)
+        Dim mensagens As New List(Of String)
+        Dim relacoes As frmRelacionamentos = Nothing
+        Ui.Run(Sub()
+                   stFormulario.janelassimultaneas = True
+                   stCliente.codclirelaciona = codcli
+                   stCliente.nome = "CLIENTE FICHA"
+                   abrir_form(Formularios.frmRelacionamentos, False)
+                   relacoes = Formularios.frmRelacionamentos
+               End Sub)
+        Dim vistos = Ui.Run(Sub()
+                                Try
+                                    relacoes.cmdIncluir.PerformClick()
+                                Finally
+                                    stFormulario.janelassimultaneas = False
+                                End Try
+                            End Sub,
+                            Function(f)
+                                If TypeOf f Is frmRelacionamentosEscolher Then
+                                    Clicar(DirectCast(f, frmRelacionamentosEscolher).cmdConfirma)
+                                ElseIf TypeOf f Is frmBuscarCadastro Then
+                                    Dim busca = DirectCast(f, frmBuscarCadastro)
+                                    f.BeginInvoke(Sub()
+                                                      Clique(busca.navNovoCadastro)
+                                                      For h As Integer = 0 To busca.GridView1.RowCount - 1
+                                                          listados.Add(busca.GridView1.GetRowCellValue(h, "nome"))
+                                                      Next
+                                                      busca.GridView1.FocusedRowHandle = 0
+                                                      Clique(busca.navSelecionar)
+                                                      If Not f.IsDisposed Then f.Close()
+                                                  End Sub)
+                                ElseIf TypeOf f Is frmClientes Then
+                                    Dim ficha = DirectCast(f, frmClientes)
+                                    ' The name typed in, and the user moves on to the next field.
+                                    ficha.TextEdit1.Focus()
+                                    ficha.TextEdit1.Text = nome
+                                    ficha.txtCodigoCliente.Focus()
+                                    ' A record the save refused stays open: closed, the test goes on to its checks.
+                                    f.BeginInvoke(Sub()
+                                                      Clique(ficha.navSalvar)
+                                                      If Not f.IsDisposed Then f.Close()
+                                                  End Sub)
+                                Else
+                                    If TypeOf f Is frmMensagem Then mensagens.Add(wc_mensagem_corpo)
+                                    Return True
+                                End If
+                                Return False
+                            End Function)
+        Dim relacionados = relacoes.tbRelacoes.Rows.Count
+        Ui.Run(Sub() relacoes.Dispose())
+        Assert.True(mensagens.Count = 0, String.Join(" | ", mensagens))
+        Assert.Equal({"frmRelacionamentosEscolher", "frmBuscarCadastro", "frmClientes"}, vistos)
+        Assert.Equal({nome}, listados)
+        Assert.Equal(1, relacionados)
+    End Sub
+
 End Class

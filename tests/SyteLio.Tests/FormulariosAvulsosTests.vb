@@ -44,4 +44,56 @@ Public Class FormulariosAvulsosTests
         Assert.True(falhas.Count = 0 AndAlso faltam.Count = 0, "not opened: " & String.Join(", ", faltam) & vbLf & String.Join(vbLf, falhas) & vbLf & "seen: " & String.Join(", ", vistos) & vbLf & "messages: " & String.Join(" | ", mensagens))
     End Sub
 
+    ''' <summary>
+    ''' The digital folders' update (600110), with this machine's folder apart from the server's (set in 600120):
+    ''' a plain document of the server's folder, missing here, is listed and copied.
+    ''' </summary>
+    <Fact>
+    Public Sub Digital_folders_update_copies_the_server_documents_missing_here()
+        AtrasDaLicenca()
+        Dim config As String = Path.Combine(PastaComBanco(), "config.xml")
+        Dim configAntes As Byte() = File.ReadAllBytes(config)
+        Dim servidor = Path.Combine(Path.GetTempPath(), "sytelio-servidor-" & Guid.NewGuid().ToString("N"))
+        Dim local = servidor & "-local"
+        Directory.CreateDirectory(servidor)
+        Directory.CreateDirectory(local)
+        File.WriteAllText(Path.Combine(servidor, "000123_APOLICE.pdf"), "%PDF-1.4 apólice")
+        Dim mensagens As New List(Of String)
+        Dim vistos As List(Of String)
+        Try
+            vistos = Ui.Run(Sub()
+                                stFormulario.janelassimultaneas = False
+                                Comando("600120")
+                                Comando("600110")
+                            End Sub,
+                            Function(f)
+                                If TypeOf f Is frmDigitalPastas Then
+                                    Dim pastas = DirectCast(f, frmDigitalPastas)
+                                    pastas.txtServidor.Text = servidor
+                                    pastas.txtLocal.Text = local
+                                    Clicar(pastas.cmdConfirma)
+                                ElseIf TypeOf f Is frmDigitalAtualiza Then
+                                    Dim atualiza = DirectCast(f, frmDigitalAtualiza)
+                                    f.BeginInvoke(Sub()
+                                                      Clique(atualiza.navAtualiza)
+                                                      If Not f.IsDisposed Then f.Close()
+                                                  End Sub)
+                                ElseIf TypeOf f Is frmConfirma Then
+                                    Clicar(DirectCast(f, frmConfirma).SimpleButton2)
+                                Else
+                                    If TypeOf f Is frmMensagem Then mensagens.Add(wc_mensagem_corpo)
+                                    Return True
+                                End If
+                                Return False
+                            End Function)
+        Finally
+            ' The digital folder the other tests set up (PastaDigital) comes back.
+            File.WriteAllBytes(config, configAntes)
+            verifica_nomes_pastas_digitais()
+        End Try
+        Assert.Equal({"frmDigitalPastas", "frmDigitalAtualiza", "frmConfirma", "frmMensagem"}, vistos)
+        Assert.Equal({"Atualização Efetuada com Sucesso!"}, mensagens)
+        Assert.Equal("%PDF-1.4 apólice", File.ReadAllText(Path.Combine(local, "000123_APOLICE.pdf")))
+    End Sub
+
 End Class
