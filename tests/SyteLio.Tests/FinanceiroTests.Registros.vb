@@ -1,0 +1,62 @@
+Imports System.Data.SqlClient
+
+Partial Public Class FinanceiroTests
+
+    ''' <summary>
+    ''' A policy's instalment paid by boleto changed to account debit (Parcela do Cliente): the client's account,
+    ''' picked with Buscar Conta, is saved with it.
+    ''' </summary>
+    <Fact>
+    Public Sub Instalment_changed_to_account_debit_saves_the_clients_account()
+        SegurosTests.PropostasComItens()
+        Const Seguro As String = "SEGURO 6"
+        Dim parcela As Integer
+        ' The client's account, and a launch of the policy (as the premium screen saves it) with its one instalment, by boleto.
+        Using c As New SqlConnection(wc_cnDireta)
+            c.Open()
+            Dim cmd As New SqlCommand("insert into clientes_contas (codcli,codpessoa,codbanco,agencia,conta,cpfcnpj,obs) select codcli,1,1,'0001','12345-6','','' from clientes c where codigocliente='SEG001' and not exists (select chave from clientes_contas k where k.codcli=c.codcli); " &
+                                      "insert into com_cabec (cod_tipolanca,cod_proposta,cod_dc,premioliquido,parcelacalculo,comissaobruta,comissaotrab,impostoretido,valorcomissao,custoapolice,iof,adicional,desconto,fga,qtd_comissao,qtd_parcelas,tipo_data,tipo_segunda,obs,dtproducao,lancamentoconfirmado) " &
+                                      "select 1,p.chave,2,1000,1000,10,10,0,100,0,0,0,0,0,1,1,1,1,'',@phoje,1 from seg_proposta p where p.descricaoseguro=@pseguro; " &
+                                      "insert into com_parcelas (automatica,cod_cabec,cod_proposta,cod_status,dtprevista,faturaseguradora,nparcela,vlprevisto,vlrecebe) select 0,codigo,cod_proposta,1,@phoje,'',1,100,0 from com_cabec where codigo=(select max(codigo) from com_cabec); " &
+                                      "insert into com_rateio (cod_cabec,cod_parcela,cod_produtor,cod_proposta,rateio,vlprevisto,vlrecebido) select cod_cabec,codigo,(select min(codprod) from produtores),cod_proposta,100,100,0 from com_parcelas where codigo=(select max(codigo) from com_parcelas); " &
+                                      "insert into seg_parcelas (cod_cabec,cod_proposta,cod_formapagto,cod_status,nparcela,dtvencimento,valor,cod_pessoa,cod_banco,cod_bandeira,agencia,conta,cpfcnpj,ncartao,obscartao,validade) " &
+                                      "select codigo,cod_proposta,(select codigo from seg_formapag where descricao='BOLETO'),1,1,@phoje,1000,1,null,null,'','','','','','' from com_cabec where codigo=(select max(codigo) from com_cabec); " &
+                                      "select max(codigo) from seg_parcelas", c)
+            cmd.Parameters.AddWithValue("phoje", Today)
+            cmd.Parameters.AddWithValue("pseguro", Seguro)
+            parcela = cmd.ExecuteScalar()
+        End Using
+        Dim falhas As New List(Of String)
+        Dim acoes As New Dictionary(Of String, Action(Of Form)) From {
+            {"frmFinanceiroSeguro", Sub(f) SegurosTests.Acionar(f, "cmdAlteraParcelaCliente", "cmdSair1")},
+            {"frmAlteraParcela", Sub(f)
+                                     Dim alterar = DirectCast(f, frmAlteraParcela)
+                                     alterar.cmbForma1.EditValue = Formularios.frmFinanceiroSeguro.dsFinanceiroWeb.Tables("seg_formapag").Select("tipodado='B'")(0)("codigo")
+                                     SegurosTests.Acionar(f, "cmdBuscar1", "navSelecionar")
+                                     If Not f.IsDisposed Then f.Close()
+                                 End Sub},
+            {"frmContasCliente", Sub(f)
+                                     DirectCast(f, frmContasCliente).GridView1.FocusedRowHandle = 0
+                                     SegurosTests.Acionar(f, "navSelecionar")
+                                 End Sub}}
+        Dim vistos = Ui.Run(Sub() SegurosTests.AbrirPasta())
+        vistos.AddRange(SegurosTests.Rodar(Sub()
+                                               Dim pasta = Formularios.frmPastas
+                                               For h As Integer = 0 To pasta.GridView2.RowCount - 1
+                                                   Dim i = pasta.GridView2.GetDataSourceRowIndex(h)
+                                                   If i >= 0 AndAlso pasta.tbArquivoDeSeguros.Rows(i)("descricaoseguro").ToString = Seguro Then pasta.GridView2.FocusedRowHandle = h
+                                               Next
+                                               pasta.cmdFinanceiro2.PerformClick()
+                                               pasta.Dispose()
+                                           End Sub, acoes, falhas))
+        Assert.True(falhas.Count = 0, String.Join(vbLf, falhas))
+        Assert.Equal({"frmFinanceiroSeguro", "frmAlteraParcela", "frmContasCliente", "frmConfirma"}, vistos.Skip(vistos.IndexOf("frmFinanceiroSeguro")))
+        Using c As New SqlConnection(wc_cnDireta)
+            c.Open()
+            Dim cmd As New SqlCommand("select isnull(f.tipodado,'-')+' '+isnull(cast(p.cod_banco as varchar),'-')+' '+isnull(p.agencia,'-')+' '+isnull(p.conta,'-') from seg_parcelas p inner join seg_formapag f on p.cod_formapagto=f.codigo where p.codigo=@pcodigo", c)
+            cmd.Parameters.AddWithValue("pcodigo", parcela)
+            Assert.Equal("B 1 0001 12345-6", cmd.ExecuteScalar())
+        End Using
+    End Sub
+
+End Class
