@@ -205,6 +205,15 @@ Public Class ClientesTests
         End Using
     End Function
 
+    ''' <summary>The user types the client's name and own code (the one suggested may be another client's) in the record, moving on from each field.</summary>
+    Private Shared Sub NomeECodigo(ByVal ficha As frmClientes, ByVal nome As String)
+        ficha.TextEdit1.Focus()
+        ficha.TextEdit1.Text = nome
+        ficha.txtCodigoCliente.Focus()
+        ficha.txtCodigoCliente.Text = nome.Substring(nome.Length - 6)
+        ficha.TextEdit1.Focus()
+    End Sub
+
     ''' <summary>The main window's Duplicar Cliente (100239) on the selected client: the copy, given its own name, is saved with the sub-records it shows.</summary>
     <Fact>
     Public Sub Duplicated_client_is_saved_with_the_addresses_phones_internet_accounts_and_cards_it_shows()
@@ -220,10 +229,7 @@ Public Class ClientesTests
                             Function(f)
                                 If TypeOf f Is frmClientes Then
                                     Dim ficha = DirectCast(f, frmClientes)
-                                    ' The name typed in, and the user moves on to the next field.
-                                    ficha.TextEdit1.Focus()
-                                    ficha.TextEdit1.Text = nome
-                                    ficha.txtCodigoCliente.Focus()
+                                    NomeECodigo(ficha, nome)
                                     ' A record the save refused stays open: closed, the test goes on to its checks.
                                     f.BeginInvoke(Sub()
                                                       Clique(ficha.navSalvar)
@@ -234,8 +240,8 @@ Public Class ClientesTests
                                 If TypeOf f Is frmMensagem Then mensagens.Add(wc_mensagem_corpo)
                                 Return True
                             End Function)
-        Assert.Equal({"frmClientes"}, vistos)
         Assert.True(mensagens.Count = 0, String.Join(" | ", mensagens))
+        Assert.Equal({"frmClientes"}, vistos)
         Assert.Equal("clientes_enderecos 1, clientes_fones 1, clientes_internet 1, clientes_contas 1, clientes_cartoes 1", SubRegistros(nome))
     End Sub
 
@@ -281,10 +287,7 @@ Public Class ClientesTests
                                                   End Sub)
                                 ElseIf TypeOf f Is frmClientes Then
                                     Dim ficha = DirectCast(f, frmClientes)
-                                    ' The name typed in, and the user moves on to the next field.
-                                    ficha.TextEdit1.Focus()
-                                    ficha.TextEdit1.Text = nome
-                                    ficha.txtCodigoCliente.Focus()
+                                    NomeECodigo(ficha, nome)
                                     ' A record the save refused stays open: closed, the test goes on to its checks.
                                     f.BeginInvoke(Sub()
                                                       Clique(ficha.navSalvar)

@@ -39,7 +39,11 @@ Partial Public Class FinanceiroTests
                                      DirectCast(f, frmContasCliente).GridView1.FocusedRowHandle = 0
                                      SegurosTests.Acionar(f, "navSelecionar")
                                  End Sub}}
-        Dim vistos = Ui.Run(Sub() SegurosTests.AbrirPasta())
+        Dim vistos = Ui.Run(Sub()
+                                ' The instalment form another test left closed but not disposed (the harness closes, the user's Sair disposes) starts anew.
+                                Formularios.frmAlteraParcela.Dispose()
+                                SegurosTests.AbrirPasta()
+                            End Sub)
         vistos.AddRange(SegurosTests.Rodar(Sub()
                                                Dim pasta = Formularios.frmPastas
                                                For h As Integer = 0 To pasta.GridView2.RowCount - 1

@@ -1,4 +1,4 @@
-''' <summary>The .mdb migration screens: Mono has no OleDb, so each reports it and closes, and the program stays up.</summary>
+''' <summary>The .mdb migration screens: Mono has no OleDb, so each reports it in its error box and closes, and the program stays up.</summary>
 Public Class MigracaoTests
 
     <Fact>
@@ -18,14 +18,14 @@ Public Class MigracaoTests
                                        End If
                                        If TypeOf f Is frmMensagem Then mensagens.Add(wc_mensagem_corpo)
                                        Return True
-                                   End Function))
+                                   End Function, erroEsperado:=True))
         Next
         ' The one-off repair of digital files, which nothing opens, reads an .mdb too.
         vistos.AddRange(Ui.Run(Sub() Formularios.frmDigitalPagarCorrecao.ShowDialog(),
                                Function(f)
                                    If TypeOf f Is frmMensagem Then mensagens.Add(wc_mensagem_corpo)
                                    Return True
-                               End Function))
+                               End Function, erroEsperado:=True))
         ' The program still answers.
         Assert.Equal({"frmCores"}, Ui.Run(Sub() Comando("600125")))
         ' Each Access migration closes itself before it shows; the time-zone fix reads no Access file and opens.
