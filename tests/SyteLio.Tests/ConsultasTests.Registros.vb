@@ -15,7 +15,7 @@ Public Class ConsultasTests
         Using c As New SqlConnection(wc_cnDireta)
             c.Open()
             Dim cmd As New SqlCommand("insert into seguradoras (descricao,codigosusep,fone24horas,obs) values (@pnome,'','',''); " &
-                                      "insert into seg_pasta (cod_ramo,codcli) select top 1 codigo,(select top 1 codcli from clientes) from ramos; " &
+                                      "insert into seg_pasta (cod_ramo,codcli) values (null,null); " &
                                       "insert into seg_proposta (chavepasta,cod_seguradora,cod_status,atual,dtemissao,nproposta) select max(p.chave),s.codigo,1,1,@pdata,'EVOLUCAO 1' from seg_pasta p, seguradoras s where s.descricao=@pnome group by s.codigo; " &
                                       "insert into seg_proposta (chavepasta,cod_seguradora,cod_status,atual,dtemissao,nproposta) select max(p.chave),s.codigo,1,1,@pdata,'EVOLUCAO 2' from seg_pasta p, seguradoras s where s.descricao=@pnome group by s.codigo", c)
             cmd.Parameters.AddWithValue("pnome", nome)
@@ -42,6 +42,8 @@ Public Class ConsultasTests
                    Finally
                        tela.Dispose()
                        stFormulario.janelassimultaneas = False
+                       ' The branch the screen's lookups needed goes again: other tests give each branch type their own.
+                       ExcluirRamo()
                    End Try
                End Sub,
                Function(f)
