@@ -352,7 +352,7 @@ Module criar_banco
         c.Add("INSERT INTO ch_fecha (codigo,descricao) VALUES (2,'GERAL')")
         c.Add("INSERT INTO com_calculotipo (codigo,descricao) VALUES (1,'COMISSÃO À VISTA')")
         c.Add("INSERT INTO com_calculotipo (codigo,descricao) VALUES (2,'COMISSÃO PARCELADA')")
-        c.Add("INSERT INTO com_calculotipofluxo (codigo,descricao) VALUES ('N','NORMAL')")
+        c.Add("INSERT INTO com_calculotipofluxo (codigo,descricao) VALUES ('F','FLUXO')")
         c.Add("INSERT INTO com_calculotipofluxo (codigo,descricao) VALUES ('E','ESGOTAMENTO')")
         c.Add("INSERT INTO com_dc (codigo,descricao) VALUES (1,'DÉBITO')")
         c.Add("INSERT INTO com_dc (codigo,descricao) VALUES (2,'CRÉDITO')")

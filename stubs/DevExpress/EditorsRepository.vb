@@ -624,8 +624,8 @@ Namespace DevExpress.XtraEditors.Controls
         Private _description As String = ""
         Friend Owner As DevExpress.XtraEditors.Repository.RepositoryItemRadioGroup
         Public Property Value As Object
-        Public Property Enabled As Boolean = True
-        Public Property Visible As Boolean = True
+        Private _enabled As Boolean = True
+        Private _visible As Boolean = True
         Public Property Tag As Object
         Public Sub New()
         End Sub
@@ -636,6 +636,25 @@ Namespace DevExpress.XtraEditors.Controls
             Me.New(value, description)
             Me.Enabled = enabled
         End Sub
+        ' Enabling or hiding an item at run time shows on its button, as Description does.
+        Public Property Enabled As Boolean
+            Get
+                Return _enabled
+            End Get
+            Set(value As Boolean)
+                _enabled = value
+                If Owner IsNot Nothing Then Owner.ItemsChanged()
+            End Set
+        End Property
+        Public Property Visible As Boolean
+            Get
+                Return _visible
+            End Get
+            Set(value As Boolean)
+                _visible = value
+                If Owner IsNot Nothing Then Owner.ItemsChanged()
+            End Set
+        End Property
         Public Property Description As String
             Get
                 Return _description
