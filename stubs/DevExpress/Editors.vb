@@ -293,7 +293,7 @@ Namespace DevExpress.XtraEditors
                 Return _editValue
             End Get
             Set(value As Object)
-                SetEditValue(value, True)
+                If Not _gravando Then SetEditValue(value, True)
             End Set
         End Property
 
@@ -309,6 +309,44 @@ Namespace DevExpress.XtraEditors
             If EventsLocked Then Return
             RaiseEvent EditValueChanged(Me, EventArgs.Empty)
             _props.RaiseEditValueChanged(Me)
+            GravarVinculos("EditValue")
+        End Sub
+
+        Protected Overrides Sub OnTextChanged(e As EventArgs)
+            MyBase.OnTextChanged(e)
+            GravarVinculos("Text")
+        End Sub
+
+        Protected _gravando As Boolean
+
+        ''' <summary>
+        ''' A value the editor is given (typed, or set by code) goes to its bound field of the current row at once. .NET's
+        ''' EndCurrentEdit pulls each binding whose control changed, so the program's BindingSource.EndEdit before a save
+        ''' fired from a link, bar or ribbon button (no focus change, no Validating) saves what was typed; Mono's pulls
+        ''' nothing. A value the binding itself shows is the field's own and is not written back, so loading or moving
+        ''' marks no row changed; the field read back while writing is not shown again (the typed text stays as typed).
+        ''' </summary>
+        Private Sub GravarVinculos(propriedade As String)
+            If _gravando Then Return
+            _gravando = True
+            Try
+                For Each b As Binding In DataBindings
+                    If b.DataSourceUpdateMode <> DataSourceUpdateMode.OnValidation OrElse Not b.IsBinding OrElse
+                       Not String.Equals(b.PropertyName, propriedade, StringComparison.OrdinalIgnoreCase) Then Continue For
+                    Try
+                        Dim m = b.BindingManagerBase
+                        If m.Position < 0 OrElse m.Position >= m.Count Then Continue For
+                        Dim campo = m.GetItemProperties().Find(b.BindingMemberInfo.BindingField, True)
+                        If campo Is Nothing OrElse campo.IsReadOnly Then Continue For
+                        Dim valor = campo.GetValue(m.Current)
+                        If Not If(propriedade = "Text", Text = Convert.ToString(valor), SameValue(EditValue, valor)) Then b.WriteValue()
+                    Catch ex As Exception
+                        ' What the field cannot take yet is written, or refused, on leaving the editor, as before.
+                    End Try
+                Next
+            Finally
+                _gravando = False
+            End Try
         End Sub
 
 

@@ -106,7 +106,7 @@ Namespace DevExpress.XtraEditors
                 Return _box.Text
             End Get
             Set(value As String)
-                _box.Text = If(value, "")
+                If Not _gravando Then _box.Text = If(value, "")
             End Set
         End Property
 
