@@ -27,7 +27,7 @@ Partial Public Class AtendimentoTests
                    Clique(f.navAlterar)
                End Sub)
         Assert.True(falhas.Count = 0, String.Join(vbLf, falhas) & vbLf & String.Join(vbLf, Mensagens))
-        Assert.Equal(email, Executar("select email from func_cadastro where nome=@pnome", "pnome", Nome))
+        Assert.Equal(email, Executar("select email from func_cadastro where nome=@pnome", "pnome", Nome).ToString)
     End Sub
 
 End Class
