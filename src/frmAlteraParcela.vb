@@ -278,10 +278,7 @@ Public Class frmAlteraParcela
     End Sub
 
     Private Sub navSelecionar_LinkClicked(sender As Object, e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles navSelecionar.LinkClicked
-        ' Pushes pending control edits into tbParcelas before consiste_campos reads Rows(0). Mono's
-        ' EndEdit does not pull the controls' values as .NET's does (the account Buscar Conta wrote
-        ' would stay out), so each bound control is validated first, as leaving it does.
-        Me.ValidateChildren()
+        ' Pushes pending control edits into tbParcelas before consiste_campos reads Rows(0).
         SegparcelasBindingSource.EndEdit()
         If Not consiste_campos() Then
             Exit Sub

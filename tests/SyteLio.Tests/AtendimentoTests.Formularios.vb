@@ -6,13 +6,9 @@ Partial Public Class AtendimentoTests
         Const Nome As String = "FUNCIONÁRIO DA FICHA NOVA"
         Dim falhas As New List(Of String)
         Dim listados As String() = {}
-        ' The user types only the name and goes through the fields, which show the first of each list (status ATIVO):
-        ' each field leaves what it shows in the record.
+        ' The user types only the name; the other fields show the first of each list (status ATIVO), which is saved.
         Dentro("frmFichaFuncionario") = {Sub(f As frmFichaFuncionario)
                                              f.TextEdit1.Text = Nome
-                                             For Each campo As Binding In f.FunccadastroBindingSource.CurrencyManager.Bindings
-                                                 campo.WriteValue()
-                                             Next
                                              f.cmdSalvar.PerformClick()
                                          End Sub}
         Dentro("frmConfirma") = {Sub(f As frmConfirma) f.SimpleButton2.PerformClick()}
