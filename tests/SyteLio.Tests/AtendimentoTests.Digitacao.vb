@@ -5,11 +5,11 @@ Partial Public Class AtendimentoTests
         AtrasDaLicenca()
         Const Nome As String = "FUNCIONÁRIO DA DIGITAÇÃO"
         ' The employee, active, as the program's save gives it.
-        If Executar("select count(*) from func_cadastro where nome=@pnome", "pnome", Nome) = 0 Then
+        If Consultar("select count(*) from func_cadastro where nome=@pnome", "pnome", Nome) = 0 Then
             Dim ficha = webservicelocal.frmFichaFuncionario_carregarficha(wc_wregcliente, 0).Tables("func_cadastro")
             ficha.Rows.Add(ficha.NewRow())
             ficha.Rows(0)("nome") = Nome
-            ficha.Rows(0)("cod_status") = Executar("select codigo from func_status where descricao='ATIVO'")
+            ficha.Rows(0)("cod_status") = Consultar("select codigo from func_status where descricao='ATIVO'")
             Assert.True(webservicelocal.frmFichaFuncionario_Salvar(wc_wregcliente, 0, ficha).Rows(0)("vf"))
         End If
         Dim email = "digitado" & Guid.NewGuid().ToString("N").Substring(0, 6) & "@corretora.com.br"
@@ -27,7 +27,7 @@ Partial Public Class AtendimentoTests
                    Clique(f.navAlterar)
                End Sub)
         Assert.True(falhas.Count = 0, String.Join(vbLf, falhas) & vbLf & String.Join(vbLf, Mensagens))
-        Assert.Equal(email, Executar("select email from func_cadastro where nome=@pnome", "pnome", Nome).ToString)
+        Assert.Equal(email, Consultar("select email from func_cadastro where nome=@pnome", "pnome", Nome).ToString)
     End Sub
 
 End Class

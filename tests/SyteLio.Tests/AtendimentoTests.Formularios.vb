@@ -21,7 +21,7 @@ Partial Public Class AtendimentoTests
                    listados = f.tbFuncionarios.Rows.Cast(Of DataRow).Select(Function(r) r("nome").ToString).ToArray
                End Sub)
         Assert.True(falhas.Count = 0, String.Join(vbLf, falhas) & vbLf & String.Join(vbLf, Mensagens))
-        Assert.Equal("ATIVO", Executar("select s.descricao from func_cadastro c inner join func_status s on s.codigo=c.cod_status where c.nome=@pnome", "pnome", Nome))
+        Assert.Equal("ATIVO", Consultar("select s.descricao from func_cadastro c inner join func_status s on s.codigo=c.cod_status where c.nome=@pnome", "pnome", Nome))
         Assert.Equal({Nome}, listados)
     End Sub
 

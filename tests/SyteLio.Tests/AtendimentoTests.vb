@@ -3,21 +3,9 @@ Imports System.Data.SqlClient
 ''' <summary>The service jobs (tickets, prospecting, phone book, employees) and the main window's agenda: each form opens as the program opens it.</summary>
 Public Class AtendimentoTests
 
-    ''' <summary>Runs a statement of test data with its parameters in name, value pairs; returns the first column of its result.</summary>
-    Private Shared Function Executar(ByVal texto As String, ByVal ParamArray parametros() As Object) As Object
-        Using c As New SqlConnection(wc_cnDireta)
-            c.Open()
-            Dim cmd As New SqlCommand(texto, c)
-            For i As Integer = 0 To parametros.Length - 1 Step 2
-                cmd.Parameters.AddWithValue(parametros(i).ToString, parametros(i + 1))
-            Next
-            Return cmd.ExecuteScalar()
-        End Using
-    End Function
-
     Private Shared Function CodigoCliente() As Integer
         CriarCadastros()
-        Return Executar("select codcli from clientes where nome=@pnome", "pnome", NomeCliente)
+        Return Consultar("select codcli from clientes where nome=@pnome", "pnome", NomeCliente)
     End Function
 
     <Fact>
@@ -26,8 +14,8 @@ Public Class AtendimentoTests
         Dim codcli = ClientesTests.ClienteCompleto()
         PastaDigital()
         ' A subtype of the service type, then a ticket of the client as the ticket form saves it, with one movement.
-        Executar("if not exists (select * from ch_subtipo where cod_tipo=1) insert into ch_subtipo (cod_tipo,descricao) values (1,@pdescricao)", "pdescricao", "PRIMEIRO CONTATO")
-        Dim subtipo As Integer = Executar("select min(codigo) from ch_subtipo where cod_tipo=1")
+        Consultar("if not exists (select * from ch_subtipo where cod_tipo=1) insert into ch_subtipo (cod_tipo,descricao) values (1,@pdescricao)", "pdescricao", "PRIMEIRO CONTATO")
+        Dim subtipo As Integer = Consultar("select min(codigo) from ch_subtipo where cod_tipo=1")
         Dim codigo As Integer = webservicelocal.frmChamado_Incluir(wc_wregcliente, 1, 1, subtipo, 1, Today, 1, "LIGAR PARA O CLIENTE", codcli, 1).Rows(0)("codigo")
         webservicelocal.frmChamadoMovimento_Incluir(wc_wregcliente, codigo, "CLIENTE AVISADO", 1, 1, 1, Today, Today, 1, False, subtipo)
         Dim falhas As New List(Of String)
@@ -77,8 +65,8 @@ Public Class AtendimentoTests
         Dim codcli = ClientesTests.ClienteCompleto()
         PastaDigital()
         ' A prospect: a proposal of the client in prospecting (status 3) to be contacted today, with one contact.
-        Executar("if not exists (select * from ramos where descricao=@pdescricao) insert into ramos (descricao,codigo_tipo,iofpadrao,isspadrao,renovar) values (@pdescricao,1,0,0,0)", "pdescricao", "RAMO DA PROSPECÇÃO")
-        Dim chave As Integer = Executar("insert into seg_pasta (codcli,cod_ramo) select @pcodcli,codigo from ramos where descricao='RAMO DA PROSPECÇÃO'; " &
+        Consultar("if not exists (select * from ramos where descricao=@pdescricao) insert into ramos (descricao,codigo_tipo,iofpadrao,isspadrao,renovar) values (@pdescricao,1,0,0,0)", "pdescricao", "RAMO DA PROSPECÇÃO")
+        Dim chave As Integer = Consultar("insert into seg_pasta (codcli,cod_ramo) select @pcodcli,codigo from ramos where descricao='RAMO DA PROSPECÇÃO'; " &
                                         "insert into seg_proposta (chavepasta,chaveorigem,cod_seguradora,cod_produto,cod_produtor,cod_tipoproposta,cod_status,cod_statusprospect,descricaoseguro,cmp_endosso,renovar,dtcadastro,dtprospeccao,hrprospeccao,dtiniciovig,dtfinalvig,nproposta,napolice,nendosso,emitido,bloqueio,atual,gerarnome,obs,motivoinativo,cod_grupo,numeropasta,cod_usuario) " &
                                         "select scope_identity(),0,(select min(codigo) from seguradoras),0,codprodutor,1,3,1,'SEGURO EM PROSPECÇÃO','',0,@phoje,@phoje,'10:00',@phoje,@pfim,'','','',0,0,1,0,'','',(select min(codigo) from seg_grupo),'',1 from clientes where codcli=@pcodcli; select max(chave) from seg_proposta",
                                         "pcodcli", codcli, "phoje", Today, "pfim", Today.AddYears(1))
@@ -106,8 +94,8 @@ Public Class AtendimentoTests
                                    Sub(f) Clique(f.navIncluir)))
         Finally
             ' The branch goes again with its prospect: other tests give each branch type a branch of their own when it has none.
-            Dim pasta = Executar("select chavepasta from seg_proposta where chave=@pchave", "pchave", chave)
-            Executar("delete from prospect where chaveproposta=@pchave; delete from seg_proposta where chave=@pchave; delete from seg_pasta where chave=@ppasta; delete from ramos where descricao='RAMO DA PROSPECÇÃO'", "pchave", chave, "ppasta", pasta)
+            Dim pasta = Consultar("select chavepasta from seg_proposta where chave=@pchave", "pchave", chave)
+            Consultar("delete from prospect where chaveproposta=@pchave; delete from seg_proposta where chave=@pchave; delete from seg_pasta where chave=@ppasta; delete from ramos where descricao='RAMO DA PROSPECÇÃO'", "pchave", chave, "ppasta", pasta)
         End Try
         Assert.True(falhas.Count = 0, String.Join(vbLf, falhas) & vbLf & String.Join(vbLf, Mensagens))
         Assert.Equal({"frmProspeccaoMovimento", "frmProspeccaoMovimentoIncluir", "frmProspeccaoMovimentoAlterar", "PrintPreviewWindow", "frmClientes", "frmCapaProposta",
@@ -121,7 +109,7 @@ Public Class AtendimentoTests
         Dim vistos As New List(Of String)
         ' The login shows the user's own agenda.
         ' Another user who has shared her agenda with this one.
-        Executar("if not exists (select * from usuarios where nome=@pnome) insert into usuarios (nome,senha,cod_tipo,adm,ativo) values (@pnome,'',2,'N',1); " &
+        Consultar("if not exists (select * from usuarios where nome=@pnome) insert into usuarios (nome,senha,cod_tipo,adm,ativo) values (@pnome,'',2,'N',1); " &
                  "insert into agenda_usuario (codpai,codfilho) select codigo,@pcodigo from usuarios where nome=@pnome and not exists (select * from agenda_usuario where codfilho=@pcodigo)",
                  "pnome", "SECRETÁRIA DA AGENDA", "pcodigo", stUsuario.codigo)
         ' The login keeps the user's access rows and agenda settings in the main window's dataset, then shows the user's own agenda.
@@ -146,14 +134,14 @@ Public Class AtendimentoTests
         Assert.True(falhas.Count = 0, String.Join(vbLf, falhas) & vbLf & String.Join(vbLf, Mensagens))
         Assert.Equal({"frmAgendaOpcoes", "frmAgendaVisual", "frmAgendaOpcoes", "frmAgendaHorario", "frmAgendaOpcoes", "frmAgendaSelecionaUsuario", "frmAgendaOpcoes", "frmAgendaLiberarAcesso",
                       "frmAgendaOpcoes", "frmPegaData", "AppointmentFormOutlook2007Style"}, vistos)
-        Assert.Equal(1, Executar("select count(*) from Appointments where Subject=@psubject and ResourceID=@pusuario", "psubject", "VISITA AO CLIENTE", "pusuario", stUsuario.codigo))
+        Assert.Equal(1, Consultar("select count(*) from Appointments where Subject=@psubject and ResourceID=@pusuario", "psubject", "VISITA AO CLIENTE", "pusuario", stUsuario.codigo))
     End Sub
 
     <Fact>
     Public Sub Employees_and_phone_book_open_their_record_folder_and_entry_forms()
         AtrasDaLicenca()
         PastaDigital()
-        Executar("if not exists (select * from func_cadastro where nome=@pnome) insert into func_cadastro (nome,cod_funcao,cod_tipo,cod_status,cod_sexo,cod_ecivil,cod_escolaridade,admissao,cpf,obs,motivodemissao) " &
+        Consultar("if not exists (select * from func_cadastro where nome=@pnome) insert into func_cadastro (nome,cod_funcao,cod_tipo,cod_status,cod_sexo,cod_ecivil,cod_escolaridade,admissao,cpf,obs,motivodemissao) " &
                  "values (@pnome,(select min(codigo) from func_funcao),(select min(codigo) from func_tipo),1,1,1,(select min(codigo) from func_escolaridade),@phoje,'','','')",
                  "pnome", "FUNCIONÁRIA DA CORRETORA", "phoje", Today)
         webservicelocal.frmAgendaFoneSalvar(wc_wregcliente, 0, "OFICINA DO BAIRRO", "JOSÉ", "(19) 3232-0000", "")

@@ -7,6 +7,18 @@ Imports System.Data.SqlClient
 ''' </summary>
 Public Module DadosDeTeste
 
+    ''' <summary>Runs a statement of test data with its parameters in name, value pairs; returns the first column of its result.</summary>
+    Public Function Consultar(ByVal texto As String, ByVal ParamArray parametros() As Object) As Object
+        Using c As New SqlConnection(wc_cnDireta)
+            c.Open()
+            Dim cmd As New SqlCommand(texto, c)
+            For i As Integer = 0 To parametros.Length - 1 Step 2
+                cmd.Parameters.AddWithValue(parametros(i).ToString, parametros(i + 1))
+            Next
+            Return cmd.ExecuteScalar()
+        End Using
+    End Function
+
     Public Const NomeCliente As String = "CLIENTE DA FAIXA"
     Public Const NomeRamo As String = "AUTOMÓVEL DA FAIXA"
 

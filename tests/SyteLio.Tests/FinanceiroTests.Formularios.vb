@@ -47,7 +47,7 @@ Partial Public Class FinanceiroTests
     <Fact>
     Public Sub Policy_finance_confirms_a_launch()
         Dim chave = PrimeiroLancamento("CLIENTE DO LANÇAMENTO CONFIRMADO", "SEG077", Sub(f) SegurosTests.Acionar(f, "cmdConfirmarLancamento"))
-        Assert.Equal(True, SegurosTests.Consultar("select lancamentoconfirmado from com_cabec where cod_proposta=@pchave", "pchave", chave))
+        Assert.Equal(True, Consultar("select lancamentoconfirmado from com_cabec where cod_proposta=@pchave", "pchave", chave))
     End Sub
 
 End Class

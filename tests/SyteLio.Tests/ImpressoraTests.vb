@@ -61,24 +61,13 @@ Public Class ImpressoraTests
                       End Sub, AddressOf NaImpressora)
     End Function
 
-    Private Shared Sub Executar(ByVal texto As String, ByVal ParamArray parametros() As Object)
-        Using c As New SqlConnection(wc_cnDireta)
-            c.Open()
-            Dim cmd As New SqlCommand(texto, c)
-            For i As Integer = 0 To parametros.Length - 1 Step 2
-                cmd.Parameters.AddWithValue(parametros(i).ToString, parametros(i + 1))
-            Next
-            cmd.ExecuteNonQuery()
-        End Using
-    End Sub
-
     <Fact>
     Public Sub Agenda_print_preview_prints_the_appointments()
         AtrasDaLicenca()
         Dim marca = Guid.NewGuid().ToString("N").Substring(0, 6).ToUpper()
         ' Two appointments of the user today, as the agenda saves them.
         For Each hora In {10, 15}
-            Executar("insert into appointments (subject,resourceid,startdate,enddate,allday,type,status,label,location,description) values (@psubject,@pusuario,@pinicio,@pfim,0,0,0,0,'','')",
+            Consultar("insert into appointments (subject,resourceid,startdate,enddate,allday,type,status,label,location,description) values (@psubject,@pusuario,@pinicio,@pfim,0,0,0,0,'','')",
                      "psubject", "VISITA " & hora & " " & marca, "pusuario", stUsuario.codigo, "pinicio", Today.AddHours(hora), "pfim", Today.AddHours(hora + 1))
         Next
         ' The login's agenda: the user's own.
@@ -155,9 +144,9 @@ Public Class ImpressoraTests
         Dim numero = New Random().Next(100000, 999999)
         Dim pt As New Globalization.CultureInfo("pt-BR")
         ' A provider's receipts of two months, as the RPS form saves them.
-        Executar("if not exists (select * from nfe_prestadores where razao=@prazao) insert into nfe_prestadores (razao,cnpj,serie,ultimo_recibo) values (@prazao,'',1,0)", "prazao", "PRESTADOR DA LISTAGEM")
+        Consultar("if not exists (select * from nfe_prestadores where razao=@prazao) insert into nfe_prestadores (razao,cnpj,serie,ultimo_recibo) values (@prazao,'',1,0)", "prazao", "PRESTADOR DA LISTAGEM")
         For Each mes In {1, 2}
-            Executar("insert into nfe_rps (anoref,mesref,cod_prestador,cod_servico,cod_tomador,dtemissao,nrps,serie,valor) select 2025,@pmes,chave,1,1,@pdata,@pnrps,'1',150 from nfe_prestadores where razao=@prazao",
+            Consultar("insert into nfe_rps (anoref,mesref,cod_prestador,cod_servico,cod_tomador,dtemissao,nrps,serie,valor) select 2025,@pmes,chave,1,1,@pdata,@pnrps,'1',150 from nfe_prestadores where razao=@prazao",
                      "pmes", mes, "pdata", New Date(2025, mes, 10), "pnrps", numero + mes, "prazao", "PRESTADOR DA LISTAGEM")
         Next
         Dim falhas As New List(Of String)
@@ -170,7 +159,7 @@ Public Class ImpressoraTests
                                  vistos.AddRange(ImprimirPrevia())
                              End Sub, texto, "Prestador: PRESTADOR DA LISTAGEM", "Mês Referência: 1", (numero + 1).ToString("N0", pt), "Mês Referência: 2", (numero + 2).ToString("N0", pt))
         ' The provider goes again: the payables test counts the providers its receipts choose from.
-        Executar("delete from nfe_rps where cod_prestador in (select chave from nfe_prestadores where razao=@prazao); delete from nfe_prestadores where razao=@prazao", "prazao", "PRESTADOR DA LISTAGEM")
+        Consultar("delete from nfe_rps where cod_prestador in (select chave from nfe_prestadores where razao=@prazao); delete from nfe_prestadores where razao=@prazao", "prazao", "PRESTADOR DA LISTAGEM")
         Assert.True(falhas.Count = 0 AndAlso saiu, texto & vbLf & String.Join(vbLf, falhas) & vbLf & String.Join(", ", vistos))
     End Sub
 

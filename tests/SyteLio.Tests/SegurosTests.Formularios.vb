@@ -2,18 +2,6 @@ Imports System.Data.SqlClient
 
 Partial Public Class SegurosTests
 
-    ''' <summary>Runs a statement of test data with its parameters in name, value pairs; returns the first column of its result.</summary>
-    Friend Shared Function Consultar(ByVal texto As String, ByVal ParamArray parametros() As Object) As Object
-        Using c As New SqlConnection(wc_cnDireta)
-            c.Open()
-            Dim cmd As New SqlCommand(texto, c)
-            For i As Integer = 0 To parametros.Length - 1 Step 2
-                cmd.Parameters.AddWithValue(parametros(i).ToString, parametros(i + 1))
-            Next
-            Return cmd.ExecuteScalar()
-        End Using
-    End Function
-
     ''' <summary>
     ''' A new policy of branch RAMO 3 for a client of the test's own (registered once), entered in the client's folder
     ''' as the user does it: new policy, branch, the cover's proposal number given, saved. Returns the policy's key.
