@@ -100,13 +100,15 @@ Public Module Ui
         Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("pt-BR")
         Dim fim As New ManualResetEvent(False)
         Dim lista As New List(Of String)
-        alvo.Invoke(Sub()
-                        responder = answer
-                        vistos = lista
-                        tratados = New HashSet(Of Form)
-                        erro = Nothing
-                        comErro = erroEsperado
-                    End Sub)
+        ' A program thread still stuck in an earlier run's code fails this run instead of hanging it.
+        Dim preparado = alvo.BeginInvoke(Sub()
+                                             responder = answer
+                                             vistos = lista
+                                             tratados = New HashSet(Of Form)
+                                             erro = Nothing
+                                             comErro = erroEsperado
+                                         End Sub)
+        If Not preparado.AsyncWaitHandle.WaitOne(seconds * 1000) Then Throw New TimeoutException("The program's thread is still stuck in an earlier run's code.")
         alvo.BeginInvoke(Sub()
                              Try
                                  body()
