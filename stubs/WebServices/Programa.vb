@@ -1,9 +1,8 @@
 ' Stand-in host for the maker's administration server (/SyteLioADM/Service.asmx, licence, data-centre
 ' address and FIPE vehicle lookup) and for the program's own data web service
 ' (/SyteLio650/ServiceSyteLio.asmx), both SOAP 1.1 over HTTP on this machine only; and, on the next
-' port, plain HTTP for the CEP service (/ws/, ServicoCep) and Google Drive (ServicoGoogleDrive), in a
-' second process of this program (Mono's WCF host stalls at times beside another HTTP listener of
-' its process), which ends with this one:  mono WebServices.exe http host:porta pasta
+' port (Mono's WCF host stalls when another HTTP listener shares its port), plain HTTP for the CEP
+' service (/ws/, ServicoCep) and Google Drive (ServicoGoogleDrive).
 '
 ' mono WebServices.exe [endereco] [conexao] [pasta do drive]
 '   endereco  host:porta where the SOAP services listen; default 127.0.0.1:8090 (src/App.config,
@@ -18,27 +17,25 @@ Module Programa
     Public wc_endereco As String = "127.0.0.1:8090"
 
     Function Main(ByVal args() As String) As Integer
-        If args.Length = 3 AndAlso args(0) = "http" Then Return servir_http(args(1), args(2))
         If args.Length > 0 Then wc_endereco = args(0)
         Dim wc_conexao As String = ""
         If args.Length > 1 Then wc_conexao = args(1)
 
-        ' The plain HTTP stand-ins first, in their own process: they answer once the SOAP port, which the
-        ' tests wait for, does.
+        ' The plain HTTP stand-ins first: they answer once the SOAP port, which the tests wait for, does.
+        ServicoGoogleDrive.Pasta = Path.GetFullPath(If(args.Length > 2, args(2), "drive"))
+        Directory.CreateDirectory(ServicoGoogleDrive.Pasta)
+        Dim ouvinte As New Net.HttpListener()
         Dim wc_enderecohttp As String = wc_endereco.Substring(0, wc_endereco.LastIndexOf(":"c) + 1) & (CInt(wc_endereco.Substring(wc_endereco.LastIndexOf(":"c) + 1)) + 1)
-        Dim inicio As New ProcessStartInfo(Process.GetCurrentProcess().MainModule.FileName,
-                                           """" & Reflection.Assembly.GetEntryAssembly().Location & """ http " & wc_enderecohttp & " """ & Path.GetFullPath(If(args.Length > 2, args(2), "drive")) & """") With {.UseShellExecute = False}
-        inicio.EnvironmentVariables("SYTELIO_PAI") = Process.GetCurrentProcess().Id.ToString
-        Process.Start(inicio)
-        For i As Integer = 1 To 150
-            Try
-                Using c As New Net.Sockets.TcpClient(wc_enderecohttp.Split(":"c)(0), CInt(wc_enderecohttp.Split(":"c)(1)))
-                End Using
-                Exit For
-            Catch ex As Net.Sockets.SocketException
-                Threading.Thread.Sleep(200)
-            End Try
-        Next
+        ouvinte.Prefixes.Add("http://" & wc_enderecohttp & "/")
+        ouvinte.Start()
+        Dim atendente As New Threading.Thread(Sub()
+                                                  Do
+                                                      Dim ctx As Net.HttpListenerContext = ouvinte.GetContext()
+                                                      Threading.ThreadPool.QueueUserWorkItem(Sub() atender_http(ctx))
+                                                  Loop
+                                              End Sub) With {.IsBackground = True}
+        atendente.Start()
+        Console.WriteLine("WebServices: http://" & wc_enderecohttp & "/ws/ (CEP), http://" & wc_enderecohttp & "/ (Google Drive, em " & ServicoGoogleDrive.Pasta & ")")
 
         Dim hosts As New List(Of ServiceHost)
 
@@ -66,29 +63,8 @@ Module Programa
 
         Console.WriteLine("WebServices: pronto")
         Console.Out.Flush()
-        vigiar_pai()
-        Threading.Thread.Sleep(Threading.Timeout.Infinite)
-        Return 0
-    End Function
 
-    ' The plain HTTP stand-ins' process: CEP and Google Drive on host:porta, Drive's files in pasta.
-    Private Function servir_http(ByVal wc_enderecohttp As String, ByVal wc_pasta As String) As Integer
-        ServicoGoogleDrive.Pasta = wc_pasta
-        Directory.CreateDirectory(ServicoGoogleDrive.Pasta)
-        Dim ouvinte As New Net.HttpListener()
-        ouvinte.Prefixes.Add("http://" & wc_enderecohttp & "/")
-        ouvinte.Start()
-        Console.WriteLine("WebServices: http://" & wc_enderecohttp & "/ws/ (CEP), http://" & wc_enderecohttp & "/ (Google Drive, em " & ServicoGoogleDrive.Pasta & ")")
-        vigiar_pai()
-        Do
-            Dim ctx As Net.HttpListenerContext = ouvinte.GetContext()
-            Threading.ThreadPool.QueueUserWorkItem(Sub() atender_http(ctx))
-        Loop
-    End Function
-
-    ' Started by the tests (SYTELIO_PAI, the test process's id), or as the HTTP process of the SOAP one: it
-    ' ends when that process has ended.
-    Private Sub vigiar_pai()
+        ' Started by the tests (SYTELIO_PAI, the test process's id): it ends when that process has ended.
         Dim pai As String = Environment.GetEnvironmentVariable("SYTELIO_PAI")
         If pai IsNot Nothing Then
             Dim vigia As New Threading.Thread(Sub()
@@ -97,7 +73,9 @@ Module Programa
                                     End Sub) With {.IsBackground = True}
             vigia.Start()
         End If
-    End Sub
+        Threading.Thread.Sleep(Threading.Timeout.Infinite)
+        Return 0
+    End Function
 
     ' The plain HTTP stand-ins: CEP lookups under /ws/, the rest Google Drive's.
     Private Sub atender_http(ByVal ctx As Net.HttpListenerContext)
