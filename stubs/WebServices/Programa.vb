@@ -1,8 +1,7 @@
 ' Stand-in host for the maker's administration server (/SyteLioADM/Service.asmx, licence, data-centre
 ' address and FIPE vehicle lookup) and for the program's own data web service
 ' (/SyteLio650/ServiceSyteLio.asmx), both SOAP 1.1 over HTTP on this machine only; and, on the next
-' port (Mono's WCF host stalls when another HTTP listener shares its port), plain HTTP for the CEP
-' service (/ws/, ServicoCep) and Google Drive (ServicoGoogleDrive).
+' port, plain HTTP for the CEP service (/ws/, ServicoCep) and Google Drive (ServicoGoogleDrive).
 '
 ' mono WebServices.exe [endereco] [conexao] [pasta do drive]
 '   endereco  host:porta where the SOAP services listen; default 127.0.0.1:8090 (src/App.config,
@@ -57,6 +56,9 @@ Module Programa
         End If
 
         For Each host As ServiceHost In hosts
+            ' Mono's host accepts no more requests while as many channels as the throttle allows (10 by
+            ' default) stay open, and the program's clients are never closed: the limits are lifted.
+            host.Description.Behaviors.Add(New Description.ServiceThrottlingBehavior With {.MaxConcurrentCalls = 1000, .MaxConcurrentSessions = 1000, .MaxConcurrentInstances = 1000})
             host.Open()
             Console.WriteLine("WebServices: " & host.BaseAddresses(0).ToString)
         Next
