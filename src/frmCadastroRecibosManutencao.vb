@@ -95,6 +95,7 @@ Public Class frmCadastroRecibosManutencao
                     .Item("nomerecibo") = txtNome.Text
                     .Item("titulorecibo") = txtTitulo.Text
                     .Item("obsrecibo") = txtObs.Text
+                    .Item("reciboparcela") = False
                 End With
                 ' AcceptChanges keeps the new row from being held as a pending change in tbPadrao.
                 .AcceptChanges()

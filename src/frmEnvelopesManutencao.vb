@@ -122,8 +122,9 @@ Public Class frmEnvelopesManutencao
         If stVar.codigo = 0 Then
             frmEnvelopes.tbEnvelope.Rows.Add()
             rowInc = frmEnvelopes.tbEnvelope.Rows.Count - 1
-            ' A new envelope takes the code assigned by the server.
+            ' A new envelope takes the code assigned by the server and is saved as not the default.
             frmEnvelopes.tbEnvelope.Rows(rowInc)("codigo") = Tb.Rows(0)("codigo")
+            frmEnvelopes.tbEnvelope.Rows(rowInc)("padrao") = 0
         Else
             ' The row is looked up again from the grid, so the grid's current row must still be
             ' the one loaded in Load, or another envelope gets overwritten.
