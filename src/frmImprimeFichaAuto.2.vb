@@ -118,7 +118,7 @@ Partial Public Class frmImprimeFichaAuto
         End Select
         ' Saved defaults replace the fixed ones above only when the load succeeds and returns at
         ' least one row. Only the first row is read. Otherwise the fixed defaults stay.
-        If carrega_dataset() Then
+        If carrega_dataset(stProposta.chave) Then
             If dsInicialFicha.Tables("parametros_fichaseguro").Rows.Count <> 0 Then
                 Dim row As DataRow
                 row = dsInicialFicha.Tables("parametros_fichaseguro").Rows(0)
@@ -169,20 +169,20 @@ Partial Public Class frmImprimeFichaAuto
     End Sub
 
     ''' <summary>
-    ''' Loads the saved choices and the seg_itens rows for stProposta.chave. It returns False when
+    ''' Loads the saved choices and the seg_itens rows for wn_chaveproposta. It returns False when
     ''' the service returns no tables or when any exception is raised. wc_tipoacesso "D" calls
     ''' webservicelocal; any other value goes through the web client from criar_obj_web(0).
     ''' </summary>
-    Function carrega_dataset() As Boolean
+    Function carrega_dataset(wn_chaveproposta As Integer) As Boolean
         dsInicialFicha.Tables.Clear()
         Try
             exibir_aguardando()
             If wc_tipoacesso = "D" Then
-                dsInicialFicha = webservicelocal.ds_FichaSeguroItensEscolha(wc_wregcliente, stProposta.chave)
+                dsInicialFicha = webservicelocal.ds_FichaSeguroItensEscolha(wc_wregcliente, wn_chaveproposta)
             Else
                 Dim webEnvio As New webSyteLio.ServiceSoapClient
                 webEnvio = criar_obj_web(0)
-                dsInicialFicha = webEnvio.ds_FichaSeguroItensEscolha(wc_wregcliente, stProposta.chave)
+                dsInicialFicha = webEnvio.ds_FichaSeguroItensEscolha(wc_wregcliente, wn_chaveproposta)
             End If
             fechar_aguardando()
             If dsInicialFicha.Tables.Count = 0 Then
@@ -356,7 +356,7 @@ Partial Public Class frmImprimeFichaAuto
         ' Reset for each proposal in the batch so a count from the previous sheet is not shown.
         wc_qtdsinistros = ""
 
-        If carrega_dataset_comum(wn_chaveproposta) = False Then
+        If carrega_dataset_comum(wn_chaveproposta) = False OrElse carrega_dataset(wn_chaveproposta) = False Then
             confirma_ficha_lote = False
             Exit Function
         End If
