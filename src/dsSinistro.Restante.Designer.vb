@@ -4973,9 +4973,9 @@ Partial Public Class dsSinistro
         Private Sub InitClass()
             Me.columnnomecobertura = New Global.System.Data.DataColumn("nomecobertura", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnnomecobertura)
-            Me.columnvalorsegurado = New Global.System.Data.DataColumn("valorsegurado", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnvalorsegurado = New Global.System.Data.DataColumn("valorsegurado", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnvalorsegurado)
-            Me.columnfranquia = New Global.System.Data.DataColumn("franquia", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnfranquia = New Global.System.Data.DataColumn("franquia", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnfranquia)
             Me.columnprejuizo = New Global.System.Data.DataColumn("prejuizo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnprejuizo)
@@ -5038,10 +5038,10 @@ Partial Public Class dsSinistro
             End Set
         End Property
 
-        Public Property valorsegurado() As Decimal
+        Public Property valorsegurado() As String
             Get
                 Try 
-                    Return CType(Me(Me.tablesinistro_coberturas.valorseguradoColumn),Decimal)
+                    Return CType(Me(Me.tablesinistro_coberturas.valorseguradoColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("O valor da coluna 'valorsegurado' na tabela 'sinistro_coberturas' é DBNull.", e)
                 End Try
@@ -5051,10 +5051,10 @@ Partial Public Class dsSinistro
             End Set
         End Property
 
-        Public Property franquia() As Decimal
+        Public Property franquia() As String
             Get
                 Try 
-                    Return CType(Me(Me.tablesinistro_coberturas.franquiaColumn),Decimal)
+                    Return CType(Me(Me.tablesinistro_coberturas.franquiaColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("O valor da coluna 'franquia' na tabela 'sinistro_coberturas' é DBNull.", e)
                 End Try
@@ -5604,7 +5604,7 @@ Partial Public Class dsSinistro
         End Sub
 
         Private Sub InitClass()
-            Me.columndata = New Global.System.Data.DataColumn("data", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            Me.columndata = New Global.System.Data.DataColumn("data", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columndata)
             Me.columnhora = New Global.System.Data.DataColumn("hora", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnhora)
@@ -5656,10 +5656,10 @@ Partial Public Class dsSinistro
             Me.tablehistorico_segurado = CType(Me.Table,historico_seguradoDataTable)
         End Sub
 
-        Public Property data() As Date
+        Public Property data() As String
             Get
                 Try 
-                    Return CType(Me(Me.tablehistorico_segurado.dataColumn),Date)
+                    Return CType(Me(Me.tablehistorico_segurado.dataColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("O valor da coluna 'data' na tabela 'historico_segurado' é DBNull.", e)
                 End Try
@@ -5845,7 +5845,7 @@ Partial Public Class dsSinistro
         End Sub
 
         Private Sub InitClass()
-            Me.columndata = New Global.System.Data.DataColumn("data", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            Me.columndata = New Global.System.Data.DataColumn("data", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columndata)
             Me.columnhora = New Global.System.Data.DataColumn("hora", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnhora)
@@ -5897,10 +5897,10 @@ Partial Public Class dsSinistro
             Me.tablehistorico_terceiro = CType(Me.Table,historico_terceiroDataTable)
         End Sub
 
-        Public Property data() As Date
+        Public Property data() As String
             Get
                 Try 
-                    Return CType(Me(Me.tablehistorico_terceiro.dataColumn),Date)
+                    Return CType(Me(Me.tablehistorico_terceiro.dataColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("O valor da coluna 'data' na tabela 'historico_terceiro' é DBNull.", e)
                 End Try
