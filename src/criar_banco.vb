@@ -698,7 +698,7 @@ Module criar_banco
         c.Add("INSERT INTO a_cores (descricao,ordem) VALUES ('VINHO',1)")
         c.Add("INSERT INTO a_cores (descricao,ordem) VALUES ('ROXO',1)")
         ' id_importacao: the deductible type the proposal import writes (1 compulsory, 2..8 its 25%..200%, 9 and 10
-        ' facultative I and II, 11 reduced), which retorna_codigo_franquia looks up.
+        ' facultative I and II, 11 reduced, 0 none), which retorna_codigo_franquia looks up; -1 is none of them.
         c.Add("INSERT INTO a_franquia (codigo,descricao,id_importacao) VALUES (1,'NORMAL',1)")
         c.Add("INSERT INTO a_franquia (codigo,descricao,id_importacao) VALUES (2,'REDUZIDA',11)")
         c.Add("INSERT INTO a_franquia (codigo,descricao,id_importacao) VALUES (3,'MAJORADA 100%',8)")
@@ -711,8 +711,8 @@ Module criar_banco
         c.Add("INSERT INTO a_franquia (codigo,descricao,id_importacao) VALUES (10,'FACULTATIVA II',10)")
         c.Add("INSERT INTO a_franquia (codigo,descricao,id_importacao) VALUES (11,'REDUZIDA 75%',4)")
         c.Add("INSERT INTO a_franquia (codigo,descricao,id_importacao) VALUES (12,'MAJORADA 75%',7)")
-        c.Add("INSERT INTO a_franquia (codigo,descricao,id_importacao) VALUES (13,'REDUZIDA 100% DESC',0)")
-        c.Add("INSERT INTO a_franquia (codigo,descricao,id_importacao) VALUES (14,'300% DA OBRIGATÓRIA',0)")
+        c.Add("INSERT INTO a_franquia (codigo,descricao,id_importacao) VALUES (13,'REDUZIDA 100% DESC',-1)")
+        c.Add("INSERT INTO a_franquia (codigo,descricao,id_importacao) VALUES (14,'300% DA OBRIGATÓRIA',-1)")
         c.Add("INSERT INTO a_banco (codigo,descricao) VALUES (1,'BANCO DO BRASIL')")
         c.Add("INSERT INTO a_banco (codigo,descricao) VALUES (33,'BANCO SANTANDER')")
         c.Add("INSERT INTO a_banco (codigo,descricao) VALUES (41,'BANRISUL')")
