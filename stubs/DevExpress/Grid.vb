@@ -153,6 +153,38 @@ Namespace DevExpress.XtraGrid
         Friend Sub ViewFocusChanged(view As BaseView)
             If view IsNot _main OrElse _pending OrElse Not IsHandleCreated OrElse InvokeRequired Then Return
             SyncCurrentCell()
+            ShowDetail()
+        End Sub
+
+        Private _detail As GridControl
+        Private _detailRow As DataRow
+
+        ''' <summary>
+        ''' The first level of the tree with a view shows it in a grid docked below this one in its container (half its
+        ''' height), over the rows of the level's relation for the focused master row, while the main view shows detail
+        ''' buttons; its own levels show below it in turn.
+        ''' </summary>
+        Private Sub ShowDetail()
+            Dim v = TryCast(_main, GridView)
+            Dim node = LevelTree.Nodes.FirstOrDefault(Function(n) n.LevelTemplate IsNot Nothing)
+            Dim row = If(v Is Nothing OrElse node Is Nothing, Nothing, TryCast(v.GetRow(v.FocusedRowHandle), DataRowView))
+            If row Is Nothing OrElse Not v.OptionsView.ShowDetailButtons OrElse Not row.Row.Table.ChildRelations.Contains(node.RelationName) Then
+                If _detail IsNot Nothing Then _detail.Visible = False
+                Return
+            End If
+            If _detail Is Nothing Then
+                If Parent Is Nothing Then Return
+                _detail = New GridControl With {.Dock = DockStyle.Bottom, .Height = Height \ 2}
+                _detail.LevelTree.Nodes.AddRange(node.Nodes.ToArray())
+                _detail.MainView = node.LevelTemplate
+                Parent.Controls.Add(_detail)
+            End If
+            _detail.Visible = True
+            If row.Row IsNot _detailRow Then
+                _detailRow = row.Row
+                _detail.DataSource = row.CreateChildView(node.RelationName)
+                If _detail.IsHandleCreated Then _detail.UpdateDisplay()
+            End If
         End Sub
 
         Protected Overrides Sub OnHandleCreated(e As EventArgs)
@@ -244,6 +276,7 @@ Namespace DevExpress.XtraGrid
                 End If
                 If _filterRow AndAlso n > 0 Then Rows(0).Frozen = True
                 SyncCurrentCellCore()
+                ShowDetail()
                 If MultiSelect Then
                     ClearSelection()
                     For Each h In v.GetSelectedRows()
@@ -839,7 +872,7 @@ Namespace DevExpress.XtraGrid
         End Sub
     End Class
 
-    ''' <summary>A level of the grid's master-detail tree (the stand-in shows only the main view).</summary>
+    ''' <summary>A level of the grid's master-detail tree: its view shows the rows of its relation (GridControl.ShowDetail).</summary>
     Partial Public Class GridLevelNode
         Public Property RelationName As String = ""
         Public Property LevelTemplate As BaseView

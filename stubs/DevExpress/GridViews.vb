@@ -1191,11 +1191,13 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Return GetGroupExpanded(rowHandle)
         End Function
 
-        ''' <summary>Detail (master-detail) views are not shown by the stand-in; expanding a master row does nothing.</summary>
+        ''' <summary>Expanding a master row focuses it: the grid shows the detail of its focused row (GridControl.ShowDetail).</summary>
         Public Sub SetMasterRowExpanded(rowHandle As Integer, expanded As Boolean)
+            If expanded Then FocusedRowHandle = rowHandle
         End Sub
 
         Public Sub ExpandMasterRow(rowHandle As Integer)
+            SetMasterRowExpanded(rowHandle, True)
         End Sub
 
         Public Function GetGroupRowValue(rowHandle As Integer) As Object
