@@ -631,7 +631,7 @@ Namespace DevExpress.XtraGrid.Views.Base
                 Catch
                 End Try
             End If
-            If TypeOf v Is DateTime AndAlso CDate(v).TimeOfDay = TimeSpan.Zero Then Return CDate(v).ToShortDateString()
+            If TypeOf v Is DateTime Then Return CDate(v).ToShortDateString()
             Return Convert.ToString(v)
         End Function
 
