@@ -7,6 +7,8 @@ Partial Public Class TabelasTests
         Dim falhas As New List(Of String)
         Dim titulo As Object = Nothing
         Mensagens.Clear()
+        ' Another template of its own beside it: the screen keeps its last receipt.
+        Consultar("insert into recibos (nomerecibo,titulorecibo,obsrecibo) values (@pnome,'','')", "pnome", nome & " A")
         Try
             ' Incluir, then on the new row Alterar (its title) and Excluir, the screen never reopened.
             Passos(falhas, Function() Comando(Of frmCadastroRecibos)("500278", Function() Formularios.frmCadastroRecibos),
@@ -36,7 +38,7 @@ Partial Public Class TabelasTests
             Assert.Equal("TITULO ALTERADO", titulo)
             Assert.Equal(0, Consultar("select count(*) from recibos where nomerecibo=@pnome", "pnome", nome))
         Finally
-            Consultar("delete from recibos where nomerecibo=@pnome", "pnome", nome)
+            Consultar("delete from recibos where nomerecibo in (@pnome,@poutro)", "pnome", nome, "poutro", nome & " A")
         End Try
     End Sub
 
