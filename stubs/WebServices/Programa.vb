@@ -59,6 +59,7 @@ Module Programa
             ' Mono's host accepts no more requests while as many channels as the throttle allows (10 by
             ' default) stay open, and the program's clients are never closed: the limits are lifted.
             host.Description.Behaviors.Add(New Description.ServiceThrottlingBehavior With {.MaxConcurrentCalls = 1000, .MaxConcurrentSessions = 1000, .MaxConcurrentInstances = 1000})
+            host.Description.Endpoints(0).Behaviors.Add(New FechaConexao)
             host.Open()
             Console.WriteLine("WebServices: " & host.BaseAddresses(0).ToString)
         Next
@@ -114,5 +115,35 @@ Module Programa
         binding.ReceiveTimeout = New TimeSpan(0, 10, 0)
         Return binding
     End Function
+
+    ' Each SOAP reply closes its connection. Mono's HTTP listener drops a kept-alive connection after
+    ' 15 s without a request; a call the program sent on it at that moment was reset, or ended this
+    ' host (NullReferenceException in the SOAP host's thread: every later call said "System error.").
+    Private Class FechaConexao
+        Implements Description.IEndpointBehavior, Dispatcher.IDispatchMessageInspector
+
+        Public Sub ApplyDispatchBehavior(ByVal endpoint As Description.ServiceEndpoint, ByVal endpointDispatcher As Dispatcher.EndpointDispatcher) Implements Description.IEndpointBehavior.ApplyDispatchBehavior
+            endpointDispatcher.DispatchRuntime.MessageInspectors.Add(Me)
+        End Sub
+
+        Public Sub BeforeSendReply(ByRef reply As Channels.Message, ByVal correlationState As Object) Implements Dispatcher.IDispatchMessageInspector.BeforeSendReply
+            Dim http As New Channels.HttpResponseMessageProperty With {.StatusDescription = "OK"}
+            http.Headers.Add("Connection", "close")
+            reply.Properties(Channels.HttpResponseMessageProperty.Name) = http
+        End Sub
+
+        Public Function AfterReceiveRequest(ByRef request As Channels.Message, ByVal channel As IClientChannel, ByVal instanceContext As InstanceContext) As Object Implements Dispatcher.IDispatchMessageInspector.AfterReceiveRequest
+            Return Nothing
+        End Function
+
+        Public Sub AddBindingParameters(ByVal endpoint As Description.ServiceEndpoint, ByVal bindingParameters As Channels.BindingParameterCollection) Implements Description.IEndpointBehavior.AddBindingParameters
+        End Sub
+
+        Public Sub ApplyClientBehavior(ByVal endpoint As Description.ServiceEndpoint, ByVal clientRuntime As Dispatcher.ClientRuntime) Implements Description.IEndpointBehavior.ApplyClientBehavior
+        End Sub
+
+        Public Sub Validate(ByVal endpoint As Description.ServiceEndpoint) Implements Description.IEndpointBehavior.Validate
+        End Sub
+    End Class
 
 End Module
