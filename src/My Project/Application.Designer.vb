@@ -7,6 +7,9 @@ Namespace My
             Me.IsSingleInstance = False
             Me.EnableVisualStyles = True
             Me.ShutdownStyle = Global.Microsoft.VisualBasic.ApplicationServices.ShutdownMode.AfterMainFormCloses
+            ' No window synchronization context: Mono's HTTP client can post the end of a web service call to the
+            ' window's thread, which is waiting for that call, so the call waited its whole time-out.
+            Global.System.Windows.Forms.WindowsFormsSynchronizationContext.AutoInstall = False
         End Sub
 
         Protected Overrides Sub OnCreateMainForm()
