@@ -93,7 +93,7 @@ Public Class AtendimentoTests
             vistos.AddRange(Passos(falhas, Function() Comando(Of frmStatusProspect)("500277", Function() Formularios.frmStatusProspect),
                                    Sub(f) Clique(f.navIncluir)))
         Finally
-            ' The branch goes again with its prospect: other tests give each branch type a branch of their own when it has none.
+            ' The branch goes again with its prospect.
             Dim pasta = Consultar("select chavepasta from seg_proposta where chave=@pchave", "pchave", chave)
             Consultar("delete from prospect where chaveproposta=@pchave; delete from seg_proposta where chave=@pchave; delete from seg_pasta where chave=@ppasta; delete from ramos where descricao='RAMO DA PROSPECÇÃO'", "pchave", chave, "ppasta", pasta)
         End Try

@@ -7,7 +7,7 @@ Public Class ComissoesTests
     Public Sub Commission_screens_open_their_forms()
         AtrasDaLicenca()
         CriarCadastros()
-        ' The commission screens need no branch; other tests give each branch type its own.
+        ' The commission screens need no branch: it goes again.
         ExcluirRamo()
         Dim codprod As Integer
         Using c As New SqlConnection(wc_cnDireta)

@@ -6,7 +6,7 @@ Partial Public Class ComunicacaoTests
     Public Sub New_envelope_is_made_the_default_and_the_former_default_made_it_again()
         AtrasDaLicenca()
         CriarCadastros()
-        ' The envelopes need no branch; other tests give each branch type its own.
+        ' The envelopes need no branch: it goes again.
         ExcluirRamo()
         Dim falhas As New List(Of String)
         Mensagens.Clear()

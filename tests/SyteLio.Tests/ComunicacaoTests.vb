@@ -41,7 +41,7 @@ Public Class ComunicacaoTests
             Dentro("frmConfirma") = {Sub(f As frmConfirma) f.SimpleButton2.PerformClick()}
             vistos.AddRange(Dialogo(falhas, Sub() Comando("300110")))
         Finally
-            ' The branch goes again: other tests give each branch type a branch of their own when it has none.
+            ' The branch, which these jobs do not need, goes again.
             ExcluirRamo()
         End Try
         Assert.True(falhas.Count = 0, String.Join(vbLf, falhas) & vbLf & String.Join(vbLf, Mensagens))
@@ -108,7 +108,7 @@ Public Class ComunicacaoTests
             vistos.AddRange(Passos(falhas, Function() Comando(Of frmEtiquetaRemetente)("300210", Function() Formularios.frmEtiquetaRemetente),
                                    Sub(f) f.cmdConfirma.PerformClick()))
         Finally
-            ' The branch goes again: other tests give each branch type a branch of their own when it has none.
+            ' The branch, which these jobs do not need, goes again.
             ExcluirRamo()
         End Try
         Assert.True(falhas.Count = 0, String.Join(vbLf, falhas) & vbLf & String.Join(vbLf, Mensagens))

@@ -42,7 +42,7 @@ Public Class ConsultasTests
                    Finally
                        tela.Dispose()
                        stFormulario.janelassimultaneas = False
-                       ' The branch the screen's lookups needed goes again: other tests give each branch type their own.
+                       ' The branch the screen's lookups needed goes again.
                        ExcluirRamo()
                    End Try
                End Sub,

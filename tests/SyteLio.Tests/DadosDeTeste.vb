@@ -73,7 +73,7 @@ Public Module DadosDeTeste
         End Using
     End Sub
 
-    ''' <summary>Removes the branch again: other tests give each branch type their own branch when it has none.</summary>
+    ''' <summary>Removes the branch again, for the tests whose jobs need none.</summary>
     Public Sub ExcluirRamo()
         Using c As New SqlConnection(wc_cnDireta)
             c.Open()

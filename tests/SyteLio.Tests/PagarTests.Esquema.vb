@@ -17,7 +17,7 @@ Partial Public Class PagarTests
     Public Sub New_supplier_cost_centre_and_title_location_are_saved_edited_and_made_default()
         AtrasDaLicenca()
         CriarCadastros()
-        ' These screens need no branch; other tests give each branch type its own.
+        ' These screens need no branch: it goes again.
         ExcluirRamo()
         Dim falhas As New List(Of String)
         Mensagens.Clear()

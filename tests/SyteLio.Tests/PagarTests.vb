@@ -19,7 +19,7 @@ Public Class PagarTests
     Public Sub Payables_and_NFSe_screens_open_their_forms()
         AtrasDaLicenca()
         CriarCadastros()
-        ' These screens need no branch; other tests give each branch type its own.
+        ' These screens need no branch: it goes again.
         ExcluirRamo()
         Dim codcc, codfornecedor As Integer
         Using c As New SqlConnection(wc_cnDireta)

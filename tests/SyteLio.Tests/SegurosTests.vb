@@ -27,7 +27,7 @@ Public Class SegurosTests
             cmd.Parameters.AddWithValue("pdescricao", "SEGURADORA DOS TESTES")
             cmd.ExecuteNonQuery()
             For tipo As Integer = 1 To 8
-                cmd = New SqlCommand("if not exists (select codigo from ramos where codigo_tipo=@ptipo) begin " &
+                cmd = New SqlCommand("if not exists (select codigo from ramos where descricao=@pdescricao) begin " &
                                      "insert into ramos (codigo_tipo,descricao,iofpadrao,isspadrao,renovar) values (@ptipo,@pdescricao,0,0,0); " &
                                      "insert into produtos (cod_ramo,cod_seguradora,descricao) select scope_identity(),codigo,@pdescricao from seguradoras where descricao='SEGURADORA DOS TESTES' end", c)
                 cmd.Parameters.AddWithValue("ptipo", tipo)
@@ -35,8 +35,8 @@ Public Class SegurosTests
                 cmd.ExecuteNonQuery()
             Next
             ' Each branch's endorsement and cancellation types, and the receipt texts of policies and instalments.
-            For Each texto In {"insert into a_tipoendosso (cancela,cod_ramo,descricao) select @pcancela,codigo,@pdescricao from ramos r where descricao like 'RAMO %' and not exists (select codigo from a_tipoendosso e where e.cod_ramo=r.codigo and e.cancela=@pcancela)",
-                               "if not exists (select chaverecibo from recibos where reciboparcela=@pcancela) insert into recibos (nomerecibo,titulorecibo,obsrecibo,reciboparcela) values (@pdescricao,@pdescricao,'',@pcancela)"}
+            For Each texto In {"insert into a_tipoendosso (cancela,cod_ramo,descricao) select @pcancela,codigo,@pdescricao from ramos r where descricao like 'RAMO _' and not exists (select codigo from a_tipoendosso e where e.cod_ramo=r.codigo and e.cancela=@pcancela)",
+                               "if not exists (select chaverecibo from recibos where nomerecibo=@pdescricao) insert into recibos (nomerecibo,titulorecibo,obsrecibo,reciboparcela) values (@pdescricao,@pdescricao,'',@pcancela)"}
                 For Each cancela In {False, True}
                     cmd = New SqlCommand(texto, c)
                     cmd.Parameters.AddWithValue("pcancela", cancela)
@@ -45,10 +45,10 @@ Public Class SegurosTests
                 Next
             Next
             ' A standard coverage of each branch, which new items take.
-            cmd = New SqlCommand("insert into coberturas (ativo,cod_ramo,descricao,franquia_padrao,is_padrao,obs_padrao,ordem,premio_padrao,uso_padrao) select 'S',r.codigo,'COBERTURA BASICA',500,50000,'',1,800,1 from ramos r where r.descricao like 'RAMO %' and not exists (select chave from coberturas c where c.cod_ramo=r.codigo)", c)
+            cmd = New SqlCommand("insert into coberturas (ativo,cod_ramo,descricao,franquia_padrao,is_padrao,obs_padrao,ordem,premio_padrao,uso_padrao) select 'S',r.codigo,'COBERTURA BASICA',500,50000,'',1,800,1 from ramos r where r.descricao like 'RAMO _' and not exists (select chave from coberturas c where c.cod_ramo=r.codigo)", c)
             cmd.ExecuteNonQuery()
             ' A commission grade of each branch at the insurer, paid in one instalment.
-            cmd = New SqlCommand("insert into grade (cod_ramo,cod_seguradora,descricao) select r.codigo,s.codigo,'GRADE DOS TESTES' from ramos r, seguradoras s where r.descricao like 'RAMO %' and s.descricao='SEGURADORA DOS TESTES' and not exists (select codigo from grade g where g.cod_ramo=r.codigo); " &
+            cmd = New SqlCommand("insert into grade (cod_ramo,cod_seguradora,descricao) select r.codigo,s.codigo,'GRADE DOS TESTES' from ramos r, seguradoras s where r.descricao like 'RAMO _' and s.descricao='SEGURADORA DOS TESTES' and not exists (select codigo from grade g where g.cod_ramo=r.codigo); " &
                                  "insert into grade_comissao (cod_grade,comissao,nparcela) select codigo,10,1 from grade g where descricao='GRADE DOS TESTES' and not exists (select cod_grade from grade_comissao c where c.cod_grade=g.codigo)", c)
             cmd.ExecuteNonQuery()
             ' The auto items' driver profile: a questionnaire with a free-text question and a single-choice one.

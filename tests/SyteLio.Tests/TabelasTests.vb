@@ -18,7 +18,7 @@ Public Class TabelasTests
                  QuestionarioPerfil)
     End Sub
 
-    ''' <summary>Removes the branch of people again with what hangs on it: other tests give each branch type its own branch when it has none.</summary>
+    ''' <summary>Removes the branch of people again with what hangs on it.</summary>
     Private Shared Sub ExcluirRamoPessoas()
         Executar("delete from produtos_item where cod_ramo in (select codigo from ramos where descricao=@pramo)",
                  "delete from grade where cod_ramo in (select codigo from ramos where descricao=@pramo)",
