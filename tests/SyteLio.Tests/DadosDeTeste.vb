@@ -26,11 +26,11 @@ Public Module DadosDeTeste
     Public Const QuestionarioPerfil As String = "if not exists (select chave from perfil_qcabec) begin " &
                                                 "insert into perfil_qcabec (descricao) values ('QUESTIONARIO DOS TESTES'); " &
                                                 "insert into perfil_perguntas (chave_tipo,chave_status,pergunta) values (1,1,'PROFISSAO DO CONDUTOR'); " &
-                                                "insert into perfil_qitens (chave_pergunta,chave_qcabec,ordem) values (scope_identity(),1,1); " &
+                                                "insert into perfil_qitens (chave_pergunta,chave_qcabec,ordem) select p.chave,q.chave,1 from perfil_perguntas p, perfil_qcabec q where p.pergunta='PROFISSAO DO CONDUTOR'; " &
                                                 "insert into perfil_perguntas (chave_tipo,chave_status,pergunta) values (3,1,'GARAGEM NA RESIDENCIA'); " &
-                                                "insert into perfil_qitens (chave_pergunta,chave_qcabec,ordem) values (scope_identity(),1,2); " &
-                                                "insert into perfil_respostas (chave_pergunta,resposta) values (2,'SIM'); " &
-                                                "insert into perfil_respostas (chave_pergunta,resposta) values (2,'NAO') end"
+                                                "insert into perfil_qitens (chave_pergunta,chave_qcabec,ordem) select p.chave,q.chave,2 from perfil_perguntas p, perfil_qcabec q where p.pergunta='GARAGEM NA RESIDENCIA'; " &
+                                                "insert into perfil_respostas (chave_pergunta,resposta) select chave,'SIM' from perfil_perguntas where pergunta='GARAGEM NA RESIDENCIA'; " &
+                                                "insert into perfil_respostas (chave_pergunta,resposta) select chave,'NAO' from perfil_perguntas where pergunta='GARAGEM NA RESIDENCIA' end"
 
     ''' <summary>Writes each record once per database.</summary>
     Public Sub CriarCadastros()
