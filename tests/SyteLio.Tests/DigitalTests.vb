@@ -5,7 +5,7 @@ Public Class DigitalTests
     Friend Shared Sub TextoDeEmail()
         Using c As New Data.SqlClient.SqlConnection(wc_cnDireta)
             c.Open()
-            If New Data.SqlClient.SqlCommand("select count(*) from mail_texto where cod_tipo=1", c).ExecuteScalar() > 0 Then Return
+            If New Data.SqlClient.SqlCommand("select count(*) from mail_texto where assunto='SEUS DOCUMENTOS'", c).ExecuteScalar() > 0 Then Return
             Dim cmd As New Data.SqlClient.SqlCommand("insert into produtores (nome,nomecompleto,email,cod_status,corretora,cod_pessoa,obs) values (@pnome,@pnome,'produtor@exemplo.com.br',1,0,1,'')", c)
             cmd.Parameters.AddWithValue("pnome", "PRODUTOR DO E-MAIL")
             cmd.ExecuteNonQuery()
