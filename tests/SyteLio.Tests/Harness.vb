@@ -2,6 +2,7 @@ Imports System.Threading
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 <Assembly: Brasileiro>
+<Assembly: Arrumado>
 
 ''' <summary>
 ''' Each test runs in the Brazilian (pt-BR) culture of the user's machine, from before its code is compiled: the
@@ -14,6 +15,21 @@ Public Class BrasileiroAttribute
 
     Public Overrides Sub Before(ByVal metodo As Reflection.MethodInfo)
         Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("pt-BR")
+    End Sub
+
+End Class
+
+''' <summary>
+''' After each test, also one that failed half-way, what it left of the program's windows goes: the next test finds none
+''' open and none closed but not disposed (the program's default instances: one loaded again adds its columns again).
+''' </summary>
+<AttributeUsage(AttributeTargets.Assembly)>
+Public Class ArrumadoAttribute
+    Inherits Sdk.BeforeAfterTestAttribute
+
+    Public Overrides Sub After(ByVal metodo As Reflection.MethodInfo)
+        Ui.Arrumar()
+        Telas.Dentro.Clear()
     End Sub
 
 End Class
@@ -33,6 +49,7 @@ Public Module Ui
     Private tratados As HashSet(Of Form)
     Private erro As Exception
     Private comErro As Boolean
+    Private ultimo As ManualResetEvent
 
     Private Sub Iniciar()
         If programa IsNot Nothing Then Return
@@ -99,6 +116,7 @@ Public Module Ui
         ' culture flows into the program's thread with each call.
         Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("pt-BR")
         Dim fim As New ManualResetEvent(False)
+        ultimo = fim
         Dim lista As New List(Of String)
         ' A program thread still stuck in an earlier run's code fails this run instead of hanging it.
         Dim preparado = alvo.BeginInvoke(Sub()
@@ -127,6 +145,22 @@ Public Module Ui
         If falha IsNot Nothing Then Throw New Exception("Forms seen: " & String.Join(", ", lista), falha)
         Return lista
     End Function
+
+    ''' <summary>Disposes the program's windows left open and its default instances left closed, all but the main window; not while an earlier run's code is still in a dialog.</summary>
+    Public Sub Arrumar()
+        If programa Is Nothing OrElse Not ultimo.WaitOne(0) Then Return
+        Try
+            Run(Sub()
+                    Dim instancias = GetType(SyteLio.My.MyProject.MyForms).GetFields(Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic).
+                                         Select(Function(c) TryCast(c.GetValue(Formularios), Form))
+                    For Each f In Application.OpenForms.Cast(Of Form)().Concat(instancias).ToList()
+                        If f IsNot Nothing AndAlso Not TypeOf f Is frmInicial AndAlso Not f.IsDisposed AndAlso Not (f.Modal AndAlso f.Visible) Then f.Dispose()
+                    Next
+                End Sub, seconds:=20)
+        Catch ex As TimeoutException
+            ' The program's thread is stuck: the next test's run says so.
+        End Try
+    End Sub
 
     ''' <summary>Clicks a button of a form the answer is acting on, after the answer returns.</summary>
     Public Sub Clicar(ByVal botao As Control, Optional ByVal depois As Action = Nothing)
