@@ -60,6 +60,8 @@ Public Module Ui
                                   AddHandler Application.ThreadException, Sub(s, e)
                                                                               If erro Is Nothing Then erro = e.Exception
                                                                           End Sub
+                                  ' As the program's start (My.MyApplication) sets it: no window synchronization context.
+                                  WindowsFormsSynchronizationContext.AutoInstall = False
                                   alvo = New Control()
                                   alvo.CreateControl()
                                   Dim timer As New System.Windows.Forms.Timer With {.Interval = 150}
