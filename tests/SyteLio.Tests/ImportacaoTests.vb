@@ -58,7 +58,7 @@ Public Class ImportacaoTests
 
     Private Const Segurada As String = "MARIA DAS IMPORTACOES"
 
-    ''' <summary>A proposal of the Porto 2026 auto layout, as its parsers read it: a woman insured, a car, four coverages, four instalments.</summary>
+    ''' <summary>A proposal of the Porto 2026 auto layout, as its parsers read it: a woman insured, a car, four coverages (the deductible half the compulsory one), four instalments.</summary>
     Private Shared ReadOnly Porto As String() = {
         "Proposta de Seguro Auto", "Porto Seguro Cia de Seguros Gerais 61.198.164/0001-60", "Segurado(a)", Segurada, "Nascimento CPF",
         "15/05/1980 123.456.789-09", "Sexo Profissão", "FEMININO PROFESSORA", "Endereço residencial", "Rua das Flores, 120", "Complemento", "-",
@@ -67,7 +67,7 @@ Public Class ImportacaoTests
         "Tipo de Operação", "SEGURO NOVO", "Segmento Origem do bônus", "Classe de Bônus", "Classe 5", "Numero da proposta 7770001", "Proposta Apólice", "-",
         "Combustível", "GASOLINA/ALCOOL", "ABC1D23", "Placa", "9BWZZZ377VT004251", "Ano fabricação modelo", "2020 2021", "Código FIPE Zero km", "Código",
         "0053406 N", "Lotação", "5", "Blindado", "NAO", "Kit gás", "NAO", "Portas", "Portas 4",
-        "Coberturas e serviços automóvel", "Cobertura", "COMPREENSIVA", "Valor", "45000,00 Franquia R$ 2500,00 (Normal)",
+        "Coberturas e serviços automóvel", "Cobertura", "COMPREENSIVA", "Valor", "45000,00 Franquia R$ 2500,00 (50% da obrigatória)",
         "RCF-V Danos Materiais R$ 100000,00", "RCF-V Danos Corporais R$ 200000,00", "Acidentes Pessoais Passageiros R$ 10000,00",
         "Forma de pagamento", "Código", "11 DEBITO EM CONTA COLETIVO", "1200,00 R$ 84,00 R$ 0,00 R$ 0,00 4x R$ 321,00 R$ 1284,00"}
 
@@ -85,8 +85,8 @@ Public Class ImportacaoTests
         SegurosTests.Cadastros()
         Using c As New SqlConnection(wc_cnDireta)
             c.Open()
-            ' The program writes a new insurer's SUSEP code as '00000' (the import compares every insurer's code).
-            For Each texto In {"update seguradoras set codigosusep='00000' where codigosusep is null",
+            ' The program writes a new insurer's SUSEP code as '00000' (the import compares every insurer's code): so on the policy tests' insurer, added with none.
+            For Each texto In {"update seguradoras set codigosusep='00000' where codigosusep is null and descricao='SEGURADORA DOS TESTES'",
                                "insert into seguradoras (descricao,codigosusep,obs,fone24horas) select 'PORTO SEGURO','05886','','' where not exists (select codigo from seguradoras where codigosusep='05886')",
                                "insert into seguradoras (descricao,codigosusep,obs,fone24horas) select 'SUHAI SEGURADORA','04952','','' where not exists (select codigo from seguradoras where codigosusep='04952')",
                                "insert into ramos (codigo_tipo,descricao,iofpadrao,isspadrao,renovar) select 1,'AUTO DAS IMPORTACOES',0,0,0 where not exists (select codigo from ramos where descricao='AUTO DAS IMPORTACOES')",
@@ -209,6 +209,9 @@ Public Class ImportacaoTests
             Assert.Equal("05886|2026-03-01|2027-03-01|1", ler(Capa, "7770001"))
             Assert.Equal("VOLKSWAGEN GOL 1.0 FLEX 4P - 2020/2021 - ABC-1D23|VOLKSWAGEN GOL 1.0 FLEX 4P|2020|2021|ABC-1D23|9BWZZZ377VT004251||8|5", ler(Item, "7770001"))
             Assert.Equal("COMPREENSIVA|45000.00;RCF DANOS MATERIAIS|100000.00;RCF DANOS CORPORAIS|200000.00;APP|10000.00", ler(Coberturas, "7770001"))
+            ' The item's deductible type as Porto's reader gives it: half the compulsory one.
+            Assert.Equal("REDUZIDA 50%", ler("select f.descricao from seg_itensauto a inner join a_franquia f on f.codigo=a.tipofranquia inner join seg_itens i on i.chave=a.chaveitem " &
+                                             "inner join seg_proposta p on p.chave=i.chaveproposta where p.nproposta=@pvalor", "7770001"))
             Assert.Equal("04952|2026-04-10|2027-04-10|1", ler(Capa, "5550001"))
             Assert.Equal("VOLKSWAGEN GOL 1.0 FLEX - 2019/2020 - XYZ-9A87|VOLKSWAGEN GOL 1.0 FLEX|2019|2020|XYZ-9A87|9BWZZZ377VT004252||8|3", ler(Item, "5550001"))
             Assert.Equal("COMPREENSIVA|55000.00", ler(Coberturas, "5550001"))

@@ -90,26 +90,80 @@ Public Class ImpressoraTests
     End Sub
 
     <Fact>
-    Public Sub Proposals_query_prints_the_sheets_of_its_two_filtered_policies_to_the_printer()
-        SegurosTests.PropostasComItens()
-        Dim consulta As frmPropostasGeral = Nothing
-        ' This month's policies, the grid filtered by the user to two of them.
-        Ui.Run(Sub()
-                   consulta = SegurosTests.ConsultarPropostas()
-                   consulta.GridView1.ActiveFilterString = "[descricaoseguro] In ('SEGURO 2', 'SEGURO 3')"
-               End Sub)
+    Public Sub Proposals_query_prints_the_sheets_of_its_two_filtered_policies_each_counting_its_own_items()
+        AtrasDaLicenca()
+        SegurosTests.Cadastros()
+        Dim marca = Guid.NewGuid().ToString("N").Substring(0, 6).ToUpper()
+        Dim cliente = "CLIENTE DAS FICHAS " & marca
+        Dim codigo = "F" & marca.Substring(0, 5)
+        Dim codcli As Integer = Consultar("insert into clientes (nome,codigocliente,codtipo,codstatus,codpessoa,codtipodoc,codsexo,codecivil,codprofissao,codatividade,codrenda,rg_numero,rg_orgao,cnh_numero,cnh_categoria,cpf,cnpj,cod_intermedio,codprodutor) select @pnome,@pcodigo,1,1,1,1,1,1,1,1,1,'','','','','','',1,codprod from produtores where nome='CORRETORA DOS TESTES'; select scope_identity()",
+                                          "pnome", cliente, "pcodigo", codigo)
+        ' In the client's folder, two property policies entered as the user does: one with two items, one with one.
+        Dim seguro = Function(n As Integer) If(n = 2, "DOIS ITENS ", "UM ITEM ") & marca
+        Dim itens As Integer
+        Dim falhas As New List(Of String)
         Dim vistos As New List(Of String)
-        ' "Fichas": the sheet options confirmed, the printer chosen in the printer dialog; a sheet a policy.
+        Dim acoes As New Dictionary(Of String, Action(Of Form)) From {
+            {"frmRamos", Sub(f)
+                             Dim ramos = DirectCast(f, frmRamos)
+                             ramos.GridView1.FocusedRowHandle = ramos.tbRamos.Rows.IndexOf(ramos.tbRamos.Select("descricao='RAMO 3'")(0))
+                             SegurosTests.Acionar(f, "navSelecionar")
+                         End Sub},
+            {"frmCapaProposta", Sub(f)
+                                    DirectCast(f, frmCapaProposta).dsCapa.Tables("SegProposta").Rows(0)("descricaoseguro") = seguro(itens)
+                                    SegurosTests.Acionar(f, "cmdSalvarCapa")
+                                    For i As Integer = 1 To itens
+                                        SegurosTests.Acionar(f, "cmdIncluirItem")
+                                    Next
+                                    SegurosTests.Acionar(f, "cmdSair1")
+                                End Sub},
+            {"frmREDescricao", Sub(f)
+                                   DirectCast(SegurosTests.Membro(f, "dsSeguro"), DataSet).Tables("seg_itensdescricao").Rows(0)("descricao") = "EQUIPAMENTOS DA FICHA"
+                                   SegurosTests.Acionar(f, "cmdSalvar")
+                               End Sub}}
         Dim texto As String = Nothing
-        Dim saiu = Impresso(Sub()
-                                 vistos.AddRange(Ui.Run(Sub() SegurosTests.Acionar(consulta, "cmdFichas"),
-                                                        Function(f)
-                                                            If Not TypeOf f Is frmImprimeFichaAuto Then Return NaImpressora(f)
-                                                            Clicar(DirectCast(f, frmImprimeFichaAuto).cmdConfirma, Sub() f.Close())
-                                                            Return False
-                                                        End Function))
-                                 Ui.Run(Sub() consulta.Dispose())
-                             End Sub, texto, "FICHA DO SEGURO", "SEGURO 2", "SEGURO 3")
+        Dim saiu As Boolean
+        Try
+            Ui.Run(Sub()
+                       stFormulario.janelassimultaneas = True
+                       Formularios.frmInicial.filtrar_clientes(20, codigo, 0, Today, Today)
+                       stCliente.codcli = codcli
+                       stCliente.codtipo = 1
+                       stCliente.nome = cliente
+                       stPasta.layout = "PADRAO"
+                       Formularios.frmPastas.Dispose()
+                       abrir_form(Formularios.frmPastas, False)
+                   End Sub)
+            For Each n In {2, 1}
+                itens = n
+                SegurosTests.Rodar(Sub() Formularios.frmPastas.cmdNovoSeguro2.PerformClick(), acoes, falhas)
+            Next
+            Ui.Run(Sub() Formularios.frmPastas.Dispose())
+            ' This month's policies, the grid filtered by the user to those two.
+            Dim consulta As frmPropostasGeral = Nothing
+            Ui.Run(Sub()
+                       consulta = SegurosTests.ConsultarPropostas()
+                       consulta.GridView1.ActiveFilterString = "[descricaoseguro] In ('" & seguro(2) & "', '" & seguro(1) & "')"
+                   End Sub)
+            ' "Fichas": the sheet options confirmed, the printer chosen in the printer dialog; a sheet a policy, its "QTD. ITENS" its own policy's.
+            saiu = Impresso(Sub()
+                                vistos.AddRange(Ui.Run(Sub() SegurosTests.Acionar(consulta, "cmdFichas"),
+                                                       Function(f)
+                                                           If Not TypeOf f Is frmImprimeFichaAuto Then Return NaImpressora(f)
+                                                           Clicar(DirectCast(f, frmImprimeFichaAuto).cmdConfirma, Sub() f.Close())
+                                                           Return False
+                                                       End Function))
+                                Ui.Run(Sub() consulta.Dispose())
+                            End Sub, texto, "FICHA DO SEGURO", "QTD. ITENS " & seguro(2) & " 2", "QTD. ITENS " & seguro(1) & " 1")
+        Finally
+            stFormulario.janelassimultaneas = False
+            ' The client goes with its policies: other tests list this month's policies.
+            Consultar("delete from seg_itenscobertura where chaveitem in (select i.chave from seg_itens i inner join seg_proposta p on p.chave=i.chaveproposta inner join seg_pasta s on s.chave=p.chavepasta where s.codcli=@pcodcli); " &
+                      "delete from seg_itensdescricao where chaveitem in (select i.chave from seg_itens i inner join seg_proposta p on p.chave=i.chaveproposta inner join seg_pasta s on s.chave=p.chavepasta where s.codcli=@pcodcli); " &
+                      "delete from seg_itens where chaveproposta in (select p.chave from seg_proposta p inner join seg_pasta s on s.chave=p.chavepasta where s.codcli=@pcodcli); " &
+                      "delete from seg_proposta where chavepasta in (select chave from seg_pasta where codcli=@pcodcli); delete from seg_pasta where codcli=@pcodcli; delete from clientes where codcli=@pcodcli", "pcodcli", codcli)
+        End Try
+        Assert.True(falhas.Count = 0, String.Join(vbLf, falhas))
         Assert.True(saiu, texto & vbLf & String.Join(", ", vistos) & vbLf & String.Join(vbLf, Mensagens))
     End Sub
 

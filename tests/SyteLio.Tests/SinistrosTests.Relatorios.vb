@@ -24,8 +24,8 @@ Partial Public Class SinistrosTests
     End Function
 
     ''' <summary>
-    ''' A claim of the property policy, entered once as the user does, with two notes in the insured's history,
-    ''' which is then printed. Returns the previews the print left.
+    ''' A claim of the property policy, entered once as the user does, with its loss (6.000,00, deductible 3.500,00)
+    ''' and two notes in the insured's history, which is then printed. Returns the previews the print left.
     ''' </summary>
     Private Shared Function SinistroComNotas() As List(Of KeyValuePair(Of String, String))
         SegurosTests.PropostasComItens()
@@ -50,6 +50,12 @@ Partial Public Class SinistrosTests
                                         SegurosTests.Acionar(f, "SimpleButton4", "navSalvar")
                                         If Not f.IsDisposed Then f.Close()
                                     End Sub},
+            {"frmSinistroCoberturas", Sub(f)
+                                          Dim cobertura = DirectCast(f, frmSinistroCoberturas)
+                                          cobertura.calTotal.Value = 6000
+                                          cobertura.calFranquia.Value = 3500
+                                          SegurosTests.Acionar(f, "cmdConfirma")
+                                      End Sub},
             {"frmSinistroHistorico", Sub(f) SegurosTests.Acionar(f, "navIncluir", "navIncluir", "navImprimir", "navSair")},
             {"frmSinistroHistoricoManutencao", Sub(f)
                                                    DirectCast(f, frmSinistroHistoricoManutencao).RichTextBox1.Text = Notas(nota)
@@ -77,7 +83,7 @@ Partial Public Class SinistrosTests
     End Sub
 
     <Fact>
-    Public Sub Property_claim_notice_prints_both_notes_of_the_insured()
+    Public Sub Property_claim_notice_prints_the_insureds_notes_with_their_date_and_the_coverage_values_as_written()
         SinistroComNotas()
         Dim falhas As New List(Of String)
         Dim acoes As New Dictionary(Of String, Action(Of Form)) From {
@@ -88,8 +94,14 @@ Partial Public Class SinistrosTests
         NoSinistro(acoes, falhas, Sub(s) SegurosTests.Acionar(s, "navImprimirAviso"))
         Dim previas = SegurosTests.TextosDasPrevias()
         Assert.True(falhas.Count = 0, String.Join(vbLf, falhas))
-        Dim texto = previas.Single(Function(p) p.Key = "rptAvisoSinistroRE").Value
-        Assert.True(Notas.All(Function(n) texto.Contains(n)), texto)
+        Dim linhas = previas.Single(Function(p) p.Key = "rptAvisoSinistroRE").Value.Split(vbLf)
+        ' Each note's lines: its date, its hour, its text; the coverage's: insured amount, deductible, loss.
+        For Each nota In Notas
+            Dim n = Array.IndexOf(linhas, nota)
+            Assert.True(n >= 2 AndAlso linhas(n - 2) = Today.ToString("dd/MM/yyyy"), String.Join(vbLf, linhas))
+        Next
+        Dim v = Array.IndexOf(linhas, "6.000,00")
+        Assert.True(v >= 0 AndAlso linhas(v + 1) = "3.500,00" AndAlso linhas(v + 2) = "2.500,00", String.Join(vbLf, linhas))
     End Sub
 
 End Class

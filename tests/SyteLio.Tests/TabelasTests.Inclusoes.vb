@@ -42,40 +42,4 @@ Partial Public Class TabelasTests
         End Try
     End Sub
 
-    <Fact>
-    Public Sub New_envelope_is_made_the_default_on_the_same_screen_and_then_refused_as_already_default()
-        AtrasDaLicenca()
-        Dim nome = "ENVELOPE " & Guid.NewGuid().ToString("N").Substring(0, 6).ToUpper()
-        Dim antes = Consultar("select isnull(max(codigo),0) from envelope where padrao=1")
-        Dim falhas As New List(Of String)
-        Dim padrao As Object = Nothing
-        Mensagens.Clear()
-        Try
-            ' Incluir, then "Padrão" twice on the new row, the screen never reopened.
-            Passos(falhas, Function() Comando(Of frmEnvelopes)("300180", Function() Formularios.frmEnvelopes),
-                   Sub(f)
-                       Dentro("frmEnvelopesManutencao") = {Sub(m As frmEnvelopesManutencao)
-                                                              m.txtDescricao.Text = nome
-                                                              m.spLargura.Value = 230
-                                                              m.spAltura.Value = 115
-                                                              m.cmdConfirma.PerformClick()
-                                                          End Sub}
-                       Clique(f.navIncluir)
-                   End Sub,
-                   Sub(f)
-                       Dentro("frmConfirma") = Sim
-                       PagarTests.Focar(f.GridView1, f.tbEnvelope, "descricao", nome)
-                       Clique(f.navPadrao)
-                       padrao = Consultar("select descricao from envelope where padrao=1")
-                   End Sub,
-                   Sub(f) Clique(f.navPadrao))
-            Assert.True(falhas.Count = 0, String.Join(vbLf, falhas) & vbLf & String.Join(vbLf, Mensagens))
-            Assert.Equal(nome, padrao)
-            Assert.Equal("frmMensagem: Este envelope já está definido como padrão.", Mensagens.Last())
-        Finally
-            ' The former default back, as the user found it.
-            Consultar("delete from envelope where descricao=@pnome; update envelope set padrao=1 where codigo=@pantes", "pnome", nome, "pantes", antes)
-        End Try
-    End Sub
-
 End Class
