@@ -5,7 +5,7 @@ Partial Public Class ComunicacaoTests
     ''' <summary>
     ''' A local SMTP server, Debian's python3-aiosmtpd, on 127.0.0.1 and a free port: it keeps each message it
     ''' receives in a mail folder. With apontar the brokerage's sender address and SMTP account (parametros,
-    ''' parametros_email) point at it.
+    ''' parametros_email) point at it until it is disposed.
     ''' </summary>
     Friend Class ServidorSmtp
         Implements IDisposable
@@ -13,6 +13,7 @@ Partial Public Class ComunicacaoTests
         Public ReadOnly Porta As Integer
         Private ReadOnly pasta As String = Path.Combine(Path.GetTempPath(), "sytelio-smtp-" & Guid.NewGuid().ToString("N"))
         Private ReadOnly processo As Process
+        Private ReadOnly voltar As Action
 
         Public Sub New(Optional ByVal apontar As Boolean = True)
             Dim livre As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
@@ -30,6 +31,7 @@ Partial Public Class ComunicacaoTests
                 End Try
             Next
             If Not apontar Then Return
+            voltar = ConfiguracoesTests.Guardar()
             Using c As New SqlConnection(wc_cnDireta)
                 c.Open()
                 Dim cmd As New SqlCommand("update parametros_email set smtp='127.0.0.1',porta=@pporta,usuario='envio@corretora.exemplo.com.br',senha='Envio#2026',usuarioalternativo='',chkssl=0,chkcopia=0,chkconfirmacao=0", c)
@@ -49,6 +51,7 @@ Partial Public Class ComunicacaoTests
 
         Public Sub Dispose() Implements IDisposable.Dispose
             If Not processo.HasExited Then processo.Kill()
+            If voltar IsNot Nothing Then voltar()
         End Sub
 
     End Class
@@ -68,15 +71,7 @@ Partial Public Class ComunicacaoTests
         DigitalTests.TextoDeEmail()
         Dim marca As String = Guid.NewGuid().ToString("N").Substring(0, 8)
         Dim destinos = {"um-" & marca & "@exemplo.com.br", "dois-" & marca & "@exemplo.com.br"}
-        Dim corretora As String
-        Using c As New SqlConnection(wc_cnDireta)
-            c.Open()
-            ' The brokerage's e-mail logo, as the settings save it.
-            Dim cmd As New SqlCommand("update parametros set logo_email=@plogo", c)
-            cmd.Parameters.AddWithValue("plogo", File.ReadAllBytes(Imagem("logo-email.png", 300, 100)))
-            cmd.ExecuteNonQuery()
-            corretora = New SqlCommand("select nome from parametros", c).ExecuteScalar()
-        End Using
+        Dim corretora As String = Consultar("select nome from parametros")
         ' Two clients' e-mails queued in the central as a mailing queues them: the first text, sent by the brokerage.
         Dim fila As New DataTable("envio")
         For Each coluna In {"cod_tipo", "cod_texto", "cod_cliente", "cod_proposta", "cod_item", "cod_produtor"}
@@ -95,6 +90,8 @@ Partial Public Class ComunicacaoTests
         Dim status As New List(Of Integer)
         Dim falhaEnvio As String = ""
         Using servidor As New ServidorSmtp()
+            ' The brokerage's e-mail logo, as the settings save it (put back with the account).
+            Consultar("update parametros set logo_email=@plogo", "plogo", File.ReadAllBytes(Imagem("logo-email.png", 300, 100)))
             ' The sending options: the banner shown on top, from a file; confirmed.
             Dentro("frmMailOpcoes") = {Sub(f As frmMailOpcoes)
                                            f.radioBanner.EditValue = True

@@ -6,9 +6,7 @@ Partial Public Class ConfiguracoesTests
         Dim falhas As New List(Of String)
         Dim escolha As String = ""
         Dim ajuste As Boolean
-        ' What the save sets for the session, as the start left it.
-        Dim chamado = stChamado, financeiro = stFinanceiro, prospect = stProspect, baixa = stBaixaComissao
-        Dim producao = stProducaoDetalhada, cliente = stCliente, proposta = stProposta, formulario = stFormulario
+        Dim voltar = Guardar()
         ComLicenca()
         Try
             ' The Extras tab's choice for option 5, then the settings saved as they are.
@@ -21,8 +19,7 @@ Partial Public Class ConfiguracoesTests
             ajuste = stBaixaComissao.usarajuste
         Finally
             SemLicenca()
-            stChamado = chamado : stFinanceiro = financeiro : stProspect = prospect : stBaixaComissao = baixa
-            stProducaoDetalhada = producao : stCliente = cliente : stProposta = proposta : stFormulario = formulario
+            voltar()
         End Try
         Assert.True(falhas.Count = 0, String.Join(vbLf, falhas))
         Assert.Equal("Não", escolha)

@@ -27,6 +27,43 @@ Public Class ConfiguracoesTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' The settings as they stand: the brokerage, its e-mail account and the options (parametros, parametros_email,
+    ''' parametros_opcoes), the main window's copy of the brokerage and what the save sets for the session. The action
+    ''' returned puts them back, so that the tests after find them as they were.
+    ''' </summary>
+    Friend Shared Function Guardar() As Action
+        Dim tabelas As New List(Of DataTable)
+        For Each nome In {"parametros", "parametros_email", "parametros_opcoes"}
+            tabelas.Add(New DataTable(nome))
+            Call New SqlDataAdapter("select * from " & nome, wc_cnDireta).Fill(tabelas.Last())
+        Next
+        Dim corretora As Object() = Nothing
+        Ui.Run(Sub() corretora = Formularios.frmInicial.dsInicial.Tables("parametros_corretora").Rows(0).ItemArray)
+        Dim chamado = stChamado, financeiro = stFinanceiro, prospect = stProspect, baixa = stBaixaComissao
+        Dim producao = stProducaoDetalhada, cliente = stCliente, proposta = stProposta, formulario = stFormulario
+        Return Sub()
+                   Using c As New SqlConnection(wc_cnDireta)
+                       c.Open()
+                       ' Each row by its key, the first column.
+                       For Each t In tabelas
+                           Dim colunas = t.Columns.Cast(Of DataColumn)().Select(Function(x) x.ColumnName).ToList()
+                           For Each linha As DataRow In t.Rows
+                               Dim cmd As New SqlCommand("update " & t.TableName & " set " & String.Join(",", colunas.Skip(1).Select(Function(x) x & "=@" & x)) & " where " & colunas(0) & "=@" & colunas(0), c)
+                               colunas.ForEach(Sub(x) cmd.Parameters.AddWithValue(x, linha(x)))
+                               cmd.ExecuteNonQuery()
+                           Next
+                       Next
+                   End Using
+                   Ui.Run(Sub()
+                              Formularios.frmInicial.dsInicial.Tables("parametros_corretora").Rows(0).ItemArray = corretora
+                              Formularios.frmInicial.dsInicial.Tables("parametros_corretora").AcceptChanges()
+                          End Sub)
+                   stChamado = chamado : stFinanceiro = financeiro : stProspect = prospect : stBaixaComissao = baixa
+                   stProducaoDetalhada = producao : stCliente = cliente : stProposta = proposta : stFormulario = formulario
+               End Sub
+    End Function
+
     ''' <summary>Types a value into a bound editor and leaves it, which writes the value into the editor's row.</summary>
     Private Shared Sub Digitar(ByVal editor As Object, ByVal valor As Object)
         editor.EditValue = valor
@@ -45,6 +82,7 @@ Public Class ConfiguracoesTests
         Dim antes As Integer = Mensagens.Count
         Dim licenca As String = ""
         Dim lidos As New List(Of Object)
+        Dim voltar = Guardar()
         ComLicenca()
         Try
             ' The screen shows the registration and its licences; an empty display name is refused; then the
@@ -82,6 +120,7 @@ Public Class ConfiguracoesTests
             Assert.Equal(New Object() {nome & " LTDA", nome, "CAMPINAS", "smtp.corretora.exemplo.com.br", 2525, "envio@corretora.exemplo.com.br", "Envio#2026", 120, 90}, lidos)
         Finally
             SemLicenca()
+            voltar()
         End Try
     End Sub
 
