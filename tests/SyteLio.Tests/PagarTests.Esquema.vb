@@ -47,6 +47,7 @@ Partial Public Class PagarTests
                End Sub)
         ' A cost centre made the default: the defaults there are taken off first (the screen allows one).
         Dim custos As DataTable = Nothing
+        Dim antes As New List(Of Object)
         Passos(falhas, Function() Comando(Of frmCP_Ccusto)("200250", Function() Formularios.frmCP_Ccusto),
                Sub(f)
                    Dentro("frmCP_CcustoManutencao") = {Sub(m)
@@ -57,6 +58,7 @@ Partial Public Class PagarTests
                End Sub,
                Sub(f)
                    For Each padrao In f.tbCusto.Select("padrao=1")
+                       antes.Add(padrao("codigo"))
                        Focar(f.GridView1, f.tbCusto, "codigo", padrao("codigo"))
                        Clique(f.navPadrao)
                    Next
@@ -64,6 +66,11 @@ Partial Public Class PagarTests
                    Clique(f.navPadrao)
                    custos = f.tbCusto.Copy()
                End Sub)
+        ' The former default comes back: the other tests' new bills take the default cost centre.
+        Consultar("update cp_ccusto set padrao=0 where descricao='CENTRO DO ESQUEMA'")
+        For Each codigo In antes
+            Consultar("update cp_ccusto set padrao=1 where codigo=@pcodigo", "pcodigo", codigo)
+        Next
         ' A new title location, whose default is refused while another location holds it.
         Passos(falhas, Function() Comando(Of frmCP_LocalTitulo)("200280", Function() Formularios.frmCP_LocalTitulo),
                Sub(f)
