@@ -32,6 +32,8 @@ Public Class AtendimentoTests
                                            stChamado.cod_fornecedor = 0
                                            stChamado.sovisualizar = False
                                            abrir_form(Formularios.frmChamados, False)
+                                           ' The user picks the client's ticket in the list.
+                                           PagarTests.Focar(Formularios.frmChamados.GridView1, Formularios.frmChamados.tbChamados, "codigo", codigo)
                                            Return Formularios.frmChamados
                                        End Function,
                                Sub(f) f.ribIncluir.PerformClick(),
@@ -152,7 +154,7 @@ Public Class AtendimentoTests
                                Sub(f)
                                    ' The active employees, grouped: the user picks the employee's row.
                                    f.SimpleButton5.PerformClick()
-                                   f.GridView1.FocusedRowHandle = 0
+                                   PagarTests.Focar(f.GridView1, f.tbFuncionarios, "nome", "FUNCIONÁRIA DA CORRETORA")
                                End Sub,
                                Sub(f) Clique(f.navAlterar),
                                Sub(f) Clique(f.navVerFicha),
@@ -161,7 +163,7 @@ Public Class AtendimentoTests
         vistos.AddRange(Passos(falhas, Function() Comando(Of frmAgendaFone)("100300", Function() Formularios.frmAgendaFone),
                                Sub(f) Clique(f.navIncluir),
                                Sub(f)
-                                   f.GridView1.FocusedRowHandle = 0
+                                   PagarTests.Focar(f.GridView1, f.tbFones, "nome", "OFICINA DO BAIRRO")
                                    Clique(f.navAlterar)
                                End Sub,
                                Sub(f) Clique(f.navImprimir)))

@@ -15,7 +15,7 @@ Partial Public Class ClientesTests
         Dim chamados As DataTable = Nothing
         Passos(falhas, Function() Comando(Of frmChamados)("100150", Function() Formularios.frmChamados),
                Sub(f) chamados = f.tbChamados.Copy())
-        ' The ticket goes again: the ticket screen's test works on the first ticket listed.
+        ' The ticket goes again.
         Using c As New SqlConnection(wc_cnDireta)
             c.Open()
             Dim cmd As New SqlCommand("delete from ch_cabec where cod_cliente=@pcodcli", c)

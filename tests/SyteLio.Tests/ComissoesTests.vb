@@ -27,8 +27,8 @@ Public Class ComissoesTests
                                     Dim baixa = DirectCast(f, frmBaixaComisao)
                                     baixa.radioSeguradora.EditValue = 2
                                     baixa.SimpleButton5.PerformClick()
-                                    baixa.tbComissoes.Rows(0)("chkbaixa") = True
-                                    baixa.GridView1.FocusedRowHandle = 0
+                                    baixa.tbComissoes.Select("obs='COMISSÃO LIVRE A BAIXAR'")(0)("chkbaixa") = True
+                                    PagarTests.Focar(baixa.GridView1, baixa.tbComissoes, "obs", "COMISSÃO LIVRE A BAIXAR")
                                 End Sub))
         ' An invoice commission of a policy (launch type 3), adjusted before its write-off when the user's settings ask for it.
         Using c As New SqlConnection(wc_cnDireta)
@@ -47,7 +47,7 @@ Public Class ComissoesTests
                                     Dim baixa = DirectCast(f, frmBaixaComisao)
                                     baixa.radioSeguradora.EditValue = 2
                                     baixa.SimpleButton5.PerformClick()
-                                    baixa.GridView1.FocusedRowHandle = Enumerable.Range(0, baixa.GridView1.RowCount).First(Function(h) baixa.GridView1.GetRowCellValue(h, "cod_tipolanca") = 3)
+                                    baixa.GridView1.FocusedRowHandle = Enumerable.Range(0, baixa.GridView1.RowCount).First(Function(h) "FATURA DA FAIXA".Equals(baixa.GridView1.GetRowCellValue(h, "obs")))
                                 End Sub))
         stBaixaComissao.usarajuste = False
         ' The producer's statement and payments, filtered on the broker.

@@ -6,7 +6,7 @@ Public Class ComunicacaoTests
         AtrasDaLicenca()
         CriarCadastros()
         DigitalTests.TextoDeEmail()
-        ClientesTests.ClienteCompleto()
+        Dim codcli = ClientesTests.ClienteCompleto()
         Dim falhas As New List(Of String)
         Dim vistos As New List(Of String)
         Try
@@ -26,12 +26,12 @@ Public Class ComunicacaoTests
                                    Sub(f) Clique(f.navEnviar),
                                    Sub(f) Clique(f.navCopiar),
                                    Sub(f) Clique(f.navImprimir)))
-            ' The central: the queued e-mails marked, one's details, the sending options (left without sending: there is no mail server), print.
+            ' The central: the queued e-mails marked, the client's details, the sending options (left without sending: there is no mail server), print.
             Dentro("frmMailMarcar") = {Sub(f As frmMailMarcar) f.cmdConfirma.PerformClick()}
             vistos.AddRange(Passos(falhas, Function() Comando(Of frmPainelEnvio)("300100", Function() Formularios.frmPainelEnvio),
                                    Sub(f) Clique(f.navMarcar),
                                    Sub(f)
-                                       f.GridView1.FocusedRowHandle = 0
+                                       PagarTests.Focar(f.GridView1, f.tbPainelEmail, "cod_cliente", codcli)
                                        Clique(f.navDetalhe)
                                    End Sub,
                                    Sub(f) Clique(f.navEnviar),
@@ -82,11 +82,11 @@ Public Class ComunicacaoTests
                                    Sub(f) Clique(f.navMarcar),
                                    Sub(f) Clique(f.navEnvelope),
                                    Sub(f) Clique(f.navEtiqueta)))
-            ' The envelope layouts: a new one and the first one changed.
+            ' The envelope layouts: a new one and the registers' one changed.
             vistos.AddRange(Passos(falhas, Function() Comando(Of frmEnvelopes)("300180", Function() Formularios.frmEnvelopes),
                                    Sub(f) Clique(f.navIncluir),
                                    Sub(f)
-                                       f.GridView1.FocusedRowHandle = 0
+                                       PagarTests.Focar(f.GridView1, f.tbEnvelope, "descricao", "ENVELOPE DA FAIXA")
                                        Clique(f.navAlterar)
                                    End Sub))
             ' Other recipients: a new one; the first changed, then chosen for an envelope printed (the harness answers a form once a run).

@@ -74,13 +74,13 @@ Public Class FinanceiroTests
         acoes("frmFinanceiroSeguro") = Sub(f) SegurosTests.Acionar(f, "cmdReciboParcela", "cmdAlteraParcelaCliente", "cmdAlteraDataProducao", "cmdAlteraParcelaComissao", "cmdAlteraParcelaMultipla", "cmdSair1")
         vistos.AddRange(SegurosTests.Rodar(Sub() Formularios.frmPastas.cmdFinanceiro2.PerformClick(), acoes, falhas))
         Ui.Run(Sub() Formularios.frmPastas.Dispose())
-        ' The clients' instalments of the main window (command 400125), and a policy's finance from there.
+        ' The clients' instalments of the main window (command 400125), and the client's policy's finance from there.
         acoes("frmFinanceiroSeguro") = Sub(f) SegurosTests.Acionar(f, "cmdSair1")
         vistos.AddRange(SegurosTests.Rodar(Sub()
                                                Comando("400125")
                                                Dim parcelas = Formularios.frmParcelasCliente
                                                SegurosTests.Acionar(parcelas, "SimpleButton1")
-                                               parcelas.GridView1.FocusedRowHandle = 0
+                                               PagarTests.Focar(parcelas.GridView1, parcelas.tbMala, "nome", "CLIENTE DOS SEGUROS")
                                                SegurosTests.Acionar(parcelas, "cmdFinanceiroProposta", "cmdAlteraVencimento")
                                                parcelas.Dispose()
                                            End Sub, acoes, falhas))

@@ -61,13 +61,13 @@ Public Class PagarTests
                                     extrato.filtrar_extrato()
                                     extrato.GridView1.FocusedRowHandle = 0
                                 End Sub))
-        ' An open title of a bill, and the open titles screen on it.
+        ' An open title of a bill, and the open titles screen on it, filtered on the bill's supplier (as its pick leaves it).
         Using c As New SqlConnection(wc_cnDireta)
             c.Open()
             Dim cmd As New SqlCommand("insert into cp_nota (automatico,cod_ccusto,cod_fornecedor,cod_grupo,cod_subgrupo,cod_usuario,dtemissao,dtlanca,nota,obs,vlbruto,vldesconto,vlliquido) " &
-                                      "select 'N',(select max(codigo) from cp_ccusto),@pfornecedor,(select max(codigo) from cp_grupo),(select max(codigo) from cp_subgrupo),1,@phoje,@phoje,'NOTA DA FAIXA','',10,0,10; " &
+                                      "select 'N',(select codigo from cp_ccusto where descricao='CENTRO DA FAIXA'),@pfornecedor,(select codigo from cp_grupo where descricao='DESPESAS DA FAIXA'),(select codigo from cp_subgrupo where descricao='SUBGRUPO DA FAIXA'),1,@phoje,@phoje,'NOTA DA FAIXA','',10,0,10; " &
                                       "insert into cp_titulo (cod_cc,cod_formapagto,cod_local,cod_nota,cod_status,documento,dtvencimento,nparcela,titulo,vldesconto,vljuros,vloriginal,vlpago) " &
-                                      "select @pconta,0,(select max(codigo) from cp_localtitulo),max(codigo),1,'',@phoje,1,'1/1',0,0,10,0 from cp_nota", c)
+                                      "select @pconta,0,(select codigo from cp_localtitulo where descricao='LOCAL DA FAIXA'),max(codigo),1,'',@phoje,1,'1/1',0,0,10,0 from cp_nota", c)
             cmd.Parameters.AddWithValue("pfornecedor", codfornecedor)
             cmd.Parameters.AddWithValue("pconta", codcc)
             cmd.Parameters.AddWithValue("phoje", Today)
@@ -78,16 +78,18 @@ Public Class PagarTests
         vistos.AddRange(Abrindo(Sub() Comando("200160"), "frmTitulo_Pagar", {"cmdEditarTitulo", "cmdAlterarLocal", "cmdVerLancamento", "cmdRecibo", "cmdBaixar"}, falhas, mensagens,
                                 Sub(f)
                                     Dim titulos = DirectCast(f, frmTitulo_Pagar)
-                                    titulos.radioFornecedor.EditValue = 2
+                                    titulos.radioFornecedor.EditValue = 1
+                                    stFornecedor.codigo = codfornecedor
                                     titulos.radioVence.EditValue = 1
                                     titulos.SimpleButton5.PerformClick()
                                     titulos.GridView1.FocusedRowHandle = 0
                                 End Sub))
-        ' Several titles marked and paid at once, from the account with cash; then the paid titles screen on this month.
+        ' The supplier's titles marked and paid at once, from the account with cash; then the paid titles screen on this month.
         vistos.AddRange(Abrindo(Sub() Comando("200160"), "frmTitulo_Pagar", {"cmdBaixar"}, falhas, mensagens,
                                 Sub(f)
                                     Dim titulos = DirectCast(f, frmTitulo_Pagar)
-                                    titulos.radioFornecedor.EditValue = 2
+                                    titulos.radioFornecedor.EditValue = 1
+                                    stFornecedor.codigo = codfornecedor
                                     titulos.radioVence.EditValue = 1
                                     titulos.SimpleButton5.PerformClick()
                                     titulos.GridView1.SelectAll()

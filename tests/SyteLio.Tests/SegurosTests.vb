@@ -298,7 +298,7 @@ Public Class SegurosTests
         Next
     End Sub
 
-    ''' <summary>The general proposals query of the main window, searched for this month's policies, with the first policy focused.</summary>
+    ''' <summary>The general proposals query of the main window, searched for this month's policies, with the client's first policy focused.</summary>
     Friend Shared Function ConsultarPropostas() As frmPropostasGeral
         SelecionarCliente()
         Comando("400100")
@@ -308,7 +308,7 @@ Public Class SegurosTests
         consulta.rVigencia2.Checked = False
         consulta.radioRenova.EditValue = 0
         Acionar(consulta, "SimpleButton1")
-        consulta.GridView1.FocusedRowHandle = 0
+        PagarTests.Focar(consulta.GridView1, consulta.tbPropostas, "nome", Cliente)
         Return consulta
     End Function
 

@@ -90,7 +90,7 @@ Public Class TabelasTests
             vistos.AddRange(Abrindo(Sub() Comando("500380"), "frmPerfilPerguntasRespostas", {"navIncluir", "navAlterar", "navIncluirReposta", "navAlterarReposta"}, falhas, mensagens,
                                     Sub(f)
                                         Dim perguntas = DirectCast(f, frmPerfilPerguntasRespostas)
-                                        perguntas.GridView1.FocusedRowHandle = perguntas.ds.Tables("perguntas").Rows.IndexOf(perguntas.ds.Tables("perguntas").Select("chave_tipo=3")(0))
+                                        perguntas.GridView1.FocusedRowHandle = perguntas.ds.Tables("perguntas").Rows.IndexOf(perguntas.ds.Tables("perguntas").Select("pergunta='GARAGEM NA RESIDENCIA'")(0))
                                     End Sub))
             ' The insurers' list and the screens behind a branch pick are modal in the ribbon; here they open
             ' beside the main window, on the branch the pick left.
