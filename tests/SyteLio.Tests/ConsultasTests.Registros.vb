@@ -12,15 +12,16 @@ Public Class ConsultasTests
         AtrasDaLicenca()
         CriarCadastros()
         Dim nome As String = "SEGURADORA DA EVOLUCAO " & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim pasta As Integer
         Using c As New SqlConnection(wc_cnDireta)
             c.Open()
             Dim cmd As New SqlCommand("insert into seguradoras (descricao,codigosusep,fone24horas,obs) values (@pnome,'','',''); " &
                                       "insert into seg_pasta (cod_ramo,codcli) values (null,null); " &
                                       "insert into seg_proposta (chavepasta,cod_seguradora,cod_status,atual,dtemissao,nproposta) select max(p.chave),s.codigo,1,1,@pdata,'EVOLUCAO 1' from seg_pasta p, seguradoras s where s.descricao=@pnome group by s.codigo; " &
-                                      "insert into seg_proposta (chavepasta,cod_seguradora,cod_status,atual,dtemissao,nproposta) select max(p.chave),s.codigo,1,1,@pdata,'EVOLUCAO 2' from seg_pasta p, seguradoras s where s.descricao=@pnome group by s.codigo", c)
+                                      "insert into seg_proposta (chavepasta,cod_seguradora,cod_status,atual,dtemissao,nproposta) select max(p.chave),s.codigo,1,1,@pdata,'EVOLUCAO 2' from seg_pasta p, seguradoras s where s.descricao=@pnome group by s.codigo; select max(chave) from seg_pasta", c)
             cmd.Parameters.AddWithValue("pnome", nome)
             cmd.Parameters.AddWithValue("pdata", Today)
-            cmd.ExecuteNonQuery()
+            pasta = cmd.ExecuteScalar()
         End Using
         Dim data As Object = Nothing
         Dim pontos As New List(Of String)
@@ -42,8 +43,9 @@ Public Class ConsultasTests
                    Finally
                        tela.Dispose()
                        stFormulario.janelassimultaneas = False
-                       ' The branch the screen's lookups needed goes again.
+                       ' The branch the screen's lookups needed goes again, and the insurer with its proposals.
                        ExcluirRamo()
+                       Consultar("delete from seg_proposta where chavepasta=@ppasta; delete from seg_pasta where chave=@ppasta; delete from seguradoras where descricao=@pnome", "ppasta", pasta, "pnome", nome)
                    End Try
                End Sub,
                Function(f)

@@ -11,6 +11,7 @@ Public Class ImpressaoTests
         ExcluirRamo()
         SegurosTests.PropostasComItens()
         ' The policy client's address, as the client's record saves it, and an open instalment due tomorrow on its last policy.
+        Dim parcela As Object
         Using c As New SqlConnection(wc_cnDireta)
             c.Open()
             Dim cmd As New SqlCommand("insert into clientes_enderecos (codcli,codtipoendereco,tipologradouro,logradouro,numero,complemento,endereco,bairro,cidade,estado,cep,padrao) " &
@@ -18,9 +19,9 @@ Public Class ImpressaoTests
             cmd.ExecuteNonQuery()
             cmd = New SqlCommand("insert into seg_parcelas (cod_proposta,cod_cabec,cod_formapagto,cod_status,nparcela,dtvencimento,valor,cod_pessoa,agencia,conta,cpfcnpj,ncartao,obscartao,validade) " &
                                  "select max(p.chave),0,(select min(codigo) from seg_formapag),1,1,@pvence,100,1,'','','','','','' from seg_proposta p inner join seg_pasta s on p.chavepasta=s.chave inner join clientes c on s.codcli=c.codcli " &
-                                 "where c.codigocliente='SEG001'", c)
+                                 "where c.codigocliente='SEG001'; select scope_identity()", c)
             cmd.Parameters.AddWithValue("pvence", Today.AddDays(1))
-            cmd.ExecuteNonQuery()
+            parcela = cmd.ExecuteScalar()
         End Using
         Dim falhas As New List(Of String)
         Dim mensagens As New List(Of String)
@@ -46,10 +47,7 @@ Public Class ImpressaoTests
             Next
         Finally
             ' The instalment goes again: it belongs to no launch of the policy's finance, which other tests open.
-            Using c As New SqlConnection(wc_cnDireta)
-                c.Open()
-                Call New SqlCommand("delete from seg_parcelas where cod_cabec=0", c).ExecuteNonQuery()
-            End Using
+            Consultar("delete from seg_parcelas where codigo=@pcodigo", "pcodigo", parcela)
         End Try
         Dim faltam = {"frmMailRemetenteTexto"}.Where(Function(e) Not vistos.Contains(e)).ToList()
         ' Each selection sent its marked record and opened its letter.
