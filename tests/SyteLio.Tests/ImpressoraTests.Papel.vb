@@ -9,16 +9,18 @@ Partial Public Class ImpressoraTests
         ' An open title of 10.000,00 of a supplier of its own, due today (the program keeps dates at noon).
         Consultar("insert into fornecedor (razao,fantasia,codpessoa,cnpj,cpf,datacadastro,indefinido,obs) values (@pfornecedor,@pfornecedor,2,'11.222.333/0001-81','',@phoje,0,''); " &
                   "insert into cp_nota (automatico,cod_ccusto,cod_fornecedor,cod_grupo,cod_subgrupo,cod_usuario,dtemissao,dtlanca,nota,obs,vlbruto,vldesconto,vlliquido) " &
-                  "select 'N',(select max(codigo) from cp_ccusto),codigo,(select max(codigo) from cp_grupo),(select max(codigo) from cp_subgrupo),1,@phoje,@phoje,'NOTA',''," &
+                  "select 'N',(select codigo from cp_ccusto where descricao='CENTRO DA FAIXA'),codigo,(select codigo from cp_grupo where descricao='DESPESAS DA FAIXA'),(select codigo from cp_subgrupo where descricao='SUBGRUPO DA FAIXA'),1,@phoje,@phoje,'NOTA',''," &
                   "10000,0,10000 from fornecedor where razao=@pfornecedor; " &
                   "insert into cp_titulo (cod_cc,cod_formapagto,cod_local,cod_nota,cod_status,documento,dtvencimento,nparcela,titulo,vldesconto,vljuros,vloriginal,vlpago) " &
-                  "select 0,0,(select max(codigo) from cp_localtitulo),codigo,1,'',@phoje,1,'1/1',0,0,10000,0 from cp_nota where cod_fornecedor=(select codigo from fornecedor where razao=@pfornecedor)",
+                  "select 0,0,(select codigo from cp_localtitulo where descricao='ESCRITÓRIO'),codigo,1,'',@phoje,1,'1/1',0,0,10000,0 from cp_nota where cod_fornecedor=(select codigo from fornecedor where razao=@pfornecedor)",
                   "pfornecedor", fornecedor, "phoje", Today.AddHours(12))
         Dim falhas As New List(Of String)
         Dim vistos As New List(Of String)
-        ' The open titles of this month, the supplier's title chosen, "Recibo" confirmed; its preview printed.
         Dim texto As String = Nothing
-        Dim saiu = Impresso(Sub()
+        Dim saiu As Boolean
+        Try
+            ' The open titles of this month, the supplier's title chosen, "Recibo" confirmed; its preview printed.
+            saiu = Impresso(Sub()
                                  vistos.AddRange(Abrindo(Sub() Comando("200160"), "frmTitulo_Pagar", {"cmdRecibo"}, falhas, Mensagens,
                                                          Sub(f)
                                                              Dim titulos = DirectCast(f, frmTitulo_Pagar)
@@ -33,8 +35,10 @@ Partial Public Class ImpressoraTests
                                                                         End Function))
                                  vistos.AddRange(ImprimirPrevia())
                              End Sub, texto, "(R$ 10.000,00)", "o valor de R$ 10.000,00", "com vencimento em " & Today.ToString("dd/MM/yyyy"))
-        Consultar("delete from cp_titulo where cod_nota in (select codigo from cp_nota where cod_fornecedor=(select codigo from fornecedor where razao=@pfornecedor)); " &
-                  "delete from cp_nota where cod_fornecedor=(select codigo from fornecedor where razao=@pfornecedor); delete from fornecedor where razao=@pfornecedor", "pfornecedor", fornecedor)
+        Finally
+            Consultar("delete from cp_titulo where cod_nota in (select codigo from cp_nota where cod_fornecedor=(select codigo from fornecedor where razao=@pfornecedor)); " &
+                      "delete from cp_nota where cod_fornecedor=(select codigo from fornecedor where razao=@pfornecedor); delete from fornecedor where razao=@pfornecedor", "pfornecedor", fornecedor)
+        End Try
         Assert.True(falhas.Count = 0 AndAlso saiu, texto & vbLf & String.Join(vbLf, falhas) & vbLf & String.Join(", ", vistos))
     End Sub
 
