@@ -80,6 +80,11 @@ Public Class ImportacaoTests
         "900,00", "Adicional", "0,00", "IOF", "66,42", "Prêmio Total", "966,42", "Forma de Pagamento", "Boleto", "Vencimento", "Dia 10", "Nº Parcelas", "3",
         "Valor da Parcela", "322,14"}
 
+    ''' <summary>A proposal of HDI's auto layout: the same insured, a car with no deductible (its code 10).</summary>
+    Private Shared ReadOnly Hdi As String() = {
+        "HDI SEGUROS S.A.", "Segurado : " & Segurada & " CPF : 123.456.789-09", "Especificação da Proposta 8880001", "Modelo : 001 - ONIX 1.0 4P",
+        "Ano Fabr./Modelo : 2021/2022", "Franquia : 10 - NÃO POSSUI", "Período de Vigência", "Das 24 hs do dia 10/05/2026 às 24 hs do dia 10/05/2027"}
+
     ''' <summary>The broker's tables an import reads: the insurers by SUSEP code, an auto branch with their products, its coverages and the boleto payment by import id; the insured.</summary>
     Private Shared Sub CadastrosDaImportacao()
         SegurosTests.Cadastros()
@@ -89,8 +94,9 @@ Public Class ImportacaoTests
             For Each texto In {"update seguradoras set codigosusep='00000' where codigosusep is null and descricao='SEGURADORA DOS TESTES'",
                                "insert into seguradoras (descricao,codigosusep,obs,fone24horas) select 'PORTO SEGURO','05886','','' where not exists (select codigo from seguradoras where codigosusep='05886')",
                                "insert into seguradoras (descricao,codigosusep,obs,fone24horas) select 'SUHAI SEGURADORA','04952','','' where not exists (select codigo from seguradoras where codigosusep='04952')",
+                               "insert into seguradoras (descricao,codigosusep,obs,fone24horas) select 'HDI SEGUROS','06572','','' where not exists (select codigo from seguradoras where codigosusep='06572')",
                                "insert into ramos (codigo_tipo,descricao,iofpadrao,isspadrao,renovar) select 1,'AUTO DAS IMPORTACOES',0,0,0 where not exists (select codigo from ramos where descricao='AUTO DAS IMPORTACOES')",
-                               "insert into produtos (cod_ramo,cod_seguradora,descricao) select r.codigo,s.codigo,'AUTO ' + s.descricao from ramos r, seguradoras s where r.descricao='AUTO DAS IMPORTACOES' and s.codigosusep in ('05886','04952') and not exists (select codigo from produtos p where p.cod_ramo=r.codigo and p.cod_seguradora=s.codigo)",
+                               "insert into produtos (cod_ramo,cod_seguradora,descricao) select r.codigo,s.codigo,'AUTO ' + s.descricao from ramos r, seguradoras s where r.descricao='AUTO DAS IMPORTACOES' and s.codigosusep in ('05886','04952','06572') and not exists (select codigo from produtos p where p.cod_ramo=r.codigo and p.cod_seguradora=s.codigo)",
                                "insert into coberturas (ativo,cod_ramo,descricao,franquia_padrao,id_importacao,is_padrao,obs_padrao,ordem,premio_padrao,uso_padrao) select 'S',r.codigo,d.descricao,0,d.id,0,'',d.id,0,0 from ramos r, (select 'COMPREENSIVA' descricao,1 id union select 'RCF DANOS MATERIAIS',5 union select 'RCF DANOS CORPORAIS',6 union select 'APP',7) d where r.descricao='AUTO DAS IMPORTACOES' and not exists (select chave from coberturas c where c.cod_ramo=r.codigo)",
                                "update seg_formapag set id_importacao=3 where descricao='BOLETO'",
                                "insert into clientes (nome,codigocliente,codpessoa,cpf,cnpj,codtipo,codstatus,datacadastro,email,fonesms,codprodutor,codtipodoc,rg_numero,rg_orgao,cnh_numero,cnh_categoria,obs,contato,codsexo,codecivil,codprofissao,codatividade,codrenda,fantasia,cod_intermedio,apelidocliente) " &
@@ -125,11 +131,11 @@ Public Class ImportacaoTests
     End Sub
 
     <Fact>
-    Public Sub Proposal_import_of_Porto_and_Suhai_pdfs_saves_the_cover_the_item_with_its_coverages_the_premium_launch_and_the_client()
+    Public Sub Proposal_import_of_Porto_Suhai_and_HDI_pdfs_saves_the_cover_the_item_with_its_coverages_the_premium_launch_and_the_client()
         AtrasDaLicenca()
         CadastrosDaImportacao()
         Dim falhas As New List(Of String)
-        Dim documentos As New Dictionary(Of String, String()) From {{"7770001", Porto}, {"5550001", Suhai}}
+        Dim documentos As New Dictionary(Of String, String()) From {{"7770001", Porto}, {"5550001", Suhai}, {"8880001", Hdi}}
         ' Each PDF alone in the default folder of the digital archive, where the import form lists it.
         Dim pastas = documentos.ToDictionary(Function(d) d.Key, Function(d)
                                                                      Dim pasta = Path.Combine(Path.GetTempPath(), "sytelio-importar-" & Guid.NewGuid().ToString("N"))
@@ -162,11 +168,14 @@ Public Class ImportacaoTests
             stDigital.pastapadrao = pastas(nproposta)
             Ui.Run(Sub() AbrirPastaDaSegurada())
             SegurosTests.Rodar(Sub() Formularios.frmPastas.cmdNovoSeguro2.PerformClick(), novaApolice, falhas)
-            SegurosTests.Rodar(Sub()
-                                   Dim grade = Formularios.frmPastas.GridView2
-                                   grade.FocusedRowHandle = Enumerable.Range(0, grade.RowCount).First(Function(h) nproposta.Equals(grade.GetRowCellValue(h, "nproposta")))
-                                   Formularios.frmPastas.cmdFinanceiro2.PerformClick()
-                               End Sub, financeiro, falhas)
+            ' HDI's proposal holds no premium: only its cover is imported.
+            If nproposta <> "8880001" Then
+                SegurosTests.Rodar(Sub()
+                                       Dim grade = Formularios.frmPastas.GridView2
+                                       grade.FocusedRowHandle = Enumerable.Range(0, grade.RowCount).First(Function(h) nproposta.Equals(grade.GetRowCellValue(h, "nproposta")))
+                                       Formularios.frmPastas.cmdFinanceiro2.PerformClick()
+                                   End Sub, financeiro, falhas)
+            End If
             Ui.Run(Sub() Formularios.frmPastas.Dispose())
         Next
         ' The insured's record completed from the Porto PDF and saved (Suhai's gives only a CEP, looked up online).
@@ -210,11 +219,13 @@ Public Class ImportacaoTests
             Assert.Equal("VOLKSWAGEN GOL 1.0 FLEX 4P - 2020/2021 - ABC-1D23|VOLKSWAGEN GOL 1.0 FLEX 4P|2020|2021|ABC-1D23|9BWZZZ377VT004251||8|5", ler(Item, "7770001"))
             Assert.Equal("COMPREENSIVA|45000.00;RCF DANOS MATERIAIS|100000.00;RCF DANOS CORPORAIS|200000.00;APP|10000.00", ler(Coberturas, "7770001"))
             ' The item's deductible type as Porto's reader gives it: half the compulsory one.
-            Assert.Equal("REDUZIDA 50%", ler("select f.descricao from seg_itensauto a inner join a_franquia f on f.codigo=a.tipofranquia inner join seg_itens i on i.chave=a.chaveitem " &
-                                             "inner join seg_proposta p on p.chave=i.chaveproposta where p.nproposta=@pvalor", "7770001"))
+            Const Franquia = "select f.descricao from seg_itensauto a inner join a_franquia f on f.codigo=a.tipofranquia inner join seg_itens i on i.chave=a.chaveitem inner join seg_proposta p on p.chave=i.chaveproposta where p.nproposta=@pvalor"
+            Assert.Equal("REDUZIDA 50%", ler(Franquia, "7770001"))
             Assert.Equal("04952|2026-04-10|2027-04-10|1", ler(Capa, "5550001"))
             Assert.Equal("VOLKSWAGEN GOL 1.0 FLEX - 2019/2020 - XYZ-9A87|VOLKSWAGEN GOL 1.0 FLEX|2019|2020|XYZ-9A87|9BWZZZ377VT004252||8|3", ler(Item, "5550001"))
             Assert.Equal("COMPREENSIVA|55000.00", ler(Coberturas, "5550001"))
+            ' HDI's "no deductible" (its reader's type 0) as an exempt one.
+            Assert.Equal("ISENTA", ler(Franquia, "8880001"))
             Assert.Equal("FEMININO|1980-05-15|123.456.789-09|RUA|DAS FLORES|120|01234-567|CENTRO|SAO PAULO|SP|(11) 98888-7777|maria@importacoes.com.br",
                          ler("select s.descricao,c.nascimento,c.cpf,e.tipologradouro,e.logradouro,e.numero,e.cep,e.bairro,e.cidade,e.estado,f.fone,i.internet from clientes c inner join a_sexo s on s.codigo=c.codsexo " &
                              "inner join clientes_enderecos e on e.codcli=c.codcli inner join clientes_fones f on f.codcli=c.codcli inner join clientes_internet i on i.codcli=c.codcli where c.nome=@pvalor", Segurada))
