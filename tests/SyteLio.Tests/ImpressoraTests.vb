@@ -142,7 +142,7 @@ Public Class ImpressoraTests
             ' This month's policies, the grid filtered by the user to those two.
             Dim consulta As frmPropostasGeral = Nothing
             Ui.Run(Sub()
-                       consulta = SegurosTests.ConsultarPropostas()
+                       consulta = SegurosTests.ConsultarPropostas(cliente)
                        consulta.GridView1.ActiveFilterString = "[descricaoseguro] In ('" & seguro(2) & "', '" & seguro(1) & "')"
                    End Sub)
             ' "Fichas": the sheet options confirmed, the printer chosen in the printer dialog; a sheet a policy, its "QTD. ITENS" its own policy's.

@@ -298,8 +298,8 @@ Public Class SegurosTests
         Next
     End Sub
 
-    ''' <summary>The general proposals query of the main window, searched for this month's policies, with the client's first policy focused.</summary>
-    Friend Shared Function ConsultarPropostas() As frmPropostasGeral
+    ''' <summary>The general proposals query of the main window, searched for this month's policies, with the first policy of the client (by its name, else the class's client) focused.</summary>
+    Friend Shared Function ConsultarPropostas(Optional ByVal nome As String = Cliente) As frmPropostasGeral
         SelecionarCliente()
         Comando("400100")
         Dim consulta = Formularios.frmPropostasGeral
@@ -308,7 +308,7 @@ Public Class SegurosTests
         consulta.rVigencia2.Checked = False
         consulta.radioRenova.EditValue = 0
         Acionar(consulta, "SimpleButton1")
-        PagarTests.Focar(consulta.GridView1, consulta.tbPropostas, "nome", Cliente)
+        PagarTests.Focar(consulta.GridView1, consulta.tbPropostas, "nome", nome)
         Return consulta
     End Function
 
