@@ -109,17 +109,7 @@ Public Class ImportacaoTests
 
     ''' <summary>The insured's policy folder, opened as the main window's command does for the client selected in its list.</summary>
     Private Shared Sub AbrirPastaDaSegurada()
-        stFormulario.janelassimultaneas = True
-        Formularios.frmInicial.filtrar_clientes(20, "IMP001", 0, Today, Today)
-        Using c As New SqlConnection(wc_cnDireta)
-            c.Open()
-            stCliente.codcli = New SqlCommand("select codcli from clientes where codigocliente='IMP001'", c).ExecuteScalar()
-        End Using
-        stCliente.codtipo = 1
-        stCliente.nome = Segurada
-        stPasta.layout = "PADRAO"
-        Formularios.frmPastas.Dispose()
-        abrir_form(Formularios.frmPastas, False)
+        SegurosTests.AbrirPasta("IMP001", Consultar("select codcli from clientes where codigocliente='IMP001'"), Segurada)
     End Sub
 
     ''' <summary>The import form answered as the user does: the PDF of the default folder chosen in its list, then imported.</summary>

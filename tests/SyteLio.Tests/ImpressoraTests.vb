@@ -124,16 +124,7 @@ Public Class ImpressoraTests
         Dim texto As String = Nothing
         Dim saiu As Boolean
         Try
-            Ui.Run(Sub()
-                       stFormulario.janelassimultaneas = True
-                       Formularios.frmInicial.filtrar_clientes(20, codigo, 0, Today, Today)
-                       stCliente.codcli = codcli
-                       stCliente.codtipo = 1
-                       stCliente.nome = cliente
-                       stPasta.layout = "PADRAO"
-                       Formularios.frmPastas.Dispose()
-                       abrir_form(Formularios.frmPastas, False)
-                   End Sub)
+            Ui.Run(Sub() SegurosTests.AbrirPasta(codigo, codcli, cliente))
             For Each n In {2, 1}
                 itens = n
                 SegurosTests.Rodar(Sub() Formularios.frmPastas.cmdNovoSeguro2.PerformClick(), acoes, falhas)

@@ -2,6 +2,18 @@ Imports System.Data.SqlClient
 
 Partial Public Class SegurosTests
 
+    ''' <summary>The client's policy folder, opened as the main window's command does for the client selected in its list (searched by its code).</summary>
+    Friend Shared Sub AbrirPasta(ByVal codigo As String, ByVal codcli As Integer, ByVal nome As String)
+        stFormulario.janelassimultaneas = True
+        Formularios.frmInicial.filtrar_clientes(20, codigo, 0, Today, Today)
+        stCliente.codcli = codcli
+        stCliente.codtipo = 1
+        stCliente.nome = nome
+        stPasta.layout = "PADRAO"
+        Formularios.frmPastas.Dispose()
+        abrir_form(Formularios.frmPastas, False)
+    End Sub
+
     ''' <summary>
     ''' A new policy of branch RAMO 3 for a client of the test's own (registered once), entered in the client's folder
     ''' as the user does it: new policy, branch, the cover's proposal number given, saved. Returns the policy's key.
@@ -21,17 +33,8 @@ Partial Public Class SegurosTests
                                     DirectCast(f, frmCapaProposta).dsCapa.Tables("SegProposta").Rows(0)("nproposta") = codigo
                                     Acionar(f, "cmdSalvarCapa", "cmdSair1")
                                 End Sub}}
-        Ui.Run(Sub()
-                   ' The client selected in the main window's list, its folder opened beside it (command 100110).
-                   stFormulario.janelassimultaneas = True
-                   Formularios.frmInicial.filtrar_clientes(20, codigo, 0, Today, Today)
-                   stCliente.codcli = Consultar("select codcli from clientes where nome=@pnome", "pnome", cliente)
-                   stCliente.codtipo = 1
-                   stCliente.nome = cliente
-                   stPasta.layout = "PADRAO"
-                   Formularios.frmPastas.Dispose()
-                   abrir_form(Formularios.frmPastas, False)
-               End Sub)
+        ' The client selected in the main window's list, its folder opened beside it (command 100110).
+        Ui.Run(Sub() AbrirPasta(codigo, Consultar("select codcli from clientes where nome=@pnome", "pnome", cliente), cliente))
         Rodar(Sub() Formularios.frmPastas.cmdNovoSeguro2.PerformClick(), acoes, falhas)
         Return Consultar("select isnull(max(chave),0) from seg_proposta where nproposta=@pnumero", "pnumero", codigo)
     End Function

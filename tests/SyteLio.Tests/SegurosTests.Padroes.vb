@@ -25,16 +25,7 @@ Partial Public Class SegurosTests
                                         End Sub}}
         Dim salvo As String
         Try
-            Ui.Run(Sub()
-                       stFormulario.janelassimultaneas = True
-                       Formularios.frmInicial.filtrar_clientes(20, "S" & marca, 0, Today, Today)
-                       stCliente.codcli = codcli
-                       stCliente.codtipo = 1
-                       stCliente.nome = "CLIENTE DO STATUS " & marca
-                       stPasta.layout = "PADRAO"
-                       Formularios.frmPastas.Dispose()
-                       abrir_form(Formularios.frmPastas, False)
-                   End Sub)
+            Ui.Run(Sub() AbrirPasta("S" & marca, codcli, "CLIENTE DO STATUS " & marca))
             Rodar(Sub()
                       Formularios.frmPastas.GridView2.FocusedRowHandle = 0
                       Formularios.frmPastas.cmdAlterarStatus2.PerformClick()
