@@ -135,11 +135,7 @@ Public Class ImportacaoTests
                                                                  End Function)
         ' A new policy of the auto branch, its cover filled by the import.
         Dim novaApolice As New Dictionary(Of String, Action(Of Form)) From {
-            {"frmRamos", Sub(f)
-                             Dim ramos = DirectCast(f, frmRamos)
-                             ramos.GridView1.FocusedRowHandle = ramos.tbRamos.Rows.IndexOf(ramos.tbRamos.Select("descricao='AUTO DAS IMPORTACOES'")(0))
-                             SegurosTests.Acionar(f, "navSelecionar")
-                         End Sub},
+            {"frmRamos", Sub(f) SegurosTests.EscolherRamo(f, "AUTO DAS IMPORTACOES")},
             {"frmCapaProposta", Sub(f) SegurosTests.Acionar(f, "cmdImportar", "cmdSair1")},
             {"frmImportaProposta", AddressOf Importar}}
         ' Then its premium launch: premium and instalments imported from the same PDF, then its commission given and calculated.

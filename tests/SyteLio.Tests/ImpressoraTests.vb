@@ -96,19 +96,14 @@ Public Class ImpressoraTests
         Dim marca = Guid.NewGuid().ToString("N").Substring(0, 6).ToUpper()
         Dim cliente = "CLIENTE DAS FICHAS " & marca
         Dim codigo = "F" & marca.Substring(0, 5)
-        Dim codcli As Integer = Consultar("insert into clientes (nome,codigocliente,codtipo,codstatus,codpessoa,codtipodoc,codsexo,codecivil,codprofissao,codatividade,codrenda,rg_numero,rg_orgao,cnh_numero,cnh_categoria,cpf,cnpj,cod_intermedio,codprodutor) select @pnome,@pcodigo,1,1,1,1,1,1,1,1,1,'','','','','','',1,codprod from produtores where nome='CORRETORA DOS TESTES'; select scope_identity()",
-                                          "pnome", cliente, "pcodigo", codigo)
+        Dim codcli = SegurosTests.NovoCliente(cliente, codigo)
         ' In the client's folder, two property policies entered as the user does: one with two items, one with one.
         Dim seguro = Function(n As Integer) If(n = 2, "DOIS ITENS ", "UM ITEM ") & marca
         Dim itens As Integer
         Dim falhas As New List(Of String)
         Dim vistos As New List(Of String)
         Dim acoes As New Dictionary(Of String, Action(Of Form)) From {
-            {"frmRamos", Sub(f)
-                             Dim ramos = DirectCast(f, frmRamos)
-                             ramos.GridView1.FocusedRowHandle = ramos.tbRamos.Rows.IndexOf(ramos.tbRamos.Select("descricao='RAMO 3'")(0))
-                             SegurosTests.Acionar(f, "navSelecionar")
-                         End Sub},
+            {"frmRamos", Sub(f) SegurosTests.EscolherRamo(f, "RAMO 3")},
             {"frmCapaProposta", Sub(f)
                                     DirectCast(f, frmCapaProposta).dsCapa.Tables("SegProposta").Rows(0)("descricaoseguro") = seguro(itens)
                                     SegurosTests.Acionar(f, "cmdSalvarCapa")

@@ -14,6 +14,19 @@ Partial Public Class SegurosTests
         abrir_form(Formularios.frmPastas, False)
     End Sub
 
+    ''' <summary>A client of the tests' producer by its name and code, registered once; returns its code.</summary>
+    Friend Shared Function NovoCliente(ByVal nome As String, ByVal codigo As String) As Integer
+        Return Consultar("if not exists (select codcli from clientes where nome=@pnome) insert into clientes (nome,codigocliente,codtipo,codstatus,codpessoa,codtipodoc,codsexo,codecivil,codprofissao,codatividade,codrenda,rg_numero,rg_orgao,cnh_numero,cnh_categoria,cpf,cnpj,cod_intermedio,codprodutor) select @pnome,@pcodigo,1,1,1,1,1,1,1,1,1,'','','','','','',1,codprod from produtores where nome='CORRETORA DOS TESTES'; select codcli from clientes where nome=@pnome",
+                         "pnome", nome, "pcodigo", codigo)
+    End Function
+
+    ''' <summary>Chooses the branch of that name in the branches form the new policy command opens.</summary>
+    Friend Shared Sub EscolherRamo(ByVal f As Form, ByVal descricao As String)
+        Dim ramos = DirectCast(f, frmRamos)
+        ramos.GridView1.FocusedRowHandle = ramos.tbRamos.Rows.IndexOf(ramos.tbRamos.Select("descricao='" & descricao & "'")(0))
+        Acionar(f, "navSelecionar")
+    End Sub
+
     ''' <summary>
     ''' A new policy of branch RAMO 3 for a client of the test's own (registered once), entered in the client's folder
     ''' as the user does it: new policy, branch, the cover's proposal number given, saved. Returns the policy's key.
@@ -21,20 +34,15 @@ Partial Public Class SegurosTests
     Friend Shared Function NovaPropostaDe(ByVal cliente As String, ByVal codigo As String, ByVal falhas As List(Of String)) As Integer
         AtrasDaLicenca()
         Cadastros()
-        Consultar("if not exists (select codcli from clientes where nome=@pnome) insert into clientes (nome,codigocliente,codtipo,codstatus,codpessoa,codtipodoc,codsexo,codecivil,codprofissao,codatividade,codrenda,rg_numero,rg_orgao,cnh_numero,cnh_categoria,cpf,cnpj,cod_intermedio,codprodutor) select @pnome,@pcodigo,1,1,1,1,1,1,1,1,1,'','','','','','',1,codprod from produtores where nome='CORRETORA DOS TESTES'",
-                  "pnome", cliente, "pcodigo", codigo)
+        Dim codcli = NovoCliente(cliente, codigo)
         Dim acoes As New Dictionary(Of String, Action(Of Form)) From {
-            {"frmRamos", Sub(f)
-                             Dim ramos = DirectCast(f, frmRamos)
-                             ramos.GridView1.FocusedRowHandle = ramos.tbRamos.Rows.IndexOf(ramos.tbRamos.Select("descricao='RAMO 3'")(0))
-                             Acionar(f, "navSelecionar")
-                         End Sub},
+            {"frmRamos", Sub(f) EscolherRamo(f, "RAMO 3")},
             {"frmCapaProposta", Sub(f)
                                     DirectCast(f, frmCapaProposta).dsCapa.Tables("SegProposta").Rows(0)("nproposta") = codigo
                                     Acionar(f, "cmdSalvarCapa", "cmdSair1")
                                 End Sub}}
         ' The client selected in the main window's list, its folder opened beside it (command 100110).
-        Ui.Run(Sub() AbrirPasta(codigo, Consultar("select codcli from clientes where nome=@pnome", "pnome", cliente), cliente))
+        Ui.Run(Sub() AbrirPasta(codigo, codcli, cliente))
         Rodar(Sub() Formularios.frmPastas.cmdNovoSeguro2.PerformClick(), acoes, falhas)
         Return Consultar("select isnull(max(chave),0) from seg_proposta where nproposta=@pnumero", "pnumero", codigo)
     End Function

@@ -6,9 +6,7 @@ Partial Public Class SegurosTests
         Cadastros()
         Dim marca As String = Guid.NewGuid().ToString("N").Substring(0, 5).ToUpper()
         ' A client of its own with an active policy of the first branch.
-        Dim codcli As Integer = Consultar("insert into clientes (nome,codigocliente,codtipo,codstatus,codpessoa,codtipodoc,codsexo,codecivil,codprofissao,codatividade,codrenda,rg_numero,rg_orgao,cnh_numero,cnh_categoria,cpf,cnpj,cod_intermedio,codprodutor) " &
-                                          "select @pnome,@pcodigo,1,1,1,1,1,1,1,1,1,'','','','','','',1,codprod from produtores where nome='CORRETORA DOS TESTES'; select scope_identity()",
-                                          "pnome", "CLIENTE DO STATUS " & marca, "pcodigo", "S" & marca)
+        Dim codcli = NovoCliente("CLIENTE DO STATUS " & marca, "S" & marca)
         Dim chave As Integer = Consultar("insert into seg_pasta (codcli,cod_ramo) select @pcodcli,codigo from ramos where descricao='RAMO 1'; " &
                                          "insert into seg_proposta (chavepasta,chaveorigem,cod_seguradora,cod_produto,cod_produtor,cod_tipoproposta,cod_status,cod_statusprospect,descricaoseguro,cmp_endosso,renovar,dtcadastro,dtiniciovig,dtfinalvig,nproposta,napolice,nendosso,emitido,bloqueio,atual,gerarnome,obs,motivoinativo,cod_grupo,numeropasta,cod_usuario) " &
                                          "select scope_identity(),0,p.cod_seguradora,p.codigo,c.codprodutor,1,1,0,'SEGURO DO STATUS','',1,@phoje,@phoje,@pfim,'','','',0,0,1,0,'','',(select min(codigo) from seg_grupo),'',1 " &

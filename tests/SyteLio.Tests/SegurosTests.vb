@@ -194,11 +194,7 @@ Public Class SegurosTests
         criadas = New List(Of String)
         Dim t As Integer
         Dim acoes As New Dictionary(Of String, Action(Of Form)) From {
-            {"frmRamos", Sub(f)
-                             Dim ramos = DirectCast(f, frmRamos)
-                             ramos.GridView1.FocusedRowHandle = ramos.tbRamos.Rows.IndexOf(ramos.tbRamos.Select("descricao='RAMO " & t & "'")(0))
-                             Acionar(f, "navSelecionar")
-                         End Sub},
+            {"frmRamos", Sub(f) EscolherRamo(f, "RAMO " & t)},
             {"frmCapaProposta", Sub(f)
                                     Dim capa = DirectCast(f, frmCapaProposta)
                                     capa.dsCapa.Tables("SegProposta").Rows(0)("descricaoseguro") = "SEGURO " & t
