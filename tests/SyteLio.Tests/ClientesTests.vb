@@ -5,7 +5,7 @@ Public Class ClientesTests
 
     ''' <summary>A client as a user would have registered it, with one address, phone, e-mail, bank account and card.</summary>
     Friend Shared Function ClienteCompleto(Optional ByVal codtipo As Integer = 1) As Integer
-        Dim nome As String = "CLIENTE FICHA " & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim nome As String = "CLIENTE FICHA " & Guid.NewGuid().ToString("N").Substring(0, 8).ToUpper()
         Using c As New SqlConnection(wc_cnDireta)
             c.Open()
             ' The client's producer, registered first as the user does.
