@@ -49,7 +49,8 @@ Namespace DevExpress.XtraReports.UI
         Public Sub Build()
             ps.Pages.Clear()
             Dim w = rpt.PageWidth * k, h = rpt.PageHeight * k
-            If rpt.Landscape AndAlso w < h Then
+            ' A paper kind's own size turns for Landscape; a Custom page keeps the size the report sets.
+            If rpt.Landscape AndAlso w < h AndAlso rpt.PaperKind <> DevExpress.Drawing.Printing.DXPaperKind.Custom Then
                 Dim t = w : w = h : h = t
             End If
             pageSize = New SizeF(w, h)
