@@ -21,9 +21,7 @@ Partial Public Class ImpressoraTests
                                  vistos.AddRange(Abrindo(Sub() Comando("400115"), "frmPropostasLocalRisco", {"SimpleButton1", "navImprimir"}, falhas, Mensagens))
                                  vistos.AddRange(ImprimirPrevia())
                              End Sub, texto, "Relatório de Locais de Risco", "CLIENTE DA GRADE " & marca & "RUADA GRADE12APTO 3CENTROCAMPINASSP13010-000")
-        Consultar("delete from seg_itenslocal where chaveitem in (select i.chave from seg_itens i inner join seg_proposta p on p.chave=i.chaveproposta inner join seg_pasta s on s.chave=p.chavepasta where s.codcli=@pcodcli); " &
-                  "delete from seg_itens where chaveproposta in (select p.chave from seg_proposta p inner join seg_pasta s on s.chave=p.chavepasta where s.codcli=@pcodcli); " &
-                  "delete from seg_proposta where chavepasta in (select chave from seg_pasta where codcli=@pcodcli); delete from seg_pasta where codcli=@pcodcli; delete from clientes where codcli=@pcodcli", "pcodcli", codcli)
+        RemoverCliente(codcli, "seg_itenslocal")
         ' "Complemento" is wider than its column: it breaks with a hyphen, a glyph the PDF gives no text.
         Assert.True(falhas.Count = 0 AndAlso saiu AndAlso New String(texto.Where(AddressOf Char.IsLetter).ToArray()).Contains("NúmeroComplementoBairro"),
                     texto & vbLf & String.Join(vbLf, falhas) & vbLf & String.Join(", ", vistos))

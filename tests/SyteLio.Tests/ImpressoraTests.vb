@@ -144,13 +144,18 @@ Public Class ImpressoraTests
         Finally
             stFormulario.janelassimultaneas = False
             ' The client goes with its policies: other tests list this month's policies.
-            Consultar("delete from seg_itenscobertura where chaveitem in (select i.chave from seg_itens i inner join seg_proposta p on p.chave=i.chaveproposta inner join seg_pasta s on s.chave=p.chavepasta where s.codcli=@pcodcli); " &
-                      "delete from seg_itensdescricao where chaveitem in (select i.chave from seg_itens i inner join seg_proposta p on p.chave=i.chaveproposta inner join seg_pasta s on s.chave=p.chavepasta where s.codcli=@pcodcli); " &
-                      "delete from seg_itens where chaveproposta in (select p.chave from seg_proposta p inner join seg_pasta s on s.chave=p.chavepasta where s.codcli=@pcodcli); " &
-                      "delete from seg_proposta where chavepasta in (select chave from seg_pasta where codcli=@pcodcli); delete from seg_pasta where codcli=@pcodcli; delete from clientes where codcli=@pcodcli", "pcodcli", codcli)
+            RemoverCliente(codcli, "seg_itenscobertura", "seg_itensdescricao")
         End Try
         Assert.True(falhas.Count = 0, String.Join(vbLf, falhas))
         Assert.True(saiu, texto & vbLf & String.Join(", ", vistos) & vbLf & String.Join(vbLf, Mensagens))
+    End Sub
+
+    ''' <summary>Removes the test's client with its policies, their items and the rows of the item tables named.</summary>
+    Private Shared Sub RemoverCliente(ByVal codcli As Object, ByVal ParamArray tabelasDoItem As String())
+        Dim itens = "select i.chave from seg_itens i inner join seg_proposta p on p.chave=i.chaveproposta inner join seg_pasta s on s.chave=p.chavepasta where s.codcli=@pcodcli"
+        Consultar(String.Concat(tabelasDoItem.Select(Function(t) "delete from " & t & " where chaveitem in (" & itens & "); ")) &
+                  "delete from seg_itens where chaveproposta in (select p.chave from seg_proposta p inner join seg_pasta s on s.chave=p.chavepasta where s.codcli=@pcodcli); " &
+                  "delete from seg_proposta where chavepasta in (select chave from seg_pasta where codcli=@pcodcli); delete from seg_pasta where codcli=@pcodcli; delete from clientes where codcli=@pcodcli", "pcodcli", codcli)
     End Sub
 
     <Fact>
