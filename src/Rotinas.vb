@@ -594,9 +594,9 @@ Module Rotinas
             If sc.Status.Equals(ServiceProcess.ServiceControllerStatus.Stopped) Or sc.Status.Equals(ServiceProcess.ServiceControllerStatus.StopPending) Then
                 Try
                     sc.Start()
-                    ' WaitForStatus has no timeout here, so this call blocks until the service
-                    ' reports Running.
-                    sc.WaitForStatus(ServiceProcess.ServiceControllerStatus.Running)
+                    ' WaitForStatus gives up after the timeout and throws, which counts as an
+                    ' error.
+                    sc.WaitForStatus(ServiceProcess.ServiceControllerStatus.Running, TimeSpan.FromSeconds(30))
                 Catch ex As Exception
                     wl_erro = True
                 End Try
@@ -1113,10 +1113,10 @@ Module Rotinas
         local.config.AcceptChanges()
         Try
             ' config.xml is overwritten in CurDir(), the process's current directory at call time.
-            ' A failed write is ignored and still returns True.
+            ' A failed write returns False.
             local.config.WriteXml(CurDir() & "\config.xml")
         Catch
-
+            Return False
         End Try
 
 
@@ -1947,7 +1947,7 @@ Module Rotinas
 
             ' Delete removes rows in the Added state from Rows outright, so the count can shrink
             ' inside this loop. The i <= Count - 1 guard keeps the index inside the collection.
-            For i = 0 To tb.Rows.Count - 1
+            For i = tb.Rows.Count - 1 To 0 Step -1
                 If i <= tb.Rows.Count - 1 Then
                     tbRow = tb.Rows(i)
                     If Not tbRow.RowState = DataRowState.Deleted Then
@@ -2013,8 +2013,8 @@ Module Rotinas
     Public Function find_dataset_dec(ByVal tbTabela As DataTable, ByVal wc_campoprocura As String, ByVal wc_camporetorno As String, ByVal wn_valor As Integer) As Decimal
 
         Dim i As Integer
-        ' The value passes through a Single before being returned as Decimal.
-        Dim wn_ As Single = 0
+        ' The value is held as a Decimal.
+        Dim wn_ As Decimal = 0
 
         For i = 0 To tbTabela.Rows.Count - 1
             With tbTabela.Rows(i)
@@ -2149,6 +2149,7 @@ Module Rotinas
     End Function
     Public Function erro_comum(ByVal wc_corpo As String) As Boolean
 
+        fechar_aguardando()
         wc_mensagem_titulo = "Erro"
         wc_mensagem_cor = "vermelho"
         wc_mensagem_corpo = wc_corpo
@@ -2499,12 +2500,12 @@ Module Rotinas
                     Dim array As String() = {"Vinte", "Trinta", "Quarenta", "Cinquenta", "Sessenta", "Setenta", "Oitenta", "Noventa"}
                     Dim num As Integer = 10
                     If number Mod num = 0 Then
-                        Return (array((Decimal.ToInt64(number) \ num) - 2))
+                        Return (array((Decimal.ToInt64(number) \ num) - 2)) + " "
                     Else
                         Return array((Decimal.ToInt64(number) \ num) - 2) + " e " + getInteger(number Mod 10)
                     End If
                 Case Is = 100
-                    Return "Cem"
+                    Return "Cem "
                 ' Hundreds split into the hundreds word plus the remainder. For example, 350 gives
                 ' "Trezentos e Cinquenta". Exactly 100 is caught above as "Cem".
                 Case 101 To 999
@@ -2548,7 +2549,7 @@ Module Rotinas
                 Case 2000000 To 999999999
                     Select Case number Mod 1000000
                         Case Is = 0
-                            Return getInteger(number \ 1000000) + " Milhões"
+                            Return getInteger(number \ 1000000) + "Milhões"
                         Case Is <= 100
                             Return getInteger(number \ 1000000) + "Milhões e " + getInteger(number Mod 1000000)
                         Case Else

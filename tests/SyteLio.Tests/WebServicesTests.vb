@@ -145,4 +145,29 @@ Public Class WebServicesTests
         Assert.DoesNotContain("frmMensagem", vistos)
     End Sub
 
+    <Fact>
+    Public Sub Web_mode_with_the_server_unreachable_shows_the_error_without_the_wait_window()
+        AtrasDaLicenca()
+        Dim aguardandoNoErro As New List(Of Boolean)
+        Dim aguardandoDepois As Boolean = True
+        Dim vistos As List(Of String) = Nothing
+        Try
+            wc_tipoacesso = "W"
+            ' Nothing answers on this port: the insurers' list (command 500210) cannot load and shows the error.
+            wc_cnWeb = "http://127.0.0.1:8097/SyteLio650/ServiceSyteLio.asmx"
+            vistos = Ui.Run(Sub() Comando("500210"),
+                            Function(f)
+                                aguardandoNoErro.Add(Application.OpenForms.OfType(Of frmAguardando)().Any(Function(x) x.Visible))
+                                Return True
+                            End Function, erroEsperado:=True)
+            Ui.Run(Sub() aguardandoDepois = Application.OpenForms.OfType(Of frmAguardando)().Any(Function(x) x.Visible))
+        Finally
+            wc_tipoacesso = "D"
+        End Try
+        Assert.Equal({"frmMensagem"}, vistos)
+        ' The wait window ("Aguarde") is gone while the error is shown and after it.
+        Assert.Equal({False}, aguardandoNoErro)
+        Assert.False(aguardandoDepois)
+    End Sub
+
 End Class
