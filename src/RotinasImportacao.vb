@@ -769,7 +769,7 @@ Module RotinasImportacao
         Dim wc_stringfinal As String
 
         wc_stringfinal = ""
-        wc_stringinicial = UCase(wc_stringinicial)
+        wc_stringinicial = UCase(Trim(wc_stringinicial))
         For wn_conta = 1 To Len(Trim(wc_stringinicial))
             wc_letra = Mid(wc_stringinicial, wn_conta, 1)
             Select Case wc_letra
@@ -795,6 +795,16 @@ Module RotinasImportacao
                     wc_letra = "A"
                 Case "Õ"
                     wc_letra = "O"
+                Case "Â"
+                    wc_letra = "A"
+                Case "È"
+                    wc_letra = "E"
+                Case "Î", "Ì"
+                    wc_letra = "I"
+                Case "Ò"
+                    wc_letra = "O"
+                Case "Û", "Ù", "Ü"
+                    wc_letra = "U"
                 Case "á"
                     wc_letra = "a"
                 Case "à"
@@ -840,7 +850,7 @@ Module RotinasImportacao
 
         wc_stringfinal = ""
 
-        For wn_conta = 1 To Len(Trim(wc_stringinicial))
+        For wn_conta = 1 To Len(wc_stringinicial)
             wc_letra = Mid(wc_stringinicial, wn_conta, 1)
             Select Case wc_letra
                 Case "1", "2", "3", "4", "5", "6", "7", "8", "9", "0"
