@@ -46,11 +46,14 @@ Module RotinasWeb
 
         exibir_aguardando()
 
+        Dim componenteEnviarSmtp As SmtpClient = Nothing
+        Dim componenteEmail As MailMessage = Nothing
+
         Try
 
-            Dim componenteEnviarSmtp As New SmtpClient
+            componenteEnviarSmtp = New SmtpClient
             Dim componenteAnexo As System.Net.Mail.Attachment = Nothing
-            Dim componenteEmail As New MailMessage
+            componenteEmail = New MailMessage
 
             Dim wn_loadBalancing As Integer
             Dim wc_usuario, wc_senha As String
@@ -176,6 +179,13 @@ Module RotinasWeb
             ' forms.
             frmPainelEnvio.lblFalha.Text = Err.Description
             frmMailDigital.lblErro.Text = Err.Description
+        Finally
+            If componenteEmail IsNot Nothing Then
+                componenteEmail.Dispose()
+            End If
+            If componenteEnviarSmtp IsNot Nothing Then
+                componenteEnviarSmtp.Dispose()
+            End If
         End Try
 
         ' This is outside the Try, so the wait indicator closes after both a successful send and a
