@@ -190,6 +190,9 @@ Module RotinasWeb
         ' and the Catch path close it.
         Call exibir_aguardando()
 
+        Dim SmtpMail As SmtpClient = Nothing
+        Dim mail As MailMessage = Nothing
+
         Try
             Dim attachment As System.Net.Mail.Attachment
             attachment = Nothing
@@ -198,7 +201,7 @@ Module RotinasWeb
             Dim wc_usuario As String = tbParametros.Rows(0).Item("usuario")
             Dim wc_senha As String = tbParametros.Rows(0).Item("senha")
 
-            Dim SmtpMail As New SmtpClient
+            SmtpMail = New SmtpClient
 
             Dim wc_arquivo As String
             Dim wc_htm As String
@@ -212,7 +215,7 @@ Module RotinasWeb
             SmtpMail.Host = tbParametros.Rows(0).Item("smtp")
             SmtpMail.EnableSsl = tbParametros.Rows(0).Item("chkssl")
 
-            Dim mail As New MailMessage
+            mail = New MailMessage
 
             With tbEmail.Rows(0)
                 'pedir confirmação
@@ -326,6 +329,9 @@ Module RotinasWeb
             frmPainelEnvio.lblFalha.Text = Err.Description()
             frmMailDigital.lblErro.Text = Err.Description()
 
+        Finally
+            If mail IsNot Nothing Then mail.Dispose()
+            If SmtpMail IsNot Nothing Then SmtpMail.Dispose()
         End Try
 
         Call fechar_aguardando()
