@@ -12,26 +12,32 @@ Public Class Senhas
 
     Public Shared Function criptografa(ByVal wc_string As String, ByVal wc_addchave As String) As String
         Try
-            valTripleDES.Key = calculaMD5(wc_addchave + chaveSenha)
-            valTripleDES.Mode = CipherMode.ECB
+            SyncLock valTripleDES
+                valTripleDES.Key = calculaMD5(wc_addchave + chaveSenha)
+                valTripleDES.Mode = CipherMode.ECB
 
-            Dim byt As Byte() = ASCIIEncoding.ASCII.GetBytes(wc_string)
-            Dim encrypt As ICryptoTransform = valTripleDES.CreateEncryptor()
-            Dim retorno As Byte() = encrypt.TransformFinalBlock(byt, 0, byt.Length)
-            Return Convert.ToBase64String(retorno)
+                Dim byt As Byte() = ASCIIEncoding.ASCII.GetBytes(wc_string)
+                Using encrypt As ICryptoTransform = valTripleDES.CreateEncryptor()
+                    Dim retorno As Byte() = encrypt.TransformFinalBlock(byt, 0, byt.Length)
+                    Return Convert.ToBase64String(retorno)
+                End Using
+            End SyncLock
         Catch ex As Exception
             Return String.Empty
         End Try
     End Function
     Public Shared Function descriptografa(ByVal wc_string As String, ByVal wc_addchave As String) As String
         Try
-            valTripleDES.Key = calculaMD5(wc_addchave + chaveSenha)
-            valTripleDES.Mode = CipherMode.ECB
+            SyncLock valTripleDES
+                valTripleDES.Key = calculaMD5(wc_addchave + chaveSenha)
+                valTripleDES.Mode = CipherMode.ECB
 
-            Dim byt As Byte() = Convert.FromBase64String(wc_string)
-            Dim encrypt As ICryptoTransform = valTripleDES.CreateDecryptor()
-            Dim retorno As Byte() = encrypt.TransformFinalBlock(byt, 0, byt.Length)
-            Return ASCIIEncoding.ASCII.GetString(retorno)
+                Dim byt As Byte() = Convert.FromBase64String(wc_string)
+                Using encrypt As ICryptoTransform = valTripleDES.CreateDecryptor()
+                    Dim retorno As Byte() = encrypt.TransformFinalBlock(byt, 0, byt.Length)
+                    Return ASCIIEncoding.ASCII.GetString(retorno)
+                End Using
+            End SyncLock
         Catch ex As Exception
             Return String.Empty
         End Try

@@ -13,14 +13,20 @@ Public Class Senhas
     Public Shared Function criptografa(ByVal wc_string As String, ByVal wc_addchave As String) As String
         Try
 
-            'atribui o valor da senha
-            valTripleDES.Key = calculaMD5(wc_addchave + chaveSenha)
-            'atribui o algoritmo a tripleDes
-            valTripleDES.Mode = CipherMode.ECB
-            'pega a partir da string passada
-            Dim key As Byte() = System.Text.Encoding.ASCII.GetBytes(wc_string)
-            'converte a string
-            criptografa = Convert.ToBase64String(valTripleDES.CreateEncryptor().TransformFinalBlock(key, 0, key.Length))
+            ' The key is set on the shared provider and used at once, under its lock, so that two
+            ' threads with different keys cannot mix them.
+            SyncLock valTripleDES
+                'atribui o valor da senha
+                valTripleDES.Key = calculaMD5(wc_addchave + chaveSenha)
+                'atribui o algoritmo a tripleDes
+                valTripleDES.Mode = CipherMode.ECB
+                'pega a partir da string passada
+                Dim key As Byte() = System.Text.Encoding.ASCII.GetBytes(wc_string)
+                'converte a string
+                Using encrypt As ICryptoTransform = valTripleDES.CreateEncryptor()
+                    criptografa = Convert.ToBase64String(encrypt.TransformFinalBlock(key, 0, key.Length))
+                End Using
+            End SyncLock
 
         Catch ex As Exception
             criptografa = String.Empty
@@ -29,14 +35,18 @@ Public Class Senhas
 
     Public Shared Function descriptografa(ByVal wc_string As String, ByVal wc_addchave As String) As String
         Try
-            'atribui o valor da senha
-            valTripleDES.Key = calculaMD5(wc_addchave + chaveSenha)
-            'atribui o algoritmo a tripleDes
-            valTripleDES.Mode = CipherMode.ECB
-            'converte a string
-            Dim key As Byte() = System.Convert.FromBase64String(wc_string)
-            'retorna o valor convertido
-            descriptografa = System.Text.Encoding.ASCII.GetString(valTripleDES.CreateDecryptor().TransformFinalBlock(key, 0, key.Length))
+            SyncLock valTripleDES
+                'atribui o valor da senha
+                valTripleDES.Key = calculaMD5(wc_addchave + chaveSenha)
+                'atribui o algoritmo a tripleDes
+                valTripleDES.Mode = CipherMode.ECB
+                'converte a string
+                Dim key As Byte() = System.Convert.FromBase64String(wc_string)
+                'retorna o valor convertido
+                Using decrypt As ICryptoTransform = valTripleDES.CreateDecryptor()
+                    descriptografa = System.Text.Encoding.ASCII.GetString(decrypt.TransformFinalBlock(key, 0, key.Length))
+                End Using
+            End SyncLock
         Catch ex As Exception
             descriptografa = String.Empty
         End Try
