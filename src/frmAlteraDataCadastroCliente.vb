@@ -49,6 +49,7 @@ Public Class frmAlteraDataCadastroCliente
             Return True
 
         Catch ex As Exception
+            Call fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
