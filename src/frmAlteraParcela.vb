@@ -360,8 +360,8 @@ Public Class frmAlteraParcela
 
     Function consiste_campos() As Boolean
         With tbParcelas.Rows(0)
-            ' Valor is the only field checked; zero or negative is rejected.
-            If .Item("valor") <= 0 Then
+            ' Valor is the only field checked; empty, zero or negative is rejected.
+            If IsDBNull(.Item("valor")) OrElse .Item("valor") <= 0 Then
                 mensagem("Atenção!", "Valor da Parcela do Cliente inválido.")
                 calValor1.Focus()
                 Return False
