@@ -49,8 +49,8 @@ Public Class frmAlteraParcelaComissao
                 tbCompara.Rows(tbCompara.Rows.Count - 1)("dtprevista") = tbrow("dtprevista")
                 tbCompara.Rows(tbCompara.Rows.Count - 1)("vlprevisto") = tbrow("vlprevisto")
 
-                ' The form stays open only if at least one row has status 1.
-                If tbrow("cod_status") = 1 Then
+                ' The form stays open only if at least one row has status 1 or no status.
+                If IsDBNull(tbrow("cod_status")) OrElse tbrow("cod_status") = 1 Then
                     wl_temstatus = True
                 End If
 
@@ -145,7 +145,7 @@ Public Class frmAlteraParcelaComissao
 
             ' The total covers every row except status 3, whether it was edited or not. For
             ' example, 10.126 + 5.10 rounds to 15.23 below.
-            If tbrowpar.Item("cod_status") <> 3 Then    ' devolvido
+            If IsDBNull(tbrowpar.Item("cod_status")) OrElse tbrowpar.Item("cod_status") <> 3 Then    ' devolvido
                 wvlparcela = wvlparcela + tbrowpar.Item("vlprevisto")
             End If
 
