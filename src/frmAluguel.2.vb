@@ -34,6 +34,7 @@ Partial Public Class frmAluguel
 
         If carrega_datasets() = False Then
             Me.Dispose()
+            Exit Sub
         Else
             carregar_layout_grid(GridView1, Me.Name)
 
@@ -160,6 +161,7 @@ Partial Public Class frmAluguel
 
         Catch ex As Exception
             ' Any exception during loading shows its message and returns False.
+            fechar_aguardando()
             erro_comum(ex.Message)
             carrega_datasets = False
             Exit Function
@@ -323,7 +325,7 @@ Partial Public Class frmAluguel
             End If
             ' An item number of 0 is rejected. New items start at ultimoitem + 1, so this only
             ' fails if the user clears it.
-            If .Item("nitem") = 0 Then
+            If IsDBNull(.Item("nitem")) OrElse .Item("nitem") = 0 Then
                 mensagem("Atenção!", "Informe o número do item.")
                 Return False
             End If

@@ -197,7 +197,7 @@ Partial Public Class frmAuto
             Return False
         End If
 
-        If rw("nitem") = 0 Then
+        If IsDBNull(rw("nitem")) OrElse rw("nitem") = 0 Then
             mensagem("Atenção!", "Informe o número do item.")
             Return False
         End If

@@ -232,7 +232,7 @@ Public Class frmConsorcio
         End If
 
         ' Zero is the default of a new row, so this rejects an item number that was never set.
-        If wRow("nitem") = 0 Then
+        If IsDBNull(wRow("nitem")) OrElse wRow("nitem") = 0 Then
             mensagem("Atenção!", "Informe o número do item.")
             Return (False)
         End If

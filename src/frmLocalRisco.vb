@@ -296,7 +296,7 @@ Public Class frmLocalRisco
                 Return False
             End If
             ' Item number 0 is rejected; the spin editor allows 0 to 99999.
-            If .Item("nitem") = 0 Then
+            If IsDBNull(.Item("nitem")) OrElse .Item("nitem") = 0 Then
                 mensagem("Atenção!", "Informe o número do item.")
                 Return False
             End If

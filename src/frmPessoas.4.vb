@@ -132,7 +132,7 @@ Partial Public Class frmPessoas
                 mensagem("Atenção!", "Informe nome do titular para o seguro.")
                 Return False
             End If
-            If .Item("nitem") = 0 Then
+            If IsDBNull(.Item("nitem")) OrElse .Item("nitem") = 0 Then
                 mensagem("Atenção!", "Informe o número do item.")
                 Return False
             End If

@@ -294,7 +294,7 @@ Partial Public Class frmPrevidencia
                 Return False
             End If
 
-            If .Item("nitem") = 0 Then
+            If IsDBNull(.Item("nitem")) OrElse .Item("nitem") = 0 Then
                 mensagem("Atenção!", "Informe o número do item.")
                 Return False
             End If

@@ -271,7 +271,7 @@ Public Class frmREDescricao
             End If
             ' The spin editor allows 0 to 99999, so 0 is the only out-of-range value that can
             ' reach this check.
-            If .Item("nitem") = 0 Then
+            If IsDBNull(.Item("nitem")) OrElse .Item("nitem") = 0 Then
                 mensagem("Atenção!", "Informe o número do item.")
                 Return False
             End If

@@ -154,7 +154,7 @@ Partial Public Class frmViagem
 
 
         ' Item number 0 counts as not filled in.
-        If linha("nitem") = 0 Then
+        If IsDBNull(linha("nitem")) OrElse linha("nitem") = 0 Then
             Rotinas.mensagem("Atenção!", "Informe o número do item.")
 
             Return False
