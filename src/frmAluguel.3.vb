@@ -143,6 +143,8 @@ Partial Public Class frmAluguel
         n_cod = dsSeguro.Tables(wc_tabela + "aux").Rows(wn_linhadev(griddev))("codclirelacao")
         Dim n_cod_ref As Integer
         n_cod_ref = stCliente.codcli
+        Dim c_nome_ref = stCliente.nome
+        Dim n_codtipo_ref = stCliente.codtipo
         stCliente.codcli = n_cod
         stCliente.confirma = False
         stCliente.operacao = "A"
@@ -160,6 +162,8 @@ Partial Public Class frmAluguel
             End With
             dsSeguro.Tables(wc_tabela + "aux").AcceptChanges()
         End If
+        stCliente.nome = c_nome_ref
+        stCliente.codtipo = n_codtipo_ref
         Return True
     End Function
     Private Sub SimpleButton1_Click(sender As Object, e As EventArgs) Handles cmdBuscaCEP.Click

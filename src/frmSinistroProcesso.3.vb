@@ -186,9 +186,11 @@ Partial Public Class frmSinistroProcesso
             Exit Sub
         End If
 
-        ' stCliente is shared state, so the current code is kept here and put back after the
-        ' dialog closes.
+        ' stCliente is shared state, so the current code, name and type are kept here and put
+        ' back after the dialog closes.
         Dim wn_codigo As Integer = stCliente.codcli
+        Dim c_nome_ref = stCliente.nome
+        Dim n_codtipo_ref = stCliente.codtipo
         stCliente.codcli = dsTabelasSinistro.Tables("sinistro_processo").Rows(0).Item("cod_clicondutor")
         stCliente.confirma = False
         stCliente.operacao = "A"
@@ -205,6 +207,8 @@ Partial Public Class frmSinistroProcesso
             ' Only the name label is refreshed; the relationship label keeps its value.
             lblCondutor.Text = stCliente.nome
         End If
+        stCliente.nome = c_nome_ref
+        stCliente.codtipo = n_codtipo_ref
 
     End Sub
 
@@ -261,6 +265,8 @@ Partial Public Class frmSinistroProcesso
         End If
 
         Dim wn_codigo As Integer = stCliente.codcli
+        Dim c_nome_ref = stCliente.nome
+        Dim n_codtipo_ref = stCliente.codtipo
         stCliente.codcli = dsTabelasSinistro.Tables("sinistro_processo").Rows(0).Item("cod_clioficina")
         stCliente.confirma = False
         stCliente.operacao = "A"
@@ -273,6 +279,8 @@ Partial Public Class frmSinistroProcesso
         If stCliente.confirma Then
             lblOficina.Text = stCliente.nome
         End If
+        stCliente.nome = c_nome_ref
+        stCliente.codtipo = n_codtipo_ref
 
     End Sub
 
