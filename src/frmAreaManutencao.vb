@@ -160,6 +160,7 @@ Public Class frmAreaManutencao
             cn.Close()
             mensagem("AtençÃo!", "Comando efetuado com sucesso!")
         Catch ex As Exception
+            fechar_cn(cn)
             erro_comum(Err.Description)
         End Try
     End Sub
@@ -182,14 +183,14 @@ Public Class frmAreaManutencao
     End Function
 
     Public Function consiste_update() As Boolean
-        txtUpdate.Text = LCase(txtUpdate.Text)
+        Dim sUpdate As String = LCase(txtUpdate.Text)
 
-        If Not verificar_texto_existe_string(txtUpdate.Text, "update") Then
+        If Not verificar_texto_existe_string(sUpdate, "update") Then
             mensagem("AtençÃo!", "Comando UPDATE inválido. Falta comando UPDATE.")
             Return False
         End If
 
-        If Not verificar_texto_existe_string(txtUpdate.Text, "where") Then
+        If Not verificar_texto_existe_string(sUpdate, "where") Then
             mensagem("AtençÃo!", "Comando UPDATE inválido. Falta cláusula WHERE.")
             Return False
         End If
@@ -214,14 +215,14 @@ Public Class frmAreaManutencao
     End Function
 
     Public Function consiste_outros() As Boolean
-        txtOutros.Text = LCase(txtOutros.Text)
+        Dim sOutros As String = LCase(txtOutros.Text)
 
-        If verificar_texto_existe_string(txtOutros.Text, "update") Then
+        If verificar_texto_existe_string(sOutros, "update") Then
             mensagem("AtençÃo!", "Comando não pode ter a palavra UPDATE.")
             Return False
         End If
 
-        If verificar_texto_existe_string(txtOutros.Text, "delete") Then
+        If verificar_texto_existe_string(sOutros, "delete") Then
             mensagem("AtençÃo!", "Comando não pode ter a palavra DELETE.")
             Return False
         End If

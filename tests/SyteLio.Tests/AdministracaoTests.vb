@@ -100,4 +100,38 @@ Public Class AdministracaoTests
         Assert.Contains(login.Tables("acesso_usuario_principal").Rows.Cast(Of DataRow)(), Function(r) r("cod_principal") = 100120)
     End Sub
 
+    <Fact>
+    Public Sub Maintenance_area_update_writes_the_values_as_typed()
+        AtrasDaLicenca()
+        Dim nome As String = "CONTATO DA MANUTENÇÃO " & Guid.NewGuid().ToString("N").Substring(0, 8).ToUpper()
+        Dim codigo As Integer
+        Using c As New SqlConnection(wc_cnDireta)
+            c.Open()
+            Dim cmd As New SqlCommand("insert into agenda_fone (nome,contato,fones,obs) values (@pnome,'','',''); select codigo from agenda_fone where nome=@pnome", c)
+            cmd.Parameters.AddWithValue("pnome", nome)
+            codigo = cmd.ExecuteScalar()
+        End Using
+        Dim falhas As New List(Of String)
+        Dim contato As Object = Nothing
+        Mensagens.Clear()
+        Try
+            ' An UPDATE typed in the maintenance area, run and confirmed.
+            Dentro("frmConfirma") = {Sub(f) DirectCast(f, frmConfirma).SimpleButton2.PerformClick()}
+            Passos(falhas, Function()
+                               abrir_form(Formularios.frmAreaManutencao, False)
+                               Return Formularios.frmAreaManutencao
+                           End Function,
+                   Sub(f)
+                       f.txtUpdate.Text = "UPDATE agenda_fone SET contato='Maria Souza' WHERE codigo=" & codigo
+                       f.SimpleButton3.PerformClick()
+                   End Sub)
+            contato = Consultar("select contato from agenda_fone where codigo=@pcodigo", "pcodigo", codigo)
+        Finally
+            Consultar("delete from agenda_fone where codigo=@pcodigo", "pcodigo", codigo)
+        End Try
+        Assert.True(falhas.Count = 0, String.Join(vbLf, falhas) & vbLf & String.Join(vbLf, Mensagens))
+        Assert.Contains("frmMensagem: Comando efetuado com sucesso!", Mensagens)
+        Assert.Equal("Maria Souza", contato)
+    End Sub
+
 End Class
