@@ -39,6 +39,7 @@ Partial Public Class frmAuto
       ' When loading fails the form disposes itself, and none of the item setup below runs.
       If Not carrega_datasets() Then
          Dispose()
+         Return
       Else
 
          Call carregar_layout_grid(GridView1, Name)
@@ -187,6 +188,7 @@ Partial Public Class frmAuto
 
          Return True
       Catch ex As Exception
+         fechar_aguardando()
          erro_comum(ex.Message)
          Return False
       End Try

@@ -48,6 +48,7 @@ Public Class frmLocalRisco
 
         If Not carrega_datasets() Then
             Me.Dispose()
+            Exit Sub
         Else
             carregar_layout_grid(GridView1, Me.Name)
             carrega_combo_tipo_logradouro(cmbTipoLogradouro)

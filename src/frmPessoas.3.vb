@@ -34,9 +34,9 @@ Partial Public Class frmPessoas
         Rotinas.texto_frameCPF(fraCPF)
 
         If carrega_datasets() = False Then
-            ' A failed load disposes the form here, but the rest of this handler still runs and
-            ' sets the grid filters below.
+            ' A failed load disposes the form here, and the rest of this handler does not run.
             MyBase.Dispose()
+            Exit Sub
         Else
             Rotinas.carregar_layout_grid(GridView1, MyBase.Name)
 

@@ -33,6 +33,7 @@ Partial Public Class frmPrevidencia
 
         If Not carrega_datasets() Then
             Me.Dispose()
+            Exit Sub
         Else
             carregar_layout_grid(GridView1, Me.Name)
 

@@ -42,6 +42,7 @@ Public Class frmREDescricao
 
         If carrega_datasets() = False Then
             Dispose()
+            Exit Sub
         Else
             ' The grid layout is stored under the form name, the same key used by the save and
             ' delete layout buttons.

@@ -28,6 +28,7 @@ Partial Public Class frmViagem
             ' Disposing here is how the form reacts to carrega_datasets returning False after a
             ' failed or empty load.
             Me.Dispose()
+            Exit Sub
         Else
             Rotinas.carregar_layout_grid(GridView1, Me.Name)
             ' cria a tabela
