@@ -544,11 +544,15 @@ Partial Public Class frmAuto
 
     Private Sub NavBarItem4_LinkClicked(sender As System.Object, e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles NavBarItem4.LinkClicked
         Dim j, k As Integer
+        Dim nomeAnt As Object
+        Dim tipoAnt As Object
         If Not linha_valida(GridView6) Then
             Exit Sub
         End If
         j = dsSeguro.Tables("seg_itenscondutoraux").Rows(wn_linhadev(GridView6)).Item("codclirelacao")
         k = stCliente.codcli
+        nomeAnt = stCliente.nome
+        tipoAnt = stCliente.codtipo
 
         stCliente.codcli = j
         stCliente.confirma = False
@@ -567,5 +571,7 @@ Partial Public Class frmAuto
             End With
             dsSeguro.Tables("seg_itenscondutoraux").AcceptChanges()
         End If
+        stCliente.nome = nomeAnt
+        stCliente.codtipo = tipoAnt
     End Sub
 End Class
