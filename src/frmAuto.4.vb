@@ -54,6 +54,7 @@ Partial Public Class frmAuto
             SegitensperfilauxBindingSource.DataSource = dsSeguro.Tables("segitensperfilaux")
             Return True
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
@@ -147,9 +148,14 @@ Partial Public Class frmAuto
             ' The new key must be written first, because carregar_perguntas_questionario reads it
             ' from this row. The rebuild then drops answers that do not belong to the new
             ' questionnaire.
+            Dim wo_perfilant As Object = dr.Item("chave_perfil")
             dr.Item("chave_perfil") = stPerfil.qcabec
             dr = Nothing
-            Call carregar_perguntas_questionario()
+            If Not carregar_perguntas_questionario() Then
+                dsSeguro.Tables("seg_itensauto").Rows(0).Item("chave_perfil") = wo_perfilant
+                Call carregar_perguntas_questionario()
+                Exit Sub
+            End If
             Call montar_exibicao_perfil()
         End If
     End Sub
