@@ -198,10 +198,10 @@ Partial Public Class frmBaixaComisao
     Private Sub GridControl1_KeyPress(sender As Object, e As KeyPressEventArgs) Handles GridControl1.KeyPress
         If Not Rotinas.linha_valida(GridView1) Then Exit Sub
 
-        ' Enter opens the settle dialog directly, without the cod_tipolanca 3 adjustment step the
-        ' ribbon button runs.
+        ' Enter runs the same settle flow as the ribbon button, including the cod_tipolanca 3
+        ' adjustment step.
         If e.KeyChar = Convert.ToChar(Keys.Return) Then
-            frmBaixaComissaoBaixar.ShowDialog()
+            cmdBaixar_LinkClicked(cmdBaixar, Nothing)
         End If
 
     End Sub

@@ -26,4 +26,122 @@ Partial Public Class ComissoesTests
         Assert.Equal(Today.ToString("dd/MM/yyyy"), mostrado)
     End Sub
 
+    ''' <summary>
+    ''' Write-off of the marked commissions (200100) with the list sorted by due date, latest first: of three free commissions
+    ''' of a producer (due on three days of a month nobody else uses), the first and the last are marked and written off; the
+    ''' list keeps only the middle one (the user's setting writes each off on its own due date, without asking for a date).
+    ''' </summary>
+    <Fact>
+    Public Sub Commission_write_off_of_the_marked_removes_them_from_a_sorted_list()
+        AtrasDaLicenca()
+        CriarCadastros()
+        ExcluirRamo()
+        Dim nome As String = "PRODUTOR DA BAIXA " & Guid.NewGuid().ToString("N").Substring(0, 8).ToUpper()
+        Dim codprod As Integer = Consultar("insert into produtores (nome,nomecompleto,docrecibo,cod_status,cod_pessoa,comissao,corretora,rateiopl,obs) values (@pnome,@pnome,'',1,1,10,0,0,''); select scope_identity()", "pnome", nome)
+        Dim dia As New Date(2045, 1, 10)
+        Dim falhas As New List(Of String)
+        Dim mensagens As New List(Of String)
+        Dim restantes As New List(Of String)
+        Dim abertas As New List(Of String)
+        Dim padrao = stFinanceiro.datapadraobaixacomissao
+        Try
+            For Each d In {0, 1, 2}
+                Assert.True(webservicelocal.frmLancaComissaoLivre_Salvar(wc_wregcliente, codprod, dia.AddDays(d), 100 + d, nome & " " & (d + 1), False, 1).Rows(0)("vf"))
+            Next
+            stFinanceiro.datapadraobaixacomissao = 3
+            Abrindo(Sub() Comando("200100"), "frmBaixaComisao", {"cmdBaixarMarcados"}, falhas, mensagens,
+                    Sub(f)
+                        Dim baixa = DirectCast(f, frmBaixaComisao)
+                        baixa.radioSeguradora.EditValue = 2
+                        baixa.dtVence1.DateTime = dia
+                        baixa.dtVence2.DateTime = dia.AddDays(2)
+                        baixa.SimpleButton5.PerformClick()
+                        baixa.GridView1.Columns("dtprevista").SortOrder = DevExpress.Data.ColumnSortOrder.Descending
+                        baixa.tbComissoes.Select("obs='" & nome & " 1'")(0)("chkbaixa") = True
+                        baixa.tbComissoes.Select("obs='" & nome & " 3'")(0)("chkbaixa") = True
+                    End Sub, manter:=True,
+                    agir:=Function(f)
+                              If TypeOf f Is frmConfirma Then
+                                  Clicar(DirectCast(f, frmConfirma).SimpleButton2)
+                                  Return False
+                              End If
+                              Return True
+                          End Function)
+            Ui.Run(Sub()
+                       Dim baixa = Formularios.frmBaixaComisao
+                       For h As Integer = 0 To baixa.GridView1.RowCount - 1
+                           restantes.Add(CStr(baixa.GridView1.GetRowCellValue(h, "obs")))
+                       Next
+                       baixa.Dispose()
+                   End Sub)
+            Using c As New SqlConnection(wc_cnDireta)
+                c.Open()
+                Dim cmd As New SqlCommand("select com_cabec.obs from com_parcelas inner join com_cabec on com_parcelas.cod_cabec=com_cabec.codigo where com_cabec.obs like @pnome and com_parcelas.cod_status=1", c)
+                cmd.Parameters.AddWithValue("pnome", nome & " %")
+                Using r = cmd.ExecuteReader()
+                    While r.Read()
+                        abertas.Add(r.GetString(0))
+                    End While
+                End Using
+            End Using
+        Finally
+            stFinanceiro.datapadraobaixacomissao = padrao
+            Consultar("delete from com_extrato where cod_produtor=@pcodprod; delete from com_rateio where cod_produtor=@pcodprod; delete from com_parcelas where cod_cabec in (select codigo from com_cabec where obs like @pnome); " &
+                      "delete from com_cabec where obs like @pnome; delete from produtores where codprod=@pcodprod", "pcodprod", codprod, "pnome", nome & " %")
+        End Try
+        Assert.True(falhas.Count = 0, String.Join(vbLf, falhas))
+        ' The server wrote off the two marked; the list shows what is still open.
+        Assert.Equal({nome & " 2"}, abertas)
+        Assert.Equal({nome & " 2"}, restantes)
+    End Sub
+
+    ''' <summary>
+    ''' Write-off (200100) of an insurer's invoice commission (launch type 3) by Enter on its row, with the user's setting that
+    ''' adjusts invoices before their write-off: the adjustment comes first, as with the ribbon's button; closed without
+    ''' confirming, no write-off opens.
+    ''' </summary>
+    <Fact>
+    Public Sub Commission_write_off_by_Enter_adjusts_an_invoice_first()
+        AtrasDaLicenca()
+        CriarCadastros()
+        ExcluirRamo()
+        Dim obs As String = "FATURA DO ENTER " & Guid.NewGuid().ToString("N").Substring(0, 8).ToUpper()
+        Dim dia As New Date(2045, 2, 10)
+        Consultar("insert into com_cabec (cod_tipolanca,cod_proposta,premioliquido,parcelacalculo,comissaotrab,impostoretido,valorcomissao,qtd_comissao,qtd_parcelas,obs,dtproducao,lancamentoconfirmado) values (3,0,1000,1000,10,0,100,1,1,@pobs,@pdia,1); " &
+                  "insert into com_parcelas (automatica,cod_cabec,cod_proposta,cod_status,dtprevista,faturaseguradora,nparcela,vlprevisto,vlrecebe) select 0,codigo,0,1,@pdia,'',1,100,0 from com_cabec where obs=@pobs; " &
+                  "insert into com_rateio (cod_cabec,cod_parcela,cod_produtor,cod_proposta,rateio,vlprevisto,vlrecebido) select p.cod_cabec,p.codigo,(select codprod from produtores where cod_padrao=1),0,100,100,0 from com_parcelas p inner join com_cabec c on p.cod_cabec=c.codigo where c.obs=@pobs; " &
+                  "insert into seg_parcelas (cod_cabec,cod_proposta,cod_status,nparcela,dtvencimento,valor) select codigo,0,1,1,@pdia,1000 from com_cabec where obs=@pobs", "pobs", obs, "pdia", dia)
+        Dim falhas As New List(Of String)
+        Dim mensagens As New List(Of String)
+        Dim vistos As New List(Of String)
+        Dim ajuste = stBaixaComissao.usarajuste
+        Try
+            stBaixaComissao.usarajuste = True
+            Abrindo(Sub() Comando("200100"), "frmBaixaComisao", {}, falhas, mensagens,
+                    Sub(f)
+                        Dim baixa = DirectCast(f, frmBaixaComisao)
+                        baixa.radioSeguradora.EditValue = 2
+                        baixa.dtVence1.DateTime = dia
+                        baixa.dtVence2.DateTime = dia
+                        baixa.SimpleButton5.PerformClick()
+                        baixa.GridView1.FocusedRowHandle = 0
+                    End Sub, manter:=True)
+            ' Enter on the list, as the user presses it.
+            vistos = Ui.Run(Sub()
+                                Dim baixa = Formularios.frmBaixaComisao
+                                Try
+                                    GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(baixa.GridControl1, {New KeyPressEventArgs(ChrW(13))})
+                                Finally
+                                    baixa.Dispose()
+                                End Try
+                            End Sub)
+        Finally
+            stBaixaComissao.usarajuste = ajuste
+            Consultar("delete from seg_parcelas where cod_cabec in (select codigo from com_cabec where obs=@pobs); delete from com_rateio where cod_cabec in (select codigo from com_cabec where obs=@pobs); " &
+                      "delete from com_parcelas where cod_cabec in (select codigo from com_cabec where obs=@pobs); delete from com_cabec where obs=@pobs", "pobs", obs)
+        End Try
+        Assert.True(falhas.Count = 0, String.Join(vbLf, falhas))
+        Assert.Equal({"frmBaixaComissaoAjusteFatura"}, vistos)
+    End Sub
+
 End Class
