@@ -1,5 +1,6 @@
 Imports System.ComponentModel.Design
 Imports System.Data.SqlClient
+Imports System.Collections.Generic
 Imports System.Windows.Forms.ComponentModel.Com2Interop
 Imports DevExpress.Charts.Model
 Imports DevExpress.XtraEditors
@@ -22,7 +23,7 @@ Partial Public Class frmBaixaComisao
         GridView1.PostEditor()
         Dim ln As Integer
         Dim linhas_marcadas As Integer = 0
-        Dim soma_comissao As Single = 0
+        Dim soma_comissao As Decimal = 0
         Dim tb_baixas As New DataTable("baixas")
         tb_baixas.Columns.Add("codigo", GetType(Integer))
         tb_baixas.Columns.Add("cod_cabec", GetType(Integer))
@@ -165,16 +166,20 @@ Partial Public Class frmBaixaComisao
             Exit Sub
         End If
 
-        ' Deleted rows drop out of the view and the later positions shift, so walking backwards
-        ' keeps the positions not yet visited valid.
+        ' Deleted rows drop out of the view and positions shift, so the settled rows are
+        ' collected first and deleted afterwards.
+        Dim linhas_baixadas As New List(Of DataRow)
         For ln = GridView1.RowCount - 1 To 0 Step -1
             With tbComissoes.Rows(GridView1.GetDataSourceRowIndex(ln))
                 If .RowState <> DataRowState.Deleted Then
                     If .Item("chkbaixa") = True Then
-                        .Delete()
+                        linhas_baixadas.Add(tbComissoes.Rows(GridView1.GetDataSourceRowIndex(ln)))
                     End If
                 End If
             End With
+        Next
+        For Each linha_baixada As DataRow In linhas_baixadas
+            linha_baixada.Delete()
         Next
         ' Removes the deleted rows for good so they are not left pending as changes.
         tbComissoes.AcceptChanges()

@@ -42,7 +42,8 @@ Partial Public Class ComissoesTests
         Dim falhas As New List(Of String)
         Dim mensagens As New List(Of String)
         Dim restantes As New List(Of String)
-        Dim abertas As New List(Of String)
+        Dim abertas As Integer
+        Dim aberta As String = Nothing
         Dim padrao = stFinanceiro.datapadraobaixacomissao
         Try
             For Each d In {0, 1, 2}
@@ -74,16 +75,10 @@ Partial Public Class ComissoesTests
                        Next
                        baixa.Dispose()
                    End Sub)
-            Using c As New SqlConnection(wc_cnDireta)
-                c.Open()
-                Dim cmd As New SqlCommand("select com_cabec.obs from com_parcelas inner join com_cabec on com_parcelas.cod_cabec=com_cabec.codigo where com_cabec.obs like @pnome and com_parcelas.cod_status=1", c)
-                cmd.Parameters.AddWithValue("pnome", nome & " %")
-                Using r = cmd.ExecuteReader()
-                    While r.Read()
-                        abertas.Add(r.GetString(0))
-                    End While
-                End Using
-            End Using
+            ' The producer's commissions still open.
+            Dim abertos = "from com_parcelas inner join com_cabec on com_parcelas.cod_cabec=com_cabec.codigo where com_cabec.obs like @pnome and com_parcelas.cod_status=1"
+            abertas = Consultar("select count(*) " & abertos, "pnome", nome & " %")
+            aberta = Consultar("select max(com_cabec.obs) " & abertos, "pnome", nome & " %")
         Finally
             stFinanceiro.datapadraobaixacomissao = padrao
             Consultar("delete from com_extrato where cod_produtor=@pcodprod; delete from com_rateio where cod_produtor=@pcodprod; delete from com_parcelas where cod_cabec in (select codigo from com_cabec where obs like @pnome); " &
@@ -91,7 +86,8 @@ Partial Public Class ComissoesTests
         End Try
         Assert.True(falhas.Count = 0, String.Join(vbLf, falhas))
         ' The server wrote off the two marked; the list shows what is still open.
-        Assert.Equal({nome & " 2"}, abertas)
+        Assert.Equal(1, abertas)
+        Assert.Equal(nome & " 2", aberta)
         Assert.Equal({nome & " 2"}, restantes)
     End Sub
 
