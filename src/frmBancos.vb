@@ -46,6 +46,7 @@ Public Class frmBancos
 
             carrega_dataset = True
         Catch ex As Exception
+            Rotinas.fechar_aguardando()
             Rotinas.erro_comum(ex.Message)
             carrega_dataset = False
         End Try
