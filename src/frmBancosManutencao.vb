@@ -22,7 +22,7 @@ Public Class frmBancosManutencao
         Dim wn_codigo As Integer
 
         txtCodigo.Text = Trim(txtCodigo.Text)
-        If txtCodigo.Text = ")" Then
+        If txtCodigo.Text <> "" AndAlso Val(txtCodigo.Text) = 0 Then
             mensagem("Atenção!", "Código do banco inválido.")
             txtCodigo.Focus()
             Exit Sub
