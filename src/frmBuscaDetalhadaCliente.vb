@@ -174,6 +174,7 @@ Public Class frmBuscaDetalhadaCliente
             Return True
 
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
 
@@ -447,14 +448,10 @@ Public Class frmBuscaDetalhadaCliente
 
         End If
 
-        ' confirma and tipo are set here, before the code 20 checks below run.
-        stBuscaCliente.confirma = -1
-        stBuscaCliente.tipo = cmbTipoBusca.EditValue
-
-        ' Code 20 must be numeric and at most six characters long. For example, "123456" is
-        ' accepted and "1234567" is rejected.
+        ' Code 20 must contain only digits and be at most six characters long. For example,
+        ' "123456" is accepted and "1234567" is rejected.
         If cmbTipoBusca.EditValue = 20 Then
-            If Not IsNumeric(txtTexto.Text) Then
+            If Not IsNumeric(txtTexto.Text) Or txtTexto.Text Like "*[!0-9]*" Then
                 mensagem("Atenção!", "Código inválido.")
                 txtTexto.Focus()
                 Return False
@@ -469,6 +466,9 @@ Public Class frmBuscaDetalhadaCliente
         Else
             stBuscaCliente.descricao = Trim(txtTexto.Text)
         End If
+        ' confirma and tipo are set once the code 20 checks above have passed.
+        stBuscaCliente.confirma = -1
+        stBuscaCliente.tipo = cmbTipoBusca.EditValue
         stBuscaCliente.data = Today
         stBuscaCliente.codigo = 0
 

@@ -307,4 +307,86 @@ Public Class ClientesTests
         Assert.Equal(1, relacionados)
     End Sub
 
+    ''' <summary>
+    ''' A bank account added in the client record (Incluir of its accounts): a CPF mistyped in its box and left, then the
+    ''' client's own CPF taken with Usar do Cliente; the account is confirmed with the client's CPF.
+    ''' </summary>
+    <Fact>
+    Public Sub Bank_account_takes_the_client_CPF_after_a_mistyped_one_and_is_confirmed()
+        AtrasDaLicenca()
+        Dim codcli = ClienteCompleto()
+        Consultar("update clientes set cpf='111.444.777-35' where codcli=@pcodcli", "pcodcli", codcli)
+        Dim falhas As New List(Of String)
+        Dim contas As DataTable = Nothing
+        Mensagens.Clear()
+        Dentro("frmContaBancaria") = {Sub(f As frmContaBancaria)
+                                          f.txtCPF.Focus()
+                                          f.txtCPF.Text = "111.444.777-00"
+                                          f.txtAgencia.Focus()
+                                          f.SimpleButton1.PerformClick()
+                                          f.txtAgencia.Text = "0002"
+                                          f.txtConta.Text = "98765-4"
+                                          f.cmdConfirma.PerformClick()
+                                      End Sub}
+        Passos(falhas, Function()
+                           stCliente.codcli = codcli
+                           stCliente.codtipo = 1
+                           stCliente.confirma = False
+                           stCliente.operacao = "A"
+                           stCliente.botaosalvar = True
+                           stCliente.sairdireto = True
+                           Formularios.frmClientes.Dispose()
+                           abrir_form(Formularios.frmClientes, False)
+                           Return Formularios.frmClientes
+                       End Function,
+               Sub(f)
+                   ' The user first brings the accounts' tab to the front.
+                   Dim pai As Control = f.SimpleButton7.Parent
+                   While pai IsNot Nothing
+                       If TypeOf pai Is TabPage Then DirectCast(pai.Parent, TabControl).SelectedTab = DirectCast(pai, TabPage)
+                       pai = pai.Parent
+                   End While
+                   f.SimpleButton7.PerformClick()
+               End Sub,
+               Sub(f) contas = f.tbConta.Copy())
+        Assert.True(falhas.Count = 0, String.Join(vbLf, falhas) & vbLf & String.Join(vbLf, Mensagens))
+        Assert.DoesNotContain("frmMensagem: Informe um CPF válido.", Mensagens)
+        Assert.Single(contas.Select("conta='98765-4' and cpfcnpj='111.444.777-35'"))
+    End Sub
+
+    ''' <summary>
+    ''' The main window's detailed search by client code, the code typed as "1,5": the search says the code is invalid
+    ''' and, closed without a search, leaves the client list as it was.
+    ''' </summary>
+    <Fact>
+    Public Sub Detailed_search_by_a_client_code_typed_with_a_comma_is_refused_and_leaves_the_list()
+        AtrasDaLicenca()
+        ' The first client's code is 000001; two more clients have none.
+        CriarCadastros()
+        Dim codcli = ClienteCompleto()
+        ClienteCompleto()
+        SelecionarCliente(codcli)
+        Dim falhas As New List(Of String)
+        Dim listados As New List(Of Integer)
+        Mensagens.Clear()
+        Dentro("frmBuscaDetalhadaCliente") = {Sub(f As frmBuscaDetalhadaCliente)
+                                                  f.cmbTipoBusca.EditValue = 20
+                                                  f.txtTexto.Text = "1,5"
+                                                  f.cmdConfirma.PerformClick()
+                                              End Sub}
+        Dialogo(falhas, Sub() Clicado(Formularios.frmInicial.SimpleButton35))
+        Ui.Run(Sub()
+                   For Each linha As DataRow In Formularios.frmInicial.dsInicial.Tables("clientes").Rows
+                       listados.Add(linha("codcli"))
+                   Next
+                   ' The client types the search took stay with the main window: put back as the start left them, for the tests after.
+                   For i As Integer = 1 To 7
+                       GetType(frmInicial).GetField("wn_codtipo" & i, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(Formularios.frmInicial, 0)
+                   Next
+               End Sub)
+        Assert.True(falhas.Count = 0, String.Join(vbLf, falhas) & vbLf & String.Join(vbLf, Mensagens))
+        Assert.Contains("frmMensagem: Código inválido.", Mensagens)
+        Assert.Equal({codcli}, listados)
+    End Sub
+
 End Class
