@@ -59,7 +59,7 @@ Public Class frmCP_AcumuladoDia
 
     Private Sub SimpleButton5_Click(sender As Object, e As EventArgs) Handles SimpleButton5.Click
         Dim i As Integer
-        Dim tot As Single
+        Dim tot As Decimal
 
         Dim data1 As Date = data12(dtVence1.DateTime)
         Dim data2 As Date = data12(dtVence2.DateTime)

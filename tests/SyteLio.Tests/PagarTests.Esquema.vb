@@ -96,4 +96,37 @@ Partial Public Class PagarTests
         Assert.Equal({"frmMensagem: Já existe um padrão definido. Remova o padrão antes de selecionar outro."}, Mensagens.Where(Function(m) m.StartsWith("frmMensagem")))
     End Sub
 
+    <Fact>
+    Public Sub Payables_accumulated_per_day_keep_their_cents()
+        AtrasDaLicenca()
+        CriarCadastros()
+        ' These screens need no branch: it goes again.
+        ExcluirRamo()
+        ' A bill of its own with two open titles on two days of a month no other test uses, as the bills screen saves them.
+        Dim nota As Integer = Consultar("insert into cp_nota (automatico,cod_ccusto,cod_fornecedor,cod_grupo,cod_subgrupo,cod_usuario,dtemissao,dtlanca,nota,obs,vlbruto,vldesconto,vlliquido) " &
+                                        "select 'N',(select codigo from cp_ccusto where descricao='CENTRO DA FAIXA'),(select codigo from fornecedor where razao='FORNECEDOR DA FAIXA'),(select codigo from cp_grupo where descricao='DESPESAS DA FAIXA'),(select codigo from cp_subgrupo where descricao='SUBGRUPO DA FAIXA'),1,@pdia,@pdia,'NOTA DO ACUMULADO','',223456.79,0,223456.79; " &
+                                        "select max(codigo) from cp_nota", "pdia", #3/1/2061#)
+        Dim acumulados As New List(Of Decimal)
+        Dim falhas As New List(Of String)
+        Try
+            For Each t In {Tuple.Create(1, #3/1/2061#, 123456.78D), Tuple.Create(2, #3/2/2061#, 100000.01D)}
+                Consultar("insert into cp_titulo (cod_cc,cod_formapagto,cod_local,cod_nota,cod_status,documento,dtvencimento,nparcela,titulo,vldesconto,vljuros,vloriginal,vlpago) " &
+                          "values (0,0,0,@pnota,1,'',@pvence,@pparcela,'',0,0,@pvalor,0)", "pnota", nota, "pvence", t.Item2, "pparcela", t.Item1, "pvalor", t.Item3)
+            Next
+            Passos(falhas, Function() Comando(Of frmCP_AcumuladoDia)("200180", Function() Formularios.frmCP_AcumuladoDia),
+                   Sub(f)
+                       f.dtVence1.DateTime = #3/1/2061#
+                       f.dtVence2.DateTime = #3/31/2061#
+                       f.SimpleButton5.PerformClick()
+                       For Each linha As DataRow In f.tbTitulo.Rows
+                           acumulados.Add(linha("acumulado"))
+                       Next
+                   End Sub)
+        Finally
+            Consultar("delete from cp_titulo where cod_nota=@pnota; delete from cp_nota where codigo=@pnota", "pnota", nota)
+        End Try
+        Assert.True(falhas.Count = 0, String.Join(vbLf, falhas))
+        Assert.Equal({123456.78D, 223456.79D}, acumulados)
+    End Sub
+
 End Class
