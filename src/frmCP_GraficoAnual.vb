@@ -120,11 +120,11 @@ Public Class frmCP_GraficoAnual
                     DsPagar.grafico_grupo.Rows(i).Item("descricao") = mes_extenso(CInt(.Item("mes"))) + vbCrLf +
             Format(DsPagar.grafico_grupo.Rows(i).Item("valor"), "###,###,##0.00") + " " +
              stRegiao.literal_moeda + " | " +
-            Format((DsPagar.grafico_grupo.Rows(i).Item("valor") * 100) / total, "##0.00") + "%"
+            Format(If(total = 0, 0, (DsPagar.grafico_grupo.Rows(i).Item("valor") * 100) / total), "##0.00") + "%"
                 Else
                 DsPagar.grafico_grupo.Rows(i).Item("descricao") = mes_extenso(CInt(.Item("mes"))) + vbCrLf + "R$ " +
         Format(DsPagar.grafico_grupo.Rows(i).Item("valor"), "###,###,##0.00") + " | " +
-         Format((DsPagar.grafico_grupo.Rows(i).Item("valor") * 100) / total, "##0.00") + "%"
+         Format(If(total = 0, 0, (DsPagar.grafico_grupo.Rows(i).Item("valor") * 100) / total), "##0.00") + "%"
                 End If
             End With
         Next
