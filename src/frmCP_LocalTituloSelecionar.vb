@@ -32,6 +32,7 @@ Public Class frmCP_LocalTituloSelecionar
         wcodtabelaarray.Columns.Add("codigo", GetType(Integer))
         Dim n As Integer
         Dim ptitulos As Integer = 0
+        Dim wlinhas As New List(Of DataRow)
         For n = 0 To frmTitulo_Pagar.GridView1.RowCount - 1
 
             If frmTitulo_Pagar.GridView1.IsRowSelected(n) Then
@@ -45,6 +46,7 @@ Public Class frmCP_LocalTituloSelecionar
                 wcodtabelaarray.Rows.Add()
                 wcodtabelaarray.Rows(wcodtabelaarray.Rows.Count - 1).Item("codigo") = ldr("codigo")
                 ptitulos = ptitulos + 1
+                wlinhas.Add(ldr)
 
                 ldr = Nothing
 
@@ -97,14 +99,9 @@ Public Class frmCP_LocalTituloSelecionar
 
             ' Local rows change only after the server accepted, walking the same selection that
             ' was sent.
-            For n = 0 To frmTitulo_Pagar.GridView1.RowCount - 1
-                If frmTitulo_Pagar.GridView1.IsRowSelected(n) Then
-                    Dim ldr As DataRow = frmTitulo_Pagar.tbTitulo.Rows(frmTitulo_Pagar.GridView1.GetDataSourceRowIndex(n))
-                    ldr("cod_local") = wcod_local
-                    ldr("localtitulo_descricao") = wdesc_local
-                    ldr = Nothing
-                End If
-
+            For Each ldr As DataRow In wlinhas
+                ldr("cod_local") = wcod_local
+                ldr("localtitulo_descricao") = wdesc_local
             Next
             ' AcceptChanges keeps these edits from showing as pending changes in tbTitulo.
             frmTitulo_Pagar.tbTitulo.AcceptChanges()
