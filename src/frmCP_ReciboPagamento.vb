@@ -89,7 +89,7 @@ Public Class frmCP_ReciboPagamento
     End Function
     Function inicializa_variaveis() As Boolean
         ' The cheque panel starts hidden. Because wl_primeira is still True here, setting cmbForma
-        ' below does not re-show it, even when the preselected payment method is CHEQUE.
+        ' below does not re-show it, so its visibility is set once the payment method is chosen.
         fraCheque.Visible = False
         txtTitulo.Text = "RECIBO"
         Dim linha As DataRow
@@ -147,6 +147,8 @@ Public Class frmCP_ReciboPagamento
                 linha = Nothing
 
         End Select
+
+        verifica_forma_cheque()
 
         Dim wc_corretora As String = "CORRETORA"
         ' A null or blank name falls back to "CORRETORA". The city below falls back to "CIDADE"
