@@ -21,10 +21,10 @@ Public Class frmCalculadoraPremioRestituicao
             mensagem("Atenção!", "Informe o valor em reais de comissão restituída.")
          Else
 
-            Dim valor As Single = 0
+            Dim valor As Decimal = 0
             ' Net premium is the refunded commission divided by the rate, e.g. 150 / (15 / 100) =
             ' 1000. The zero check above keeps the divisor from being zero.
-            valor = Me.calComissao.Value / (Me.calPercentualComissao.Value / 100)
+            valor = CDec(Me.calComissao.Value) / (CDec(Me.calPercentualComissao.Value) / 100)
             frmFinanceiroSeguroPL.calPremioLiquido.Value = valor
             frmFinanceiroSeguroPL.calTrabalhada.Value = Me.calPercentualComissao.Value
 

@@ -16,6 +16,7 @@ Public Class FinanceiroTests
             Next
         End Using
         Dim falhas As New List(Of String)
+        Dim restituido As Decimal
         Dim acoes As New Dictionary(Of String, Action(Of Form)) From {
             {"frmFinanceiroSeguro", Sub(f)
                                         ' The net premium first, then the commands that work on its instalments and commissions.
@@ -25,7 +26,9 @@ Public Class FinanceiroTests
             {"frmFinanceiroSeguroPL", Sub(f)
                                           Dim pl = DirectCast(f, frmFinanceiroSeguroPL)
                                           If stFinanceiro.restituicao Then
-                                              SegurosTests.Acionar(f, "navCalculoRestituicao", "navSair")
+                                              SegurosTests.Acionar(f, "navCalculoRestituicao")
+                                              restituido = pl.calPremioLiquido.Value
+                                              SegurosTests.Acionar(f, "navSair")
                                               Return
                                           End If
                                           pl.calPremioLiquido.Value = 1000
@@ -38,6 +41,13 @@ Public Class FinanceiroTests
                                           SegurosTests.Acionar(f, "SimpleButton1", "SimpleButton3", "navImportar", "navSalvar")
                                           If Not f.IsDisposed Then f.Close()
                                       End Sub},
+            {"frmCalculadoraPremioRestituicao", Sub(f)
+                                                    ' A restituted commission of R$ 123.456,78 at a worked commission of 7 %.
+                                                    Dim calculadora = DirectCast(f, frmCalculadoraPremioRestituicao)
+                                                    calculadora.calPercentualComissao.Value = 7
+                                                    calculadora.calComissao.Value = 123456.78D
+                                                    SegurosTests.Acionar(f, "cmdConfirma")
+                                                End Sub},
             {"frmSelecionarProdutor", Sub(f)
                                           Dim grade = DirectCast(f, frmSelecionarProdutor).GridView1
                                           For h As Integer = 0 To grade.RowCount - 1
@@ -95,6 +105,8 @@ Public Class FinanceiroTests
         Next
         ' The instalment receipt.
         Assert.Equal(1, previas.Count)
+        ' The restitution's net premium, to the cent: 123.456,78 / 7 %.
+        Assert.Equal(1763668.29D, Math.Round(restituido, 2))
     End Sub
 
 End Class
