@@ -55,6 +55,7 @@ Public Class frmCamposCapaItem
             Return True
 
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
