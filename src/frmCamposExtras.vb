@@ -59,6 +59,7 @@ Public Class frmCamposExtras
 
             Return True
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
 
             Return False
@@ -194,6 +195,7 @@ Public Class frmCamposExtras
         Catch ex As Exception
             ' Errors while loading suggestions are swallowed, and the field can still be typed
             ' freely.
+            fechar_aguardando()
             Return False
         End Try
     End Function
