@@ -55,6 +55,7 @@ Partial Public Class frmCapaProposta
             SeguradoraprodutoBindingSource.DataSource = dsCapa.Tables("seguradora_produto")
             Return True
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
@@ -555,7 +556,7 @@ Partial Public Class frmCapaProposta
         ' The key is re-read from the row, because a new proposal only gets it after its first
         ' save.
         stProposta.chave = dsCapa.Tables("SegProposta").Rows(0)("chave")
-        stProposta.cod_seguradora = dsCapa.Tables("SegProposta").Rows(0)("cod_seguradora")
+        stProposta.cod_seguradora = find_dataset_int(dsCapa.Tables("seguradora_produto"), "codigo", "cod_seguradora", cmbSeguradoraProduto.EditValue)
 
         ' A codigo_tipo outside 1 to 8 opens no form, stItem.confirma stays False, and no row is
         ' added.

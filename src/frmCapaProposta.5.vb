@@ -14,7 +14,7 @@ Partial Public Class frmCapaProposta
         stItem.confirma = False
         stItem.operacao = "A"
         stProposta.chave = dsCapa.Tables("SegProposta").Rows(0).Item("chave")
-        stProposta.cod_seguradora = dsCapa.Tables("SegProposta").Rows(0).Item("cod_seguradora")
+        stProposta.cod_seguradora = find_dataset_int(dsCapa.Tables("seguradora_produto"), "codigo", "cod_seguradora", cmbSeguradoraProduto.EditValue)
         ' Only codigo_tipo values 1 to 8 open a form. Any other value opens nothing, so
         ' stItem.confirma stays False and the item is left as it was.
         Select Case dsCapa.Tables("Ramo").Rows(0).Item("codigo_tipo")

@@ -93,7 +93,7 @@ Partial Public Class frmCapaProposta
         stItem.operacao = "A"
 
         stProposta.chave = dsCapa.Tables("SegProposta").Rows(0)("chave")
-        stProposta.cod_seguradora = dsCapa.Tables("SegProposta").Rows(0)("cod_seguradora")
+        stProposta.cod_seguradora = find_dataset_int(dsCapa.Tables("seguradora_produto"), "codigo", "cod_seguradora", cmbSeguradoraProduto.EditValue)
 
         ' Only codigo_tipo 1–8 opens an editor. Any other value opens nothing and leaves confirma
         ' False.

@@ -57,4 +57,47 @@ Partial Public Class SegurosTests
         Assert.Equal("RAMO 3", Consultar("select d.descricao from seg_proposta p inner join produtos d on d.codigo=p.cod_produto where p.chave=@pchave", "pchave", chave))
     End Sub
 
+    <Fact>
+    Public Sub New_consortium_item_offers_the_item_products_of_the_insurer_of_the_product_shown()
+        AtrasDaLicenca()
+        Cadastros()
+        ' An insurer listed after the tests' one, with a product of the consortium branch and an item product of its own.
+        Dim seguradora As Integer = Consultar("if not exists (select codigo from seguradoras where descricao='ZELO SEGUROS DO CONSORCIO') insert into seguradoras (descricao) values ('ZELO SEGUROS DO CONSORCIO'); " &
+                                              "select codigo from seguradoras where descricao='ZELO SEGUROS DO CONSORCIO'")
+        Consultar("insert into produtos (cod_ramo,cod_seguradora,descricao) select codigo,@pseg,'PLANO ZELO' from ramos where descricao='RAMO 7'; " &
+                  "insert into produtos_item (cod_ramo,cod_seguradora,descricao) select codigo,@pseg,'CARTA DE CREDITO ZELO' from ramos where descricao='RAMO 7'", "pseg", seguradora)
+        Dim codcli = NovoCliente("CLIENTE DO CONSORCIO", "SEG07C")
+        Dim falhas As New List(Of String)
+        Dim oferecidos As New List(Of String)
+        ' The user picks that insurer's product on the new policy's cover, saves it and includes an item.
+        Dim acoes As New Dictionary(Of String, Action(Of Form)) From {
+            {"frmRamos", Sub(f) EscolherRamo(f, "RAMO 7")},
+            {"frmCapaProposta", Sub(f)
+                                    Dim capa = DirectCast(f, frmCapaProposta)
+                                    capa.cmbSeguradoraProduto.EditValue = capa.dsCapa.Tables("seguradora_produto").Select("cod_seguradora=" & seguradora)(0)("codigo")
+                                    Acionar(f, "cmdSalvarCapa", "cmdIncluirItem", "cmdSair1")
+                                End Sub},
+            {"frmConsorcio", Sub(f)
+                                 oferecidos.AddRange(DirectCast(f, frmConsorcio).cmbProdutoItem.Properties.Items.Cast(Of Object)().Select(Function(x) x.ToString))
+                                 Acionar(f, "cmdCancela")
+                             End Sub}}
+        Try
+            Ui.Run(Sub() AbrirPasta("SEG07C", codcli, "CLIENTE DO CONSORCIO"))
+            Rodar(Sub() Formularios.frmPastas.cmdNovoSeguro2.PerformClick(), acoes, falhas)
+            Ui.Run(Sub()
+                       Formularios.frmPastas.Dispose()
+                       stFormulario.janelassimultaneas = False
+                   End Sub)
+        Finally
+            ' The client, its policy and the insurer go again: other tests take the first product of RAMO 7.
+            Consultar("delete from seg_itens where chaveproposta in (select p.chave from seg_proposta p inner join seg_pasta s on s.chave=p.chavepasta where s.codcli=@pcodcli); " &
+                      "delete from seg_proposta where chavepasta in (select chave from seg_pasta where codcli=@pcodcli); delete from seg_pasta where codcli=@pcodcli; delete from clientes where codcli=@pcodcli; " &
+                      "delete from produtos_item where cod_seguradora=@pseg; delete from produtos where cod_seguradora=@pseg; delete from seguradoras where codigo=@pseg",
+                      "pcodcli", codcli, "pseg", seguradora)
+        End Try
+        Assert.True(falhas.Count = 0, String.Join(vbLf, falhas))
+        ' The item's products are those of the insurer of the product the cover shows, not of the first insurer listed.
+        Assert.Equal({"CARTA DE CREDITO ZELO"}, oferecidos)
+    End Sub
+
 End Class
