@@ -42,6 +42,7 @@ Public Class frmChamadoTipoSelecionar
 
             carrega_dataset = True
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             carrega_dataset = False
         End Try
