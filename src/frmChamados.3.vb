@@ -123,6 +123,7 @@ Partial Public Class frmChamados
 
             Return True
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
