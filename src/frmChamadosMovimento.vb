@@ -109,6 +109,7 @@ Public Class frmChamadosMovimento
 
         Catch ex As Exception
 
+            fechar_aguardando()
             Call erro_comum(ex.Message)
             Return False
 
