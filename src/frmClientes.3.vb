@@ -46,6 +46,7 @@ Partial Public Class frmClientes
 
         If carrega_dataset() = False Then
             Me.Dispose()
+            Exit Sub
         Else
 
             Dim wn_ultimo_codigo As Integer = 0
@@ -261,6 +262,7 @@ Partial Public Class frmClientes
             Me.ClientesintermedioBindingSource.DataSource = dsClienteWeb.Tables("clientes_intermedio")
             Return True
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
@@ -385,6 +387,7 @@ Partial Public Class frmClientes
             ' displayed as not yet registered.
             Return wl_retorno
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
@@ -403,6 +406,7 @@ Partial Public Class frmClientes
             fechar_aguardando()
             Return wl_retorno
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
@@ -421,6 +425,7 @@ Partial Public Class frmClientes
             fechar_aguardando()
             Return wl_retorno
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
