@@ -130,6 +130,7 @@ Public Class frmClientesResumo
 
 
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
