@@ -179,14 +179,13 @@ Public Class frmCamposCapaItem
             Exit Sub
         End If
 
-        ' The focused row handle is passed as the row position in tbCampos, which only lines up
-        ' when no filter is active.
+        ' Moves are refused while a filter is active.
         If GridView1.ActiveFilter.Count <> 0 Then
             mensagem("Atenção!", "Para ordenar não deve haver nenhum tipo de filtro.")
             Exit Sub
         End If
 
-        Dim rownumber As Integer = GridView1.FocusedRowHandle
+        Dim rownumber As Integer = wn_linhadev(GridView1)
 
         If Not move_para_cima_dev(tbCampos, "codigo", "ordem", stExtrasCadastro.nometabela, rownumber) Then
             Exit Sub
@@ -195,7 +194,7 @@ Public Class frmCamposCapaItem
         carrega_dataset()
 
         ' The reload rebinds the grid, so focus is set after it, one row above wn_reg_move.
-        GridView1.FocusedRowHandle = wn_reg_move - 1
+        GridView1.FocusedRowHandle = GridView1.GetRowHandle(wn_reg_move - 1)
 
     End Sub
 
@@ -214,7 +213,7 @@ Public Class frmCamposCapaItem
             Exit Sub
         End If
 
-        Dim rownumber As Integer = GridView1.FocusedRowHandle
+        Dim rownumber As Integer = wn_linhadev(GridView1)
 
         If Not move_para_baixo_dev(tbCampos, "codigo", "ordem", stExtrasCadastro.nometabela, rownumber) Then
             Exit Sub
@@ -223,7 +222,7 @@ Public Class frmCamposCapaItem
         carrega_dataset()
 
         ' Same as moving up, but focus goes one row below wn_reg_move.
-        GridView1.FocusedRowHandle = wn_reg_move + 1
+        GridView1.FocusedRowHandle = GridView1.GetRowHandle(wn_reg_move + 1)
 
     End Sub
 

@@ -139,16 +139,16 @@ Public Class frmCamposCliente
     Private Sub SimpleButton4_Click(sender As Object, e As EventArgs) Handles SimpleButton4.Click
         If Not linha_valida(GridView1) Then Exit Sub
 
-        ' The focused row handle is passed as the position in tbCamposCliente. That only matches
-        ' when no filter hides rows.
+        ' The focused row's position in tbCamposCliente is passed; moves are refused while a filter
+        ' hides rows.
         If GridView1.ActiveFilter.Count <> 0 Then
             mensagem("Atenção!", "Para ordenar não deve haver nenhum tipo de filtro.")
             Exit Sub
         End If
-        Dim linha As Integer = GridView1.FocusedRowHandle
+        Dim linha As Integer = wn_linhadev(GridView1)
         If move_para_cima_dev(tbCamposCliente, "codigo", "ordem", "a_camposcliente", linha) Then
             carrega_dataset()
-            GridView1.FocusedRowHandle = wn_reg_move - 1
+            GridView1.FocusedRowHandle = GridView1.GetRowHandle(wn_reg_move - 1)
         End If
     End Sub
 
@@ -161,10 +161,10 @@ Public Class frmCamposCliente
             mensagem("Atenção!", "Para ordenar não deve haver nenhum tipo de filtro.")
             Exit Sub
         End If
-        Dim linha As Integer = GridView1.FocusedRowHandle
+        Dim linha As Integer = wn_linhadev(GridView1)
         If move_para_baixo_dev(tbCamposCliente, "codigo", "ordem", "a_camposcliente", linha) Then
             carrega_dataset()
-            GridView1.FocusedRowHandle = wn_reg_move + 1
+            GridView1.FocusedRowHandle = GridView1.GetRowHandle(wn_reg_move + 1)
         End If
     End Sub
 

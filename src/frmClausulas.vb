@@ -144,12 +144,12 @@ Public Class frmClausulas
             mensagem("Atenção!", "Para ordenar não deve haver nenhum tipo de filtro.")
             Exit Sub
         End If
-        Dim rg As Integer = GridView1.FocusedRowHandle
+        Dim rg As Integer = wn_linhadev(GridView1)
         ' The move helper sets wn_reg_move. After the reload, focus is put one row above it so the
         ' moved clause stays selected.
         If move_para_cima_dev(tbClausulas, "chave", "ordem", "clausulas", rg) Then
             carrega_dataset()
-            GridView1.FocusedRowHandle = wn_reg_move - 1
+            GridView1.FocusedRowHandle = GridView1.GetRowHandle(wn_reg_move - 1)
         End If
     End Sub
 
@@ -165,11 +165,11 @@ Public Class frmClausulas
             mensagem("Atenção!", "Para ordenar não deve haver nenhum tipo de filtro.")
             Exit Sub
         End If
-        Dim rg As Integer = GridView1.FocusedRowHandle
+        Dim rg As Integer = wn_linhadev(GridView1)
         ' Focus is put one row below wn_reg_move, as above.
         If move_para_baixo_dev(tbClausulas, "chave", "ordem", "clausulas", rg) Then
             carrega_dataset()
-            GridView1.FocusedRowHandle = wn_reg_move + 1
+            GridView1.FocusedRowHandle = GridView1.GetRowHandle(wn_reg_move + 1)
         End If
     End Sub
 

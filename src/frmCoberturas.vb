@@ -75,6 +75,7 @@ Public Class frmCoberturas
             Return True
 
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
@@ -209,20 +210,19 @@ Public Class frmCoberturas
             Exit Sub
         End If
 
-        ' Moves are refused while a filter is active, because the focused row handle is passed on
-        ' as the position to move.
+        ' Moves are refused while a filter is active.
         If GridView1.ActiveFilter.Count <> 0 Then
             mensagem("Atenção!", "Para ordenar não deve haver nenhum tipo de filtro.")
             Exit Sub
         End If
 
-        Dim nlin As Integer = GridView1.FocusedRowHandle
+        Dim nlin As Integer = wn_linhadev(GridView1)
 
         If move_para_cima_dev(tbCoberturas, "chave", "ordem", "coberturas", nlin) Then
             carrega_dataset()
             ' wn_reg_move is set by the move call. After the reload, focus follows the moved row,
             ' e.g. a value of 3 focuses row 2.
-            GridView1.FocusedRowHandle = (wn_reg_move - 1)
+            GridView1.FocusedRowHandle = GridView1.GetRowHandle(wn_reg_move - 1)
         End If
 
     End Sub
@@ -241,12 +241,12 @@ Public Class frmCoberturas
             Exit Sub
         End If
 
-        Dim nlin As Integer = GridView1.FocusedRowHandle
+        Dim nlin As Integer = wn_linhadev(GridView1)
 
         If move_para_baixo_dev(tbCoberturas, "chave", "ordem", "coberturas", nlin) Then
             carrega_dataset()
             ' Same as moving up, but one row lower, e.g. a value of 3 focuses row 4.
-            GridView1.FocusedRowHandle = (wn_reg_move + 1)
+            GridView1.FocusedRowHandle = GridView1.GetRowHandle(wn_reg_move + 1)
         End If
 
     End Sub

@@ -34,6 +34,20 @@ Partial Public Class TabelasTests
         Try
             EscolherRamo("500230")
             IncluirEDesativar(Of frmCoberturas)(falhas, "frmCoberturasManutencao", "COBERTURA DO ESQUEMA", Function(f) f.tbCoberturas)
+            ' Three coverages more, in the order ZETA, ALFA, BETA. The list sorted by name (the user clicks its header), BETA
+            ' moved up: it takes ALFA's place in the branch's order.
+            Consultar("insert into coberturas (ativo,cod_ramo,descricao,franquia_padrao,is_padrao,obs_padrao,ordem,premio_padrao,uso_padrao) values ('S',@pramo,'ZETA DO ESQUEMA',0,0,'',101,0,0); " &
+                      "insert into coberturas (ativo,cod_ramo,descricao,franquia_padrao,is_padrao,obs_padrao,ordem,premio_padrao,uso_padrao) values ('S',@pramo,'ALFA DO ESQUEMA',0,0,'',102,0,0); " &
+                      "insert into coberturas (ativo,cod_ramo,descricao,franquia_padrao,is_padrao,obs_padrao,ordem,premio_padrao,uso_padrao) values ('S',@pramo,'BETA DO ESQUEMA',0,0,'',103,0,0)", "pramo", stRamo.codigo)
+            Passos(falhas, Function()
+                               abrir_form(Formularios.frmCoberturas, False)
+                               Return Formularios.frmCoberturas
+                           End Function,
+                   Sub(f)
+                       f.coldescricao.SortOrder = DevExpress.Data.ColumnSortOrder.Ascending
+                       PagarTests.Focar(f.GridView1, f.tbCoberturas, "descricao", "BETA DO ESQUEMA")
+                       SegurosTests.Acionar(f, "SimpleButton4")
+                   End Sub)
             EscolherRamo("500240")
             IncluirEDesativar(Of frmClausulas)(falhas, "frmClausulasManutencao", "CLÁUSULA DO ESQUEMA", Function(f) f.tbClausulas)
             EscolherRamo("500320")
@@ -77,6 +91,16 @@ Partial Public Class TabelasTests
             c.Open()
             Dim cmd As New SqlCommand("select count(*) from coberturas where descricao='COBERTURA DO ESQUEMA' and ordem>0 and ativo='N' and uso_padrao=0", c)
             Assert.Equal(1, cmd.ExecuteScalar())
+            cmd.CommandText = "select descricao from coberturas where descricao in ('ZETA DO ESQUEMA','ALFA DO ESQUEMA','BETA DO ESQUEMA') order by ordem"
+            Dim ordem As New List(Of String)
+            Using r = cmd.ExecuteReader()
+                While r.Read()
+                    ordem.Add(r.GetString(0))
+                End While
+            End Using
+            cmd.CommandText = "delete from coberturas where descricao in ('ZETA DO ESQUEMA','ALFA DO ESQUEMA','BETA DO ESQUEMA')"
+            cmd.ExecuteNonQuery()
+            Assert.Equal({"ZETA DO ESQUEMA", "BETA DO ESQUEMA", "ALFA DO ESQUEMA"}, ordem)
             cmd.CommandText = "select count(*) from clausulas where descricao='CLÁUSULA DO ESQUEMA' and ordem>0 and ativo='N' and uso_padrao=0"
             Assert.Equal(1, cmd.ExecuteScalar())
             cmd.CommandText = "select count(*) from a_camposcapa where descricao='CAMPO DO ESQUEMA' and ordem>0"
