@@ -117,6 +117,7 @@ Partial Public Class frmComissoesGeral
 
             Return True
         Catch ex As Exception
+            Call fechar_aguardando()
             erro_comum(ex.Message)
             Return False
 
@@ -379,6 +380,7 @@ Partial Public Class frmComissoesGeral
             ComissoesGeralBindingSource.DataSource = tbPropostas
             Return True
         Catch ex As Exception
+            Call fechar_aguardando()
             erro_comum(ex.Message)
             Return False
 
