@@ -481,6 +481,8 @@ Partial Public Class frmComissoesProdutor
 
         Catch ex As Exception
 
+            fechar_aguardando()
+
             erro_comum(ex.Message)
 
             Return False
