@@ -230,17 +230,17 @@ Partial Public Class frmComissoesProdutor
 
         wlinha = Rotinas.find_numerolinha(dsTabelas.Tables("produtores"), "codprod", CInt(cProdutor.EditValue))
         Dim rprod As DataRow = dsTabelas.Tables("produtores").Rows(wlinha)
-        ' Only cod_banco is checked for null. The other bank and PIX columns are assigned straight
-        ' into strings, so they must hold values.
+        ' Only cod_banco is checked for null. The other bank and PIX columns are read as text, so
+        ' a null value becomes an empty string.
         If Not IsDBNull(rprod.Item("cod_banco")) Then
             tBanco = rprod.Item("cod_banco") & " - " & Rotinas.find_dataset(dsTabelas.Tables("a_banco"), "codigo", "descricao", rprod.Item("cod_banco"))
         End If
-        tAgencia = rprod.Item("agencia")
-        tConta = rprod.Item("conta")
-        tFavorecido = rprod.Item("favorecido")
-        tCPF = rprod.Item("cpfcnpj")
+        tAgencia = rprod.Item("agencia").ToString()
+        tConta = rprod.Item("conta").ToString()
+        tFavorecido = rprod.Item("favorecido").ToString()
+        tCPF = rprod.Item("cpfcnpj").ToString()
         tTipoPix = Rotinas.find_dataset(dsTabelas.Tables("produtores_tipopix"), "codigo", "descricao", rprod.Item("cod_tipopix"))
-        tChavePix = rprod.Item("chavepix")
+        tChavePix = rprod.Item("chavepix").ToString()
         rprod = Nothing
 
         dsRecibo.recibocomissao.Rows(0).Item("tBanco") = tBanco

@@ -59,4 +59,94 @@ Partial Public Class ComissoesTests
         Next
     End Sub
 
+    ''' <summary>
+    ''' The statement's receipt (200120) for a producer registered without bank data (as the database's own broker row is): a
+    ''' commission of 100.00 written off and a payment of 40.00 (stored as a debit of -40.00) give a net 60.00 to offer and print.
+    ''' </summary>
+    <Fact>
+    Public Sub Producer_statement_receipt_offers_the_net_balance_for_a_producer_without_bank_data()
+        AtrasDaLicenca()
+        Dim nome As String = "PRODUTOR DO EXTRATO " & Guid.NewGuid().ToString("N").Substring(0, 8).ToUpper()
+        Dim codprod As Integer = Consultar("insert into produtores (nome,nomecompleto,docrecibo,cod_status,cod_pessoa,comissao,corretora,rateiopl,obs) values (@pnome,@pnome,'',1,1,10,0,0,''); select scope_identity()", "pnome", nome)
+        Dim falhas As New List(Of String)
+        Dim mensagens As New List(Of String)
+        Dim oferecido As Decimal = -1
+        Dim previas As List(Of KeyValuePair(Of String, String))
+        Try
+            Assert.True(webservicelocal.frmLancaComissaoLivre_Salvar(wc_wregcliente, codprod, Today, 100, nome, True, 1).Rows(0)("vf"))
+            Assert.True(webservicelocal.frmPagarProdutor_Confirma(wc_wregcliente, codprod, "PAGAMENTO DO EXTRATO", 40, 1).Rows(0)("vf"))
+            ' The producer's statement of the last days, then the receipt with the value it offers.
+            Abrindo(Sub() Comando("200120"), "frmContaCorrenteProdutor", {"cmdRecibo"}, falhas, mensagens,
+                    Sub(f)
+                        Dim extrato = DirectCast(f, frmContaCorrenteProdutor)
+                        extrato.lookProdutor.EditValue = codprod
+                        extrato.SimpleButton5.PerformClick()
+                    End Sub,
+                    agir:=Function(f)
+                              If TypeOf f Is frmDataRecibo2 Then
+                                  Dim dados = DirectCast(f, frmDataRecibo2)
+                                  oferecido = dados.calValor.Value
+                                  Clicar(dados.cmdConfirma)
+                                  Return False
+                              End If
+                              Return True
+                          End Function)
+            previas = SegurosTests.TextosDasPrevias()
+        Finally
+            Consultar("delete from com_rateio where cod_produtor=@pcodprod; delete from com_parcelas where cod_cabec in (select codigo from com_cabec where obs=@pnome); delete from com_cabec where obs=@pnome; " &
+                      "delete from com_pagprodutor where cod_produtor=@pcodprod; delete from com_extrato where cod_produtor=@pcodprod; delete from produtores where codprod=@pcodprod", "pcodprod", codprod, "pnome", nome)
+        End Try
+        Assert.True(falhas.Count = 0 AndAlso mensagens.Count = 0, String.Join(vbLf, falhas) & vbLf & String.Join(" | ", mensagens))
+        Assert.Equal(60D, oferecido)
+        Dim recibo = previas.Single(Function(p) p.Key = "rptComissoesExtrato").Value
+        Assert.Contains("o valor de R$ 60,00", recibo)
+    End Sub
+
+    ''' <summary>
+    ''' The producer's receipt to sign (400160) for a producer registered without bank data (no agency, account, payee or
+    ''' document, as the database's own broker row is): it is printed, its bank fields blank.
+    ''' </summary>
+    <Fact>
+    Public Sub Producer_receipt_to_sign_prints_for_a_producer_without_bank_data()
+        AtrasDaLicenca()
+        CriarCadastros()
+        ExcluirRamo()
+        SegurosTests.Cadastros()
+        Dim nome As String = "PRODUTOR SEM BANCO " & Guid.NewGuid().ToString("N").Substring(0, 8).ToUpper()
+        Dim codprod As Integer = Consultar("insert into produtores (nome,nomecompleto,docrecibo,cod_status,cod_pessoa,comissao,corretora,rateiopl,obs) values (@pnome,@pnome,'',1,1,10,0,0,''); select scope_identity()", "pnome", nome)
+        Dim falhas As New List(Of String)
+        Dim mensagens As New List(Of String)
+        Dim previas As List(Of KeyValuePair(Of String, String))
+        Try
+            ' A free commission of 80.00 received today, all of it the producer's.
+            Consultar("insert into com_cabec (cod_tipolanca,cod_proposta,premioliquido,parcelacalculo,comissaotrab,impostoretido,valorcomissao,qtd_comissao,qtd_parcelas,obs,dtproducao,lancamentoconfirmado) values (4,0,0,0,0,0,80,1,1,@pnome,@phoje,1); " &
+                      "insert into com_parcelas (automatica,cod_cabec,cod_proposta,cod_status,dtprevista,dtrecebe,dtmovimento,faturaseguradora,nparcela,vlprevisto,vlrecebe) select 0,codigo,0,2,@phoje,@phoje,@phoje,'',1,80,80 from com_cabec where obs=@pnome; " &
+                      "insert into com_rateio (cod_cabec,cod_parcela,cod_produtor,cod_proposta,rateio,vlprevisto,vlrecebido) select p.cod_cabec,p.codigo,@pprod,0,100,80,80 from com_parcelas p inner join com_cabec c on p.cod_cabec=c.codigo where c.obs=@pnome",
+                      "pnome", nome, "phoje", Today, "pprod", codprod)
+            Abrindo(Sub() Comando("400160"), "frmComissoesProdutor", {"navFiltrar", "navRecibo"}, falhas, mensagens,
+                    Sub(f)
+                        Dim consulta = DirectCast(f, frmComissoesProdutor)
+                        consulta.cProdutor.EditValue = codprod
+                        consulta.rData1.Checked = True
+                        consulta.rData2.Checked = True
+                    End Sub,
+                    agir:=Function(f)
+                              If TypeOf f Is frmDataRecibo Then
+                                  Dim recibo = DirectCast(f, frmDataRecibo)
+                                  recibo.MemoEdit1.Text = "COMISSÕES DO MÊS"
+                                  Clicar(recibo.cmdConfirma)
+                                  Return False
+                              End If
+                              Return True
+                          End Function)
+            previas = SegurosTests.TextosDasPrevias()
+        Finally
+            Consultar("delete from com_rateio where cod_produtor=@pcodprod; delete from com_parcelas where cod_cabec in (select codigo from com_cabec where obs=@pnome); delete from com_cabec where obs=@pnome; " &
+                      "delete from produtores where codprod=@pcodprod", "pcodprod", codprod, "pnome", nome)
+        End Try
+        Assert.True(falhas.Count = 0 AndAlso mensagens.Count = 0, String.Join(vbLf, falhas) & vbLf & String.Join(" | ", mensagens))
+        Dim linhas = previas.Single(Function(p) p.Key = "rptComissoesRecebidasAssinatura").Value.Split(vbLf)
+        Assert.True(linhas.Contains("80,00"), "80,00 missing in:" & vbLf & String.Join(vbLf, linhas))
+    End Sub
+
 End Class
