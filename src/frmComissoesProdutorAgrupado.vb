@@ -101,6 +101,7 @@ Public Class frmComissoesProdutorAgrupado
 
             Return True
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
@@ -248,6 +249,7 @@ Public Class frmComissoesProdutorAgrupado
 
             Return True
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
