@@ -110,6 +110,7 @@ Public Class frmConfiguraComissaoParcelas
             Return True
 
         Catch ex As Exception
+            Rotinas.fechar_aguardando()
             Rotinas.erro_comum(ex.Message)
             Return False
         End Try
