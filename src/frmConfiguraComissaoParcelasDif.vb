@@ -38,7 +38,7 @@ Public Class frmConfiguraComissaoParcelasDif
     Private Sub navConfirma_LinkClicked(sender As Object, e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles navConfirma.LinkClicked
         Dim dtrow As DataRow
         Dim wn_I As Integer
-        Dim wn_percentual As Single
+        Dim wn_percentual As Decimal
 
         wn_percentual = 0
         For wn_I = 0 To DsConfiguraComissao.parcelasdif.Rows.Count - 1
@@ -52,7 +52,7 @@ Public Class frmConfiguraComissaoParcelasDif
                 Call mensagem("Atencão!", "Percentual não pode ser zero.")
                 Exit Sub
             End If
-            wn_percentual = wn_percentual + dtrow("percentual")
+            wn_percentual = wn_percentual + CDec(dtrow("percentual"))
         Next
         ' An empty list totals 0 and is rejected here.
         If wn_percentual <> 100 Then

@@ -92,4 +92,87 @@ Partial Public Class TabelasTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' Commission configuration (500390): the commission of a customer in 3 instalments split 70.24/7.88/21.88 (100% in
+    ''' all) is accepted and saved.
+    ''' </summary>
+    <Fact>
+    Public Sub Commission_configuration_saves_a_split_with_cents()
+        AtrasDaLicenca()
+        Dim nome As String = "SEGURADORA DA DIVISAO " & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Consultar("insert into seguradoras (descricao,codigosusep,fone24horas,obs) values (@pnome,'','','')", "pnome", nome)
+        Dim mensagens As New List(Of String)
+        Dim responder = Function(f As Form) As Boolean
+                            If TypeOf f Is frmConfiguraComissaoIncluir Then
+                                Dim incluir = DirectCast(f, frmConfiguraComissaoIncluir)
+                                Dim seguradoras = Formularios.frmConfiguraComissao.dsComissao.Tables("seguradoras")
+                                incluir.GridView1.FocusedRowHandle = incluir.GridView1.GetRowHandle(seguradoras.Rows.IndexOf(seguradoras.Select("descricao='" & nome & "'")(0)))
+                                f.BeginInvoke(Sub() Clique(incluir.navSelecionar))
+                            ElseIf TypeOf f Is frmConfiguraComissaoCabec Then
+                                Dim cabecalho = DirectCast(f, frmConfiguraComissaoCabec)
+                                cabecalho.calComissao.Value = 10
+                                Clicar(cabecalho.cmdConfirma)
+                            ElseIf TypeOf f Is frmConfiguraComissaoParcelas Then
+                                Dim parcelas = DirectCast(f, frmConfiguraComissaoParcelas)
+                                parcelas.GridView3.FocusedRowHandle = 2
+                                parcelas.GridView3.SetRowCellValue(2, "divisaosimples", "N")
+                                f.BeginInvoke(Sub()
+                                                  Clique(parcelas.navDivisao)
+                                                  Clique(parcelas.navSalvar)
+                                                  If Not f.IsDisposed Then f.Close()
+                                              End Sub)
+                            ElseIf TypeOf f Is frmConfiguraComissaoParcelasDif Then
+                                Dim divisao = DirectCast(f, frmConfiguraComissaoParcelasDif)
+                                divisao.GridView1.SetRowCellValue(0, "percentual", 70.24D)
+                                divisao.GridView1.SetRowCellValue(1, "percentual", 7.88D)
+                                divisao.GridView1.SetRowCellValue(2, "percentual", 21.88D)
+                                ' A split refused leaves the form open: it is closed then.
+                                f.BeginInvoke(Sub()
+                                                  Clique(divisao.navConfirma)
+                                                  If Not f.IsDisposed Then f.Close()
+                                              End Sub)
+                            ElseIf TypeOf f Is frmConfirma Then
+                                Clicar(DirectCast(f, frmConfirma).SimpleButton2)
+                            Else
+                                If TypeOf f Is frmMensagem Then mensagens.Add(wc_mensagem_corpo)
+                                Return True
+                            End If
+                            Return False
+                        End Function
+        Dim tela As frmConfiguraComissao = Nothing
+        Dim cabec As Integer
+        Ui.Run(Sub()
+                   stFormulario.janelassimultaneas = True
+                   Formularios.frmConfiguraComissao.Dispose()
+                   Comando("500390")
+                   tela = Formularios.frmConfiguraComissao
+                   Clique(tela.navIncluir)
+               End Sub, responder)
+        Ui.Run(Sub()
+                   Try
+                       Dim regras = tela.dsComissao.Tables("com_calculocabec")
+                       Dim regra = regras.Select("cod_seguradora=" & tela.dsComissao.Tables("seguradoras").Select("descricao='" & nome & "'")(0)("codigo"))(0)
+                       cabec = regra("codigo")
+                       tela.GridView1.FocusedRowHandle = tela.GridView1.GetRowHandle(regras.Rows.IndexOf(regra))
+                       Clique(tela.navParcelas)
+                   Finally
+                       tela.Dispose()
+                       stFormulario.janelassimultaneas = False
+                   End Try
+               End Sub, responder, 90)
+        Assert.True(mensagens.Count = 0, String.Join(" | ", mensagens))
+        Using c As New SqlConnection(wc_cnDireta)
+            c.Open()
+            Dim cmd As New SqlCommand("select d.parcela,d.percentual from com_calculoitemdif d inner join com_calculoitem i on d.cod_item=i.codigo where d.cod_cabec=@pcabec and i.qtdpcliente=3 and i.divisaosimples='N' order by d.parcela", c)
+            cmd.Parameters.AddWithValue("pcabec", cabec)
+            Dim divisao As New List(Of String)
+            Using r = cmd.ExecuteReader()
+                While r.Read()
+                    divisao.Add(r("parcela") & ":" & CDec(r("percentual")).ToString("0.00", Globalization.CultureInfo.InvariantCulture))
+                End While
+            End Using
+            Assert.Equal({"1:70.24", "2:7.88", "3:21.88"}, divisao)
+        End Using
+    End Sub
+
 End Class
