@@ -340,9 +340,12 @@ Public Class frmConfiguraConexao
             teste = objhttp.testar_conexao(wn_registro + 1357924)
 
             fechar_aguardando()
-            ' Any exception from the call is shown and yields False. Otherwise the test counts as
-            ' passed.
-            Return True
+            ' Any exception from the call is shown and yields False. Otherwise the service answer
+            ' is returned, and a refusal is shown too, as the caller only exits on False.
+            If Not teste Then
+                mensagem("Atenção!", "Não foi possível conectar Servidor.")
+            End If
+            Return teste
         Catch
             fechar_aguardando()
             erro_comum(Err.Description)
