@@ -182,7 +182,7 @@ Partial Public Class frmConfiguracoes
         ' stale rows in the bound controls.
         tbParametros.Rows.Clear()
         tbParametrosEmail.Rows.Clear()
-        tbParametros.Rows.Clear()
+        tbAEstado.Rows.Clear()
         tbControle.Rows.Clear()
         tbParametrosOpcoes.Rows.Clear()
 
@@ -227,6 +227,7 @@ Partial Public Class frmConfiguracoes
             End If
 
         Catch ex As Exception
+            Call fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
