@@ -260,7 +260,7 @@ Partial Public Class frmConfiguracoes
         Dim iTamanhoTotal As Long = ef.Length
         Dim iTamanho As Long
         iTamanho = Convert.ToInt32(iTamanhoTotal)
-        Dim imagem As Byte() = New Byte(iTamanho) {}
+        Dim imagem As Byte() = New Byte(iTamanho - 1) {}
         fs.Read(imagem, 0, iTamanho)
         'Fechar o arquivo
         fs.Close()

@@ -118,6 +118,9 @@ Public Class ConfiguracoesTests
             Assert.Equal(Registro & " 360", licenca)
             Assert.Equal({"frmMensagem: Informe o Nome para Exibição da Corretora."}, Mensagens.Skip(antes))
             Assert.Equal(New Object() {nome & " LTDA", nome, "CAMPINAS", "smtp.corretora.exemplo.com.br", 2525, "envio@corretora.exemplo.com.br", "Envio#2026", 120, 90}, lidos)
+            ' Both logos are stored as their files hold them, byte for byte.
+            Assert.Equal(File.ReadAllBytes(logoImpressao), DirectCast(Consultar("select logo_imp from parametros"), Byte()))
+            Assert.Equal(File.ReadAllBytes(logoEmail), DirectCast(Consultar("select logo_email from parametros"), Byte()))
         Finally
             SemLicenca()
             voltar()
