@@ -15,17 +15,23 @@ Partial Public Class frmConsultaVidas
         ' fire when the box is already unchecked.
         rRamo.Checked = False
         cRamo.Enabled = False
-        ' Each lookup table must hold at least one row, or Rows(0) throws. The combo gets a value
-        ' even while disabled, so checking the box later never reads an empty selection.
-        cRamo.EditValue = dsTabelas.Tables("ramos").Rows(0)("codigo")
+        ' A lookup table may hold no rows, so Rows(0) is read only when a row exists. The combo gets
+        ' a value even while disabled whenever its table has rows.
+        If dsTabelas.Tables("ramos").Rows.Count > 0 Then
+            cRamo.EditValue = dsTabelas.Tables("ramos").Rows(0)("codigo")
+        End If
 
         rSeguradora.Checked = False
         cSeguradora.Enabled = False
-        cSeguradora.EditValue = dsTabelas.Tables("seguradoras").Rows(0)("codigo")
+        If dsTabelas.Tables("seguradoras").Rows.Count > 0 Then
+            cSeguradora.EditValue = dsTabelas.Tables("seguradoras").Rows(0)("codigo")
+        End If
 
         rProdutor.Checked = False
         cProdutor.Enabled = False
-        cProdutor.EditValue = dsTabelas.Tables("produtores").Rows(0)("codprod")
+        If dsTabelas.Tables("produtores").Rows.Count > 0 Then
+            cProdutor.EditValue = dsTabelas.Tables("produtores").Rows(0)("codprod")
+        End If
 
         lblCliente.Text = ""
         wn_clienteescolhido = 0
@@ -97,6 +103,7 @@ Partial Public Class frmConsultaVidas
             Return True
 
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
@@ -209,6 +216,7 @@ Partial Public Class frmConsultaVidas
             ' Groups are expanded after filling so that every row is visible right away.
             GridView1.ExpandAllGroups()
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
         End Try
 
