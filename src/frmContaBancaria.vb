@@ -239,6 +239,10 @@ Public Class frmContaBancaria
 
         End Select
 
+        ' The copied number is checked as if typed, so the frame captions match the boxes.
+        Call lost_focus_cpf()
+        Call lost_focus_cnpj()
+
     End Sub
 
     ''' <summary>
