@@ -71,7 +71,7 @@ Public Class frmContaCorrente
             Else
                 Dim webservcompras As New SyteLio.webSyteLio.ServiceSoapClient
                 webservcompras = criar_obj_web(0)
-                tbExtrato = webservcompras.dsPagar_extrato_cc(wc_wregcliente, dtVence1.DateTime, dtVence2.DateTime, CInt(lookConta.EditValue))
+                tbExtrato = webservcompras.dsPagar_extrato_cc(wc_wregcliente, dat1, dat2, CInt(lookConta.EditValue))
             End If
             fechar_aguardando()
 
