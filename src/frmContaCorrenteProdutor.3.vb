@@ -125,8 +125,8 @@ Partial Public Class frmContaCorrenteProdutor
         '
         For j = 0 To tbExtrato.Rows.Count - 1
             With tbExtrato.Rows(j)
-                ' Each row adds the one column picked by tipodc, and both columns are added. For
-                ' example, valorc 100 on a C row plus valord 40 on another row gives 140.
+                ' Each row adds the one column picked by tipodc. A debit is stored in valord with its
+                ' sign, so valorc 100 on a C row plus valord -40 on another row gives 60.
                 If .Item("tipodc") = "C" Then
                     wn_tot1 += .Item("valorc")
                 Else
@@ -217,15 +217,15 @@ Partial Public Class frmContaCorrenteProdutor
             If IsDBNull(.Item("cod_banco")) = False Then
                 wc_tBanco = .Item("cod_banco") & " - " & find_dataset(tbBanco, "codigo", "descricao", CInt(.Item("cod_banco")))
             End If
-            ' Only cod_banco may be DBNull here. CStr and CInt throw on DBNull, so agencia, conta,
-            ' favorecido, cpfcnpj, cod_tipopix and chavepix must all hold values for the selected
-            ' agent.
-            wc_tAgencia = CStr(.Item("agencia"))
-            wc_tConta = CStr(.Item("conta"))
-            wc_tFavorecido = CStr(.Item("favorecido"))
-            wc_tCPF = CStr(.Item("cpfcnpj"))
-            wc_tTipoPix = find_dataset(tbTipoPix, "codigo", "descricao", CInt(.Item("cod_tipopix")))
-            wc_tChavePix = CStr(.Item("chavepix"))
+            ' Null account and instant-payment columns leave the matching field blank.
+            wc_tAgencia = .Item("agencia").ToString()
+            wc_tConta = .Item("conta").ToString()
+            wc_tFavorecido = .Item("favorecido").ToString()
+            wc_tCPF = .Item("cpfcnpj").ToString()
+            If IsDBNull(.Item("cod_tipopix")) = False Then
+                wc_tTipoPix = find_dataset(tbTipoPix, "codigo", "descricao", CInt(.Item("cod_tipopix")))
+            End If
+            wc_tChavePix = .Item("chavepix").ToString()
         End With
         dsImp.recibocomissao.Rows(0)("tBanco") = wc_tBanco
         dsImp.recibocomissao.Rows(0)("tAgencia") = wc_tAgencia
