@@ -76,12 +76,12 @@ Public Class frmControleAcessoOpcao
         Dim tbAcessoOpcaoNovo As New DataTable
         Dim vf_ok As Boolean = True
 
+        ' Commits the grid's pending edit to tbAcessoOpcao before its rows are read.
+        AcessoopcaoBindingSource.EndEdit()
         If verifica_houve_alteracao() Then
             'somente chama o BD para salvar se houve alteração.
             tbAcessoOpcaoNovo.TableName = "acesso"
             tbAcessoOpcaoNovo.Columns.Add("codigo", GetType(Integer))
-            ' Commits the grid's pending edit to tbAcessoOpcao before its rows are read.
-            AcessoopcaoBindingSource.EndEdit()
             For vn_linha = 0 To tbAcessoOpcao.Rows.Count - 1
                 ' Only denied options are sent, so an empty table means every option is allowed.
                 If tbAcessoOpcao.Rows(vn_linha)("permitir") = False Then 'apenas envia as opcoes que estao com permissao FALSE
