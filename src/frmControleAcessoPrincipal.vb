@@ -73,6 +73,7 @@ Public Class frmControleAcessoPrincipal
     End Sub
 
     Private Sub navSalvar_LinkClicked(sender As Object, e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles navSalvar.LinkClicked
+        AcessoprincipalBindingSource.EndEdit()
         If verifica_houve_alteracao() Then
             If confirma("Salvar", "Deseja salvar as configurações ?", True) = False Then Exit Sub
 
