@@ -33,7 +33,7 @@ Public Class frmCriarMenuPersonalizadoOrdenar
         Call tabelas_SELECT_inserircampos(campos, "acesso_personalizado_item", "acesso_personalizado_item.*")
         Call tabelas_SELECT_inserirjoin(join, "acesso_personalizado_item", "inner join acesso_principal on acesso_personalizado_item.cod_acessoprincipal=acesso_principal.codigo")
         Call tabelas_SELECT_inserirwhere(where, "acesso_personalizado_item", "cod_menu", "Int", wn_codmenu, Today, "", 0, False, "=")
-        ' Rows arrive in cod_ordem order, so a row's position in the grid matches its stored
+        ' Rows arrive in cod_ordem order, so a row's position in tbOpcoes matches its stored
         ' order.
         Call tabelas_SELECT_inserirorder(order, "acesso_personalizado_item", "cod_ordem")
 
@@ -73,21 +73,22 @@ Public Class frmCriarMenuPersonalizadoOrdenar
         ' Negative handles belong to the auto filter row or to group rows, which have no entry to
         ' move.
         If GridView1.FocusedRowHandle < 0 Then Exit Sub
-        ' With a filter active, the visible row handles no longer match row positions in tbOpcoes,
-        ' and the focused handle is what gets passed as the row to move.
+        ' With a filter active, the rows shown next to the focused one are not its neighbours in
+        ' tbOpcoes, the ones the move swaps it with.
         If GridView1.ActiveFilter.Count <> 0 Then
             Call mensagem("Atenção!", "Para ordenar não deve haver nenhum tipo de filtro.")
             Exit Sub
         End If
-        linhaatual = GridView1.FocusedRowHandle
+        linhaatual = GridView1.GetDataSourceRowIndex(GridView1.FocusedRowHandle)
         If move_para_baixo_dev(tbOpcoes,
                                "codigo",
                                "cod_ordem",
                                "acesso_personalizado_item",
                                linhaatual) Then
             If carrega_dataset() Then
-                ' The reload rebinds the grid, so focus is set again, one row below wn_reg_move.
-                GridView1.FocusedRowHandle = wn_reg_move + 1
+                ' The reload rebinds the grid, so focus is set again on the row one below wn_reg_move
+                ' in tbOpcoes, wherever a sort shows it.
+                GridView1.FocusedRowHandle = GridView1.GetRowHandle(wn_reg_move + 1)
             End If
         End If
     End Sub
@@ -100,7 +101,7 @@ Public Class frmCriarMenuPersonalizadoOrdenar
             Call mensagem("Atenção!", "Para ordenar não deve haver nenhum tipo de filtro.")
             Exit Sub
         End If
-        linhaatual = GridView1.FocusedRowHandle
+        linhaatual = GridView1.GetDataSourceRowIndex(GridView1.FocusedRowHandle)
         If move_para_cima_dev(tbOpcoes,
                               "codigo",
                               "cod_ordem",
@@ -108,7 +109,7 @@ Public Class frmCriarMenuPersonalizadoOrdenar
                               linhaatual) Then
             If carrega_dataset() Then
                 ' Same as above, but one row above wn_reg_move.
-                GridView1.FocusedRowHandle = wn_reg_move - 1
+                GridView1.FocusedRowHandle = GridView1.GetRowHandle(wn_reg_move - 1)
             End If
         End If
     End Sub

@@ -101,6 +101,69 @@ Public Class AdministracaoTests
     End Sub
 
     <Fact>
+    Public Sub A_personal_menu_sorted_by_name_moves_down_the_routine_the_user_focused()
+        AtrasDaLicenca()
+        Const Menu As String = "MENU DA ORDENAÇÃO"
+        ' Three routines in the menu's order; by name EXTRATO DO PRODUTOR, the second, comes first.
+        Dim rotinas = {100280, 200120, 100110}
+        Using c As New SqlConnection(wc_cnDireta)
+            c.Open()
+            Dim cmd As New SqlCommand("insert into acesso_personalizado (descricao,padrao) values (@pmenu,0); select codigo from acesso_personalizado where descricao=@pmenu", c)
+            cmd.Parameters.AddWithValue("pmenu", Menu)
+            Dim codmenu As Integer = cmd.ExecuteScalar()
+            For i As Integer = 0 To rotinas.Length - 1
+                cmd = New SqlCommand("insert into acesso_personalizado_item (cod_acessoprincipal,cod_menu,cod_ordem) values (@protina,@pmenu,@pordem)", c)
+                cmd.Parameters.AddWithValue("protina", rotinas(i))
+                cmd.Parameters.AddWithValue("pmenu", codmenu)
+                cmd.Parameters.AddWithValue("pordem", i + 1)
+                cmd.ExecuteNonQuery()
+            Next
+        End Using
+        Dim falhas As New List(Of String)
+        Dim ordens As New Dictionary(Of Integer, Integer)
+        Mensagens.Clear()
+        Try
+            ' The order screen sorted by its name column, EXTRATO DO PRODUTOR focused there and moved down.
+            Dentro("frmCriarMenuPersonalizadoOrdenar") = {Sub(f)
+                                                              Dim ordenar = DirectCast(f, frmCriarMenuPersonalizadoOrdenar)
+                                                              ordenar.coldescricao.SortOrder = DevExpress.Data.ColumnSortOrder.Ascending
+                                                              ordenar.GridView1.FocusedRowHandle = Enumerable.Range(0, ordenar.GridView1.RowCount).First(Function(h) ordenar.GridView1.GetRowCellValue(h, "descricao").ToString = "FINANCEIRO - EXTRATO DO PRODUTOR")
+                                                              Clique(ordenar.navDescer)
+                                                          End Sub}
+            Passos(falhas, Function()
+                               abrir_form(Formularios.frmCriarMenuPersonalizado, False)
+                               Return Formularios.frmCriarMenuPersonalizado
+                           End Function,
+                   Sub(f)
+                       f.GridView1.FocusedRowHandle = f.tbMenu.Rows.IndexOf(f.tbMenu.Select("descricao='" & Menu & "'")(0))
+                       Clique(f.navOrdenar)
+                   End Sub)
+            Using c As New SqlConnection(wc_cnDireta)
+                c.Open()
+                Dim cmd As New SqlCommand("select i.cod_acessoprincipal,i.cod_ordem from acesso_personalizado_item i inner join acesso_personalizado m on i.cod_menu=m.codigo where m.descricao=@pmenu", c)
+                cmd.Parameters.AddWithValue("pmenu", Menu)
+                Using r = cmd.ExecuteReader()
+                    While r.Read()
+                        ordens(r.GetInt32(0)) = r.GetInt32(1)
+                    End While
+                End Using
+            End Using
+        Finally
+            Using c As New SqlConnection(wc_cnDireta)
+                c.Open()
+                Dim cmd As New SqlCommand("delete from acesso_personalizado_item where cod_menu in (select codigo from acesso_personalizado where descricao=@pmenu); delete from acesso_personalizado where descricao=@pmenu", c)
+                cmd.Parameters.AddWithValue("pmenu", Menu)
+                cmd.ExecuteNonQuery()
+            End Using
+        End Try
+        Assert.True(falhas.Count = 0, String.Join(vbLf, falhas) & vbLf & String.Join(vbLf, Mensagens))
+        ' EXTRATO DO PRODUTOR changed places with the routine after it in the menu's order.
+        Assert.Equal(1, ordens(100280))
+        Assert.Equal(3, ordens(200120))
+        Assert.Equal(2, ordens(100110))
+    End Sub
+
+    <Fact>
     Public Sub Maintenance_area_update_writes_the_values_as_typed()
         AtrasDaLicenca()
         Dim nome As String = "CONTATO DA MANUTENÇÃO " & Guid.NewGuid().ToString("N").Substring(0, 8).ToUpper()
