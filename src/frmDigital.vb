@@ -272,16 +272,19 @@ Public Class frmDigital
 
             Case "JPG", "BMP", "GIF", "PNG", "TIF", "JPEG"
                 Try
-                    Dim fs = New FileStream(wc_arquivopdf, FileMode.Open, FileAccess.Read)
-                    pctDigital.Image = Image.FromStream(fs)
-                    fs.Close()
+                    Dim ms As New MemoryStream()
+                    Using fs = New FileStream(wc_arquivopdf, FileMode.Open, FileAccess.Read)
+                        fs.CopyTo(ms)
+                    End Using
+                    ms.Position = 0
+                    pctDigital.Image = Image.FromStream(ms)
 
                     ' Re-arms the Squeeze exception in ZoomTrackBarControl1_EditValueChanged for
-                    ' this image. The slider reset below can itself raise EditValueChanged when it
-                    ' changes the value while pctDigital is already visible.
+                    ' this image. The slider reset can itself raise EditValueChanged when it
+                    ' changes the value while pctDigital is already visible, so it runs first.
+                    ZoomTrackBarControl1.Value = 100
                     wl_Squeeze = True
                     pctDigital.Properties.SizeMode = DevExpress.XtraEditors.Controls.PictureSizeMode.Squeeze
-                    ZoomTrackBarControl1.Value = 100
                     PdfViewer1.Visible = False
                     pctDigital.Visible = True
 
