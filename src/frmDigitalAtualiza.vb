@@ -73,6 +73,7 @@ Public Class frmDigitalAtualiza
         Catch ex As Exception
             fechar_aguardando()
             erro_comum(Err.Description)
+            Return False
         End Try
         Return True
     End Function
