@@ -145,7 +145,7 @@ Public Class frmDigitalIncluir
         wextensao = Trim(wextensao)
         ' Drops the leading dot and upper-cases the rest, so ".pdf" becomes "PDF"; this bare form
         ' is what is matched against tbExtensao and sent to the server.
-        wextensao = Mid(wextensao, 2, Len(wextensao) - 1)
+        wextensao = Mid(wextensao, 2)
         wextensao = UCase(wextensao)
 
         ' Stays 0 when the extension is not listed in tbExtensao; the registration is still sent
@@ -294,6 +294,7 @@ Public Class frmDigitalIncluir
                 If idg Is Nothing OrElse Not idg.Any Then ' Arquivo não encontrado
                     solicitacao = Servico.Files.Create(meuArquivoGoogle, fileStream, meuArquivoGoogle.MimeType)
                 Else
+                    meuArquivoGoogle.Parents = Nothing
                     solicitacao = Servico.Files.Update(meuArquivoGoogle, idg.First, fileStream, meuArquivoGoogle.MimeType)
                 End If
                 solicitacao.Upload()
@@ -346,8 +347,14 @@ Public Class frmDigitalIncluir
             Case "JPG", "BMP", "GIF", "PNG", "TIF", "JPEG"
                 Try
                     Dim fs As New FileStream(wc_arquivo, FileMode.Open, FileAccess.Read)
-                    Me.pctDigital.Image = Image.FromStream(fs)
-                    fs.Close()
+                    Dim ms As New MemoryStream()
+                    Try
+                        fs.CopyTo(ms)
+                    Finally
+                        fs.Close()
+                    End Try
+                    ms.Position = 0
+                    Me.pctDigital.Image = Image.FromStream(ms)
                     Me.pctDigital.Properties.SizeMode = DevExpress.XtraEditors.Controls.PictureSizeMode.Squeeze
                     Me.PdfViewer2.Visible = False
                     Me.pctDigital.Visible = True
