@@ -52,7 +52,7 @@ Public Class frmDigitalIncluirLote
         For i = 0 To DsDigital.digital_lote.Rows.Count - 1
             With DsDigital.digital_lote.Rows(i)
                 If .Item("ok") = True Then
-                    If incluir_arquivo(i) = False Then Me.Dispose()
+                    If incluir_arquivo(i) = False Then Exit For
                 End If
             End With
         Next
@@ -97,7 +97,7 @@ Public Class frmDigitalIncluirLote
         wn_extensao = Trim(wn_extensao)
         ' Drops the leading dot and uppercases, so ".pdf" becomes "PDF" before it is matched
         ' against tbExtensao.
-        wn_extensao = Mid(wn_extensao, 2, Len(wn_extensao) - 1)
+        wn_extensao = Mid(wn_extensao, 2)
         wn_extensao = UCase(wn_extensao)
         ' This stays 0 when the extension is not registered in tbExtensao.
         Dim wregextensao As Integer = 0
@@ -158,6 +158,10 @@ Public Class frmDigitalIncluirLote
         wn_nomearquivogravado = wn_prefixo & strzeron(dt.Rows(0).Item("codigo"), 8) & "." & wn_extensao
         If stDigital.arquivosonline = True Then
             Dim wrg_salvar As Boolean = gravar_documento_online(wn_arquivo, wn_nomearquivogravado)
+            If wrg_salvar = False Then
+                erro_comum("O arquivo foi incluído no Banco de Dados, mas não foi possível enviá-lo para a Pasta Online.")
+                Return False
+            End If
         Else
             Try
                 Dim fi As New FileInfo(wn_arquivo)
@@ -212,6 +216,7 @@ Public Class frmDigitalIncluirLote
                 If arquivos Is Nothing OrElse Not arquivos.Any Then
                     solicitacao = Servico.Files.Create(Arquivo, stream, Arquivo.MimeType)
                 Else
+                    Arquivo.Parents = Nothing
                     solicitacao = Servico.Files.Update(Arquivo, arquivos.First(), stream, Arquivo.MimeType)
                 End If
 

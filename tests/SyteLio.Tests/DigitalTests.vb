@@ -47,6 +47,50 @@ Public Class DigitalTests
                       "frmDigitalIncluirLote"}, vistos)
     End Sub
 
+    <Fact>
+    Public Sub Client_digital_folder_adds_files_without_an_extension_alone_and_in_a_batch()
+        AtrasDaLicenca()
+        PastaDigital()
+        ClientesTests.SelecionarCliente(ClientesTests.ClienteCompleto())
+        Dim marca As String = Guid.NewGuid().ToString("N").Substring(0, 8).ToUpper()
+        ' Two scanned documents the scanner saved without an extension.
+        Dim arquivos = {Path.Combine(PastaComBanco(), "declaracao-" & marca), Path.Combine(PastaComBanco(), "procuracao-" & marca)}
+        Dim descricoes = {"DECLARACAO " & marca, "PROCURACAO " & marca}
+        For i As Integer = 0 To 1
+            File.WriteAllText(arquivos(i), descricoes(i))
+        Next
+        Dim falhas As New List(Of String)
+        ' Incluir Novo: the first file chosen, a description, confirmed.
+        Dentro("frmDigitalIncluir") = {Sub(f As frmDigitalIncluir)
+                                           f.lblEscolhido.Text = arquivos(0)
+                                           f.TextEdit1.Text = descricoes(0)
+                                           Clique(f.navConfirma)
+                                       End Sub}
+        ' Incluir Lote: the second file picked (a row as Buscar adds it), its description typed, confirmed and the question answered yes.
+        Dentro("frmDigitalIncluirLote") = {Sub(f As frmDigitalIncluirLote)
+                                               Dim linha = f.DsDigital.digital_lote.NewRow()
+                                               linha("ok") = True
+                                               linha("nomearquivo") = arquivos(1)
+                                               linha("coddoc") = Formularios.frmDigital.tbDigitalDoc.Rows(0)("chave")
+                                               linha("descricao") = descricoes(1)
+                                               linha("tamanho") = 0
+                                               f.DsDigital.digital_lote.Rows.Add(linha)
+                                               Clique(f.navConfirma)
+                                           End Sub}
+        Dentro("frmConfirma") = {Sub(c As frmConfirma) c.SimpleButton2.PerformClick()}
+        Dim vistos = Passos(falhas, Function() Comando(Of frmDigital)("100120", Function() Formularios.frmDigital),
+                            Sub(f) Clique(f.navIncluir),
+                            Sub(f) Clique(f.navIncluirLote))
+        Assert.True(falhas.Count = 0, String.Join(vbLf, falhas) & vbLf & String.Join(vbLf, Mensagens))
+        Assert.Equal({"frmDigitalIncluir", "frmDigitalIncluirLote", "frmConfirma"}, vistos)
+        ' Both are in the client's folder, each with its file copied into the digital folder.
+        For i As Integer = 0 To 1
+            Dim nome As Object = Consultar("select nomearquivo from digital where descricao=@pdescricao", "pdescricao", descricoes(i))
+            Assert.False(nome Is Nothing, descricoes(i) & " was not included")
+            Assert.Equal(descricoes(i), File.ReadAllText(Path.Combine(PastaComBanco(), "digital", Trim(nome))))
+        Next
+    End Sub
+
     ''' <summary>
     ''' The online folder's sign-in as a user's first one leaves it in the data folder: the client secret (googledrive.json)
     ''' and the stored token, whose access has run out and whose refresh token gets a new one.
