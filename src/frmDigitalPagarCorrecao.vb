@@ -23,6 +23,7 @@ Public Class frmDigitalPagarCorrecao
         cmd.CommandText = "select * from digital where origem=7"
         da = New OleDbDataAdapter(cmd)
         ' Fill opens and closes the closed connection by itself.
+        tbDigital.Clear()
         da.Fill(tbDigital)
 
         Dim cmdexte As New OleDbCommand
