@@ -167,9 +167,8 @@ Partial Public Class frmAluguel
         Return True
     End Function
     Private Sub SimpleButton1_Click(sender As Object, e As EventArgs) Handles cmdBuscaCEP.Click
-        ' The trimmed length is counted, not the digits, so a 9-character code with a hyphen also
-        ' passes.
-        If Len(Trim(txtCEP.Text)) < 8 Then
+        ' The hyphen is dropped and the digits are counted, so an incomplete code is refused.
+        If Len(Trim(txtCEP.Text.Replace("-", ""))) < 8 Then
             mensagem("Atenção", "Informe o CEP completo, com 8 dígitos.")
             txtCEP.Focus()
             Exit Sub

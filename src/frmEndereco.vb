@@ -91,6 +91,7 @@ Public Class frmEndereco
 
             Return True
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
@@ -164,9 +165,9 @@ Public Class frmEndereco
 #End Region
 
     Private Sub SimpleButton7_Click(sender As Object, e As EventArgs) Handles cmdBuscaCEP.Click
-        ' The masked value is 9 characters with the hyphen, e.g. "12345-678"; anything under 8
-        ' after trimming is rejected before the lookup.
-        If Len(Trim(txtCEP.Text)) < 8 Then
+        ' The masked value reads like "12345-678"; the hyphen is dropped and anything under 8
+        ' digits is rejected before the lookup.
+        If Len(Trim(txtCEP.Text.Replace("-", ""))) < 8 Then
             mensagem("Atenção", "Informe o CEP completo, com 8 dígitos.")
             txtCEP.Focus()
             Exit Sub

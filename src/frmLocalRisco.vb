@@ -420,9 +420,9 @@ Public Class frmLocalRisco
     End Sub
 
     Private Sub SimpleButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdBuscaCEP.Click
-        ' The mask gives "99999-999"; with blank input allowed, fewer than 8 characters means the
+        ' The mask gives "99999-999"; the hyphen is dropped and fewer than 8 digits means the
         ' code is incomplete.
-        If Len(Trim(txtCEP.Text)) < 8 Then
+        If Len(Trim(txtCEP.Text.Replace("-", ""))) < 8 Then
             mensagem("Atenção", "Informe o CEP completo, com 8 dígitos.")
             txtCEP.Focus()
             Exit Sub
