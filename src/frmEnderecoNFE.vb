@@ -151,6 +151,7 @@ Public Class frmEnderecoNFE
 
             Return True
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
@@ -410,9 +411,9 @@ Public Class frmEnderecoNFE
     End Sub
 
     Private Sub SimpleButton7_Click(sender As Object, e As EventArgs) Handles cmdBuscaCEP.Click
-        ' With the mask the text reads like 12345-678, 9 characters, so fewer than 8 means the
-        ' code is incomplete.
-        If Len(Trim(txtCEP.Text)) < 8 Then
+        ' With the mask the text reads like 12345-678, so the dash is dropped and fewer than 8
+        ' digits means the code is incomplete.
+        If Len(Trim(txtCEP.Text.Replace("-", ""))) < 8 Then
             mensagem("Atenção", "Informe o CEP completo, com 8 dígitos.")
             txtCEP.Focus()
             Exit Sub
