@@ -53,6 +53,7 @@ Public Class frmEnvelopeSelecao
             Me.cmbEnvelope.EditValue = dsImpEnvelope.Tables("envelope").Rows(0).Item("codigo")
             Return True
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
@@ -96,10 +97,10 @@ Public Class frmEnvelopeSelecao
         ' unsorted and unfiltered, and a value of -1 (nothing selected) would throw.
         r = dsImpEnvelope.Tables("envelope").Rows(cmbEnvelope.ItemIndex)
 
-        ' Width comes from the row's "altura" and height from "largura", both times 10. A stored
+        ' Width comes from the row's "largura" and height from "altura", both times 10. A stored
         ' 22 becomes 220.
-        largura = (r("altura") * 10)
-        altura = (r("largura") * 10)
+        largura = (r("largura") * 10)
+        altura = (r("altura") * 10)
         ' "subir" times 100 is how far the address block moves up. A stored 1 lifts it 100 units.
         subir = (r("subir") * 100)
 
