@@ -52,6 +52,7 @@ Public Class frmEnvelopeVarios
             Return True
 
         Catch ex As Exception
+            Call fechar_aguardando()
             Call erro_comum(ex.Message)
             Return False
 
@@ -104,8 +105,8 @@ Public Class frmEnvelopeVarios
         ' throws.
         Dim envelope As DataRow = dsImpEnvelope.Tables("envelope").Rows(cmbEnvelope.ItemIndex)
 
-        Dim iLarguraBox As Integer = envelope("altura") * 10
-        Dim iAlturaBox As Integer = envelope("largura") * 10
+        Dim iLarguraBox As Integer = envelope("largura") * 10
+        Dim iAlturaBox As Integer = envelope("altura") * 10
         ' Example: subir 1 raises the box by 100.
         Dim iSubirBox As Integer = envelope("subir") * 100
         ' An orientacao of 0 means landscape.
