@@ -35,6 +35,8 @@ Public Class frmEnvelopes
             EnvelopeBindingSource.DataSource = tbEnvelope
             Return True
         Catch ex As Exception
+            'Fecha tela de aguardando.
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
