@@ -53,6 +53,7 @@ Public Class frmEtiquetaRemetente
             Return True
 
         Catch ex As Exception
+            Rotinas.fechar_aguardando()
             Rotinas.erro_comum(ex.Message)
             Return False
         End Try
