@@ -12,6 +12,7 @@ Public Class frmEvolucaoParcelas
         ' On a failed load the form is disposed instead of being shown with empty lookups.
         If Not carrega_dataset() Then
             Me.Dispose()
+            Return
         Else
             inicia_combos()
         End If
@@ -60,6 +61,7 @@ Public Class frmEvolucaoParcelas
             Return True
 
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
@@ -274,6 +276,7 @@ Public Class frmEvolucaoParcelas
             End If
 
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return
         End Try
