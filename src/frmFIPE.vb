@@ -34,6 +34,7 @@ Public Class frmFIPE
             End If
 
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
