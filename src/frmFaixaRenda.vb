@@ -34,6 +34,7 @@ Public Class frmFaixaRenda
                 Return True
             End If
         Catch ex As Exception
+            Call Rotinas.fechar_aguardando()
             Call Rotinas.erro_comum(ex.Message)
             Return False
         End Try
