@@ -194,7 +194,7 @@ Partial Public Class frmFinanceiroSeguro
         ComcabecBindingSource.EndEdit()
         SegparcelasBindingSource.EndEdit()
 
-        GridView1.EndDataUpdate()
+        GridView1.EndUpdate()
 
         Return True
 
@@ -249,6 +249,7 @@ Partial Public Class frmFinanceiroSeguro
             Return True
 
         Catch ex As Exception
+            Rotinas.fechar_aguardando()
             Rotinas.erro_comum(ex.Message)
         End Try
 
