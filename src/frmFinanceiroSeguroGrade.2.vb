@@ -158,13 +158,8 @@ Partial Public Class frmFinanceiroSeguroGrade
 
     Function calcula_comissao_total() As Boolean
 
-        'tira INSS do ss
-        If calImposto.Value < 100 And calImposto.Value > 0 Then
-            ' The deduction applies only when the rate is strictly between 0 and 100. For example,
-            ' 1000.00 at 5% becomes 950.00. The field is overwritten, so each call deducts from
-            ' the already reduced value.
-            wn_valcomissao = wn_valcomissao * (1 - (calImposto.Value / 100))
-        End If
+        ' wn_valcomissao comes from monta_grade, which both callers run just before and which has
+        ' already deducted the withheld tax.
         wn_valcomissao = Math.Round(wn_valcomissao, 2)
 
         ' With no rows yet, a default split is built. Otherwise the existing percentages are kept
@@ -366,9 +361,6 @@ Partial Public Class frmFinanceiroSeguroGrade
         If Not linha_valida(GridView5) Then Exit Sub
         If Not confirma("Excluir", "Pode excluir o produtor do rateio ?", True) Then Exit Sub
 
-        If calImposto.Value < 100 Then
-            wn_valcomissao = wn_valcomissao * (1 - (calImposto.Value / 100))
-        End If
         wn_valcomissao = Math.Round(wn_valcomissao, 2)
 
         ' AcceptChanges removes the deleted row, so Rows.Count below counts only the producers
