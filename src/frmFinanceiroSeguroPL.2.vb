@@ -149,13 +149,13 @@ Partial Public Class frmFinanceiroSeguroPL
     Function acertar_rateio_alteracao() As Boolean
         Dim i As Integer
         Dim rw As DataRow
-        Dim wv_totalpremio As Single
+        Dim wv_totalpremio As Decimal
         Dim stcom_rateio As DataRow
 
 
         wv_totalpremio = 0
         ' The total is the sum of vlprevisto over every row in com_parcelas, accumulated as
-        ' Single, so large totals lose cents. A DBNull value here throws.
+        ' Decimal. A DBNull value here throws.
         For i = 0 To DsFinanceiroSeguro.com_parcelas.Rows.Count - 1
             rw = DsFinanceiroSeguro.com_parcelas.Rows(i)
             wv_totalpremio += rw("vlprevisto")
