@@ -278,6 +278,9 @@ Partial Public Class frmFinanceiroSeguroPL
     Private Sub cmdBuscar1_Click(sender As Object, e As EventArgs) Handles cmdBuscar1.Click
         Dim xcombo As Object
 
+        If cmbForma1.ItemIndex < 0 Then
+            Exit Sub
+        End If
         xcombo = frmFinanceiroSeguro.dsFinanceiroWeb.Tables("seg_formapag").Rows(cmbForma1.ItemIndex)("tipodado")
         Select Case xcombo
             Case "B"
@@ -449,6 +452,9 @@ Partial Public Class frmFinanceiroSeguroPL
     Private Sub cmdBuscar2_Click(sender As Object, e As EventArgs) Handles cmdBuscar2.Click
         Dim xcombo As Object
 
+        If cmbForma2.ItemIndex < 0 Then
+            Exit Sub
+        End If
         xcombo = frmFinanceiroSeguro.dsFinanceiroWeb.Tables("seg_formapag").Rows(cmbForma2.ItemIndex)("tipodado")
         Select Case xcombo
             Case "B"

@@ -50,4 +50,56 @@ Partial Public Class FinanceiroTests
         Assert.Equal(True, Consultar("select lancamentoconfirmado from com_cabec where cod_proposta=@pchave", "pchave", chave))
     End Sub
 
+    <Fact>
+    Public Sub Premium_launch_pays_the_first_commission_on_one_client_instalment()
+        ' The branch's product set up as its commission screen saves it: paid in 4 client instalments, the commission
+        ' comes in 2, the first on one client instalment's premium, the rest in the second.
+        AtrasDaLicenca()
+        SegurosTests.Cadastros()
+        Dim regra As Integer = Consultar("insert into com_calculocabec (ca_primeira,cod_produto,cod_ramo,cod_seguradora,cod_tipo,comissaobase,configurado,custoapolice,esgotamentodif,pliquidadif,tipodesconto) " &
+                                         "select 'S',codigo,cod_ramo,cod_seguradora,3,10,1,0,'N','N','P' from produtos where descricao='RAMO 3'; select max(codigo) from com_calculocabec")
+        Try
+            Consultar("insert into com_calculoitem (cod_cabec,divisaosimples,pagaadicional,parcelaliquida,qtdpcliente,qtdpcomissao,tipofluxo) values (@pregra,'S','N',0,4,2,'F')", "pregra", regra)
+            Dim chave = PrimeiroLancamento("CLIENTE DA PRIMEIRA COMISSÃO", "SEG083", Sub(f) f.Refresh(),
+                                           Sub(pl)
+                                               pl.calPremioLiquido.Value = 1000
+                                               pl.spinQtdParcelas.Value = 4
+                                               SegurosTests.Acionar(pl, "cmdCalcular")
+                                               pl.calValor1.Value = 250
+                                               SegurosTests.Acionar(pl, "navSalvar")
+                                           End Sub)
+            ' 10% of one instalment of 250,00 first, the other 75,00 of the 100,00 commission next.
+            Dim previstos As New List(Of Decimal)
+            Using c As New SqlConnection(wc_cnDireta)
+                c.Open()
+                Dim cmd As New SqlCommand("select p.vlprevisto from com_parcelas p inner join com_cabec c on c.codigo=p.cod_cabec where c.cod_proposta=@pchave order by p.nparcela", c)
+                cmd.Parameters.AddWithValue("pchave", chave)
+                Using r = cmd.ExecuteReader()
+                    While r.Read()
+                        previstos.Add(r.GetDecimal(0))
+                    End While
+                End Using
+            End Using
+            Assert.Equal({25D, 75D}, previstos)
+        Finally
+            Consultar("delete from com_calculoitem where cod_cabec=@pregra; delete from com_calculocabec where codigo=@pregra", "pregra", regra)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Premium_launch_searches_with_the_payment_method_cleared()
+        ' On the premium screen the user picks account debit for the first instalment (its account search shows), clears
+        ' the method again (Delete) and presses the search: nothing is searched, and the launch is entered as usual.
+        Dim chave = PrimeiroLancamento("CLIENTE DA FORMA APAGADA", "SEG084", Sub(f) f.Refresh(),
+                                       Sub(pl)
+                                           pl.spinQtdParcelas.Value = 1
+                                           pl.cmbForma1.EditValue = Formularios.frmFinanceiroSeguro.dsFinanceiroWeb.Tables("seg_formapag").Select("tipodado='B'")(0)("codigo")
+                                           pl.cmbForma1.EditValue = Nothing
+                                           SegurosTests.Acionar(pl, "cmdBuscar1")
+                                           pl.cmbForma1.EditValue = Formularios.frmFinanceiroSeguro.dsFinanceiroWeb.Tables("seg_formapag").Rows(0)("codigo")
+                                           PremioEmUmaParcela(pl)
+                                       End Sub)
+        Assert.Equal(1, Consultar("select count(*) from com_cabec where cod_proposta=@pchave", "pchave", chave))
+    End Sub
+
 End Class
