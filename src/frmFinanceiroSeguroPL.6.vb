@@ -356,7 +356,7 @@ Partial Public Class frmFinanceiroSeguroPL
                 wn_totalpremiocomise = wn_totalpremiocomise + calFGA.Value
             End If
 
-            wn_vlparcela = Math.Round(wn_totalpremiocomise / spinQtdParcelasComissao.Value, 2)
+            wn_vlparcela = Math.Round(wn_totalpremiocomise / spinQtdParcelas.Value, 2)
             '
             'CALCULA O VALOR DA COMISSAO DA COMISSAO DA CUSTO DE APOLICE+IOF
             Dim wn_valcomissaoapo As Single

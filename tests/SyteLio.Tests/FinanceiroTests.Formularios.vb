@@ -1,10 +1,13 @@
+Imports System.Data.SqlClient
+
 Partial Public Class FinanceiroTests
 
     ''' <summary>
     ''' A new policy of a client of the test's own, its finance opened from the folder and its first launch entered as the
-    ''' user does it (net premium in one instalment); then the steps on the screen. Returns the policy's key.
+    ''' user does it (net premium in one instalment, or the steps premio takes on the premium screen); then the steps on
+    ''' the screen. Returns the policy's key.
     ''' </summary>
-    Private Shared Function PrimeiroLancamento(ByVal cliente As String, ByVal codigo As String, ByVal passos As Action(Of frmFinanceiroSeguro)) As Integer
+    Private Shared Function PrimeiroLancamento(ByVal cliente As String, ByVal codigo As String, ByVal passos As Action(Of frmFinanceiroSeguro), Optional ByVal premio As Action(Of frmFinanceiroSeguroPL) = Nothing) As Integer
         Dim falhas As New List(Of String)
         Dim chave = SegurosTests.NovaPropostaDe(cliente, codigo, falhas)
         Dim acoes As New Dictionary(Of String, Action(Of Form)) From {
@@ -14,14 +17,8 @@ Partial Public Class FinanceiroTests
                                         SegurosTests.Acionar(f, "cmdSair1")
                                     End Sub},
             {"frmFinanceiroSeguroPL", Sub(f)
-                                          Dim pl = DirectCast(f, frmFinanceiroSeguroPL)
-                                          pl.calPremioLiquido.Value = 1000
-                                          pl.spinQtdParcelas.Value = 1
-                                          pl.calTrabalhada.Value = 10
-                                          pl.calComissao.Value = 10
-                                          SegurosTests.Acionar(f, "cmdCalcular")
-                                          pl.calValor1.Value = 1000
-                                          SegurosTests.Acionar(f, "navSalvar")
+                                          If premio Is Nothing Then premio = AddressOf PremioEmUmaParcela
+                                          premio(DirectCast(f, frmFinanceiroSeguroPL))
                                       End Sub}}
         SegurosTests.Rodar(Sub()
                                Formularios.frmPastas.GridView2.FocusedRowHandle = 0
@@ -31,6 +28,17 @@ Partial Public Class FinanceiroTests
         Assert.True(falhas.Count = 0, String.Join(vbLf, falhas))
         Return chave
     End Function
+
+    ''' <summary>The first launch as the user enters it: net premium 1.000,00, 10% commission, in one instalment; saved.</summary>
+    Private Shared Sub PremioEmUmaParcela(ByVal pl As frmFinanceiroSeguroPL)
+        pl.calPremioLiquido.Value = 1000
+        pl.spinQtdParcelas.Value = 1
+        pl.calTrabalhada.Value = 10
+        pl.calComissao.Value = 10
+        SegurosTests.Acionar(pl, "cmdCalcular")
+        pl.calValor1.Value = 1000
+        SegurosTests.Acionar(pl, "navSalvar")
+    End Sub
 
     <Fact>
     Public Sub Policy_finance_lists_its_first_launch_once_saved_and_none_once_deleted()
