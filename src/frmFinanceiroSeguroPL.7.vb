@@ -318,7 +318,7 @@ Partial Public Class frmFinanceiroSeguroPL
                 .Rows.Add()
                 With .Rows(1)
                     .Item("dtvencimento") = data12(Me.dtVence2.DateTime)
-                    .Item("valor") = Me.calValor2.Value
+                    .Item("valor") = Me.calValor2.Value * sinal
                     .Item("cod_formapagto") = Me.cmbForma2.EditValue
                     .Item("tipodado") = frmFinanceiroSeguro.dsFinanceiroWeb.Tables("seg_formapag").Rows(Me.cmbForma2.ItemIndex).Item("tipodado")
 
@@ -342,25 +342,7 @@ Partial Public Class frmFinanceiroSeguroPL
 
         ' Restitution negates vlprevisto in place in the form's own tables. This must run before
         ' the Copy calls below, because those copies are what get sent.
-        If stFinanceiro.restituicao Then
-            Dim ar As Integer
-
-            For ar = 0 To DsFinanceiroSeguro.com_parcelas.Rows.Count - 1
-                With DsFinanceiroSeguro.com_parcelas.Rows(ar)
-                    .Item("vlprevisto") = .Item("vlprevisto") * -1
-                End With
-            Next
-
-            DsFinanceiroSeguro.com_parcelas.AcceptChanges()
-
-            For ar = 0 To DsFinanceiroSeguro.com_rateio.Rows.Count - 1
-                With DsFinanceiroSeguro.com_rateio.Rows(ar)
-                    .Item("vlprevisto") = .Item("vlprevisto") * -1
-                End With
-            Next
-
-            DsFinanceiroSeguro.com_rateio.AcceptChanges()
-        End If
+        If stFinanceiro.restituicao Then inverte_vlprevisto()
 
         '********************************TABELA DE CONTAS DO CLIENTE********************************'
         Dim contas As New DataTable("clientes_contas")
@@ -429,6 +411,7 @@ Partial Public Class frmFinanceiroSeguroPL
         End If
 
         If Not conectaserv Then
+            If stFinanceiro.restituicao Then inverte_vlprevisto()
             mensagem("Atenção!", "Não foi possível conectar Servidor.")
             Exit Sub
         End If
@@ -436,6 +419,7 @@ Partial Public Class frmFinanceiroSeguroPL
         ' Row 0's vf flag carries the service verdict. When it is false, the message returned is
         ' shown and nothing local is updated.
         If ft.Rows(0).Item("vf") = False Then
+            If stFinanceiro.restituicao Then inverte_vlprevisto()
             erro_comum(ft.Rows(0).Item("mensagem"))
             Exit Sub
         End If
@@ -453,6 +437,22 @@ Partial Public Class frmFinanceiroSeguroPL
         ' confirma is set just before closing, so every early exit above leaves it untouched and
         ' the caller can tell a save happened.
         Dispose()
+    End Sub
+
+    Private Sub inverte_vlprevisto()
+        Dim ar As Integer
+        For ar = 0 To DsFinanceiroSeguro.com_parcelas.Rows.Count - 1
+            With DsFinanceiroSeguro.com_parcelas.Rows(ar)
+                .Item("vlprevisto") = .Item("vlprevisto") * -1
+            End With
+        Next
+        DsFinanceiroSeguro.com_parcelas.AcceptChanges()
+        For ar = 0 To DsFinanceiroSeguro.com_rateio.Rows.Count - 1
+            With DsFinanceiroSeguro.com_rateio.Rows(ar)
+                .Item("vlprevisto") = .Item("vlprevisto") * -1
+            End With
+        Next
+        DsFinanceiroSeguro.com_rateio.AcceptChanges()
     End Sub
 
     Public Function consiste_campos() As Boolean
