@@ -30,6 +30,7 @@ Public Class frmFormaPagamentoSeguro
             SegformapagBindingSource.DataSource = tbForma
             Return True
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
