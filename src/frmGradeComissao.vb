@@ -107,6 +107,7 @@ Public Class frmGradeComissao
             carrega_dataset = True
 
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             carrega_dataset = False
         End Try
