@@ -94,7 +94,7 @@ Public Class frmGradeIncluir
                 .Item("cod_seguradora") = Me.LookUpEdit2.EditValue
                 .Item("descricao") = Me.txtDescricao.Text
             End With
-            frmBancos.tbPadrao.AcceptChanges()
+            frmGrade.dsComissao.Tables("grade").Rows(frmGrade.dsComissao.Tables("grade").Rows.Count - 1).AcceptChanges()
         Else
             With frmGrade.dsComissao.Tables("grade").Rows(wn_linhadev(frmGrade.GridView1))
                 .Item("descricao") = Me.txtDescricao.Text
