@@ -41,8 +41,12 @@ Public Class frmGraficoComissao
         For i = 0 To tbComissoes.Rows.Count - 1
             Dim linha As DataRow = tbComissoes.Rows(i)
             ' The share is rounded to two decimals, so shares need not add to exactly 100: three
-            ' equal rows give 33.33 each, 99.99 in all.
-            percentual = Math.Round(((linha("totalcomissao") * 100) / valor), 2)
+            ' equal rows give 33.33 each, 99.99 in all. A total of zero gives every row a share of 0.
+            If valor = 0 Then
+                percentual = 0
+            Else
+                percentual = Math.Round(((linha("totalcomissao") * 100) / valor), 2)
+            End If
 
             ' When stRegiao.codigo is 2, the currency literal goes after the amount; otherwise
             ' "R$" goes before it.

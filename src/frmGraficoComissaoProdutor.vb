@@ -37,9 +37,12 @@ Public Class frmGraficoComissaoProdutor
             orow = tbComissoes.Rows(i)
             ' The share needs the finished total, hence the second pass. Example: total 200 and a
             ' row of 50 give 25.00. Each share is rounded to 2 places, so the column may not add
-            ' up to exactly 100. A total of zero makes the Single division give NaN or infinity
-            ' rather than an error.
-            porcentagem = Math.Round((orow("totalcomissao") * 100) / total, 2)
+            ' up to exactly 100. A total of zero gives every row a share of 0.
+            If total = 0 Then
+                porcentagem = 0
+            Else
+                porcentagem = Math.Round((orow("totalcomissao") * 100) / total, 2)
+            End If
             orow("porcentagem") = porcentagem
             orow = Nothing
         Next
@@ -83,6 +86,7 @@ Public Class frmGraficoComissaoProdutor
                 Return True
             End If
         Catch ex As Exception
+            Rotinas.fechar_aguardando()
             Rotinas.erro_comum(ex.Message)
             Return False
         End Try

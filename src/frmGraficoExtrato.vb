@@ -42,8 +42,12 @@ Public Class frmGraficoExtrato
         For i = 0 To tbComissoes.Rows.Count - 1
             Dim nlx As DataRow = tbComissoes.Rows(i)
             ' Each share is the row total times 100 over the sum from the first pass, rounded to
-            ' two places; 250 of a 1000 sum gives 25.
-            pctlucro = Math.Round(((nlx.Item("totalcomissao") * 100) / tlucro), 2)
+            ' two places; 250 of a 1000 sum gives 25. A sum of zero gives every row a share of 0.
+            If tlucro = 0 Then
+                pctlucro = 0
+            Else
+                pctlucro = Math.Round(((nlx.Item("totalcomissao") * 100) / tlucro), 2)
+            End If
             ' Region code 2 puts the region's currency literal after the amount; every other
             ' region gets an "R$" prefix. The chart uses this legend column as its slice argument,
             ' so the text shows on the slices.

@@ -149,4 +149,42 @@ Partial Public Class ComissoesTests
         Assert.True(linhas.Contains("80,00"), "80,00 missing in:" & vbLf & String.Join(vbLf, linhas))
     End Sub
 
+    ''' <summary>
+    ''' The producers' commissions chart (400176) of a month whose only expected commission is of a policy without commission
+    ''' (0.00): its row shows a share of 0%.
+    ''' </summary>
+    <Fact>
+    Public Sub Producer_commissions_chart_of_commissions_summing_to_zero_shows_zero_shares()
+        SegurosTests.PropostasComItens()
+        Dim obs As String = "COMISSAO ZERO " & Guid.NewGuid().ToString("N").Substring(0, 8).ToUpper()
+        Dim dia As New Date(2046, 3, 10)
+        Consultar("insert into com_cabec (cod_tipolanca,cod_proposta,premioliquido,parcelacalculo,comissaotrab,impostoretido,valorcomissao,qtd_comissao,qtd_parcelas,obs,dtproducao,lancamentoconfirmado) select 1,min(chave),1000,1000,0,0,0,1,1,@pobs,@pdia,1 from seg_proposta; " &
+                  "insert into com_parcelas (automatica,cod_cabec,cod_proposta,cod_status,dtprevista,faturaseguradora,nparcela,vlprevisto,vlrecebe) select 0,codigo,cod_proposta,1,@pdia,'',1,0,0 from com_cabec where obs=@pobs; " &
+                  "insert into com_rateio (cod_cabec,cod_parcela,cod_produtor,cod_proposta,rateio,vlprevisto,vlrecebido) select p.cod_cabec,p.codigo,(select min(codprod) from produtores),p.cod_proposta,100,0,0 from com_parcelas p inner join com_cabec c on p.cod_cabec=c.codigo where c.obs=@pobs",
+                  "pobs", obs, "pdia", dia)
+        Dim falhas As New List(Of String)
+        Dim mensagens As New List(Of String)
+        Dim partes As New List(Of String)
+        Try
+            Abrindo(Sub() Comando("400176"), "frmGraficoComissaoProdutor", {"SimpleButton5"}, falhas, mensagens,
+                    Sub(f)
+                        Dim grafico = DirectCast(f, frmGraficoComissaoProdutor)
+                        grafico.dtInicioData.DateTime = New Date(2046, 3, 1)
+                        grafico.dtFinalData.DateTime = New Date(2046, 3, 31)
+                    End Sub, manter:=True)
+            Ui.Run(Sub()
+                       Dim grafico = Formularios.frmGraficoComissaoProdutor
+                       Dim tabela = DirectCast(grafico.ComissoesGraficoBindingSource.DataSource, DataTable)
+                       For Each linha As DataRow In tabela.Rows
+                           partes.Add(CDec(linha("totalcomissao")).ToString("0.00") & " " & CDec(linha("porcentagem")).ToString("0.00"))
+                       Next
+                       grafico.Dispose()
+                   End Sub)
+        Finally
+            Consultar("delete from com_rateio where cod_cabec in (select codigo from com_cabec where obs=@pobs); delete from com_parcelas where cod_cabec in (select codigo from com_cabec where obs=@pobs); delete from com_cabec where obs=@pobs", "pobs", obs)
+        End Try
+        Assert.True(falhas.Count = 0 AndAlso mensagens.Count = 0, String.Join(vbLf, falhas) & vbLf & String.Join(" | ", mensagens))
+        Assert.Equal({"0,00 0,00"}, partes)
+    End Sub
+
 End Class
