@@ -107,6 +107,7 @@ Public Class frmGraficoExtrato
             End If
             Return True
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
