@@ -191,7 +191,9 @@ Partial Public Class frmGraficoProducao
             li = tbComissoes.Rows(i)
             Dim PercentualCorretagem As Single = 0
             ' Share of the overall total, for example 250 of 1000 gives 25.00.
-            PercentualCorretagem = Math.Round((li("totalcomissao") * 100) / totalcomissao_geral, 2)
+            If totalcomissao_geral <> 0 Then
+                PercentualCorretagem = Math.Round((li("totalcomissao") * 100) / totalcomissao_geral, 2)
+            End If
             If stRegiao.codigo = 2 Then
                 li("legenda") = li("descricao") & " = " & PercentualCorretagem & " % = " & Format(li("totalcomissao"), "###,###,##0.00") & " " & stRegiao.literal_moeda
             Else
@@ -344,6 +346,7 @@ Partial Public Class frmGraficoProducao
             Return True
 
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
