@@ -51,6 +51,7 @@ Public Class frmGraficoSinistro
             End If
             Return True
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
@@ -100,7 +101,7 @@ Public Class frmGraficoSinistro
     End Function
 
     Private Sub SimpleButton1_Click(sender As Object, e As EventArgs) Handles SimpleButton1.Click
-        carrega_propostas()
+        If carrega_propostas() = False Then Exit Sub
 
         Dim i As Integer
         Dim aux As Single = 0
@@ -254,6 +255,7 @@ Public Class frmGraficoSinistro
             End If
             Return True
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
