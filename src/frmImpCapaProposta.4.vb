@@ -53,6 +53,7 @@ Partial Public Class frmImpCapaProposta
             End If
             Return True
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
@@ -181,7 +182,7 @@ Partial Public Class frmImpCapaProposta
         Dim wk_emi_ini As Date = data12(dtInicioEmissao.DateTime)
         Dim wk_emi_fin As Date = data12(dtFinalEmissao.DateTime)
 
-        wn_final = data12(wn_final)
+        wn_inicio = data12(wn_inicio)
         wn_final = data12(wn_final)
 
         Try

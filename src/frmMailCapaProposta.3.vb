@@ -138,7 +138,7 @@ Partial Public Class frmMailCapaProposta
         Dim wd_inicioEmissao As Date = data12(dtInicioEmissao.DateTime)
         Dim wd_finalEmissao As Date = data12(dtFinalEmissao.DateTime)
 
-        wd_final = data12(wd_final)
+        wd_inicio = data12(wd_inicio)
 
         wd_final = data12(wd_final)
 
