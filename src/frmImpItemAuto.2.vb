@@ -91,6 +91,7 @@ Partial Public Class frmImpItemAuto
         Catch ex As Exception
             ' Any exception raised by the request or the bindings is shown to the user and
             ' reported as a failed load.
+            fechar_aguardando()
             Rotinas.erro_comum(ex.Message)
             Return False
         End Try
