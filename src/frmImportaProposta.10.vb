@@ -71,6 +71,7 @@ Partial Public Class frmImportaProposta
                     If Not linha_texto = 0 Then
                         'Emissão
                         linha_texto = verifica_linha_texto(TextBox1, "Órgão expedidor")
+                        If Not linha_texto = 0 Then
                         Dim emissao As String = conteudo_linha(TextBox1, linha_texto - 1)
                         If IsDate(emissao) Then
                             .Item("emissaodoc") = emissao
@@ -88,6 +89,7 @@ Partial Public Class frmImportaProposta
                                 orgaodoc = Mid(orgaodoc, 1, 10)
                             End If
                             .Item("orgaodoc") = orgaodoc
+                        End If
                         End If
                     End If
 
