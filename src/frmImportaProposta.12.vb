@@ -345,9 +345,8 @@ Partial Public Class frmImportaProposta
                                 .Item("id_formapag") = 3
                             End If
 
-                            ' This offset is counted from whatever line wi_linha1 holds at this
-                            ' point.
-                            linhalida = conteudo_linha(Me.TextBox1, wi_linha1 + 6)
+                            ' This offset is counted from the "VALOR DAS PARCELAS" line.
+                            linhalida = conteudo_linha(Me.TextBox1, verifica_linha_texto(Me.TextBox1, "VALOR DAS PARCELAS") + 6)
                             linhalida = my_trim(linhalida)
                             linhalida = conteudo_linha_enquanto_cadeia_inverso(linhalida, "0123456789/")
                             linhalida = conteudo_linha_enquanto_cadeia_inverso(linhalida, "0123456789/")
