@@ -83,7 +83,7 @@ Partial Public Class frmImportaProposta
                         segurado_doc1 = RotinasImportacao.my_trim(RotinasImportacao.conteudo_linha(TextBox1, Linha_inicial + 2))
                         seg_pesquisa = RotinasImportacao.my_trim(RotinasImportacao.conteudo_linha(TextBox1, Linha_inicial + 2))
 
-                        If RotinasImportacao.verificar_texto_existe_string("Fisica", seg_pesquisa) Then
+                        If RotinasImportacao.verificar_texto_existe_string(seg_pesquisa, "Fisica") Then
                             'CPF
                             seg_pesquisa = RotinasImportacao.my_trim(RotinasImportacao.conteudo_linha_apostexto(seg_pesquisa, "Fisica"))
                         Else

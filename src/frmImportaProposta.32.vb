@@ -48,7 +48,7 @@ Partial Public Class frmImportaProposta
                         ' If the line two below PROPONENTE lacks the person-type word, the data is
                         ' taken one line lower. DATANOME records that shift so the document line
                         ' is read one line lower as well.
-                        If RotinasImportacao.verificar_texto_existe_string("Fisica", bloco) = False And RotinasImportacao.verificar_texto_existe_string("Física", bloco) = False Then
+                        If RotinasImportacao.verificar_texto_existe_string(bloco, "Fisica") = False And RotinasImportacao.verificar_texto_existe_string(bloco, "Física") = False Then
                             bloco = RotinasImportacao.my_trim(RotinasImportacao.conteudo_linha(TextBox1, l_linha + 3))
                             DATANOME = True
 

@@ -71,7 +71,7 @@ Partial Public Class frmImportaProposta
                     If cpft <> 0 Then
                         cdado = my_trim(conteudo_linha(TextBox1, cpft + 2))
                         funcional = my_trim(conteudo_linha(TextBox1, cpft + 2))
-                        If verificar_texto_existe_string("Fisica", funcional) Then
+                        If verificar_texto_existe_string(funcional, "Fisica") Then
                             funcional = my_trim(conteudo_linha_apostexto(funcional, "Fisica"))
                         Else
                             funcional = my_trim(conteudo_linha(TextBox1, cpft + 3))
