@@ -195,7 +195,7 @@ Partial Public Class frmImportaProposta
                 wc_line1 = Trim(wc_line1)
                 wc_line1 = bloco_da_linha(wc_line1, 1)
                 If IsNumeric(wc_line1) Then
-                    wc_conteudo_premios = conteudo_linha_apostexto(wc_conteudo_parcelamento, "DÍG.:")
+                    wc_conteudo_premios = conteudo_linha_apostexto(conteudo_linha_apostexto(wc_conteudo_parcelamento, "C/C:"), "DÍG.:")
                     wc_conteudo_premios = Trim(wc_conteudo_premios)
                     wc_conteudo_premios = bloco_da_linha(wc_conteudo_premios, 1)
                     wc_conteudo_premios = Mid(wc_conteudo_premios, 1, 1)
