@@ -146,7 +146,7 @@ Partial Public Class frmImportaProposta
                     If wc_banco = "" Or Not IsNumeric(wc_banco) Then
                         ' This line is read again without UCase, which is why both "BANCO:" and
                         ' "Banco:" are tried.
-                        CONTEUDO = my_trim(conteudo_linha(TextBox1, linha + 1))
+                        CONTEUDO = my_trim(conteudo_linha(TextBox1, linha + 2))
                         Dim wbanco As String
                         wbanco = my_trim(conteudo_linha_apostexto_2(CONTEUDO, "BANCO:", "Banco:"))
                         If IsNumeric(wbanco) Then
