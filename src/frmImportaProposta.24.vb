@@ -190,7 +190,7 @@ Partial Public Class frmImportaProposta
                             If verificar_texto_existe_string(ls2, "CELULAR") Then
                                 n = 3
                             Else
-                                If verificar_texto_existe_string(ls2, "RESDENCIAL") Then
+                                If verificar_texto_existe_string(ls2, "RESIDENCIAL") Then
                                     n = 1
                                 Else
                                     If verificar_texto_existe_string(ls2, "COMERCIAL") Then
