@@ -50,8 +50,8 @@ Partial Public Class frmImportaProposta
                 Else
 
                     ' When the line four above the header is not numeric, Y is moved to five lines
-                    ' below "Demais:". Every later offset (amounts, payment methods, bank lines)
-                    ' is then read from this new Y, not from the header.
+                    ' below "Demais:" if that label exists. Every later offset (amounts, payment
+                    ' methods, bank lines) is then read from this new Y, not from the header.
                     Y = RotinasImportacao.verifica_linha_texto(TextBox1, "Demais:")
                     If Y <> 0 Then
                         Y = Y + 5
@@ -59,6 +59,8 @@ Partial Public Class frmImportaProposta
                         If IsNumeric(wvia) = True Then
                             wTFinL = Val(wvia)
                         End If
+                    Else
+                        Y = RotinasImportacao.verifica_linha_texto(TextBox1, "FORMAS DE COBRANÇA")
                     End If
 
                 End If
