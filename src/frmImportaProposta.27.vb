@@ -225,7 +225,8 @@ Partial Public Class frmImportaProposta
                         conteudoLinhaT = my_trim(conteudo_linha_apostexto(conteudoLinhaT, "Pessoa: Jurídica CNPJ:"))
                         conteudoLinhaT = my_trim(conteudo_linha_enquanto_cadeia(conteudoLinhaT, "0123456789.-/"))
 
-                        conteudoLinhaT = Mid(conteudoLinhaT, 2, 2) & "." & Mid(conteudoLinhaT, 4, 3) & "." & Mid(conteudoLinhaT, 7, 3) & "/" & Mid(conteudoLinhaT, 11, 7)
+                        conteudoLinhaT = conteudo_string_caracteres_validos(conteudoLinhaT, "0123456789")
+                        conteudoLinhaT = Mid(conteudoLinhaT, 1, 2) & "." & Mid(conteudoLinhaT, 3, 3) & "." & Mid(conteudoLinhaT, 6, 3) & "/" & Mid(conteudoLinhaT, 9, 4) & "-" & Mid(conteudoLinhaT, 13, 2)
 
                         .Item("cnpj") = conteudoLinhaT
 
