@@ -301,7 +301,7 @@ Partial Public Class frmImportaProposta
                                         linhaproduto = my_trim(conteudo_linha_apostexto(linhaproduto, "Pessoa: Física CPF:"))
                                         linhaproduto = my_trim(conteudo_linha_enquanto_cadeia(linhaproduto, "0123456789.-"))
                                         If Not verificar_texto_existe_string_2(linhaproduto, ".", "-") Then
-                                            linhaproduto = Mid(linhaproduto, 1, 3) & "." & Mid(linhaproduto, 4, 3) & "." & Mid(linhaproduto, 7, 3) & Mid(linhaproduto, 10, 3)
+                                            linhaproduto = Mid(linhaproduto, 1, 3) & "." & Mid(linhaproduto, 4, 3) & "." & Mid(linhaproduto, 7, 3) & "-" & Mid(linhaproduto, 10, 2)
                                         End If
                                         .Item("cpfcnpj") = linhaproduto
                                     End If
@@ -312,7 +312,7 @@ Partial Public Class frmImportaProposta
                                         linhaproduto = my_trim(conteudo_linha_apostexto(linhaproduto, "Pessoa: Jurídica CGC:"))
                                         linhaproduto = my_trim(conteudo_linha_enquanto_cadeia(linhaproduto, "0123456789.-/"))
                                         If Not verificar_texto_existe_string_2(linhaproduto, ".", "-") Then
-                                            linhaproduto = Mid(linhaproduto, 2, 2) & "." & Mid(linhaproduto, 4, 3) & "." & Mid(linhaproduto, 7, 3) & "/" & Mid(linhaproduto, 11, 7)
+                                            linhaproduto = Mid(linhaproduto, 1, 2) & "." & Mid(linhaproduto, 3, 3) & "." & Mid(linhaproduto, 6, 3) & "/" & Mid(linhaproduto, 9, 4) & "-" & Mid(linhaproduto, 13, 2)
                                         End If
                                         .Item("cpfcnpj") = linhaproduto
                                     End If
