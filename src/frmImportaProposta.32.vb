@@ -171,6 +171,7 @@ Partial Public Class frmImportaProposta
                 l_linha = RotinasImportacao.verifica_linha_texto(TextBox1, "CEP: Endereço Residencial Complemento Bairro")
             End If
 
+            Dim achou_endereco As Boolean = (l_linha <> 0)
             l_linha += 2
             bloco = RotinasImportacao.my_trim(RotinasImportacao.conteudo_linha(TextBox1, l_linha))
 
@@ -188,7 +189,7 @@ Partial Public Class frmImportaProposta
             Try
 
                 Me.DsComunicacao.completa_cep.Rows.Clear()
-                RotinasWeb.popular_tabela_cep(cep, 2, Me.DsComunicacao.completa_cep)
+                If achou_endereco Then RotinasWeb.popular_tabela_cep(cep, 2, Me.DsComunicacao.completa_cep)
 
                 If Me.DsComunicacao.completa_cep.Rows.Count <> 0 Then
 
