@@ -57,10 +57,10 @@ Partial Public Class frmImportaProposta
                     End If
                 Else
 
-                    f = verifica_linha_texto_2(TextBox1, "Nº da Proposta de", "No da Proposta de")
+                    f = verifica_linha_texto_2(TextBox1, "Nº da Proposta de Renovação", "No da Proposta de Renovação")
                     If f <> 0 Then
                         valor = conteudo_linha(TextBox1, f)
-                        valor = my_trim(conteudo_linha_apostexto_2(valor, "Nº da Proposta de", "No da Proposta de"))
+                        valor = my_trim(conteudo_linha_apostexto_2(valor, "Nº da Proposta de Renovação", "No da Proposta de Renovação"))
                         If my_trim(valor) <> "" Then
                             If Len(valor) > 25 Then
                                 valor = Mid(valor, 1, 25)
@@ -69,10 +69,10 @@ Partial Public Class frmImportaProposta
                         End If
                     Else
 
-                        f = verifica_linha_texto_2(TextBox1, "Nº da Proposta de Renovação", "No da Proposta de Renovação")
+                        f = verifica_linha_texto_2(TextBox1, "Nº da Proposta de", "No da Proposta de")
                         If f <> 0 Then
                             valor = conteudo_linha(TextBox1, f)
-                            valor = my_trim(conteudo_linha_apostexto_2(valor, "Nº da Proposta de Renovação", "No da Proposta de Renovação"))
+                            valor = my_trim(conteudo_linha_apostexto_2(valor, "Nº da Proposta de", "No da Proposta de"))
                             If my_trim(valor) <> "" Then
                                 If Len(valor) > 25 Then
                                     valor = Mid(valor, 1, 25)
