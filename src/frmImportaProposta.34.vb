@@ -327,7 +327,7 @@ Partial Public Class frmImportaProposta
                                     Case Else
                                         .Item("codbandeira") = 6 'outros
                                 End Select
-                                If ws_bloco <= 16 Then
+                                If Len(Replace(ws_bloco, ".", "")) <= 16 Then
                                     .Item("ncartao") = ws_bloco
                                 End If
                                 .Item("validadecartao") = ""
