@@ -418,11 +418,11 @@ Partial Public Class frmImportaProposta
                     nrcob = 3
                 End If
                 nomelinha = conteudo_linha(Me.TextBox1, nrlinha + 4)
-                ' Keeps the leading run of digits, dots and commas. Every dot is then turned into
-                ' a comma before the value is stored as text.
+                ' Keeps the leading run of digits, dots and commas. Every dot, a thousands
+                ' separator, is then removed before the value is stored as text.
                 bloco = conteudo_linha_enquanto_cadeia(nomelinha, "01234567890.,")
                 If bloco <> "" Then
-                    bloco = bloco.Replace(".", ",")
+                    bloco = bloco.Replace(".", "")
                     dsImportaMemoria.coberturas.Rows.Add()
                     dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count() - 1).Item("id_importacao") = nrcob
                     dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count() - 1).Item("valor") = bloco

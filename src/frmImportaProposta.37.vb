@@ -388,11 +388,11 @@ Partial Public Class frmImportaProposta
                 wl_contlinha = RotinasImportacao.conteudo_linha_antestexto(wl_conteudolinha, "R$", True)
                 wl_contlinha = Trim(wl_contlinha)
                 wl_contlinha = RotinasImportacao.ultimo_bloco(wl_contlinha)
-                ' Keeps only digits, dots and commas from the last block before "R$". Dots are
-                ' then turned into commas before the value is stored.
+                ' Keeps only digits, dots and commas from the last block before "R$". Dots, the
+                ' thousands separators, are then removed before the value is stored.
                 wl_contlinha = RotinasImportacao.conteudo_linha_enquanto_cadeia(wl_contlinha, "01234567890.,")
                 If wl_contlinha <> "" Then
-                    wl_contlinha = wl_contlinha.Replace(".", ",")
+                    wl_contlinha = wl_contlinha.Replace(".", "")
                     dsImportaMemoria.coberturas.Rows.Add()
                     dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1)("id_importacao") = wl_id_importacao
                     dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1)("valor") = wl_contlinha

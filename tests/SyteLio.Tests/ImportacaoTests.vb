@@ -71,6 +71,18 @@ Public Class ImportacaoTests
         "RCF-V Danos Materiais R$ 100000,00", "RCF-V Danos Corporais R$ 200000,00", "Acidentes Pessoais Passageiros R$ 10000,00",
         "Forma de pagamento", "Código", "11 DEBITO EM CONTA COLETIVO", "1200,00 R$ 84,00 R$ 0,00 R$ 0,00 4x R$ 321,00 R$ 1284,00"}
 
+    ''' <summary>The Porto proposal with these of its lines replaced.</summary>
+    Private Shared Function PortoCom(ByVal trocas As Dictionary(Of String, String)) As String()
+        Return Porto.Select(Function(linha) If(trocas.ContainsKey(linha), trocas(linha), linha)).ToArray()
+    End Function
+
+    ''' <summary>Another proposal of the Porto 2026 layout, for another car, its amounts printed as insurers print them, with a dot between the thousands.</summary>
+    Private Shared ReadOnly PortoMilhares As String() = PortoCom(New Dictionary(Of String, String) From {
+        {"Numero da proposta 7770001", "Numero da proposta 7770002"}, {"ABC1D23", "ABC1D24"}, {"9BWZZZ377VT004251", "9BWZZZ377VT004253"},
+        {"45000,00 Franquia R$ 2500,00 (50% da obrigatória)", "45.000,00 Franquia R$ 2.500,00 (50% da obrigatória)"},
+        {"RCF-V Danos Materiais R$ 100000,00", "RCF-V Danos Materiais R$ 100.000,00"}, {"RCF-V Danos Corporais R$ 200000,00", "RCF-V Danos Corporais R$ 200.000,00"},
+        {"Acidentes Pessoais Passageiros R$ 10000,00", "Acidentes Pessoais Passageiros R$ 10.000,00"}})
+
     ''' <summary>A proposal of Suhai's auto layout: the same insured, another car, its comprehensive coverage, three instalments.</summary>
     Private Shared ReadOnly Suhai As String() = {
         "Proposta de Seguro Auto Suhai", "Suhai Seguradora S.A. CNPJ 16825255000123", Segurada, "Tipo de Pessoa", "FISICA", "Marca/Modelo do Veículo",
@@ -125,7 +137,7 @@ Public Class ImportacaoTests
         AtrasDaLicenca()
         CadastrosDaImportacao()
         Dim falhas As New List(Of String)
-        Dim documentos As New Dictionary(Of String, String()) From {{"7770001", Porto}, {"5550001", Suhai}, {"8880001", Hdi}}
+        Dim documentos As New Dictionary(Of String, String()) From {{"7770001", Porto}, {"5550001", Suhai}, {"8880001", Hdi}, {"7770002", PortoMilhares}}
         ' Each PDF alone in the default folder of the digital archive, where the import form lists it.
         Dim pastas = documentos.ToDictionary(Function(d) d.Key, Function(d)
                                                                      Dim pasta = Path.Combine(Path.GetTempPath(), "sytelio-importar-" & Guid.NewGuid().ToString("N"))
@@ -154,8 +166,8 @@ Public Class ImportacaoTests
             stDigital.pastapadrao = pastas(nproposta)
             Ui.Run(Sub() AbrirPastaDaSegurada())
             SegurosTests.Rodar(Sub() Formularios.frmPastas.cmdNovoSeguro2.PerformClick(), novaApolice, falhas)
-            ' HDI's proposal holds no premium: only its cover is imported.
-            If nproposta <> "8880001" Then
+            ' HDI's proposal holds no premium, and the second Porto one is there for its cover's amounts: only their covers are imported.
+            If nproposta <> "8880001" AndAlso nproposta <> "7770002" Then
                 SegurosTests.Rodar(Sub()
                                        Dim grade = Formularios.frmPastas.GridView2
                                        grade.FocusedRowHandle = Enumerable.Range(0, grade.RowCount).First(Function(h) nproposta.Equals(grade.GetRowCellValue(h, "nproposta")))
@@ -204,6 +216,8 @@ Public Class ImportacaoTests
             Assert.Equal("05886|2026-03-01|2027-03-01|1", ler(Capa, "7770001"))
             Assert.Equal("VOLKSWAGEN GOL 1.0 FLEX 4P - 2020/2021 - ABC-1D23|VOLKSWAGEN GOL 1.0 FLEX 4P|2020|2021|ABC-1D23|9BWZZZ377VT004251||8|5", ler(Item, "7770001"))
             Assert.Equal("COMPREENSIVA|45000.00;RCF DANOS MATERIAIS|100000.00;RCF DANOS CORPORAIS|200000.00;APP|10000.00", ler(Coberturas, "7770001"))
+            ' Amounts printed with a dot between the thousands are read as the same amounts.
+            Assert.Equal("COMPREENSIVA|45000.00;RCF DANOS MATERIAIS|100000.00;RCF DANOS CORPORAIS|200000.00;APP|10000.00", ler(Coberturas, "7770002"))
             ' The item's deductible type as Porto's reader gives it: half the compulsory one.
             Const Franquia = "select f.descricao from seg_itensauto a inner join a_franquia f on f.codigo=a.tipofranquia inner join seg_itens i on i.chave=a.chaveitem inner join seg_proposta p on p.chave=i.chaveproposta where p.nproposta=@pvalor"
             Assert.Equal("REDUZIDA 50%", ler(Franquia, "7770001"))
