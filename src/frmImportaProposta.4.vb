@@ -49,10 +49,12 @@ Partial Public Class frmImportaProposta
             indice = verifica_linha_texto(TextBox1, "Código FIPE Veículo")
             ' When the line after the header is numeric, the description is one line further down.
             ' Otherwise it is the line right after the header.
-            If IsNumeric(conteudo_linha(TextBox1, (indice + 1))) = True Then
-                stImporta.descricaoseguro = UCase(conteudo_linha_alfa(TextBox1.Lines(indice + 2)))
-            Else
-                stImporta.descricaoseguro = UCase(conteudo_linha_alfa(TextBox1.Lines(indice + 1)))
+            If indice <> 0 Then
+                If IsNumeric(conteudo_linha(TextBox1, (indice + 1))) = True Then
+                    stImporta.descricaoseguro = UCase(conteudo_linha_alfa(TextBox1.Lines(indice + 2)))
+                Else
+                    stImporta.descricaoseguro = UCase(conteudo_linha_alfa(TextBox1.Lines(indice + 1)))
+                End If
             End If
 
         Catch ex As Exception
@@ -218,9 +220,10 @@ Partial Public Class frmImportaProposta
                 descricao = conteudo_linha(TextBox1, indice + 1)
 
                 ' remove código FIPE inicial, ex: "001367-6"
-                descricao = System.Text.RegularExpressions.Regex.Replace(descricao, "^[0-9\s\-]+", "").Trim()
-                ' The pattern removes any leading run of digits, spaces and hyphens. A model whose
-                ' name itself begins with digits loses them too: "001367-6 500 X" becomes "X".
+                descricao = System.Text.RegularExpressions.Regex.Replace(descricao, "^\s*[0-9]+(-[0-9]+)?[\s\-]*", "").Trim()
+                ' The pattern removes only the leading code, with or without its check-digit hyphen,
+                ' and the spaces and hyphens after it. A model whose name itself begins with digits
+                ' keeps them: "001367-6 500 X" becomes "500 X".
                 stImporta.descricaoseguro = UCase(descricao)
             End If
 
@@ -661,11 +664,13 @@ Partial Public Class frmImportaProposta
 
             indice = RotinasImportacao.verifica_linha_texto(TextBox1, "Código FIPE Veículo")
             ' Same FIPE rule as the Porto layout: a numeric line after the header pushes the
-            ' description one line down. The index is not checked for not-found.
-            If IsNumeric(conteudo_linha(TextBox1, (indice + 1))) = True Then
-                stImporta.descricaoseguro = UCase(conteudo_linha_alfa(TextBox1.Lines(indice + 2)))
-            Else
-                stImporta.descricaoseguro = UCase(conteudo_linha_alfa(TextBox1.Lines(indice + 1)))
+            ' description one line down. An index of 0 is taken as not found.
+            If indice <> 0 Then
+                If IsNumeric(conteudo_linha(TextBox1, (indice + 1))) = True Then
+                    stImporta.descricaoseguro = UCase(conteudo_linha_alfa(TextBox1.Lines(indice + 2)))
+                Else
+                    stImporta.descricaoseguro = UCase(conteudo_linha_alfa(TextBox1.Lines(indice + 1)))
+                End If
             End If
 
         Catch ex As Exception
