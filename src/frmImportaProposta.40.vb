@@ -260,7 +260,7 @@ Partial Public Class frmImportaProposta
                     If wc_agencia = "" Then
                         wc_agencia = my_trim(conteudo_linha_entretexto(wy, "agência No:", ", junto"))
                     End If
-                    If Mid(wc_agencia, Len(wc_agencia), 1) = "-" Then
+                    If wc_agencia <> "" AndAlso Mid(wc_agencia, Len(wc_agencia), 1) = "-" Then
                         wc_agencia = Mid(wc_agencia, 1, Len(wc_agencia) - 1)
                     End If
                     wc_conta = my_trim(conteudo_linha_entretexto(wy, "conta corrente Nº:", "agência"))
@@ -287,10 +287,10 @@ Partial Public Class frmImportaProposta
                             End If
                         End If
                         ' The trailing "-" or ";" check runs twice, so "123-;" ends as "123".
-                        If Mid(wc_conta, Len(wc_conta), 1) = "-" Or Mid(wc_conta, Len(wc_conta), 1) = ";" Then
+                        If wc_conta <> "" AndAlso (Mid(wc_conta, Len(wc_conta), 1) = "-" Or Mid(wc_conta, Len(wc_conta), 1) = ";") Then
                             wc_conta = Mid(wc_conta, 1, Len(wc_conta) - 1)
                         End If
-                        If Mid(wc_conta, Len(wc_conta), 1) = "-" Or Mid(wc_conta, Len(wc_conta), 1) = ";" Then
+                        If wc_conta <> "" AndAlso (Mid(wc_conta, Len(wc_conta), 1) = "-" Or Mid(wc_conta, Len(wc_conta), 1) = ";") Then
                             wc_conta = Mid(wc_conta, 1, Len(wc_conta) - 1)
                         End If
                         If Not verificar_texto_existe_string(wy, "agência") Then
@@ -299,10 +299,10 @@ Partial Public Class frmImportaProposta
                             y = wy
                         End If
                         wc_agencia = my_trim(conteudo_linha_entretexto(y, "agência", "junto"))
-                        If Mid(wc_agencia, Len(wc_agencia), 1) = "-" Or Mid(wc_agencia, Len(wc_agencia), 1) = ";" Then
+                        If wc_agencia <> "" AndAlso (Mid(wc_agencia, Len(wc_agencia), 1) = "-" Or Mid(wc_agencia, Len(wc_agencia), 1) = ";") Then
                             wc_agencia = Mid(wc_agencia, 1, Len(wc_agencia) - 1)
                         End If
-                        If Mid(wc_agencia, Len(wc_agencia), 1) = "-" Or Mid(wc_agencia, Len(wc_agencia), 1) = ";" Then
+                        If wc_agencia <> "" AndAlso (Mid(wc_agencia, Len(wc_agencia), 1) = "-" Or Mid(wc_agencia, Len(wc_agencia), 1) = ";") Then
                             wc_agencia = Mid(wc_agencia, 1, Len(wc_agencia) - 1)
                         End If
                         If verificar_texto_existe_string(wy, "banco") Then
