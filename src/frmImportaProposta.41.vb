@@ -264,6 +264,7 @@ Partial Public Class frmImportaProposta
                         ST2 = ST
                     End If
                 End If
+                Dim enderecoAdicionado As Boolean = False
                 ' The postal-code lookup and the address row happen only for a 9-character CEP.
                 If Len(ST2) = 9 Then
                     ' Lookup errors are swallowed so a failed lookup does not abort the client
@@ -276,6 +277,7 @@ Partial Public Class frmImportaProposta
                         If DsComunicacao.completa_cep.Rows.Count <> 0 Then
                             With DsComunicacao.completa_cep.Rows(0)
                                 dsImportaMemoria.endereco.Rows.Add()
+                                enderecoAdicionado = True
                                 dsImportaMemoria.endereco.Rows(dsImportaMemoria.endereco.Rows.Count - 1).Item("cep") = ST2
                                 dsImportaMemoria.endereco.Rows(dsImportaMemoria.endereco.Rows.Count - 1).Item("tipologradouro") = .Item("tipologradouro")
                                 dsImportaMemoria.endereco.Rows(dsImportaMemoria.endereco.Rows.Count - 1).Item("logradouro") = .Item("logradouro")
@@ -291,9 +293,9 @@ Partial Public Class frmImportaProposta
                     End Try
                 End If
 
-                ' Number and complement go to the last endereco row, normally the one just added.
-                ' If no row exists, the index is -1, and the outer Catch makes the whole import
-                ' return False.
+                ' Number and complement go to the last endereco row, the one just added.
+                ' They are written only when an address row was added above.
+                If enderecoAdicionado Then
                 Select Case formatocontato
                     Case 1
                         ' In layout 1 the house number is on the line after the "E-mail:" label.
@@ -348,6 +350,7 @@ Partial Public Class frmImportaProposta
                             dsImportaMemoria.endereco.Rows(dsImportaMemoria.endereco.Rows.Count - 1).Item("complemento") = ST2
                         End If
                 End Select
+                End If
             End If
 
 
