@@ -144,7 +144,7 @@ Partial Public Class frmImportaProposta
                         If Mid(texto_linha, 1, 1) = Chr(91) Then
                             texto_linha = Mid(texto_linha, 2, Len(texto_linha) - 1)
                         End If
-                        If Mid(texto_linha, Len(texto_linha), 1) = Chr(93) Then
+                        If Len(texto_linha) > 0 AndAlso Mid(texto_linha, Len(texto_linha), 1) = Chr(93) Then
                             texto_linha = Mid(texto_linha, 1, Len(texto_linha) - 1)
                         End If
                         If IsNumeric(texto_linha) Then

@@ -80,7 +80,7 @@ Partial Public Class frmImportaProposta
                         bloco_texto_1 = my_trim(conteudo_linha_apostexto(bloco_texto, "RG :"))
                         bloco_texto_1 = bloco_da_linha(bloco_texto_1, 1)
                         ' A trailing period after the number is removed before storing.
-                        If Mid(bloco_texto_1, Len(bloco_texto_1), 1) = "." Then
+                        If Len(bloco_texto_1) > 0 AndAlso Mid(bloco_texto_1, Len(bloco_texto_1), 1) = "." Then
                             bloco_texto_1 = Mid(bloco_texto_1, 1, Len(bloco_texto_1) - 1)
                         End If
                         .Item("tipodoc") = 1

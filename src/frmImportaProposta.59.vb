@@ -138,7 +138,7 @@ Partial Public Class frmImportaProposta
                             s1 = my_trim(ultimo_bloco(s))
                         End If
 
-                        If Mid(s1, Len(s1), 1) = "*" Then
+                        If Len(s1) > 0 AndAlso Mid(s1, Len(s1), 1) = "*" Then
                             s1 = Mid(s1, 1, Len(s1) - 1)
                         End If
                         ' 14 characters is taken as already formatted. 12 characters gets dots
@@ -215,7 +215,7 @@ Partial Public Class frmImportaProposta
                             s = tirar_ultimo_bloco(s)
                             s1 = my_trim(ultimo_bloco(s))
                         End If
-                        If Mid(s1, Len(s1), 1) = "*" Then
+                        If Len(s1) > 0 AndAlso Mid(s1, Len(s1), 1) = "*" Then
                             s1 = Mid(s1, 1, Len(s1) - 1)
                         End If
                         ' Only an 18-character value, the formatted CNPJ length, is stored.

@@ -41,7 +41,7 @@ Partial Public Class frmImportaProposta
                             ' In this versao the start date can have an "a" stuck to its end. That
                             ' letter is removed so IsDate accepts the date, and the end date is
                             ' then block 3.
-                            If Mid(dado, Len(dado), 1) = "a" Then
+                            If Len(dado) > 0 AndAlso Mid(dado, Len(dado), 1) = "a" Then
                                 dado = Mid(dado, 1, Len(dado) - 1)
                             End If
                             ' A block that IsDate rejects leaves the date column unset; no error
@@ -172,7 +172,7 @@ Partial Public Class frmImportaProposta
                         End If
                         linha_texto = my_trim(tirar_ultimo_bloco(linha_texto))
                         dado = ultimo_bloco(linha_texto)
-                        If Mid(dado, Len(dado), 1) = "/" Then
+                        If Len(dado) > 0 AndAlso Mid(dado, Len(dado), 1) = "/" Then
                             dado = Mid(dado, 1, Len(dado) - 1)
                         End If
                         If IsNumeric(dado) Then
@@ -259,7 +259,7 @@ Partial Public Class frmImportaProposta
 
                         If stImporta.tipoproposta = "E" Then
                             dado = bloco_da_linha(linha_texto, 3)
-                            If Mid(dado, Len(dado), 1) = "*" Then
+                            If Len(dado) > 0 AndAlso Mid(dado, Len(dado), 1) = "*" Then
                                 dado = Mid(dado, 1, Len(dado) - 1)
                             End If
                         Else
@@ -279,7 +279,7 @@ Partial Public Class frmImportaProposta
                             ' A trailing "*" is dropped from the plate, but a block that is only
                             ' "*" is left as it is and then fails the plate check.
                             If dado <> "*" Then
-                                If Mid(dado, Len(dado), 1) = "*" Then
+                                If Len(dado) > 0 AndAlso Mid(dado, Len(dado), 1) = "*" Then
                                     dado = Mid(dado, 1, Len(dado) - 1)
                                 End If
                             End If
@@ -308,7 +308,7 @@ Partial Public Class frmImportaProposta
 
                     If stImporta.tipoproposta = "E" Then
                         dado = bloco_da_linha(linha_texto, 1)
-                        If Mid(dado, Len(dado), 1) = "*" Then
+                        If Len(dado) > 0 AndAlso Mid(dado, Len(dado), 1) = "*" Then
                             dado = Mid(dado, 1, Len(dado) - 1)
                         End If
                     Else

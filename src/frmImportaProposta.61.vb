@@ -53,7 +53,7 @@ Partial Public Class frmImportaProposta
                 w_texto_bloco1 = RotinasImportacao.bloco_da_linha(w_texto_linha, 2)
                 ' A stray "a" stuck to the end of the date would make IsDate fail, so it is
                 ' removed first.
-                If Mid(w_texto_bloco1, Len(w_texto_bloco1), 1) = "a" Then
+                If Len(w_texto_bloco1) > 0 AndAlso Mid(w_texto_bloco1, Len(w_texto_bloco1), 1) = "a" Then
                     w_texto_bloco1 = Mid(w_texto_bloco1, 1, Len(w_texto_bloco1) - 1)
                 End If
 

@@ -219,7 +219,7 @@ Partial Public Class frmImportaProposta
                     wc_agencia = bloco_da_linha(wc_texto, 1)
                     ' A trailing "-" left after the agency number is dropped, so "1234-" becomes
                     ' "1234".
-                    If Mid(wc_agencia, Len(wc_agencia), 1) = "-" Then wc_agencia = Mid(wc_agencia, 1, Len(wc_agencia) - 1)
+                    If Len(wc_agencia) > 0 AndAlso Mid(wc_agencia, Len(wc_agencia), 1) = "-" Then wc_agencia = Mid(wc_agencia, 1, Len(wc_agencia) - 1)
 
                     ' The account is read from what remains of the agency line.
                     wc_texto = my_trim(conteudo_linha_apostexto(wc_texto, "Conta :"))

@@ -43,7 +43,7 @@ Partial Public Class frmImportaProposta
                 End If
                 ' A trailing asterisk is removed before the length test below, so it cannot change
                 ' the person type.
-                If Mid(nome, Len(nome), 1) = "*" Then
+                If Len(nome) > 0 AndAlso Mid(nome, Len(nome), 1) = "*" Then
                     nome = Mid(nome, 1, Len(nome) - 1)
                 End If
                 ' This removes the document block, so aux keeps only the holder's name.
@@ -90,23 +90,23 @@ Partial Public Class frmImportaProposta
                 nome = ultimo_bloco(aux)
                 ' When the slash stands apart (" /"), both the slash and the block before it are
                 ' dropped. When the slash is glued to the last word, only that block goes.
-                If Mid(aux, Len(aux) - 1, 2) = " /" Then
+                If Len(aux) > 1 AndAlso Mid(aux, Len(aux) - 1, 2) = " /" Then
                     aux = my_trim(tirar_ultimo_bloco(aux))
                     aux = my_trim(tirar_ultimo_bloco(aux))
                 Else
-                    If Mid(aux, Len(aux), 1) = "/" Then
+                    If Len(aux) > 0 AndAlso Mid(aux, Len(aux), 1) = "/" Then
                         aux = my_trim(tirar_ultimo_bloco(aux))
                     End If
                 End If
                 ' A first block ending in "/" has the slash replaced by a space. For example,
                 ' "FIAT/ PALIO 1.0" becomes "FIAT PALIO 1.0".
                 nome = bloco_da_linha(aux, 1)
-                If Mid(nome, Len(nome), 1) = "/" Then
+                If Len(nome) > 0 AndAlso Mid(nome, Len(nome), 1) = "/" Then
                     nome = Mid(nome, 1, Len(nome) - 1)
                     aux = my_trim(conteudo_linha_apostexto(aux, nome & "/"))
                     aux = nome & " " & aux
                 End If
-                If Mid(aux, Len(aux), 1) = "*" Then
+                If Len(aux) > 0 AndAlso Mid(aux, Len(aux), 1) = "*" Then
                     aux = Mid(aux, 1, Len(aux) - 1)
                 End If
                 stImporta.descricaoseguro = UCase(aux)

@@ -145,7 +145,7 @@ Partial Public Class frmImportaProposta
                     wt = bloco_da_linha(wt, 1)
                     ' A trailing hyphen left when the check digit is split off is removed. For
                     ' example, "1234-" becomes "1234".
-                    If Mid(wt, Len(wt), 1) = "-" Then
+                    If Len(wt) > 0 AndAlso Mid(wt, Len(wt), 1) = "-" Then
                         wt = Mid(wt, 1, Len(wt) - 1)
                     End If
                     wc_agencia = Mid(wt, 1, 10)

@@ -50,8 +50,8 @@ Partial Public Class frmImportaProposta
                     im_ms = conteudo_linha_apostexto(wa_linha, "R$")
                     im_ms = conteudo_linha_enquanto_cadeia(im_ms, "0123456789.,")
                     ' Drops a comma caught after the amount, since the character set allows
-                    ' commas. An empty amount makes Mid raise, so the function returns False.
-                    If Mid(im_ms, Len(im_ms), 1) = "," Then
+                    ' commas. An empty amount is left as it is.
+                    If Len(im_ms) > 0 AndAlso Mid(im_ms, Len(im_ms), 1) = "," Then
                         im_ms = Mid(im_ms, 1, Len(im_ms) - 1)
                     End If
                     If IsNumeric(im_ms) Then
@@ -81,7 +81,7 @@ Partial Public Class frmImportaProposta
                     ' R$ 250.70 antes do vencimento
                     im_ms = conteudo_linha_apostexto(wa_linha, "R$")
                     im_ms = conteudo_linha_enquanto_cadeia(im_ms, "0123456789.,")
-                    If Mid(im_ms, Len(im_ms), 1) = "," Then
+                    If Len(im_ms) > 0 AndAlso Mid(im_ms, Len(im_ms), 1) = "," Then
                         im_ms = Mid(im_ms, 1, Len(im_ms) - 1)
                     End If
                     If IsNumeric(im_ms) Then
@@ -154,7 +154,7 @@ Partial Public Class frmImportaProposta
                     End If
                     im_ms = conteudo_linha_apostexto(wa_linha, "R$")
                     im_ms = conteudo_linha_enquanto_cadeia(im_ms, "0123456789.,")
-                    If Mid(im_ms, Len(im_ms), 1) = "," Then
+                    If Len(im_ms) > 0 AndAlso Mid(im_ms, Len(im_ms), 1) = "," Then
                         im_ms = Mid(im_ms, 1, Len(im_ms) - 1)
                     End If
                     If IsNumeric(im_ms) Then
@@ -223,14 +223,14 @@ Partial Public Class frmImportaProposta
                     wa_linha = conteudo_linha(TextBox1, wn_buscalinha + 1)
                     im_ms = my_trim(conteudo_linha_apostexto_2(wa_linha, "agência nº", "agência no"))
                     im_ms = bloco_da_linha(im_ms, 1)
-                    ' An empty agency makes Mid raise, so the function returns False.
-                    If Mid(im_ms, Len(im_ms), 1) = "," Then im_ms = Mid(im_ms, 1, Len(im_ms) - 1)
+                    ' An empty agency is left as it is.
+                    If Len(im_ms) > 0 AndAlso Mid(im_ms, Len(im_ms), 1) = "," Then im_ms = Mid(im_ms, 1, Len(im_ms) - 1)
                     wc_agencia = im_ms
 
                     wa_linha = conteudo_linha(TextBox1, wn_buscalinha + 1)
                     im_ms = my_trim(conteudo_linha_apostexto_2(wa_linha, "conta corrente nº", "conta corrente no"))
                     im_ms = bloco_da_linha(im_ms, 1)
-                    If Mid(im_ms, Len(im_ms), 1) = "," Then im_ms = Mid(im_ms, 1, Len(im_ms) - 1)
+                    If Len(im_ms) > 0 AndAlso Mid(im_ms, Len(im_ms), 1) = "," Then im_ms = Mid(im_ms, 1, Len(im_ms) - 1)
                     wc_conta = im_ms
                 End If
                 wn_buscalinha = verifica_linha_texto(TextBox1, "portador do CPF/CNPJ")

@@ -64,7 +64,7 @@ Partial Public Class frmImportaProposta
                 wvalor = RotinasImportacao.conteudo_linha_enquanto_cadeia(wvalor, "0123456789.,")
                 ' The digit run also takes the comma that follows the amount, so "R$ 120,50, com"
                 ' yields "120,50,". The trailing comma is dropped so IsNumeric accepts it.
-                If Mid(wvalor, Len(wvalor), 1) = "," Then
+                If Len(wvalor) > 0 AndAlso Mid(wvalor, Len(wvalor), 1) = "," Then
                     wvalor = wvalor.Substring(0, wvalor.Length - 1)
                 End If
                 If IsNumeric(wvalor) = True Then

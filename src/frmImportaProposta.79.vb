@@ -60,9 +60,8 @@ Partial Public Class frmImportaProposta
                     wac_texto = conteudo_linha_enquanto_cadeia(wac_texto, "0123456789.,")
                     ' The character filter keeps a comma that ends the sentence, so it is stripped
                     ' before IsNumeric. For example "R$ 1.234,56, com" becomes "1.234,56". An
-                    ' empty value makes Mid get start 0 and raise, which ends the import through
-                    ' the Catch.
-                    If Mid(wac_texto, Len(wac_texto), 1) = "," Then
+                    ' empty value is left as it is.
+                    If Len(wac_texto) > 0 AndAlso Mid(wac_texto, Len(wac_texto), 1) = "," Then
                         wac_texto = Mid(wac_texto, 1, Len(wac_texto) - 1)
                     End If
 
@@ -91,7 +90,7 @@ Partial Public Class frmImportaProposta
 
                     wac_texto = conteudo_linha_apostexto(ws_linha, "R$")
                     wac_texto = conteudo_linha_enquanto_cadeia(wac_texto, "0123456789.,")
-                    If Mid(wac_texto, Len(wac_texto), 1) = "," Then
+                    If Len(wac_texto) > 0 AndAlso Mid(wac_texto, Len(wac_texto), 1) = "," Then
                         wac_texto = Mid(wac_texto, 1, Len(wac_texto) - 1)
                     End If
                     If IsNumeric(wac_texto) = True Then
@@ -197,7 +196,7 @@ Partial Public Class frmImportaProposta
                         End If
 
 
-                        If Mid(ws_bloco, Len(ws_bloco), 1) = "," Then
+                        If Len(ws_bloco) > 0 AndAlso Mid(ws_bloco, Len(ws_bloco), 1) = "," Then
                             ws_bloco = Mid(ws_bloco, 1, Len(ws_bloco) - 1)
                         End If
                         If IsNumeric(ws_bloco) = True Then
@@ -216,7 +215,7 @@ Partial Public Class frmImportaProposta
 
                         wac_texto = conteudo_linha_apostexto(ws_linha, "R$")
                         wac_texto = conteudo_linha_enquanto_cadeia(wac_texto, "0123456789.,")
-                        If Mid(wac_texto, Len(wac_texto), 1) = "," Then
+                        If Len(wac_texto) > 0 AndAlso Mid(wac_texto, Len(wac_texto), 1) = "," Then
                             wac_texto = Mid(wac_texto, 1, Len(wac_texto) - 1)
                         End If
                         If IsNumeric(wac_texto) = True Then
@@ -287,7 +286,7 @@ Partial Public Class frmImportaProposta
 
                     ws_bloco = my_trim(conteudo_linha_apostexto_2(ws_linha, "agência nº", "agência no"))
                     ws_bloco = bloco_da_linha(ws_bloco, 1)
-                    If Mid(ws_bloco, Len(ws_bloco), 1) = "," Then
+                    If Len(ws_bloco) > 0 AndAlso Mid(ws_bloco, Len(ws_bloco), 1) = "," Then
                         ws_bloco = Mid(ws_bloco, 1, Len(ws_bloco) - 1)
                     End If
                     wc_agencia = ws_bloco
@@ -295,7 +294,7 @@ Partial Public Class frmImportaProposta
                     ws_linha = conteudo_linha(TextBox1, wn_linha + 1)
                     ws_bloco = my_trim(conteudo_linha_apostexto_2(ws_linha, "conta corrente nº", "conta corrente no"))
                     ws_bloco = bloco_da_linha(ws_bloco, 1)
-                    If Mid(ws_bloco, Len(ws_bloco), 1) = "," Then
+                    If Len(ws_bloco) > 0 AndAlso Mid(ws_bloco, Len(ws_bloco), 1) = "," Then
                         ws_bloco = Mid(ws_bloco, 1, Len(ws_bloco) - 1)
                     End If
                     wc_conta = ws_bloco

@@ -62,7 +62,7 @@ Partial Public Class frmImportaProposta
                     ' example, "R$ 1.234,56, com" becomes "1.234,56," and then "1.234,56". The
                     ' later String-to-Single assignment uses the current culture, so this reads as
                     ' 1234.56 only where the comma is the decimal separator.
-                    If Mid(data_aux, Len(data_aux), 1) = "," Then
+                    If Len(data_aux) > 0 AndAlso Mid(data_aux, Len(data_aux), 1) = "," Then
                         data_aux = Mid(data_aux, 1, Len(data_aux) - 1)
                     End If
                     If IsNumeric(data_aux) Then
@@ -87,7 +87,7 @@ Partial Public Class frmImportaProposta
 
                     data_aux = conteudo_linha_apostexto(semana, "R$")
                     data_aux = conteudo_linha_enquanto_cadeia(data_aux, "0123456789.,")
-                    If Mid(data_aux, Len(data_aux), 1) = "," Then
+                    If Len(data_aux) > 0 AndAlso Mid(data_aux, Len(data_aux), 1) = "," Then
                         data_aux = Mid(data_aux, 1, Len(data_aux) - 1)
                     End If
                     If IsNumeric(data_aux) Then
@@ -172,7 +172,7 @@ Partial Public Class frmImportaProposta
                             data_aux = conteudo_linha_apostexto(semana, "R$")
                             data_aux = conteudo_linha_enquanto_cadeia(data_aux, "0123456789.,")
                         End If
-                        If Mid(data_aux, Len(data_aux), 1) = "," Then
+                        If Len(data_aux) > 0 AndAlso Mid(data_aux, Len(data_aux), 1) = "," Then
                             data_aux = Mid(data_aux, 1, Len(data_aux) - 1)
                         End If
                         If IsNumeric(data_aux) Then
@@ -190,7 +190,7 @@ Partial Public Class frmImportaProposta
 
                         data_aux = conteudo_linha_apostexto(semana, "R$")
                         data_aux = conteudo_linha_enquanto_cadeia(data_aux, "0123456789.,")
-                        If Mid(data_aux, Len(data_aux), 1) = "," Then
+                        If Len(data_aux) > 0 AndAlso Mid(data_aux, Len(data_aux), 1) = "," Then
                             data_aux = Mid(data_aux, 1, Len(data_aux) - 1)
                         End If
                         If IsNumeric(data_aux) Then
@@ -271,7 +271,7 @@ Partial Public Class frmImportaProposta
                     semana = conteudo_linha(TextBox1, wlinha + 1)
                     data_aux = my_trim(conteudo_linha_apostexto_2(semana, "agência nº", "agência no"))
                     data_aux = bloco_da_linha(data_aux, 1)
-                    If Mid(data_aux, Len(data_aux), 1) = "," Then
+                    If Len(data_aux) > 0 AndAlso Mid(data_aux, Len(data_aux), 1) = "," Then
                         data_aux = Mid(data_aux, 1, Len(data_aux) - 1)
                     End If
                     wc_agencia = data_aux
@@ -279,7 +279,7 @@ Partial Public Class frmImportaProposta
                     semana = conteudo_linha(TextBox1, wlinha + 1)
                     data_aux = my_trim(conteudo_linha_apostexto_2(semana, "conta corrente nº", "conta corrente no"))
                     data_aux = bloco_da_linha(data_aux, 1)
-                    If Mid(data_aux, Len(data_aux), 1) = "," Then
+                    If Len(data_aux) > 0 AndAlso Mid(data_aux, Len(data_aux), 1) = "," Then
                         data_aux = Mid(data_aux, 1, Len(data_aux) - 1)
                     End If
                     wc_conta = data_aux
