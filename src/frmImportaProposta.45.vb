@@ -119,7 +119,7 @@ Partial Public Class frmImportaProposta
                     End If
                     If wn_encontrou <> 0 Then
                         wc_conteudo2 = my_trim(conteudo_linha(TextBox1, wn_encontrou))
-                        If verificar_texto_existe_string(wc_conteudo, "Parcela:") Then
+                        If verificar_texto_existe_string(wc_conteudo2, "Parcela:") Then
                             wc_conteudo2 = my_trim(conteudo_linha_apostexto(wc_conteudo2, "Parcela:"))
                         Else
                             wc_conteudo2 = my_trim(conteudo_linha_apostexto(wc_conteudo2, "Parcela :"))
@@ -250,7 +250,7 @@ Partial Public Class frmImportaProposta
                         If wc_conteudo3 = "" Then
                             wc_conteudo3 = my_trim(conteudo_linha(TextBox1, wn_linha_texto + 2))
                             ' Drops a closing parenthesis left at the end of the account number.
-                            If Mid(wc_conteudo3, Len(wc_conteudo3), 1) = ")" Then
+                            If Len(wc_conteudo3) > 0 AndAlso Mid(wc_conteudo3, Len(wc_conteudo3), 1) = ")" Then
                                 wc_conteudo3 = Mid(wc_conteudo3, 1, Len(wc_conteudo3) - 1)
                             End If
                             wc_conta = wc_conteudo3
@@ -340,7 +340,7 @@ Partial Public Class frmImportaProposta
                                 If wc_conteudo3 = "" Then
                                     wc_conteudo3 = my_trim(conteudo_linha(TextBox1, wn_linha_texto + 1))
                                 End If
-                                If Mid(wc_conteudo3, Len(wc_conteudo3), 1) = ")" Then
+                                If Len(wc_conteudo3) > 0 AndAlso Mid(wc_conteudo3, Len(wc_conteudo3), 1) = ")" Then
                                     wc_conteudo3 = Mid(wc_conteudo3, 1, Len(wc_conteudo3) - 1)
                                 End If
                                 wc_conta = wc_conteudo3
