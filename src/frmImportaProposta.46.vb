@@ -68,7 +68,7 @@ Partial Public Class frmImportaProposta
                             End If
 
                             'Relativo ao órgão de emissão
-                            stemissaodoc = my_trim(conteudo_linha_entretexto(stbloco, CStr(.Item("numerodoc")), CStr(.Item("emissaodoc"))))
+                            stemissaodoc = my_trim(conteudo_linha_entretexto(stbloco, CStr(.Item("numerodoc")), stemissaodoc))
                             .Item("orgaodoc") = stemissaodoc
                         End If
 
@@ -374,7 +374,7 @@ Partial Public Class frmImportaProposta
 
                                 stnumeroquatrodigitos = conteudo_linha_apostexto(stlogradourobuscado, stlogradouro)
                                 stnumero = bloco_da_linha(stnumeroquatrodigitos, 1)
-                                stnumeroquatrodigitos = conteudo_linha_apostexto(stlogradourobuscado, stnumero)
+                                If stnumero <> "" Then stnumeroquatrodigitos = conteudo_linha_apostexto(stnumeroquatrodigitos, stnumero) Else stnumeroquatrodigitos = ""
                                 If stnumeroquatrodigitos <> "" Then
                                     stcomplemento = stnumeroquatrodigitos
                                 End If
