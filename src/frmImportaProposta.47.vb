@@ -16,6 +16,7 @@ Partial Public Class frmImportaProposta
         Dim linha As Integer
         Dim conteudo, conteudo_comp As String
         Dim ind_complemento As Integer
+        Dim usa_domicilio As Boolean = False
 
         Try
 
@@ -131,6 +132,7 @@ Partial Public Class frmImportaProposta
                             conteudo = my_trim(conteudo_linha(TextBox1, linha))
                             conteudo = my_trim(conteudo_linha_apostexto(conteudo, "Cep:"))
                             If conteudo = "" Then
+                                usa_domicilio = True
                                 linha = verifica_linha_texto(TextBox1, "Logradouro de domicílio:")
                                 If linha <> 0 Then
                                     linha = verifica_linha_texto_apartirdalinha(TextBox1, "Cep:", linha + 1)
@@ -182,7 +184,7 @@ Partial Public Class frmImportaProposta
                                     ' Number and complement come from the correspondence line, or
                                     ' else the domicile line, whichever line supplied the CEP.
                                     linha = verifica_linha_texto(TextBox1, "Logradouro de Correspondência:")
-                                    If linha <> 0 Then
+                                    If linha <> 0 AndAlso Not usa_domicilio Then
                                         conteudo = my_trim(conteudo_linha(TextBox1, linha))
                                         conteudo_comp = my_trim(conteudo_linha_antestexto(conteudo, "Complemento:", False))
                                         conteudo_comp = my_trim(conteudo_linha_enquanto_cadeia_inverso(conteudo_comp, "0123456789"))
