@@ -143,7 +143,11 @@ Partial Public Class frmImportaProposta
                     cadeia = my_trim(conteudo_linha_apostexto(cadeia, "Placa:"))
                     cadeia = bloco_da_linha(cadeia, 1)
                     If Len(cadeia) = 8 Then
-                        .Item("placa") = cadeia
+                        If cadeia = "AVI-0000" Then
+                            .Item("placa") = ""
+                        Else
+                            .Item("placa") = cadeia
+                        End If
                     Else
                         ' Longer plate text is cut to eight characters and kept only when its last
                         ' four pass the suffix check; shorter text is never stored.
