@@ -123,7 +123,7 @@ Partial Public Class frmImportaProposta
                     x_bloco_texto = bloco_da_linha(x_coluna, 2)
 
                     ' A trailing dash is removed from the branch, so "1234-" becomes "1234".
-                    If Mid(x_bloco_texto, Len(x_bloco_texto), 1) = "-" Then
+                    If Len(x_bloco_texto) > 0 AndAlso Mid(x_bloco_texto, Len(x_bloco_texto), 1) = "-" Then
                         x_bloco_texto = Mid(x_bloco_texto, 1, Len(x_bloco_texto) - 1)
                     End If
                     wc_agencia = x_bloco_texto
@@ -452,8 +452,8 @@ Partial Public Class frmImportaProposta
                 x_linha = my_trim(conteudo_linha(TextBox1, l_pos + 1))
 
                 If IsNumeric(x_linha) Then
-                    ' Values above 12 keep the default of 1.
-                    If Val(x_linha) <= 12 Then
+                    ' Values outside 1 to 12 keep the default of 1.
+                    If Val(x_linha) <= 12 And Val(x_linha) > 0 Then
                         v_nparcelas = Val(x_linha)
                     End If
                 End If
