@@ -114,6 +114,7 @@ Partial Public Class frmImportaProposta
                         End If
                     End If
                 End If 'ENDIF A ENTRADA É EM VISTA?
+                pos = verifica_linha_texto(TextBox1, "Pagamento Entrada:")
                 ws_linha = my_trim(conteudo_linha(TextBox1, pos))
                 ws_linha = my_trim(conteudo_linha_apostexto(ws_linha, "Entrada:"))
 
