@@ -209,7 +209,7 @@ Partial Public Class frmImportaProposta
                                         End If
                                         X = verifica_linha_texto(TextBox1, "Complemento:")
                                         If X <> 0 Then
-                                            linha = my_trim(conteudo_linha(TextBox1, X + 1))
+                                            linha = my_trim(conteudo_linha(TextBox1, X))
                                             linha = conteudo_linha_apostexto(linha, "Complemento:")
                                             If Not Len(linha) > 20 Then
                                                 dsImportaMemoria.endereco.Rows(dsImportaMemoria.endereco.Rows.Count - 1).Item("complemento") = linha
