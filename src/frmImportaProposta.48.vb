@@ -187,7 +187,7 @@ Partial Public Class frmImportaProposta
             x = verifica_linha_texto(TextBox1, "equipamento de segurança")
             If x <> 0 Then
                 Dim id_importacao As Integer = 1
-                Dim vl As Single = 0
+                Dim vl As Decimal = 0
                 s1 = my_trim(conteudo_linha(TextBox1, x + 1))
                 s2 = my_trim(conteudo_linha(TextBox1, x + 2))
                 ' The "(X)" mark on the first line and "Compreensiva" on the second together pick

@@ -177,7 +177,7 @@ Partial Public Class frmImportaProposta
             ' otherwise the fixed value applies (ids 2 or 4).
             If linha <> 0 Then
                 Dim idimp = 1
-                Dim vlmax As Single = 0
+                Dim vlmax As Decimal = 0
                 Dim linha_bloco2 As String
                 Dim linha_bloco1 As String
                 linha_bloco1 = RotinasImportacao.my_trim(RotinasImportacao.conteudo_linha(TextBox1, linha + 1))
@@ -191,7 +191,7 @@ Partial Public Class frmImportaProposta
                     linha_bloco = RotinasImportacao.my_trim(RotinasImportacao.conteudo_linha_apostexto(linha_bloco1, "(Tabela FIPE):"))
                     linha_bloco = RotinasImportacao.conteudo_linha_enquanto_cadeia(linha_bloco, "0123456789.,")
                     If IsNumeric(linha_bloco) Then
-                        ' The string is converted to Single using the current culture, so under
+                        ' The string is converted to Decimal using the current culture, so under
                         ' pt-BR "45.000,00" becomes 45000. If no number is found, the row is still
                         ' added with value 0.
                         vlmax = linha_bloco

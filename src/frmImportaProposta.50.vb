@@ -15,7 +15,7 @@ Partial Public Class frmImportaProposta
             Dim cadeia As String
             Dim posi_replace As Integer
             Dim part_4 As String
-            Dim valor As Single
+            Dim valor As Decimal
 
             ' The row added above is written through Rows(0), so the seguro table must be empty on
             ' entry; any earlier row would be filled instead of the new one.

@@ -34,7 +34,7 @@ Partial Public Class frmImportaProposta
             Dim s As String
             Dim s_data As String
             Dim ss As String
-            Dim x As Single
+            Dim x As Decimal
             Dim tipocoberturacasco As Integer
 
             With dsImportaMemoria.seguro.Rows(0)
@@ -168,11 +168,15 @@ Partial Public Class frmImportaProposta
 
                     s = my_trim(conteudo_linha_apostexto(s, "Placa:"))
                     s = bloco_da_linha(s, 1)
-                    ' A plate of exactly 8 characters is kept as is. Longer text is cut to 8 and
-                    ' kept only if characters 5 to 8 pass verifica_sulfixo_placa_no_padrao, and
-                    ' "AVI-0000" is stored as empty. Shorter text leaves the plate unset.
+                    ' A plate of exactly 8 characters is kept. Longer text is cut to 8 and
+                    ' kept only if characters 5 to 8 pass verifica_sulfixo_placa_no_padrao. In both
+                    ' cases "AVI-0000" is stored as empty. Shorter text leaves the plate unset.
                     If Len(s) = 8 Then
-                        .Item("placa") = s
+                        If s = "AVI-0000" Then
+                            .Item("placa") = ""
+                        Else
+                            .Item("placa") = s
+                        End If
                     Else
 
                         If Len(s) > 8 Then

@@ -22,7 +22,7 @@ Partial Public Class frmImportaProposta
             Dim texto1 As String
             Dim bloco As String
             Dim id_importacao As Integer
-            Dim valor As Single
+            Dim valor As Decimal
 
             With dsImportaMemoria.seguro.Rows(0)
 
