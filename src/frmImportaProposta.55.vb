@@ -201,7 +201,7 @@ Partial Public Class frmImportaProposta
                     End If
                     ' With no sixth block, one amount is used for every instalment.
                     If bloco_da_linha(texto, 6) = "" Then
-                        texto_2 = tirar_ultimo_bloco(texto_2) '10,10 VEZES DE 200,00 " OU "3 VEZES DE 100,00 e 1 vez de 97,64
+                        texto_2 = tirar_ultimo_bloco(texto) '10,10 VEZES DE 200,00 " OU "3 VEZES DE 100,00 e 1 vez de 97,64
                         texto_3 = CStr(ultimo_bloco(texto_2))
                         ' A non-numeric amount makes CSng throw, which ends the import through the
                         ' Catch.
