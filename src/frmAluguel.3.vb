@@ -143,6 +143,8 @@ Partial Public Class frmAluguel
         n_cod = dsSeguro.Tables(wc_tabela + "aux").Rows(wn_linhadev(griddev))("codclirelacao")
         Dim n_cod_ref As Integer
         n_cod_ref = stCliente.codcli
+        Dim c_nome_ref = stCliente.nome
+        Dim n_codtipo_ref = stCliente.codtipo
         stCliente.codcli = n_cod
         stCliente.confirma = False
         stCliente.operacao = "A"
@@ -160,12 +162,13 @@ Partial Public Class frmAluguel
             End With
             dsSeguro.Tables(wc_tabela + "aux").AcceptChanges()
         End If
+        stCliente.nome = c_nome_ref
+        stCliente.codtipo = n_codtipo_ref
         Return True
     End Function
     Private Sub SimpleButton1_Click(sender As Object, e As EventArgs) Handles cmdBuscaCEP.Click
-        ' The trimmed length is counted, not the digits, so a 9-character code with a hyphen also
-        ' passes.
-        If Len(Trim(txtCEP.Text)) < 8 Then
+        ' The hyphen is dropped and the digits are counted, so an incomplete code is refused.
+        If Len(Trim(txtCEP.Text.Replace("-", ""))) < 8 Then
             mensagem("Atenção", "Informe o CEP completo, com 8 dígitos.")
             txtCEP.Focus()
             Exit Sub

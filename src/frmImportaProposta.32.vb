@@ -48,7 +48,7 @@ Partial Public Class frmImportaProposta
                         ' If the line two below PROPONENTE lacks the person-type word, the data is
                         ' taken one line lower. DATANOME records that shift so the document line
                         ' is read one line lower as well.
-                        If RotinasImportacao.verificar_texto_existe_string("Fisica", bloco) = False And RotinasImportacao.verificar_texto_existe_string("Física", bloco) = False Then
+                        If RotinasImportacao.verificar_texto_existe_string(bloco, "Fisica") = False And RotinasImportacao.verificar_texto_existe_string(bloco, "Física") = False Then
                             bloco = RotinasImportacao.my_trim(RotinasImportacao.conteudo_linha(TextBox1, l_linha + 3))
                             DATANOME = True
 
@@ -171,6 +171,7 @@ Partial Public Class frmImportaProposta
                 l_linha = RotinasImportacao.verifica_linha_texto(TextBox1, "CEP: Endereço Residencial Complemento Bairro")
             End If
 
+            Dim achou_endereco As Boolean = (l_linha <> 0)
             l_linha += 2
             bloco = RotinasImportacao.my_trim(RotinasImportacao.conteudo_linha(TextBox1, l_linha))
 
@@ -188,7 +189,7 @@ Partial Public Class frmImportaProposta
             Try
 
                 Me.DsComunicacao.completa_cep.Rows.Clear()
-                RotinasWeb.popular_tabela_cep(cep, 2, Me.DsComunicacao.completa_cep)
+                If achou_endereco Then RotinasWeb.popular_tabela_cep(cep, 2, Me.DsComunicacao.completa_cep)
 
                 If Me.DsComunicacao.completa_cep.Rows.Count <> 0 Then
 

@@ -48,6 +48,7 @@ Public Class frmLocalRisco
 
         If Not carrega_datasets() Then
             Me.Dispose()
+            Exit Sub
         Else
             carregar_layout_grid(GridView1, Me.Name)
             carrega_combo_tipo_logradouro(cmbTipoLogradouro)
@@ -296,7 +297,7 @@ Public Class frmLocalRisco
                 Return False
             End If
             ' Item number 0 is rejected; the spin editor allows 0 to 99999.
-            If .Item("nitem") = 0 Then
+            If IsDBNull(.Item("nitem")) OrElse .Item("nitem") = 0 Then
                 mensagem("Atenção!", "Informe o número do item.")
                 Return False
             End If
@@ -419,9 +420,9 @@ Public Class frmLocalRisco
     End Sub
 
     Private Sub SimpleButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdBuscaCEP.Click
-        ' The mask gives "99999-999"; with blank input allowed, fewer than 8 characters means the
+        ' The mask gives "99999-999"; the hyphen is dropped and fewer than 8 digits means the
         ' code is incomplete.
-        If Len(Trim(txtCEP.Text)) < 8 Then
+        If Len(Trim(txtCEP.Text.Replace("-", ""))) < 8 Then
             mensagem("Atenção", "Informe o CEP completo, com 8 dígitos.")
             txtCEP.Focus()
             Exit Sub

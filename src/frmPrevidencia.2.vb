@@ -33,6 +33,7 @@ Partial Public Class frmPrevidencia
 
         If Not carrega_datasets() Then
             Me.Dispose()
+            Exit Sub
         Else
             carregar_layout_grid(GridView1, Me.Name)
 
@@ -294,7 +295,7 @@ Partial Public Class frmPrevidencia
                 Return False
             End If
 
-            If .Item("nitem") = 0 Then
+            If IsDBNull(.Item("nitem")) OrElse .Item("nitem") = 0 Then
                 mensagem("Atenção!", "Informe o número do item.")
                 Return False
             End If

@@ -1,10 +1,13 @@
+Imports System.Data.SqlClient
+
 Partial Public Class FinanceiroTests
 
     ''' <summary>
     ''' A new policy of a client of the test's own, its finance opened from the folder and its first launch entered as the
-    ''' user does it (net premium in one instalment); then the steps on the screen. Returns the policy's key.
+    ''' user does it (net premium in one instalment, or the steps premio takes on the premium screen); then the steps on
+    ''' the screen. Returns the policy's key.
     ''' </summary>
-    Private Shared Function PrimeiroLancamento(ByVal cliente As String, ByVal codigo As String, ByVal passos As Action(Of frmFinanceiroSeguro)) As Integer
+    Private Shared Function PrimeiroLancamento(ByVal cliente As String, ByVal codigo As String, ByVal passos As Action(Of frmFinanceiroSeguro), Optional ByVal premio As Action(Of frmFinanceiroSeguroPL) = Nothing) As Integer
         Dim falhas As New List(Of String)
         Dim chave = SegurosTests.NovaPropostaDe(cliente, codigo, falhas)
         Dim acoes As New Dictionary(Of String, Action(Of Form)) From {
@@ -14,14 +17,8 @@ Partial Public Class FinanceiroTests
                                         SegurosTests.Acionar(f, "cmdSair1")
                                     End Sub},
             {"frmFinanceiroSeguroPL", Sub(f)
-                                          Dim pl = DirectCast(f, frmFinanceiroSeguroPL)
-                                          pl.calPremioLiquido.Value = 1000
-                                          pl.spinQtdParcelas.Value = 1
-                                          pl.calTrabalhada.Value = 10
-                                          pl.calComissao.Value = 10
-                                          SegurosTests.Acionar(f, "cmdCalcular")
-                                          pl.calValor1.Value = 1000
-                                          SegurosTests.Acionar(f, "navSalvar")
+                                          If premio Is Nothing Then premio = AddressOf PremioEmUmaParcela
+                                          premio(DirectCast(f, frmFinanceiroSeguroPL))
                                       End Sub}}
         SegurosTests.Rodar(Sub()
                                Formularios.frmPastas.GridView2.FocusedRowHandle = 0
@@ -31,6 +28,17 @@ Partial Public Class FinanceiroTests
         Assert.True(falhas.Count = 0, String.Join(vbLf, falhas))
         Return chave
     End Function
+
+    ''' <summary>The first launch as the user enters it: net premium 1.000,00, 10% commission, in one instalment; saved.</summary>
+    Private Shared Sub PremioEmUmaParcela(ByVal pl As frmFinanceiroSeguroPL)
+        pl.calPremioLiquido.Value = 1000
+        pl.spinQtdParcelas.Value = 1
+        pl.calTrabalhada.Value = 10
+        pl.calComissao.Value = 10
+        SegurosTests.Acionar(pl, "cmdCalcular")
+        pl.calValor1.Value = 1000
+        SegurosTests.Acionar(pl, "navSalvar")
+    End Sub
 
     <Fact>
     Public Sub Policy_finance_lists_its_first_launch_once_saved_and_none_once_deleted()
@@ -48,6 +56,58 @@ Partial Public Class FinanceiroTests
     Public Sub Policy_finance_confirms_a_launch()
         Dim chave = PrimeiroLancamento("CLIENTE DO LANÇAMENTO CONFIRMADO", "SEG077", Sub(f) SegurosTests.Acionar(f, "cmdConfirmarLancamento"))
         Assert.Equal(True, Consultar("select lancamentoconfirmado from com_cabec where cod_proposta=@pchave", "pchave", chave))
+    End Sub
+
+    <Fact>
+    Public Sub Premium_launch_pays_the_first_commission_on_one_client_instalment()
+        ' The branch's product set up as its commission screen saves it: paid in 4 client instalments, the commission
+        ' comes in 2, the first on one client instalment's premium, the rest in the second.
+        AtrasDaLicenca()
+        SegurosTests.Cadastros()
+        Dim regra As Integer = Consultar("insert into com_calculocabec (ca_primeira,cod_produto,cod_ramo,cod_seguradora,cod_tipo,comissaobase,configurado,custoapolice,esgotamentodif,pliquidadif,tipodesconto) " &
+                                         "select 'S',codigo,cod_ramo,cod_seguradora,3,10,1,0,'N','N','P' from produtos where descricao='RAMO 3'; select max(codigo) from com_calculocabec")
+        Try
+            Consultar("insert into com_calculoitem (cod_cabec,divisaosimples,pagaadicional,parcelaliquida,qtdpcliente,qtdpcomissao,tipofluxo) values (@pregra,'S','N',0,4,2,'F')", "pregra", regra)
+            Dim chave = PrimeiroLancamento("CLIENTE DA PRIMEIRA COMISSÃO", "SEG083", Sub(f) f.Refresh(),
+                                           Sub(pl)
+                                               pl.calPremioLiquido.Value = 1000
+                                               pl.spinQtdParcelas.Value = 4
+                                               SegurosTests.Acionar(pl, "cmdCalcular")
+                                               pl.calValor1.Value = 250
+                                               SegurosTests.Acionar(pl, "navSalvar")
+                                           End Sub)
+            ' 10% of one instalment of 250,00 first, the other 75,00 of the 100,00 commission next.
+            Dim previstos As New List(Of Decimal)
+            Using c As New SqlConnection(wc_cnDireta)
+                c.Open()
+                Dim cmd As New SqlCommand("select p.vlprevisto from com_parcelas p inner join com_cabec c on c.codigo=p.cod_cabec where c.cod_proposta=@pchave order by p.nparcela", c)
+                cmd.Parameters.AddWithValue("pchave", chave)
+                Using r = cmd.ExecuteReader()
+                    While r.Read()
+                        previstos.Add(r.GetDecimal(0))
+                    End While
+                End Using
+            End Using
+            Assert.Equal({25D, 75D}, previstos)
+        Finally
+            Consultar("delete from com_calculoitem where cod_cabec=@pregra; delete from com_calculocabec where codigo=@pregra", "pregra", regra)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Premium_launch_searches_with_the_payment_method_cleared()
+        ' On the premium screen the user picks account debit for the first instalment (its account search shows), clears
+        ' the method again (Delete) and presses the search: nothing is searched, and the launch is entered as usual.
+        Dim chave = PrimeiroLancamento("CLIENTE DA FORMA APAGADA", "SEG084", Sub(f) f.Refresh(),
+                                       Sub(pl)
+                                           pl.spinQtdParcelas.Value = 1
+                                           pl.cmbForma1.EditValue = Formularios.frmFinanceiroSeguro.dsFinanceiroWeb.Tables("seg_formapag").Select("tipodado='B'")(0)("codigo")
+                                           pl.cmbForma1.EditValue = Nothing
+                                           SegurosTests.Acionar(pl, "cmdBuscar1")
+                                           pl.cmbForma1.EditValue = Formularios.frmFinanceiroSeguro.dsFinanceiroWeb.Tables("seg_formapag").Rows(0)("codigo")
+                                           PremioEmUmaParcela(pl)
+                                       End Sub)
+        Assert.Equal(1, Consultar("select count(*) from com_cabec where cod_proposta=@pchave", "pchave", chave))
     End Sub
 
 End Class
