@@ -18,7 +18,7 @@ Partial Public Class frmImportaProposta
                         ' Labels are searched in two spellings, with and without accents or "º".
                         ' The value is on the line right below the label, and 0 means the label
                         ' was not found.
-                        locate = verifica_linha_texto_2(Me.TextBox1, "Renova Apólice", "Renova Apólice")
+                        locate = verifica_linha_texto_2(Me.TextBox1, "Renova Apólice", "Renova Apolice")
                         If locate <> 0 Then
                             linha_texto = conteudo_linha(Me.TextBox1, locate + 1)
                             If verificar_texto_existe_string(linha_texto, "Liberty") Then
@@ -218,9 +218,9 @@ Partial Public Class frmImportaProposta
                         dado = bloco_da_linha(linha_texto, 1)
                     End If
                     ' The FIPE code is built from characters 1-6 and 8, skipping character 7. For
-                    ' example, a row starting "001234-5" gives "0012345", and Val turns that into
+                    ' example, a block "001234-5" gives "0012345", and Val turns that into
                     ' 12345, so leading zeros are lost.
-                    dado = Mid(linha_texto, 1, 6) & Mid(linha_texto, 8, 1)
+                    dado = Mid(dado, 1, 6) & Mid(dado, 8, 1)
                     If IsNumeric(dado) Then
                         .Item("codigofipe") = Val(dado)
                     End If
@@ -509,7 +509,7 @@ Partial Public Class frmImportaProposta
                             ' When the value line contains "Bônus", only the digits right after
                             ' the word are kept as the class.
                             If verificar_texto_existe_string(linha_texto, "Bônus") Then
-                                linha_texto = my_trim(conteudo_linha_apostexto(linha_texto, "Bonus"))
+                                linha_texto = my_trim(conteudo_linha_apostexto(linha_texto, "Bônus"))
                                 linha_texto = my_trim(conteudo_linha_enquanto_cadeia(linha_texto, "0123456789"))
                             Else
                                 linha_texto = bloco_da_linha(linha_texto, 1)
