@@ -373,6 +373,7 @@ Partial Public Class frmImportaProposta
                         .Item("valor") = wn_premioliquido
                         .Item("id_formapag") = wn_formapag1
                         .Item("vencimento") = wd_vencimento
+                        wc_diavencimento_1 = wd_vencimento.Day
                         If wn_formapag1 = 5 Then
                             .Item("codbandeira") = wn_bandeira
                             .Item("ncartao") = wc_ncartao
@@ -395,10 +396,10 @@ Partial Public Class frmImportaProposta
                         End If
                         ' Only the month and year of wd_vencimento are used below, so AddMonths
                         ' clamping a 31st down to the 30th or 28th never carries into the stored
-                        ' day. The day always comes from "Dia de Vencimento", or today's day when
-                        ' that is missing.
+                        ' day. The day always comes from "Dia de Vencimento", or the first
+                        ' instalment's day when that is missing.
                         wd_vencimento = wd_vencimento.AddMonths(1)
-                        wc_diavencimento_1 = IIf(wn_diavencimento = -1, Today.Day, wn_diavencimento)
+                        wc_diavencimento_1 = IIf(wn_diavencimento = -1, wc_diavencimento_1, wn_diavencimento)
                         wc_mesvencimento_1 = strzeron(DateAndTime.Month(wd_vencimento), 2)
                         wc_anovencimento_1 = strzeron(DateAndTime.Year(wd_vencimento), 4)
                         ' The string is built day first, so IsDate and CDate must run under a

@@ -423,6 +423,7 @@ Partial Public Class frmImportaProposta
                         .Item("valor") = p_valor
                         .Item("id_formapag") = p_formapag
                         .Item("vencimento") = p_vencimento
+                        p_dia = p_vencimento.Day
                         If p_formapag = 5 Then
                             .Item("codbandeira") = p_codbandeira
                             .Item("ncartao") = p_ncartao
@@ -446,7 +447,7 @@ Partial Public Class frmImportaProposta
                         ' Only the month and year of p_vencimento are used. The day comes from
                         ' diavencimento, so each installment is one month after the previous one.
                         p_vencimento = p_vencimento.AddMonths(1)
-                        p_dia = IIf(diavencimento = -1, Today.Day, diavencimento)
+                        p_dia = IIf(diavencimento = -1, p_dia, diavencimento)
                         p_mes = strzeron(Month(p_vencimento), 2)
                         p_ano = strzeron(Year(p_vencimento), 4)
                         ' The day is not zero-padded, so day 5 gives text such as "5/03/2022".

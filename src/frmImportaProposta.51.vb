@@ -229,6 +229,7 @@ Partial Public Class frmImportaProposta
                     dsImportaMemoria.parcelas.Rows(dsImportaMemoria.parcelas.Rows.Count - 1).Item("valor") = n_valorentrada
                     dsImportaMemoria.parcelas.Rows(dsImportaMemoria.parcelas.Rows.Count - 1).Item("id_formapag") = v_opcao_pagamento_entrada
                     dsImportaMemoria.parcelas.Rows(dsImportaMemoria.parcelas.Rows.Count - 1).Item("vencimento") = v_data
+                    v_parcela = v_data.Day
                     ' Bank data goes only on rows with payment method 1.
                     If v_opcao_pagamento_entrada = 1 Then 'ativa dados bancários apenas em parcelas com opcao_pagamento = 1
                         dsImportaMemoria.parcelas.Rows(dsImportaMemoria.parcelas.Rows.Count - 1).Item("codbanco") = wc_banco
@@ -245,9 +246,9 @@ Partial Public Class frmImportaProposta
                     ' AddMonths causes at month end (31 -> 28 -> 28) does not reach the due dates.
                     v_data = v_data.AddMonths(1)
 
-                    ' The due day is the debit day when one was found, otherwise today's day of
-                    ' the month.
-                    v_parcela = IIf(v_diadebito = -1, Today.Day, v_diadebito)
+                    ' The due day is the debit day when one was found, otherwise the first
+                    ' instalment's day of the month.
+                    v_parcela = IIf(v_diadebito = -1, v_parcela, v_diadebito)
 
                     v_mes = Rotinas.strzeron(Month(v_data), 2)
                     v_ano = Rotinas.strzeron(Year(v_data), 4)
@@ -522,6 +523,7 @@ Partial Public Class frmImportaProposta
                     dsImportaMemoria.parcelas.Rows(dsImportaMemoria.parcelas.Rows.Count - 1).Item("valor") = valor_total_parcela_primeira
                     dsImportaMemoria.parcelas.Rows(dsImportaMemoria.parcelas.Rows.Count - 1).Item("id_formapag") = v_opcao_pagamento_entrada
                     dsImportaMemoria.parcelas.Rows(dsImportaMemoria.parcelas.Rows.Count - 1).Item("vencimento") = v_data
+                    v_parcela = v_data.Day
                     'não há dados bancários para endosso
 
                 Else
@@ -529,7 +531,7 @@ Partial Public Class frmImportaProposta
                     dsImportaMemoria.parcelas.Rows(dsImportaMemoria.parcelas.Rows.Count - 1).Item("id_formapag") = v_opcao_pagamento_parcelas
                     v_data = v_data.AddMonths(1)
 
-                    v_parcela = IIf(v_diadebito = -1, Today.Day, v_diadebito)
+                    v_parcela = IIf(v_diadebito = -1, v_parcela, v_diadebito)
 
                     v_mes = Rotinas.strzeron(Month(v_data), 2)
                     v_ano = Rotinas.strzeron(Year(v_data), 4)

@@ -322,6 +322,7 @@ Partial Public Class frmImportaProposta
                         .Item("valor") = entrada_f
                         .Item("id_formapag") = wm_id_formapagE
                         .Item("vencimento") = wm_vencE
+                        wm_dia = wm_vencE.Day
                         'APENAS UMA PARCELA VAI DIZER AQUI OS DADOS DE COBRANÇA 
                         Select Case wm_id_formapagE
                             Case 1
@@ -338,10 +339,10 @@ Partial Public Class frmImportaProposta
                         .Item("valor") = demais_f
                         .Item("id_formapag") = wm_id_FormapagD
                         ' The month advances from the previous due date. The day is then replaced
-                        ' by the best day, or by today's day when none was read, so the month
-                        ' sequence does not drift when a day is clamped.
+                        ' by the best day, or by the first instalment's day when none was read, so
+                        ' the month sequence does not drift when a day is clamped.
                         wm_vencE = wm_vencE.AddMonths(1)
-                        wm_dia = IIf(melhor_dia = -1, Today.Day, melhor_dia)
+                        wm_dia = IIf(melhor_dia = -1, wm_dia, melhor_dia)
                         wm_mes = strzeron(Month(wm_vencE), 2)
                         wm_ano = strzeron(Year(wm_vencE), 4)
                         ' Built as day/month/year text. IsDate and CDate parse it with the current

@@ -429,6 +429,7 @@ Partial Public Class frmImportaProposta
                     End If
 
                     w_linha.Item("vencimento") = wc_dttoday
+                    w_parc1 = wc_dttoday.Day
 
                     If w_id_formapag_normal = 1 Then   ' Débito em C/C
                         w_linha.Item("codbanco") = wc_banco
@@ -456,9 +457,9 @@ Partial Public Class frmImportaProposta
                     ' instalment n falls n-1 months after the first.
                     wc_dttoday = wc_dttoday.AddMonths(1)
 
-                    ' Without a preferred day, later instalments use today's day of the month, not
-                    ' the day of the start date.
-                    w_parc1 = IIf(w_parcelafixadanodia = -1, Today.Day, w_parcelafixadanodia)
+                    ' Without a preferred day, later instalments use the day of the month of the
+                    ' first instalment's due date.
+                    w_parc1 = IIf(w_parcelafixadanodia = -1, w_parc1, w_parcelafixadanodia)
 
                     w_mesvenc1 = Rotinas.strzeron(Month(wc_dttoday), 2)
                     w_anovenc1 = Rotinas.strzeron(Year(wc_dttoday), 4)
@@ -599,7 +600,7 @@ Partial Public Class frmImportaProposta
 
                         ' "0,00" leaves the discount at zero.
                         If w_texto_linha <> "0,00" Then
-                            .Item("descontocorretor") = Val(w_texto_linha)
+                            .Item("descontocorretor") = If(IsNumeric(w_texto_linha), CDec(w_texto_linha), Val(w_texto_linha))
                         End If
 
                     End If

@@ -261,6 +261,7 @@ Partial Public Class frmImportaProposta
                         .Item("valor") = wn_val_parcela1
                         .Item("id_formapag") = wn_formapag_parcela1
                         .Item("vencimento") = wd_data_vcto
+                        wc_vencto_dia = wd_data_vcto.Day
 
                         If wn_formapag_parcela1 = 1 Then
                             .Item("codbanco") = wc_banco
@@ -275,11 +276,11 @@ Partial Public Class frmImportaProposta
                         .Item("id_formapag") = wn_formapag_parcela2
                         wd_data_vcto = wd_data_vcto.AddMonths(1)
 
-                        wc_vencto_dia = IIf(wn_melhordia = -1, Today.Day, wn_melhordia)
+                        wc_vencto_dia = IIf(wn_melhordia = -1, wc_vencto_dia, wn_melhordia)
 
                         ' Only month and year are taken from wd_data_vcto, so AddMonths clamping
                         ' its day (31 Jan to 28 Feb) never skips or repeats a month; the day
-                        ' always comes from wn_melhordia or today.
+                        ' always comes from wn_melhordia or the first instalment.
                         wc_vencto_mes = strzeron(Month(wd_data_vcto), 2)
                         wc_vencto_ano = strzeron(Year(wd_data_vcto), 4)
 

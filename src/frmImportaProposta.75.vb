@@ -266,6 +266,7 @@ Partial Public Class frmImportaProposta
                         .Item("valor") = wn_parcela_valor
                         .Item("id_formapag") = wn_formapag
                         .Item("vencimento") = wd_vencimento
+                        e_dia_venc = wd_vencimento.Day
                         If wn_formapag = 1 Then
                             .Item("codbanco") = wc_banco
                             .Item("agencia") = wc_agencia
@@ -281,7 +282,7 @@ Partial Public Class frmImportaProposta
                         ' Example: first due 09/02/2016 with payment day 31 gives 31/03/2016, then
                         ' "31/04/2016", which is not a date.
                         wd_vencimento = wd_vencimento.AddMonths(1)
-                        e_dia_venc = IIf(wn_ivaliber = -1, Today.Day, wn_ivaliber)
+                        e_dia_venc = IIf(wn_ivaliber = -1, e_dia_venc, wn_ivaliber)
                         e_mes_venc = strzeron(Month(wd_vencimento), 2)
                         e_ano_venc = strzeron(Year(wd_vencimento), 4)
                         ' Built as day/month/year, so IsDate and CDate read it right only under a

@@ -238,4 +238,33 @@ Public Class ImportacaoTests
         End Using
     End Sub
 
+    ''' <summary>A Liberty proposal's premium, its instalments with no preferred payment day, read by the import form's reader for the premium launch.</summary>
+    <Fact>
+    Public Sub Proposal_import_of_a_Liberty_premium_dates_each_instalment_on_the_start_day_and_reads_the_discount_cents()
+        AtrasDaLicenca()
+        ' A start day other than today's.
+        Dim dia = If(Today.Day = 10, 11, 10)
+        Dim parcelas As New List(Of String)
+        Dim desconto As Object = Nothing
+        Ui.Run(Sub()
+                   Dim importa As New frmImportaProposta()
+                   importa.TextBox1.Text = String.Join(vbCrLf, {"Liberty Auto Perfil", "Proposta Nº Vigência", "7771234 " & dia & "/01/2026 " & dia & "/01/2027",
+                                                                "Tipo de Cobrança", "01 + 03 CARNÊ", "250,00 Dia Preferencial", "Desconto Especial", "Desconto 12,50"})
+                   dsImportaMemoria.Clear()
+                   stImporta.ramo = "AUTOMÓVEL"
+                   stImporta.susepseguradora = "05185"
+                   stImporta.versao = "Normal"
+                   stImporta.local = "F"
+                   If importa.carregar_proposta_selecionada() Then
+                       parcelas.AddRange(dsImportaMemoria.parcelas.Rows.Cast(Of DataRow).Select(Function(r) CDate(r("vencimento")).ToString("yyyy-MM-dd")))
+                       desconto = dsImportaMemoria.premios.Rows(0)("descontocorretor")
+                   End If
+                   importa.Dispose()
+                   dsImportaMemoria.Clear()
+               End Sub)
+        Dim d = dia.ToString("00")
+        Assert.Equal({"2026-01-" & d, "2026-02-" & d, "2026-03-" & d, "2026-04-" & d}, parcelas)
+        Assert.Equal(12.5, CDbl(desconto))
+    End Sub
+
 End Class
