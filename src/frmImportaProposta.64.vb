@@ -184,7 +184,7 @@ Partial Public Class frmImportaProposta
                         If wc_aux = "R$" Then wc_aux = bloco_da_linha(wc_texto, 2)
                         If IsNumeric(wc_aux) Then wn_val_parcela1 = wc_aux
 
-                        wc_aux = bloco_da_linha(wc_texto, 2) 'forma de pagamento
+                        wc_aux = bloco_da_linha(wc_texto, IIf(bloco_da_linha(wc_texto, 1) = "R$", 3, 2)) 'forma de pagamento
                         ' Only the first five characters are compared, so accented and unaccented
                         ' spellings both match. "QUITA" also counts as debit.
                         wc_forma = Mid(wc_aux, 1, 5)
@@ -357,7 +357,7 @@ Partial Public Class frmImportaProposta
 
                     If IsNumeric(wc_texto) Then
                         ' Surcharges of 1 or less are left at 0.
-                        If Val(wc_texto) > 1 Then .Item("adicional") = wc_texto
+                        If CDbl(wc_texto) > 1 Then .Item("adicional") = wc_texto
                     End If
                 End If
                 ' IOF is a percentage of premium, issuing cost and surcharge. For example, 1000 +
@@ -370,7 +370,7 @@ Partial Public Class frmImportaProposta
                     ' The discount amount is on the line after "Desconto Especial".
                     wc_texto = my_trim(conteudo_linha(TextBox1, k + 1))
                     wc_texto = my_trim(bloco_da_linha(wc_texto, 1))
-                    If wc_texto <> "0,00" Then .Item("descontocorretor") = Val(wc_texto)
+                    If wc_texto <> "0,00" Then .Item("descontocorretor") = If(IsNumeric(wc_texto), CDbl(wc_texto), Val(wc_texto))
                 End If
 
             End With
