@@ -116,7 +116,7 @@ Partial Public Class frmImportaProposta
                 If verificar_texto_existe_string(strAux, "FLEX") = True Then
                     .Item("combustivel") = 8
                 Else
-                    If verificar_texto_existe_string_2(strAux, "GASO", "COOL") = True Then
+                    If verificar_texto_existe_string(strAux, "GASO") = True And verificar_texto_existe_string(strAux, "COOL") = True Then
                         .Item("combustivel") = 8
                     Else
                         If verificar_texto_existe_string(strAux, "COOL") = True Then
@@ -351,7 +351,7 @@ Partial Public Class frmImportaProposta
 
 
             '                TALVEZ A FRENTE COMA * OU SEM O *:
-            linha_buscar_variavel2 = verifica_linha_texto_2(Me.TextBox1, "RCF - Danos Materiais", "RCF* - Danos Materiais")
+            linha_buscar_variavel2 = verifica_linha_texto_2(Me.TextBox1, "RCFV - Danos Materiais", "RCFV* - Danos Materiais")
             If linha_buscar_variavel2 <> 0 Then
                 valor_aux2 = conteudo_linha(TextBox1, linha_buscar_variavel2)
                 ' A line without "R$" adds no coverage.
@@ -379,7 +379,7 @@ Partial Public Class frmImportaProposta
             '          100.000,00 0,7937%
             'RCFV* - Danos Corporais      R$          100.000,00                          1.696,81
             '                TALVEZ A FRENTE COMA * OU SEM O *:
-            linha_buscar_variavel2 = verifica_linha_texto_2(Me.TextBox1, "RCF - Danos Corporais", "RCF* - Danos Corporais")
+            linha_buscar_variavel2 = verifica_linha_texto_2(Me.TextBox1, "RCFV - Danos Corporais", "RCFV* - Danos Corporais")
             If linha_buscar_variavel2 <> 0 Then
                 valor_aux2 = conteudo_linha(TextBox1, linha_buscar_variavel2)
                 If verificar_texto_existe_string(valor_aux2, "R$") = True Then
@@ -403,7 +403,7 @@ Partial Public Class frmImportaProposta
             '          100.000,00 0,0793%
             'RCFV* - Danos Morais         R$          100.000,00                        169,68
             '                TALVEZ A FRENTE COMA * OU SEM O *:
-            linha_buscar_variavel2 = verifica_linha_texto_2(Me.TextBox1, "RCF - Danos Morais", "RCF* - Danos Morais")
+            linha_buscar_variavel2 = verifica_linha_texto_2(Me.TextBox1, "RCFV - Danos Morais", "RCFV* - Danos Morais")
             If linha_buscar_variavel2 <> 0 Then
                 valor_aux2 = conteudo_linha(TextBox1, linha_buscar_variavel2)
                 If verificar_texto_existe_string(valor_aux2, "R$") = True Then

@@ -2251,7 +2251,7 @@ Public Class frmImportacoesAntigas
                 dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1).Item("valor") = valor
             End If
             '---------------------------------------------------
-            lin = verifica_linha_texto_2(TextBox1, "RCF - Danos Materiais", "RCF* - Danos Materiais")
+            lin = verifica_linha_texto_2(TextBox1, "RCFV - Danos Materiais", "RCFV* - Danos Materiais")
             If lin <> 0 Then
                 car = conteudo_linha(TextBox1, lin)
                 If verificar_texto_existe_string(car, "R$") = True Then
@@ -2270,7 +2270,7 @@ Public Class frmImportacoesAntigas
                 End If
             End If
             '---------------------------------------------------
-            lin = verifica_linha_texto_2(TextBox1, "RCF - Danos Corporais", "RCF* - Danos Corporais")
+            lin = verifica_linha_texto_2(TextBox1, "RCFV - Danos Corporais", "RCFV* - Danos Corporais")
             If lin <> 0 Then
                 car = conteudo_linha(TextBox1, lin)
                 If verificar_texto_existe_string(car, "R$") = True Then
@@ -2287,7 +2287,7 @@ Public Class frmImportacoesAntigas
                 End If
             End If
             '---------------------------------------------------
-            lin = verifica_linha_texto_2(TextBox1, "RCF - Danos Morais", "RCF* - Danos Morais")
+            lin = verifica_linha_texto_2(TextBox1, "RCFV - Danos Morais", "RCFV* - Danos Morais")
             If lin <> 0 Then
                 car = conteudo_linha(TextBox1, lin)
                 If verificar_texto_existe_string(car, "R$") = True Then

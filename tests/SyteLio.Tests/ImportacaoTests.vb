@@ -267,4 +267,32 @@ Public Class ImportacaoTests
         Assert.Equal(12.5, CDbl(desconto))
     End Sub
 
+    ''' <summary>A proposal of layout 05177 2019, read by the import form's reader for the policy cover: its third-party coverages and an alcohol-only car's fuel.</summary>
+    <Fact>
+    Public Sub Proposal_import_of_layout_05177_2019_reads_its_third_party_coverages_and_an_alcohol_fuel()
+        AtrasDaLicenca()
+        Dim coberturas As New List(Of String)
+        Dim combustivel As Object = Nothing
+        Ui.Run(Sub()
+                   Dim importa As New frmImportaProposta()
+                   importa.TextBox1.Text = String.Join(vbCrLf, {"PROPOSTA DE SEGURO AUTO", "RCFV - Danos Materiais R$ 100.000,00 1.537,96",
+                                                                "RCFV* - Danos Corporais R$ 200.000,00 1.696,81", "RCFV - Danos Morais R$ 10.000,00 169,68"})
+                   dsImportaMemoria.Clear()
+                   stImporta.ramo = "AUTOMÓVEL"
+                   stImporta.susepseguradora = "05177"
+                   stImporta.versao = "2019"
+                   stImporta.local = "P"
+                   stImporta.tipoproposta = "N"
+                   stImporta.descricaoseguro = "FIAT UNO MILLE ALCOOL"
+                   If importa.carregar_proposta_selecionada() Then
+                       coberturas.AddRange(dsImportaMemoria.coberturas.Rows.Cast(Of DataRow).Where(Function(r) CInt(r("id_importacao")) <> 1).Select(Function(r) CStr(r("id_importacao") & "|" & CDbl(r("valor")))))
+                       combustivel = dsImportaMemoria.seguro.Rows(0)("combustivel")
+                   End If
+                   importa.Dispose()
+                   dsImportaMemoria.Clear()
+               End Sub)
+        Assert.Equal({"5|100000", "6|200000", "10|10000"}, coberturas)
+        Assert.Equal(1, CInt(combustivel))
+    End Sub
+
 End Class
