@@ -167,6 +167,7 @@ Partial Public Class frmImportaProposta
                             ' The emission date is stored as the text of the line, not converted.
                             ' It is stored only when IsDate accepts it.
                             If IsDate(trecho) Then .Item("emissaodoc") = trecho
+                            trecho = my_trim(conteudo_linha(TextBox1, linha + 1))
                             dado = bloco_da_linha(trecho, 1)
                             .Item("orgaodoc") = Mid$(dado, 1, 10)
 
