@@ -14,8 +14,8 @@ Partial Public Class frmImportaProposta
 
 
             Dim wv_iofpadrao As Single = frmFinanceiroSeguroPL.wn_iofpadrao
-            Dim wv_totalpremio As Single = 0
-            Dim wv_totalparcela As Single = 0
+            Dim wv_totalpremio As Decimal = 0
+            Dim wv_totalparcela As Decimal = 0
             Dim formapagantecipado As Integer = 3
             Dim formapagparcelas As Integer = 3
             Dim aux_multiplasopcoes As String = ""
@@ -159,7 +159,7 @@ Partial Public Class frmImportaProposta
                             If verificar_texto_existe_string_2(ws_linha, "antecipado em ficha", "antecipado em Ficha") = True Then
                                 w_formaantecipada = True
                             Else
-                                If verificar_texto_existe_string_2(ws_linha, "antecipado em Débito", "antecipado em Débito") = True Then
+                                If verificar_texto_existe_string_2(ws_linha, "antecipado em Débito", "antecipado em Debito") = True Then
                                     w_formaantecipada = True
                                 Else
                                     If verificar_texto_existe_string_2(ws_linha, "antecipado no Cartão", "antecipado no Cartao") = True Then
@@ -223,15 +223,15 @@ Partial Public Class frmImportaProposta
                             wv_totalparcela = wac_texto
                         End If
 
-                        If verificar_texto_existe_string(wac_texto, "vencimento em") = True Then
-                            wac_texto = conteudo_linha_apostexto(wac_texto, "vencimento em")
+                        If verificar_texto_existe_string(ws_linha, "vencimento em") = True Then
+                            wac_texto = conteudo_linha_apostexto(ws_linha, "vencimento em")
                             wac_texto = conteudo_linha_enquanto_cadeia(wac_texto, "0123456789/")
                             If IsDate(wac_texto) = True Then
                                 w_vencimento = wac_texto
                             End If
                         Else
-                            If verificar_texto_existe_string(wac_texto, "vencendo dia") = True Then
-                                wac_texto = conteudo_linha_apostexto(wac_texto, "vencendo dia")
+                            If verificar_texto_existe_string(ws_linha, "vencendo dia") = True Then
+                                wac_texto = conteudo_linha_apostexto(ws_linha, "vencendo dia")
                                 wac_texto = conteudo_linha_enquanto_cadeia(wac_texto, "0123456789/")
                                 If IsDate(wac_texto) = True Then
                                     w_vencimento = wac_texto

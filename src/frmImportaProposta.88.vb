@@ -11,7 +11,7 @@ Partial Public Class frmImportaProposta
 
         Try
 
-            Dim wc_prm_liquido, wc_adicional, wc_iof, n_valor_total, wc_valorparcela As Single
+            Dim wc_prm_liquido, wc_adicional, wc_iof, n_valor_total, wc_valorparcela As Decimal
             n_valor_total = 0
             wc_valorparcela = 0
             wc_prm_liquido = 0
