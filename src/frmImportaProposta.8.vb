@@ -307,7 +307,9 @@ Partial Public Class frmImportaProposta
                                 If Not linha_texto_encontrada = "|" Then
                                     posicao_encontrada = verifica_linha_texto_apartirdalinha(TextBox1, "|", posicao_encontrada + 1)
                                 End If
-                                posicao_encontrada = posicao_encontrada - 1
+                                If posicao_encontrada Then
+                                    posicao_encontrada = posicao_encontrada - 1
+                                End If
                             End If
                         End If
                     End If
