@@ -56,10 +56,10 @@ Partial Public Class frmImportaProposta
                                 cpf = my_trim(conteudo_linha(TextBox1, ecivil - 2))
                             End If
                             cpf = UCase(cpf)
-                            If verificar_texto_existe_string(cpf, "CASADO") Then
+                            If verificar_texto_existe_string(cpf, "CASAD") Then
                                 cl.Item("ecivil") = 2
                             End If
-                            If verificar_texto_existe_string(cpf, "SOLTEIRO") Then
+                            If verificar_texto_existe_string(cpf, "SOLTEIR") Then
                                 cl.Item("ecivil") = 1
                             End If
                             If verificar_texto_existe_string(cpf, "DIVORCIA") Then
@@ -68,11 +68,11 @@ Partial Public Class frmImportaProposta
                             If verificar_texto_existe_string(cpf, "DESQUITA") Then
                                 cl.Item("ecivil") = 4
                             End If
-                            If verificar_texto_existe_string(cpf, "VIUVO") Then
+                            If verificar_texto_existe_string(cpf, "VIUV") Then
                                 cl.Item("ecivil") = 5
                             End If
                             ' The accented and unaccented spellings both map to 5.
-                            If verificar_texto_existe_string(cpf, "VIÚVO") Then
+                            If verificar_texto_existe_string(cpf, "VIÚV") Then
                                 cl.Item("ecivil") = 5
                             End If
 

@@ -49,14 +49,14 @@ Partial Public Class frmImportaProposta
                                 trecho = UCase(trecho)
 
                                 ' The tests run in this order and a later match overwrites an
-                                ' earlier one. UCase keeps the accent, so both "VIUVO" and "VIÚVO"
+                                ' earlier one. UCase keeps the accent, so both "VIUV" and "VIÚV"
                                 ' are tested.
-                                If verificar_texto_existe_string(trecho, "CASADO") Then .Item("ecivil") = 2
-                                If verificar_texto_existe_string(trecho, "SOLTEIRO") Then .Item("ecivil") = 1
+                                If verificar_texto_existe_string(trecho, "CASAD") Then .Item("ecivil") = 2
+                                If verificar_texto_existe_string(trecho, "SOLTEIR") Then .Item("ecivil") = 1
                                 If verificar_texto_existe_string(trecho, "DIVORCIA") Then .Item("ecivil") = 3
                                 If verificar_texto_existe_string(trecho, "DESQUITA") Then .Item("ecivil") = 4
-                                If verificar_texto_existe_string(trecho, "VIUVO") Then .Item("ecivil") = 5
-                                If verificar_texto_existe_string(trecho, "VIÚVO") Then .Item("ecivil") = 5
+                                If verificar_texto_existe_string(trecho, "VIUV") Then .Item("ecivil") = 5
+                                If verificar_texto_existe_string(trecho, "VIÚV") Then .Item("ecivil") = 5
 
                             End If
 

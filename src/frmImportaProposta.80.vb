@@ -52,14 +52,14 @@ Partial Public Class frmImportaProposta
                                 conteudo = UCase(conteudo)
                                 ' Each match overwrites the previous one, so if several words
                                 ' appear the last test in this list wins.
-                                If verificar_texto_existe_string(conteudo, "CASADO") Then .Item("ecivil") = 2
-                                If verificar_texto_existe_string(conteudo, "SOLTEIRO") Then .Item("ecivil") = 1
+                                If verificar_texto_existe_string(conteudo, "CASAD") Then .Item("ecivil") = 2
+                                If verificar_texto_existe_string(conteudo, "SOLTEIR") Then .Item("ecivil") = 1
                                 ' The stem matches both masculine and feminine forms; the accented
                                 ' and unaccented widower spellings are tested separately below.
                                 If verificar_texto_existe_string(conteudo, "DIVORCIA") Then .Item("ecivil") = 3
                                 If verificar_texto_existe_string(conteudo, "DESQUITA") Then .Item("ecivil") = 4
-                                If verificar_texto_existe_string(conteudo, "VIUVO") Then .Item("ecivil") = 5
-                                If verificar_texto_existe_string(conteudo, "VIÚVO") Then .Item("ecivil") = 5
+                                If verificar_texto_existe_string(conteudo, "VIUV") Then .Item("ecivil") = 5
+                                If verificar_texto_existe_string(conteudo, "VIÚV") Then .Item("ecivil") = 5
                             End If
                         Else
                             i = verifica_linha_texto(TextBox1, "relação dele com o segurado")
@@ -160,6 +160,7 @@ Partial Public Class frmImportaProposta
             numero = ""
             complemento = ""
             ' Address errors are swallowed here so phones and e-mail still load.
+            If j <> 0 Then
             Try
                 ' Cleared so Rows(0) below is the result for this postal code only.
                 DsComunicacao.completa_cep.Rows.Clear()
@@ -208,6 +209,7 @@ Partial Public Class frmImportaProposta
             Catch ex As Exception
 
             End Try
+            End If
             'COMEÇA A CARREGAR OS FONES
             j = verifica_linha_texto(TextBox1, "Telefone 1")
             If j <> 0 Then

@@ -64,10 +64,10 @@ Partial Public Class frmImportaProposta
                         If verificar_texto_existe_string(STR, "PRÓPRIO SEGURADO") = True Then
                             ' The checks run in order and a later match overwrites an earlier one.
                             ' -1 stays when no status word is present.
-                            If verificar_texto_existe_string(STR, "CASADO") = True Then
+                            If verificar_texto_existe_string(STR, "CASAD") = True Then
                                 .Item("ecivil") = 2
                             End If
-                            If verificar_texto_existe_string(STR, "SOLTEIRO") = True Then
+                            If verificar_texto_existe_string(STR, "SOLTEIR") = True Then
                                 .Item("ecivil") = 1
                             End If
                             If verificar_texto_existe_string(STR, "DIVORCIA") = True Then
@@ -76,10 +76,10 @@ Partial Public Class frmImportaProposta
                             If verificar_texto_existe_string(STR, "DESQUITA") = True Then
                                 .Item("ecivil") = 4
                             End If
-                            If verificar_texto_existe_string(STR, "VIUVO") = True Then
+                            If verificar_texto_existe_string(STR, "VIUV") = True Then
                                 .Item("ecivil") = 5
                             End If
-                            If verificar_texto_existe_string(STR, "VIÚVO") = True Then
+                            If verificar_texto_existe_string(STR, "VIÚV") = True Then
                                 .Item("ecivil") = 5
                             End If
 

@@ -45,12 +45,12 @@ Partial Public Class frmImportaProposta
 
                         ' Each match overwrites the previous one, so when several words appear the
                         ' last check in this list wins.
-                        If verificar_texto_existe_string(conteudo, "CASADO") Then dr.Item("ecivil") = 2
-                        If verificar_texto_existe_string(conteudo, "SOLTEIRO") Then dr.Item("ecivil") = 1
+                        If verificar_texto_existe_string(conteudo, "CASAD") Then dr.Item("ecivil") = 2
+                        If verificar_texto_existe_string(conteudo, "SOLTEIR") Then dr.Item("ecivil") = 1
                         If verificar_texto_existe_string(conteudo, "DIVORCIA") Then dr.Item("ecivil") = 3
                         If verificar_texto_existe_string(conteudo, "DESQUITA") Then dr.Item("ecivil") = 4
-                        If verificar_texto_existe_string(conteudo, "VIUVO") Then dr.Item("ecivil") = 5
-                        If verificar_texto_existe_string(conteudo, "VIÚVO") Then dr.Item("ecivil") = 5
+                        If verificar_texto_existe_string(conteudo, "VIUV") Then dr.Item("ecivil") = 5
+                        If verificar_texto_existe_string(conteudo, "VIÚV") Then dr.Item("ecivil") = 5
 
                     End If
 

@@ -492,12 +492,12 @@ Partial Public Class frmImportaProposta
                         p_linha = UCase(p_linha)
                         ' Later matches override earlier ones, and ecivil stays -1 when none
                         ' matches.
-                        If RotinasImportacao.verificar_texto_existe_string(p_linha, "CASADO") Then .Item("ecivil") = 2
-                        If RotinasImportacao.verificar_texto_existe_string(p_linha, "SOLTEIRO") Then .Item("ecivil") = 1
+                        If RotinasImportacao.verificar_texto_existe_string(p_linha, "CASAD") Then .Item("ecivil") = 2
+                        If RotinasImportacao.verificar_texto_existe_string(p_linha, "SOLTEIR") Then .Item("ecivil") = 1
                         If RotinasImportacao.verificar_texto_existe_string(p_linha, "DIVORCIA") Then .Item("ecivil") = 3
                         If RotinasImportacao.verificar_texto_existe_string(p_linha, "DESQUITA") Then .Item("ecivil") = 4
-                        If RotinasImportacao.verificar_texto_existe_string(p_linha, "VIUVO") Then .Item("ecivil") = 5
-                        If RotinasImportacao.verificar_texto_existe_string(p_linha, "VIÚVO") Then .Item("ecivil") = 5
+                        If RotinasImportacao.verificar_texto_existe_string(p_linha, "VIUV") Then .Item("ecivil") = 5
+                        If RotinasImportacao.verificar_texto_existe_string(p_linha, "VIÚV") Then .Item("ecivil") = 5
 
                         ' Sex is read from the line above "Estado Civil", so it is left unset when
                         ' that label is missing.
