@@ -46,7 +46,7 @@ Partial Public Class frmImportaProposta
                                     End If
                                     ' Steps back one line so the "|" line lands at offset 1 from
                                     ' the anchor.
-                                    I = I - 1
+                                    If I <> 0 Then I = I - 1
                                 End If
                             End If
                         End If
