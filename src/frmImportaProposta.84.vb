@@ -274,8 +274,8 @@ Partial Public Class frmImportaProposta
                         .Item("tipofranquia") = 11
                     Else
                         variavel = ultimo_bloco(campo)
-                        variavel = Trim(campo)
-                        If variavel = "---" Then
+                        variavel = Trim(variavel)
+                        If variavel = "---" Or Trim(campo) = "---" Then
                             .Item("tipofranquia") = 9
                         Else
                             'tipofranquia
