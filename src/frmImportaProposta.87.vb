@@ -279,8 +279,8 @@ Partial Public Class frmImportaProposta
                             !tipofranquia = 11
                         Else
                             linha_bloco = ultimo_bloco(texto_linha)
-                            linha_bloco = Trim(texto_linha)
-                            If linha_bloco = "---" Then
+                            linha_bloco = Trim(linha_bloco)
+                            If linha_bloco = "---" Or Trim(texto_linha) = "---" Then
                                 !tipofranquia = 9
                             Else
                                 ' Select Case True stops at the first substring found, so the
