@@ -233,7 +233,7 @@ Partial Public Class frmImportaProposta
                         End If
                     End If
 
-                    n_texto = RotinasImportacao.conteudo_linha_entretexto(t_linha1, "Débito", "R$")
+                    n_texto = RotinasImportacao.conteudo_linha_entretexto(t_linha1, If(RotinasImportacao.verificar_texto_existe_string(t_linha1, "Débito") = True, "Débito", "Ficha"), "R$")
                     n_texto = Trim(n_texto)
                     If n_texto <> "" Then
                         If IsNumeric(n_texto) Then
