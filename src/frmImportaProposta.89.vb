@@ -74,7 +74,7 @@ Partial Public Class frmImportaProposta
                             Else
                                 .Item("sexo") = "Feminino"
                             End If
-                            valor = RotinasImportacao.conteudo_linha_apostexto(Linha, .Item("cpf"))
+                            valor = RotinasImportacao.conteudo_linha_apostexto(Linha, RotinasImportacao.bloco_da_linha(Linha, 2))
                             valor = UCase(valor)
                             ' Codes used here: 1 single, 2 married, 3 separated, 5 widowed, -1
                             ' unknown. Only the accented "VIÚVO" matches in this branch.
