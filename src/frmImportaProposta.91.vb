@@ -293,7 +293,7 @@ Partial Public Class frmImportaProposta
                         'MEIO DE DEVOLUÇÃO DE CRÉDITO:
                         k = RotinasImportacao.verifica_linha_texto(TextBox1, "Meio de devolução de crédito:")
                         If k <> 0 Then
-                            p_bloco = RotinasImportacao.my_trim(RotinasImportacao.conteudo_linha(Me.TextBox1, j))
+                            p_bloco = RotinasImportacao.my_trim(RotinasImportacao.conteudo_linha(Me.TextBox1, k))
                             If RotinasImportacao.verificar_texto_existe_string(p_bloco, "Banco:") Then
                                 p_bloco = Trim(RotinasImportacao.conteudo_linha_apostexto(p_bloco, "Banco:"))
                                 p_bloco = RotinasImportacao.bloco_da_linha(p_bloco, 1)
