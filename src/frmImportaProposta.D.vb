@@ -139,12 +139,14 @@ Partial Public Class frmImportaProposta
             If w1 <> "" Then
                 w2 = conteudo_linha_entretexto(w1, "Tel:", "E-mail:")
                 w2 = Trim(w2)
-                ' "11987654321" becomes "(11) 987654321". Text shorter than two characters gives
-                ' Mid a negative length, which throws and ends in the Catch.
-                w2 = "(" + Mid(w2, 1, 2) + ") " + Mid(w2, 3, Len(w2) - 2)
-                dsImportaMemoria.fones.Rows.Add()
-                dsImportaMemoria.fones.Rows(dsImportaMemoria.fones.Rows.Count - 1).Item("tipo") = 6
-                dsImportaMemoria.fones.Rows(dsImportaMemoria.fones.Rows.Count - 1).Item("numero") = w2
+                ' "11987654321" becomes "(11) 987654321". Text shorter than two characters adds
+                ' no phone row.
+                If Len(w2) >= 2 Then
+                    w2 = "(" + Mid(w2, 1, 2) + ") " + Mid(w2, 3, Len(w2) - 2)
+                    dsImportaMemoria.fones.Rows.Add()
+                    dsImportaMemoria.fones.Rows(dsImportaMemoria.fones.Rows.Count - 1).Item("tipo") = 6
+                    dsImportaMemoria.fones.Rows(dsImportaMemoria.fones.Rows.Count - 1).Item("numero") = w2
+                End If
 
                 w2 = ultimo_bloco(w1)
                 w2 = Trim(w2)

@@ -454,7 +454,7 @@ Public Class frmImportacoesAntigas
                 End If
                 endereco = conteudo_linha_entretexto(car, "Telefone:", "Cidade:")
                 endereco = Trim(endereco)
-                If endereco <> "" Then
+                If Len(endereco) >= 2 Then
                     ' The first two digits become the area code in parentheses, so "1134567890"
                     ' becomes "(11) 34567890". Phone rows here get tipo 6.
                     endereco = "(" & Mid(endereco, 1, 2) & ") " & Mid(endereco, 3, Len(endereco) - 2)

@@ -295,4 +295,42 @@ Public Class ImportacaoTests
         Assert.Equal(1, CInt(combustivel))
     End Sub
 
+    ''' <summary>A proposal of Allianz's 2023 auto layout for another insured, who gave no phone.</summary>
+    Private Shared ReadOnly Allianz As String() = {
+        "Proposta de Seguro Auto Allianz", "Allianz Seguros S.A.", "Nome: JULIA DAS IMPORTACOES", "CPF/CNPJ: 123.456.789-09 Tel: E-mail: julia@importacoes.com.br",
+        "Endereço: RUA DAS PALMEIRAS, 50 - CENTRO - SAO PAULO/SP - 01234-567", "Auto em allianz.com.br"}
+
+    <Fact>
+    Public Sub Client_import_of_an_Allianz_pdf_without_a_phone_fills_the_record()
+        AtrasDaLicenca()
+        CadastrosDaImportacao()
+        Dim falhas As New List(Of String)
+        Dim pasta = Path.Combine(Path.GetTempPath(), "sytelio-importar-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(pasta)
+        EscreverPdf(Path.Combine(pasta, "proposta.pdf"), Allianz)
+        stDigital.pastapadrao = pasta
+        Dim lidos As String = ""
+        ' The insured's record open for change, the PDF imported into it and the record read back unsaved.
+        Ui.Run(Sub()
+                   stCliente.codcli = Consultar("select codcli from clientes where codigocliente='IMP001'")
+                   stCliente.operacao = "A"
+                   stCliente.botaosalvar = True
+                   stCliente.sairdireto = False
+                   Formularios.frmClientes.Dispose()
+                   abrir_form(Formularios.frmClientes, False)
+               End Sub)
+        SegurosTests.Rodar(Sub() SegurosTests.Acionar(Formularios.frmClientes, "navImportar"), New Dictionary(Of String, Action(Of Form)) From {{"frmImportaProposta", AddressOf Importar}}, falhas)
+        Ui.Run(Sub()
+                   Dim linha = Formularios.frmClientes.tbCliente.Rows(0)
+                   lidos = linha("nome") & "|" & linha("cpf")
+                   Formularios.frmClientes.Dispose()
+                   stFormulario.janelassimultaneas = False
+               End Sub)
+        stDigital.pastapadrao = ""
+        Directory.Delete(pasta, True)
+        ' No phone to read stops nothing: the name and CPF come in.
+        Assert.Empty(falhas)
+        Assert.Equal("JULIA DAS IMPORTACOES|123.456.789-09", lidos)
+    End Sub
+
 End Class
