@@ -129,6 +129,7 @@ Public Class frmImportacoesAntigas
                     End If
                 End If
             End If
+            car = ""
             lin = verifica_linha_texto(TextBox1, "Marca:")
             If lin <> 0 Then
                 car = my_trim(conteudo_linha(TextBox1, lin))
@@ -188,6 +189,7 @@ Public Class frmImportacoesAntigas
                 End If
                 stImporta.nomecliente = UCase(car)
             End If
+            car = ""
             lin = verifica_linha_texto(TextBox1, "Marca:")
             If lin <> 0 Then
                 car = my_trim(conteudo_linha(TextBox1, lin))
@@ -197,7 +199,7 @@ Public Class frmImportacoesAntigas
                 modelo = my_trim(conteudo_linha_apostexto(car, "Modelo:"))
                 ' Drops the first 11 characters of the text after "Modelo:" and keeps the rest for
                 ' the description.
-                modelo = Mid(modelo, 12, Len(modelo) - 11)
+                modelo = Mid(modelo, 12)
                 car = my_trim(conteudo_linha_antestexto(car, "Modelo:", False))
             End If
             stImporta.descricaoseguro = Mid(my_trim(UCase(car & " " & modelo)), 1, 100)
@@ -881,7 +883,7 @@ Public Class frmImportacoesAntigas
                     fim = Trim(fim)
                     wc_agencia = fim
                     ' A trailing hyphen on the branch is removed, so "1234-" becomes "1234".
-                    If Mid(wc_agencia, Len(wc_agencia), 1) = "-" Then
+                    If Len(wc_agencia) > 0 AndAlso Mid(wc_agencia, Len(wc_agencia), 1) = "-" Then
                         wc_agencia = Mid(wc_agencia, 1, Len(wc_agencia) - 1)
                     End If
                     fim = ultimo_bloco(car)
@@ -1247,7 +1249,12 @@ Public Class frmImportacoesAntigas
                 .Item("nendosso") = ""
                 If stImporta.tipoproposta = "E" Then
                     'É um endosso
-                    ini = bloco_da_linha(car, 1)
+                    car = ""
+                    lin = verifica_linha_texto(TextBox1, "No Apólice Endossada")
+                    If lin <> 0 Then
+                        car = my_trim(conteudo_linha(TextBox1, lin))
+                    End If
+                    ini = ultimo_bloco(car)
                     If IsNumeric(ini) Then
                         If Val(ini) <> 0 Then
                             .Item("napolice") = ini
@@ -1558,7 +1565,7 @@ Public Class frmImportacoesAntigas
                     wc_conta = bloco_da_linha(car, 1)
                     car = my_trim(conteudo_linha_apostexto(car, "Agência"))
                     wc_agencia = bloco_da_linha(car, 1)
-                    If Mid(wc_agencia, Len(wc_agencia), 1) = "-" Then
+                    If Len(wc_agencia) > 0 AndAlso Mid(wc_agencia, Len(wc_agencia), 1) = "-" Then
                         wc_agencia = Mid(wc_agencia, 1, Len(wc_agencia) - 1)
                     End If
                     car = my_trim(conteudo_linha_apostexto(car, "Banco"))
@@ -2065,7 +2072,7 @@ Public Class frmImportacoesAntigas
                 If verificar_texto_existe_string(car, "FLEX") = True Then
                     .Item("combustivel") = 8
                 Else
-                    If verificar_texto_existe_string_2(car, "GASO", "COOL") = True Then
+                    If verificar_texto_existe_string(car, "GASO") = True And verificar_texto_existe_string(car, "COOL") = True Then
                         .Item("combustivel") = 8
                     Else
                         If verificar_texto_existe_string(car, "COOL") = True Then
@@ -2482,7 +2489,7 @@ Public Class frmImportacoesAntigas
                     ini = conteudo_linha_apostexto(car, "AGÊNCIA:")
                     ini = Trim(ini)
                     ini = bloco_da_linha(ini, 1)
-                    If Mid(ini, Len(ini), 1) = "-" Then
+                    If Len(ini) > 0 AndAlso Mid(ini, Len(ini), 1) = "-" Then
                         ini = Mid(ini, 1, Len(ini) - 1)
                     End If
                     ' A trailing hyphen on the branch is removed first. The branch keeps 10
@@ -2728,7 +2735,7 @@ Public Class frmImportacoesAntigas
                         car = Trim(car)
                         ini = conteudo_linha_apostexto(car, "Custo da Apólice:")
                         ini = Trim(ini)
-                        ini = conteudo_linha_apostexto(car, "R$")
+                        ini = conteudo_linha_apostexto(ini, "R$")
                         ini = Trim(ini)
                         ini = bloco_da_linha(ini, 1)
                         If ini <> "0,00" Then
