@@ -184,7 +184,6 @@ Partial Public Class frmImprimeFichaAuto
                 webEnvio = criar_obj_web(0)
                 dsInicialFicha = webEnvio.ds_FichaSeguroItensEscolha(wc_wregcliente, wn_chaveproposta)
             End If
-            fechar_aguardando()
             If dsInicialFicha.Tables.Count = 0 Then
                 carrega_dataset = False
             Else
@@ -197,6 +196,8 @@ Partial Public Class frmImprimeFichaAuto
             End If
         Catch ex As Exception
             carrega_dataset = False
+        Finally
+            fechar_aguardando()
         End Try
     End Function
 
