@@ -75,9 +75,11 @@ Partial Public Class frmImprimeFichaAuto
             .Item("detalhes") = optDetalhes.EditValue
         End With
 
+        Dim aguardando_aberto As Boolean = False
         Try
 
             exibir_aguardando()
+            aguardando_aberto = True
             ' "D" uses the in-process service, and any other value uses the SOAP client. Both
             ' paths receive the same four arguments, so they must stay in step.
             If wc_tipoacesso = "D" Then
@@ -91,6 +93,7 @@ Partial Public Class frmImprimeFichaAuto
                 ds = wonline.dsFichaSeguroPrincipal(wc_wregcliente, wn_chaveproposta, optSalvarPadrao.EditValue, dt_param)
             End If
             fechar_aguardando()
+            aguardando_aberto = False
             ' An empty DataSet is how the server signals that it could not load the data.
             If ds.Tables.Count = 0 Then
                 erro_comum("Não foi possível carregar tabelas do Servidor.")
@@ -103,6 +106,7 @@ Partial Public Class frmImprimeFichaAuto
             Return True
 
         Catch ex As Exception
+            If aguardando_aberto Then fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
