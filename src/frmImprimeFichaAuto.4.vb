@@ -298,6 +298,7 @@ Partial Public Class frmImprimeFichaAuto
             End If
             Return True
         Catch ex As Exception
+            Rotinas.fechar_aguardando()
             Rotinas.erro_comum(ex.Message)
             Return False
         End Try
