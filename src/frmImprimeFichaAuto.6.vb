@@ -156,6 +156,7 @@ Partial Public Class frmImprimeFichaAuto
             End If
             Return True
         Catch ex As Exception
+            fechar_aguardando()
             Rotinas.erro_comum(ex.Message)
             Return False
         End Try
@@ -278,6 +279,7 @@ Partial Public Class frmImprimeFichaAuto
             End If
             Return True
         Catch ex As Exception
+            fechar_aguardando()
             Rotinas.erro_comum(ex.Message)
             Return False
         End Try
