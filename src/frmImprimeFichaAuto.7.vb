@@ -228,6 +228,7 @@ Partial Public Class frmImprimeFichaAuto
 
         Catch ex As Exception
 
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
 
