@@ -232,6 +232,7 @@ Partial Public Class frmImprimeFichaAuto
             Return True
 
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
@@ -403,6 +404,7 @@ Partial Public Class frmImprimeFichaAuto
             Return True
 
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
