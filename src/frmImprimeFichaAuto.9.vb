@@ -109,6 +109,7 @@ Partial Public Class frmImprimeFichaAuto
             Return True
 
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
