@@ -676,7 +676,7 @@ Partial Public Class frmInicial
             CheckedComboBoxEdit1.Properties.Items.Add(dtr("descricao"))
             ' The saved indexes are matched by position, so they are only correct while
             ' a_tipocliente keeps the same row order.
-            If verificar_texto_existe_string(stLocal.combocliente, CStr(i)) = True Then
+            If verificar_texto_existe_string(";" & stLocal.combocliente, ";" & CStr(i) & ";") = True Then
                 CheckedComboBoxEdit1.Properties.Items(i).CheckState = CheckState.Checked
             End If
             dtr = Nothing

@@ -389,4 +389,35 @@ Public Class ClientesTests
         Assert.Equal({codcli}, listados)
     End Sub
 
+    <Fact>
+    Public Sub Client_list_type_filter_restores_a_saved_eleventh_type_alone()
+        AtrasDaLicenca()
+        Dim guardado As String = stLocal.combocliente
+        Dim marcados As New List(Of Integer)
+        ' A brokerage with eleven client types whose saved filter checks only the eleventh ("10;").
+        Ui.Run(Sub()
+                   Dim tipos = Formularios.frmInicial.dsInicial.Tables("a_tipocliente")
+                   Dim novos As New List(Of DataRow)
+                   While tipos.Rows.Count + novos.Count < 11
+                       Dim linha = tipos.NewRow()
+                       linha("codigo") = 900 + novos.Count
+                       linha("descricao") = "TIPO DO FILTRO " & novos.Count
+                       novos.Add(linha)
+                   End While
+                   novos.ForEach(Sub(l) tipos.Rows.Add(l))
+                   Try
+                       stLocal.combocliente = "10;"
+                       Formularios.frmInicial.inicializa_combo_tipo_cliente()
+                       For i As Integer = 0 To Formularios.frmInicial.CheckedComboBoxEdit1.Properties.Items.Count - 1
+                           If Formularios.frmInicial.CheckedComboBoxEdit1.Properties.Items(i).CheckState = CheckState.Checked Then marcados.Add(i)
+                       Next
+                   Finally
+                       novos.ForEach(Sub(l) tipos.Rows.Remove(l))
+                       stLocal.combocliente = guardado
+                       Formularios.frmInicial.inicializa_combo_tipo_cliente()
+                   End Try
+               End Sub)
+        Assert.Equal({10}, marcados)
+    End Sub
+
 End Class
