@@ -32,6 +32,7 @@ Partial Public Class frmInicial
 
             If stUsuario.confirmasenhaADM = False Then
                 Dispose()
+                Return False
             End If
         End If
 
