@@ -37,6 +37,7 @@ Public Class frmInternet
             AinternetBindingSource.DataSource = tbAInternet
             Return True
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
