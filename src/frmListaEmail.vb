@@ -5,9 +5,13 @@ Public Class frmListaEmail
     End Sub
 
     Private Sub navCopiar_LinkClicked(sender As Object, e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles navCopiar.LinkClicked
-        ' The memo's current text, including user edits, is copied; an empty memo makes SetText
-        ' throw before the message.
-        My.Computer.Clipboard.SetText(MemoEdit1.Text)
+        ' The memo's current text, including user edits, is copied; an empty memo clears
+        ' the clipboard instead.
+        If String.IsNullOrEmpty(MemoEdit1.Text) Then
+            My.Computer.Clipboard.Clear()
+        Else
+            My.Computer.Clipboard.SetText(MemoEdit1.Text)
+        End If
         mensagem("Copiar Lista", "Lista copiada com sucesso.")
         Me.Dispose()
     End Sub

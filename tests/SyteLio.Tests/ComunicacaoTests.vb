@@ -117,4 +117,18 @@ Public Class ComunicacaoTests
                       "frmEnvelopeSelecao", "PrintPreviewWindow", "frmSelecionaEtiqueta", "PrintPreviewWindow"}, vistos)
     End Sub
 
+    <Fact>
+    Public Sub Email_list_copy_of_a_mailing_that_found_no_address_closes_with_its_message()
+        AtrasDaLicenca()
+        Dim falhas As New List(Of String)
+        Mensagens.Clear()
+        ' The mailing's filter found no client with an e-mail: the list opens empty and the user copies it.
+        stMail.listaemail = ""
+        Dentro("frmListaEmail") = {Sub(f As frmListaEmail) Clique(f.navCopiar)}
+        Dim vistos = Dialogo(falhas, Sub() Formularios.frmListaEmail.ShowDialog())
+        Assert.True(falhas.Count = 0, String.Join(vbLf, falhas) & vbLf & String.Join(vbLf, Mensagens))
+        Assert.Equal({"frmListaEmail", "frmMensagem"}, vistos)
+        Assert.Equal({"frmMensagem: Lista copiada com sucesso."}, Mensagens)
+    End Sub
+
 End Class
