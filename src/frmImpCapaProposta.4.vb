@@ -66,6 +66,10 @@ Partial Public Class frmImpCapaProposta
                 ' Only checked when both the line and extra-field filters are on. The extra
                 ' field's row is found by the combo's ItemIndex, so the combo list must keep the
                 ' same order as the a_camposcapa table, which is loaded sorted by "ordem".
+                If cCampos.ItemIndex < 0 Then
+                    mensagem("Atenção!", "Selecione o Campo Extra.")
+                    Exit Sub
+                End If
                 If cRamo.EditValue <> dsTabelas.Tables("a_camposcapa").Rows(cCampos.ItemIndex).Item("codramo") Then
                     mensagem("Atenção!", "O Campo Extra " & cCampos.Text & " não pertence ao ramo " & cRamo.Text & ".")
                     Exit Sub

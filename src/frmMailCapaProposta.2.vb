@@ -102,6 +102,7 @@ Partial Public Class frmMailCapaProposta
             Return True
 
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
@@ -116,6 +117,10 @@ Partial Public Class frmMailCapaProposta
 
                 ' The chosen extra field must belong to the chosen line of business. The field's
                 ' codramo is read from the a_camposcapa row at the combo's selected index.
+                If cCampos.ItemIndex < 0 Then
+                    mensagem("Atenção!", "Selecione o Campo Extra.")
+                    Exit Sub
+                End If
                 If cRamo.EditValue <> dsTabelas.Tables("a_camposcapa").Rows(cCampos.ItemIndex)("codramo") Then
                     mensagem("Atenção!", "O Campo Extra " & cCampos.Text & " não pertence ao ramo " & cRamo.Text & ".")
                     Exit Sub
