@@ -99,6 +99,7 @@ Partial Public Class frmMailCliente
             AdiasBindingSource.DataSource = tbDias
             carrega_dataset = True
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             carrega_dataset = False
         End Try
@@ -256,7 +257,7 @@ Partial Public Class frmMailCliente
         Dim wd_inicio_cadastro As Date = data12(dtInicioCadastro.DateTime)
         Dim wd_final_cadastro As Date = data12(dtFinalCadastro.DateTime)
 
-		wd_final_extra = data12(wd_final_extra)
+		wd_inicio_extra = data12(wd_inicio_extra)
 		wd_final_extra = data12(wd_final_extra)
 
         Try
