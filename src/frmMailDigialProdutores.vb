@@ -67,28 +67,28 @@ Public Class frmMailDigialProdutores
         ' as set in carrega_dataset.
         Dim linha As DataRow = tbEmails.Rows(wn_linhadev(GridView5))
 
-        If Trim(linha.Item("nomeemail")) = "" Then
+        If Trim(linha.Item("nomeemail").ToString) = "" Then
             mensagem("Atenção!", "Este Produtor não tem um Nome para exibição em e-mails.")
             Exit Sub
         End If
 
-        If Trim(linha.Item("email")) = "" Then
+        If Trim(linha.Item("email").ToString) = "" Then
             mensagem("Atenção!", "Este Produtor não tem E-mail cadastrado.")
             Exit Sub
         End If
 
-        If Trim(linha.Item("smtp")) = "" Then
+        If Trim(linha.Item("smtp").ToString) = "" Then
             mensagem("Atenção!", "Este Produtor não tem SMTP cadastrado.")
             Exit Sub
         End If
 
-        If Trim(linha.Item("senha")) = "" Then
+        If Trim(linha.Item("senha").ToString) = "" Then
             mensagem("Atenção!", "Este Produtor não tem Senha para envio de e-mail cadastrada.")
             Exit Sub
         End If
 
         ' A port of 0 counts as not configured.
-        If linha.Item("porta") = 0 Then
+        If IsDBNull(linha.Item("porta")) OrElse linha.Item("porta") = 0 Then
             mensagem("Atenção!", "Este Produtor não tem Porta para envio de e-mail configurada.")
             Exit Sub
         End If
@@ -112,7 +112,7 @@ Public Class frmMailDigialProdutores
         frmMailDigital.wl_chksslemail = linha.Item("chkssl")
         frmMailDigital.wn_produtoremail = linha.Item("codprod")
         frmMailDigital.wc_nomecorretoremail = Trim(linha.Item("nomeemail"))
-        frmMailDigital.wc_telefonecorretoremail = Trim(linha.Item("fones"))
+        frmMailDigital.wc_telefonecorretoremail = Trim(linha.Item("fones").ToString)
         frmMailDigital.wc_emailcorretoremail = Trim(linha.Item("email"))
         frmMailDigital.wc_logoprodutor = linha.Item("logo_email")
 
