@@ -171,8 +171,13 @@ Public Class frmMailDigital
                 row = Nothing
             Next
             dsEnvioMail.Tables("mail_texto").AcceptChanges()
+            If dsEnvioMail.Tables("mail_texto").Rows.Count = 0 Then
+                erro_comum("Não existem cartas ativas para DOCUMENTOS DIGITAIS cadastradas.")
+                Return False
+            End If
             Return True
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
@@ -282,8 +287,10 @@ Public Class frmMailDigital
         Dim wn_largurabanner As Single = 0
         Dim wn_alturabanner As Single = 0
         If stMail.arquivobanner <> "" Then
-            wn_largurabanner = System.Drawing.Image.FromFile(stMail.arquivobanner).Width
-            wn_alturabanner = System.Drawing.Image.FromFile(stMail.arquivobanner).Height
+            Using xImgBanner As System.Drawing.Image = System.Drawing.Image.FromFile(stMail.arquivobanner)
+                wn_largurabanner = xImgBanner.Width
+                wn_alturabanner = xImgBanner.Height
+            End Using
             If wn_largurabanner > 800 Then
                 ' A banner wider than 800 is scaled to 800 wide with the height kept in ratio.
                 ' Example: 1600x400 gives 800x200.
@@ -297,8 +304,10 @@ Public Class frmMailDigital
         Dim wn_largura As Single = 0
         Dim wn_altura As Single = 0
         If wc_arqlogo <> "" Then
-            wn_largura = System.Drawing.Image.FromFile(wc_arqlogo).Width
-            wn_altura = System.Drawing.Image.FromFile(wc_arqlogo).Height
+            Using xImgLogoArq As System.Drawing.Image = System.Drawing.Image.FromFile(wc_arqlogo)
+                wn_largura = xImgLogoArq.Width
+                wn_altura = xImgLogoArq.Height
+            End Using
             Dim wn_relaccao As Single
             ' Logo fit: an image more than twice as wide as tall is capped at 200 wide, any other
             ' at 100 tall, keeping the ratio. Example: 600x150 gives 200x50, and 300x200 gives

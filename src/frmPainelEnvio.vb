@@ -272,8 +272,10 @@ Public Class frmPainelEnvio
         Dim lp_largura As Single = 0
         Dim lp_altura As Single = 0
         If stMail.arquivobanner <> "" Then
-            lp_largura = System.Drawing.Image.FromFile(stMail.arquivobanner).Width
-            lp_altura = System.Drawing.Image.FromFile(stMail.arquivobanner).Height
+            Using lp_imagem As System.Drawing.Image = System.Drawing.Image.FromFile(stMail.arquivobanner)
+                lp_largura = lp_imagem.Width
+                lp_altura = lp_imagem.Height
+            End Using
             ' The banner is capped at 800 pixels wide and keeps its aspect ratio. For example,
             ' 1600x400 becomes 800x200.
             If lp_largura > 800 Then
@@ -286,8 +288,10 @@ Public Class frmPainelEnvio
         Dim l_largura As Single = 0
         Dim l_altura As Single = 0
         If _logo <> "" Then
-            l_largura = System.Drawing.Image.FromFile(_logo).Width
-            l_altura = System.Drawing.Image.FromFile(_logo).Height
+            Using l_imagem As System.Drawing.Image = System.Drawing.Image.FromFile(_logo)
+                l_largura = l_imagem.Width
+                l_altura = l_imagem.Height
+            End Using
             ' A logo more than twice as wide as it is tall is capped at 200 wide; any other logo
             ' is capped at 100 high. For example, 600x200 becomes 200x67, and 300x300 becomes
             ' 100x100.
