@@ -84,6 +84,7 @@ Partial Public Class frmMailItemAuto
         Catch ex As Exception
             ' Any load error is reported by message only and the form closes through the False
             ' result.
+            Rotinas.fechar_aguardando()
             Rotinas.erro_comum(ex.Message)
             Return False
         End Try
