@@ -74,6 +74,7 @@ Partial Public Class frmMailParcela
             AbandeiracartaoBindingSource.DataSource = dsTabelas.Tables("a_bandeiracartao")
             Return True
         Catch ex As Exception
+            Rotinas.fechar_aguardando()
             Rotinas.erro_comum(ex.Message)
             Return False
         End Try
