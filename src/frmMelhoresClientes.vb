@@ -63,6 +63,7 @@ Public Class frmMelhoresClientes
 
             carrega_dataset = True
         Catch ee As Exception
+            Call Rotinas.fechar_aguardando()
             Rotinas.erro_comum(ee.Message)
             carrega_dataset = False
         End Try
@@ -213,6 +214,7 @@ Public Class frmMelhoresClientes
             MelhoresclientesBindingSource.DataSource = tbPropostas
             carrega_propostas = True
         Catch ee As Exception
+            Call Rotinas.fechar_aguardando()
             Rotinas.erro_comum(ee.Message)
             carrega_propostas = False
         End Try
