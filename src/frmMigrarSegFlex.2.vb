@@ -284,10 +284,11 @@ Partial Class frmMigrarSegFlex
             ' ExecuteScalar returns the count as an Object, which is converted to Integer here. An
             ' empty clients table gives 0.
             qtd = cmBusca.ExecuteScalar
-            fechar_cn(cn)
 
         Catch ex As Exception
             qtd = -1
+        Finally
+            fechar_cn(cn)
         End Try
 
         Return qtd
@@ -311,6 +312,7 @@ Partial Class frmMigrarSegFlex
             ' The first table that fails to load stops the whole load. The caller then shows
             ' wc_errocarregaMDB.
             If carrega_tabela_unica(tb_row.Item("tabela")) = False Then
+                fechar_aguardando()
                 Return False
             End If
             ' qtd is the record count shown in the grid. migrado is reset to 0, so every fresh
