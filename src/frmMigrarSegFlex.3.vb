@@ -147,6 +147,7 @@ Partial Public Class frmMigrarSegFlex
             ' An error skips the remaining statements. Statements already executed stay applied,
             ' since no transaction is used.
             ws_mensagem = Err.Description
+            cnMDB.Close()
 
         End Try
 
