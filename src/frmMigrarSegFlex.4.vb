@@ -100,13 +100,13 @@ Partial Public Class frmMigrarSegFlex
     End Function
 
     Function nome_seguro(ByVal tb As DataTable) As String
-        Dim i, wn_itens_ativo, wn_itens_inativo As Integer
+        Dim i, wn_itens_ativo, wn_itens_inativo, wn_linha_ativo, wn_linha_inativo As Integer
         wn_itens_ativo = 0 : wn_itens_inativo = 0
         For i = 0 To tb.Rows.Count - 1
             If tb.Rows(i).Item("ativo") Then
-                wn_itens_ativo = wn_itens_ativo + 1
+                wn_itens_ativo = wn_itens_ativo + 1 : wn_linha_ativo = i
             Else
-                wn_itens_inativo = wn_itens_inativo + 1
+                wn_itens_inativo = wn_itens_inativo + 1 : wn_linha_inativo = i
             End If
         Next
         Dim wc_ativo, wc_inativa, wc_return As String
@@ -119,14 +119,14 @@ Partial Public Class frmMigrarSegFlex
         End If
         If wn_itens_ativo <> 0 Then
             If wn_itens_ativo = 1 Then
-                wc_ativo = tb.Rows(0).Item("descricaoseguro")
+                wc_ativo = tb.Rows(wn_linha_ativo).Item("descricaoseguro")
             Else
                 wc_ativo = wn_itens_ativo & " ITENS ATIVOS"
             End If
         End If
         If wn_itens_inativo <> 0 Then
             If wn_itens_inativo = 1 Then
-                wc_inativa = tb.Rows(0).Item("descricaoseguro")
+                wc_inativa = tb.Rows(wn_linha_inativo).Item("descricaoseguro")
             Else
                 wc_inativa = wn_itens_inativo & " ITENS INATIVOS"
             End If
