@@ -316,6 +316,7 @@ Public Class frmMigrarSegFlexFinanceiro
             With DsManutencao.migrar.Rows(wn_linha)
                 If carrega_tabela_unica(.Item("tabela"), .Item("ordem")) = False Then
                     carregar_ds_segflex = False
+                    fechar_aguardando()
                     Exit Function
                 End If
                 ' qtd feeds the grid and its footer sum; migrado is reset to 0.
@@ -405,6 +406,7 @@ Public Class frmMigrarSegFlexFinanceiro
         Catch ex As Exception
 
             eliminar_erros_segflex = Err.Description
+            cnMDB.Close()
 
         End Try
 
@@ -1620,6 +1622,7 @@ Public Class frmMigrarSegFlexFinanceiro
                 fazer_migracao = wc_descrerro & " - " & Err.Description
             Catch ex2 As Exception
                 fazer_migracao = Err.Description
+                fechar_cn(cn)
             End Try
 
             Exit Function
