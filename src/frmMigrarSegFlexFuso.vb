@@ -438,6 +438,7 @@ Public Class frmMigrarSegFlexFuso
             Catch ex2 As Exception
                 ' Inside this Catch, Err holds the rollback exception. The message shown is
                 ' therefore the rollback failure, not the error that started the rollback.
+                Call fechar_cn(cn)
                 Call erro_comum(Err.Description)
                 Return False
             End Try
