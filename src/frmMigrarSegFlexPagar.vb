@@ -201,6 +201,7 @@ Public Class frmMigrarSegFlexPagar
             qtd = cmVerificaBanco.ExecuteScalar
             fechar_cn(cn)
         Catch ex As Exception
+            fechar_cn(cn)
             qtd = -1
         End Try
         Return qtd
@@ -586,6 +587,8 @@ Public Class frmMigrarSegFlexPagar
                         cmSubGrupoConta.Parameters("pdescricao").Value = Mid(UCase(stValido(newRow("descrconta"))), 1, 20) & " " & strzeron(j, 4)
                         wc_migrar = "cmSubGrupoConta"
                         cmSubGrupoConta.ExecuteNonQuery()
+                    Else
+                        Throw
                     End If
                 End Try
 
@@ -692,6 +695,10 @@ Public Class frmMigrarSegFlexPagar
                             wc_migrar = "cmFornecedor - CodFor " & newRow("codfor").ToString
                             cmFornecedor.ExecuteNonQuery()
                         End If
+
+                        If Not verificar_texto_existe_string(ex.Message, "FORNECEDOR_RAZAO_UN") AndAlso Not verificar_texto_existe_string(ex.Message, "FORNECEDOR_FANTASIA_UN") Then
+                            Throw
+                        End If
                     End Try
 
 
@@ -783,7 +790,7 @@ Public Class frmMigrarSegFlexPagar
                 cmCabecalhoI.Parameters("pcod_usuario").Value = 1
                 cmCabecalhoI.Parameters("pautomatico").Value = newRow("automatico")
                 ' Observations are cut to 300 characters.
-                cmCabecalhoI.Parameters("pobs").Value = Trim(Mid(newRow("obs"), 1, 300))
+                cmCabecalhoI.Parameters("pobs").Value = Trim(Mid(newRow("obs").ToString, 1, 300))
 
                 wc_migrar = "cmCabecalhoI - ChaveCPagar " & newRow("chavecpagar").ToString
                 cmCabecalhoI.ExecuteNonQuery()
@@ -846,7 +853,7 @@ Public Class frmMigrarSegFlexPagar
                                     cmTituloIPago.Parameters("pvljuros").Value = 0
                                 Else
                                     cmTituloIPago.Parameters("pvldesconto").Value = 0
-                                    cmTituloIPago.Parameters("pvljuros").Value = wn_saldo
+                                    cmTituloIPago.Parameters("pvljuros").Value = -wn_saldo
                                 End If
                             End If
 
