@@ -160,9 +160,12 @@ Public Class frmNFE_RPS
 
         Dim data As Date = dsRPS.Tables("nfe_rps").Rows(wn_linhadev(GridView1))("dtemissao")
 
-        ' verifica_linha_dataset returns 0 both for a match in the first row and for no match, so
-        ' an unknown code reads the first provider.
+        ' verifica_linha_dataset returns -1 when no row matches, and the print is then cancelled.
         Dim linha As Integer = verifica_linha_dataset(dsRPS.Tables("nfe_prestadores"), "chave", dsRPS.Tables("nfe_rps").Rows(wn_linhadev(GridView1))("cod_prestador"))
+        If linha < 0 Then
+            erro_comum("Prestador do RPS não encontrado.")
+            Exit Sub
+        End If
 
         ' cod_pessoa 1 takes the cpf column; any other value takes cnpj.
         If dsRPS.Tables("nfe_prestadores").Rows(linha)("cod_pessoa") = 1 Then
@@ -181,6 +184,10 @@ Public Class frmNFE_RPS
         dr("local") = Trim(dsRPS.Tables("nfe_prestadores").Rows(linha)("cidade_emissao")) & ", " & data.Day & " DE " & UCase(mes_extenso(data.Month)) & " DE " & data.Year
 
         linha = verifica_linha_dataset(dsRPS.Tables("nfe_tomadores"), "chave", dsRPS.Tables("nfe_rps").Rows(wn_linhadev(GridView1))("cod_tomador"))
+        If linha < 0 Then
+            erro_comum("Tomador do RPS não encontrado.")
+            Exit Sub
+        End If
 
         If dsRPS.Tables("nfe_tomadores").Rows(linha)("cod_pessoa") = 1 Then
             dr("tcnpj") = dsRPS.Tables("nfe_tomadores").Rows(linha)("cpf")
@@ -204,7 +211,7 @@ Public Class frmNFE_RPS
 
     Function verifica_linha_dataset(ByVal tbTabela As DataTable, ByVal wc_campoprocura As String, ByVal wn_valor As Integer) As Integer
         Dim ln As Integer
-        Dim wcMatriz As Integer = 0
+        Dim wcMatriz As Integer = -1
         For ln = 0 To tbTabela.Rows.Count - 1
             Dim dr_mat As DataRow = tbTabela.Rows(ln)
             If dr_mat(wc_campoprocura) = wn_valor Then
