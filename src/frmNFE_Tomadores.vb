@@ -21,8 +21,8 @@ Public Class frmNFE_Tomadores
 
             fechar_aguardando()
 
-            ' An empty result counts as a load failure, so with no recipients yet the Load handler
-            ' disposes the form.
+            ' A result without columns (a failed query) counts as a load failure; with no
+            ' recipients yet the table keeps its columns and the form opens.
             If tb_Vazia(tbTomadores) Then
                 erro_comum("Não foi possível carregar tabelas do Servidor.")
                 Return False
@@ -35,6 +35,7 @@ Public Class frmNFE_Tomadores
             Return True
 
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
