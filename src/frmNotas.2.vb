@@ -41,6 +41,7 @@ Partial Class frmNotas
         ' When the invoice table cannot be built, the form is disposed.
         If Not criar_tabela_nota() Then
             Dispose()
+            Exit Sub
         End If
 
         ' Button permissions are applied last, after all defaults are in place.
