@@ -171,9 +171,11 @@ Partial Public Class frmNotas
     End Sub
 
 
+    ' Supplier code used by the filter; set only by a confirmed pick in GroupControl9.
+    Private wn_fornecedorfiltro As Integer = 0
+
     ''' <summary>
-    ''' Only a confirmed pick updates the label. SimpleButton5 reads stFornecedor.codigo whether or
-    ''' not the user confirmed.
+    ''' Only a confirmed pick updates the label and the code that SimpleButton5 filters on.
     ''' </summary>
     Private Sub GroupControl9_CustomButtonClick(sender As Object, e As DevExpress.XtraBars.Docking2010.BaseButtonEventArgs) Handles GroupControl9.CustomButtonClick
         stFornecedor.codigo = 0
@@ -186,6 +188,7 @@ Partial Public Class frmNotas
 
         If stFornecedor.confirma = True Then
             lblFornecedor.Text = stFornecedor.fantasia
+            wn_fornecedorfiltro = stFornecedor.codigo
         End If
     End Sub
 
@@ -223,8 +226,8 @@ Partial Public Class frmNotas
     End Function
 
     Private Sub cmdNovo1_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles cmdNovo1.ItemClick
-        ' stFornecedor is shared with the supplier filter. This reset and dialog replace the code
-        ' that SimpleButton5 later reads, while lblFornecedor keeps showing the earlier name.
+        ' stFornecedor is also used by the supplier filter picker. The filter keeps its own copy
+        ' of the chosen code, so this reset and dialog do not change what SimpleButton5 reads.
         stFornecedor.codigo = 0
         stFornecedor.confirma = False
         stFornecedor.mostrarelecionar = True
@@ -310,6 +313,9 @@ Partial Public Class frmNotas
     ''' leaves tbCPNota untouched.
     ''' </summary>
     Private Sub cmdExcluirLanca_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles cmdExcluirLanca.ItemClick
+        If Not linha_valida(GridView1) Then
+            Exit Sub
+        End If
 
         stPagarNota.codnota = tbCPNota.Rows(wn_linhadev(GridView1)).Item("codigo")
 
@@ -573,8 +579,8 @@ Partial Public Class frmNotas
         Dim wd_dtemissao2 As Date = CDate("31/12/2050")
 
         If Me.radioFornecedor.EditValue = 1 Then
-            wn_fornecedordei = stFornecedor.codigo
-            wn_fornecedorate = stFornecedor.codigo
+            wn_fornecedordei = wn_fornecedorfiltro
+            wn_fornecedorate = wn_fornecedorfiltro
         End If
 
         If Me.radioGrupo.EditValue = 1 Then

@@ -129,4 +129,47 @@ Partial Public Class PagarTests
         Assert.Equal({123456.78D, 223456.79D}, acumulados)
     End Sub
 
+    <Fact>
+    Public Sub Bills_filtered_on_a_supplier_stay_on_it_after_a_new_bill_is_given_up()
+        AtrasDaLicenca()
+        CriarCadastros()
+        ' These screens need no branch: it goes again.
+        ExcluirRamo()
+        ' A supplier of its own with a bill of this month.
+        Dim fornecedor As Integer = Consultar("insert into fornecedor (razao,fantasia,codpessoa,datacadastro,indefinido,obs) values (@pnome,@pnome,2,@phoje,0,''); " &
+                                              "insert into cp_nota (automatico,cod_ccusto,cod_fornecedor,cod_grupo,cod_subgrupo,cod_usuario,dtemissao,dtlanca,nota,obs,vlbruto,vldesconto,vlliquido) " &
+                                              "select 'N',(select codigo from cp_ccusto where descricao='CENTRO DA FAIXA'),codigo,(select codigo from cp_grupo where descricao='DESPESAS DA FAIXA'),(select codigo from cp_subgrupo where descricao='SUBGRUPO DA FAIXA'),1,@phoje,@phoje,'NOTA DO FILTRO','',10,0,10 from fornecedor where razao=@pnome; " &
+                                              "select codigo from fornecedor where razao=@pnome", "pnome", "FORNECEDOR DO FILTRO", "phoje", Today)
+        Dim notas As New List(Of String)
+        Dim falhas As New List(Of String)
+        Try
+            ' The supplier picked for the filter; then a new bill begun and its supplier choice closed unpicked; then the search.
+            Passos(falhas, Function() Comando(Of frmNotas)("200150", Function() Formularios.frmNotas),
+                   Sub(f)
+                       f.radioFornecedor.EditValue = 1
+                       Dentro("frmFornecedor") = {Sub(x)
+                                                      Dim lista = DirectCast(x, frmFornecedor)
+                                                      Clique(lista.navTodos)
+                                                      Focar(lista.GridView1, lista.tbfornecedor, "fantasia", "FORNECEDOR DO FILTRO")
+                                                      Clique(lista.navSelecionar)
+                                                  End Sub}
+                       CliqueCabecalho(f.GroupControl9)
+                   End Sub,
+                   Sub(f)
+                       Dentro.Remove("frmFornecedor")
+                       f.cmdNovo1.PerformClick()
+                   End Sub,
+                   Sub(f)
+                       f.SimpleButton5.PerformClick()
+                       For Each linha As DataRow In f.tbCPNota.Rows
+                           notas.Add(linha("nota"))
+                       Next
+                   End Sub)
+        Finally
+            Consultar("delete from cp_nota where cod_fornecedor=@pcodigo; delete from fornecedor where codigo=@pcodigo", "pcodigo", fornecedor)
+        End Try
+        Assert.True(falhas.Count = 0, String.Join(vbLf, falhas))
+        Assert.Equal({"NOTA DO FILTRO"}, notas)
+    End Sub
+
 End Class
