@@ -164,9 +164,13 @@ Public Class frmNotasLancarParcelamento
                 xlinha("dtvencimento") = wd_inicio.AddMonths(xi - 1)
             End If
 
-            ' Each instalment gets the total divided by the count, rounded to 2 places; 100.00
-            ' over 3 gives 33.33 each, which sums to 99.99.
-            xlinha("vloriginal") = Math.Round(CalcEdit3.Value / SpinEdit1.Value, 2)
+            ' Each instalment gets the total divided by the count, rounded to 2 places; the last
+            ' one takes the remainder, so 100.00 over 3 gives 33.33, 33.33 and 33.34.
+            If xi = CInt(SpinEdit1.Value) Then
+                xlinha("vloriginal") = CalcEdit3.Value - Math.Round(CalcEdit3.Value / SpinEdit1.Value, 2) * (CInt(SpinEdit1.Value) - 1)
+            Else
+                xlinha("vloriginal") = Math.Round(CalcEdit3.Value / SpinEdit1.Value, 2)
+            End If
             xlinha("vldesconto") = 0
             xlinha("documento") = ""
             ' Instalment numbers continue from the starting number; start 4 with count 3 gives 4,

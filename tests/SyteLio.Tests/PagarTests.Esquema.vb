@@ -130,6 +130,37 @@ Partial Public Class PagarTests
     End Sub
 
     <Fact>
+    Public Sub A_new_bill_split_in_three_instalments_adds_up_to_its_total()
+        AtrasDaLicenca()
+        ' A new bill of 100.00 split in three from the bills screen's instalment dialog; nothing is saved.
+        Dim valores As New List(Of Decimal)
+        Dim falhas As New List(Of String)
+        Dentro("frmNotasLancar") = {Sub(f)
+                                        Dim lancar = DirectCast(f, frmNotasLancar)
+                                        lancar.CalcEdit1.Value = 100D
+                                        Clique(lancar.navIncluirParcelas)
+                                        For Each linha As DataRow In lancar.tbTitulo.Rows
+                                            valores.Add(linha("vloriginal"))
+                                        Next
+                                    End Sub}
+        Dentro("frmNotasLancarParcelamento") = {Sub(f)
+                                                    DirectCast(f, frmNotasLancarParcelamento).SpinEdit1.Value = 3
+                                                    DirectCast(f, frmNotasLancarParcelamento).cmdConfirma.PerformClick()
+                                                End Sub}
+        Dialogo(falhas, Sub()
+                            stPagarNota.codigofornecedor = 0
+                            stPagarNota.codnota = 0
+                            stPagarNota.confirma = 0
+                            stPagarNota.exibirsalvar = True
+                            stPagarNota.nomeform = "frmNotas"
+                            Formularios.frmNotasLancar.ShowDialog()
+                            Formularios.frmNotasLancar.Dispose()
+                        End Sub)
+        Assert.True(falhas.Count = 0, String.Join(vbLf, falhas))
+        Assert.Equal({33.33D, 33.33D, 33.34D}, valores)
+    End Sub
+
+    <Fact>
     Public Sub Bills_filtered_on_a_supplier_stay_on_it_after_a_new_bill_is_given_up()
         AtrasDaLicenca()
         CriarCadastros()
