@@ -73,6 +73,7 @@ Public Class frmOpcoesImpressaoSinistro
             Return True
 
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
@@ -129,6 +130,8 @@ Public Class frmOpcoesImpressaoSinistro
             Return True
 
         Catch ex As Exception
+            fechar_aguardando()
+            erro_comum(ex.Message)
             Return False
         End Try
     End Function
