@@ -22,6 +22,10 @@ Partial Public Class frmPagamentosProdutores
 
         dsExtrato.Tables.Clear()
 
+        PagamentoprodutorBindingSource.DataSource = Nothing
+        lblSaldo.Text = ""
+        wn_saldoprodutor = 0
+
         Dim Datai As Date = CDate(data12(dtVence1.DateTime))
         Dim Dataf As Date = CDate(data12(dtVence2.DateTime))
 
