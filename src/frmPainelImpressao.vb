@@ -72,8 +72,8 @@ Public Class frmPainelImpressao
         ' is removed.
         If wl_confirma = False Then Exit Sub
         Call gerar_etiquetas()
-        ' stEnvelope.confirma is read only after the preview, so removal happens after printing,
-        ' without a further question.
+        ' stEnvelope.confirma is the dialog's "Excluir do Painel de Impressão após gerar relatório":
+        ' the preview does not wait, so the labels are removed once generated, without a further question.
         If stEnvelope.confirma Then
             Call excluir_marcados(wn_qtdemails, False)
         End If
