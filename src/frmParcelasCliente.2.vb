@@ -163,6 +163,7 @@ Partial Public Class frmParcelasCliente
             Return True
 
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
