@@ -15,9 +15,11 @@ Partial Public Class frmPastas
         wn_opcao_botao = 1
         If carrega_dataset() = False Then
             Me.Dispose()
+            Exit Sub
         Else
             If carrega_dataset_arquivo() = False Then
                 Me.Dispose()
+                Exit Sub
             Else
                 ' Saved grid layouts are keyed by form name plus a grid suffix, so each grid keeps
                 ' its own layout.
@@ -213,13 +215,15 @@ Partial Public Class frmPastas
 
             tbHistoricoPropostas.AcceptChanges()
 
-            With GridView2
+            With GridView3
                 ' start sorting all columns 
                 .BeginSort()
                 Try
-                    GridView2.ClearSorting()
-                    GridView2.Columns("dtfinalvig").SortOrder = DevExpress.Data.ColumnSortOrder.Ascending
-                    GridView2.Columns("chave").SortOrder = DevExpress.Data.ColumnSortOrder.Ascending
+                    GridView3.ClearSorting()
+                    GridView3.Columns("atual").SortOrder = DevExpress.Data.ColumnSortOrder.Descending
+                    GridView3.Columns("dtfinalvig").SortOrder = DevExpress.Data.ColumnSortOrder.Descending
+                    GridView3.Columns("dtiniciovig").SortOrder = DevExpress.Data.ColumnSortOrder.Descending
+                    GridView3.Columns("chave").SortOrder = DevExpress.Data.ColumnSortOrder.Descending
                 Finally
                     ' end sorting the columns 
                     .EndSort()
