@@ -72,6 +72,7 @@ Public Class frmPerfilPerguntasRespostas
             End If
 
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
 
@@ -136,6 +137,7 @@ Public Class frmPerfilPerguntasRespostas
             fechar_aguardando()
 
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             wl_emuso = False
 
@@ -392,6 +394,7 @@ Public Class frmPerfilPerguntasRespostas
             fechar_aguardando()
 
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             wl_emuso = False
 
