@@ -1912,7 +1912,7 @@ Partial Class frmProducaoDetalhada
         Me.GridColumn21.OptionsColumn.AllowEdit = False
         Me.GridColumn21.OptionsColumn.AllowFocus = False
         Me.GridColumn21.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "GridColumn21", "{0:n2}")})
-        Me.GridColumn21.UnboundDataType = GetType(Single)
+        Me.GridColumn21.UnboundDataType = GetType(Decimal)
         Me.GridColumn21.UnboundExpression = "[premioliquido] + [custoapolice] + [adicional] + [iof]"
         '
         'GridColumn22
