@@ -372,6 +372,7 @@ Partial Public Class frmProducaoDetalhada
             Return True
 
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
