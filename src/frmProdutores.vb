@@ -73,6 +73,7 @@ Public Class frmProdutores
                 Return True
             End If
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
@@ -219,12 +220,12 @@ Public Class frmProdutores
             ' becomes 1.
             codstatus = IIf(.Item("cod_status") = 1, 0, 1)
 
-            ' The prompt tests for 0 while the toggle tests for 1. A value other than 0 or 1 asks
-            ' to deactivate but sets the status to 1.
-            If .Item("cod_status") = 0 Then
-                mensagem_pergunta = "Pode ativar o produtor : " & .Item("nome") & " ?"
-            Else
+            ' The prompt and the toggle both test for 1. A value other than 0 or 1 asks to
+            ' activate and sets the status to 1.
+            If .Item("cod_status") = 1 Then
                 mensagem_pergunta = "Pode desativar o produtor : " & .Item("nome") & " ?"
+            Else
+                mensagem_pergunta = "Pode ativar o produtor : " & .Item("nome") & " ?"
             End If
         End With
 
