@@ -59,6 +59,7 @@ Public Class frmProdutosItem
             '
             carrega_dataset = True
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             carrega_dataset = False
         End Try
