@@ -126,6 +126,7 @@ Partial Public Class frmPropostasGeral
 
             Return True
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
@@ -433,6 +434,7 @@ Partial Public Class frmPropostasGeral
             Return True
 
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
@@ -595,6 +597,7 @@ Partial Public Class frmPropostasGeral
                 tbPropostas.AcceptChanges()
 
             Catch ex As Exception
+                fechar_aguardando()
                 erro_comum(ex.Message)
 
                 Exit Sub
