@@ -77,6 +77,7 @@ Partial Public Class frmProspeccao
             ProspectstatusBindingSource.DataSource = tbStatusProspect
 
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
@@ -120,8 +121,9 @@ Partial Public Class frmProspeccao
         Dim dtfinalSel As DateTime = dtFinal.DateTime
         Dim todasdatas As Boolean = True
 
-        ' todasdatas is False only for date option 2, and the flag is passed to the service as it
-        ' stands.
+        ' todasdatas is False only for date option 2 ("Todos"), and the flag is passed to the
+        ' service as it stands: dsProspect_Visualizar takes it as wl_periodo, so True (option 1,
+        ' "Escolher") filters by the chosen dates.
         If radioData.EditValue = 2 Then
             todasdatas = False
         End If
@@ -177,6 +179,7 @@ Partial Public Class frmProspeccao
             ' Unchanged, so the computed values are not taken for user edits.
             tbProspect.AcceptChanges()
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
