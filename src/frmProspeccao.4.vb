@@ -94,6 +94,7 @@ Partial Public Class frmProspeccao
                 tbProspect.AcceptChanges()
 
             Catch ex As Exception
+                fechar_aguardando()
                 erro_comum(ex.Message)
             End Try
         Else
