@@ -73,6 +73,7 @@ Public Class frmProspeccaoMovimento
             ProspectBindingSource.DataSource = tbMovimento
 
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
