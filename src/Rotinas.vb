@@ -894,7 +894,7 @@ Module Rotinas
         Return wc_
 
     End Function
-    Public Function format_decimal(ByVal wn_valor As Single) As String
+    Public Function format_decimal(ByVal wn_valor As Decimal) As String
 
         Dim wc_ As String
 

@@ -32,7 +32,7 @@ Public Class frmReciboPagamentoComissao
         Dim cont As Integer
         Dim linhas As Integer
         Dim dr As DataRow
-        Dim valor As Single = 0
+        Dim valor As Decimal = 0
 
         ' The text is trimmed in place, so a reference of only spaces counts as empty.
         txtRef.Text = Trim(txtRef.Text)
@@ -81,7 +81,9 @@ Public Class frmReciboPagamentoComissao
 
         Dim dr2 As DataRow
         ' Only tipo 1 uses this row, for the receipt number.
-        dr2 = frmPagamentosProdutores.dsExtrato.Tables("com_pagprodutor").Rows(wn_linhadev(frmPagamentosProdutores.GridView1))
+        If stVar.tipo = 1 Then
+            dr2 = frmPagamentosProdutores.dsExtrato.Tables("com_pagprodutor").Rows(wn_linhadev(frmPagamentosProdutores.GridView1))
+        End If
 
         rpt.lblRazaoCorretora.Text = frmInicial.dsInicial.Tables("parametros_corretora").Rows(0)("razao")
         rpt.lblData.Text = format_data(Today) & " - " & strzeron(Hour(Now), 2) & ":" & strzeron(Minute(Now), 2)

@@ -5,6 +5,8 @@ Partial Public Class ComissoesTests
         AtrasDaLicenca()
         Dim nome As String = "PRODUTOR DO PAGAMENTO " & Guid.NewGuid().ToString("N").Substring(0, 8).ToUpper()
         Dim codprod As Integer = Consultar("insert into produtores (nome,nomecompleto,docrecibo,cod_status,cod_pessoa,comissao,corretora,rateiopl,obs) values (@pnome,@pnome,'',1,1,10,0,0,''); select scope_identity()", "pnome", nome)
+        ' An earlier payment of 1,234,567.64, so that the receipt sums 1,234,817.64 to the cent.
+        Consultar("insert into com_pagprodutor (ativo,cod_produtor,cod_usuario,data,descricao,hora,valor) values (1,@pcodprod,1,@pdata,'PAGAMENTO ANTERIOR','10:00',1234567.64)", "pcodprod", codprod, "pdata", Today)
         Dim falhas As New List(Of String)
         Dim mensagens As New List(Of String)
         Dim previas As List(Of KeyValuePair(Of String, String))
@@ -43,7 +45,7 @@ Partial Public Class ComissoesTests
         Assert.True(falhas.Count = 0, String.Join(vbLf, falhas))
         Assert.Equal({"frmMensagem: Apenas pagamentos CANCELADOS podem ser excluidos."}, mensagens)
         Dim recibo = previas.Single(Function(p) p.Value.Contains("RECIBO GERAL")).Value.Split(CChar(vbLf))
-        Assert.Contains("R$ 250,00", recibo)
+        Assert.Contains("R$ 1.234.817,64", recibo)
     End Sub
 
 End Class
