@@ -251,6 +251,8 @@ Public Class frmImprimeRecibo
 
         ' Rows are picked by ItemIndex, so the lookup list must keep the same row order as the
         ' recibos table it is bound to in carrega_dataset.
+        If LookUpEdit1.ItemIndex < 0 Then Exit Sub
+
         txtTitulo.Text = dsRecibo.Tables("recibos").Rows(LookUpEdit1.ItemIndex)("titulorecibo")
         txtObs.Text = dsRecibo.Tables("recibos").Rows(LookUpEdit1.ItemIndex)("obsrecibo")
 

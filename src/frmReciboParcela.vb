@@ -20,14 +20,16 @@ Public Class frmReciboParcela
 
             carrega_grid()
 
-            ' Rows(0) is read from recibos, a_banco and cp_formapagto with no count check, so an
-            ' empty table throws here.
-            LookUpEdit1.EditValue = dsRecibo.Tables("recibos").Rows(0)("chaverecibo")
-            txtTitulo.Text = dsRecibo.Tables("recibos").Rows(0)("titulorecibo")
-            txtObs.Text = dsRecibo.Tables("recibos").Rows(0)("obsrecibo")
+            ' Rows(0) is read from recibos, a_banco and cp_formapagto only when that table has
+            ' rows, so an empty table leaves its fields unset.
+            If dsRecibo.Tables("recibos").Rows.Count > 0 Then
+                LookUpEdit1.EditValue = dsRecibo.Tables("recibos").Rows(0)("chaverecibo")
+                txtTitulo.Text = dsRecibo.Tables("recibos").Rows(0)("titulorecibo")
+                txtObs.Text = dsRecibo.Tables("recibos").Rows(0)("obsrecibo")
+            End If
 
-            cmbBanco.EditValue = dsRecibo.Tables("a_banco").Rows(0)("codigo")
-            cmbForma.EditValue = dsRecibo.Tables("cp_formapagto").Rows(0)("codigo")
+            If dsRecibo.Tables("a_banco").Rows.Count > 0 Then cmbBanco.EditValue = dsRecibo.Tables("a_banco").Rows(0)("codigo")
+            If dsRecibo.Tables("cp_formapagto").Rows.Count > 0 Then cmbForma.EditValue = dsRecibo.Tables("cp_formapagto").Rows(0)("codigo")
 
             fraCheque.Visible = False
 
@@ -258,6 +260,8 @@ Public Class frmReciboParcela
 
         ' ItemIndex is used as a row index into the recibos table, so the lookup list must keep
         ' the table's row order (no sorting on the lookup).
+        If LookUpEdit1.ItemIndex < 0 Then Exit Sub
+
         txtTitulo.Text = dsRecibo.Tables("recibos").Rows(LookUpEdit1.ItemIndex)("titulorecibo")
         txtObs.Text = dsRecibo.Tables("recibos").Rows(LookUpEdit1.ItemIndex)("obsrecibo")
 
