@@ -22,6 +22,7 @@ Public Class frmResumoAluguel
 
         Try
             exibir_aguardando()
+            Try
 
 
             If wc_tipoacesso = "D" Then
@@ -32,7 +33,9 @@ Public Class frmResumoAluguel
                 tbItens = objWsSegFlex.dsResumoAluguel(wc_wregcliente, stProposta.chave)
             End If
 
-            fechar_aguardando()
+            Finally
+                fechar_aguardando()
+            End Try
 
             ' An empty result counts as a failure, so Load disposes the form instead of showing an
             ' empty grid.
