@@ -35,6 +35,7 @@ Public Class frmResumoAuto
             ResumoautoBindingSource.DataSource = tbItens
             Return True
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
