@@ -49,6 +49,7 @@ Public Class frmResumoLocal
             Return True
 
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
