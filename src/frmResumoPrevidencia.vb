@@ -50,6 +50,7 @@ Public Class frmResumoPrevidencia
             Return True
 
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
