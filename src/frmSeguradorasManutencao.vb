@@ -95,6 +95,7 @@ Public Class frmSeguradorasManutencao
 
             carrega_dataset = True
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             carrega_dataset = False
         End Try
