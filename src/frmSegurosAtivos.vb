@@ -105,6 +105,7 @@ Public Class frmSegurosAtivos
 
             Return True
         Catch ex As Exception
+            Call fechar_aguardando()
             Call erro_comum(ex.Message)
             Return False
         End Try
@@ -171,6 +172,7 @@ Public Class frmSegurosAtivos
 
             Return True
         Catch ex As Exception
+            Call fechar_aguardando()
             Call erro_comum(ex.Message)
             Return False
         End Try
