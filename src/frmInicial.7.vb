@@ -166,7 +166,7 @@ Partial Public Class frmInicial
                 ' envelope screen opens.
                 If stEndereco.confirma Then 'foi selecionado um endereco do cliente
                     stEnvelope.t1 = dsInicial.Tables("clientes").Rows(wn_linhadev(Me.GridView1))("nome")
-                    stEnvelope.t2 = monta_linha_endereco(stEnderecoLinha("tipologradouro"), stEnderecoLinha("logradouro"), stEnderecoLinha("numero"), stEnderecoLinha("complemento"))
+                    stEnvelope.t2 = monta_linha_endereco(stEnderecoLinha("tipologradouro").ToString, stEnderecoLinha("logradouro").ToString, stEnderecoLinha("numero").ToString, stEnderecoLinha("complemento").ToString)
                     stEnvelope.t3 = stEnderecoLinha("bairro")
                     ' Both parts are trimmed before joining, e.g. cidade "Campinas   " and estado
                     ' "SP" give "Campinas - SP".

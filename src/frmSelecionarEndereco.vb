@@ -104,7 +104,7 @@ Public Class frmSelecionarEndereco
             stEnderecoLinha("cidade") = .Item("cidade")
             ' Parts are trimmed and joined by single spaces, and the outer Trim drops a trailing
             ' gap. For example, "R", "Brasil", "10" and "" give "R Brasil 10".
-            stEnderecoLinha("endereco") = Trim(Trim(.Item("tipologradouro")) & " " & Trim(.Item("logradouro")) & " " & Trim(.Item("numero")) & " " & Trim(.Item("complemento")))
+            stEnderecoLinha("endereco") = Trim(Trim(.Item("tipologradouro").ToString()) & " " & Trim(.Item("logradouro").ToString()) & " " & Trim(.Item("numero").ToString()) & " " & Trim(.Item("complemento").ToString()))
             stEnderecoLinha("padrao") = .Item("padrao")
         End With
 
@@ -144,7 +144,7 @@ Public Class frmSelecionarEndereco
 
                     wreg_tb.Rows.Add()
                     wreg_tb.Rows(0).Item("nome") = LabelControl1.Text
-                    wreg_tb.Rows(0).Item("endereco") = Trim(Trim(.Item("tipologradouro")) & " " & Trim(.Item("logradouro")) & " " & Trim(.Item("numero")) & " " & Trim(.Item("complemento")))
+                    wreg_tb.Rows(0).Item("endereco") = Trim(Trim(.Item("tipologradouro").ToString()) & " " & Trim(.Item("logradouro").ToString()) & " " & Trim(.Item("numero").ToString()) & " " & Trim(.Item("complemento").ToString()))
                     wreg_tb.Rows(0).Item("bairro") = .Item("bairro")
                     wreg_tb.Rows(0).Item("cidade") = .Item("cidade")
                     wreg_tb.Rows(0).Item("estado") = .Item("estado")

@@ -191,6 +191,43 @@ Public Class ClientesTests
                       "frmCamposClienteManutencao", "frmStatusClienteManutencao"}, vistos)
     End Sub
 
+    <Fact>
+    Public Sub Envelope_of_a_client_address_saved_without_complement_takes_its_street_line()
+        AtrasDaLicenca()
+        Dim codcli = ClienteCompleto()
+        ' The address as saved with its complement left empty (NULL).
+        Using c As New SqlConnection(wc_cnDireta)
+            c.Open()
+            Dim cmd As New SqlCommand("update clientes_enderecos set complemento=null where codcli=@pcodcli", c)
+            cmd.Parameters.AddWithValue("pcodcli", codcli)
+            cmd.ExecuteNonQuery()
+        End Using
+        SelecionarCliente(codcli)
+        stFormulario.janelassimultaneas = False
+        stEnvelope.t2 = ""
+        ' An envelope layout, as the layouts screen saves one, for the envelope screen to offer.
+        Dim codigo = webservicelocal.frmEnvelopes_IncluirAlterar(wc_wregcliente, 0, "ENVELOPE SEM COMPLEMENTO", 229, 114, "N", "S", "S", "", "", 0, 0).Rows(0)("codigo")
+        Try
+            ' Command 100180 (client envelope): the user confirms the address offered.
+            Ui.Run(Sub() Comando(Of Form)("100180", Function() Nothing),
+                   Function(f)
+                       If TypeOf f Is frmSelecionarEndereco Then
+                           Clicar(DirectCast(f, frmSelecionarEndereco).cmdConfirma)
+                           Return False
+                       End If
+                       Return True
+                   End Function)
+        Finally
+            Using c As New SqlConnection(wc_cnDireta)
+                c.Open()
+                Dim cmd As New SqlCommand("delete from envelope where codigo=@pcodigo", c)
+                cmd.Parameters.AddWithValue("pcodigo", codigo)
+                cmd.ExecuteNonQuery()
+            End Using
+        End Try
+        Assert.Equal("RUA UM, 10", stEnvelope.t2)
+    End Sub
+
     ''' <summary>The sub-records of the client (one of each) whose name is given, counted in their tables.</summary>
     Private Shared Function SubRegistros(ByVal nome As String) As String
         Using c As New SqlConnection(wc_cnDireta)
