@@ -93,6 +93,7 @@ Partial Class frmSelecionarLancamento
         Me.GridView1.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colcod_tipolanca, Me.colqtd_comissao, Me.coldtproducao, Me.colparcelacalculo, Me.colcomissaotrab})
         Me.GridView1.FormatRules.Add(GridFormatRule1)
         GridFormatRule1.ApplyToRow = True
+        GridFormatRule1.Column = Me.colcod_tipolanca
         GridFormatRule1.Name = "Format0"
         FormatConditionRuleValue1.Appearance.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
         FormatConditionRuleValue1.Appearance.Options.HighPriority = True
