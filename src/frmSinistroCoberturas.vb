@@ -29,7 +29,11 @@ Public Class frmSinistroCoberturas
             calLiquido.Value = 0
             calParticular.Value = 0
             calTerceiros.Value = 0
-            LabelControl1.Text = "R$ " & Format(row("valoris"), "n2")
+            If stRegiao.codigo = 2 Then
+                LabelControl1.Text = Format(row("valoris"), "n2") & " " & stRegiao.literal_moeda
+            Else
+                LabelControl1.Text = "R$ " & Format(row("valoris"), "n2")
+            End If
             row = Nothing
         Else
             fraCobertura.Enabled = False
@@ -42,7 +46,11 @@ Public Class frmSinistroCoberturas
             calParticular.Value = row.Item("vlparticular")
             calTerceiros.Value = row.Item("vlterceiros")
             row = Nothing
-            LabelControl1.Text = "R$ " & Format(frmSinistroProcesso.dsTabelasSinistro.Tables("coberturas").Rows(cmbCobertura.ItemIndex).Item("valoris"), "n2")
+            If stRegiao.codigo = 2 Then
+                LabelControl1.Text = Format(frmSinistroProcesso.dsTabelasSinistro.Tables("coberturas").Rows(cmbCobertura.ItemIndex).Item("valoris"), "n2") & " " & stRegiao.literal_moeda
+            Else
+                LabelControl1.Text = "R$ " & Format(frmSinistroProcesso.dsTabelasSinistro.Tables("coberturas").Rows(cmbCobertura.ItemIndex).Item("valoris"), "n2")
+            End If
         End If
         wl_primeira = False
     End Sub
