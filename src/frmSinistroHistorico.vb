@@ -75,6 +75,7 @@ Public Class frmSinistroHistorico
             Return True
 
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
@@ -90,7 +91,7 @@ Public Class frmSinistroHistorico
         If Not linha_valida(GridView1) Then Exit Sub
         wc_operacao = "A"
         frmSinistroHistoricoManutencao.ShowDialog()
-        GridView1.SetRowExpanded(linha_valida(GridView1), True)
+        GridView1.SetRowExpanded(GridView1.FocusedRowHandle, True)
     End Sub
 
     Private Sub navExcluir_LinkClicked(sender As Object, e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles navExcluir.LinkClicked
