@@ -61,6 +61,7 @@ Public Class frmSinistroHistoricoTerceiro
             Return True
 
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
 
@@ -80,9 +81,8 @@ Public Class frmSinistroHistoricoTerceiro
         End If
         wc_operacao = "A"
         frmSinistroHistoricoTerceiroManutencao.ShowDialog()
-        ' linha_valida has just returned True here, and CInt(True) is -1 in VB, so this expands
-        ' the row with handle -1, which in a grouped grid is the first group row.
-        GridView1.SetRowExpanded(CInt(linha_valida(GridView1)), True)
+        ' Expands the focused row, which is the row that was just edited.
+        GridView1.SetRowExpanded(GridView1.FocusedRowHandle, True)
 
     End Sub
 
