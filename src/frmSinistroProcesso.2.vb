@@ -114,6 +114,7 @@ Partial Public Class frmSinistroProcesso
             End If
             Return True
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
