@@ -40,6 +40,7 @@ Public Class frmSinistrosCliente
             SinistrosBindingSource.DataSource = tbSinistros
             Return True
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
@@ -65,6 +66,7 @@ Public Class frmSinistrosCliente
             End If
             Return True
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
