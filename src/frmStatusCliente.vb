@@ -42,6 +42,7 @@ Public Class frmStatusCliente
 
             Return True
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
