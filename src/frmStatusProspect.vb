@@ -41,6 +41,7 @@ Public Class frmStatusProspect
 
 
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
 
