@@ -67,6 +67,11 @@ Public Class frmTestarSMTP
         Me.Dispose()
     End Sub
 
+    Private Sub frmTestarSMTP_Disposed(sender As Object, e As System.EventArgs) Handles MyBase.Disposed
+        mail.Dispose()
+        smtp.Dispose()
+    End Sub
+
     Function envia_email() As Boolean
 
         exibir_aguardando()
