@@ -46,6 +46,7 @@ Public Class frmTipoEndosso
             End If
 
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             carrega_dataset = False
         End Try
