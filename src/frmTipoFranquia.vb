@@ -31,6 +31,7 @@ Public Class frmTipoFranquia
             AfranquiaBindingSource.DataSource = tbPadrao
             carrega_dataset = True
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             carrega_dataset = False
         End Try
