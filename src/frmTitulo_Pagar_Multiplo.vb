@@ -52,7 +52,7 @@ Public Class frmTitulo_Pagar_Multiplo
     Public Function valores_cabecalho() As Boolean
         ' For example, bills of 100.00 and 50.00 with discounts of 5.00 and 0 show 150.00, 5.00
         ' and 145.00.
-        Dim I As Integer, vloriginal As Single = 0, vldesconto As Single = 0
+        Dim I As Integer, vloriginal As Decimal = 0, vldesconto As Decimal = 0
         For I = 0 To frmTitulo_Pagar.GridView1.RowCount - 1
             If frmTitulo_Pagar.GridView1.IsRowSelected(I) = True Then
                 ' GetDataSourceRowIndex maps the grid's visible row to its tbTitulo row, so
@@ -93,10 +93,10 @@ Public Class frmTitulo_Pagar_Multiplo
         tbBaixa.Columns.Add("cod_local", GetType(Integer))
         tbBaixa.Columns.Add("dtvencimento", GetType(Date))
         tbBaixa.Columns.Add("dtpagamento", GetType(Date))
-        tbBaixa.Columns.Add("vloriginal", GetType(Single))
-        tbBaixa.Columns.Add("vldesconto", GetType(Single))
-        tbBaixa.Columns.Add("vljuros", GetType(Single))
-        tbBaixa.Columns.Add("vlpago", GetType(Single))
+        tbBaixa.Columns.Add("vloriginal", GetType(Decimal))
+        tbBaixa.Columns.Add("vldesconto", GetType(Decimal))
+        tbBaixa.Columns.Add("vljuros", GetType(Decimal))
+        tbBaixa.Columns.Add("vlpago", GetType(Decimal))
         tbBaixa.Columns.Add("titulo", GetType(String))
         tbBaixa.Columns.Add("documento", GetType(String))
         tbBaixa.Columns.Add("automatico", GetType(String))

@@ -74,7 +74,7 @@ Partial Module webservicelocal
         cm_retorna_cod.CommandText = "select top 1 codigo from cp_nota where cod_fornecedor=@pcod_fornecedor order by codigo desc"
         cm_retorna_cod.Parameters.Add("pcod_fornecedor", SqlDbType.Int)
         '
-        Dim vfloatsaldo As Single = 0
+        Dim vfloatsaldo As Decimal = 0
         Dim dr As SqlDataReader
         Dim cm_retorna_saldo As New SqlCommand
         cm_retorna_saldo.Connection = cn
