@@ -1,6 +1,6 @@
 Public Class frmTitulo_Pagar_Unico
     Dim tbContaCorrente As New DataTable, tbFormaPagto As New DataTable
-    Dim wl_vloriginal As Single = 0
+    Dim wl_vloriginal As Decimal = 0
 
     '############################################################################################
     Private Sub frmTitulo_Pagar_Unico_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
@@ -123,10 +123,10 @@ Public Class frmTitulo_Pagar_Unico
         tbgrava.Columns.Add("cod_local", GetType(Integer))
         tbgrava.Columns.Add("dtvencimento", GetType(Date))
         tbgrava.Columns.Add("dtpagamento", GetType(Date))
-        tbgrava.Columns.Add("vloriginal", GetType(Single))
-        tbgrava.Columns.Add("vldesconto", GetType(Single))
-        tbgrava.Columns.Add("vljuros", GetType(Single))
-        tbgrava.Columns.Add("vlpago", GetType(Single))
+        tbgrava.Columns.Add("vloriginal", GetType(Decimal))
+        tbgrava.Columns.Add("vldesconto", GetType(Decimal))
+        tbgrava.Columns.Add("vljuros", GetType(Decimal))
+        tbgrava.Columns.Add("vlpago", GetType(Decimal))
         tbgrava.Columns.Add("titulo", GetType(String))
         tbgrava.Columns.Add("documento", GetType(String))
         tbgrava.Columns.Add("automatico", GetType(String))
