@@ -40,7 +40,7 @@ Partial Public Class frmTitulo_Pagos
         End With
 
         Dim wst_historico As String = ""
-        Dim wst_valor As Single = 0
+        Dim wst_valor As Decimal = 0
         Dim wst_cc As Integer = 0
         With tbTitulo.Rows(wn_linhadev(GridView1))
             wst_historico = "ESTORNO: " & Trim(.Item("grupo_descricao")) & "/" & Trim(.Item("subgrupo_descricao"))

@@ -250,7 +250,7 @@ Partial Module webservicelocal
     ''' Reopens a paid installment. When a current account is given, it also writes a credit entry
     ''' to that account's statement. Both happen in one transaction.
     ''' </summary>
-    Function frmTitulo_Pagos_Estorno(ByVal wc_registro As String, ByVal wn_codigo As Integer, ByVal wn_codcc As Integer, ByVal wc_descricao As String, ByVal wn_valor As Single, ByVal wn_codusuario As Integer) As DataTable
+    Function frmTitulo_Pagos_Estorno(ByVal wc_registro As String, ByVal wn_codigo As Integer, ByVal wn_codcc As Integer, ByVal wc_descricao As String, ByVal wn_valor As Decimal, ByVal wn_codusuario As Integer) As DataTable
 
         Dim cn As New SqlClient.SqlConnection
         cn.ConnectionString = string_conexao(wc_registro)
@@ -272,7 +272,7 @@ Partial Module webservicelocal
         Cm.Parameters("pdtbaixa").Value = data12(Today)
         Cm.Parameters("pcodigo").Value = wn_codigo
 
-        Dim wn_saldo_insert As Single = 0
+        Dim wn_saldo_insert As Decimal = 0
 
         'validação saldo da conta on saldo do cc genérico
 

@@ -130,6 +130,68 @@ Partial Public Class PagarTests
     End Sub
 
     <Fact>
+    Public Sub A_title_paid_alone_and_its_reversal_keep_their_cents()
+        AtrasDaLicenca()
+        CriarCadastros()
+        ' These screens need no branch: it goes again.
+        ExcluirRamo()
+        ' An account and a title location of its own, and a bill with one open title of 123456.78 on a day of a month no other test uses.
+        Dim conta As Integer = Consultar("insert into cp_contacorrente (descricao) values ('CONTA DOS CENTAVOS'); select max(codigo) from cp_contacorrente")
+        Dim local As Integer = Consultar("insert into cp_localtitulo (descricao,padrao) values ('LOCAL DOS CENTAVOS',0); select max(codigo) from cp_localtitulo")
+        Dim nota As Integer = Consultar("insert into cp_nota (automatico,cod_ccusto,cod_fornecedor,cod_grupo,cod_subgrupo,cod_usuario,dtemissao,dtlanca,nota,obs,vlbruto,vldesconto,vlliquido) " &
+                                        "select 'N',(select codigo from cp_ccusto where descricao='CENTRO DA FAIXA'),(select codigo from fornecedor where razao='FORNECEDOR DA FAIXA'),(select codigo from cp_grupo where descricao='DESPESAS DA FAIXA'),(select codigo from cp_subgrupo where descricao='SUBGRUPO DA FAIXA'),1,@pdia,@pdia,'NOTA DOS CENTAVOS','',123456.78,0,123456.78; " &
+                                        "select max(codigo) from cp_nota", "pdia", #4/1/2061#)
+        Dim falhas As New List(Of String)
+        Dim pago, debito, estorno As Object
+        Try
+            Consultar("insert into cp_titulo (cod_cc,cod_formapagto,cod_local,cod_nota,cod_status,documento,dtvencimento,nparcela,titulo,vldesconto,vljuros,vloriginal,vlpago) " &
+                      "values (0,0,@plocal,@pnota,1,'',@pvence,1,'1/1',0,0,123456.78,0)", "plocal", local, "pnota", nota, "pvence", #4/1/2061#)
+            ' The title is paid from the open titles screen, alone, from the account with cash.
+            Dentro("frmTitulo_Pagar_Unico") = {Sub(x)
+                                                   Dim baixa = DirectCast(x, frmTitulo_Pagar_Unico)
+                                                   baixa.lookConta.EditValue = conta
+                                                   baixa.lookForma.EditValue = 1
+                                                   baixa.cmdConfirma.PerformClick()
+                                               End Sub}
+            Passos(falhas, Function() Comando(Of frmTitulo_Pagar)("200160", Function() Formularios.frmTitulo_Pagar),
+                   Sub(f)
+                       f.radioFornecedor.EditValue = 2
+                       f.radioVence.EditValue = 1
+                       f.dtVence1.DateTime = #4/1/2061#
+                       f.dtVence2.DateTime = #4/30/2061#
+                       f.SimpleButton5.PerformClick()
+                       f.GridView1.FocusedRowHandle = 0
+                       f.GridView1.SelectRow(0)
+                       f.cmdBaixar.PerformClick()
+                   End Sub)
+            pago = Consultar("select vlpago from cp_titulo where cod_nota=@pnota", "pnota", nota)
+            debito = Consultar("select valord from cp_extrato where cod_cc=@pconta and tipodc='D'", "pconta", conta)
+            ' Then the payment is reversed from the paid titles screen, on the title's due day.
+            Dentro("frmConfirma") = Sim
+            Passos(falhas, Function() Comando(Of frmTitulo_Pagos)("200170", Function() Formularios.frmTitulo_Pagos),
+                   Sub(f)
+                       f.radioData.EditValue = 2
+                       f.radioFornecedor.EditValue = 2
+                       f.radioVence.EditValue = 1
+                       f.dtVence1.DateTime = #4/1/2061#
+                       f.dtVence2.DateTime = #4/30/2061#
+                       f.SimpleButton5.PerformClick()
+                       f.GridView1.FocusedRowHandle = 0
+                       f.GridView1.SelectRow(0)
+                       f.cmdBaixar.PerformClick()
+                   End Sub)
+            estorno = Consultar("select valorc from cp_extrato where cod_cc=@pconta and tipodc='C'", "pconta", conta)
+        Finally
+            Consultar("delete from cp_extrato where cod_cc=@pconta; delete from cp_titulo where cod_nota=@pnota; delete from cp_nota where codigo=@pnota; " &
+                      "delete from cp_localtitulo where codigo=@plocal; delete from cp_contacorrente where codigo=@pconta", "pconta", conta, "pnota", nota, "plocal", local)
+        End Try
+        Assert.True(falhas.Count = 0, String.Join(vbLf, falhas) & vbLf & String.Join(vbLf, Mensagens))
+        Assert.Equal(123456.78D, CDec(pago))
+        Assert.Equal(123456.78D, CDec(debito))
+        Assert.Equal(123456.78D, CDec(estorno))
+    End Sub
+
+    <Fact>
     Public Sub A_new_bill_split_in_three_instalments_adds_up_to_its_total()
         AtrasDaLicenca()
         ' A new bill of 100.00 split in three from the bills screen's instalment dialog; nothing is saved.
