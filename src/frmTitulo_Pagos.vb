@@ -33,8 +33,9 @@ Partial Public Class frmTitulo_Pagos
     End Sub
 
     Private Sub GroupControl4_CustomButtonClick(sender As Object, e As DevExpress.XtraBars.Docking2010.BaseButtonEventArgs) Handles GroupControl4.CustomButtonClick
-        ' codigo and confirma are reset before the dialog so that cancelling leaves confirma False
-        ' and codigo 0. The label only changes on confirm, but the search reads codigo regardless.
+        ' codigo and confirma are reset before the dialog; cancelling leaves confirma False and
+        ' restores the previous codigo, so the search matches the supplier the label shows.
+        Dim iCodigo_anterior As Integer = stFornecedor.codigo
         stFornecedor.codigo = 0
         stFornecedor.confirma = False
         stFornecedor.mostrarelecionar = True
@@ -44,6 +45,8 @@ Partial Public Class frmTitulo_Pagos
         frmFornecedor.ShowDialog()
         If stFornecedor.confirma = True Then
             lblFornecedor.Text = stFornecedor.fantasia
+        Else
+            stFornecedor.codigo = iCodigo_anterior
         End If
     End Sub
 
