@@ -6,6 +6,7 @@ Public Class frmTodosItens
     Private Sub frmTodosItens_Load(sender As Object, e As EventArgs) Handles Me.Load
         If carrega_dataset() = False Then
             Me.Dispose()
+            Exit Sub
         End If
         GridView1.ShowFindPanel()
     End Sub
@@ -41,6 +42,7 @@ Public Class frmTodosItens
             Return True
 
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
