@@ -12,6 +12,7 @@ Public Class frmUsuarios
         carregar_layout_grid(GridView1, Me.Name)
         If Not carrega_datasets() Then
             Me.Dispose()
+            Exit Sub
         Else
             GridView1.ActiveFilterString = "[ativo] = true"
         End If
