@@ -143,6 +143,7 @@ Public Class frmUsuariosSenha
            Mid(wc_senhainformada, 1, 4) = "5555" Or Mid(wc_senhainformada, 1, 4) = "6666" Or Mid(wc_senhainformada, 1, 4) = "7777" Or Mid(wc_senhainformada, 1, 4) = "8888" Or
            Mid(wc_senhainformada, 1, 4) = "9999" Or Mid(wc_senhainformada, 1, 4) = "0000" Or
            Mid(wc_senhainformada, 1, 6) = "111222" Or Mid(wc_senhainformada, 1, 6) = "222333" Or Mid(wc_senhainformada, 1, 6) = "444555" Or Mid(wc_senhainformada, 1, 6) = "666777" Or
+           Mid(wc_senhainformada, 1, 6) = "333444" Or Mid(wc_senhainformada, 1, 6) = "555666" Or Mid(wc_senhainformada, 1, 6) = "556677" Or Mid(wc_senhainformada, 1, 6) = "889900" Or
            Mid(wc_senhainformada, 1, 6) = "777888" Or Mid(wc_senhainformada, 1, 6) = "888999" Or Mid(wc_senhainformada, 1, 6) = "999000" Or Mid(wc_senhainformada, 1, 6) = "000111" Or
            Mid(wc_senhainformada, 1, 6) = "112233" Or Mid(wc_senhainformada, 1, 6) = "223344" Or Mid(wc_senhainformada, 1, 6) = "334455" Or Mid(wc_senhainformada, 1, 6) = "445566" Or
            Mid(wc_senhainformada, 1, 6) = "667788" Or Mid(wc_senhainformada, 1, 6) = "778899" Or Mid(wc_senhainformada, 1, 6) = "990011" Or Mid(wc_senhainformada, 1, 6) = "001122" Or
