@@ -122,7 +122,7 @@ Public Class frmUsuarioSenha1
                 wc_horai = retorna_hora_timespam(.Item("horaincial"))
                 wc_horaf = retorna_hora_timespam(.Item("horafinal"))
 
-                If wc_hora <= wc_horai Or wc_hora > wc_horaf Then
+                If wc_hora < wc_horai Or wc_hora > wc_horaf Then
                     mensagem("Atenção", "Horário de utilização inválido para o Usuário.")
                     Return False
                 End If
@@ -309,6 +309,11 @@ Public Class frmUsuarioSenha1
         btPadrao.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
 
         wn_linha = retornar_indice_botao(wc_tag)
+
+        If frmInicial.ribGeral.Items(wn_linha).Tag <> wc_tag Then
+            btPadrao.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
+            Return False
+        End If
 
         With frmInicial.ribGeral.Items(wn_linha)
             btPadrao.Tag = wc_tag
