@@ -54,6 +54,7 @@ Module impressao_sinistro
                 Return False
             End If
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
@@ -340,6 +341,7 @@ Module impressao_sinistro
                 Return False
             End If
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
