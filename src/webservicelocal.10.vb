@@ -23,7 +23,7 @@ Partial Module webservicelocal
         dt.Rows(0).Item("codigo") = 0
         Dim cmdINCLUIR As New SqlCommand
         cmdINCLUIR.Connection = cn
-        cmdINCLUIR.CommandText = "insert into recibos (nomerecibo,titulorecibo,obsrecibo) values (@pnomerecibo,@ptitulorecibo,@pobsrecibo)"
+        cmdINCLUIR.CommandText = "insert into recibos (nomerecibo,titulorecibo,obsrecibo) values (@pnomerecibo,@ptitulorecibo,@pobsrecibo); select cast(scope_identity() as int)"
         ' SqlClient matches a parameter named without "@", such as pnomerecibo, to @pnomerecibo in
         ' the SQL text.
         cmdINCLUIR.Parameters.Add("pnomerecibo", SqlDbType.VarChar)
@@ -68,11 +68,9 @@ Partial Module webservicelocal
         End Try
         Try
             If wn_codigo = 0 Then
-                cmdINCLUIR.ExecuteNonQuery()
-                ' This runs after the insert inside the same transaction, so the new row is
-                ' visible to it. The highest chaverecibo is taken as the new receipt's code and
-                ' returned to the caller.
-                wn_codigo = COD.ExecuteScalar
+                ' The insert returns the key generated in its own scope, and that key is taken
+                ' as the new receipt's code and returned to the caller.
+                wn_codigo = cmdINCLUIR.ExecuteScalar
             Else
                 ' The affected row count is not checked. A wn_codigo that matches no receipt still
                 ' reports success, and codigo echoes wn_codigo.
@@ -96,6 +94,7 @@ Partial Module webservicelocal
                 dt.Rows(0).Item("vf") = False
                 dt.Rows(0).Item("codigo") = 0
             Catch ex1 As Exception
+                cn.Dispose()
                 dt.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 dt.Rows(0).Item("vf") = False
                 dt.Rows(0).Item("codigo") = 0
@@ -121,7 +120,7 @@ Partial Module webservicelocal
         dt.Rows(0).Item("vf") = False
         Dim cmdINCLUIR As New SqlCommand
         cmdINCLUIR.Connection = cn
-        cmdINCLUIR.CommandText = "insert into seg_formapag (descricao,tipodado) values (@pdescricao,@ptipodado)"
+        cmdINCLUIR.CommandText = "insert into seg_formapag (descricao,tipodado) values (@pdescricao,@ptipodado); select cast(scope_identity() as int)"
         cmdINCLUIR.Parameters.Add("pdescricao", SqlDbType.VarChar)
         cmdINCLUIR.Parameters.Add("ptipodado", SqlDbType.VarChar)
         cmdINCLUIR.Parameters.Item("pdescricao").Value = wc_descricao
@@ -154,11 +153,10 @@ Partial Module webservicelocal
         End Try
         Try
             If wn_codigo = 0 Then
-                cmdINCLUIR.ExecuteNonQuery()
-                ' On insert, the new code is the highest codigo read inside the transaction. On
+                ' On insert, the new code is the key the insert generated in its own scope. On
                 ' update, vn_cod stays 0, so the caller gets codigo 0 even when the update
                 ' succeeds.
-                vn_cod = cmdCODIGO.ExecuteScalar
+                vn_cod = cmdINCLUIR.ExecuteScalar
             Else
                 cmdALTERAR.ExecuteNonQuery()
             End If
@@ -175,6 +173,7 @@ Partial Module webservicelocal
                 dt.Rows(0).Item("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 dt.Rows(0).Item("vf") = False
             Catch ex1 As Exception
+                cn.Dispose()
                 dt.Rows(0).Item("codigo") = 0
                 dt.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 dt.Rows(0).Item("vf") = False
@@ -228,6 +227,7 @@ Partial Module webservicelocal
                 dt.Rows(0).Item("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 dt.Rows(0).Item("vf") = False
             Catch ex1 As Exception
+                cn.Dispose()
                 dt.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 dt.Rows(0).Item("vf") = False
             End Try
@@ -300,6 +300,7 @@ Partial Module webservicelocal
                 dt.Rows(0).Item("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 dt.Rows(0).Item("vf") = False
             Catch ex1 As Exception
+                cn.Dispose()
                 dt.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 dt.Rows(0).Item("vf") = False
             End Try
@@ -368,6 +369,7 @@ Partial Module webservicelocal
                 dt.Rows(0).Item("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 dt.Rows(0).Item("vf") = False
             Catch ex1 As Exception
+                cn.Dispose()
                 dt.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 dt.Rows(0).Item("vf") = False
             End Try
@@ -425,6 +427,7 @@ Partial Module webservicelocal
                 dt.Rows(0).Item("vf") = False
                 dt.Rows(0).Item("codigo") = 0
             Catch ex1 As Exception
+                cn.Dispose()
                 dt.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 dt.Rows(0).Item("vf") = False
                 dt.Rows(0).Item("codigo") = 0
@@ -479,6 +482,7 @@ Partial Module webservicelocal
                 dt.Rows(0).Item("vf") = False
                 dt.Rows(0).Item("codigo") = 0
             Catch ex1 As Exception
+                cn.Dispose()
                 dt.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 dt.Rows(0).Item("vf") = False
                 dt.Rows(0).Item("codigo") = 0
@@ -547,6 +551,7 @@ Partial Module webservicelocal
                 dt.Rows(0).Item("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 dt.Rows(0).Item("vf") = False
             Catch ex1 As Exception
+                cn.Dispose()
                 dt.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 dt.Rows(0).Item("vf") = False
             End Try
