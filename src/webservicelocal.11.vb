@@ -71,13 +71,14 @@ Partial Module webservicelocal
 
         Catch ex As Exception
             ' If the rollback itself throws, the generic communication message replaces the error
-            ' text and fechar_cn is not reached on that path.
+            ' text and the connection is still closed on that path.
             Try
                 tr.Rollback()
                 fechar_cn(cn)
                 retorno(0)("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 retorno(0)("vf") = False
             Catch ex1 As Exception
+                fechar_cn(cn)
                 retorno(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 retorno(0)("vf") = False
             End Try
@@ -141,6 +142,7 @@ Partial Module webservicelocal
                 retorno(0)("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 retorno(0)("vf") = False
             Catch ex1 As Exception
+                fechar_cn(cn)
                 retorno(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 retorno(0)("vf") = False
             End Try
@@ -164,7 +166,7 @@ Partial Module webservicelocal
         retorno(0)("mensagem") = ""
         retorno(0)("vf") = False
 
-        sSQLc = "insert into ch_subtipo (descricao,cod_tipo) values (@pdescricao,@pcod_tipo)"
+        sSQLc = "insert into ch_subtipo (descricao,cod_tipo) values (@pdescricao,@pcod_tipo); select cast(scope_identity() as int)"
         cmc = New SqlCommand
         cmc.Connection = cn
         cmc.CommandText = sSQLc
@@ -173,8 +175,7 @@ Partial Module webservicelocal
         cmc.Parameters("pdescricao").Value = wc_descricao
         cmc.Parameters("pcod_tipo").Value = wn_tipo
 
-        ' Highest codigo for this type, read after the insert in the same transaction, is taken as
-        ' the new subtype's code.
+        ' Highest codigo for this type; the new subtype's code is read from the insert itself.
         SQLn = "select top 1 codigo from ch_subtipo where cod_tipo=@pcod_tipo order by codigo desc"
         cmn = New SqlCommand
         cmn.Connection = cn
@@ -212,8 +213,7 @@ Partial Module webservicelocal
             ' another type, and codigo is then returned as 0.
             If wn_codigo = 0 Then
                 'INCLUIR
-                cmc.ExecuteNonQuery()
-                mcodigo = cmn.ExecuteScalar()
+                mcodigo = cmc.ExecuteScalar()
             Else
                 'ALTERAR
                 cmu.ExecuteNonQuery()
@@ -233,6 +233,7 @@ Partial Module webservicelocal
                 retorno(0)("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 retorno(0)("vf") = False
             Catch ex1 As Exception
+                fechar_cn(cn)
                 retorno(0)("codigo") = 0
                 retorno(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 retorno(0)("vf") = False
@@ -356,6 +357,7 @@ Partial Module webservicelocal
             Case 3
                 cm.CommandText = "insert into ch_cabec (cod_usuario,cod_tipo,cod_subtipo,cod_status,cod_fecha,dtabre,dtresolve,dtoriginal,descricao,hrabre,cod_usuarioresolve,cod_usuariooriginal) values (@pcod_usuario,@pcod_tipo,@pcod_subtipo,@pcod_status,@pcod_fecha,@pdtabre,@pdtresolve,@pdtoriginal,@pdescricao,@phrabre,@pcod_usuarioresolve,@pcod_usuariooriginal)"
         End Select
+        cm.CommandText = cm.CommandText & "; select cast(scope_identity() as int)"
         cm.Parameters.Add("pcod_usuario", SqlDbType.Int)
         cm.Parameters.Add("pcod_tipo", SqlDbType.Int)
         cm.Parameters.Add("pcod_subtipo", SqlDbType.Int)
@@ -399,8 +401,8 @@ Partial Module webservicelocal
                 cm.Parameters("pcod_fornecedor").Value = wn_codcliente
         End Select
 
-        ' Reads the highest codigo for this ticket type inside the same transaction, after the
-        ' insert, and returns it as the new ticket's code.
+        ' Highest codigo for this ticket type; the new ticket's code is read from the insert
+        ' itself.
         SQLn = "select top 1 codigo from ch_cabec where cod_tipo=@pcod_tipo order by codigo desc"
         cmn = New SqlCommand
         cmn.Connection = cn
@@ -422,8 +424,7 @@ Partial Module webservicelocal
         End Try
 
         Try
-            cm.ExecuteNonQuery()
-            mcodigo = cmn.ExecuteScalar()
+            mcodigo = cm.ExecuteScalar()
             tr.Commit()
             fechar_cn(cn)
             retorno(0)("codigo") = mcodigo
@@ -438,6 +439,7 @@ Partial Module webservicelocal
                 retorno(0)("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 retorno(0)("vf") = False
             Catch ex1 As Exception
+                fechar_cn(cn)
                 retorno(0)("codigo") = 0
                 retorno(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 retorno(0)("vf") = False
@@ -496,6 +498,7 @@ Partial Module webservicelocal
                 retorno(0)("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 retorno(0)("vf") = False
             Catch ex1 As Exception
+                fechar_cn(cn)
                 retorno(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 retorno(0)("vf") = False
             End Try
@@ -560,6 +563,7 @@ Partial Module webservicelocal
                 retorno(0)("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 retorno(0)("vf") = False
             Catch ex1 As Exception
+                fechar_cn(cn)
                 retorno(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 retorno(0)("vf") = False
             End Try
