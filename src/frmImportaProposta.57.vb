@@ -90,7 +90,7 @@ Partial Public Class frmImportaProposta
                     ' would match "COOL" alone and be stored as 1. Matching "COOL" catches ALCOOL
                     ' with or without the accent. When nothing matches, combustivel is left unset,
                     ' and 7 is never assigned here.
-                    If verificar_texto_existe_string_2(auxstring, "GASO", "COOL") Then
+                    If verificar_texto_existe_string(auxstring, "GASO") And verificar_texto_existe_string(auxstring, "COOL") Then
                         .Item("combustivel") = 8 '1-ETANOL  2-GASOLINA 3-DIESEL 4-GE 5-HIBRIDO 6-ELETRICO 7-FLEX 8-GASOLINA E ALCOOL
                     Else
                         If verificar_texto_existe_string(auxstring, "COOL") Then
