@@ -185,8 +185,8 @@ Partial Public Class frmImportaProposta
             cpft = cpft + 2 '========================= garante o MESMO formato
             cdado = my_trim(conteudo_linha(TextBox1, cpft))
             ' The CEP is read as its first 9 characters, the 8 digits plus hyphen (as in
-            ' "12345-678").
-            Dim cep As String = Mid(cdado, 1, 9)
+            ' "12345-678"). Without either header (cpft is then 2) no CEP is read.
+            Dim cep As String = IIf(cpft > 2, Mid(cdado, 1, 9), "")
             Dim numero As String = ""
             Dim complemento As String = ""
             ' Address failures are swallowed here so that phones and e-mail are still imported.
