@@ -136,8 +136,11 @@ Partial Public Class frmImportaProposta
             ' The person-type word may sit on the name line (j + 2), in which case only the text
             ' before it is the name. It may instead sit on the next line (j + 3), in which case
             ' the whole j + 2 line is the name. If it is in neither place, the type defaults to
-            ' "F".
-            If verificar_texto_existe(TextBox1, "Física", j + 2) Then
+            ' "F". Without the label (j is 0) no line is taken as the name.
+            If j = 0 Then
+                stImporta.pessoa = "F"
+                stImporta.nomecliente = ""
+            ElseIf verificar_texto_existe(TextBox1, "Física", j + 2) Then
                 stImporta.pessoa = "F"
                 stImporta.nomecliente = UCase(conteudo_linha_antestexto(TextBox1.Lines(j + 2), "Física", True))
             Else
