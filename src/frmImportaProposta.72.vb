@@ -381,7 +381,7 @@ Partial Public Class frmImportaProposta
                         wt = ultimo_bloco(ws)
                         If wt <> "0,00" Then
                             If IsNumeric(wt) Then
-                                If Val(wt) > 0 Then
+                                If CSng(wt) > 0 Then
                                     .Item("adicional") = CSng(wt)
                                 End If
                             End If
@@ -397,7 +397,7 @@ Partial Public Class frmImportaProposta
                         wt = bloco_da_linha(wt, 1)
                         If wt <> "0,00" Then
                             If IsNumeric(wt) Then
-                                If Val(wt) > 0 Then
+                                If CSng(wt) > 0 Then
                                     .Item("custoapolice") = CSng(wt)
                                 End If
                             End If
@@ -411,7 +411,7 @@ Partial Public Class frmImportaProposta
                         wt = bloco_da_linha(wt, 1)
                         If wt <> "0,00" Then
                             If IsNumeric(wt) Then
-                                If Val(wt) > 0 Then
+                                If CSng(wt) > 0 Then
                                     .Item("iof") = CSng(wt)
                                 End If
                             End If
