@@ -347,7 +347,7 @@ Partial Public Class frmImportaProposta
             verificar_tokionovocomformatoendosso = False
         End Try
 
-        Return True
+        Return verificar_tokionovocomformatoendosso
 
     End Function
 
