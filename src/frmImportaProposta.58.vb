@@ -333,7 +333,7 @@ Partial Public Class frmImportaProposta
                     wl_str1 = my_trim(conteudo_linha(Me.TextBox1, wl_linha))
                     wl_str1 = ultimo_bloco(wl_str1)
                     If IsNumeric(wl_str1) Then
-                        If Val(wl_str1) > 0 Then
+                        If CSng(wl_str1) > 0 Then
                             ' With a positive interest rate, the total is read two lines below
                             ' "IOF". Whatever exceeds net plus IOF becomes "adicional", e.g.
                             ' 1100.00 - (1000.00 + 73.80) = 26.20.
