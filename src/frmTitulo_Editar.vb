@@ -53,9 +53,7 @@ Public Class frmTitulo_Editar
         If wc_tipoacesso = "D" Then
             Try
                 Rotinas.exibir_aguardando()
-                ' Amounts are sent as Single, which keeps about seven significant digits;
-                ' 1234567.89 goes out as 1234567.875.
-                dt = webservicelocal.frmCP_TituloEditar(wc_wregcliente, at, Convert.ToInt32(Me.SpinEdit2.Value), Me.TextEdit1.Text, dt1, Convert.ToSingle(Me.CalcEdit3.Value), Convert.ToSingle(Me.CalcEdit1.Value), Me.LookUpEdit1.EditValue, Me.txtDocumento.Text)
+                dt = webservicelocal.frmCP_TituloEditar(wc_wregcliente, at, Convert.ToInt32(Me.SpinEdit2.Value), Me.TextEdit1.Text, dt1, Me.CalcEdit3.Value, Me.CalcEdit1.Value, Me.LookUpEdit1.EditValue, Me.txtDocumento.Text)
             Catch ex As Exception
                 vf = False
             Finally

@@ -242,7 +242,7 @@ Partial Module webservicelocal
     ''' Updates only the editable fields of a bill; payment fields, status and cod_nota are left as
     ''' they are. A codigo that matches no row changes nothing and still returns vf True.
     ''' </summary>
-    Function frmCP_TituloEditar(ByVal wc_registro As String, ByVal wn_codigotitulo As Integer, ByVal wn_nparcela As Integer, ByVal wc_titulo As String, ByVal wd_dtvencimento As Date, ByVal wn_vloriginal As Single, ByVal wn_vldesconto As Single, ByVal wn_codlocal As Integer, ByVal wc_documento As String) As DataTable
+    Function frmCP_TituloEditar(ByVal wc_registro As String, ByVal wn_codigotitulo As Integer, ByVal wn_nparcela As Integer, ByVal wc_titulo As String, ByVal wd_dtvencimento As Date, ByVal wn_vloriginal As Decimal, ByVal wn_vldesconto As Decimal, ByVal wn_codlocal As Integer, ByVal wc_documento As String) As DataTable
         Dim cn As New SqlConnection
         cn.ConnectionString = string_conexao(wc_registro)
         Dim retorno As New dsRetornoWeb.retornoDataTable
