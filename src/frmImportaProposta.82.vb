@@ -7,8 +7,8 @@ Partial Public Class frmImportaProposta
             Dim x As Integer
             Dim zvalortxt As String
             Dim swn_iofpadrao As Single
-            Dim swn_valor As Single
-            Dim swn_valorparcela As Single
+            Dim swn_valor As Decimal
+            Dim swn_valorparcela As Decimal
             Dim swn_qtdparcela As Integer
             Dim wn_formapag As Integer
             Dim wn_formapag_origen As Integer
@@ -60,7 +60,7 @@ Partial Public Class frmImportaProposta
                     data_aux = conteudo_linha_enquanto_cadeia(data_aux, "0123456789.,")
                     ' The character filter also keeps a comma that follows the amount. For
                     ' example, "R$ 1.234,56, com" becomes "1.234,56," and then "1.234,56". The
-                    ' later String-to-Single assignment uses the current culture, so this reads as
+                    ' later String-to-Decimal assignment uses the current culture, so this reads as
                     ' 1234.56 only where the comma is the decimal separator.
                     If Len(data_aux) > 0 AndAlso Mid(data_aux, Len(data_aux), 1) = "," Then
                         data_aux = Mid(data_aux, 1, Len(data_aux) - 1)
@@ -144,7 +144,7 @@ Partial Public Class frmImportaProposta
                         If verificar_texto_existe_string_2(semana, "antecipado em boleto", "antecipado em Boleto") Then
                             vendas_antecipada = True
                         Else
-                            If verificar_texto_existe_string_2(semana, "antecipado em Débito", "antecipado em Débito") Then
+                            If verificar_texto_existe_string_2(semana, "antecipado em Débito", "antecipado em Debito") Then
                                 vendas_antecipada = True
                             Else
                                 data_aux = bloco_da_linha(semana, 1)
@@ -197,15 +197,15 @@ Partial Public Class frmImportaProposta
                             swn_valor = data_aux
                             swn_valorparcela = data_aux
                         End If
-                        If verificar_texto_existe_string(data_aux, "vencimento em") Then
-                            data_aux = conteudo_linha_apostexto(data_aux, "vencimento em")
+                        If verificar_texto_existe_string(semana, "vencimento em") Then
+                            data_aux = conteudo_linha_apostexto(semana, "vencimento em")
                             data_aux = conteudo_linha_enquanto_cadeia(data_aux, "0123456789/")
                             If IsDate(data_aux) Then
                                 wdata_vencimento = data_aux
                             End If
                         Else
-                            If verificar_texto_existe_string(data_aux, "vencendo dia") Then
-                                data_aux = conteudo_linha_apostexto(data_aux, "vencendo dia")
+                            If verificar_texto_existe_string(semana, "vencendo dia") Then
+                                data_aux = conteudo_linha_apostexto(semana, "vencendo dia")
                                 data_aux = conteudo_linha_enquanto_cadeia(data_aux, "0123456789/")
                                 If IsDate(data_aux) Then
                                     wdata_vencimento = data_aux
