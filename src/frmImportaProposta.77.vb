@@ -49,14 +49,14 @@ Partial Public Class frmImportaProposta
                                 trecho = UCase(trecho)
 
                                 ' The tests run in this order and a later match overwrites an
-                                ' earlier one. UCase keeps the accent, so both "VIUVO" and "VIÚVO"
+                                ' earlier one. UCase keeps the accent, so both "VIUV" and "VIÚV"
                                 ' are tested.
-                                If verificar_texto_existe_string(trecho, "CASADO") Then .Item("ecivil") = 2
-                                If verificar_texto_existe_string(trecho, "SOLTEIRO") Then .Item("ecivil") = 1
+                                If verificar_texto_existe_string(trecho, "CASAD") Then .Item("ecivil") = 2
+                                If verificar_texto_existe_string(trecho, "SOLTEIR") Then .Item("ecivil") = 1
                                 If verificar_texto_existe_string(trecho, "DIVORCIA") Then .Item("ecivil") = 3
                                 If verificar_texto_existe_string(trecho, "DESQUITA") Then .Item("ecivil") = 4
-                                If verificar_texto_existe_string(trecho, "VIUVO") Then .Item("ecivil") = 5
-                                If verificar_texto_existe_string(trecho, "VIÚVO") Then .Item("ecivil") = 5
+                                If verificar_texto_existe_string(trecho, "VIUV") Then .Item("ecivil") = 5
+                                If verificar_texto_existe_string(trecho, "VIÚV") Then .Item("ecivil") = 5
 
                             End If
 
@@ -167,6 +167,7 @@ Partial Public Class frmImportaProposta
                             ' The emission date is stored as the text of the line, not converted.
                             ' It is stored only when IsDate accepts it.
                             If IsDate(trecho) Then .Item("emissaodoc") = trecho
+                            trecho = my_trim(conteudo_linha(TextBox1, linha + 1))
                             dado = bloco_da_linha(trecho, 1)
                             .Item("orgaodoc") = Mid$(dado, 1, 10)
 

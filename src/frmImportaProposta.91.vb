@@ -293,7 +293,7 @@ Partial Public Class frmImportaProposta
                         'MEIO DE DEVOLUÇÃO DE CRÉDITO:
                         k = RotinasImportacao.verifica_linha_texto(TextBox1, "Meio de devolução de crédito:")
                         If k <> 0 Then
-                            p_bloco = RotinasImportacao.my_trim(RotinasImportacao.conteudo_linha(Me.TextBox1, j))
+                            p_bloco = RotinasImportacao.my_trim(RotinasImportacao.conteudo_linha(Me.TextBox1, k))
                             If RotinasImportacao.verificar_texto_existe_string(p_bloco, "Banco:") Then
                                 p_bloco = Trim(RotinasImportacao.conteudo_linha_apostexto(p_bloco, "Banco:"))
                                 p_bloco = RotinasImportacao.bloco_da_linha(p_bloco, 1)
@@ -492,12 +492,12 @@ Partial Public Class frmImportaProposta
                         p_linha = UCase(p_linha)
                         ' Later matches override earlier ones, and ecivil stays -1 when none
                         ' matches.
-                        If RotinasImportacao.verificar_texto_existe_string(p_linha, "CASADO") Then .Item("ecivil") = 2
-                        If RotinasImportacao.verificar_texto_existe_string(p_linha, "SOLTEIRO") Then .Item("ecivil") = 1
+                        If RotinasImportacao.verificar_texto_existe_string(p_linha, "CASAD") Then .Item("ecivil") = 2
+                        If RotinasImportacao.verificar_texto_existe_string(p_linha, "SOLTEIR") Then .Item("ecivil") = 1
                         If RotinasImportacao.verificar_texto_existe_string(p_linha, "DIVORCIA") Then .Item("ecivil") = 3
                         If RotinasImportacao.verificar_texto_existe_string(p_linha, "DESQUITA") Then .Item("ecivil") = 4
-                        If RotinasImportacao.verificar_texto_existe_string(p_linha, "VIUVO") Then .Item("ecivil") = 5
-                        If RotinasImportacao.verificar_texto_existe_string(p_linha, "VIÚVO") Then .Item("ecivil") = 5
+                        If RotinasImportacao.verificar_texto_existe_string(p_linha, "VIUV") Then .Item("ecivil") = 5
+                        If RotinasImportacao.verificar_texto_existe_string(p_linha, "VIÚV") Then .Item("ecivil") = 5
 
                         ' Sex is read from the line above "Estado Civil", so it is left unset when
                         ' that label is missing.

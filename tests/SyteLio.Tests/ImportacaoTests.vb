@@ -238,4 +238,99 @@ Public Class ImportacaoTests
         End Using
     End Sub
 
+    ''' <summary>A Liberty proposal's premium, its instalments with no preferred payment day, read by the import form's reader for the premium launch.</summary>
+    <Fact>
+    Public Sub Proposal_import_of_a_Liberty_premium_dates_each_instalment_on_the_start_day_and_reads_the_discount_cents()
+        AtrasDaLicenca()
+        ' A start day other than today's.
+        Dim dia = If(Today.Day = 10, 11, 10)
+        Dim parcelas As New List(Of String)
+        Dim desconto As Object = Nothing
+        Ui.Run(Sub()
+                   Dim importa As New frmImportaProposta()
+                   importa.TextBox1.Text = String.Join(vbCrLf, {"Liberty Auto Perfil", "Proposta Nº Vigência", "7771234 " & dia & "/01/2026 " & dia & "/01/2027",
+                                                                "Tipo de Cobrança", "01 + 03 CARNÊ", "250,00 Dia Preferencial", "Desconto Especial", "Desconto 12,50"})
+                   dsImportaMemoria.Clear()
+                   stImporta.ramo = "AUTOMÓVEL"
+                   stImporta.susepseguradora = "05185"
+                   stImporta.versao = "Normal"
+                   stImporta.local = "F"
+                   If importa.carregar_proposta_selecionada() Then
+                       parcelas.AddRange(dsImportaMemoria.parcelas.Rows.Cast(Of DataRow).Select(Function(r) CDate(r("vencimento")).ToString("yyyy-MM-dd")))
+                       desconto = dsImportaMemoria.premios.Rows(0)("descontocorretor")
+                   End If
+                   importa.Dispose()
+                   dsImportaMemoria.Clear()
+               End Sub)
+        Dim d = dia.ToString("00")
+        Assert.Equal({"2026-01-" & d, "2026-02-" & d, "2026-03-" & d, "2026-04-" & d}, parcelas)
+        Assert.Equal(12.5, CDbl(desconto))
+    End Sub
+
+    ''' <summary>A proposal of layout 05177 2019, read by the import form's reader for the policy cover: its third-party coverages and an alcohol-only car's fuel.</summary>
+    <Fact>
+    Public Sub Proposal_import_of_layout_05177_2019_reads_its_third_party_coverages_and_an_alcohol_fuel()
+        AtrasDaLicenca()
+        Dim coberturas As New List(Of String)
+        Dim combustivel As Object = Nothing
+        Ui.Run(Sub()
+                   Dim importa As New frmImportaProposta()
+                   importa.TextBox1.Text = String.Join(vbCrLf, {"PROPOSTA DE SEGURO AUTO", "RCFV - Danos Materiais R$ 100.000,00 1.537,96",
+                                                                "RCFV* - Danos Corporais R$ 200.000,00 1.696,81", "RCFV - Danos Morais R$ 10.000,00 169,68"})
+                   dsImportaMemoria.Clear()
+                   stImporta.ramo = "AUTOMÓVEL"
+                   stImporta.susepseguradora = "05177"
+                   stImporta.versao = "2019"
+                   stImporta.local = "P"
+                   stImporta.tipoproposta = "N"
+                   stImporta.descricaoseguro = "FIAT UNO MILLE ALCOOL"
+                   If importa.carregar_proposta_selecionada() Then
+                       coberturas.AddRange(dsImportaMemoria.coberturas.Rows.Cast(Of DataRow).Where(Function(r) CInt(r("id_importacao")) <> 1).Select(Function(r) CStr(r("id_importacao") & "|" & CDbl(r("valor")))))
+                       combustivel = dsImportaMemoria.seguro.Rows(0)("combustivel")
+                   End If
+                   importa.Dispose()
+                   dsImportaMemoria.Clear()
+               End Sub)
+        Assert.Equal({"5|100000", "6|200000", "10|10000"}, coberturas)
+        Assert.Equal(1, CInt(combustivel))
+    End Sub
+
+    ''' <summary>A proposal of Allianz's 2023 auto layout for another insured, who gave no phone.</summary>
+    Private Shared ReadOnly Allianz As String() = {
+        "Proposta de Seguro Auto Allianz", "Allianz Seguros S.A.", "Nome: JULIA DAS IMPORTACOES", "CPF/CNPJ: 123.456.789-09 Tel: E-mail: julia@importacoes.com.br",
+        "Endereço: RUA DAS PALMEIRAS, 50 - CENTRO - SAO PAULO/SP - 01234-567", "Auto em allianz.com.br"}
+
+    <Fact>
+    Public Sub Client_import_of_an_Allianz_pdf_without_a_phone_fills_the_record()
+        AtrasDaLicenca()
+        CadastrosDaImportacao()
+        Dim falhas As New List(Of String)
+        Dim pasta = Path.Combine(Path.GetTempPath(), "sytelio-importar-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(pasta)
+        EscreverPdf(Path.Combine(pasta, "proposta.pdf"), Allianz)
+        stDigital.pastapadrao = pasta
+        Dim lidos As String = ""
+        ' The insured's record open for change, the PDF imported into it and the record read back unsaved.
+        Ui.Run(Sub()
+                   stCliente.codcli = Consultar("select codcli from clientes where codigocliente='IMP001'")
+                   stCliente.operacao = "A"
+                   stCliente.botaosalvar = True
+                   stCliente.sairdireto = False
+                   Formularios.frmClientes.Dispose()
+                   abrir_form(Formularios.frmClientes, False)
+               End Sub)
+        SegurosTests.Rodar(Sub() SegurosTests.Acionar(Formularios.frmClientes, "navImportar"), New Dictionary(Of String, Action(Of Form)) From {{"frmImportaProposta", AddressOf Importar}}, falhas)
+        Ui.Run(Sub()
+                   Dim linha = Formularios.frmClientes.tbCliente.Rows(0)
+                   lidos = linha("nome") & "|" & linha("cpf")
+                   Formularios.frmClientes.Dispose()
+                   stFormulario.janelassimultaneas = False
+               End Sub)
+        stDigital.pastapadrao = ""
+        Directory.Delete(pasta, True)
+        ' No phone to read stops nothing: the name and CPF come in.
+        Assert.Empty(falhas)
+        Assert.Equal("JULIA DAS IMPORTACOES|123.456.789-09", lidos)
+    End Sub
+
 End Class
