@@ -82,7 +82,6 @@ Module RotinasDados
             incluir_nova_cobertura_item = True
 
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             incluir_nova_cobertura_item = False
         End Try
@@ -138,7 +137,6 @@ Module RotinasDados
             incluir_nova_clausula_item = True
 
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             incluir_nova_clausula_item = False
         End Try

@@ -44,7 +44,6 @@ Public Class frmAcessorios
             AcessoriostipoBindingSource.DataSource = tbTipo
             Return True
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try

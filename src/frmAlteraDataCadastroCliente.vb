@@ -49,7 +49,6 @@ Public Class frmAlteraDataCadastroCliente
             Return True
 
         Catch ex As Exception
-            Call fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try

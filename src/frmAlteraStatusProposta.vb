@@ -140,7 +140,6 @@ Public Class frmAlteraStatusProposta
 
             Return True
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
 

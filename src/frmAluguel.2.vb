@@ -161,7 +161,6 @@ Partial Public Class frmAluguel
 
         Catch ex As Exception
             ' Any exception during loading shows its message and returns False.
-            fechar_aguardando()
             erro_comum(ex.Message)
             carrega_datasets = False
             Exit Function

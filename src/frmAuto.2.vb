@@ -188,7 +188,6 @@ Partial Public Class frmAuto
 
          Return True
       Catch ex As Exception
-         fechar_aguardando()
          erro_comum(ex.Message)
          Return False
       End Try

@@ -54,7 +54,6 @@ Partial Public Class frmAuto
             SegitensperfilauxBindingSource.DataSource = dsSeguro.Tables("segitensperfilaux")
             Return True
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try

@@ -174,7 +174,6 @@ Public Class frmBuscaDetalhadaCliente
             Return True
 
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
 

@@ -45,7 +45,6 @@ Public Class frmCadastroPadrao
             GridControl1.DataSource = tbPadrao
             Return True
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try

@@ -30,7 +30,6 @@ Public Class frmCadastroRecibos
 
             Return True
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try

@@ -55,7 +55,6 @@ Public Class frmCamposCapaItem
             Return True
 
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try

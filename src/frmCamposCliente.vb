@@ -44,7 +44,6 @@ Public Class frmCamposCliente
             AcamposclienteBindingSource.DataSource = tbCamposCliente
             Return True
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try

@@ -59,7 +59,6 @@ Public Class frmCamposExtras
 
             Return True
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
 
             Return False

@@ -55,7 +55,6 @@ Partial Public Class frmCapaProposta
             SeguradoraprodutoBindingSource.DataSource = dsCapa.Tables("seguradora_produto")
             Return True
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try

@@ -42,7 +42,6 @@ Public Class frmChamadoTipo
             Return True
 
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try

@@ -42,7 +42,6 @@ Public Class frmChamadoTipoSelecionar
 
             carrega_dataset = True
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             carrega_dataset = False
         End Try

@@ -123,7 +123,6 @@ Partial Public Class frmChamados
 
             Return True
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try

@@ -34,7 +34,6 @@ Public Class frmChamadosAlterarSubtipo
 
             Return True
         Catch ex As Exception
-            fechar_aguardando()
             Call erro_comum(ex.Message)
             Return False
         End Try

@@ -109,7 +109,6 @@ Public Class frmChamadosMovimento
 
         Catch ex As Exception
 
-            fechar_aguardando()
             Call erro_comum(ex.Message)
             Return False
 

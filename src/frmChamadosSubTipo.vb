@@ -35,7 +35,6 @@ Public Class frmChamadosSubTipo
                 Return True
             End If
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try

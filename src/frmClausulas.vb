@@ -33,7 +33,6 @@ Public Class frmClausulas
             ClausulasBindingSource.DataSource = tbClausulas
             Return True
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try

@@ -262,7 +262,6 @@ Partial Public Class frmClientes
             Me.ClientesintermedioBindingSource.DataSource = dsClienteWeb.Tables("clientes_intermedio")
             Return True
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
@@ -387,7 +386,6 @@ Partial Public Class frmClientes
             ' displayed as not yet registered.
             Return wl_retorno
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
@@ -406,7 +404,6 @@ Partial Public Class frmClientes
             fechar_aguardando()
             Return wl_retorno
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
@@ -425,7 +422,6 @@ Partial Public Class frmClientes
             fechar_aguardando()
             Return wl_retorno
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try

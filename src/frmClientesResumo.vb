@@ -130,7 +130,6 @@ Public Class frmClientesResumo
 
 
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try

@@ -75,7 +75,6 @@ Public Class frmCoberturas
             Return True
 
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try

@@ -117,7 +117,6 @@ Partial Public Class frmComissoesGeral
 
             Return True
         Catch ex As Exception
-            Call fechar_aguardando()
             erro_comum(ex.Message)
             Return False
 
@@ -380,7 +379,6 @@ Partial Public Class frmComissoesGeral
             ComissoesGeralBindingSource.DataSource = tbPropostas
             Return True
         Catch ex As Exception
-            Call fechar_aguardando()
             erro_comum(ex.Message)
             Return False
 

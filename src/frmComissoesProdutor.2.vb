@@ -481,7 +481,6 @@ Partial Public Class frmComissoesProdutor
 
         Catch ex As Exception
 
-            fechar_aguardando()
 
             erro_comum(ex.Message)
 

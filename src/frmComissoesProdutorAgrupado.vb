@@ -101,7 +101,6 @@ Public Class frmComissoesProdutorAgrupado
 
             Return True
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
@@ -249,7 +248,6 @@ Public Class frmComissoesProdutorAgrupado
 
             Return True
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try

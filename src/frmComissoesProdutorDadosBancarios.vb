@@ -81,7 +81,6 @@ Public Class frmComissoesProdutorDadosBancarios
 
         Catch ex As Exception
 
-            fechar_aguardando()
             erro_comum(ex.Message)
             carrega_dataset = False
 

@@ -57,7 +57,6 @@ Public Class frmConfiguraComissao
             ComcalculocabecBindingSource.DataSource = dsComissao.Tables("com_calculocabec")
             carrega_dataset = True
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             carrega_dataset = False
 

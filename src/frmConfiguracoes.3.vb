@@ -227,7 +227,6 @@ Partial Public Class frmConfiguracoes
             End If
 
         Catch ex As Exception
-            Call fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try

@@ -102,7 +102,6 @@ Public Class frmConsorcio
             SegitenscosorciotipoBindingSource.DataSource = dsSeguro.Tables("seg_itenscosorciotipo")
             carrega_datasets = True
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             carrega_datasets = False
         End Try

@@ -103,7 +103,6 @@ Partial Public Class frmConsultaVidas
             Return True
 
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
@@ -216,7 +215,6 @@ Partial Public Class frmConsultaVidas
             ' Groups are expanded after filling so that every row is visible right away.
             GridView1.ExpandAllGroups()
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
         End Try
 

@@ -39,7 +39,6 @@ Public Class frmDigitalTipoDocumento
             Return True
 
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try

@@ -91,7 +91,6 @@ Public Class frmEndereco
 
             Return True
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try

@@ -151,7 +151,6 @@ Public Class frmEnderecoNFE
 
             Return True
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try

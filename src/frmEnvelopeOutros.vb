@@ -36,7 +36,6 @@ Public Class frmEnvelopeOutros
 
       Return True
     Catch ex As Exception
-      Call fechar_aguardando()
       erro_comum(ex.Message)
       Return False
     End Try

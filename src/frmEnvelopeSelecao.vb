@@ -53,7 +53,6 @@ Public Class frmEnvelopeSelecao
             Me.cmbEnvelope.EditValue = dsImpEnvelope.Tables("envelope").Rows(0).Item("codigo")
             Return True
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try

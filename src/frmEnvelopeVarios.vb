@@ -52,7 +52,6 @@ Public Class frmEnvelopeVarios
             Return True
 
         Catch ex As Exception
-            Call fechar_aguardando()
             Call erro_comum(ex.Message)
             Return False
 

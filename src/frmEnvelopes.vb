@@ -36,7 +36,6 @@ Public Class frmEnvelopes
             Return True
         Catch ex As Exception
             'Fecha tela de aguardando.
-            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try

@@ -61,7 +61,6 @@ Public Class frmEvolucaoParcelas
             Return True
 
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
@@ -276,7 +275,6 @@ Public Class frmEvolucaoParcelas
             End If
 
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             Return
         End Try

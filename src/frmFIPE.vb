@@ -34,7 +34,6 @@ Public Class frmFIPE
             End If
 
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try

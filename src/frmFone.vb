@@ -53,7 +53,6 @@ Public Class frmFone
 
             Return True
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try

@@ -111,7 +111,6 @@ Public Class frmFornecedorManutencao
             FornecedorcontasBindingSource.DataSource = tbConta
             Return True
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try

@@ -47,7 +47,6 @@ Public Class frmGrade
             Return True
 
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
         End Try
 

@@ -107,7 +107,6 @@ Public Class frmGradeComissao
             carrega_dataset = True
 
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             carrega_dataset = False
         End Try

@@ -106,7 +106,6 @@ Public Class frmGraficoComissao
             ComissoesGraficoBindingSource.DataSource = tbComissoes
             Return True
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try

@@ -107,7 +107,6 @@ Public Class frmGraficoExtrato
             End If
             Return True
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try

@@ -346,7 +346,6 @@ Partial Public Class frmGraficoProducao
             Return True
 
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try

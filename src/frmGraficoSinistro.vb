@@ -51,7 +51,6 @@ Public Class frmGraficoSinistro
             End If
             Return True
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
@@ -255,7 +254,6 @@ Public Class frmGraficoSinistro
             End If
             Return True
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try

@@ -53,7 +53,6 @@ Partial Public Class frmImpCapaProposta
             End If
             Return True
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try

@@ -29,7 +29,6 @@ Public Class frmImportaRCoberturas
 
             Return True
         Catch ex As Exception
-            Call fechar_aguardando()
             Call erro_comum(ex.Message)
             Return False
         End Try

@@ -41,7 +41,6 @@ Public Class frmImportaRFormas
 
         Catch ex As Exception
 
-            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
 

@@ -59,7 +59,6 @@ Public Class frmImpostos
 
             Return True
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
@@ -121,7 +120,6 @@ Public Class frmImpostos
             ' returned, not the one bound before.
             ImpostosBindingSource.DataSource = tbImpostos
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try

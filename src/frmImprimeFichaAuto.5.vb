@@ -34,7 +34,6 @@ Partial Public Class frmImprimeFichaAuto
             End If
             Return True
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try

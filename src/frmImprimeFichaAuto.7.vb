@@ -228,7 +228,6 @@ Partial Public Class frmImprimeFichaAuto
 
         Catch ex As Exception
 
-            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
 

@@ -232,7 +232,6 @@ Partial Public Class frmImprimeFichaAuto
             Return True
 
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
@@ -404,7 +403,6 @@ Partial Public Class frmImprimeFichaAuto
             Return True
 
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try

@@ -109,7 +109,6 @@ Partial Public Class frmImprimeFichaAuto
             Return True
 
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try

@@ -37,7 +37,6 @@ Public Class frmInternet
             AinternetBindingSource.DataSource = tbAInternet
             Return True
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try

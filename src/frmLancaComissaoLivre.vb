@@ -55,7 +55,6 @@ Public Class frmLancaComissaoLivre
 
             carrega_dataset = True
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             carrega_dataset = False
         End Try

@@ -102,7 +102,6 @@ Partial Public Class frmMailCapaProposta
             Return True
 
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try

@@ -99,7 +99,6 @@ Partial Public Class frmMailCliente
             AdiasBindingSource.DataSource = tbDias
             carrega_dataset = True
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             carrega_dataset = False
         End Try

@@ -177,7 +177,6 @@ Public Class frmMailDigital
             End If
             Return True
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try

@@ -40,7 +40,6 @@ Public Class frmNFE_Preferencias
             End If
             Return True
         Catch ex As Exception
-            Call fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try

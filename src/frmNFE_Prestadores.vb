@@ -32,7 +32,6 @@ Public Class frmNFE_Prestadores
             NfeprestadoresBindingSource.DataSource = tbPrestadores
             Return True
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try

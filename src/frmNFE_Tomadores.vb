@@ -35,7 +35,6 @@ Public Class frmNFE_Tomadores
             Return True
 
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try

@@ -73,7 +73,6 @@ Public Class frmOpcoesImpressaoSinistro
             Return True
 
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
@@ -130,7 +129,6 @@ Public Class frmOpcoesImpressaoSinistro
             Return True
 
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try

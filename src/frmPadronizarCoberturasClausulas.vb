@@ -62,7 +62,6 @@ Public Class frmPadronizarCoberturasClausulas
 
             Return True
         Catch ex As Exception
-            Call fechar_aguardando()
             Call erro_comum(ex.Message)
             Return False
         End Try

@@ -163,7 +163,6 @@ Partial Public Class frmParcelasCliente
             Return True
 
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try

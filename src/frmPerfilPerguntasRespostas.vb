@@ -72,7 +72,6 @@ Public Class frmPerfilPerguntasRespostas
             End If
 
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
 
@@ -137,7 +136,6 @@ Public Class frmPerfilPerguntasRespostas
             fechar_aguardando()
 
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             wl_emuso = False
 
@@ -394,7 +392,6 @@ Public Class frmPerfilPerguntasRespostas
             fechar_aguardando()
 
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             wl_emuso = False
 

@@ -372,7 +372,6 @@ Partial Public Class frmProducaoDetalhada
             Return True
 
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try

@@ -73,7 +73,6 @@ Public Class frmProdutores
                 Return True
             End If
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try

@@ -59,7 +59,6 @@ Public Class frmProdutosItem
             '
             carrega_dataset = True
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             carrega_dataset = False
         End Try

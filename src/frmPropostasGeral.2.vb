@@ -126,7 +126,6 @@ Partial Public Class frmPropostasGeral
 
             Return True
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
@@ -434,7 +433,6 @@ Partial Public Class frmPropostasGeral
             Return True
 
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
@@ -597,7 +595,6 @@ Partial Public Class frmPropostasGeral
                 tbPropostas.AcceptChanges()
 
             Catch ex As Exception
-                fechar_aguardando()
                 erro_comum(ex.Message)
 
                 Exit Sub

@@ -101,7 +101,6 @@ Partial Public Class frmPropostasLocalRisco
             Me.UsuariosBindingSource.DataSource = dsTabelas.Tables("usuarios")
 
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try

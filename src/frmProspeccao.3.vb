@@ -77,7 +77,6 @@ Partial Public Class frmProspeccao
             ProspectstatusBindingSource.DataSource = tbStatusProspect
 
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
@@ -179,7 +178,6 @@ Partial Public Class frmProspeccao
             ' Unchanged, so the computed values are not taken for user edits.
             tbProspect.AcceptChanges()
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try

@@ -94,7 +94,6 @@ Partial Public Class frmProspeccao
                 tbProspect.AcceptChanges()
 
             Catch ex As Exception
-                fechar_aguardando()
                 erro_comum(ex.Message)
             End Try
         Else

@@ -73,7 +73,6 @@ Public Class frmProspeccaoMovimento
             ProspectBindingSource.DataSource = tbMovimento
 
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try

@@ -53,7 +53,6 @@ Public Class frmQuestionarioPerfil
             Return True
 
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try

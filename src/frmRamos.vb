@@ -79,7 +79,6 @@ Public Class frmRamos
                 Return True
             End If
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try

@@ -35,7 +35,6 @@ Public Class frmRelacionamentosEscolher
             AtiporelacaoBindingSource.DataSource = tbTiporelacao
             Return True
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try

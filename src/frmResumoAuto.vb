@@ -35,7 +35,6 @@ Public Class frmResumoAuto
             ResumoautoBindingSource.DataSource = tbItens
             Return True
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try

@@ -38,7 +38,6 @@ Public Class frmResumoConsorcio
 
             resp = True
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             resp = False
         End Try

@@ -51,7 +51,6 @@ Public Class frmResumoDescricao
             Return True
 
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try

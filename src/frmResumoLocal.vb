@@ -49,7 +49,6 @@ Public Class frmResumoLocal
             Return True
 
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try

@@ -50,7 +50,6 @@ Public Class frmResumoPrevidencia
             Return True
 
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try

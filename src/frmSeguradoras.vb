@@ -38,7 +38,6 @@ Public Class frmSeguradoras
 
             Return True
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try

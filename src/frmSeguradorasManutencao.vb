@@ -95,7 +95,6 @@ Public Class frmSeguradorasManutencao
 
             carrega_dataset = True
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             carrega_dataset = False
         End Try

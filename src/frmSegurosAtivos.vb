@@ -105,7 +105,6 @@ Public Class frmSegurosAtivos
 
             Return True
         Catch ex As Exception
-            Call fechar_aguardando()
             Call erro_comum(ex.Message)
             Return False
         End Try
@@ -172,7 +171,6 @@ Public Class frmSegurosAtivos
 
             Return True
         Catch ex As Exception
-            Call fechar_aguardando()
             Call erro_comum(ex.Message)
             Return False
         End Try

@@ -261,7 +261,6 @@ Partial Public Class frmSinistroAcompanhamento
             carrega_dataset = True
 
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             carrega_dataset = False
             Exit Function
@@ -334,7 +333,6 @@ Partial Public Class frmSinistroAcompanhamento
             filtra_sinistro = True
 
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             filtra_sinistro = False
             Exit Function

@@ -61,7 +61,6 @@ Public Class frmSinistroHistoricoTerceiro
             Return True
 
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
 

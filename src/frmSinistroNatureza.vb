@@ -41,7 +41,6 @@ Public Class frmSinistroNatureza
             '------------------------------------------------------
             Return True
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try

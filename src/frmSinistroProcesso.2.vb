@@ -114,7 +114,6 @@ Partial Public Class frmSinistroProcesso
             End If
             Return True
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try

@@ -40,7 +40,6 @@ Public Class frmSinistrosCliente
             SinistrosBindingSource.DataSource = tbSinistros
             Return True
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
@@ -66,7 +65,6 @@ Public Class frmSinistrosCliente
             End If
             Return True
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try

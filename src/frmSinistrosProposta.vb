@@ -40,7 +40,6 @@ Public Class frmSinistrosProposta
             End If
             Return True
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try

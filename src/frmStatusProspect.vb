@@ -41,7 +41,6 @@ Public Class frmStatusProspect
 
 
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
 

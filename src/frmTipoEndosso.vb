@@ -46,7 +46,6 @@ Public Class frmTipoEndosso
             End If
 
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             carrega_dataset = False
         End Try

@@ -31,7 +31,6 @@ Public Class frmTipoFranquia
             AfranquiaBindingSource.DataSource = tbPadrao
             carrega_dataset = True
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             carrega_dataset = False
         End Try

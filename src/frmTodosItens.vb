@@ -42,7 +42,6 @@ Public Class frmTodosItens
             Return True
 
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try

@@ -65,7 +65,6 @@ Module impressao_ficha
             End If
 
         Catch ex As Exception
-            Call fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try

@@ -54,7 +54,6 @@ Module impressao_sinistro
                 Return False
             End If
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
@@ -341,7 +340,6 @@ Module impressao_sinistro
                 Return False
             End If
         Catch ex As Exception
-            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
