@@ -1113,9 +1113,10 @@ Module Rotinas
         local.config.AcceptChanges()
         Try
             ' config.xml is overwritten in CurDir(), the process's current directory at call time.
-            ' A failed write returns False.
+            ' A failed write is reported with the exception's message and returns False.
             local.config.WriteXml(CurDir() & "\config.xml")
-        Catch
+        Catch ex As Exception
+            erro_comum("Não foi possível gravar config.xml. " & ex.Message)
             Return False
         End Try
 
@@ -1946,7 +1947,7 @@ Module Rotinas
             wn_chave = griddev.GetFocusedRowCellValue(wc_nomecampochave)
 
             ' Delete removes rows in the Added state from Rows outright, so the count can shrink
-            ' inside this loop. The i <= Count - 1 guard keeps the index inside the collection.
+            ' inside this loop. Walking backwards keeps the indexes still to be visited valid.
             For i = tb.Rows.Count - 1 To 0 Step -1
                 If i <= tb.Rows.Count - 1 Then
                     tbRow = tb.Rows(i)
@@ -2567,7 +2568,7 @@ Module Rotinas
                 Case Else
                     Select Case number Mod 1000000000
                         Case Is = 0
-                            Return getInteger(number \ 1000000000) + " Biliões"
+                            Return getInteger(number \ 1000000000) + "Biliões"
                         Case Is <= 100
                             Return getInteger(number \ 1000000000) + "Biliões e " + getInteger(number Mod 1000000000)
                         Case Else

@@ -769,8 +769,8 @@ Module RotinasImportacao
         Dim wc_stringfinal As String
 
         wc_stringfinal = ""
-        wc_stringinicial = UCase(Trim(wc_stringinicial))
-        For wn_conta = 1 To Len(Trim(wc_stringinicial))
+        wc_stringinicial = UCase(wc_stringinicial)
+        For wn_conta = 1 To Len(wc_stringinicial)
             wc_letra = Mid(wc_stringinicial, wn_conta, 1)
             Select Case wc_letra
                 Case "Á"

@@ -183,14 +183,12 @@ Public Class frmAreaManutencao
     End Function
 
     Public Function consiste_update() As Boolean
-        Dim sUpdate As String = LCase(txtUpdate.Text)
-
-        If Not verificar_texto_existe_string(sUpdate, "update") Then
+        If Not verificar_texto_existe_string(txtUpdate.Text, "update") Then
             mensagem("AtençÃo!", "Comando UPDATE inválido. Falta comando UPDATE.")
             Return False
         End If
 
-        If Not verificar_texto_existe_string(sUpdate, "where") Then
+        If Not verificar_texto_existe_string(txtUpdate.Text, "where") Then
             mensagem("AtençÃo!", "Comando UPDATE inválido. Falta cláusula WHERE.")
             Return False
         End If
@@ -215,14 +213,12 @@ Public Class frmAreaManutencao
     End Function
 
     Public Function consiste_outros() As Boolean
-        Dim sOutros As String = LCase(txtOutros.Text)
-
-        If verificar_texto_existe_string(sOutros, "update") Then
+        If verificar_texto_existe_string(txtOutros.Text, "update") Then
             mensagem("AtençÃo!", "Comando não pode ter a palavra UPDATE.")
             Return False
         End If
 
-        If verificar_texto_existe_string(sOutros, "delete") Then
+        If verificar_texto_existe_string(txtOutros.Text, "delete") Then
             mensagem("AtençÃo!", "Comando não pode ter a palavra DELETE.")
             Return False
         End If

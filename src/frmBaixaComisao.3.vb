@@ -1,6 +1,5 @@
 Imports System.ComponentModel.Design
 Imports System.Data.SqlClient
-Imports System.Collections.Generic
 Imports System.Windows.Forms.ComponentModel.Com2Interop
 Imports DevExpress.Charts.Model
 Imports DevExpress.XtraEditors
@@ -28,10 +27,10 @@ Partial Public Class frmBaixaComisao
         tb_baixas.Columns.Add("codigo", GetType(Integer))
         tb_baixas.Columns.Add("cod_cabec", GetType(Integer))
         tb_baixas.Columns.Add("dtrecebe", GetType(DateTime))
-        tb_baixas.Columns.Add("vlrecebe", GetType(Single))
+        tb_baixas.Columns.Add("vlrecebe", GetType(Decimal))
         tb_baixas.Columns.Add("temsaldo", GetType(String))
         tb_baixas.Columns.Add("destinosaldo", GetType(String))
-        tb_baixas.Columns.Add("vlsaldo", GetType(Single))
+        tb_baixas.Columns.Add("vlsaldo", GetType(Decimal))
         tb_baixas.Columns.Add("nparcela", GetType(Integer))
         tb_baixas.Columns.Add("automatica", GetType(Boolean))
         tb_baixas.Columns.Add("dtprevistasaldogerar", GetType(DateTime))
@@ -169,14 +168,9 @@ Partial Public Class frmBaixaComisao
         ' Deleted rows drop out of the view and positions shift, so the settled rows are
         ' collected first and deleted afterwards.
         Dim linhas_baixadas As New List(Of DataRow)
-        For ln = GridView1.RowCount - 1 To 0 Step -1
-            With tbComissoes.Rows(GridView1.GetDataSourceRowIndex(ln))
-                If .RowState <> DataRowState.Deleted Then
-                    If .Item("chkbaixa") = True Then
-                        linhas_baixadas.Add(tbComissoes.Rows(GridView1.GetDataSourceRowIndex(ln)))
-                    End If
-                End If
-            End With
+        For ln = 0 To GridView1.RowCount - 1
+            Dim r = tbComissoes.Rows(GridView1.GetDataSourceRowIndex(ln))
+            If r("chkbaixa") = True Then linhas_baixadas.Add(r)
         Next
         For Each linha_baixada As DataRow In linhas_baixadas
             linha_baixada.Delete()

@@ -22,19 +22,13 @@ Public Class frmBancosManutencao
         Dim wn_codigo As Integer
 
         txtCodigo.Text = Trim(txtCodigo.Text)
-        If txtCodigo.Text <> "" AndAlso Val(txtCodigo.Text) = 0 Then
-            mensagem("Atenção!", "Código do banco inválido.")
-            txtCodigo.Focus()
-            Exit Sub
-        End If
-
         If txtCodigo.Text = "" Then
             mensagem("Atenção!", "Informe o código do banco.")
             txtCodigo.Focus()
             Exit Sub
         End If
 
-        If IsNumeric(txtCodigo.Text) = False Then
+        If IsNumeric(txtCodigo.Text) = False OrElse Val(txtCodigo.Text) = 0 Then
             mensagem("Atenção!", "Código do banco inválido.")
             txtCodigo.Focus()
             Exit Sub

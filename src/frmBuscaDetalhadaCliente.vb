@@ -450,7 +450,7 @@ Public Class frmBuscaDetalhadaCliente
         ' Code 20 must contain only digits and be at most six characters long. For example,
         ' "123456" is accepted and "1234567" is rejected.
         If cmbTipoBusca.EditValue = 20 Then
-            If Not IsNumeric(txtTexto.Text) Or txtTexto.Text Like "*[!0-9]*" Then
+            If txtTexto.Text Like "*[!0-9]*" Then
                 mensagem("Atenção!", "Código inválido.")
                 txtTexto.Focus()
                 Return False

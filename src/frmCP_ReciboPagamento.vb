@@ -88,9 +88,7 @@ Public Class frmCP_ReciboPagamento
 
     End Function
     Function inicializa_variaveis() As Boolean
-        ' The cheque panel starts hidden. Because wl_primeira is still True here, setting cmbForma
-        ' below does not re-show it, so its visibility is set once the payment method is chosen.
-        fraCheque.Visible = False
+        ' The cheque panel's visibility is set once the payment method is chosen (below).
         txtTitulo.Text = "RECIBO"
         Dim linha As DataRow
         linha = tbFornecedor.Rows(0)

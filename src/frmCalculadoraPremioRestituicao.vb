@@ -24,7 +24,7 @@ Public Class frmCalculadoraPremioRestituicao
             Dim valor As Decimal = 0
             ' Net premium is the refunded commission divided by the rate, e.g. 150 / (15 / 100) =
             ' 1000. The zero check above keeps the divisor from being zero.
-            valor = CDec(Me.calComissao.Value) / (CDec(Me.calPercentualComissao.Value) / 100)
+            valor = Me.calComissao.Value / (Me.calPercentualComissao.Value / 100)
             frmFinanceiroSeguroPL.calPremioLiquido.Value = valor
             frmFinanceiroSeguroPL.calTrabalhada.Value = Me.calPercentualComissao.Value
 

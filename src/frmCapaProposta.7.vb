@@ -80,7 +80,7 @@ Partial Public Class frmCapaProposta
     End Sub
 
     Private Sub GridControl1_DoubleClick(sender As Object, e As EventArgs) Handles GridControl1.DoubleClick
-        ' Pushes pending edits into the SegProposta row before its key and insurer are read.
+        ' Pushes pending edits into the SegProposta row before its key is read.
         SegpropostaBindingSource.EndEdit()
 
         If Not linha_valida(GridView1) Then Exit Sub

@@ -230,8 +230,8 @@ Partial Public Class frmComissoesProdutor
 
         wlinha = Rotinas.find_numerolinha(dsTabelas.Tables("produtores"), "codprod", CInt(cProdutor.EditValue))
         Dim rprod As DataRow = dsTabelas.Tables("produtores").Rows(wlinha)
-        ' Only cod_banco is checked for null. The other bank and PIX columns are read as text, so
-        ' a null value becomes an empty string.
+        ' Only cod_banco is checked for null. agencia, conta, favorecido, cpfcnpj and chavepix are
+        ' read as text, so a null value becomes an empty string.
         If Not IsDBNull(rprod.Item("cod_banco")) Then
             tBanco = rprod.Item("cod_banco") & " - " & Rotinas.find_dataset(dsTabelas.Tables("a_banco"), "codigo", "descricao", rprod.Item("cod_banco"))
         End If

@@ -30,18 +30,15 @@ Public Class frmComparativoProdutores
 
         Try
             exibir_aguardando()
-            Try
-                ' "D" uses the local service. Any other value goes through the remote client.
-                If wc_tipoacesso = "D" Then
-                    dsTabelas = webservicelocal.carrega_lista_tabelas(wc_wregcliente, dtPedidos)
-                Else
-                    Dim ws As New webSyteLio.ServiceSoapClient
-                    ws = criar_obj_web(0)
-                    dsTabelas = ws.carrega_lista_tabelas(wc_wregcliente, dtPedidos)
-                End If
-            Finally
-                fechar_aguardando()
-            End Try
+            ' "D" uses the local service. Any other value goes through the remote client.
+            If wc_tipoacesso = "D" Then
+                dsTabelas = webservicelocal.carrega_lista_tabelas(wc_wregcliente, dtPedidos)
+            Else
+                Dim ws As New webSyteLio.ServiceSoapClient
+                ws = criar_obj_web(0)
+                dsTabelas = ws.carrega_lista_tabelas(wc_wregcliente, dtPedidos)
+            End If
+            fechar_aguardando()
             ' A dataset with no tables is treated as a failed load.
             If dsTabelas.Tables.Count = 0 Then
                 erro_comum("Não foi possível carregar tabelas do Servidor.")
@@ -113,17 +110,14 @@ Public Class frmComparativoProdutores
 
         Try
             exibir_aguardando()
-            Try
-                If wc_tipoacesso = "D" Then
-                    dsWeb = webservicelocal.dsGraficoComparativoProdutores(wc_wregcliente, dtInicio, dtFinal, Me.optData.EditValue, iRamo, iSeguradora, Me.optCorretora.EditValue)
-                Else
-                    Dim ws As New webSyteLio.ServiceSoapClient
-                    ws = criar_obj_web(0)
-                    dsWeb = ws.dsGraficoComparativoProdutores(wc_wregcliente, dtInicio, dtFinal, Me.optData.EditValue, iRamo, iSeguradora, Me.optCorretora.EditValue)
-                End If
-            Finally
-                fechar_aguardando()
-            End Try
+            If wc_tipoacesso = "D" Then
+                dsWeb = webservicelocal.dsGraficoComparativoProdutores(wc_wregcliente, dtInicio, dtFinal, Me.optData.EditValue, iRamo, iSeguradora, Me.optCorretora.EditValue)
+            Else
+                Dim ws As New webSyteLio.ServiceSoapClient
+                ws = criar_obj_web(0)
+                dsWeb = ws.dsGraficoComparativoProdutores(wc_wregcliente, dtInicio, dtFinal, Me.optData.EditValue, iRamo, iSeguradora, Me.optCorretora.EditValue)
+            End If
+            fechar_aguardando()
             If dsWeb.Tables.Count = 0 Then
                 erro_comum("Não foi possível carregar tabelas do Servidor.")
                 Exit Sub

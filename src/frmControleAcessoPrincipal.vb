@@ -73,6 +73,8 @@ Public Class frmControleAcessoPrincipal
     End Sub
 
     Private Sub navSalvar_LinkClicked(sender As Object, e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles navSalvar.LinkClicked
+        ' Commits a pending checkbox edit in the grid so the last clicked cell is included in
+        ' the values read below.
         AcessoprincipalBindingSource.EndEdit()
         If verifica_houve_alteracao() Then
             If confirma("Salvar", "Deseja salvar as configurações ?", True) = False Then Exit Sub
@@ -83,9 +85,6 @@ Public Class frmControleAcessoPrincipal
             Dim tbA = New DataTable("acesso")
             tbA.Columns.Add("codigo", GetType(Integer))
 
-            ' Commits a pending checkbox edit in the grid so the last clicked cell is included in
-            ' the values read below.
-            AcessoprincipalBindingSource.EndEdit()
             ' Only permitted routine codes are sent, so unchecked routines are simply absent. If
             ' nothing is checked, an empty table is sent.
             For k = 0 To tbAcessoPrincipal.Rows.Count - 1

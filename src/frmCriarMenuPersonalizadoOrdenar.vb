@@ -79,7 +79,7 @@ Public Class frmCriarMenuPersonalizadoOrdenar
             Call mensagem("Atenção!", "Para ordenar não deve haver nenhum tipo de filtro.")
             Exit Sub
         End If
-        linhaatual = GridView1.GetDataSourceRowIndex(GridView1.FocusedRowHandle)
+        linhaatual = wn_linhadev(GridView1)
         If move_para_baixo_dev(tbOpcoes,
                                "codigo",
                                "cod_ordem",
@@ -101,7 +101,7 @@ Public Class frmCriarMenuPersonalizadoOrdenar
             Call mensagem("Atenção!", "Para ordenar não deve haver nenhum tipo de filtro.")
             Exit Sub
         End If
-        linhaatual = GridView1.GetDataSourceRowIndex(GridView1.FocusedRowHandle)
+        linhaatual = wn_linhadev(GridView1)
         If move_para_cima_dev(tbOpcoes,
                               "codigo",
                               "cod_ordem",

@@ -272,12 +272,7 @@ Public Class frmDigital
 
             Case "JPG", "BMP", "GIF", "PNG", "TIF", "JPEG"
                 Try
-                    Dim ms As New MemoryStream()
-                    Using fs = New FileStream(wc_arquivopdf, FileMode.Open, FileAccess.Read)
-                        fs.CopyTo(ms)
-                    End Using
-                    ms.Position = 0
-                    pctDigital.Image = Image.FromStream(ms)
+                    pctDigital.Image = Image.FromStream(New MemoryStream(IO.File.ReadAllBytes(wc_arquivopdf)))
 
                     ' Re-arms the Squeeze exception in ZoomTrackBarControl1_EditValueChanged for
                     ' this image. The slider reset can itself raise EditValueChanged when it

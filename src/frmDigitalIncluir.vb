@@ -346,15 +346,7 @@ Public Class frmDigitalIncluir
                 End Try
             Case "JPG", "BMP", "GIF", "PNG", "TIF", "JPEG"
                 Try
-                    Dim fs As New FileStream(wc_arquivo, FileMode.Open, FileAccess.Read)
-                    Dim ms As New MemoryStream()
-                    Try
-                        fs.CopyTo(ms)
-                    Finally
-                        fs.Close()
-                    End Try
-                    ms.Position = 0
-                    Me.pctDigital.Image = Image.FromStream(ms)
+                    Me.pctDigital.Image = Image.FromStream(New MemoryStream(IO.File.ReadAllBytes(wc_arquivo)))
                     Me.pctDigital.Properties.SizeMode = DevExpress.XtraEditors.Controls.PictureSizeMode.Squeeze
                     Me.PdfViewer2.Visible = False
                     Me.pctDigital.Visible = True
