@@ -137,7 +137,7 @@ Partial Public Class frmFinanceiroSeguroGrade
     End Function
 
     ''' <summary>
-    ''' Splitting runs only after both checks pass. It reads and rewrites wn_valcomissao.
+    ''' Splitting runs only after both checks pass. It reads wn_valcomissao.
     ''' </summary>
     Private Sub cmdCalcular_Click(sender As Object, e As EventArgs) Handles cmdCalcular.Click
         If Not consiste_botao_calcular() Then Exit Sub
@@ -159,8 +159,7 @@ Partial Public Class frmFinanceiroSeguroGrade
     Function calcula_comissao_total() As Boolean
 
         ' wn_valcomissao comes from monta_grade, which both callers run just before and which has
-        ' already deducted the withheld tax.
-        wn_valcomissao = Math.Round(wn_valcomissao, 2)
+        ' already deducted the withheld tax and rounded it.
 
         ' With no rows yet, a default split is built. Otherwise the existing percentages are kept
         ' and only their amounts are refreshed.
@@ -360,8 +359,6 @@ Partial Public Class frmFinanceiroSeguroGrade
         ' This needs a focused, valid grid row, because the delete uses that row's position.
         If Not linha_valida(GridView5) Then Exit Sub
         If Not confirma("Excluir", "Pode excluir o produtor do rateio ?", True) Then Exit Sub
-
-        wn_valcomissao = Math.Round(wn_valcomissao, 2)
 
         ' AcceptChanges removes the deleted row, so Rows.Count below counts only the producers
         ' that remain. A sole remaining producer gets 100% of the total.

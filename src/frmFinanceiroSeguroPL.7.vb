@@ -340,10 +340,6 @@ Partial Public Class frmFinanceiroSeguroPL
             End If
         End With
 
-        ' Restitution negates vlprevisto in place in the form's own tables. This must run before
-        ' the Copy calls below, because those copies are what get sent.
-        If stFinanceiro.restituicao Then inverte_vlprevisto()
-
         '********************************TABELA DE CONTAS DO CLIENTE********************************'
         Dim contas As New DataTable("clientes_contas")
         With contas
@@ -371,14 +367,21 @@ Partial Public Class frmFinanceiroSeguroPL
         ' The constructed table is discarded. The table sent is the copy, so its TableName comes
         ' from the source table, not from the constructor.
         com_parcelasp = DsFinanceiroSeguro.com_parcelas.Copy()
+        ' A copy is sent because a DataTable can belong to only one DataSet. Adding the bound
+        ' table itself would throw.
+        Dim com_rateiop As DataTable = DsFinanceiroSeguro.com_rateio.Copy()
+        ' Restitution negates vlprevisto in the copies only, so the form's own tables keep their
+        ' values when the save fails and is retried.
+        If stFinanceiro.restituicao Then
+            For Each r As DataRow In com_parcelasp.Rows : r("vlprevisto") = r("vlprevisto") * -1 : Next
+            For Each r As DataRow In com_rateiop.Rows : r("vlprevisto") = r("vlprevisto") * -1 : Next
+        End If
 
         com_parcelasp = loop12(com_parcelasp, "dtprevista", "dtrecebe", "", "", "")
         '********************************ADICIONA TABELAS ***********************************************'
         ds.Tables.Add(com_cabec)
         ds.Tables.Add(com_parcelasp)
-        ' A copy is added because a DataTable can belong to only one DataSet. Adding the bound
-        ' table itself would throw.
-        ds.Tables.Add(DsFinanceiroSeguro.com_rateio.Copy())
+        ds.Tables.Add(com_rateiop)
         ds.Tables.Add(com_parcelasc)
         ds.Tables.Add(contas)
         ds.Tables.Add(cartoes)
@@ -411,7 +414,6 @@ Partial Public Class frmFinanceiroSeguroPL
         End If
 
         If Not conectaserv Then
-            If stFinanceiro.restituicao Then inverte_vlprevisto()
             mensagem("Atenção!", "Não foi possível conectar Servidor.")
             Exit Sub
         End If
@@ -419,7 +421,6 @@ Partial Public Class frmFinanceiroSeguroPL
         ' Row 0's vf flag carries the service verdict. When it is false, the message returned is
         ' shown and nothing local is updated.
         If ft.Rows(0).Item("vf") = False Then
-            If stFinanceiro.restituicao Then inverte_vlprevisto()
             erro_comum(ft.Rows(0).Item("mensagem"))
             Exit Sub
         End If
@@ -437,22 +438,6 @@ Partial Public Class frmFinanceiroSeguroPL
         ' confirma is set just before closing, so every early exit above leaves it untouched and
         ' the caller can tell a save happened.
         Dispose()
-    End Sub
-
-    Private Sub inverte_vlprevisto()
-        Dim ar As Integer
-        For ar = 0 To DsFinanceiroSeguro.com_parcelas.Rows.Count - 1
-            With DsFinanceiroSeguro.com_parcelas.Rows(ar)
-                .Item("vlprevisto") = .Item("vlprevisto") * -1
-            End With
-        Next
-        DsFinanceiroSeguro.com_parcelas.AcceptChanges()
-        For ar = 0 To DsFinanceiroSeguro.com_rateio.Rows.Count - 1
-            With DsFinanceiroSeguro.com_rateio.Rows(ar)
-                .Item("vlprevisto") = .Item("vlprevisto") * -1
-            End With
-        Next
-        DsFinanceiroSeguro.com_rateio.AcceptChanges()
     End Sub
 
     Public Function consiste_campos() As Boolean

@@ -93,8 +93,8 @@ Public Class frmGradeIncluir
                 .Item("cod_ramo") = Me.LookUpEdit1.EditValue
                 .Item("cod_seguradora") = Me.LookUpEdit2.EditValue
                 .Item("descricao") = Me.txtDescricao.Text
+                .AcceptChanges()
             End With
-            frmGrade.dsComissao.Tables("grade").Rows(frmGrade.dsComissao.Tables("grade").Rows.Count - 1).AcceptChanges()
         Else
             With frmGrade.dsComissao.Tables("grade").Rows(wn_linhadev(frmGrade.GridView1))
                 .Item("descricao") = Me.txtDescricao.Text

@@ -80,6 +80,8 @@ Partial Public Class frmImportaProposta
 
                 End If
             End With
+            ' The "VALOR DAS PARCELAS" line is kept, because wi_linha1 is overwritten below.
+            Dim wi_valorparcelas As Integer = wi_linha1
 
             wi_linha2 = verifica_linha_texto(Me.TextBox1, "Parcela Tipo")
             If wi_linha2 = 0 Then
@@ -346,7 +348,7 @@ Partial Public Class frmImportaProposta
                             End If
 
                             ' This offset is counted from the "VALOR DAS PARCELAS" line.
-                            linhalida = conteudo_linha(Me.TextBox1, verifica_linha_texto(Me.TextBox1, "VALOR DAS PARCELAS") + 6)
+                            linhalida = conteudo_linha(Me.TextBox1, wi_valorparcelas + 6)
                             linhalida = my_trim(linhalida)
                             linhalida = conteudo_linha_enquanto_cadeia_inverso(linhalida, "0123456789/")
                             linhalida = conteudo_linha_enquanto_cadeia_inverso(linhalida, "0123456789/")

@@ -52,15 +52,13 @@ Partial Public Class frmImportaProposta
                     ' When the line four above the header is not numeric, Y is moved to five lines
                     ' below "Demais:" if that label exists. Every later offset (amounts, payment
                     ' methods, bank lines) is then read from this new Y, not from the header.
-                    Y = RotinasImportacao.verifica_linha_texto(TextBox1, "Demais:")
-                    If Y <> 0 Then
-                        Y = Y + 5
+                    Dim yDemais As Integer = RotinasImportacao.verifica_linha_texto(TextBox1, "Demais:")
+                    If yDemais <> 0 Then
+                        Y = yDemais + 5
                         wvia = Trim(RotinasImportacao.conteudo_linha(TextBox1, Y - 4))
                         If IsNumeric(wvia) = True Then
                             wTFinL = Val(wvia)
                         End If
-                    Else
-                        Y = RotinasImportacao.verifica_linha_texto(TextBox1, "FORMAS DE COBRANÇA")
                     End If
 
                 End If

@@ -143,11 +143,7 @@ Partial Public Class frmImportaProposta
                     cadeia = my_trim(conteudo_linha_apostexto(cadeia, "Placa:"))
                     cadeia = bloco_da_linha(cadeia, 1)
                     If Len(cadeia) = 8 Then
-                        If cadeia = "AVI-0000" Then
-                            .Item("placa") = ""
-                        Else
-                            .Item("placa") = cadeia
-                        End If
+                        .Item("placa") = IIf(cadeia = "AVI-0000", "", cadeia)
                     Else
                         ' Longer plate text is cut to eight characters and kept only when its last
                         ' four pass the suffix check; shorter text is never stored.

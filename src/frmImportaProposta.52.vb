@@ -131,22 +131,19 @@ Partial Public Class frmImportaProposta
                     End Select
                 Else
                     'VAI VASCULHAR A LINHA DE CIMA PARA TENTAR DESCOBRIR
-                    pos = verifica_linha_texto(TextBox1, "Pagamento Entrada:")
-                    If pos <> 0 Then
-                        ws_linha = my_trim(conteudo_linha(TextBox1, pos))
-                        ' DÉBITO is checked first, so it wins over FCA or CARTÃO on the same line.
-                        ' No match falls back to 1.
-                        If verificar_texto_existe_string(ws_linha, "DÉBITO") Then
-                            wm_id_formapagE = 1
+                    ws_linha = my_trim(conteudo_linha(TextBox1, pos))
+                    ' DÉBITO is checked first, so it wins over FCA or CARTÃO on the same line.
+                    ' No match falls back to 1.
+                    If verificar_texto_existe_string(ws_linha, "DÉBITO") Then
+                        wm_id_formapagE = 1
+                    Else
+                        If verificar_texto_existe_string(ws_linha, "FCA") Then
+                            wm_id_formapagE = 3
                         Else
-                            If verificar_texto_existe_string(ws_linha, "FCA") Then
-                                wm_id_formapagE = 3
+                            If verificar_texto_existe_string(ws_linha, "CARTÃO") Then
+                                wm_id_formapagE = 5
                             Else
-                                If verificar_texto_existe_string(ws_linha, "CARTÃO") Then
-                                    wm_id_formapagE = 5
-                                Else
-                                    wm_id_formapagE = 1
-                                End If
+                                wm_id_formapagE = 1
                             End If
                         End If
                     End If

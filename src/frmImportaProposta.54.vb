@@ -172,11 +172,7 @@ Partial Public Class frmImportaProposta
                     ' kept only if characters 5 to 8 pass verifica_sulfixo_placa_no_padrao. In both
                     ' cases "AVI-0000" is stored as empty. Shorter text leaves the plate unset.
                     If Len(s) = 8 Then
-                        If s = "AVI-0000" Then
-                            .Item("placa") = ""
-                        Else
-                            .Item("placa") = s
-                        End If
+                        .Item("placa") = IIf(s = "AVI-0000", "", s)
                     Else
 
                         If Len(s) > 8 Then

@@ -115,11 +115,7 @@ Partial Public Class frmImportaProposta
                     auxstring = my_trim(conteudo_linha(TextBox1, contlinha + 3))
                     auxstring = bloco_da_linha(auxstring, 1)
                     If Len(auxstring) = 8 Then
-                        If auxstring = "AVI-0000" Then
-                            .Item("placa") = ""
-                        Else
-                            .Item("placa") = auxstring
-                        End If
+                        .Item("placa") = IIf(auxstring = "AVI-0000", "", auxstring)
                     ElseIf Len(auxstring) > 8 Then
                         ' Only the first 8 characters count. If the 8th is "/", the remaining 7
                         ' (e.g. "ABC1234") get a hyphen after the 3rd: "ABC-1234". Otherwise the
