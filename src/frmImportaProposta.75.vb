@@ -22,8 +22,8 @@ Partial Public Class frmImportaProposta
             Dim e_dia_venc As String = ""
             Dim e_mes_venc As String = ""
             Dim e_ano_venc As String = ""
-            ' -1 means no payment day was found, so later instalments fall on today's day of the
-            ' month. 1 to 31 is the day read from the text.
+            ' -1 means no payment day was found, so later instalments keep the first instalment's
+            ' day of the month. 1 to 31 is the day read from the text.
             Dim wn_ivaliber As Integer = -1 ' iva -1 = tomou valor do arquivo, qq outro é o iva liberado para fazer a estimativa...(alteracao 18.12.14)
             Dim wi_qtdeparcela As Integer = 1
 

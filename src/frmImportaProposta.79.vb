@@ -106,7 +106,7 @@ Partial Public Class frmImportaProposta
                 End If
 
                 ' Only values 1 to 31 are kept. Otherwise w_diapagamento stays -1, and later
-                ' instalments fall back to today's day.
+                ' instalments fall back to the first instalment's day.
                 wn_linha = verifica_linha_texto(TextBox1, "Dia de Pagamento")
                 If wn_linha <> 0 Then
                     ws_linha = my_trim(conteudo_linha(TextBox1, wn_linha + 1))
@@ -365,6 +365,7 @@ Partial Public Class frmImportaProposta
                         .Item("valor") = wv_totalpremio
                         .Item("id_formapag") = formapagantecipado
                         .Item("vencimento") = w_vencimento
+                        w_dia = w_vencimento.Day
                         If formapagantecipado = 1 Then
                             .Item("codbanco") = wc_banco
                             .Item("agencia") = wc_agencia
@@ -381,12 +382,12 @@ Partial Public Class frmImportaProposta
                         .Item("valor") = wv_totalparcela
                         .Item("id_formapag") = formapagparcelas
                         ' Each later instalment steps one month from the previous due date, and
-                        ' only its month and year are kept. The day is the payment day, or today's
-                        ' day when none was read. When that day does not exist in the month, such
-                        ' as 31 in a 30-day month, IsDate fails and retorna_data_melhor_dia builds
-                        ' the date instead.
+                        ' only its month and year are kept. The day is the payment day, or the
+                        ' first instalment's day when none was read. When that day does not exist
+                        ' in the month, such as 31 in a 30-day month, IsDate fails and
+                        ' retorna_data_melhor_dia builds the date instead.
                         w_vencimento = w_vencimento.AddMonths(1)
-                        w_dia = IIf(w_diapagamento = -1, Today.Day, w_diapagamento)
+                        w_dia = IIf(w_diapagamento = -1, w_dia, w_diapagamento)
                         w_mes = strzeron(Month(w_vencimento), 2)
                         w_ano = strzeron(Year(w_vencimento), 4)
                         w_valordata = w_dia & "/" & w_mes & "/" & w_ano

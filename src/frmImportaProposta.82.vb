@@ -18,8 +18,8 @@ Partial Public Class frmImportaProposta
             Dim wn_ncartao As String
             Dim wn_codbandeira As Integer
             Dim wn_dia_vencimento As Integer
-            ' -1 means no payment day was found, so later instalments fall back to today's day of
-            ' the month.
+            ' -1 means no payment day was found, so later instalments fall back to the first
+            ' instalment's day of the month.
             wn_dia_vencimento = -1
 
             swn_iofpadrao = frmFinanceiroSeguroPL.wn_iofpadrao
@@ -347,6 +347,7 @@ Partial Public Class frmImportaProposta
                         .Item("valor") = swn_valor
                         .Item("id_formapag") = wn_formapag
                         .Item("vencimento") = wdata_vencimento
+                        semana = wdata_vencimento.Day
                         If wn_formapag = 1 Then
                             .Item("codbanco") = wc_banco
                             .Item("agencia") = wc_agencia
@@ -369,7 +370,7 @@ Partial Public Class frmImportaProposta
                         ' the first due date. Only the month and year of that date are kept; the
                         ' day is replaced below.
                         wdata_vencimento = wdata_vencimento.AddMonths(1)
-                        semana = IIf(wn_dia_vencimento = -1, Today.Day, wn_dia_vencimento)
+                        semana = IIf(wn_dia_vencimento = -1, semana, wn_dia_vencimento)
                         mes_aux = strzeron(Month(wdata_vencimento), 2)
                         ano_aux = strzeron(Year(wdata_vencimento), 4)
                         ' Built as dd/mm/yyyy, so IsDate and CDate must run under a day-first

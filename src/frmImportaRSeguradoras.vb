@@ -10,17 +10,14 @@ Public Class frmImportaRSeguradoras
         tbSeguradoras.Rows.Clear()
         Try
             exibir_aguardando()
-            Try
-                If wc_tipoacesso = "D" Then
-                    tbSeguradoras = webservicelocal.carrega_cadastro_padrao(wc_wregcliente, "seguradoras", "descricao", "")
-                Else
-                    Dim ws As New SyteLio.webSyteLio.ServiceSoapClient
-                    ws = criar_obj_web(0)
-                    tbSeguradoras = ws.carrega_cadastro_padrao(wc_wregcliente, "seguradoras", "descricao", "")
-                End If
-            Finally
-                fechar_aguardando()
-            End Try
+            If wc_tipoacesso = "D" Then
+                tbSeguradoras = webservicelocal.carrega_cadastro_padrao(wc_wregcliente, "seguradoras", "descricao", "")
+            Else
+                Dim ws As New SyteLio.webSyteLio.ServiceSoapClient
+                ws = criar_obj_web(0)
+                tbSeguradoras = ws.carrega_cadastro_padrao(wc_wregcliente, "seguradoras", "descricao", "")
+            End If
+            fechar_aguardando()
             ' An empty result is treated as a failed load, just like an exception.
             If tb_Vazia(tbSeguradoras) Then
                 erro_comum("Não foi possível carregar tabelas do Servidor.")

@@ -75,11 +75,9 @@ Partial Public Class frmImprimeFichaAuto
             .Item("detalhes") = optDetalhes.EditValue
         End With
 
-        Dim aguardando_aberto As Boolean = False
         Try
 
             exibir_aguardando()
-            aguardando_aberto = True
             ' "D" uses the in-process service, and any other value uses the SOAP client. Both
             ' paths receive the same four arguments, so they must stay in step.
             If wc_tipoacesso = "D" Then
@@ -93,7 +91,6 @@ Partial Public Class frmImprimeFichaAuto
                 ds = wonline.dsFichaSeguroPrincipal(wc_wregcliente, wn_chaveproposta, optSalvarPadrao.EditValue, dt_param)
             End If
             fechar_aguardando()
-            aguardando_aberto = False
             ' An empty DataSet is how the server signals that it could not load the data.
             If ds.Tables.Count = 0 Then
                 erro_comum("Não foi possível carregar tabelas do Servidor.")
@@ -106,7 +103,6 @@ Partial Public Class frmImprimeFichaAuto
             Return True
 
         Catch ex As Exception
-            If aguardando_aberto Then fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try

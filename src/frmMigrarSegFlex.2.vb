@@ -312,7 +312,6 @@ Partial Class frmMigrarSegFlex
             ' The first table that fails to load stops the whole load. The caller then shows
             ' wc_errocarregaMDB.
             If carrega_tabela_unica(tb_row.Item("tabela")) = False Then
-                fechar_aguardando()
                 Return False
             End If
             ' qtd is the record count shown in the grid. migrado is reset to 0, so every fresh

@@ -316,7 +316,6 @@ Public Class frmMigrarSegFlexFinanceiro
             With DsManutencao.migrar.Rows(wn_linha)
                 If carrega_tabela_unica(.Item("tabela"), .Item("ordem")) = False Then
                     carregar_ds_segflex = False
-                    fechar_aguardando()
                     Exit Function
                 End If
                 ' qtd feeds the grid and its footer sum; migrado is reset to 0.

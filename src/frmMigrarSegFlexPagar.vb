@@ -686,17 +686,13 @@ Public Class frmMigrarSegFlexPagar
                             cmFornecedor.Parameters("prazao").Value = Mid(wc_razao, 1, 56) & " " & strzeron(j, 3)
                             wc_migrar = "cmFornecedor - CodFor " & newRow("codfor").ToString
                             cmFornecedor.ExecuteNonQuery()
-                        End If
-
-                        If verificar_texto_existe_string(Err.Description, "FORNECEDOR_FANTASIA_UN") Then
+                        ElseIf verificar_texto_existe_string(Err.Description, "FORNECEDOR_FANTASIA_UN") Then
                             ' Fantasia is retried as its first 26 characters plus a space and j
                             ' formatted to width 3.
                             cmFornecedor.Parameters("pfantasia").Value = Mid(Trim(stValido(newRow("fantasia"))), 1, 26) & " " & strzeron(j, 3)
                             wc_migrar = "cmFornecedor - CodFor " & newRow("codfor").ToString
                             cmFornecedor.ExecuteNonQuery()
-                        End If
-
-                        If Not verificar_texto_existe_string(ex.Message, "FORNECEDOR_RAZAO_UN") AndAlso Not verificar_texto_existe_string(ex.Message, "FORNECEDOR_FANTASIA_UN") Then
+                        Else
                             Throw
                         End If
                     End Try
