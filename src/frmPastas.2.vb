@@ -215,6 +215,8 @@ Partial Public Class frmPastas
 
             tbHistoricoPropostas.AcceptChanges()
 
+            ' The history view is sorted by atual descending first, then by end date,
+            ' start date and chave, all newest first.
             With GridView3
                 ' start sorting all columns 
                 .BeginSort()
@@ -254,23 +256,6 @@ Partial Public Class frmPastas
             ' History is loaded before switching tabs. If loading fails, the tab and ribbon
             ' buttons stay on the policies view.
             If carrega_dataset_historico(wb_registro("chavepasta")) = False Then Exit Sub
-
-            With GridView3
-                ' start sorting all columns 
-                .BeginSort()
-                Try
-                    GridView3.ClearSorting()
-                    ' The history view is sorted by atual descending first, then by end date,
-                    ' start date and chave, all newest first.
-                    GridView3.Columns("atual").SortOrder = DevExpress.Data.ColumnSortOrder.Descending
-                    GridView3.Columns("dtfinalvig").SortOrder = DevExpress.Data.ColumnSortOrder.Descending
-                    GridView3.Columns("dtiniciovig").SortOrder = DevExpress.Data.ColumnSortOrder.Descending
-                    GridView3.Columns("chave").SortOrder = DevExpress.Data.ColumnSortOrder.Descending
-                Finally
-                    ' end sorting the columns 
-                    .EndSort()
-                End Try
-            End With
 
             botoes_historico_propostas()
         Else

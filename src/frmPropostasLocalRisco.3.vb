@@ -36,7 +36,6 @@ Partial Public Class frmPropostasLocalRisco
         Dim dtInicioF As Date
 
         Dim blFiltro As Boolean = False
-        Dim blAguardando As Boolean = False
 
         ' Each bound becomes a 0/1 flag. The service receives both the flag and the date, so an
         ' unchecked bound is switched off by its flag, not by leaving the date out.
@@ -100,7 +99,6 @@ Partial Public Class frmPropostasLocalRisco
 
         Try
             exibir_aguardando()
-            blAguardando = True
             ' Access type "D" calls the local service. Any other type uses the web client built by
             ' criar_obj_web(0). Both calls take the same argument order, so a change to the
             ' signature must be made in both.
@@ -115,7 +113,6 @@ Partial Public Class frmPropostasLocalRisco
             End If
 
             fechar_aguardando()
-            blAguardando = False
 
             ' An empty table is treated as a load failure, not as "no matching proposals".
             If tb_Vazia(tbPropostas) Then
@@ -142,7 +139,6 @@ Partial Public Class frmPropostasLocalRisco
             carrega_propostas = True
             Exit Function
         Catch ex As Exception
-            If blAguardando Then fechar_aguardando()
             erro_comum(ex.Message)
             carrega_propostas = False
             Exit Function

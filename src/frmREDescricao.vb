@@ -270,8 +270,7 @@ Public Class frmREDescricao
                 mensagem("Atenção!", "Informe a descrição para o seguro.")
                 Return False
             End If
-            ' The spin editor allows 0 to 99999, so 0 is the only out-of-range value that can
-            ' reach this check.
+            ' 0 or an empty value (DBNull) counts as not filled in.
             If IsDBNull(.Item("nitem")) OrElse .Item("nitem") = 0 Then
                 mensagem("Atenção!", "Informe o número do item.")
                 Return False

@@ -79,18 +79,12 @@ Public Class frmReciboPagamentoComissao
             k = k & " (" & Extenso(valor) & ") referente a " & txtRef.Text & "."
         End If
 
-        Dim dr2 As DataRow
-        ' Only tipo 1 uses this row, for the receipt number.
-        If stVar.tipo = 1 Then
-            dr2 = frmPagamentosProdutores.dsExtrato.Tables("com_pagprodutor").Rows(wn_linhadev(frmPagamentosProdutores.GridView1))
-        End If
-
         rpt.lblRazaoCorretora.Text = frmInicial.dsInicial.Tables("parametros_corretora").Rows(0)("razao")
         rpt.lblData.Text = format_data(Today) & " - " & strzeron(Hour(Now), 2) & ":" & strzeron(Minute(Now), 2)
 
         Select Case stVar.tipo
             Case 1
-                rpt.lblNumero.Text = "RECIBO N° " & dr2("codigo")
+                rpt.lblNumero.Text = "RECIBO N° " & frmPagamentosProdutores.dsExtrato.Tables("com_pagprodutor").Rows(wn_linhadev(frmPagamentosProdutores.GridView1))("codigo")
             Case 2
                 rpt.lblNumero.Text = "RECIBO GERAL"
         End Select
@@ -107,7 +101,6 @@ Public Class frmReciboPagamentoComissao
 
         rpt.lblRazaoProdutor.Text = frmPagamentosProdutores.tbProdutores.Rows(frmPagamentosProdutores.lookProdutor.ItemIndex)("nomecompleto")
         rpt.lblDocProdutor.Text = frmPagamentosProdutores.tbProdutores.Rows(frmPagamentosProdutores.lookProdutor.ItemIndex)("docrecibo")
-        dr2 = Nothing
         rpt.ShowPreview()
 
         Me.Dispose()

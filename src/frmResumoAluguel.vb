@@ -22,7 +22,6 @@ Public Class frmResumoAluguel
 
         Try
             exibir_aguardando()
-            Try
 
 
             If wc_tipoacesso = "D" Then
@@ -33,9 +32,7 @@ Public Class frmResumoAluguel
                 tbItens = objWsSegFlex.dsResumoAluguel(wc_wregcliente, stProposta.chave)
             End If
 
-            Finally
-                fechar_aguardando()
-            End Try
+            fechar_aguardando()
 
             ' An empty result counts as a failure, so Load disposes the form instead of showing an
             ' empty grid.

@@ -29,11 +29,6 @@ Public Class frmSinistroCoberturas
             calLiquido.Value = 0
             calParticular.Value = 0
             calTerceiros.Value = 0
-            If stRegiao.codigo = 2 Then
-                LabelControl1.Text = Format(row("valoris"), "n2") & " " & stRegiao.literal_moeda
-            Else
-                LabelControl1.Text = "R$ " & Format(row("valoris"), "n2")
-            End If
             row = Nothing
         Else
             fraCobertura.Enabled = False
@@ -46,13 +41,9 @@ Public Class frmSinistroCoberturas
             calParticular.Value = row.Item("vlparticular")
             calTerceiros.Value = row.Item("vlterceiros")
             row = Nothing
-            If stRegiao.codigo = 2 Then
-                LabelControl1.Text = Format(frmSinistroProcesso.dsTabelasSinistro.Tables("coberturas").Rows(cmbCobertura.ItemIndex).Item("valoris"), "n2") & " " & stRegiao.literal_moeda
-            Else
-                LabelControl1.Text = "R$ " & Format(frmSinistroProcesso.dsTabelasSinistro.Tables("coberturas").Rows(cmbCobertura.ItemIndex).Item("valoris"), "n2")
-            End If
         End If
         wl_primeira = False
+        cmbCobertura_EditValueChanged(cmbCobertura, EventArgs.Empty)
     End Sub
 
     Private Sub calTotal_EditValueChanged(sender As Object, e As EventArgs) Handles calTotal.EditValueChanged

@@ -310,7 +310,7 @@ Public Class frmUsuarioSenha1
 
         wn_linha = retornar_indice_botao(wc_tag)
 
-        If frmInicial.ribGeral.Items(wn_linha).Tag <> wc_tag Then
+        If wn_linha < 0 Then
             btPadrao.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
             Return False
         End If
@@ -329,7 +329,7 @@ Public Class frmUsuarioSenha1
     End Function
 
     Public Function retornar_indice_botao(wc_tag As String) As Integer
-        Dim wn_indice As Integer = 0
+        Dim wn_indice As Integer = -1
         Dim num_botao As Integer
 
         For num_botao = 0 To frmInicial.ribGeral.Items.Count - 1

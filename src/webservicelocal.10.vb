@@ -44,9 +44,6 @@ Partial Module webservicelocal
         cmdALTERAR.Parameters.Item("ptitulorecibo").Value = wc_titulo
         cmdALTERAR.Parameters.Item("pobsrecibo").Value = wc_obs
         cmdALTERAR.Parameters.Item("pchaverecibo").Value = wn_codigo
-        Dim COD As New SqlCommand
-        COD.Connection = cn
-        COD.CommandText = "select top 1 chaverecibo from recibos order by chaverecibo desc"
         Dim trans As SqlTransaction
         ' Only opening the connection and starting the transaction are guarded here. Failure at
         ' this stage returns the connection message before any statement runs.
@@ -58,7 +55,6 @@ Partial Module webservicelocal
             ' here before it executes.
             cmdINCLUIR.Transaction = trans
             cmdALTERAR.Transaction = trans
-            COD.Transaction = trans
         Catch ex As Exception
             fechar_cn(cn)
             dt.Rows(0).Item("mensagem") = "Não foi possível conexão com o Banco de Dados."
@@ -125,9 +121,6 @@ Partial Module webservicelocal
         cmdINCLUIR.Parameters.Add("ptipodado", SqlDbType.VarChar)
         cmdINCLUIR.Parameters.Item("pdescricao").Value = wc_descricao
         cmdINCLUIR.Parameters.Item("ptipodado").Value = wc_tipodado
-        Dim cmdCODIGO As New SqlCommand
-        cmdCODIGO.Connection = cn
-        cmdCODIGO.CommandText = "select top 1 codigo from seg_formapag order by codigo desc"
         Dim cmdALTERAR As New SqlCommand
         cmdALTERAR.Connection = cn
         ' Only descricao changes on update. tipodado is written only when the row is inserted.
@@ -142,7 +135,6 @@ Partial Module webservicelocal
             abrir_cnSQL(cn)
             trans = cn.BeginTransaction
             cmdINCLUIR.Transaction = trans
-            cmdCODIGO.Transaction = trans
             cmdALTERAR.Transaction = trans
         Catch ex As Exception
             fechar_cn(cn)

@@ -78,7 +78,7 @@ Partial Module webservicelocal
                 retorno(0)("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 retorno(0)("vf") = False
             Catch ex1 As Exception
-                fechar_cn(cn)
+                cn.Dispose()
                 retorno(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 retorno(0)("vf") = False
             End Try
@@ -142,7 +142,7 @@ Partial Module webservicelocal
                 retorno(0)("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 retorno(0)("vf") = False
             Catch ex1 As Exception
-                fechar_cn(cn)
+                cn.Dispose()
                 retorno(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 retorno(0)("vf") = False
             End Try
@@ -154,8 +154,8 @@ Partial Module webservicelocal
     Public Function frmSubtipoChamado_IncluirAlterar(ByVal wc_registro As String, ByVal wn_codigo As Integer, ByVal wc_descricao As String, ByVal wn_tipo As Integer) As DataTable
         Dim cn As New SqlConnection
         Dim retorno As New dsRetornoWeb.retornoDataTable
-        Dim sSQLc, sSQLu, SQLn As String
-        Dim cmc, cmu, cmn As SqlCommand
+        Dim sSQLc, sSQLu As String
+        Dim cmc, cmu As SqlCommand
         Dim tr As SqlTransaction
         Dim mcodigo As Integer = 0
 
@@ -175,14 +175,6 @@ Partial Module webservicelocal
         cmc.Parameters("pdescricao").Value = wc_descricao
         cmc.Parameters("pcod_tipo").Value = wn_tipo
 
-        ' Highest codigo for this type; the new subtype's code is read from the insert itself.
-        SQLn = "select top 1 codigo from ch_subtipo where cod_tipo=@pcod_tipo order by codigo desc"
-        cmn = New SqlCommand
-        cmn.Connection = cn
-        cmn.CommandText = SQLn
-        cmn.Parameters.Add("pcod_tipo", SqlDbType.Int)
-        cmn.Parameters("pcod_tipo").Value = wn_tipo
-
         sSQLu = "update ch_subtipo set descricao=@pdescricao,cod_tipo=@pcod_tipo where codigo=@pcodigo"
         cmu = New SqlCommand
         cmu.Connection = cn
@@ -198,7 +190,6 @@ Partial Module webservicelocal
             abrir_cnSQL(cn)
             tr = cn.BeginTransaction
             cmc.Transaction = tr
-            cmn.Transaction = tr
             cmu.Transaction = tr
         Catch ex As Exception
             fechar_cn(cn)
@@ -233,7 +224,7 @@ Partial Module webservicelocal
                 retorno(0)("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 retorno(0)("vf") = False
             Catch ex1 As Exception
-                fechar_cn(cn)
+                cn.Dispose()
                 retorno(0)("codigo") = 0
                 retorno(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 retorno(0)("vf") = False
@@ -322,12 +313,12 @@ Partial Module webservicelocal
         ' Decides which insert statement and which extra parameter are used, so the command text
         ' and parameter set always agree.
         Dim wn_transacao As Integer = 3 '1=cliente, 2=fornecedor, 3=sem cliente/fornecedor
-        Dim sSQL, SQLn As String
-        Dim cm, cmn As SqlCommand
+        Dim sSQL As String
+        Dim cm As SqlCommand
         Dim tr As SqlTransaction
 
         cn.ConnectionString = string_conexao(wc_registro)
-        ' codigo stays 0 unless the insert and the code lookup both succeed and commit.
+        ' codigo stays 0 unless the insert succeeds and commits.
         retorno.Rows.Add()
         retorno(0)("codigo") = 0
         retorno(0)("mensagem") = ""
@@ -401,20 +392,10 @@ Partial Module webservicelocal
                 cm.Parameters("pcod_fornecedor").Value = wn_codcliente
         End Select
 
-        ' Highest codigo for this ticket type; the new ticket's code is read from the insert
-        ' itself.
-        SQLn = "select top 1 codigo from ch_cabec where cod_tipo=@pcod_tipo order by codigo desc"
-        cmn = New SqlCommand
-        cmn.Connection = cn
-        cmn.CommandText = SQLn
-        cmn.Parameters.Add("pcod_tipo", SqlDbType.Int)
-        cmn.Parameters("pcod_tipo").Value = wn_tipo
-
         Try
             abrir_cnSQL(cn)
             tr = cn.BeginTransaction
             cm.Transaction = tr
-            cmn.Transaction = tr
         Catch ex As Exception
             fechar_cn(cn)
             retorno(0)("codigo") = 0
@@ -439,7 +420,7 @@ Partial Module webservicelocal
                 retorno(0)("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 retorno(0)("vf") = False
             Catch ex1 As Exception
-                fechar_cn(cn)
+                cn.Dispose()
                 retorno(0)("codigo") = 0
                 retorno(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 retorno(0)("vf") = False
@@ -498,7 +479,7 @@ Partial Module webservicelocal
                 retorno(0)("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 retorno(0)("vf") = False
             Catch ex1 As Exception
-                fechar_cn(cn)
+                cn.Dispose()
                 retorno(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 retorno(0)("vf") = False
             End Try
@@ -563,7 +544,7 @@ Partial Module webservicelocal
                 retorno(0)("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 retorno(0)("vf") = False
             Catch ex1 As Exception
-                fechar_cn(cn)
+                cn.Dispose()
                 retorno(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 retorno(0)("vf") = False
             End Try
