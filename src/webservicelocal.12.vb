@@ -29,11 +29,10 @@ Partial Module webservicelocal
         Dim cmd0 As New SqlCommand
         Dim cmd1 As New SqlCommand
         Dim cmd2 As New SqlCommand
-        Dim cmd3 As New SqlCommand
         Dim transacao As SqlTransaction
         '
         cmd0.Connection = cn
-        cmd0.CommandText = "insert into ch_movimento (cod_chamado,dtmovimento,hrmovimento,descricao,cod_usuario,cod_usuarioatual,cod_usuarioantes,dtatual,dtantes) values (@pcod_chamado,@pdtmovimento,@phrmovimento,@pdescricao,@pcod_usuario,@pcod_usuarioatual,@pcod_usuarioantes,@pdtatual,@pdtantes)"
+        cmd0.CommandText = "insert into ch_movimento (cod_chamado,dtmovimento,hrmovimento,descricao,cod_usuario,cod_usuarioatual,cod_usuarioantes,dtatual,dtantes) values (@pcod_chamado,@pdtmovimento,@phrmovimento,@pdescricao,@pcod_usuario,@pcod_usuarioatual,@pcod_usuarioantes,@pdtatual,@pdtantes); select cast(scope_identity() as int)"
         cmd0.Parameters.Add("pcod_chamado", SqlDbType.Int)
         cmd0.Parameters.Add("pdtmovimento", SqlDbType.SmallDateTime)
         cmd0.Parameters.Add("phrmovimento", SqlDbType.VarChar)
@@ -80,11 +79,6 @@ Partial Module webservicelocal
         cmd2.Parameters("pdescricao").Value = Mid(wc_descricao, 1, 1000)
         cmd2.Parameters("pcodigo").Value = wn_codigochamado
         '
-        cmd3.Connection = cn
-        cmd3.CommandText = "select top 1 codigo from ch_movimento where cod_chamado=@pcod_chamado order by codigo desc"
-        cmd3.Parameters.Add("pcod_chamado", SqlDbType.Int)
-        cmd3.Parameters("pcod_chamado").Value = wn_codigochamado
-        '
         Dim wn_codigomovimento As Integer = 0
         '
         Try
@@ -93,7 +87,6 @@ Partial Module webservicelocal
             cmd0.Transaction = transacao
             cmd1.Transaction = transacao
             cmd2.Transaction = transacao
-            cmd3.Transaction = transacao
         Catch ex As Exception
             '
             fechar_cn(cn)
@@ -110,10 +103,9 @@ Partial Module webservicelocal
         '
         Try
             '
-            cmd0.ExecuteNonQuery()
-            ' Runs after the insert and inside the same transaction, so the highest codigo for
-            ' this ticket is the row just written. That value goes back to the caller in "codigo".
-            wn_codigomovimento = CInt(cmd3.ExecuteScalar)
+            ' The insert returns the code of the row just written. That value goes back to the
+            ' caller in "codigo".
+            wn_codigomovimento = CInt(cmd0.ExecuteScalar)
             ' Runs on every follow-up, so status, subtype, dtresolve and cod_usuarioresolve are
             ' always overwritten. Callers must pass the current values even when they have not
             ' changed. A ticket code that matches no row still counts as success.
@@ -140,6 +132,7 @@ Partial Module webservicelocal
                 tab_retorno.Rows(0)("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 tab_retorno.Rows(0)("vf") = False
             Catch ex1 As Exception
+                fechar_cn(cn)
                 ' Reached when the rollback or the close throws. The caller gets a generic
                 ' connection message instead of the original error.
                 tab_retorno.Rows(0)("codigo") = 0
@@ -227,6 +220,7 @@ Partial Module webservicelocal
                 tab_retorno.Rows(0)("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 tab_retorno.Rows(0)("vf") = False
             Catch ex1 As Exception
+                fechar_cn(cn)
                 tab_retorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tab_retorno.Rows(0)("vf") = False
             Finally
@@ -315,12 +309,14 @@ Partial Module webservicelocal
             '
         Catch ex As Exception
             Try
+                If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
                 transaction.Rollback()
                 fechar_cn(cn)
                 ' Any failure while reading or comparing dates gives 0, the same as a failed
                 ' connection, so callers cannot tell the two apart.
                 Return 0
             Catch ex1 As Exception
+                fechar_cn(cn)
                 Return 0
             Finally
             End Try
@@ -404,6 +400,7 @@ Partial Module webservicelocal
                 tab_retorno.Rows(0)("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 tab_retorno.Rows(0)("vf") = False
             Catch ex1 As Exception
+                fechar_cn(cn)
                 tab_retorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tab_retorno.Rows(0)("vf") = False
             Finally
@@ -495,6 +492,7 @@ Partial Module webservicelocal
                 tab_retorno.Rows(0)("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 tab_retorno.Rows(0)("vf") = False
             Catch ex1 As Exception
+                fechar_cn(cn)
                 tab_retorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tab_retorno.Rows(0)("vf") = False
             Finally
@@ -565,6 +563,7 @@ Partial Module webservicelocal
                 tab_retorno.Rows(0)("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 tab_retorno.Rows(0)("vf") = False
             Catch ex1 As Exception
+                fechar_cn(cn)
                 tab_retorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tab_retorno.Rows(0)("vf") = False
             Finally
@@ -630,6 +629,7 @@ Partial Module webservicelocal
                 tab_retorno.Rows(0)("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 tab_retorno.Rows(0)("vf") = False
             Catch ex1 As Exception
+                fechar_cn(cn)
                 tab_retorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tab_retorno.Rows(0)("vf") = False
             Finally
