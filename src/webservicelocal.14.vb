@@ -119,6 +119,7 @@ Partial Module webservicelocal
             End If
             fechar_cn(cn)
         Catch ex As Exception
+            fechar_cn(cn)
             resposta = False
         End Try
         Return resposta
@@ -153,6 +154,7 @@ Partial Module webservicelocal
             End If
             fechar_cn(cn)
         Catch ex As Exception
+            fechar_cn(cn)
             resposta = False
         End Try
         Return resposta
