@@ -10,7 +10,7 @@ Partial Module webservicelocal
         Dim cmSalvarCliente As New SqlClient.SqlCommand
         cmSalvarCliente.Connection = cn
         If wn_codcli = 0 Then
-            cmSalvarCliente.CommandText = "insert into clientes (nome,codpessoa,cpf,cnpj,codtipodoc,rg_numero,rg_data,rg_orgao,nascimento,obs,contato,codsexo,codecivil,codstatus,codtipo,codprodutor,datacadastro,cnh_numero,cnh_categoria,cnh_validade,cnh_primeira,codprofissao,codatividade,codrenda,fantasia,fonesms,email,codigocliente,cod_intermedio,apelidocliente) values (@pnome,@pcodpessoa,@pcpf,@pcnpj,@pcodtipodoc,@prg_numero,@prg_data,@prg_orgao,@pnascimento,@pobs,@pcontato,@pcodsexo,@pcodecivil,@pcodstatus,@pcodtipo,@pcodprodutor,@pdatacadastro,@pcnh_numero,@pcnh_categoria,@pcnh_validade,@pcnh_primeira,@pcodprofissao,@pcodatividade,@pcodrenda,@pfantasia,@pfonesms,@pemail,@pcodigocliente,@pcod_intermedio,@papelidocliente)"
+            cmSalvarCliente.CommandText = "insert into clientes (nome,codpessoa,cpf,cnpj,codtipodoc,rg_numero,rg_data,rg_orgao,nascimento,obs,contato,codsexo,codecivil,codstatus,codtipo,codprodutor,datacadastro,cnh_numero,cnh_categoria,cnh_validade,cnh_primeira,codprofissao,codatividade,codrenda,fantasia,fonesms,email,codigocliente,cod_intermedio,apelidocliente) values (@pnome,@pcodpessoa,@pcpf,@pcnpj,@pcodtipodoc,@prg_numero,@prg_data,@prg_orgao,@pnascimento,@pobs,@pcontato,@pcodsexo,@pcodecivil,@pcodstatus,@pcodtipo,@pcodprodutor,@pdatacadastro,@pcnh_numero,@pcnh_categoria,@pcnh_validade,@pcnh_primeira,@pcodprofissao,@pcodatividade,@pcodrenda,@pfantasia,@pfonesms,@pemail,@pcodigocliente,@pcod_intermedio,@papelidocliente); select cast(scope_identity() as int)"
         Else
             cmSalvarCliente.CommandText = "update clientes set nome=@pnome,codpessoa=@pcodpessoa,cpf=@pcpf,cnpj=@pcnpj,codtipodoc=@pcodtipodoc,rg_numero=@prg_numero,rg_data=@prg_data,rg_orgao=@prg_orgao,nascimento=@pnascimento,obs=@pobs,contato=@pcontato,codsexo=@pcodsexo,codecivil=@pcodecivil,codstatus=@pcodstatus,codtipo=@pcodtipo,codprodutor=@pcodprodutor,datacadastro=@pdatacadastro,cnh_numero=@pcnh_numero,cnh_categoria=@pcnh_categoria,cnh_validade=@pcnh_validade,cnh_primeira=@pcnh_primeira,codprofissao=@pcodprofissao,codatividade=@pcodatividade,codrenda=@pcodrenda,fantasia=@pfantasia,fonesms=@pfonesms,email=@pemail,codigocliente=@pcodigocliente,cod_intermedio=@pcod_intermedio,apelidocliente=@papelidocliente where codcli=@pcodcli"
         End If
@@ -89,10 +89,6 @@ Partial Module webservicelocal
             End With
         End If
         If wn_codcli <> 0 Then cmSalvarCliente.Parameters("pcodcli").Value = wn_codcli
-        'para obter o código do cliente recém-inserido
-        Dim cmbuscacodigo As New SqlClient.SqlCommand
-        cmbuscacodigo.Connection = cn
-        cmbuscacodigo.CommandText = "select top 1 codcli from clientes order by codcli desc"
         'para apagar enderecos atuais do cliente
         Dim cmApagarEndereco As New SqlClient.SqlCommand
         cmApagarEndereco.Connection = cn
@@ -168,7 +164,6 @@ Partial Module webservicelocal
             abrir_cnSQL(cn)
             cmTransaction = cn.BeginTransaction()
             cmSalvarCliente.Transaction = cmTransaction
-            cmbuscacodigo.Transaction = cmTransaction
             cmApagarEndereco.Transaction = cmTransaction
             cmInserirEndereco.Transaction = cmTransaction
             cmApagarFones.Transaction = cmTransaction
@@ -188,8 +183,7 @@ Partial Module webservicelocal
         End Try
         Try
             If wn_codcli = 0 Then
-                cmSalvarCliente.ExecuteNonQuery()
-                wn_codcli = cmbuscacodigo.ExecuteScalar
+                wn_codcli = cmSalvarCliente.ExecuteScalar
             Else
                 If wl_cliente = True Then
                     cmSalvarCliente.ExecuteNonQuery()
@@ -296,6 +290,7 @@ Partial Module webservicelocal
                 ds_retorno.Rows(0).Item("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 ds_retorno.Rows(0).Item("vf") = False
             Catch ex1 As Exception
+                fechar_cn(cn)
                 ds_retorno.Rows(0).Item("codigo") = 0
                 ds_retorno.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 ds_retorno.Rows(0).Item("vf") = False
