@@ -26,7 +26,7 @@ Partial Friend Module webservicelocal
 
         Dim cm As New SqlCommand
         cm.Connection = wcn
-        cm.CommandText = "insert into clientes_relacao (codcli,codclirelacao,codtiporelacao) values (@pcodcli,@pcodclirelacao,@pcodtiporelacao)"
+        cm.CommandText = "insert into clientes_relacao (codcli,codclirelacao,codtiporelacao) values (@pcodcli,@pcodclirelacao,@pcodtiporelacao); select cast(scope_identity() as int)"
         cm.Parameters.Add("pcodcli", SqlDbType.Int)
         cm.Parameters.Add("pcodclirelacao", SqlDbType.Int)
         cm.Parameters.Add("pcodtiporelacao", SqlDbType.Int)
@@ -36,12 +36,6 @@ Partial Friend Module webservicelocal
         cm.Parameters("pcodclirelacao").Value = wn_codcli
         cm.Parameters("pcodtiporelacao").Value = wn_codtiporelacao
 
-        Dim cm1 As New SqlCommand
-        cm1.Connection = wcn
-        cm1.CommandText = "select top 1 chave from clientes_relacao where codcli=@pcodcli order by chave desc"
-        cm1.Parameters.Add("pcodcli", SqlDbType.Int)
-        cm1.Parameters("pcodcli").Value = wn_codclirelaciona
-
         Dim tr As SqlTransaction
 
         Dim wx As Integer = 0
@@ -49,7 +43,6 @@ Partial Friend Module webservicelocal
             Call abrir_cnSQL(wcn)
             tr = wcn.BeginTransaction
             cm.Transaction = tr
-            cm1.Transaction = tr
         Catch ex As Exception
             Call fechar_cn(wcn)
             wtb.Rows(0)("codigo") = 0
@@ -60,11 +53,9 @@ Partial Friend Module webservicelocal
 
         Try
 
-            cm.ExecuteNonQuery()
-
-            ' Runs inside the same transaction, so the row just inserted is visible. It returns
-            ' the highest chave for that codcli, which the caller receives in codigo.
-            wx = CType(cm1.ExecuteScalar(), Integer)
+            ' The insert returns the chave of the row it just created, which the caller
+            ' receives in codigo.
+            wx = CType(cm.ExecuteScalar(), Integer)
 
             tr.Commit()
             Call fechar_cn(wcn)
@@ -74,7 +65,10 @@ Partial Friend Module webservicelocal
             wtb.Rows(0)("vf") = True
 
         Catch ex As Exception
-            tr.Rollback()
+            Try
+                tr.Rollback()
+            Catch
+            End Try
             Call fechar_cn(wcn)
             wtb.Rows(0)("codigo") = 0
             wtb.Rows(0)("mensagem") = mensagem_erro_comum(wc_registro, Err.Description, True)
@@ -132,7 +126,10 @@ Partial Friend Module webservicelocal
             wtb.Rows(0)("vf") = True
 
         Catch ex As Exception
-            tr.Rollback()
+            Try
+                tr.Rollback()
+            Catch
+            End Try
             Call fechar_cn(wcn)
             wtb.Rows(0)("mensagem") = mensagem_erro_comum(wc_registro, Err.Description, True)
             wtb.Rows(0)("vf") = False
@@ -160,7 +157,7 @@ Partial Friend Module webservicelocal
 
         Dim cm As New SqlCommand
         cm.Connection = wcn
-        cm.CommandText = "select codprodutor from clientes where codcli=@pcodcli"
+        cm.CommandText = "select isnull(codprodutor,0) from clientes where codcli=@pcodcli"
         cm.Parameters.Add("pcodcli", SqlDbType.Int)
         cm.Parameters("pcodcli").Value = wn_codcli
 
@@ -196,8 +193,7 @@ Partial Friend Module webservicelocal
 
 
             ' A missing client makes ExecuteScalar return Nothing, which CType turns into 0. A
-            ' NULL codprodutor comes back as DBNull, which CType cannot convert, so it ends in the
-            ' Catch with vf False.
+            ' NULL codprodutor is read as 0 too.
             wprod = CType(cm.ExecuteScalar(), Integer)
             wqtdproposta = CType(cm2.ExecuteScalar(), Integer)
 
@@ -227,6 +223,7 @@ Partial Friend Module webservicelocal
                 wtb.Rows(0)("vf") = False
                 wtb.Rows(0)("codigo") = 0
             Catch exx As Exception
+                Call fechar_cn(wcn)
                 wtb.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 wtb.Rows(0)("vf") = False
                 wtb.Rows(0)("codigo") = 0
@@ -253,7 +250,7 @@ Partial Friend Module webservicelocal
 
         Dim cm As New SqlCommand
         cm.Connection = wcn
-        cm.CommandText = "select codprodutor from clientes where codcli=@pcodcli"
+        cm.CommandText = "select isnull(codprodutor,0) from clientes where codcli=@pcodcli"
         cm.Parameters.Add("pcodcli", SqlDbType.Int)
         cm.Parameters("pcodcli").Value = wn_codcli
 
@@ -314,6 +311,7 @@ Partial Friend Module webservicelocal
                 wtb.Rows(0)("vf") = False
                 wtb.Rows(0)("codigo") = 0
             Catch exx As Exception
+                Call fechar_cn(wcn)
                 wtb.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 wtb.Rows(0)("vf") = False
                 wtb.Rows(0)("codigo") = 0
@@ -412,6 +410,7 @@ Partial Friend Module webservicelocal
                 wtb.Rows(0)("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 wtb.Rows(0)("vf") = False
             Catch exx As Exception
+                Call fechar_cn(wcn)
                 wtb.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 wtb.Rows(0)("vf") = False
             End Try
@@ -448,12 +447,12 @@ Partial Friend Module webservicelocal
         Dim cmend As New SqlCommand
         cmend.Connection = wcn
         ' Sorting padrao descending puts the default address first; only that one row is used.
-        cmend.CommandText = "select top 1 * from clientes_enderecos where codcli=@pcodcli order by padrao desc"
+        cmend.CommandText = "select top 1 isnull(endereco,'') as endereco,isnull(bairro,'') as bairro,isnull(cidade,'') as cidade,isnull(estado,'') as estado,isnull(cep,'') as cep from clientes_enderecos where codcli=@pcodcli order by padrao desc"
         cmend.Parameters.Add("pcodcli", SqlDbType.Int)
 
         Dim cmfone As New SqlCommand
         cmfone.Connection = wcn
-        cmfone.CommandText = "select * from clientes_fones where codcli=@pcodcli order by chave"
+        cmfone.CommandText = "select isnull(fone,'') as fone from clientes_fones where codcli=@pcodcli order by chave"
         cmfone.Parameters.Add("pcodcli", SqlDbType.Int)
 
         Try
