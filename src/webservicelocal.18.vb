@@ -71,6 +71,7 @@ Partial Module webservicelocal
             Call fechar_cn(cn)
 
         Catch ex As Exception
+            Call fechar_cn(cn)
             l = False
         End Try
 
@@ -129,7 +130,10 @@ Partial Module webservicelocal
             tb_retorno.Rows(0)("mensagem") = ""
             tb_retorno.Rows(0)("vf") = True
         Catch ex As Exception
-            tn.Rollback()
+            Try
+                tn.Rollback()
+            Catch
+            End Try
             Call fechar_cn(cn)
 
             tb_retorno.Rows(0)("mensagem") = mensagem_erro_comum(wc_registro, Err.Description, True)
@@ -227,6 +231,7 @@ Partial Module webservicelocal
             tb.AcceptChanges()
         Catch ex As Exception
             ' On any failure the caller gets a table with no columns instead of an exception.
+            Call fechar_cn(cn)
             tb.Columns.Clear()
         End Try
 
@@ -321,6 +326,7 @@ Partial Module webservicelocal
             Call fechar_cn(cn)
             tb.AcceptChanges()
         Catch ex As Exception
+            Call fechar_cn(cn)
             tb.Columns.Clear()
         End Try
 
