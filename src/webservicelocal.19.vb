@@ -61,7 +61,7 @@ Partial Module webservicelocal
                                                 "@pdesconto," & _
                                                 "@ptipo_data," & _
                                                 "@ptipo_segunda," & _
-                                                "@pobs)"
+                                                "@pobs); select cast(scope_identity() as int)"
 
 
 
@@ -107,15 +107,6 @@ Partial Module webservicelocal
             .Parameters("pobs").Value = wc_descricao
         End With
 
-        Dim cmdCod As New SqlClient.SqlCommand
-
-        With cmdCod
-            .Connection = cn
-            ' The new header's code is read back as the highest codigo among type-4 headers,
-            ' inside the same transaction as the insert.
-            .CommandText = "select top 1 codigo from com_cabec where cod_tipolanca=4 order by codigo desc"
-        End With
-
         Dim cmdParcelas As New SqlClient.SqlCommand
 
         With cmdParcelas
@@ -131,7 +122,7 @@ Partial Module webservicelocal
                                                       "@pnparcela," & _
                                                       "@pdtprevista," & _
                                                       "@pvlprevisto," & _
-                                                      "@pautomatica)"
+                                                      "@pautomatica); select cast(scope_identity() as int)"
             .Parameters.Add("pcod_cabec", SqlDbType.Int)
             .Parameters.Add("pcod_status", SqlDbType.Int)
             .Parameters.Add("pnparcela", SqlDbType.Int)
@@ -167,7 +158,7 @@ Partial Module webservicelocal
                                                       "@pautomatica," & _
                                                       "@pdtrecebe," & _
                                                       "@pvlrecebe," & _
-                                                      "@pdtmovimento)"
+                                                      "@pdtmovimento); select cast(scope_identity() as int)"
             .Parameters.Add("pcod_cabec", SqlDbType.Int)
             .Parameters.Add("pcod_status", SqlDbType.Int)
             .Parameters.Add("pnparcela", SqlDbType.Int)
@@ -189,16 +180,6 @@ Partial Module webservicelocal
             .Parameters("pdtrecebe").Value = data12(wd_vencimento)
             .Parameters("pvlrecebe").Value = wn_valor
             .Parameters("pdtmovimento").Value = data12(Today)
-        End With
-
-        Dim cmdParcela_Cod As New SqlClient.SqlCommand
-
-        With cmdParcela_Cod
-            .Connection = cn
-            ' Each header gets exactly one instalment, so the highest codigo for this header is
-            ' the instalment just inserted.
-            .CommandText = "select top 1 codigo from com_parcelas where cod_cabec=@pcod_cabec order by codigo desc"
-            .Parameters.Add("pcod_cabec", SqlDbType.Int)
         End With
 
         Dim cmdRateio As New SqlClient.SqlCommand
@@ -263,7 +244,7 @@ Partial Module webservicelocal
             .Connection = cn
             ' The balance is carried forward from the producer's latest statement row by codigo.
             ' Each new row stores the running total, not just its own movement.
-            .CommandText = "select top 1 saldo from com_extrato where cod_produtor=@pcod_produtor order by codigo desc"
+            .CommandText = "select top 1 saldo from com_extrato with (updlock,holdlock) where cod_produtor=@pcod_produtor order by codigo desc"
             .Parameters.Add("pcod_produtor", SqlDbType.Int)
             .Parameters("pcod_produtor").Value = wn_codprod
         End With
@@ -322,7 +303,7 @@ Partial Module webservicelocal
 
         Dim cod_cabec As Integer = 0
         Dim cod_parcela As Integer = 0
-        Dim wn_saldo As Single = 0
+        Dim wn_saldo As Decimal = 0
         Dim trans As SqlClient.SqlTransaction
 
         Try
@@ -335,10 +316,8 @@ Partial Module webservicelocal
             ' ADO.NET rejects a command on that connection whose Transaction is not set, so each
             ' one must be enlisted here.
             cmdCabec.Transaction = trans
-            cmdCod.Transaction = trans
             cmdParcelas.Transaction = trans
             cmdParcelas_baixada.Transaction = trans
-            cmdParcela_Cod.Transaction = trans
             cmdRateio.Transaction = trans
             cmdRateio_baixada.Transaction = trans
             cmdExtrato_Cod.Transaction = trans
@@ -353,25 +332,17 @@ Partial Module webservicelocal
 
         Try
 
-            cmdCabec.ExecuteNonQuery()
-
-
-            cod_cabec = cmdCod.ExecuteScalar
+            cod_cabec = cmdCabec.ExecuteScalar
             ' The settled flag picks the instalment command here and the matching allocation
             ' command below. Both branches must use the same flag, or a settled instalment could
             ' get an unsettled allocation.
             If Not wl_baixado Then
                 cmdParcelas.Parameters("pcod_cabec").Value = cod_cabec
-                cmdParcelas.ExecuteNonQuery()
+                cod_parcela = cmdParcelas.ExecuteScalar
             Else
                 cmdParcelas_baixada.Parameters("pcod_cabec").Value = cod_cabec
-                cmdParcelas_baixada.ExecuteNonQuery()
+                cod_parcela = cmdParcelas_baixada.ExecuteScalar
             End If
-
-            ' Reading the instalment code depends on the instalment insert above having run in
-            ' this transaction.
-            cmdParcela_Cod.Parameters("pcod_cabec").Value = cod_cabec
-            cod_parcela = cmdParcela_Cod.ExecuteScalar
 
             If Not wl_baixado Then
                 'rateio a partir das parcelas
@@ -395,7 +366,7 @@ Partial Module webservicelocal
                 dr_extrato = cmdExtrato_Cod.ExecuteReader
 
                 If dr_extrato.Read Then
-                    ' Converting the stored saldo to Single fails on a NULL value. That exception
+                    ' Converting the stored saldo to Decimal fails on a NULL value. That exception
                     ' rolls back the whole entry.
                     wn_saldo = dr_extrato.GetValue(0)
                 End If
@@ -406,7 +377,7 @@ Partial Module webservicelocal
 
                 ' New balance = last balance + signed value. For example, 150 + (-40) = 110, or
                 ' 150 + 25 = 175.
-                wn_saldo = wn_saldo + wn_valor
+                wn_saldo = wn_saldo + CDec(wn_valor)
 
                 cmdExtratoC.Parameters("psaldo").Value = wn_saldo
 
@@ -431,6 +402,7 @@ Partial Module webservicelocal
                 ret.Rows(0).Item("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 ret.Rows(0).Item("vf") = False
             Catch ex2 As Exception
+                fechar_cn(cn)
                 ret.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 ret.Rows(0).Item("vf") = False
             End Try
