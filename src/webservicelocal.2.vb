@@ -231,6 +231,7 @@ Partial Module webservicelocal
                 Table.Rows(0)("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 Table.Rows(0)("vf") = False
             Catch ex2 As Exception
+                fechar_cn(cn)
                 Table.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 Table.Rows(0)("vf") = False
             End Try
