@@ -63,7 +63,7 @@ Partial Module webservicelocal
         Dim rdrConsultaProdSaldoAnterior As SqlDataReader
         Dim cmdConsultaProdSaldoAnterior As New SqlCommand
         cmdConsultaProdSaldoAnterior.Connection = cn
-        cmdConsultaProdSaldoAnterior.CommandText = "select top 1 saldo from com_extrato where cod_produtor=@pcod_produtor order by codigo desc"
+        cmdConsultaProdSaldoAnterior.CommandText = "select top 1 saldo from com_extrato with (updlock,holdlock) where cod_produtor=@pcod_produtor order by codigo desc"
         cmdConsultaProdSaldoAnterior.Parameters.Add("pcod_produtor", SqlDbType.Int)
 
         '(4) INSERE EXTRATO PRODUTORES
@@ -116,7 +116,7 @@ Partial Module webservicelocal
         'INSERE NOVO CABEÇALHO DE COMISSÕES (PARCELAS AUTOMÁTICAS)
         Dim cmdInsereCabec As New SqlCommand
         cmdInsereCabec.Connection = cn
-        cmdInsereCabec.CommandText = "insert into com_cabec (cod_proposta,cod_tipolanca,qtd_parcelas,dtproducao,premioliquido,custoapolice,adicional,iof,impostoretido,parcelacalculo,comissaobruta,desconto,comissaotrab,cod_dc,qtd_comissao,valorcomissao,tipo_data,tipo_segunda,obs) values (@pcod_proposta,@pcod_tipolanca,@pqtd_parcelas,@pdtproducao,@ppremioliquido,@pcustoapolice,@padicional,@piof,@pimpostoretido,@pparcelacalculo,@pcomissaobruta,@pdesconto,@pcomissaotrab,@pcod_dc,@pqtd_comissao,@pvalorcomissao,@ptipo_data,@ptipo_segunda,@pobs)"
+        cmdInsereCabec.CommandText = "insert into com_cabec (cod_proposta,cod_tipolanca,qtd_parcelas,dtproducao,premioliquido,custoapolice,adicional,iof,impostoretido,parcelacalculo,comissaobruta,desconto,comissaotrab,cod_dc,qtd_comissao,valorcomissao,tipo_data,tipo_segunda,obs) values (@pcod_proposta,@pcod_tipolanca,@pqtd_parcelas,@pdtproducao,@ppremioliquido,@pcustoapolice,@padicional,@piof,@pimpostoretido,@pparcelacalculo,@pcomissaobruta,@pdesconto,@pcomissaotrab,@pcod_dc,@pqtd_comissao,@pvalorcomissao,@ptipo_data,@ptipo_segunda,@pobs); select cast(scope_identity() as int)"
         cmdInsereCabec.Parameters.Add("pcod_proposta", SqlDbType.Int)
         cmdInsereCabec.Parameters.Add("pcod_tipolanca", SqlDbType.Int)
         cmdInsereCabec.Parameters.Add("pqtd_parcelas", SqlDbType.Int)
@@ -137,17 +137,10 @@ Partial Module webservicelocal
         cmdInsereCabec.Parameters.Add("ptipo_segunda", SqlDbType.Int)
         cmdInsereCabec.Parameters.Add("pobs", SqlDbType.VarChar)
 
-        '(9) RECUPERAR ÚLTIMO CODIGO DO CABEC PARA DETERMINAR PELA PROPOSTA
-        Dim cmdUltimoCabec As New SqlCommand
-        cmdUltimoCabec.Connection = cn
-        cmdUltimoCabec.CommandText = "select top 1 codigo from com_cabec where cod_proposta=@pcod_proposta order by codigo desc"
-        cmdUltimoCabec.Parameters.Add("pcod_proposta", SqlDbType.Int)
-
-
         '(10) INSERE PARCELAS (10 É A ÚLTIMA, APENAS INSERE A PRÓXIMA PARCELA)
         Dim cmdInserePagar As New SqlCommand
         cmdInserePagar.Connection = cn
-        cmdInserePagar.CommandText = "insert into com_parcelas (cod_cabec,cod_status,nparcela,dtprevista,vlprevisto,cod_proposta,automatica) values (@pcod_cabec,@pcod_status,@pnparcela,@pdtprevista,@pvlprevisto,@pcod_proposta,@pautomatica)"
+        cmdInserePagar.CommandText = "insert into com_parcelas (cod_cabec,cod_status,nparcela,dtprevista,vlprevisto,cod_proposta,automatica) values (@pcod_cabec,@pcod_status,@pnparcela,@pdtprevista,@pvlprevisto,@pcod_proposta,@pautomatica); select cast(scope_identity() as int)"
         cmdInserePagar.Parameters.Add("pcod_cabec", SqlDbType.Int)
         cmdInserePagar.Parameters.Add("pcod_status", SqlDbType.Int)
         cmdInserePagar.Parameters.Add("pnparcela", SqlDbType.Int)
@@ -155,12 +148,6 @@ Partial Module webservicelocal
         cmdInserePagar.Parameters.Add("pvlprevisto", SqlDbType.Decimal)
         cmdInserePagar.Parameters.Add("pcod_proposta", SqlDbType.Int)
         cmdInserePagar.Parameters.Add("pautomatica", SqlDbType.Bit)
-
-        '(11) DETERMINAR CODIGO DA ÚLTIMA PARCELA DE COMISSÕES 
-        Dim cmdUltimoCodParcela As New SqlCommand
-        cmdUltimoCodParcela.Connection = cn
-        cmdUltimoCodParcela.CommandText = "select top 1 codigo from com_parcelas where cod_cabec=@pcod_cabec order by codigo desc"
-        cmdUltimoCodParcela.Parameters.Add("pcod_cabec", SqlDbType.Int)
 
         '(12) INSERIR RATEIO EM NOVAS PARCELAS QUANDO GERAR PARCELAS AUTOMÁTICAS
         Dim cmdInsereRateio As New SqlCommand
@@ -220,7 +207,7 @@ Partial Module webservicelocal
         '(15) RECUPERAR ÚLTIMA PARCELA E CRIAR QUANDO VALOR RECEBIDO FOR MENOR
         Dim cmdSegUltimaParcela As New SqlCommand
         cmdSegUltimaParcela.Connection = cn
-        cmdSegUltimaParcela.CommandText = "select * from seg_parcelas where cod_cabec=@pcod_cabec order by nparcela"
+        cmdSegUltimaParcela.CommandText = "select * from seg_parcelas where cod_cabec=@pcod_cabec order by nparcela desc"
         cmdSegUltimaParcela.Parameters.Add("pcod_cabec", SqlDbType.Int)
 
         '(16) INSERE PARCELAS DE FORMA PARCIAL
@@ -245,16 +232,16 @@ Partial Module webservicelocal
         cmdInserePagarSeg.Parameters.Add("pobscartao", SqlDbType.VarChar)
 
         Dim trn As SqlTransaction
-        Dim np_saldo As Single = 0
+        Dim np_saldo As Decimal = 0
         Dim ln_codparc As Integer
         Dim ln_codrateio As Integer
-        Dim nf_vlrecebido As Single = 0
-        Dim nf_parcelarecebe As Single = 0
-        Dim nf_vlrecebido_rateio As Single = 0
-        Dim nf_saldo As Single = 0
+        Dim nf_vlrecebido As Decimal = 0
+        Dim nf_parcelarecebe As Decimal = 0
+        Dim nf_vlrecebido_rateio As Decimal = 0
+        Dim nf_saldo As Decimal = 0
         Dim dtRecebe As Date
         Dim ln_codcabec As Integer
-        Dim nf_vlprevisto As Single
+        Dim nf_vlprevisto As Decimal
         Dim ln_codparc_query As Integer
 
         ' This first block only opens the connection and starts the transaction. A failure here
@@ -276,9 +263,7 @@ Partial Module webservicelocal
             cmdUpdCabec.Transaction = trn
             cmdUltimaParcela.Transaction = trn
             cmdInsereCabec.Transaction = trn
-            cmdUltimoCabec.Transaction = trn
             cmdInserePagar.Transaction = trn
-            cmdUltimoCodParcela.Transaction = trn
             cmdInsereRateio.Transaction = trn
             cmdConsultaRateioParcProdutor.Transaction = trn
             cmdUpdDiferençaCom.Transaction = trn
@@ -497,14 +482,8 @@ Partial Module webservicelocal
                             cmdInsereCabec.Parameters("ptipo_segunda").Value = .Item("tipo_segunda")
                             cmdInsereCabec.Parameters("pobs").Value = .Item("obs")
 
-                            cmdInsereCabec.ExecuteNonQuery()
+                            ln_codcabec = cmdInsereCabec.ExecuteScalar
                         End With
-                        cmdUltimoCabec.Parameters("pcod_proposta").Value = tbCabec.Rows(0).Item("cod_proposta")
-                        ' The new header's codigo is taken as the highest codigo for this
-                        ' proposta, read inside the same transaction. This holds only while codigo
-                        ' grows with each insert, so that the header just inserted is the newest
-                        ' one.
-                        ln_codcabec = cmdUltimoCabec.ExecuteScalar
                         tbParcelas.Rows.Clear()
 
                         cmdConsultaParcela.Parameters("pcodigo").Value = .Item("codigo")
@@ -525,14 +504,9 @@ Partial Module webservicelocal
                         cmdInserePagar.Parameters("pvlprevisto").Value = tbParcelas.Rows(0).Item("vlprevisto")
                         cmdInserePagar.Parameters("pcod_proposta").Value = tbParcelas.Rows(0).Item("cod_proposta")
                         cmdInserePagar.Parameters("pautomatica").Value = 1
-                        cmdInserePagar.ExecuteNonQuery()
+                        ln_codparc = cmdInserePagar.ExecuteScalar
 
                         'INSERIR RATEIO EM NOVAS PARCELAS QUANDO GERAR PARCELAS AUTOMÁTICAS
-                        cmdUltimoCodParcela.Parameters("pcod_cabec").Value = ln_codcabec
-                        ' This follows the same rule as the header. The parcel just inserted is
-                        ' taken to be the one with the highest codigo under the new header, and
-                        ' right after that header is created it is the only one.
-                        ln_codparc = cmdUltimoCodParcela.ExecuteScalar
                         For i As Integer = 0 To tbRateio.Rows.Count - 1
                             cmdInsereRateio.Parameters("pcod_parcela").Value = ln_codparc
                             cmdInsereRateio.Parameters("pcod_produtor").Value = tbRateio.Rows(i).Item("cod_produtor")
@@ -547,8 +521,8 @@ Partial Module webservicelocal
 
                         'GERAR PARCELAENTO PARCIAL DE SEGUROS, CASO PREVISTO SEJA MENOR QUE RECEBIDO.
                         tbSegParcelas.Rows.Clear()
-                        ' The query orders by nparcela ascending, so Rows(0) is the
-                        ' lowest-numbered seg_parcelas row of the header. Its values, with
+                        ' The query orders by nparcela descending, so Rows(0) is the
+                        ' highest-numbered seg_parcelas row of the header. Its values, with
                         ' nparcela + 1, are used for the new row.
                         cmdSegUltimaParcela.Parameters("pcod_cabec").Value = .Item("cod_cabec")
                         adc = New SqlDataAdapter(cmdSegUltimaParcela)
@@ -616,12 +590,8 @@ Partial Module webservicelocal
                                     ' automatica = 0 marks this balance parcel as manual, unlike
                                     ' the parcel created by the automatic branch.
                                     cmdInserePagar.Parameters("pautomatica").Value = 0
-                                    cmdInserePagar.ExecuteNonQuery()
+                                    ln_codparc = cmdInserePagar.ExecuteScalar
 
-                                    cmdUltimoCodParcela.Parameters("pcod_cabec").Value = .Item("cod_cabec")
-                                    ' Here the header already has parcels, so the new one is found
-                                    ' only because its codigo is the highest under this header.
-                                    ln_codparc = cmdUltimoCodParcela.ExecuteScalar
                                     ' nf_saldo starts at the whole vlsaldo and keeps what the
                                     ' rounded parts have not covered. Example: 10.00 split
                                     ' 33.33/33.33/33.34 gives 3.33 three times and leaves 0.01.
@@ -658,10 +628,30 @@ Partial Module webservicelocal
                                         cmdUpdDiferençaCom.ExecuteNonQuery()
                                     End If
 
-                                ' "A" adds vlsaldo to the next open parcel found before the loop.
+                                ' "A" adds vlsaldo to the next open parcel, found before the loop
+                                ' for a single row or looked up here for each row of a batch.
                                 ' It then splits that parcel's whole new total among its producers
                                 ' again.
                                 Case "A"
+                                    If tbBaixa.Rows.Count > 1 Then
+                                        ln_prox_parcela = 0
+                                        cmdProxParcela.Parameters("pcod_cabec").Value = .Item("cod_cabec")
+                                        cmdProxParcela.Parameters("pcodigo").Value = .Item("codigo")
+                                        cmdProxParcela.Parameters("pnparcela").Value = .Item("nparcela")
+                                        rdrProxParcela = cmdProxParcela.ExecuteReader
+                                        If rdrProxParcela.Read Then
+                                            ln_prox_parcela = rdrProxParcela.GetInt32(0)
+                                        End If
+                                        rdrProxParcela.Close()
+                                        If ln_prox_parcela = 0 Then 'NÃO EXISTE PRÓXIMA PARCELA EM ABERTO PARA JOGAR O SALDO
+                                            trn.Rollback()
+                                            Rotinas.fechar_cn(cn)
+                                            tbRetorno.Rows(0).Item("codigo") = 0
+                                            tbRetorno.Rows(0).Item("mensagem") = "NÃO EXISTE PRÓXIMA PARCELA EM ABERTO PARA FAZER O AJUSTE DE SALDO."
+                                            tbRetorno.Rows(0).Item("vf") = False
+                                            Return tbRetorno
+                                        End If
+                                    End If
                                     'BUSCAR PRÓXIMA PARCELA E LANÇAR SALDO E AMARRAR NOS PRODUTORES.
                                     cmdUpSaldoEtapa.Parameters("psaldo").Value = .Item("vlsaldo")
                                     cmdUpSaldoEtapa.Parameters("pcodigo").Value = ln_prox_parcela
@@ -732,6 +722,7 @@ Partial Module webservicelocal
                 tbRetorno.Rows(0).Item("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 tbRetorno.Rows(0).Item("vf") = False
             Catch ex1 As Exception
+                Rotinas.fechar_cn(cn)
                 tbRetorno.Rows(0).Item("codigo") = 0
                 tbRetorno.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tbRetorno.Rows(0).Item("vf") = False
