@@ -52,6 +52,7 @@ Partial Module webservicelocal
                 dt.Rows(0)("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 dt.Rows(0)("vf") = False
             Catch ex1 As Exception
+                fechar_cn(cn)
                 dt.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 dt.Rows(0)("vf") = False
             End Try
@@ -118,6 +119,7 @@ Partial Module webservicelocal
                 dt.Rows(0)("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 dt.Rows(0)("vf") = False
             Catch ex1 As Exception
+                fechar_cn(cn)
                 dt.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 dt.Rows(0)("vf") = False
             End Try
@@ -158,7 +160,7 @@ Partial Module webservicelocal
         Dim dr1 As SqlClient.SqlDataReader
         Dim cmd4 As New SqlClient.SqlCommand
         cmd4.Connection = cn
-        cmd4.CommandText = "select top 1 saldo from com_extrato where cod_produtor=@pcod_produtor order by codigo desc"
+        cmd4.CommandText = "select top 1 saldo from com_extrato with (updlock,holdlock) where cod_produtor=@pcod_produtor order by codigo desc"
         cmd4.Parameters.Add("pcod_produtor", SqlDbType.Int)
 
         Dim cmd5 As New SqlClient.SqlCommand
@@ -176,7 +178,7 @@ Partial Module webservicelocal
         cmd5.Parameters.Add("pcod_origem", SqlDbType.Int)
 
         Dim t As SqlTransaction
-        Dim vl_estorno_disponivel As Single = 0
+        Dim vl_estorno_disponivel As Decimal = 0
         Dim x As Integer
         Try
             abrir_cnSQL(cn)
@@ -268,6 +270,7 @@ Partial Module webservicelocal
                 dt.Rows(0)("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 dt.Rows(0)("vf") = False
             Catch ex1 As Exception
+                fechar_cn(cn)
                 dt.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 dt.Rows(0)("vf") = False
             End Try
@@ -319,7 +322,7 @@ Partial Module webservicelocal
         Dim dt As New dsRetornoWeb.retornoDataTable
         Dim dt1 As New DataTable("extrato")
 
-        Dim saldo As Single
+        Dim saldo As Decimal
         dt.Rows.Add()
         dt.Rows(0)("mensagem") = ""
         dt.Rows(0)("vf") = False
@@ -400,6 +403,7 @@ Partial Module webservicelocal
                 dt.Rows(0)("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 dt.Rows(0)("vf") = False
             Catch ex1 As Exception
+                fechar_cn(cn)
                 dt.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 dt.Rows(0)("vf") = False
             End Try
@@ -416,11 +420,11 @@ Partial Module webservicelocal
         dt.Rows(0)("mensagem") = ""
         dt.Rows(0)("vf") = False
 
-        Dim saldo As Single = 0
+        Dim saldo As Decimal = 0
         Dim dr1 As SqlClient.SqlDataReader
         Dim cmd1 As New SqlClient.SqlCommand
         cmd1.Connection = cn
-        cmd1.CommandText = "select top 1 saldo from com_extrato where cod_produtor=@pcod_produtor order by codigo desc"
+        cmd1.CommandText = "select top 1 saldo from com_extrato with (updlock,holdlock) where cod_produtor=@pcod_produtor order by codigo desc"
         cmd1.Parameters.Add("pcod_produtor", SqlDbType.Int)
         cmd1.Parameters("pcod_produtor").Value = wn_codprod
 
@@ -469,11 +473,11 @@ Partial Module webservicelocal
             ' Only "D" is treated as a debit. Any other tipodc value is posted as a credit.
             ' Example: saldo 200 with a D of 50 gives saldo 150 and valord -50.
             If wc_tipodc = "D" Then
-                saldo -= wn_valor
+                saldo -= CDec(wn_valor)
                 cmd2.Parameters("pvalorc").Value = 0
                 cmd2.Parameters("pvalord").Value = (wn_valor * -1)
             Else
-                saldo += wn_valor
+                saldo += CDec(wn_valor)
                 cmd2.Parameters("pvalorc").Value = wn_valor
                 cmd2.Parameters("pvalord").Value = 0
             End If
@@ -491,6 +495,7 @@ Partial Module webservicelocal
                 dt.Rows(0)("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 dt.Rows(0)("vf") = False
             Catch ex1 As Exception
+                fechar_cn(cn)
                 dt.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 dt.Rows(0)("vf") = False
             End Try
