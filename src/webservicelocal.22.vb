@@ -101,10 +101,10 @@ Partial Module webservicelocal
         cmd.Parameters("pvalor").Value = wn_valor
         cmd.Parameters("pdescricao").Value = wc_descricao
 
-        Dim wn_saldo As Single = 0
+        Dim wn_saldo As Decimal = 0
         Dim cmdSaldo As New SqlCommand
         cmdSaldo.Connection = cn
-        cmdSaldo.CommandText = "select top 1 saldo from com_extrato where cod_produtor=@pcod_produtor order by codigo desc"
+        cmdSaldo.CommandText = "select top 1 saldo from com_extrato with (updlock, holdlock) where cod_produtor=@pcod_produtor order by codigo desc"
         cmdSaldo.Parameters.Add("pcod_produtor", SqlDbType.Int)
         cmdSaldo.Parameters("pcod_produtor").Value = wn_codprod
         Dim drSaldo As SqlDataReader
@@ -158,7 +158,7 @@ Partial Module webservicelocal
             drSaldo.Close()
             ' The running balance lives only in com_extrato. Each new entry carries the balance
             ' after itself, so the latest row (highest codigo) is always the current balance.
-            wn_saldo = wn_saldo - wn_valor
+            wn_saldo = wn_saldo - CDec(wn_valor)
 
             cmdEx.Parameters("pdescricao").Value = wc_descricao
             cmdEx.Parameters("pdata").Value = data12(Today)
@@ -189,6 +189,7 @@ Partial Module webservicelocal
             Catch ex2 As Exception
                 ' This path is reached when the rollback itself fails, for example after the
                 ' connection was lost.
+                fechar_cn(cn)
                 retorno.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 retorno.Rows(0).Item("vf") = False
             End Try
@@ -209,14 +210,14 @@ Partial Module webservicelocal
 
         Dim cmd As New SqlCommand
         cmd.Connection = cn
-        cmd.CommandText = "update com_pagprodutor set ativo=0 where codigo=@pcodigo"
+        cmd.CommandText = "update com_pagprodutor set ativo=0 where codigo=@pcodigo and isnull(ativo,1)<>0"
         cmd.Parameters.Add("pcodigo", SqlDbType.Int)
         cmd.Parameters("pcodigo").Value = wn_codigo
 
-        Dim wn_saldo As Single = 0
+        Dim wn_saldo As Decimal = 0
         Dim cmdSaldo As New SqlCommand
         cmdSaldo.Connection = cn
-        cmdSaldo.CommandText = "select top 1 saldo from com_extrato where cod_produtor=@pcod_produtor order by codigo desc"
+        cmdSaldo.CommandText = "select top 1 saldo from com_extrato with (updlock, holdlock) where cod_produtor=@pcod_produtor order by codigo desc"
         cmdSaldo.Parameters.Add("pcod_produtor", SqlDbType.Int)
         cmdSaldo.Parameters("pcod_produtor").Value = wn_codprod
         Dim drSaldo As SqlDataReader
@@ -253,7 +254,14 @@ Partial Module webservicelocal
         Try
             ' The payment row is only flagged inactive, never deleted, so it stays in the history
             ' next to the balancing entry written below.
-            cmd.ExecuteNonQuery()
+            If cmd.ExecuteNonQuery() = 0 Then
+                transacao.Rollback()
+                fechar_cn(cn)
+                retorno.Rows(0).Item("mensagem") = "Pagamento não encontrado ou já cancelado."
+                retorno.Rows(0).Item("vf") = False
+                frmPagamentosProdutores_Cancelar = retorno
+                Exit Function
+            End If
 
             wn_saldo = 0
             ' The balance is read inside the same transaction as the insert below. That keeps the
@@ -274,13 +282,13 @@ Partial Module webservicelocal
             ' 300 and valor 200 give a credit and 500; valor -200 gives a debit of -200 and also
             ' 500. Zero writes a debit of 0 and leaves the balance unchanged.
             If wn_valor > 0 Then
-                wn_saldo = wn_saldo + wn_valor
+                wn_saldo = wn_saldo + CDec(wn_valor)
 
                 cmdEx.Parameters("ptipodc").Value = "C"
                 cmdEx.Parameters("pvalorc").Value = wn_valor
                 cmdEx.Parameters("pvalord").Value = 0
             Else
-                wn_saldo = wn_saldo - wn_valor
+                wn_saldo = wn_saldo - CDec(wn_valor)
 
                 cmdEx.Parameters("ptipodc").Value = "D"
                 cmdEx.Parameters("pvalorc").Value = 0
@@ -301,6 +309,7 @@ Partial Module webservicelocal
                 retorno.Rows(0).Item("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 retorno.Rows(0).Item("vf") = False
             Catch ex2 As Exception
+                fechar_cn(cn)
                 retorno.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 retorno.Rows(0).Item("vf") = False
             End Try
@@ -363,6 +372,7 @@ Partial Module webservicelocal
                 retorno.Rows(0).Item("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 retorno.Rows(0).Item("vf") = False
             Catch ex2 As Exception
+                fechar_cn(cn)
                 retorno.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 retorno.Rows(0).Item("vf") = False
             End Try
@@ -432,6 +442,7 @@ Partial Module webservicelocal
                 retorno.Rows(0).Item("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 retorno.Rows(0).Item("vf") = False
             Catch ex2 As Exception
+                fechar_cn(cn)
                 retorno.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 retorno.Rows(0).Item("vf") = False
             End Try
