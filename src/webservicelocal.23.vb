@@ -123,6 +123,7 @@ Partial Module webservicelocal
                 tbl.Rows(0)("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 tbl.Rows(0)("vf") = False
             Catch ex2 As Exception
+                fechar_cn(cn)
                 tbl.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tbl.Rows(0)("vf") = False
             End Try
@@ -197,6 +198,7 @@ Partial Module webservicelocal
                 tbl.Rows(0)("vf") = False
 
             Catch ex2 As Exception
+                fechar_cn(cn)
 
                 '// erro checkup
                 tbl.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
@@ -261,7 +263,7 @@ Partial Module webservicelocal
         Dim i As Integer
 
 
-        Dim vsaldo As Single = 0
+        Dim vsaldo As Decimal = 0
 
         Try
             abrir_cnSQL(cn)
@@ -332,6 +334,7 @@ Partial Module webservicelocal
                 tbl.Rows(0)("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 tbl.Rows(0)("vf") = False
             Catch ex2 As Exception
+                fechar_cn(cn)
 
                 '// erro checkup
                 tbl.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
@@ -395,12 +398,12 @@ Partial Module webservicelocal
 
         Dim com_saldo As New SqlClient.SqlCommand
         com_saldo.Connection = cn
-        ' The latest balance is the entry with the highest codigo, not the latest data.
-        com_saldo.CommandText = "select top 1 saldo from com_extrato where cod_produtor=@pcod_produtor order by codigo desc"
+        ' The latest balance is the last entry in data, codigo order.
+        com_saldo.CommandText = "select top 1 saldo from com_extrato where cod_produtor=@pcod_produtor order by data desc, codigo desc"
         com_saldo.Parameters.Add("pcod_produtor", SqlDbType.Int)
 
 
-        Dim vsaldo As Single = 0
+        Dim vsaldo As Decimal = 0
 
         Try
 
