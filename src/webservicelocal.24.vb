@@ -259,7 +259,7 @@ Partial Module webservicelocal
         ' client has several matching proposals.
         Dim ct As New SqlClient.SqlCommand
         ct.Connection = bd
-        ct.CommandText = "select clientes_fones.codcli,clientes_fones.fone,clientes_fones.obs,a_fone.descricao as fone_descricao" &
+        ct.CommandText = "select clientes_fones.codcli,isnull(clientes_fones.fone,'') as fone,isnull(clientes_fones.obs,'') as obs,a_fone.descricao as fone_descricao" &
                          " from seg_proposta inner join seg_pasta on seg_proposta.chavepasta=seg_pasta.chave inner join clientes on seg_pasta.codcli=clientes.codcli inner join ramos on seg_pasta.cod_ramo=ramos.codigo inner join clientes_fones on clientes_fones.codcli=clientes.codcli inner join a_fone on clientes_fones.codtipofone=a_fone.codigo " &
                          w_and &
                          "group by clientes_fones.codcli,clientes_fones.fone,clientes_fones.obs,a_fone.descricao"
