@@ -304,10 +304,10 @@ Partial Module webservicelocal
             cm2.Parameters("pdtmovimento2").Value = wd_dtMovimento2
         End If
 
-        Dim w1 As Single = 0
-        Dim w2 As Single = 0
-        Dim w3 As Single = 0
-        Dim w4 As Single = 0
+        Dim w1 As Decimal = 0
+        Dim w2 As Decimal = 0
+        Dim w3 As Decimal = 0
+        Dim w4 As Decimal = 0
         Try
 
             ' Fill opens the closed connection and closes it again afterwards, so the connection
