@@ -161,11 +161,11 @@ Partial Module webservicelocal
         cm_ende.Connection = cn
         ' Putting the address marked padrao first picks the default one. A client with no address
         ' keeps empty fields.
-        cm_ende.CommandText = "select top 1 endereco,bairro,cidade,estado,cep from clientes_enderecos where codcli=@pcodcli order by padrao desc"
+        cm_ende.CommandText = "select top 1 isnull(endereco,'') as endereco,isnull(bairro,'') as bairro,isnull(cidade,'') as cidade,isnull(estado,'') as estado,isnull(cep,'') as cep from clientes_enderecos where codcli=@pcodcli order by padrao desc"
         cm_ende.Parameters.Add("pcodcli", SqlDbType.Int)
         Dim cm_fones As New SqlClient.SqlCommand
         cm_fones.Connection = cn
-        cm_fones.CommandText = "select fone from clientes_fones where codcli=@pcodcli order by chave"
+        cm_fones.CommandText = "select isnull(fone,'') as fone from clientes_fones where codcli=@pcodcli order by chave"
         cm_fones.Parameters.Add("pcodcli", SqlDbType.Int)
 
         Dim i As Integer, j As Integer
@@ -182,8 +182,8 @@ Partial Module webservicelocal
                     cm_ende.Parameters("pcodcli").Value = dr_cliente("codcli")
                     dr = cm_ende.ExecuteReader
                     If dr.Read Then
-                        ' GetString throws on a NULL column, which sends the whole call into the
-                        ' Catch below.
+                        ' GetString throws on a NULL column, so the address query turns NULL
+                        ' into an empty string.
                         dr_cliente("endereco") = dr.GetString(0)
                         dr_cliente("bairro") = dr.GetString(1)
                         dr_cliente("cidade") = dr.GetString(2)
