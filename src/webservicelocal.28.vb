@@ -119,6 +119,7 @@ Partial Module webservicelocal
                 dsRetorno.Rows(0)("vf") = False
             Catch errx As Exception
                 ' continua
+                fechar_cn(cn)
                 dsRetorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 dsRetorno.Rows(0)("vf") = False
             End Try
