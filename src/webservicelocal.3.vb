@@ -147,12 +147,8 @@ Partial Module webservicelocal
         tbRetorno.Rows(0)("vf") = False
         Dim cmInsert As New SqlCommand
         cmInsert.Connection = cn
-        cmInsert.CommandText = "insert into " & wc_tabelasql & " (" & wc_campodescricao & ") values (@pdescricao)"
         cmInsert.Parameters.Add("pdescricao", SqlDbType.VarChar)
         cmInsert.Parameters("pdescricao").Value = wc_texto
-        Dim cmSelectID As New SqlCommand
-        cmSelectID.Connection = cn
-        cmSelectID.CommandText = "select top 1 codigo from " & wc_tabelasql & " order by codigo desc"
         Dim cmSelectOrdem As New SqlCommand
         cmSelectOrdem.Connection = cn
         cmSelectOrdem.CommandText = "select top 1 ordem from " & wc_tabelasql & " order by ordem desc"
@@ -166,7 +162,6 @@ Partial Module webservicelocal
             abrir_cnSQL(cn)
             tnsInsert = cn.BeginTransaction
             cmInsert.Transaction = tnsInsert
-            cmSelectID.Transaction = tnsInsert
             cmSelectOrdem.Transaction = tnsInsert
             cmUpdateOrdem.Transaction = tnsInsert
         Catch ex As Exception
@@ -178,8 +173,8 @@ Partial Module webservicelocal
             Exit Function
         End Try
         Try
-            cmInsert.ExecuteNonQuery()
-            wn_codigo = cmSelectID.ExecuteScalar
+            cmInsert.CommandText = "insert into " & identificador_sql(wc_tabelasql, True) & " (" & identificador_sql(wc_campodescricao, False) & ") values (@pdescricao); select cast(scope_identity() as int)"
+            wn_codigo = cmInsert.ExecuteScalar
             If wl_temordem = True Then
                 wn_ordem = cmSelectOrdem.ExecuteScalar + 1
                 cmUpdateOrdem.Parameters("pordem").Value = wn_ordem
@@ -192,7 +187,10 @@ Partial Module webservicelocal
             tbRetorno.Rows(0)("codigo") = wn_codigo
             tbRetorno.Rows(0)("vf") = True
         Catch ex As Exception
-            tnsInsert.Rollback()
+            Try
+                tnsInsert.Rollback()
+            Catch ex1 As Exception
+            End Try
             fechar_cn(cn)
             tbRetorno.Rows(0)("mensagem") = mensagem_erro_comum(wc_registro, Err.Description, True)
             tbRetorno.Rows(0)("codigo") = 0
@@ -212,7 +210,6 @@ Partial Module webservicelocal
 
         Dim cmUpdate As New SqlCommand
         cmUpdate.Connection = cn
-        cmUpdate.CommandText = "update " & wc_tabelasql & " set " & wc_campodescricao & "=@pdescricao where " & wc_campochave & "=@pchave"
         cmUpdate.Parameters.Add("pdescricao", SqlDbType.VarChar)
         cmUpdate.Parameters.Add("pchave", SqlDbType.VarChar)
         cmUpdate.Parameters("pdescricao").Value = wc_texto
@@ -231,6 +228,7 @@ Partial Module webservicelocal
             Exit Function
         End Try
         Try
+            cmUpdate.CommandText = "update " & identificador_sql(wc_tabelasql, True) & " set " & identificador_sql(wc_campodescricao, False) & "=@pdescricao where " & identificador_sql(wc_campochave, False) & "=@pchave"
             cmUpdate.ExecuteNonQuery()
             tnsUpdate.Commit()
             fechar_cn(cn)
@@ -238,7 +236,10 @@ Partial Module webservicelocal
             tbRetorno.Rows(0)("codigo") = 0
             tbRetorno.Rows(0)("vf") = True
         Catch ex As Exception
-            tnsUpdate.Rollback()
+            Try
+                tnsUpdate.Rollback()
+            Catch ex1 As Exception
+            End Try
             fechar_cn(cn)
             tbRetorno.Rows(0)("mensagem") = mensagem_erro_comum(wc_registro, Err.Description, True)
             tbRetorno.Rows(0)("codigo") = 0
@@ -258,7 +259,7 @@ Partial Module webservicelocal
         Try
             Dim cmDelete As New SqlCommand
             cmDelete.Connection = cn
-            cmDelete.CommandText = "delete from " & wc_tabelasql & " where " & wc_campochave & "=@pchave"
+            cmDelete.CommandText = "delete from " & identificador_sql(wc_tabelasql, True) & " where " & identificador_sql(wc_campochave, False) & "=@pchave"
             cmDelete.Parameters.Add("pchave", SqlDbType.Int)
             cmDelete.Parameters("pchave").Value = wn_campochave
             abrir_cnSQL(cn)
@@ -280,21 +281,31 @@ Partial Module webservicelocal
         Dim cn As New SqlConnection
         cn.ConnectionString = string_conexao(wc_registro)
         Dim cmUpdate As New SqlCommand
-        cmUpdate.CommandText = "update " & wc_nometabela & " set " & wc_campoordem & "=@pOrdem where " & wc_campocodigo & "=@pCodigo"
         cmUpdate.Connection = cn
         cmUpdate.Parameters.Add("pOrdem", SqlDbType.Int)
         cmUpdate.Parameters.Add("PCodigo", SqlDbType.Int)
+        Dim tnsUpdate As SqlTransaction = Nothing
         Try
+            cmUpdate.CommandText = "update " & identificador_sql(wc_nometabela, True) & " set " & identificador_sql(wc_campoordem, False) & "=@pOrdem where " & identificador_sql(wc_campocodigo, False) & "=@pCodigo"
             abrir_cnSQL(cn)
+            tnsUpdate = cn.BeginTransaction
+            cmUpdate.Transaction = tnsUpdate
             cmUpdate.Parameters("pOrdem").Value = wn_ordem1
             cmUpdate.Parameters("pCodigo").Value = wn_codigo2
             cmUpdate.ExecuteNonQuery()
             cmUpdate.Parameters("pOrdem").Value = wn_ordem2
             cmUpdate.Parameters("pCodigo").Value = wn_codigo1
             cmUpdate.ExecuteNonQuery()
+            tnsUpdate.Commit()
             fechar_cn(cn)
             web_move_cima_baixo_dev = True
         Catch ex As Exception
+            If tnsUpdate IsNot Nothing Then
+                Try
+                    tnsUpdate.Rollback()
+                Catch ex1 As Exception
+                End Try
+            End If
             fechar_cn(cn)
             web_move_cima_baixo_dev = False
         End Try
@@ -370,6 +381,7 @@ Partial Module webservicelocal
                 tbRetorno.Rows(0)("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 tbRetorno.Rows(0)("vf") = False
             Catch ex1 As Exception
+                fechar_cn(cn)
                 tbRetorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tbRetorno.Rows(0)("vf") = False
             End Try
