@@ -308,7 +308,7 @@ Partial Module webservicelocal
 
         Dim cmd2 As New SqlCommand
         cmd2.Connection = cn
-        cmd2.CommandText = "select top 1 codigo from func_cadastro order by codigo desc"
+        cmd2.CommandText = "select cast(@@identity as int)"
 
         Dim tr As SqlTransaction
         Dim wn_ultimo As Integer
@@ -369,8 +369,8 @@ Partial Module webservicelocal
             ' The affected-row count is not checked, so an update that matches no codigo still
             ' commits and reports vf True.
             cmd.ExecuteNonQuery()
-            ' After an insert, the new code is read as the highest codigo within the same
-            ' transaction, before commit. After an update, the code passed in is returned as is.
+            ' After an insert, the new code is read as the session's last identity within the
+            ' same transaction, before commit. After an update, the code passed in is returned as is.
             If wn_codigo <> 0 Then wn_ultimo = wn_codigo Else wn_ultimo = CInt(cmd2.ExecuteScalar())
 
             tr.Commit()
@@ -389,6 +389,7 @@ Partial Module webservicelocal
                 dt.Rows(0)("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 dt.Rows(0)("vf") = False
             Catch ex2 As Exception
+                fechar_cn(cn)
                 dt.Rows(0)("codigo") = 0
                 dt.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 dt.Rows(0)("vf") = False
@@ -465,6 +466,7 @@ Partial Module webservicelocal
                 dt.Rows(0)("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 dt.Rows(0)("vf") = False
             Catch ex2 As Exception
+                fechar_cn(cn)
                 dt.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 dt.Rows(0)("vf") = False
             End Try
