@@ -204,13 +204,13 @@ Partial Module webservicelocal
         End If
         If wn_cnh = 1 Then
             oCmd.Parameters.Add("pdtiniciocnh", SqlDbType.SmallDateTime)
-            oCmd.Parameters.Add("pdtfinalcnh", SqlDbType.SmallDateTime)
+            oCmd.Parameters.Add("pdtfinalcnh", SqlDbType.DateTime)
             oCmd.Parameters("pdtiniciocnh").Value = wd_iniciocnh
             oCmd.Parameters("pdtfinalcnh").Value = wd_finalcnh
         End If
         If wn_cadastro = 1 Then
             oCmd.Parameters.Add("pdtiniciocadastro", SqlDbType.SmallDateTime)
-            oCmd.Parameters.Add("pdtfinalcadastro", SqlDbType.SmallDateTime)
+            oCmd.Parameters.Add("pdtfinalcadastro", SqlDbType.DateTime)
             oCmd.Parameters("pdtiniciocadastro").Value = wd_iniciocadastro
             oCmd.Parameters("pdtfinalcadastro").Value = wd_finalcadastro
         End If
@@ -275,7 +275,7 @@ Partial Module webservicelocal
         ' Reuses the same WHERE text, so it joins clientes to reach those columns. The parameters
         ' are rebuilt below because a SqlParameter can belong to only one command. GROUP BY
         ' removes duplicate phone rows.
-        ocmd_fones.CommandText = "select clientes_fones.codcli,clientes_fones.fone,clientes_fones.obs,a_fone.descricao as fone_descricao from clientes_fones inner join clientes on clientes_fones.codcli=clientes.codcli inner join a_fone on clientes_fones.codtipofone=a_fone.codigo " & filtrosql & "group by clientes_fones.codcli,clientes_fones.fone,clientes_fones.obs,a_fone.descricao"
+        ocmd_fones.CommandText = "select clientes_fones.codcli,isnull(clientes_fones.fone,'') as fone,isnull(clientes_fones.obs,'') as obs,a_fone.descricao as fone_descricao from clientes_fones inner join clientes on clientes_fones.codcli=clientes.codcli inner join a_fone on clientes_fones.codtipofone=a_fone.codigo " & filtrosql & "group by clientes_fones.codcli,clientes_fones.fone,clientes_fones.obs,a_fone.descricao"
         If wn_tipocliente <> 0 Then
             ocmd_fones.Parameters.Add("pcodtipo", SqlDbType.Int)
             ocmd_fones.Parameters("pcodtipo").Value = wn_tipocliente
@@ -286,13 +286,13 @@ Partial Module webservicelocal
         End If
         If wn_cnh = 1 Then
             ocmd_fones.Parameters.Add("pdtiniciocnh", SqlDbType.SmallDateTime)
-            ocmd_fones.Parameters.Add("pdtfinalcnh", SqlDbType.SmallDateTime)
+            ocmd_fones.Parameters.Add("pdtfinalcnh", SqlDbType.DateTime)
             ocmd_fones.Parameters("pdtiniciocnh").Value = wd_iniciocnh
             ocmd_fones.Parameters("pdtfinalcnh").Value = wd_finalcnh
         End If
         If wn_cadastro = 1 Then
             ocmd_fones.Parameters.Add("pdtiniciocadastro", SqlDbType.SmallDateTime)
-            ocmd_fones.Parameters.Add("pdtfinalcadastro", SqlDbType.SmallDateTime)
+            ocmd_fones.Parameters.Add("pdtfinalcadastro", SqlDbType.DateTime)
             ocmd_fones.Parameters("pdtiniciocadastro").Value = wd_iniciocadastro
             ocmd_fones.Parameters("pdtfinalcadastro").Value = wd_finalcadastro
         End If
@@ -354,7 +354,7 @@ Partial Module webservicelocal
         lcmd_endereco.Connection = lcn
         ' Takes the row with the highest padrao. The order among rows with equal padrao is not
         ' fixed.
-        lcmd_endereco.CommandText = "select top 1 endereco,bairro,cidade,estado,cep from clientes_enderecos where codcli=@pcodcli order by padrao desc"
+        lcmd_endereco.CommandText = "select top 1 isnull(endereco,'') as endereco,isnull(bairro,'') as bairro,isnull(cidade,'') as cidade,isnull(estado,'') as estado,isnull(cep,'') as cep from clientes_enderecos where codcli=@pcodcli order by padrao desc"
         lcmd_endereco.Parameters.Add("pcodcli", SqlDbType.Int)
         '<--PESQUISANDO ULTIMO ENDEREÇO
         Try
@@ -371,8 +371,8 @@ Partial Module webservicelocal
                     ' One query runs per client, so the cost grows with the row count.
                     ldr = lcmd_endereco.ExecuteReader
                     If ldr.Read Then
-                        ' GetString throws on a NULL column. That sends control to the Catch and
-                        ' empties the whole result.
+                        ' GetString throws on a NULL column, so the address query turns NULL
+                        ' into an empty string.
                         .Item("endereco") = ldr.GetString(0)
                         .Item("bairro") = ldr.GetString(1)
                         .Item("cidade") = ldr.GetString(2)
