@@ -89,6 +89,7 @@ Partial Module webservicelocal
                 retorno.Rows(0).Item("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 retorno.Rows(0).Item("vf") = False
             Catch ex2 As Exception
+                Call fechar_cn(cn)
                 retorno.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 retorno.Rows(0).Item("vf") = False
             End Try
@@ -228,7 +229,6 @@ Partial Module webservicelocal
                     cmd.ExecuteNonQuery()
                 End With
             Next
-            cmd.ExecuteNonQuery()
             tr.Commit()
             Call fechar_cn(cn)
             retorno.Rows(0).Item("mensagem") = ""
@@ -240,6 +240,7 @@ Partial Module webservicelocal
                 retorno.Rows(0).Item("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 retorno.Rows(0).Item("vf") = False
             Catch ex2 As Exception
+                Call fechar_cn(cn)
                 retorno.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 retorno.Rows(0).Item("vf") = False
             End Try
@@ -289,7 +290,6 @@ Partial Module webservicelocal
                     cmd.ExecuteNonQuery()
                 End With
             Next
-            cmd.ExecuteNonQuery()
             tr.Commit()
             Call fechar_cn(cn)
             retorno.Rows(0).Item("mensagem") = ""
@@ -301,6 +301,7 @@ Partial Module webservicelocal
                 retorno.Rows(0).Item("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 retorno.Rows(0).Item("vf") = False
             Catch ex2 As Exception
+                Call fechar_cn(cn)
                 retorno.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 retorno.Rows(0).Item("vf") = False
             End Try
@@ -350,7 +351,6 @@ Partial Module webservicelocal
                     cmd.ExecuteNonQuery()
                 End With
             Next
-            cmd.ExecuteNonQuery()
             tr.Commit()
             Call fechar_cn(cn)
             retorno.Rows(0).Item("mensagem") = ""
@@ -362,6 +362,7 @@ Partial Module webservicelocal
                 retorno.Rows(0).Item("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 retorno.Rows(0).Item("vf") = False
             Catch ex2 As Exception
+                Call fechar_cn(cn)
                 retorno.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 retorno.Rows(0).Item("vf") = False
             End Try
@@ -423,6 +424,7 @@ Partial Module webservicelocal
                 retorno.Rows(0).Item("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 retorno.Rows(0).Item("vf") = False
             Catch ex2 As Exception
+                Call fechar_cn(cn)
                 retorno.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 retorno.Rows(0).Item("vf") = False
             End Try
@@ -478,6 +480,7 @@ Partial Module webservicelocal
                 retorno.Rows(0).Item("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 retorno.Rows(0).Item("vf") = False
             Catch ex2 As Exception
+                Call fechar_cn(cn)
                 retorno.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 retorno.Rows(0).Item("vf") = False
             End Try
@@ -579,6 +582,7 @@ Partial Module webservicelocal
                 retorno.Rows(0).Item("vf") = False
                 retorno.Rows(0).Item("codigo") = 0
             Catch ex2 As Exception
+                Call fechar_cn(cn)
                 retorno.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 retorno.Rows(0).Item("vf") = False
                 retorno.Rows(0).Item("codigo") = 0
@@ -641,6 +645,7 @@ Partial Module webservicelocal
                 retorno.Rows(0).Item("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 retorno.Rows(0).Item("vf") = False
             Catch ex2 As Exception
+                Call fechar_cn(cn)
                 retorno.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 retorno.Rows(0).Item("vf") = False
             End Try
