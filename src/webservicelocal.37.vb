@@ -58,7 +58,7 @@ Partial Module webservicelocal
 
         cm_ult_codigo = New SqlCommand
         cm_ult_codigo.Connection = cn
-        cm_ult_codigo.CommandText = "select top 1 codigo from usuarios order by codigo desc"
+        cm_ult_codigo.CommandText = "select cast(@@identity as int)"
 
         cm_senha = New SqlCommand
         cm_senha.Connection = cn
@@ -110,6 +110,7 @@ Partial Module webservicelocal
                 tb.Rows(0)("vf") = False
                 tb.Rows(0)("codigo") = 0
             Catch e As Exception
+                fechar_cn(cn)
                 tb.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tb.Rows(0)("vf") = False
                 tb.Rows(0)("codigo") = 0
@@ -191,6 +192,7 @@ Partial Module webservicelocal
                 tb.Rows(0)("mensagem") = mensagem_erro_comum(wc_registro, exc.Message, True)
                 tb.Rows(0)("vf") = False
             Catch e As Exception
+                fechar_cn(cn)
                 tb.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tb.Rows(0)("vf") = False
             End Try
@@ -251,6 +253,7 @@ Partial Module webservicelocal
                 tb.Rows(0)("mensagem") = mensagem_erro_comum(wc_registro, exc.Message, True)
                 tb.Rows(0)("vf") = False
             Catch e As Exception
+                fechar_cn(cn)
                 tb.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tb.Rows(0)("vf") = False
             End Try
@@ -438,7 +441,7 @@ Partial Module webservicelocal
 
         Dim cm_excluiropcao As New SqlCommand
         cm_excluiropcao.Connection = cn
-        cm_excluiropcao.CommandText = "delete from acesso_usuario_opcao where cod_usuario=@pcod_usuario and cod_opcao not in (select acesso_opcao.codigo from acesso_opcao inner join acesso_principal on acesso_opcao.cod_principal=acesso_principal.codigo inner join acesso_usuario_principal on acesso_principal.codigo=acesso_usuario_principal.cod_principal)"
+        cm_excluiropcao.CommandText = "delete from acesso_usuario_opcao where cod_usuario=@pcod_usuario and cod_opcao not in (select acesso_opcao.codigo from acesso_opcao inner join acesso_principal on acesso_opcao.cod_principal=acesso_principal.codigo inner join acesso_usuario_principal on acesso_principal.codigo=acesso_usuario_principal.cod_principal where acesso_usuario_principal.cod_usuario=@pcod_usuario)"
         cm_excluiropcao.Parameters.Add("pcod_usuario", SqlDbType.Int)
         cm_excluiropcao.Parameters("pcod_usuario").Value = wn_codigousuario
 
@@ -486,6 +489,7 @@ Partial Module webservicelocal
                 tb.Rows(0)("mensagem") = mensagem_erro_comum(wc_registro, exc.Message, True)
                 tb.Rows(0)("vf") = False
             Catch e As Exception
+                fechar_cn(cn)
                 tb.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tb.Rows(0)("vf") = False
             End Try
@@ -578,6 +582,7 @@ Partial Module webservicelocal
                 tb.Rows(0)("mensagem") = mensagem_erro_comum(wc_registro, exc.Message, True)
                 tb.Rows(0)("vf") = False
             Catch e As Exception
+                fechar_cn(cn)
                 tb.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tb.Rows(0)("vf") = False
             End Try
