@@ -63,14 +63,15 @@ Partial Module webservicelocal
             tbRetorno.Rows(0)("mensagem") = ""
             tbRetorno.Rows(0)("vf") = True
         Catch ex As Exception
-            ' Rollback itself can throw when the connection has dropped. In that case fechar_cn is
-            ' skipped and only the generic communication message is returned.
+            ' Rollback itself can throw when the connection has dropped. In that case the connection
+            ' is still closed and only the generic communication message is returned.
             Try
                 tr.Rollback()
                 fechar_cn(cn)
                 tbRetorno.Rows(0)("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 tbRetorno.Rows(0)("vf") = False
             Catch ex1 As Exception
+                fechar_cn(cn)
                 tbRetorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tbRetorno.Rows(0)("vf") = False
             End Try
@@ -121,6 +122,7 @@ Partial Module webservicelocal
                 tbRetorno.Rows(0)("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 tbRetorno.Rows(0)("vf") = False
             Catch ex1 As Exception
+                fechar_cn(cn)
                 tbRetorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tbRetorno.Rows(0)("vf") = False
             End Try
@@ -174,6 +176,7 @@ Partial Module webservicelocal
                 tbRetorno.Rows(0)("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 tbRetorno.Rows(0)("vf") = False
             Catch ex1 As Exception
+                fechar_cn(cn)
                 tbRetorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tbRetorno.Rows(0)("vf") = False
             End Try
@@ -218,6 +221,7 @@ Partial Module webservicelocal
                 tbRetorno.Rows(0)("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 tbRetorno.Rows(0)("vf") = False
             Catch ex1 As Exception
+                fechar_cn(cn)
                 tbRetorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tbRetorno.Rows(0)("vf") = False
             End Try
@@ -235,7 +239,7 @@ Partial Module webservicelocal
 
         Dim cmInsert As New SqlClient.SqlCommand
         cmInsert.Connection = cn
-        cmInsert.CommandText = "insert into acesso_personalizado (descricao) values (@pdescricao)"
+        cmInsert.CommandText = "insert into acesso_personalizado (descricao) values (@pdescricao); select cast(scope_identity() as int)"
         cmInsert.Parameters.Add("pdescricao", SqlDbType.VarChar)
         cmInsert.Parameters("pdescricao").Value = wc_descricao
 
@@ -246,10 +250,6 @@ Partial Module webservicelocal
         cmUpdate.Parameters.Add("pcodigo", SqlDbType.Int)
         cmUpdate.Parameters("pdescricao").Value = wc_descricao
         cmUpdate.Parameters("pcodigo").Value = wn_codigo
-
-        Dim cmSELECT_ID As New SqlClient.SqlCommand
-        cmSELECT_ID.Connection = cn
-        cmSELECT_ID.CommandText = "select top 1 codigo from acesso_personalizado order by codigo desc"
 
         Dim cmInsertOPCOES As New SqlClient.SqlCommand
         cmInsertOPCOES.Connection = cn
@@ -271,7 +271,6 @@ Partial Module webservicelocal
             tr = cn.BeginTransaction
             cmInsert.Transaction = tr
             cmUpdate.Transaction = tr
-            cmSELECT_ID.Transaction = tr
             cmInsertOPCOES.Transaction = tr
             cmDelItensAcessos.Transaction = tr
         Catch ex As Exception
@@ -285,11 +284,10 @@ Partial Module webservicelocal
             ' wn_codigo = 0 means a new menu. Any other value is treated as the key of an existing
             ' menu.
             If wn_codigo = 0 Then
-                cmInsert.ExecuteNonQuery()
-                ' The new key is the highest codigo in acesso_personalizado, read inside the same
-                ' transaction right after the insert. ExecuteScalar returns an Object that is
+                ' The new key is returned by the insert itself through scope_identity, inside the
+                ' same transaction. ExecuteScalar returns an Object that is
                 ' converted implicitly to Integer here.
-                wn_codigo = cmSELECT_ID.ExecuteScalar
+                wn_codigo = cmInsert.ExecuteScalar
             Else
                 cmUpdate.ExecuteNonQuery()
                 ' Saving an existing menu replaces its whole item list. Every item is deleted,
@@ -323,6 +321,7 @@ Partial Module webservicelocal
                 ' whose insert was rolled back.
                 tbRetorno.Rows(0)("codigo") = 0
             Catch ex1 As Exception
+                fechar_cn(cn)
                 tbRetorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tbRetorno.Rows(0)("vf") = False
                 tbRetorno.Rows(0)("codigo") = 0
@@ -388,6 +387,7 @@ Partial Module webservicelocal
                 tbRetorno.Rows(0)("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 tbRetorno.Rows(0)("vf") = False
             Catch ex1 As Exception
+                fechar_cn(cn)
                 tbRetorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tbRetorno.Rows(0)("vf") = False
             End Try
@@ -454,6 +454,7 @@ Partial Module webservicelocal
                 ' default of the returned row.
                 tbRetorno.Rows(0)("codigo") = 0
             Catch ex1 As Exception
+                fechar_cn(cn)
                 tbRetorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tbRetorno.Rows(0)("vf") = False
                 tbRetorno.Rows(0)("codigo") = 0
