@@ -76,6 +76,7 @@ Partial Module webservicelocal
                 dtRetorno.Rows(0).Item("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 dtRetorno.Rows(0).Item("vf") = False
             Catch ex2 As Exception
+                Call fechar_cn(cn)
                 dtRetorno.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 dtRetorno.Rows(0).Item("vf") = False
             End Try
@@ -148,6 +149,7 @@ Partial Module webservicelocal
                 dtRetorno.Rows(0).Item("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 dtRetorno.Rows(0).Item("vf") = False
             Catch ex2 As Exception
+                Call fechar_cn(cn)
                 dtRetorno.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 dtRetorno.Rows(0).Item("vf") = False
             End Try
@@ -234,6 +236,7 @@ Partial Module webservicelocal
                 dtRetorno.Rows(0).Item("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 dtRetorno.Rows(0).Item("vf") = False
             Catch ex2 As Exception
+                Call fechar_cn(cn)
                 dtRetorno.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 dtRetorno.Rows(0).Item("vf") = False
             End Try
@@ -299,6 +302,7 @@ Partial Module webservicelocal
                 dtRetorno.Rows(0).Item("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 dtRetorno.Rows(0).Item("vf") = False
             Catch ex2 As Exception
+                Call fechar_cn(cn)
                 dtRetorno.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 dtRetorno.Rows(0).Item("vf") = False
             End Try
@@ -360,6 +364,7 @@ Partial Module webservicelocal
                 dtRetorno.Rows(0).Item("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 dtRetorno.Rows(0).Item("vf") = False
             Catch ex2 As Exception
+                Call fechar_cn(cn)
                 dtRetorno.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 dtRetorno.Rows(0).Item("vf") = False
             End Try
@@ -393,7 +398,8 @@ Partial Module webservicelocal
         ' New templates always start active (ativo=1). The update below never touches ativo, so
         ' saving an existing template keeps its current on/off state.
         cmd.CommandText = "insert into mail_texto (cod_tipo,assunto,titulo,texto,ativo,alinhamento) " &
-                          "values (@pcod_tipo,@passunto,@ptitulo,@ptexto,1,@palinhamento)"
+                          "values (@pcod_tipo,@passunto,@ptitulo,@ptexto,1,@palinhamento); " &
+                          "select cast(scope_identity() as int)"
         cmd.Parameters.Add("pcod_tipo", SqlDbType.Int)
         cmd.Parameters.Add("passunto", SqlDbType.VarChar)
         cmd.Parameters.Add("ptitulo", SqlDbType.VarChar)
@@ -424,21 +430,12 @@ Partial Module webservicelocal
         cmd_update.Parameters("palinhamento").Value = wc_alinhamento
         cmd_update.Parameters("pcodigo").Value = wn_codigo
 
-        Dim cmd_codigo As New SqlCommand
-
-        cmd_codigo.Connection = cn
-        cmd_codigo.CommandText = "select top 1 codigo from mail_texto where cod_tipo=@pcod_tipo order by codigo desc"
-        cmd_codigo.Parameters.Add("pcod_tipo", SqlDbType.Int)
-
-        cmd_codigo.Parameters("pcod_tipo").Value = wn_tipo
-
         Dim trans As SqlTransaction
         Try
             abrir_cnSQL(cn)
             trans = cn.BeginTransaction
             cmd.Transaction = trans
             cmd_update.Transaction = trans
-            cmd_codigo.Transaction = trans
         Catch ex As Exception
             fechar_cn(cn)
             dtRetorno.Rows(0).Item("mensagem") = "Não foi possível conexão com o Banco de Dados."
@@ -453,11 +450,9 @@ Partial Module webservicelocal
             ' other value updates that row in place.
             If wn_codigo = 0 Then
 
-                cmd.ExecuteNonQuery()
-
-                ' The new codigo is read back as the highest codigo with this cod_tipo, inside the
-                ' same transaction, so the value returned assumes codigo grows with each insert.
-                wn_codigo = CInt(cmd_codigo.ExecuteScalar)
+                ' The insert returns the codigo generated for its own row, so concurrent saves of
+                ' the same cod_tipo each get back their own code.
+                wn_codigo = CInt(cmd.ExecuteScalar)
 
             Else
 
@@ -481,6 +476,7 @@ Partial Module webservicelocal
                 dtRetorno.Rows(0).Item("vf") = False
                 dtRetorno.Rows(0).Item("codigo") = 0
             Catch ex2 As Exception
+                Call fechar_cn(cn)
                 dtRetorno.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 dtRetorno.Rows(0).Item("vf") = False
                 dtRetorno.Rows(0).Item("codigo") = 0
