@@ -13,7 +13,7 @@ Partial Module webservicelocal
 
         Dim cmButtons As New SqlClient.SqlCommand
         cmButtons.Connection = cn
-        cmButtons.CommandText = "insert into Appointments (Type,StartDate,EndDate,AllDay,Subject,Location,Description,Status,Label,ResourceID,ResourceIDs,ReminderInfo,RecurrenceInfo,TimeZoneId,CustomField1) values (@pType,@pStartDate,@pEndDate,@pAllDay,@pSubject,@pLocation,@pDescription,@pStatus,@pLabel,@pResourceID,@pResourceIDs,@pReminderInfo,@pRecurrenceInfo,@pTimeZoneId,@pCustomField1)"
+        cmButtons.CommandText = "insert into Appointments (Type,StartDate,EndDate,AllDay,Subject,Location,Description,Status,Label,ResourceID,ResourceIDs,ReminderInfo,RecurrenceInfo,TimeZoneId,CustomField1) values (@pType,@pStartDate,@pEndDate,@pAllDay,@pSubject,@pLocation,@pDescription,@pStatus,@pLabel,@pResourceID,@pResourceIDs,@pReminderInfo,@pRecurrenceInfo,@pTimeZoneId,@pCustomField1); select SCOPE_IDENTITY()"
         cmButtons.Parameters.Add("pType", SqlDbType.Int)
         cmButtons.Parameters.Add("pStartDate", SqlDbType.SmallDateTime)
         cmButtons.Parameters.Add("pEndDate", SqlDbType.SmallDateTime)
@@ -48,12 +48,6 @@ Partial Module webservicelocal
             cmButtons.Parameters("pCustomField1").Value = .Item("CustomField1")
         End With
 
-        Dim cmRetornaId As New SqlClient.SqlCommand
-        cmRetornaId.Connection = cn
-        cmRetornaId.CommandText = "select top 1 uniqueID from Appointments where ResourceID=@pResourceID order by uniqueID desc"
-        cmRetornaId.Parameters.Add("pResourceID", SqlDbType.Int)
-        cmRetornaId.Parameters("pResourceID").Value = tbAgenda.Rows(0).Item("ResourceID")
-
         Dim wn_codigo As Integer = 0
 
         Dim transaction As SqlClient.SqlTransaction
@@ -64,7 +58,6 @@ Partial Module webservicelocal
             transaction = cn.BeginTransaction()
 
             cmButtons.Transaction = transaction
-            cmRetornaId.Transaction = transaction
 
         Catch ex As Exception
             fechar_cn(cn)
@@ -77,9 +70,7 @@ Partial Module webservicelocal
 
         Try
 
-            cmButtons.ExecuteNonQuery()
-
-            wn_codigo = CInt(cmRetornaId.ExecuteScalar())
+            wn_codigo = CInt(cmButtons.ExecuteScalar())
 
             transaction.Commit()
 
@@ -102,6 +93,7 @@ Partial Module webservicelocal
                 tbReturn.Rows(0).Item("codigo") = 0
 
             Catch exx As Exception
+                fechar_cn(cn)
                 tbReturn.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tbReturn.Rows(0).Item("vf") = False
                 tbReturn.Rows(0).Item("codigo") = 0
@@ -205,6 +197,7 @@ Partial Module webservicelocal
                 tbReturn.Rows(0).Item("vf") = False
 
             Catch exx As Exception
+                fechar_cn(cn)
                 tbReturn.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tbReturn.Rows(0).Item("vf") = False
             End Try
@@ -276,6 +269,7 @@ Partial Module webservicelocal
                 tbReturn.Rows(0).Item("vf") = False
 
             Catch exx As Exception
+                fechar_cn(cn)
                 tbReturn.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tbReturn.Rows(0).Item("vf") = False
             End Try
@@ -342,6 +336,7 @@ Partial Module webservicelocal
                 tbReturn.Rows(0).Item("vf") = False
 
             Catch exx As Exception
+                fechar_cn(cn)
                 tbReturn.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tbReturn.Rows(0).Item("vf") = False
             End Try
@@ -408,6 +403,7 @@ Partial Module webservicelocal
                 tbReturn.Rows(0).Item("vf") = False
 
             Catch exx As Exception
+                fechar_cn(cn)
                 tbReturn.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tbReturn.Rows(0).Item("vf") = False
             End Try
@@ -553,6 +549,7 @@ Partial Module webservicelocal
                 tbReturn.Rows(0).Item("vf") = False
 
             Catch exx As Exception
+                fechar_cn(cn)
                 tbReturn.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tbReturn.Rows(0).Item("vf") = False
             End Try
