@@ -245,17 +245,17 @@ Partial Module webservicelocal
         End If
         If wn_cnh = 1 Then
             ' smalldatetime only holds dates from 1900-01-01 to 2079-06-06 and rounds to the
-            ' nearest minute, so a time of 23:59:30 or later becomes 00:00 of the next day. Dates
-            ' are bound only when their flag is set, so unused default dates never reach this
-            ' type.
+            ' nearest minute, so the end bounds (23:59:59) go as datetime, or they would become
+            ' 00:00 of the next day. Dates are bound only when their flag is set, so unused default
+            ' dates never reach these types.
             scmd.Parameters.Add("pdtiniciocnh", SqlDbType.SmallDateTime)
-            scmd.Parameters.Add("pdtfinalcnh", SqlDbType.SmallDateTime)
+            scmd.Parameters.Add("pdtfinalcnh", SqlDbType.DateTime)
             scmd.Parameters("pdtiniciocnh").Value = wd_iniciocnh
             scmd.Parameters("pdtfinalcnh").Value = wd_finalcnh
         End If
         If wn_cadastro = 1 Then
             scmd.Parameters.Add("pdtiniciocadastro", SqlDbType.SmallDateTime)
-            scmd.Parameters.Add("pdtfinalcadastro", SqlDbType.SmallDateTime)
+            scmd.Parameters.Add("pdtfinalcadastro", SqlDbType.DateTime)
             scmd.Parameters("pdtiniciocadastro").Value = wd_iniciocadastro
             scmd.Parameters("pdtfinalcadastro").Value = wd_finalcadastro
         End If
@@ -318,7 +318,7 @@ Partial Module webservicelocal
         ' selected clients come back. The join to clientes is required because every filter clause
         ' refers to clientes columns. Phones whose codtipofone has no a_fone row are dropped by
         ' the inner join. GROUP BY collapses duplicate rows with the same number, obs and type.
-        cmdfones.CommandText = "select clientes_fones.codcli,clientes_fones.fone,clientes_fones.obs,a_fone.descricao as fone_descricao from clientes_fones " _
+        cmdfones.CommandText = "select clientes_fones.codcli,isnull(clientes_fones.fone,'') as fone,isnull(clientes_fones.obs,'') as obs,a_fone.descricao as fone_descricao from clientes_fones " _
                                 & "inner join clientes on clientes_fones.codcli=clientes.codcli " _
                                 & "inner join a_fone on clientes_fones.codtipofone=a_fone.codigo " _
                                 & wc_filtro &
@@ -334,13 +334,13 @@ Partial Module webservicelocal
         End If
         If wn_cnh = 1 Then
             cmdfones.Parameters.Add("pdtiniciocnh", SqlDbType.SmallDateTime)
-            cmdfones.Parameters.Add("pdtfinalcnh", SqlDbType.SmallDateTime)
+            cmdfones.Parameters.Add("pdtfinalcnh", SqlDbType.DateTime)
             cmdfones.Parameters("pdtiniciocnh").Value = wd_iniciocnh
             cmdfones.Parameters("pdtfinalcnh").Value = wd_finalcnh
         End If
         If wn_cadastro = 1 Then
             cmdfones.Parameters.Add("pdtiniciocadastro", SqlDbType.SmallDateTime)
-            cmdfones.Parameters.Add("pdtfinalcadastro", SqlDbType.SmallDateTime)
+            cmdfones.Parameters.Add("pdtfinalcadastro", SqlDbType.DateTime)
             cmdfones.Parameters("pdtiniciocadastro").Value = wd_iniciocadastro
             cmdfones.Parameters("pdtfinalcadastro").Value = wd_finalcadastro
         End If
@@ -417,13 +417,13 @@ Partial Module webservicelocal
         End If
         If wn_cnh = 1 Then
             cmdemails.Parameters.Add("pdtiniciocnh", SqlDbType.SmallDateTime)
-            cmdemails.Parameters.Add("pdtfinalcnh", SqlDbType.SmallDateTime)
+            cmdemails.Parameters.Add("pdtfinalcnh", SqlDbType.DateTime)
             cmdemails.Parameters("pdtiniciocnh").Value = wd_iniciocnh
             cmdemails.Parameters("pdtfinalcnh").Value = wd_finalcnh
         End If
         If wn_cadastro = 1 Then
             cmdemails.Parameters.Add("pdtiniciocadastro", SqlDbType.SmallDateTime)
-            cmdemails.Parameters.Add("pdtfinalcadastro", SqlDbType.SmallDateTime)
+            cmdemails.Parameters.Add("pdtfinalcadastro", SqlDbType.DateTime)
             cmdemails.Parameters("pdtiniciocadastro").Value = wd_iniciocadastro
             cmdemails.Parameters("pdtfinalcadastro").Value = wd_finalcadastro
         End If
