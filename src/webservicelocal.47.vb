@@ -28,7 +28,7 @@ Partial Module webservicelocal
         ' before executing, so a value left unset would carry over from the previous row.
         Dim cm As New SqlClient.SqlCommand
         cm.Connection = cn
-        cm.CommandText = "insert into cp_nota (nota,cod_ccusto,cod_fornecedor,cod_grupo,cod_subgrupo,dtemissao,dtlanca,vlbruto,vldesconto,vlliquido,cod_usuario,automatico,obs) values (@pnota,@pcod_ccusto,@pcod_fornecedor,@pcod_grupo,@pcod_subgrupo,@pdtemissao,@pdtlanca,@pvlbruto,@pvldesconto,@pvlliquido,@pcod_usuario,@pautomatico,@pobs)"
+        cm.CommandText = "insert into cp_nota (nota,cod_ccusto,cod_fornecedor,cod_grupo,cod_subgrupo,dtemissao,dtlanca,vlbruto,vldesconto,vlliquido,cod_usuario,automatico,obs) values (@pnota,@pcod_ccusto,@pcod_fornecedor,@pcod_grupo,@pcod_subgrupo,@pdtemissao,@pdtlanca,@pvlbruto,@pvldesconto,@pvlliquido,@pcod_usuario,@pautomatico,@pobs); select cast(scope_identity() as int)"
         cm.Parameters.Add("pnota", SqlDbType.VarChar)
         cm.Parameters.Add("pcod_ccusto", SqlDbType.Int)
         cm.Parameters.Add("pcod_fornecedor", SqlDbType.Int)
@@ -42,14 +42,6 @@ Partial Module webservicelocal
         cm.Parameters.Add("pcod_usuario", SqlDbType.Int)
         cm.Parameters.Add("pautomatico", SqlDbType.VarChar)
         cm.Parameters.Add("pobs", SqlDbType.VarChar)
-
-        Dim cm4 As New SqlClient.SqlCommand
-        cm4.Connection = cn
-        ' Reads back the supplier's highest invoice code after the insert, and that code becomes
-        ' the new invoice's code. It relies on the insert being that supplier's highest codigo
-        ' when this runs.
-        cm4.CommandText = "select top 1 codigo from cp_nota where cod_fornecedor=@pcod_fornecedor order by codigo desc"
-        cm4.Parameters.Add("pcod_fornecedor", SqlDbType.Int)
 
         Dim cm2 As New SqlClient.SqlCommand
         cm2.Connection = cn
@@ -85,7 +77,7 @@ Partial Module webservicelocal
 
         Dim cm3_2 As New SqlClient.SqlCommand
         cm3_2.Connection = cn
-        cm3_2.CommandText = "insert into cp_titulo (cod_nota,nparcela,titulo,cod_local,cod_status,dtvencimento,vloriginal,vldesconto,documento,cod_cc,cod_formapagto,dtpagamento,vlpago,dtbaixa,vljuros) values (@pcod_nota,@pnparcela,@ptitulo,@pcod_local,@pcod_status,@pdtvencimento,@pvloriginal,@pvldesconto,@pdocumento,@pcod_cc,@pcod_formapagto,@pdtpagamento,@pvlpago,@pdtbaixa,@pvljuros)"
+        cm3_2.CommandText = "insert into cp_titulo (cod_nota,nparcela,titulo,cod_local,cod_status,dtvencimento,vloriginal,vldesconto,documento,cod_cc,cod_formapagto,dtpagamento,vlpago,dtbaixa,vljuros) values (@pcod_nota,@pnparcela,@ptitulo,@pcod_local,@pcod_status,@pdtvencimento,@pvloriginal,@pvldesconto,@pdocumento,@pcod_cc,@pcod_formapagto,@pdtpagamento,@pvlpago,@pdtbaixa,@pvljuros); select cast(scope_identity() as int)"
         cm3_2.Parameters.Add("pcod_nota", SqlDbType.Int)
         cm3_2.Parameters.Add("pnparcela", SqlDbType.Int)
         cm3_2.Parameters.Add("ptitulo", SqlDbType.VarChar)
@@ -121,7 +113,7 @@ Partial Module webservicelocal
 
         ' Running account balance. It starts from the last statement row and drops by each debit
         ' posted in this call.
-        Dim wn_saldo As Single = 0
+        Dim wn_saldo As Decimal = 0
 
         Dim cm23_3 As New SqlClient.SqlCommand
         cm23_3.Connection = cn
@@ -150,12 +142,6 @@ Partial Module webservicelocal
         cm9.Connection = cn
         cm9.CommandText = "select descricao from cp_subgrupo where codigo=@pcodigo"
         cm9.Parameters.Add("pcodigo", SqlDbType.Int)
-        Dim cm10 As New SqlClient.SqlCommand
-        cm10.Connection = cn
-        ' Takes the highest instalment code for the account as the code of the instalment just
-        ' inserted. It runs inside the same transaction, right after that insert.
-        cm10.CommandText = "select top 1 codigo from cp_titulo where cod_cc=@pcod_cc order by codigo desc"
-        cm10.Parameters.Add("pcod_cc", SqlDbType.Int)
         Dim wc_grupo As String = ""
         Dim wc_subgrupo As String = ""
         Dim wc_historico As String = ""
@@ -168,7 +154,6 @@ Partial Module webservicelocal
             Rotinas.abrir_cnSQL(cn)
             tr = cn.BeginTransaction
             cm.Transaction = tr
-            cm4.Transaction = tr
             cm2.Transaction = tr
             cm3.Transaction = tr
             cm3_2.Transaction = tr
@@ -179,7 +164,6 @@ Partial Module webservicelocal
             cm5.Transaction = tr
             cm8.Transaction = tr
             cm9.Transaction = tr
-            cm10.Transaction = tr
 
         Catch ex As Exception
             ' Reached if opening the connection or starting the transaction fails. Nothing has
@@ -196,8 +180,9 @@ Partial Module webservicelocal
             ' each debit row in the loop.
             If tp = "I" And wl_baixar = True Then
                 wn_saldo = 0
-                ' The balance comes from the first instalment's account only. An empty instalment
-                ' table throws here, and the whole save rolls back.
+                ' The first instalment's account balance is read here, and each paid row rereads
+                ' its own account's balance. An empty instalment table throws here, and the whole
+                ' save rolls back.
                 cm23_3.Parameters("pcod_cc").Value = tbTituloIncluir.Rows(0)("cod_cc")
                 rds = cm23_3.ExecuteReader
                 If rds.Read Then
@@ -232,12 +217,9 @@ Partial Module webservicelocal
                     cm.Parameters("pcod_usuario").Value = .Item("cod_usuario")
                     cm.Parameters("pautomatico").Value = .Item("automatico")
                     cm.Parameters("pobs").Value = .Item("obs")
-                    cm.ExecuteNonQuery()
-
-                    cm4.Parameters("pcod_fornecedor").Value = .Item("cod_fornecedor")
                     ' From here on, wn_codigonota holds the new invoice code. The instalments and
                     ' the return value use it.
-                    wn_codigonota = cm4.ExecuteScalar
+                    wn_codigonota = cm.ExecuteScalar
 
                 End With
 
@@ -281,12 +263,18 @@ Partial Module webservicelocal
                             cm3_2.Parameters("pvlpago").Value = .Item("vloriginal")
                             cm3_2.Parameters("pdtbaixa").Value = Rotinas.data12(Today)
                             cm3_2.Parameters("pvljuros").Value = 0
-                            cm3_2.ExecuteNonQuery()
+                            ' The insert returns the new instalment's code for the statement row.
+                            wn_codigotituloa = cm3_2.ExecuteScalar
 
-                            ' Must run after this row's insert so it picks up the new instalment's
-                            ' code for the statement row.
-                            cm10.Parameters("pcod_cc").Value = .Item("cod_cc")
-                            wn_codigotituloa = cm10.ExecuteScalar
+                            ' The balance is read for this row's account. Rows posted earlier in
+                            ' this call are visible inside the transaction.
+                            cm23_3.Parameters("pcod_cc").Value = .Item("cod_cc")
+                            rds = cm23_3.ExecuteReader
+                            wn_saldo = 0
+                            If rds.Read Then
+                                wn_saldo = rds.GetDecimal(0)
+                            End If
+                            rds.Close()
 
                             ' Each debit chains from the previous one. For example, a balance of
                             ' 1000 with instalments of 300 and 200 gives statement balances of 700
@@ -408,6 +396,7 @@ Partial Module webservicelocal
             Catch exx As Exception
                 ' Reached when the rollback or the closing itself fails. A generic connection
                 ' message replaces the original error.
+                Rotinas.fechar_cn(cn)
                 tabelaR.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tabelaR.Rows(0)("vf") = False
                 tabelaR.Rows(0)("codigo") = 0
