@@ -115,6 +115,7 @@ Partial Module webservicelocal
                 rt.Rows(0)("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 rt.Rows(0)("vf") = False
             Catch Exc As Exception
+                fechar_cn(cn)
                 rt.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 rt.Rows(0)("vf") = False
             End Try
@@ -246,6 +247,7 @@ Partial Module webservicelocal
                 rt.Rows(0)("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 rt.Rows(0)("vf") = False
             Catch Exc As Exception
+                fechar_cn(cn)
                 rt.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 rt.Rows(0)("vf") = False
             End Try
@@ -347,6 +349,7 @@ Partial Module webservicelocal
                 rt.Rows(0)("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 rt.Rows(0)("vf") = False
             Catch Exc As Exception
+                fechar_cn(cn)
                 rt.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 rt.Rows(0)("vf") = False
             End Try
@@ -404,6 +407,7 @@ Partial Module webservicelocal
                 rt.Rows(0)("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 rt.Rows(0)("vf") = False
             Catch Exc As Exception
+                fechar_cn(cn)
                 rt.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 rt.Rows(0)("vf") = False
             End Try
@@ -464,6 +468,7 @@ Partial Module webservicelocal
                 rt.Rows(0)("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 rt.Rows(0)("vf") = False
             Catch Exc As Exception
+                fechar_cn(cn)
                 rt.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 rt.Rows(0)("vf") = False
             End Try
@@ -518,6 +523,7 @@ Partial Module webservicelocal
                 rt.Rows(0)("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 rt.Rows(0)("vf") = False
             Catch Exc As Exception
+                fechar_cn(cn)
                 rt.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 rt.Rows(0)("vf") = False
             End Try
