@@ -72,10 +72,10 @@ Partial Module webservicelocal
         tb_retornow.Rows(0).Item("mensagem") = ""
         tb_retornow.Rows(0).Item("vf") = False
 
-        Dim cmdperguntas, cmdprimeiraresposta, cmdrespostas As New SqlCommand
+        Dim cmdperguntas, cmdrespostas As New SqlCommand
 
         cmdperguntas.Connection = cn
-        cmdperguntas.CommandText = "insert into perfil_perguntas (chave_tipo,chave_status,pergunta) values (@pchave_tipo,@pchave_status,@ppergunta)"
+        cmdperguntas.CommandText = "insert into perfil_perguntas (chave_tipo,chave_status,pergunta) values (@pchave_tipo,@pchave_status,@ppergunta); select scope_identity()"
         cmdperguntas.Parameters.Add("pchave_tipo", SqlDbType.Int)
         cmdperguntas.Parameters.Add("pchave_status", SqlDbType.Int)
         cmdperguntas.Parameters.Add("ppergunta", SqlDbType.VarChar)
@@ -84,11 +84,6 @@ Partial Module webservicelocal
         ' frmPerfilAlterarStatus_Salvar.
         cmdperguntas.Parameters("pchave_status").Value = 1
         cmdperguntas.Parameters("ppergunta").Value = wc_pergunta
-
-        cmdprimeiraresposta.Connection = cn
-        ' Reads back the highest question key. It runs inside the same transaction right after the
-        ' insert, so the question just added is visible to it.
-        cmdprimeiraresposta.CommandText = "select top 1 chave from perfil_perguntas order by chave desc"
 
         cmdrespostas.Connection = cn
         cmdrespostas.CommandText = "insert into perfil_respostas (chave_pergunta,resposta) values (@pchave_pergunta,@presposta)"
@@ -107,7 +102,6 @@ Partial Module webservicelocal
             ' with a pending local transaction when its own Transaction is unset.
             tans = cn.BeginTransaction
             cmdperguntas.Transaction = tans
-            cmdprimeiraresposta.Transaction = tans
             cmdrespostas.Transaction = tans
         Catch ex As Exception
             Rotinas.fechar_cn(cn)
@@ -117,13 +111,12 @@ Partial Module webservicelocal
         End Try
 
         Try
-            cmdperguntas.ExecuteNonQuery()
+            ' totalresposta holds the new question's key, not a count, and becomes
+            ' chave_pergunta of every answer.
+            totalresposta = CInt(cmdperguntas.ExecuteScalar())
             ' Only types 3 and up store answers. For lower types tbRespostas is ignored and may be
             ' empty or Nothing.
             If CInt(wn_tipo) >= 3 Then
-                ' totalresposta holds the new question's key, not a count, and becomes
-                ' chave_pergunta of every answer.
-                totalresposta = CInt(cmdprimeiraresposta.ExecuteScalar())
                 ' Each row needs a "resposta" column. An empty table saves the question with no
                 ' answers.
                 For i = 0 To tbRespostas.Rows.Count - 1
@@ -147,6 +140,7 @@ Partial Module webservicelocal
                 tb_retornow.Rows(0).Item("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 tb_retornow.Rows(0).Item("vf") = False
             Catch ex2 As Exception
+                Rotinas.fechar_cn(cn)
                 tb_retornow.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tb_retornow.Rows(0).Item("vf") = False
             End Try
@@ -205,6 +199,7 @@ Partial Module webservicelocal
                 tb_retornow.Rows(0).Item("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 tb_retornow.Rows(0).Item("vf") = False
             Catch ex2 As Exception
+                Rotinas.fechar_cn(cn)
                 tb_retornow.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tb_retornow.Rows(0).Item("vf") = False
             End Try
@@ -333,6 +328,7 @@ Partial Module webservicelocal
                 tb_retornow.Rows(0).Item("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 tb_retornow.Rows(0).Item("vf") = False
             Catch ex2 As Exception
+                Rotinas.fechar_cn(cn)
                 tb_retornow.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tb_retornow.Rows(0).Item("vf") = False
             End Try
@@ -390,6 +386,7 @@ Partial Module webservicelocal
                 tb_retornow.Rows(0).Item("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 tb_retornow.Rows(0).Item("vf") = False
             Catch ex2 As Exception
+                Rotinas.fechar_cn(cn)
                 tb_retornow.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tb_retornow.Rows(0).Item("vf") = False
             End Try
@@ -414,21 +411,14 @@ Partial Module webservicelocal
         tb_retornow.Rows(0).Item("mensagem") = ""
         tb_retornow.Rows(0).Item("vf") = False
 
-        Dim cmdrespostas, cmdprimeiraresposta As New SqlCommand
+        Dim cmdrespostas As New SqlCommand
 
         cmdrespostas.Connection = cn
-        cmdrespostas.CommandText = "insert into perfil_respostas (chave_pergunta,resposta) values (@pchave_pergunta,@presposta)"
+        cmdrespostas.CommandText = "insert into perfil_respostas (chave_pergunta,resposta) values (@pchave_pergunta,@presposta); select scope_identity()"
         cmdrespostas.Parameters.Add("pchave_pergunta", SqlDbType.Int)
         cmdrespostas.Parameters.Add("presposta", SqlDbType.VarChar)
         cmdrespostas.Parameters("pchave_pergunta").Value = wn_chave
         cmdrespostas.Parameters("presposta").Value = wc_resposta
-
-        cmdprimeiraresposta.Connection = cn
-        ' Reads the highest answer key for this question inside the same transaction, right after
-        ' the insert, so it returns the answer just added.
-        cmdprimeiraresposta.CommandText = "select top 1 chave from perfil_respostas where chave_pergunta=@pchave_pergunta order by chave desc"
-        cmdprimeiraresposta.Parameters.Add("pchave_pergunta", SqlDbType.Int)
-        cmdprimeiraresposta.Parameters("pchave_pergunta").Value = wn_chave
 
 
         Dim tans As SqlTransaction
@@ -440,7 +430,6 @@ Partial Module webservicelocal
             Rotinas.abrir_cnSQL(cn)
             tans = cn.BeginTransaction
             cmdrespostas.Transaction = tans
-            cmdprimeiraresposta.Transaction = tans
         Catch ex As Exception
             Rotinas.fechar_cn(cn)
             tb_retornow.Rows(0).Item("codigo") = 0
@@ -450,10 +439,9 @@ Partial Module webservicelocal
         End Try
 
         Try
-            cmdrespostas.ExecuteNonQuery()
             ' The key is read before the commit. If the commit fails, "codigo" is reset to 0 along
             ' with vf.
-            totalresposta = CInt(cmdprimeiraresposta.ExecuteScalar())
+            totalresposta = CInt(cmdrespostas.ExecuteScalar())
             tans.Commit()
             Rotinas.fechar_cn(cn)
             tb_retornow.Rows(0).Item("codigo") = totalresposta
@@ -467,6 +455,7 @@ Partial Module webservicelocal
                 tb_retornow.Rows(0).Item("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 tb_retornow.Rows(0).Item("vf") = False
             Catch ex2 As Exception
+                Rotinas.fechar_cn(cn)
                 tb_retornow.Rows(0).Item("codigo") = 0
                 tb_retornow.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tb_retornow.Rows(0).Item("vf") = False
@@ -526,6 +515,7 @@ Partial Module webservicelocal
                 tb_retornow.Rows(0).Item("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 tb_retornow.Rows(0).Item("vf") = False
             Catch ex2 As Exception
+                Rotinas.fechar_cn(cn)
                 tb_retornow.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tb_retornow.Rows(0).Item("vf") = False
             End Try
@@ -589,6 +579,7 @@ Partial Module webservicelocal
                 tb_retornow.Rows(0).Item("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 tb_retornow.Rows(0).Item("vf") = False
             Catch ex2 As Exception
+                Rotinas.fechar_cn(cn)
                 tb_retornow.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tb_retornow.Rows(0).Item("vf") = False
             End Try
