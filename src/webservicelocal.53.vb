@@ -19,7 +19,7 @@ Partial Module webservicelocal
         Dim cn As New SqlConnection
         Dim tb_prospect As dsRetornoWeb.retornoDataTable
         Dim trans As SqlTransaction
-        Dim cm, cm1, cm3 As SqlCommand
+        Dim cm, cm1 As SqlCommand
         Dim wn_codigo As Integer = 0
 
         cn.ConnectionString = string_conexao(wc_registro)
@@ -34,7 +34,7 @@ Partial Module webservicelocal
 
         cm = New SqlCommand
         cm.Connection = cn
-        cm.CommandText = "insert into prospect (chaveproposta,dtmovimento,hrmovimento,descricao,cod_usuario) values (@pchaveproposta,@pdtmovimento,@phrmovimento,@pdescricao,@pcod_usuario)"
+        cm.CommandText = "insert into prospect (chaveproposta,dtmovimento,hrmovimento,descricao,cod_usuario) values (@pchaveproposta,@pdtmovimento,@phrmovimento,@pdescricao,@pcod_usuario); select cast(scope_identity() as int)"
         cm.Parameters.Add("pchaveproposta", SqlDbType.Int)
         cm.Parameters.Add("pdtmovimento", SqlDbType.SmallDateTime)
         cm.Parameters.Add("phrmovimento", SqlDbType.VarChar)
@@ -60,14 +60,6 @@ Partial Module webservicelocal
         cm1.Parameters("phrprospeccao").Value = wc_horaprospeccao
         cm1.Parameters("pchave").Value = wn_chaveproposta
 
-        cm3 = New SqlCommand
-        cm3.Connection = cn
-        ' The newest prospect code for this proposal is read after the insert in the same
-        ' transaction. That code is taken to be the row just added.
-        cm3.CommandText = "select top 1 codigo from prospect where chaveproposta=@pchaveproposta order by codigo desc"
-        cm3.Parameters.Add("pchaveproposta", SqlDbType.Int)
-        cm3.Parameters("pchaveproposta").Value = wn_chaveproposta
-
         ' If opening the connection or starting the transaction fails, the method returns at once
         ' with a connection message and writes nothing.
         Try
@@ -75,7 +67,6 @@ Partial Module webservicelocal
             trans = cn.BeginTransaction
             cm.Transaction = trans
             cm1.Transaction = trans
-            cm3.Transaction = trans
         Catch ex As Exception
             Call fechar_cn(cn)
             tb_prospect.Rows(0).Item("codigo") = 0
@@ -86,9 +77,9 @@ Partial Module webservicelocal
         End Try
 
         Try
-            cm.ExecuteNonQuery()
+            ' The insert returns the code of the row it just added.
+            wn_codigo = cm.ExecuteScalar
             cm1.ExecuteNonQuery()
-            wn_codigo = cm3.ExecuteScalar
             trans.Commit()
             Call fechar_cn(cn)
             tb_prospect.Rows(0).Item("codigo") = wn_codigo
@@ -104,6 +95,7 @@ Partial Module webservicelocal
                 tb_prospect.Rows(0).Item("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 tb_prospect.Rows(0).Item("vf") = False
             Catch ex1 As Exception
+                Call fechar_cn(cn)
                 tb_prospect.Rows(0).Item("codigo") = 0
                 tb_prospect.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tb_prospect.Rows(0).Item("vf") = False
@@ -163,6 +155,7 @@ Partial Module webservicelocal
                 tb_prospect.Rows(0).Item("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 tb_prospect.Rows(0).Item("vf") = False
             Catch ex1 As Exception
+                Call fechar_cn(cn)
                 tb_prospect.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tb_prospect.Rows(0).Item("vf") = False
             End Try
@@ -257,6 +250,7 @@ Partial Module webservicelocal
                 tb_prospect.Rows(0).Item("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 tb_prospect.Rows(0).Item("vf") = False
             Catch ex1 As Exception
+                Call fechar_cn(cn)
                 tb_prospect.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tb_prospect.Rows(0).Item("vf") = False
             End Try
@@ -377,6 +371,7 @@ Partial Module webservicelocal
                 tb_retorno.Rows(0).Item("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 tb_retorno.Rows(0).Item("vf") = False
             Catch ex1 As Exception
+                Call fechar_cn(cn)
                 tb_retorno.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tb_retorno.Rows(0).Item("vf") = False
             End Try
@@ -393,7 +388,7 @@ Partial Module webservicelocal
     Function frmClausulas_IncluirAlterar(ByVal wc_registro As String, ByVal wn_chave As Integer, ByVal wn_ramo As Integer, ByVal wc_descricao As String, ByVal wc_obs As String, ByVal wl_padrao As Boolean) As DataTable
         Dim cn As New SqlConnection
         Dim trans As SqlTransaction
-        Dim cm, cm1, cm2, cm3, cm4 As SqlCommand
+        Dim cm, cm1, cm3, cm4 As SqlCommand
         Dim wn_chave_ As Integer = 0
         Dim wn_ordem As Integer = 0
         Dim tb_retorno As dsRetornoWeb.retornoDataTable
@@ -407,7 +402,7 @@ Partial Module webservicelocal
 
         cm = New SqlCommand
         cm.Connection = cn
-        cm.CommandText = "insert into clausulas (cod_ramo,descricao,obs_padrao,uso_padrao) values (@pcod_ramo,@pdescricao,@pobs_padrao,@puso_padrao)"
+        cm.CommandText = "insert into clausulas (cod_ramo,descricao,obs_padrao,uso_padrao) values (@pcod_ramo,@pdescricao,@pobs_padrao,@puso_padrao); select cast(scope_identity() as int)"
         cm.Parameters.Add("pcod_ramo", SqlDbType.Int)
         cm.Parameters.Add("pdescricao", SqlDbType.VarChar)
         cm.Parameters.Add("pobs_padrao", SqlDbType.VarChar)
@@ -429,10 +424,6 @@ Partial Module webservicelocal
         cm1.Parameters("puso_padrao").Value = wl_padrao
         cm1.Parameters("pchave").Value = wn_chave
 
-        cm2 = New SqlCommand
-        cm2.Connection = cn
-        cm2.CommandText = "select top 1 chave from clausulas order by chave desc"
-
         cm3 = New SqlCommand
         cm3.Connection = cn
         cm3.CommandText = "select top 1 ordem from clausulas order by ordem desc"
@@ -448,7 +439,6 @@ Partial Module webservicelocal
             trans = cn.BeginTransaction
             cm.Transaction = trans
             cm1.Transaction = trans
-            cm2.Transaction = trans
             cm3.Transaction = trans
             cm4.Transaction = trans
         Catch ex As Exception
@@ -461,10 +451,9 @@ Partial Module webservicelocal
 
         Try
             If wn_chave = 0 Then
-                cm.ExecuteNonQuery()
-                ' The new clause's key is taken as the highest chave in the whole clausulas table.
-                ' This read happens inside the transaction, right after the insert.
-                wn_chave_ = cm2.ExecuteScalar
+                ' The new clause's key is the identity value returned by its own insert batch.
+                ' This read happens inside the transaction, together with the insert.
+                wn_chave_ = cm.ExecuteScalar
                 ' The new clause goes after the highest ordem across all clausulas, not only those
                 ' of wn_ramo. For example, if the top ordem is 7, the new clause gets 8.
                 wn_ordem = cm3.ExecuteScalar() + 1
@@ -480,10 +469,16 @@ Partial Module webservicelocal
             tb_retorno.Rows(0).Item("mensagem") = ""
             tb_retorno.Rows(0).Item("vf") = True
         Catch ex As Exception
-            trans.Rollback()
-            Call fechar_cn(cn)
-            tb_retorno.Rows(0).Item("mensagem") = mensagem_erro_comum(wc_registro, Err.Description, True)
-            tb_retorno.Rows(0).Item("vf") = False
+            Try
+                trans.Rollback()
+                Call fechar_cn(cn)
+                tb_retorno.Rows(0).Item("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
+                tb_retorno.Rows(0).Item("vf") = False
+            Catch ex1 As Exception
+                Call fechar_cn(cn)
+                tb_retorno.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
+                tb_retorno.Rows(0).Item("vf") = False
+            End Try
         End Try
 
         frmClausulas_IncluirAlterar = tb_retorno
