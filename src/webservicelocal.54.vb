@@ -32,7 +32,7 @@ Partial Module webservicelocal
         Dim cmdIns As New SqlClient.SqlCommand
         cmdIns.Connection = cn
         ' ordem is not part of the insert. It is filled in afterwards from the current maximum.
-        cmdIns.CommandText = "insert into coberturas (cod_ramo,descricao,is_padrao,premio_padrao,franquia_padrao,obs_padrao,uso_padrao) values (@pcod_ramo,@pdescricao,@pis_padrao,@ppremio_padrao,@pfranquia_padrao,@pobs_padrao,@puso_padrao)"
+        cmdIns.CommandText = "insert into coberturas (cod_ramo,descricao,is_padrao,premio_padrao,franquia_padrao,obs_padrao,uso_padrao) values (@pcod_ramo,@pdescricao,@pis_padrao,@ppremio_padrao,@pfranquia_padrao,@pobs_padrao,@puso_padrao); select cast(scope_identity() as int)"
         cmdIns.Parameters.Add("pcod_ramo", SqlDbType.Int)
         cmdIns.Parameters.Add("pdescricao", SqlDbType.VarChar)
         cmdIns.Parameters.Add("pis_padrao", SqlDbType.Decimal)
@@ -66,13 +66,9 @@ Partial Module webservicelocal
         cmdAlt.Parameters("puso_padrao").Value = wl_padrao
         cmdAlt.Parameters("pchave").Value = wn_chave
 
-        Dim cmdUltimaChave As New SqlClient.SqlCommand
-        cmdUltimaChave.Connection = cn
-        cmdUltimaChave.CommandText = "select top 1 chave from coberturas order by chave desc"
-
         Dim cmdUltimaOrdem As New SqlClient.SqlCommand
         cmdUltimaOrdem.Connection = cn
-        cmdUltimaOrdem.CommandText = "select top 1 ordem from coberturas order by ordem desc"
+        cmdUltimaOrdem.CommandText = "select isnull(max(ordem),0) from coberturas"
 
         Dim cmdAtuOrdemCobertura As New SqlClient.SqlCommand
         cmdAtuOrdemCobertura.Connection = cn
@@ -90,7 +86,6 @@ Partial Module webservicelocal
             trans = cn.BeginTransaction
             cmdIns.Transaction = trans
             cmdAlt.Transaction = trans
-            cmdUltimaChave.Transaction = trans
             cmdUltimaOrdem.Transaction = trans
             cmdAtuOrdemCobertura.Transaction = trans
         Catch ex As Exception
@@ -105,10 +100,8 @@ Partial Module webservicelocal
             ' A key of 0 means a new record; any other value updates that key only.
             If wn_chave = 0 Then
                 'Incluir
-                cmdIns.ExecuteNonQuery()
-                ' Reads the highest key in coberturas and takes it as the row just inserted. It
-                ' runs inside the same transaction, so it sees the uncommitted insert.
-                nl_chave = cmdUltimaChave.ExecuteScalar
+                ' The insert returns the key generated for the row it just added.
+                nl_chave = cmdIns.ExecuteScalar
                 ' The new coverage goes to the end of the display order. For example, if the
                 ' highest ordem is 7, the new row gets 8. The insert leaves ordem unset, so it
                 ' must be assigned here before the commit.
@@ -134,10 +127,13 @@ Partial Module webservicelocal
             ' trans is always assigned when this point is reached, because a failure to open the
             ' connection or start the transaction returns earlier. Rolling back undoes a partial
             ' insert whose ordem was never set.
-            trans.Rollback()
+            Try
+                trans.Rollback()
+            Catch
+            End Try
             fechar_cn(cn)
             ' The error text goes back in mensagem with vf False; the caller decides what to show.
-            dsHis.Rows(0).Item("mensagem") = mensagem_erro_comum(wc_registro, Err.Description, True)
+            dsHis.Rows(0).Item("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
             dsHis.Rows(0).Item("vf") = False
         End Try
 
