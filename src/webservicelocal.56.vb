@@ -29,9 +29,9 @@ Partial Module webservicelocal
 
         Dim cmPasta_confirma As New SqlCommand
         cmPasta_confirma.Connection = cn_seg
-        ' Takes the highest chave for this line and client as the key of the folder just inserted.
-        ' It runs inside the same transaction, so the uncommitted row is visible to it.
-        cmPasta_confirma.CommandText = "select top 1 chave from seg_pasta where cod_ramo=@pcod_ramo and codcli=@pcodcli order by chave desc"
+        ' Reads the last identity generated on this connection, which is the key of the folder
+        ' just inserted. Other sessions' inserts do not affect it.
+        cmPasta_confirma.CommandText = "select cast(@@identity as int)"
         cmPasta_confirma.Parameters.Add("pcod_ramo", SqlDbType.Int)
         cmPasta_confirma.Parameters.Add("pcodcli", SqlDbType.Int)
 
@@ -88,9 +88,9 @@ Partial Module webservicelocal
 
         Dim cmCapa_confirma_pegachave As New SqlCommand
         cmCapa_confirma_pegachave.Connection = cn_seg
-        ' Takes the newest proposal in the folder as the one just inserted. This depends on
-        ' wn_chavepasta already holding the key the insert used.
-        cmCapa_confirma_pegachave.CommandText = "select top 1 chave from seg_proposta where chavepasta=@pchavepasta order by chave desc"
+        ' Reads the last identity generated on this connection, which is the key of the proposal
+        ' just inserted. Other sessions' inserts do not affect it.
+        cmCapa_confirma_pegachave.CommandText = "select cast(@@identity as int)"
         cmCapa_confirma_pegachave.Parameters.Add("pchavepasta", SqlDbType.Int)
 
         Dim cmCapa_confirma_atualiza As New SqlCommand
@@ -225,6 +225,7 @@ Partial Module webservicelocal
                 tb_retorno.Rows(0).Item("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 tb_retorno.Rows(0).Item("vf") = False
             Catch ex2 As Exception
+                fechar_cn(cn_seg)
                 tb_retorno.Rows(0).Item("codigo") = 0
                 tb_retorno.Rows(0).Item("codigo2") = 0
                 tb_retorno.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
@@ -378,10 +379,13 @@ Partial Module webservicelocal
             tb_retorno.Rows(0).Item("mensagem") = ""
             tb_retorno.Rows(0).Item("vf") = True
         Catch ex2 As Exception
-            tr_seg.Rollback()
+            Try
+                tr_seg.Rollback()
+            Catch
+            End Try
             fechar_cn(cn_seg)
-            ' Err.Description holds the message of the exception caught here.
-            tb_retorno.Rows(0).Item("mensagem") = mensagem_erro_comum(wc_registro, Err.Description, True)
+            ' ex2.Message holds the message of the exception caught here.
+            tb_retorno.Rows(0).Item("mensagem") = mensagem_erro_comum(wc_registro, ex2.Message, True)
             tb_retorno.Rows(0).Item("vf") = False
         End Try
 
@@ -428,9 +432,12 @@ Partial Module webservicelocal
             tb_retorno.Rows(0).Item("mensagem") = ""
             tb_retorno.Rows(0).Item("vf") = True
         Catch ex2 As Exception
-            tr_seg.Rollback()
+            Try
+                tr_seg.Rollback()
+            Catch
+            End Try
             fechar_cn(cn_seg)
-            tb_retorno.Rows(0).Item("mensagem") = mensagem_erro_comum(wc_registro, Err.Description, True)
+            tb_retorno.Rows(0).Item("mensagem") = mensagem_erro_comum(wc_registro, ex2.Message, True)
             tb_retorno.Rows(0).Item("vf") = False
         End Try
 
@@ -480,9 +487,12 @@ Partial Module webservicelocal
             tb_retorno.Rows(0).Item("mensagem") = ""
             tb_retorno.Rows(0).Item("vf") = True
         Catch ex2 As Exception
-            tr_seg.Rollback()
+            Try
+                tr_seg.Rollback()
+            Catch
+            End Try
             fechar_cn(cn_seg)
-            tb_retorno.Rows(0).Item("mensagem") = mensagem_erro_comum(wc_registro, Err.Description, True)
+            tb_retorno.Rows(0).Item("mensagem") = mensagem_erro_comum(wc_registro, ex2.Message, True)
             tb_retorno.Rows(0).Item("vf") = False
         End Try
 
