@@ -61,9 +61,12 @@ Partial Module webservicelocal
         Catch ex As Exception
             ' Any failure of the update is rolled back, so the folder keeps its previous line of
             ' business.
-            vtrans.Rollback()
+            Try
+                vtrans.Rollback()
+            Catch
+            End Try
             fechar_cn(vcn)
-            dttransf.Rows(0)("mensagem") = mensagem_erro_comum(wc_registro, Err.Description, True)
+            dttransf.Rows(0)("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
             dttransf.Rows(0)("vf") = False
         End Try
 
@@ -135,9 +138,12 @@ Partial Module webservicelocal
             dtstatus.Rows(0)("mensagem") = ""
             dtstatus.Rows(0)("vf") = True
         Catch ex As Exception
-            vtrans.Rollback()
+            Try
+                vtrans.Rollback()
+            Catch
+            End Try
             fechar_cn(vcn)
-            dtstatus.Rows(0)("mensagem") = mensagem_erro_comum(wc_registro, Err.Description, True)
+            dtstatus.Rows(0)("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
             dtstatus.Rows(0)("vf") = False
         End Try
 
@@ -211,6 +217,7 @@ Partial Module webservicelocal
                 dtretorno.Rows(0)("vf") = False
 
             Catch ex2 As Exception
+                fechar_cn(vcn)
                 dtretorno.Rows(0)("codigo") = 0
                 dtretorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 dtretorno.Rows(0)("vf") = False
