@@ -26,7 +26,7 @@ Partial Module webservicelocal
         cm_cabec.Connection = cn
         ' pdtproducao is not filled here. It is set inside the replica loop because each copy
         ' moves the production date forward by one more month.
-        cm_cabec.CommandText = "insert into com_cabec (cod_proposta,cod_tipolanca,qtd_parcelas,dtproducao,premioliquido,custoapolice,adicional,iof,fga,impostoretido,parcelacalculo,comissaobruta,desconto,comissaotrab,cod_dc,qtd_comissao,valorcomissao,tipo_data,tipo_segunda,obs) values (@pcod_proposta,@pcod_tipolanca,@pqtd_parcelas,@pdtproducao,@ppremioliquido,@pcustoapolice,@padicional,@piof,@pfga,@pimpostoretido,@pparcelacalculo,@pcomissaobruta,@pdesconto,@pcomissaotrab,@pcod_dc,@pqtd_comissao,@pvalorcomissao,@ptipo_data,@ptipo_segunda,@pobs)"
+        cm_cabec.CommandText = "insert into com_cabec (cod_proposta,cod_tipolanca,qtd_parcelas,dtproducao,premioliquido,custoapolice,adicional,iof,fga,impostoretido,parcelacalculo,comissaobruta,desconto,comissaotrab,cod_dc,qtd_comissao,valorcomissao,tipo_data,tipo_segunda,obs) values (@pcod_proposta,@pcod_tipolanca,@pqtd_parcelas,@pdtproducao,@ppremioliquido,@pcustoapolice,@padicional,@piof,@pfga,@pimpostoretido,@pparcelacalculo,@pcomissaobruta,@pdesconto,@pcomissaotrab,@pcod_dc,@pqtd_comissao,@pvalorcomissao,@ptipo_data,@ptipo_segunda,@pobs); select cast(scope_identity() as int)"
         cm_cabec.Parameters.Add("pcod_proposta", SqlDbType.Int)
         cm_cabec.Parameters.Add("pcod_tipolanca", SqlDbType.Int)
         cm_cabec.Parameters.Add("pqtd_parcelas", SqlDbType.Int)
@@ -124,18 +124,9 @@ Partial Module webservicelocal
         rowcabec_update = Nothing
 
 
-        Dim cm_get_cod_cabec As New SqlClient.SqlCommand ' para pegar o codigo do cabecalho recem inserido'
-        cm_get_cod_cabec.Connection = cn
-        ' Reads the highest codigo for this proposal and treats it as the header just inserted. It
-        ' runs on the same transaction, so it sees that uncommitted row.
-        cm_get_cod_cabec.CommandText = "select top 1 codigo from com_cabec where cod_proposta=@pcod_proposta order by codigo desc"
-        cm_get_cod_cabec.Parameters.Add("pcod_proposta", SqlDbType.Int)
-        cm_get_cod_cabec.Parameters("pcod_proposta").Value = ds.Tables("ComCabec").Rows(0).Item("cod_proposta")
-
-
         Dim cm_parcelas As New SqlClient.SqlCommand
         cm_parcelas.Connection = cn
-        cm_parcelas.CommandText = "insert into com_parcelas (cod_cabec,cod_status,nparcela,dtprevista,vlprevisto,cod_proposta,automatica) values (@pcod_cabec,@pcod_status,@pnparcela,@pdtprevista,@pvlprevisto,@pcod_proposta,@pautomatica)"
+        cm_parcelas.CommandText = "insert into com_parcelas (cod_cabec,cod_status,nparcela,dtprevista,vlprevisto,cod_proposta,automatica) values (@pcod_cabec,@pcod_status,@pnparcela,@pdtprevista,@pvlprevisto,@pcod_proposta,@pautomatica); select cast(scope_identity() as int)"
         cm_parcelas.Parameters.Add("pcod_cabec", SqlDbType.Int)
         cm_parcelas.Parameters.Add("pcod_status", SqlDbType.Int)
         cm_parcelas.Parameters.Add("pnparcela", SqlDbType.Int)
@@ -148,7 +139,7 @@ Partial Module webservicelocal
         cm_parcelas_recebe.Connection = cn
         ' Inserts an installment that is already marked as received, with its own receipt date,
         ' amount and movement date. It is used only when wl_so_parcelas_cliente is set.
-        cm_parcelas_recebe.CommandText = "insert into com_parcelas (cod_cabec,cod_status,nparcela,dtprevista,vlprevisto,cod_proposta,automatica,dtrecebe,vlrecebe,dtmovimento) values (@pcod_cabec,@pcod_status,@pnparcela,@pdtprevista,@pvlprevisto,@pcod_proposta,@pautomatica,@pdtrecebe,@pvlrecebe,@pdtmovimento)"
+        cm_parcelas_recebe.CommandText = "insert into com_parcelas (cod_cabec,cod_status,nparcela,dtprevista,vlprevisto,cod_proposta,automatica,dtrecebe,vlrecebe,dtmovimento) values (@pcod_cabec,@pcod_status,@pnparcela,@pdtprevista,@pvlprevisto,@pcod_proposta,@pautomatica,@pdtrecebe,@pvlrecebe,@pdtmovimento); select cast(scope_identity() as int)"
         cm_parcelas_recebe.Parameters.Add("pcod_cabec", SqlDbType.Int)
         cm_parcelas_recebe.Parameters.Add("pcod_status", SqlDbType.Int)
         cm_parcelas_recebe.Parameters.Add("pnparcela", SqlDbType.Int)
@@ -167,15 +158,6 @@ Partial Module webservicelocal
         cm_parcelas_delete.CommandText = "delete from com_parcelas where cod_cabec=@pcod_cabec"
         cm_parcelas_delete.Parameters.Add("pcod_cabec", SqlDbType.Int)
         cm_parcelas_delete.Parameters("pcod_cabec").Value = wn_codigocabec
-
-        Dim cm_get_cod_parcela As New SqlClient.SqlCommand ' para pegar o codigo da parcela recem inserido'
-        cm_get_cod_parcela.Connection = cn
-        ' Filters by proposal, not by header, so it returns the newest installment of any header
-        ' of this proposal. It must run right after each installment insert.
-        cm_get_cod_parcela.CommandText = "select top 1 codigo from com_parcelas where cod_proposta=@pcod_proposta order by codigo desc"
-        cm_get_cod_parcela.Parameters.Add("pcod_proposta", SqlDbType.Int)
-        cm_get_cod_parcela.Parameters("pcod_proposta").Value = ds.Tables("ComCabec").Rows(0).Item("cod_proposta")
-
 
         Dim cm_rateio As New SqlClient.SqlCommand
         cm_rateio.Connection = cn
@@ -279,11 +261,9 @@ Partial Module webservicelocal
 
             cm_cabec.Transaction = transacao_web
             cm_cabec_update.Transaction = transacao_web
-            cm_get_cod_cabec.Transaction = transacao_web
             cm_parcelas.Transaction = transacao_web
             cm_parcelas_recebe.Transaction = transacao_web
             cm_parcelas_delete.Transaction = transacao_web
-            cm_get_cod_parcela.Transaction = transacao_web
             cm_rateio.Transaction = transacao_web
             cm_rateio_recebe.Transaction = transacao_web
             cm_rateio_delete.Transaction = transacao_web
@@ -315,8 +295,7 @@ Partial Module webservicelocal
                     data_aux = data_aux.AddMonths(n_ext)
                     cm_cabec.Parameters("pdtproducao").Value = data12(data_aux)
 
-                    cm_cabec.ExecuteNonQuery()
-                    n_cod_cabec = cm_get_cod_cabec.ExecuteScalar()
+                    n_cod_cabec = cm_cabec.ExecuteScalar()
                 Else
                     ' When editing, every pass rewrites the same header. Each pass deletes the
                     ' installments and shares written by the pass before it.
@@ -354,7 +333,7 @@ Partial Module webservicelocal
                             cm_parcelas_recebe.Parameters("pdtrecebe").Value = data12(data_aux)
                             cm_parcelas_recebe.Parameters("pvlrecebe").Value = 0
                             cm_parcelas_recebe.Parameters("pdtmovimento").Value = data12(Today)
-                            cm_parcelas_recebe.ExecuteNonQuery()
+                            cod_parcela = cm_parcelas_recebe.ExecuteScalar()
                         Else ' para gravar parcelas normais'
                             cm_parcelas.Parameters("pcod_cabec").Value = n_cod_cabec
                             cm_parcelas.Parameters("pcod_status").Value = 1
@@ -370,14 +349,11 @@ Partial Module webservicelocal
                             Else
                                 cm_parcelas.Parameters("pautomatica").Value = 0
                             End If
-                            cm_parcelas.ExecuteNonQuery() ' INSERIR PREVISAO'
+                            cod_parcela = cm_parcelas.ExecuteScalar() ' INSERIR PREVISAO'
                         End If
 
-                        'pegar o codigo da parcela'
-                        cod_parcela = cm_get_cod_parcela.ExecuteScalar()
-
                         ' Every producer share row is written for every installment and linked to
-                        ' the cod_parcela read right after that installment's insert.
+                        ' the cod_parcela returned by that installment's insert.
                         For nx_rateio = 0 To ds.Tables("com_rateio").Rows.Count - 1
                             With ds.Tables("com_rateio").Rows(nx_rateio)
                                 If wl_so_parcelas_cliente Then ' so parcelas cliente'
@@ -652,6 +628,7 @@ Partial Module webservicelocal
                 dt.Rows(0).Item("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 dt.Rows(0).Item("vf") = False
             Catch
+                fechar_cn(cn)
                 dt.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 dt.Rows(0).Item("vf") = False
             End Try
