@@ -134,7 +134,6 @@ Partial Module webservicelocal
         Dim Query2 As SqlClient.SqlCommand
         Dim Query3 As SqlClient.SqlCommand
         Dim Query4 As SqlClient.SqlCommand
-        Dim Query5 As SqlClient.SqlCommand
         Dim Query6 As SqlClient.SqlCommand
         Dim dSeg As New DataTable("seguradoras")
         '
@@ -152,7 +151,7 @@ Partial Module webservicelocal
         '
         Query = New SqlClient.SqlCommand
         Query.Connection = AQCon
-        Query.CommandText = "insert into ramos (descricao,codigo_tipo,iofpadrao,isspadrao,renovar) values (@pdescricao,@pcodigo_tipo,@piofpadrao,@pisspadrao,@prenovar)"
+        Query.CommandText = "insert into ramos (descricao,codigo_tipo,iofpadrao,isspadrao,renovar) values (@pdescricao,@pcodigo_tipo,@piofpadrao,@pisspadrao,@prenovar); select cast(scope_identity() as int)"
         Query.Parameters.Add("pdescricao", SqlDbType.VarChar)
         Query.Parameters.Add("pcodigo_tipo", SqlDbType.Int)
         Query.Parameters.Add("piofpadrao", SqlDbType.Decimal)
@@ -184,10 +183,6 @@ Partial Module webservicelocal
         Query4.Connection = AQCon
         Query4.CommandText = "select codigo from seguradoras"
         '
-        Query5 = New SqlClient.SqlCommand
-        Query5.Connection = AQCon
-        Query5.CommandText = "select top 1 codigo from ramos order by codigo desc"
-        '
         Query6 = New SqlClient.SqlCommand
         Query6.Connection = AQCon
         Query6.CommandText = "insert into produtos (cod_ramo,cod_seguradora,descricao) values (@pcod_ramo,@pcod_seguradora,@pdescricao)"
@@ -211,7 +206,6 @@ Partial Module webservicelocal
             Query.Transaction = wtransacao
             Query2.Transaction = wtransacao
             Query4.Transaction = wtransacao
-            Query5.Transaction = wtransacao
             Query6.Transaction = wtransacao
             Query3.Transaction = wtransacao
             '
@@ -226,14 +220,11 @@ Partial Module webservicelocal
 
         Try
             If wn_codigo = 0 Then
-                ' After this insert the new line's code is read as the highest codigo in ramos,
-                ' inside the same transaction. The product and endorsement type rows below all
-                ' take that value as cod_ramo.
-                Query.ExecuteNonQuery()
+                ' The insert itself returns the new line's code, inside the same transaction.
+                ' The product and endorsement type rows below all take that value as cod_ramo.
+                wn_codramo = Query.ExecuteScalar
                 '
                 ' Aqui iremos cadastrar o produto do novo ramo em todas as seguradoras para transparecer uma informação de agenciamento para o usuário
-                '
-                wn_codramo = Query5.ExecuteScalar
                 '
                 Adapter = New SqlClient.SqlDataAdapter(Query4)
                 Adapter.Fill(dSeg)
@@ -310,6 +301,7 @@ Partial Module webservicelocal
                 dRetorno.Rows(0).Item("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 dRetorno.Rows(0).Item("vf") = False
             Catch ex2 As Exception
+                fechar_cn(AQCon)
                 dRetorno.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 dRetorno.Rows(0).Item("vf") = False
             End Try
@@ -428,6 +420,7 @@ Partial Module webservicelocal
                 dRetorno.Rows(0).Item("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 dRetorno.Rows(0).Item("vf") = False
             Catch ex2 As Exception
+                fechar_cn(AQCon)
                 dRetorno.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 dRetorno.Rows(0).Item("vf") = False
             End Try
@@ -474,7 +467,6 @@ Partial Module webservicelocal
 
         Dim AQCon As New SqlClient.SqlConnection
         Dim Query As SqlClient.SqlCommand
-        Dim Query2 As SqlClient.SqlCommand
         Dim Query3 As SqlClient.SqlCommand
         '
         Dim dRetorno As New dsRetornoWeb.retornoDataTable
@@ -492,17 +484,11 @@ Partial Module webservicelocal
         '
         Query = New SqlClient.SqlCommand
         Query.Connection = AQCon
-        Query.CommandText = "insert into acessorios (descricao,chavetipo) values (@pdescricao,@pchavetipo)"
+        Query.CommandText = "insert into acessorios (descricao,chavetipo) values (@pdescricao,@pchavetipo); select cast(scope_identity() as int)"
         Query.Parameters.Add("pdescricao", SqlDbType.VarChar)
         Query.Parameters.Add("pchavetipo", SqlDbType.Int)
         Query.Parameters("pdescricao").Value = wc_descricao
         Query.Parameters("pchavetipo").Value = wn_tipo
-        '
-        Query2 = New SqlClient.SqlCommand
-        Query2.Connection = AQCon
-        Query2.CommandText = "select top 1 chave from acessorios where chavetipo=@pchavetipo order by chave desc"
-        Query2.Parameters.Add("pchavetipo", SqlDbType.Int)
-        Query2.Parameters("pchavetipo").Value = wn_tipo
         '
         Query3 = New SqlClient.SqlCommand
         Query3.Connection = AQCon
@@ -520,7 +506,6 @@ Partial Module webservicelocal
             '
             wtransacao = AQCon.BeginTransaction()
             Query.Transaction = wtransacao
-            Query2.Transaction = wtransacao
             Query3.Transaction = wtransacao
             '
         Catch ex As Exception
@@ -532,13 +517,10 @@ Partial Module webservicelocal
         End Try
 
         Try
-            ' The new key is read back as the highest chave among accessories of the same
-            ' chavetipo, inside the transaction. It reaches the caller in codigo only after the
-            ' commit.
+            ' The new key is returned by the insert itself, inside the transaction. It reaches
+            ' the caller in codigo only after the commit.
             If wn_chave = 0 Then
-                Query.ExecuteNonQuery()
-                '
-                wn_chave_inclusao = Query2.ExecuteScalar
+                wn_chave_inclusao = Query.ExecuteScalar
             Else
                 ' An update whose key matches no row still commits and reports vf True.
                 Query3.ExecuteNonQuery()
@@ -559,6 +541,7 @@ Partial Module webservicelocal
                 dRetorno.Rows(0).Item("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 dRetorno.Rows(0).Item("vf") = False
             Catch ex2 As Exception
+                fechar_cn(AQCon)
                 dRetorno.Rows(0).Item("codigo") = 0
                 dRetorno.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 dRetorno.Rows(0).Item("vf") = False
