@@ -79,6 +79,7 @@ Partial Module webservicelocal
                 dtRetorno.Rows(0).Item("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 dtRetorno.Rows(0).Item("vf") = False
             Catch e_sql As Exception
+                fechar_cn(cn)
                 dtRetorno.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 dtRetorno.Rows(0).Item("vf") = False
             End Try
@@ -197,6 +198,7 @@ Partial Module webservicelocal
                 dtRetorno.Rows(0).Item("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 dtRetorno.Rows(0).Item("vf") = False
             Catch e_sql As Exception
+                fechar_cn(cn)
                 dtRetorno.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 dtRetorno.Rows(0).Item("vf") = False
             End Try
@@ -251,6 +253,7 @@ Partial Module webservicelocal
                 dtRetorno.Rows(0).Item("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 dtRetorno.Rows(0).Item("vf") = False
             Catch e_sql As Exception
+                fechar_cn(cn)
                 dtRetorno.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 dtRetorno.Rows(0).Item("vf") = False
             End Try
@@ -280,7 +283,7 @@ Partial Module webservicelocal
         sSQL.Connection = cn
         sSQL.CommandText = "insert into com_calculocabec (cod_tipo,comissaobase,custoapolice,tipodesconto,ca_primeira,pliquidadif,esgotamentodif,cod_seguradora,cod_ramo,cod_produto," &
                            "configurado) values (@pcod_tipo,@pcomissaobase,@pcustoapolice,@ptipodesconto,@pca_primeira,@ppliquidadif,@pesgotamentodif,@pcod_seguradora," &
-                           "@pcod_ramo,@pcod_produto,@pconfigurado)"
+                           "@pcod_ramo,@pcod_produto,@pconfigurado); select cast(scope_identity() as int)"
         sSQL.Parameters.Add("pcod_tipo", SqlDbType.Int)
         ' The Single arguments are passed to Decimal parameters, so they carry only Single
         ' precision. For example, 12.5 goes through exactly, but 0.1 arrives as the nearest Single
@@ -358,8 +361,7 @@ Partial Module webservicelocal
             ' The statement is picked when the code runs, although all three commands were already
             ' bound to the transaction.
             If wn_codigo = 0 Then
-                sSQL.ExecuteNonQuery()
-                nret = CInt(sSQLRet.ExecuteScalar)
+                nret = CInt(sSQL.ExecuteScalar)
             Else
                 sSQLUpd.ExecuteNonQuery()
                 nret = wn_codigo
@@ -380,6 +382,7 @@ Partial Module webservicelocal
                 dtRetorno.Rows(0).Item("vf") = False
                 dtRetorno.Rows(0).Item("codigo") = 0
             Catch e_sql As Exception
+                fechar_cn(cn)
                 dtRetorno.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 dtRetorno.Rows(0).Item("vf") = False
                 dtRetorno.Rows(0).Item("codigo") = 0
@@ -454,6 +457,7 @@ Partial Module webservicelocal
                 dtRetorno.Rows(0).Item("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 dtRetorno.Rows(0).Item("vf") = False
             Catch e_sql As Exception
+                fechar_cn(cn)
                 dtRetorno.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 dtRetorno.Rows(0).Item("vf") = False
             End Try
