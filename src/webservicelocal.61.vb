@@ -26,7 +26,7 @@ Partial Module webservicelocal
         cmdItem.Connection = cn
         cmdItem.CommandText = "insert into com_calculoitem (cod_cabec,qtdpcliente,qtdpcomissao,pagaadicional,divisaosimples,parcelaliquida," & _
                               "tipofluxo) values (@pcod_cabec,@pqtdpcliente,@pqtdpcomissao,@ppagaadicional,@pdivisaosimples,@pparcelaliquida," & _
-                              "@ptipofluxo)"
+                              "@ptipofluxo); select cast(scope_identity() as int)"
         cmdItem.Parameters.Add("pcod_cabec", SqlDbType.Int)
         cmdItem.Parameters.Add("pqtdpcliente", SqlDbType.Int)
         cmdItem.Parameters.Add("pqtdpcomissao", SqlDbType.Int)
@@ -43,12 +43,6 @@ Partial Module webservicelocal
         cmdItemDif.Parameters.Add("pcod_item", SqlDbType.Int)
         cmdItemDif.Parameters.Add("pparcela", SqlDbType.Int)
         cmdItemDif.Parameters.Add("ppercentual", SqlDbType.Decimal)
-
-        Dim cmdCodItem As New SqlClient.SqlCommand
-        cmdCodItem.Connection = cn
-        cmdCodItem.CommandText = "select top 1 codigo from com_calculoitem where cod_cabec=@pcod_cabec order by codigo desc"
-        cmdCodItem.Parameters.Add("pcod_cabec", SqlDbType.Int)
-        cmdCodItem.Parameters("pcod_cabec").Value = wn_codigocabec
 
         Dim cmdAtualizaConfiguracao As New SqlClient.SqlCommand
         cmdAtualizaConfiguracao.Connection = cn
@@ -68,7 +62,6 @@ Partial Module webservicelocal
             cmdDeletaItemDif.Transaction = tran
             cmdItem.Transaction = tran
             cmdItemDif.Transaction = tran
-            cmdCodItem.Transaction = tran
             cmdAtualizaConfiguracao.Transaction = tran
         Catch ex As Exception
             fechar_cn(cn)
@@ -107,11 +100,8 @@ Partial Module webservicelocal
                             cmdItem.Parameters("pdivisaosimples").Value = "S"
                             cmdItem.Parameters("pparcelaliquida").Value = .Item("parcelaliquida")
                     End Select
-                    cmdItem.ExecuteNonQuery()
-
-                    ' The highest codigo under this cabec is taken as the row just inserted. This
-                    ' relies on each new item getting a larger codigo than the earlier ones.
-                    wn_codigoitem = cmdCodItem.ExecuteScalar
+                    ' The insert returns the codigo of the row it just added.
+                    wn_codigoitem = cmdItem.ExecuteScalar
 
                     For ii = 0 To ds.Tables("com_calculoitemdif").Rows.Count - 1
                         ' Percentages attach to an item when controleparcela equals that item's
@@ -148,6 +138,7 @@ Partial Module webservicelocal
                 dt.Rows(0).Item("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 dt.Rows(0).Item("vf") = False
             Catch ex1 As Exception
+                fechar_cn(cn)
                 dt.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 dt.Rows(0).Item("vf") = False
             End Try
