@@ -70,7 +70,7 @@ Partial Module webservicelocal
                                         "@ptipo_data," & _
                                         "@ptipo_segunda," & _
                                         "@pobs" & _
-                                        ")"
+                                        "); select cast(scope_identity() as int)"
         sqlC_cabec.Parameters.Add("pcod_proposta", SqlDbType.Int)
         sqlC_cabec.Parameters.Add("pcod_tipolanca", SqlDbType.Int)
         sqlC_cabec.Parameters.Add("pqtd_parcelas", SqlDbType.Int)
@@ -114,18 +114,9 @@ Partial Module webservicelocal
             sqlC_cabec.Parameters("pobs").Value = .Item("obs")
         End With
 
-        Dim sqlC_cabec_c As New SqlClient.SqlCommand
-        sqlC_cabec_c.Connection = cn
-        ' This reads back the key of the header just inserted by taking the highest codigo for the
-        ' proposal. It only works when it runs straight after sqlC_cabec.ExecuteNonQuery inside
-        ' the same transaction, before another header for that proposal is written.
-        sqlC_cabec_c.CommandText = "select top 1 codigo from com_cabec where cod_proposta=@pcod_proposta order by codigo desc"
-        sqlC_cabec_c.Parameters.Add("pcod_proposta", SqlDbType.Int)
-        sqlC_cabec_c.Parameters("pcod_proposta").Value = ds.Tables("ComCabec").Rows(0).Item("cod_proposta")
-
         Dim sqlC_parc_trab As New SqlClient.SqlCommand
         sqlC_parc_trab.Connection = cn
-        sqlC_parc_trab.CommandText = "insert into com_parcelas (cod_cabec,cod_status,nparcela,dtprevista,vlprevisto,cod_proposta,automatica) values (@pcod_cabec,@pcod_status,@pnparcela,@pdtprevista,@pvlprevisto,@pcod_proposta,@pautomatica)"
+        sqlC_parc_trab.CommandText = "insert into com_parcelas (cod_cabec,cod_status,nparcela,dtprevista,vlprevisto,cod_proposta,automatica) values (@pcod_cabec,@pcod_status,@pnparcela,@pdtprevista,@pvlprevisto,@pcod_proposta,@pautomatica); select cast(scope_identity() as int)"
         sqlC_parc_trab.Parameters.Add("pcod_cabec", SqlDbType.Int)
         sqlC_parc_trab.Parameters.Add("pcod_status", SqlDbType.Int)
         sqlC_parc_trab.Parameters.Add("pnparcela", SqlDbType.Int)
@@ -133,15 +124,6 @@ Partial Module webservicelocal
         sqlC_parc_trab.Parameters.Add("pvlprevisto", SqlDbType.Decimal)
         sqlC_parc_trab.Parameters.Add("pcod_proposta", SqlDbType.Int)
         sqlC_parc_trab.Parameters.Add("pautomatica", SqlDbType.Bit)
-
-        Dim sqlC_parc_trab_c As New SqlClient.SqlCommand
-        sqlC_parc_trab_c.Connection = cn
-        ' This reads back the key of the commission installment just inserted, in the same way as
-        ' sqlC_cabec_c. It has to run right after sqlC_parc_trab.ExecuteNonQuery, because each
-        ' rateio row is linked to that key.
-        sqlC_parc_trab_c.CommandText = "select top 1 codigo from com_parcelas where cod_proposta=@pcod_proposta order by codigo desc"
-        sqlC_parc_trab_c.Parameters.Add("pcod_proposta", SqlDbType.Int)
-        sqlC_parc_trab_c.Parameters("pcod_proposta").Value = ds.Tables("ComCabec").Rows(0).Item("cod_proposta")
 
         Dim sqlC_parc_trab_rateio As New SqlClient.SqlCommand
         sqlC_parc_trab_rateio.Connection = cn
@@ -282,9 +264,7 @@ Partial Module webservicelocal
             abrir_cnSQL(cn)
             Dim tran As SqlClient.SqlTransaction = cn.BeginTransaction
             sqlC_cabec.Transaction = tran
-            sqlC_cabec_c.Transaction = tran
             sqlC_parc_trab.Transaction = tran
-            sqlC_parc_trab_c.Transaction = tran
             sqlC_parc_trab_rateio.Transaction = tran
             sqlC_parc.Transaction = tran
             sqlC_clientes_contas.Transaction = tran
@@ -303,10 +283,9 @@ Partial Module webservicelocal
                     sqlC_cabec.Parameters("pdtproducao").Value = data12(dtprevista)
                     sqlC_cabec.Parameters("pcomissaotrab").Value = ds.Tables("grade").Rows(w).Item("comissao")
                     sqlC_cabec.Parameters("pvalorcomissao").Value = ds.Tables("grade").Rows(w).Item("valorcomissao")
-                    sqlC_cabec.ExecuteNonQuery()
                     ' This key is reused by the commission installments, the rateio rows and the
                     ' client installments of this grade row.
-                    cod_cabec = sqlC_cabec_c.ExecuteScalar
+                    cod_cabec = sqlC_cabec.ExecuteScalar
                     'Grava Parc Trab
                     For w2 = 0 To ds.Tables("com_parcelas").Rows.Count - 1
                         With ds.Tables("com_parcelas").Rows(w2)
@@ -332,10 +311,9 @@ Partial Module webservicelocal
                                 sqlC_parc_trab.Parameters("pautomatica").Value = 0
                             End If
 
-                            sqlC_parc_trab.ExecuteNonQuery()
                             ' Every rateio row in com_rateio is written once for each commission
                             ' installment.
-                            cod_parc_trab = sqlC_parc_trab_c.ExecuteScalar
+                            cod_parc_trab = sqlC_parc_trab.ExecuteScalar
 
                             'Grava Rateios Trabs
                             For w3 = 0 To ds.Tables("com_rateio").Rows.Count - 1
@@ -357,7 +335,8 @@ Partial Module webservicelocal
                     Next
 
                     Dim n_seg As Integer = 0
-                    ' This stays 0 unless SegParcelas has two or more rows. At 0 no case of the
+                    ' This takes the day of the first installment's due date, or of row 1's due
+                    ' date when SegParcelas has two or more rows. Below 29 no case of the
                     ' day-keeping Select matches, so only AddMonths(1) is applied.
                     Dim disp_dia_cliente As Integer = 0
                     Dim disp_data As String = ""
@@ -372,6 +351,7 @@ Partial Module webservicelocal
                             ' When SegParcelas has no rows this throws, and the whole schedule is
                             ' rolled back.
                             dtprevista = ds.Tables("SegParcelas").Rows(0).Item("dtvencimento")
+                            disp_dia_cliente = dtprevista.Day
                         Else
                             ' With one SegParcelas row, every installment uses row 0 for payment
                             ' data and steps its date from row 0's due date. With two or more
@@ -577,6 +557,7 @@ Partial Module webservicelocal
                     ds_ret.Rows(0).Item("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                     ds_ret.Rows(0).Item("vf") = False
                 Catch exx As Exception
+                    fechar_cn(cn)
                     ds_ret.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                     ds_ret.Rows(0).Item("vf") = False
                 End Try
