@@ -88,6 +88,7 @@ Partial Module webservicelocal
                 tbl.Rows(0)("mensagem") = mensagem_erro_comum(wc_registro, err.Message, True)
                 tbl.Rows(0)("vf") = False
             Catch err2 As Exception
+                Call fechar_cn(cn)
                 tbl.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tbl.Rows(0)("vf") = False
             End Try
@@ -145,6 +146,7 @@ Partial Module webservicelocal
                 tbl.Rows(0)("mensagem") = mensagem_erro_comum(wc_registro, err.Message, True)
                 tbl.Rows(0)("vf") = False
             Catch err2 As Exception
+                Call fechar_cn(cn)
                 tbl.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tbl.Rows(0)("vf") = False
             End Try
@@ -264,6 +266,7 @@ Partial Module webservicelocal
                 tbl.Rows(0)("mensagem") = mensagem_erro_comum(wc_registro, err.Message, True)
                 tbl.Rows(0)("vf") = False
             Catch err2 As Exception
+                Call fechar_cn(cn)
                 tbl.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tbl.Rows(0)("vf") = False
             End Try
@@ -340,6 +343,7 @@ Partial Module webservicelocal
                 tbl.Rows(0)("mensagem") = mensagem_erro_comum(wc_registro, err.Message, True)
                 tbl.Rows(0)("vf") = False
             Catch err2 As Exception
+                Call fechar_cn(cn)
                 tbl.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tbl.Rows(0)("vf") = False
             End Try
@@ -397,6 +401,7 @@ Partial Module webservicelocal
                 tbl.Rows(0)("mensagem") = mensagem_erro_comum(wc_registro, err.Message, True)
                 tbl.Rows(0)("vf") = False
             Catch err2 As Exception
+                Call fechar_cn(cn)
                 tbl.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tbl.Rows(0)("vf") = False
             End Try
