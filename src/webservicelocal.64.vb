@@ -62,7 +62,7 @@ Partial Module webservicelocal
         "(@pcod_proposta,@pcod_tipolanca,@pqtd_parcelas,@pdtproducao," & _
         "@ppremioliquido,@pcustoapolice,@padicional,@piof,@pfga," & _
         "@pimpostoretido,@pparcelacalculo,@pcomissaobruta,@pdesconto,@pcomissaotrab," & _
-        "@pcod_dc,@pqtd_comissao,@pvalorcomissao,@ptipo_data,@ptipo_segunda,@pobs)"
+        "@pcod_dc,@pqtd_comissao,@pvalorcomissao,@ptipo_data,@ptipo_segunda,@pobs); select cast(scope_identity() as int)"
 
         cmd_grava_cab.Parameters.Add("pcod_proposta", SqlDbType.Int)
         cmd_grava_cab.Parameters.Add("pcod_tipolanca", SqlDbType.Int)
@@ -85,19 +85,13 @@ Partial Module webservicelocal
         cmd_grava_cab.Parameters.Add("ptipo_segunda", SqlDbType.Int)
         cmd_grava_cab.Parameters.Add("pobs", SqlDbType.VarChar)
 
-        '...para recuperar o codigo do último cabec inserido
-        Dim cmd_recupera_codigo_pos_cabec As New SqlCommand
-        cmd_recupera_codigo_pos_cabec.Connection = cn
-        cmd_recupera_codigo_pos_cabec.CommandText = "select top 1 codigo from com_cabec where cod_proposta=@pcod_proposta order by codigo desc"
-        cmd_recupera_codigo_pos_cabec.Parameters.Add("pcod_proposta", SqlDbType.Int)
-
         '...instrução para gravação das parcelas
         Dim cmd_grava_parc As New SqlCommand
         cmd_grava_parc.Connection = cn
         cmd_grava_parc.CommandText = "insert into com_parcelas " & _
         "(cod_cabec,cod_status,nparcela,dtprevista,vlprevisto,cod_proposta,automatica) " & _
         "values " & _
-        "(@pcod_cabec,@pcod_status,@pnparcela,@pdtprevista,@pvlprevisto,@pcod_proposta,@pautomatica)"
+        "(@pcod_cabec,@pcod_status,@pnparcela,@pdtprevista,@pvlprevisto,@pcod_proposta,@pautomatica); select cast(scope_identity() as int)"
 
         cmd_grava_parc.Parameters.Add("pcod_cabec", SqlDbType.Int)
         cmd_grava_parc.Parameters.Add("pcod_status", SqlDbType.Int)
@@ -106,13 +100,6 @@ Partial Module webservicelocal
         cmd_grava_parc.Parameters.Add("pvlprevisto", SqlDbType.Decimal)
         cmd_grava_parc.Parameters.Add("pcod_proposta", SqlDbType.Int)
         cmd_grava_parc.Parameters.Add("pautomatica", SqlDbType.Bit)
-
-
-        '...para recuperar o codigo do último parcelamento
-        Dim cmd_recupera_codigo_pos_parc As New SqlCommand
-        cmd_recupera_codigo_pos_parc.Connection = cn
-        cmd_recupera_codigo_pos_parc.CommandText = "select top 1 codigo from com_parcelas where cod_proposta=@pcod_proposta order by codigo desc"
-        cmd_recupera_codigo_pos_parc.Parameters.Add("pcod_proposta", SqlDbType.Int)
 
         '========================================================================================
 
@@ -180,9 +167,7 @@ Partial Module webservicelocal
             cmd_preparc_seg.Transaction = t
 
             cmd_grava_cab.Transaction = t
-            cmd_recupera_codigo_pos_cabec.Transaction = t
             cmd_grava_parc.Transaction = t
-            cmd_recupera_codigo_pos_parc.Transaction = t
             cmd_grava_tit.Transaction = t
             cmd_parc_seg.Transaction = t
 
@@ -237,12 +222,7 @@ Partial Module webservicelocal
             cmd_grava_cab.Parameters("pobs").Value = linhacab.Item("obs")
             linhacab = Nothing
 
-            cmd_grava_cab.ExecuteNonQuery()
-
-            '2 RECUPERAR CODIGO DO ULTIMO LANCAMENTO
-
-            cmd_recupera_codigo_pos_cabec.Parameters("pcod_proposta").Value = tabelacab.Rows(0).Item("cod_proposta")
-            cod_cabecalho = CInt(cmd_recupera_codigo_pos_cabec.ExecuteScalar)
+            cod_cabecalho = CInt(cmd_grava_cab.ExecuteScalar)
 
             '3 GRAVAR PARCELAS
             For i = 0 To tabelaparc.Rows.Count - 1
@@ -258,16 +238,13 @@ Partial Module webservicelocal
                 cmd_grava_parc.Parameters("pcod_proposta").Value = linhaparc.Item("cod_proposta")
                 cmd_grava_parc.Parameters("pautomatica").Value = linhaparc.Item("automatica")
 
-                cmd_grava_parc.ExecuteNonQuery()
-
-                '4 RECUPERAR CODIGO DA ULTIMA PARCELA
-                cmd_recupera_codigo_pos_parc.Parameters("pcod_proposta").Value = tabelacab.Rows(0).Item("cod_proposta")
-                cod_parcela = CInt(cmd_recupera_codigo_pos_parc.ExecuteScalar)
+                cod_parcela = CInt(cmd_grava_parc.ExecuteScalar)
 
                 '5 GRAVAR TITULARIDADES
                 For j = 0 To tabelatit.Rows.Count - 1
                     Dim linhatit As DataRow
                     linhatit = tabelatit.Rows(j)
+                    If Not linhatit.Item("cod_parcela").Equals(linhaparc.Item("codigo")) Then Continue For
                     cmd_grava_tit.Parameters("pcod_parcela").Value = cod_parcela
                     cmd_grava_tit.Parameters("pcod_produtor").Value = linhatit.Item("cod_produtor")
                     cmd_grava_tit.Parameters("prateio").Value = linhatit.Item("rateio")
@@ -322,6 +299,7 @@ Partial Module webservicelocal
                 retorno.Rows(0)("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 retorno.Rows(0)("vf") = False
             Catch ex2 As Exception
+                fechar_cn(cn)
                 retorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 retorno.Rows(0)("vf") = False
             End Try
@@ -383,6 +361,7 @@ Partial Module webservicelocal
                 retorno.Rows(0)("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 retorno.Rows(0)("vf") = False
             Catch ex2 As Exception
+                fechar_cn(cn)
                 retorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 retorno.Rows(0)("vf") = False
             End Try
@@ -396,7 +375,7 @@ Partial Module webservicelocal
 
     ''' <summary>
     ''' Returns gross commission, discount and worked commission from one header of the proposal.
-    ''' The order is ascending by codigo, so this is the proposal's first header, not its latest.
+    ''' The order is descending by codigo, so this is the proposal's latest header.
     ''' </summary>
     Public Function frmFinanceiroSeguroPL_UltimaComissao(ByVal wc_registro As String, ByVal wn_codigoproposta As Integer) As DataTable
         Dim cn As New SqlConnection
@@ -406,7 +385,7 @@ Partial Module webservicelocal
 
         Dim cmd_busca As New SqlCommand
         cmd_busca.Connection = cn
-        cmd_busca.CommandText = "select top 1 comissaobruta,desconto,comissaotrab from com_cabec where cod_proposta = @pcod_proposta order by codigo"
+        cmd_busca.CommandText = "select top 1 comissaobruta,desconto,comissaotrab from com_cabec where cod_proposta = @pcod_proposta order by codigo desc"
         cmd_busca.Parameters.Add("pcod_proposta", SqlDbType.Int)
         cmd_busca.Parameters("pcod_proposta").Value = wn_codigoproposta
         ' Fill opens and closes the connection itself, so no explicit open or close is needed
