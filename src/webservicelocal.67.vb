@@ -164,7 +164,7 @@ Partial Module webservicelocal
 
         Dim cms_insert_itens As New SqlCommand
         cms_insert_itens.Connection = cn
-        cms_insert_itens.CommandText = "insert into seg_itens (chaveproposta,nitem,descricaoseguro,ativo) values (@pchaveproposta,@pnitem,@pdescricaoseguro,@pativo)"
+        cms_insert_itens.CommandText = "insert into seg_itens (chaveproposta,nitem,descricaoseguro,ativo) values (@pchaveproposta,@pnitem,@pdescricaoseguro,@pativo); select cast(scope_identity() as int)"
         cms_insert_itens.Parameters.Add("pchaveproposta", SqlDbType.Int)
         cms_insert_itens.Parameters.Add("pnitem", SqlDbType.Int)
         cms_insert_itens.Parameters.Add("pdescricaoseguro", SqlDbType.VarChar)
@@ -176,16 +176,6 @@ Partial Module webservicelocal
             cms_insert_itens.Parameters("pnitem").Value = dsEnvio.Tables("seg_itens").Rows(0)("nitem")
             cms_insert_itens.Parameters("pdescricaoseguro").Value = dsEnvio.Tables("seg_itens").Rows(0)("descricaoseguro")
             cms_insert_itens.Parameters("pativo").Value = dsEnvio.Tables("seg_itens").Rows(0)("ativo")
-        End If
-
-        Dim cms_select_itens As New SqlCommand
-        cms_select_itens.Connection = cn
-        ' Reads back the key just inserted as the highest chave of the proposal; it runs after the
-        ' insert inside the same transaction.
-        cms_select_itens.CommandText = "select top 1 chave from seg_itens where chaveproposta=@pchaveproposta order by chave desc"
-        cms_select_itens.Parameters.Add("pchaveproposta", SqlDbType.Int)
-        If wc_operacao = "I" Then
-            cms_select_itens.Parameters("pchaveproposta").Value = dsEnvio.Tables("seg_itens").Rows(0)("chaveproposta")
         End If
 
         Dim cms_update_itens As New SqlCommand
@@ -227,7 +217,6 @@ Partial Module webservicelocal
             abrir_cnSQL(cn)
             transacao = cn.BeginTransaction
             cms_insert_itens.Transaction = transacao
-            cms_select_itens.Transaction = transacao
             cms_update_itens.Transaction = transacao
             cms_insert1.Transaction = transacao
             cms_update1.Transaction = transacao
@@ -246,10 +235,9 @@ Partial Module webservicelocal
         Try
 
             If wc_operacao = "I" Then
-                cms_insert_itens.ExecuteNonQuery()
                 ' For "I" the caller's wn_chaveitem is replaced by the new key, which every detail
                 ' row below is tied to. For "A" the key passed in is used as is.
-                wn_chaveitem = cms_select_itens.ExecuteScalar
+                wn_chaveitem = cms_insert_itens.ExecuteScalar
             Else
                 If tbTrueFalse.Rows(0)("valor") = True Then
                     cms_update_itens.ExecuteNonQuery()
@@ -329,6 +317,7 @@ Partial Module webservicelocal
                 retorno.Rows(0)("vf") = False
 
             Catch exe As Exception
+                fechar_cn(cn)
                 retorno.Rows(0)("codigo") = 0
                 retorno.Rows(0)("codigo2") = 0
                 retorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
