@@ -21,7 +21,7 @@ Partial Module webservicelocal
         Dim cmd_insert_itens As New SqlClient.SqlCommand
         With cmd_insert_itens
             .Connection = cn
-            .CommandText = "insert into seg_itens (chaveproposta,nitem,descricaoseguro,ativo) values (@pchaveproposta,@pnitem,@pdescricaoseguro,@pativo)"
+            .CommandText = "insert into seg_itens (chaveproposta,nitem,descricaoseguro,ativo) values (@pchaveproposta,@pnitem,@pdescricaoseguro,@pativo); select cast(scope_identity() as int)"
             .Parameters.Add("pchaveproposta", SqlDbType.Int)
             .Parameters.Add("pnitem", SqlDbType.Int)
             .Parameters.Add("pdescricaoseguro", SqlDbType.VarChar)
@@ -30,14 +30,6 @@ Partial Module webservicelocal
             .Parameters("pnitem").Value = tbItem.Rows(0).Item("nitem")
             .Parameters("pdescricaoseguro").Value = tbItem.Rows(0).Item("descricaogeral")
             .Parameters("pativo").Value = 1
-        End With
-
-        Dim cmd_selectitem As New SqlClient.SqlCommand
-        With cmd_selectitem
-            .Connection = cn
-            .CommandText = "select top 1 chave from seg_itens where chaveproposta=@pchaveproposta order by chave desc"
-            .Parameters.Add("pchaveproposta", SqlDbType.Int)
-            .Parameters("pchaveproposta").Value = wn_chaveproposta
         End With
 
         Dim cmd_updateitem As New SqlClient.SqlCommand
@@ -225,7 +217,6 @@ Partial Module webservicelocal
             ' here.
             tr1 = cn.BeginTransaction
             cmd_insert_itens.Transaction = tr1
-            cmd_selectitem.Transaction = tr1
             cmd_updateitem.Transaction = tr1
             cmd_insert_itensauto.Transaction = tr1
             cmd_update_renavamitem.Transaction = tr1
@@ -252,15 +243,11 @@ Partial Module webservicelocal
                 cmd_insert_itensauto.Parameters("pchave_perfil").Value = tbponteiro
             End If
 
-            ' A zero item key means a new item: insert the item, read back its key, then create
+            ' A zero item key means a new item: insert the item, which returns its key, then create
             ' the vehicle row. Any other key updates the existing rows and drops all their
             ' coverages so the loop below can rebuild them from tbCoberturas.
             If wn_chaveitem = 0 Then
-                cmd_insert_itens.ExecuteNonQuery() 'gravo o item
-                ' The key of the row just inserted is read back as the highest chave for this
-                ' proposal, inside the same transaction. This depends on chave growing with every
-                ' insert.
-                wn_chaveitem = cmd_selectitem.ExecuteScalar() 'resgata a chaveitem
+                wn_chaveitem = cmd_insert_itens.ExecuteScalar() 'gravo o item e resgata a chaveitem
                 cmd_insert_itensauto.Parameters("pchaveitem").Value = wn_chaveitem
                 cmd_insert_itensauto.ExecuteNonQuery() 'crio o registro na seg_itensauto 
 
@@ -306,6 +293,7 @@ Partial Module webservicelocal
                 tbretorno.Rows(0)("vf") = False
 
             Catch ex2 As Exception
+                Rotinas.fechar_cn(cn)
                 tbretorno.Rows(0)("codigo") = 0
                 tbretorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tbretorno.Rows(0)("vf") = False
@@ -511,7 +499,6 @@ Partial Module webservicelocal
 
                 'vou atualizar a proxima proposta a tomar posse de "atual"
                 'primeiro localizo a proxima proposta da pasta, caso nao haja uso a proposta de origem
-                If wn_origem <> 0 Then
                     ' SqlConnection allows one open reader at a time unless multiple active result
                     ' sets are enabled. Each reader is closed before the next command runs on this
                     ' connection.
@@ -522,7 +509,7 @@ Partial Module webservicelocal
                     rd_origem_pasta.Close()
 
                     'nao existe outra proposta na pasta, localizo a proposta de origem
-                    If wn_resource_pr2 = 0 Then
+                    If wn_resource_pr2 = 0 AndAlso wn_origem <> 0 Then
                         rd_origem_importacao = cmd_select_proposta_origem_importacao.ExecuteReader()
                         If rd_origem_importacao.Read Then
                             wn_resource_pr1 = rd_origem_importacao.GetInt32(0)
@@ -530,7 +517,6 @@ Partial Module webservicelocal
                         rd_origem_importacao.Close()
                     End If
 
-                End If
 
                 ' The successor from the folder wins over the origin proposal. The origin is only
                 ' looked up when the folder has no other proposal.
@@ -567,9 +553,12 @@ Partial Module webservicelocal
             tbretorno.Rows(0)("vf") = True
 
         Catch ex As Exception
-            tr1.Rollback()
+            Try
+                tr1.Rollback()
+            Catch ex2 As Exception
+            End Try
             Rotinas.fechar_cn(cn)
-            tbretorno.Rows(0)("mensagem") = mensagem_erro_comum(wc_registro, Err.Description, True)
+            tbretorno.Rows(0)("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
             tbretorno.Rows(0)("vf") = False
         End Try
 
