@@ -20,7 +20,6 @@ Partial Module webservicelocal
         Dim cmaSegurado As SqlCommand
         Dim cmaRamos As SqlCommand
         Dim cmaProduto As SqlCommand
-        Dim cmaMaxSeguradora As SqlCommand
         Dim cmaProdutoIt As SqlCommand
         Dim cmaDelEnd As SqlCommand
         Dim cmaEnd As SqlCommand
@@ -49,7 +48,7 @@ Partial Module webservicelocal
         cmaSegurado.Connection = cn
         ' On insert, codigosusep is always written as '00000'. The update statement never touches
         ' that column.
-        cmaSegurado.CommandText = "insert into seguradoras (descricao,codigosusep,obs,fone24horas) values (@pdescricao,'00000',@pobs,@pfone24horas)"
+        cmaSegurado.CommandText = "insert into seguradoras (descricao,codigosusep,obs,fone24horas) values (@pdescricao,'00000',@pobs,@pfone24horas); select cast(scope_identity() as int)"
         cmaSegurado.Parameters.Add("pdescricao", SqlDbType.VarChar)
         cmaSegurado.Parameters.Add("pobs", SqlDbType.VarChar)
         cmaSegurado.Parameters.Add("pfone24horas", SqlDbType.VarChar)
@@ -72,10 +71,6 @@ Partial Module webservicelocal
         cmaRamos = New SqlCommand
         cmaRamos.Connection = cn
         cmaRamos.CommandText = "select codigo,descricao from ramos"
-
-        cmaMaxSeguradora = New SqlCommand
-        cmaMaxSeguradora.Connection = cn
-        cmaMaxSeguradora.CommandText = "select top 1 codigo from seguradoras order by codigo desc"
 
         cmaProduto = New SqlCommand
         cmaProduto.Connection = cn
@@ -147,7 +142,7 @@ Partial Module webservicelocal
         cmaContato.Parameters.Add("pobs", SqlDbType.VarChar)
 
         ' wcod holds the insurer code that all child rows use. It is set only inside the save
-        ' block, either from the max query or from wn_codigo.
+        ' block, either from the insert or from wn_codigo.
         wcod = 0
         Try
             abrir_cnSQL(cn)
@@ -158,7 +153,6 @@ Partial Module webservicelocal
             cmaSegurado.Transaction = t
             cmaUpSeg.Transaction = t
             cmaRamos.Transaction = t
-            cmaMaxSeguradora.Transaction = t
             cmaProduto.Transaction = t
             cmaDelEnd.Transaction = t
             cmaEnd.Transaction = t
@@ -178,11 +172,8 @@ Partial Module webservicelocal
         Try
             ' deletar e inserir itens
             If wn_codigo = 0 Then
-                cmaSegurado.ExecuteNonQuery()
-                ' The new insurer's code is taken as the highest codigo in seguradoras, read right
-                ' after the insert and inside the same transaction. This holds only while codes
-                ' are assigned in ascending order.
-                wcod = cmaMaxSeguradora.ExecuteScalar
+                ' The insert itself returns the new insurer's code, inside the same transaction.
+                wcod = cmaSegurado.ExecuteScalar
                 ' A new insurer gets one product per row in ramos, and the product description is
                 ' copied from the ramo description. For example, 4 rows in ramos give 4 products
                 ' for the new code. Updates never add products.
@@ -298,7 +289,7 @@ Partial Module webservicelocal
             rt.Rows(0).Item("vf") = True
         Catch ex As Exception
             ' If the rollback or the close fails as well, the generic communication message
-            ' replaces the database error, and fechar_cn is not reached on that path.
+            ' replaces the database error.
             Try
                 t.Rollback()
                 fechar_cn(cn)
@@ -307,6 +298,7 @@ Partial Module webservicelocal
                 rt.Rows(0).Item("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 rt.Rows(0).Item("vf") = False
             Catch ex1 As Exception
+                fechar_cn(cn)
                 rt.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 rt.Rows(0).Item("vf") = False
             End Try
@@ -404,6 +396,7 @@ Partial Module webservicelocal
                 rt.Rows(0).Item("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 rt.Rows(0).Item("vf") = False
             Catch ex1 As Exception
+                fechar_cn(cn)
                 rt.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 rt.Rows(0).Item("vf") = False
             End Try
@@ -439,7 +432,7 @@ Partial Module webservicelocal
         End If
         Dim cmaInsert As New SqlClient.SqlCommand
         cmaInsert.Connection = cn
-        cmaInsert.CommandText = "insert into " + c_produto + " (descricao,cod_ramo,cod_seguradora) values (@pdescricao,@pcod_ramo,@pcod_seguradora)"
+        cmaInsert.CommandText = "insert into " + c_produto + " (descricao,cod_ramo,cod_seguradora) values (@pdescricao,@pcod_ramo,@pcod_seguradora); select cast(scope_identity() as int)"
         cmaInsert.Parameters.Add("pdescricao", SqlDbType.VarChar)
         cmaInsert.Parameters.Add("pcod_ramo", SqlDbType.Int)
         cmaInsert.Parameters.Add("pcod_seguradora", SqlDbType.Int)
@@ -449,23 +442,12 @@ Partial Module webservicelocal
 
         Dim cmaUpdate As New SqlClient.SqlCommand
         cmaUpdate.Connection = cn
-        ' An update changes only descricao. The ramo and insurer arguments are used only on insert
-        ' and by the max query.
+        ' An update changes only descricao. The ramo and insurer arguments are used only on insert.
         cmaUpdate.CommandText = "update " + c_produto + " set descricao=@pdescricao where codigo=@pcodigo"
         cmaUpdate.Parameters.Add("pdescricao", SqlDbType.VarChar)
         cmaUpdate.Parameters.Add("pcodigo", SqlDbType.Int)
         cmaUpdate.Parameters.Item("pdescricao").Value = wc_descricao
         cmaUpdate.Parameters.Item("pcodigo").Value = wn_codigo
-
-        Dim cmaMax As New SqlClient.SqlCommand
-        cmaMax.Connection = cn
-        ' The new code is the highest codigo within the same ramo and insurer pair. It is read
-        ' after the insert, in the same transaction.
-        cmaMax.CommandText = "select top 1 codigo from " + c_produto + " where cod_ramo=@pcod_ramo and cod_seguradora=@pcod_seguradora order by codigo desc"
-        cmaMax.Parameters.Add("pcod_ramo", SqlDbType.Int)
-        cmaMax.Parameters.Add("pcod_seguradora", SqlDbType.Int)
-        cmaMax.Parameters.Item("pcod_ramo").Value = wn_codramo
-        cmaMax.Parameters.Item("pcod_seguradora").Value = wn_codseguradora
 
         Dim wncodigo As Integer = 0
         Try
@@ -473,7 +455,6 @@ Partial Module webservicelocal
             t = cn.BeginTransaction
             cmaInsert.Transaction = t
             cmaUpdate.Transaction = t
-            cmaMax.Transaction = t
         Catch ex As Exception
             fechar_cn(cn)
             rt.Rows(0).Item("codigo") = 0
@@ -484,10 +465,9 @@ Partial Module webservicelocal
         End Try
         Try
             If wn_codigo = 0 Then
-                cmaInsert.ExecuteNonQuery()
                 ' On update wncodigo stays 0, so a successful update returns codigo 0 with vf
                 ' True. Callers must tell the two cases apart by the code they sent.
-                wncodigo = cmaMax.ExecuteScalar
+                wncodigo = cmaInsert.ExecuteScalar
             Else
                 cmaUpdate.ExecuteNonQuery()
             End If
@@ -504,6 +484,7 @@ Partial Module webservicelocal
                 rt.Rows(0).Item("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 rt.Rows(0).Item("vf") = False
             Catch ex1 As Exception
+                fechar_cn(cn)
                 rt.Rows(0).Item("codigo") = 0
                 rt.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 rt.Rows(0).Item("vf") = False
@@ -533,7 +514,7 @@ Partial Module webservicelocal
 
         Dim cmaInsert As New SqlClient.SqlCommand
         cmaInsert.Connection = cn
-        cmaInsert.CommandText = "insert into a_tipoendosso (descricao,cod_ramo,cancela) values (@pdescricao,@pcod_ramo,@pcancela)"
+        cmaInsert.CommandText = "insert into a_tipoendosso (descricao,cod_ramo,cancela) values (@pdescricao,@pcod_ramo,@pcancela); select cast(scope_identity() as int)"
         cmaInsert.Parameters.Add("pdescricao", SqlDbType.VarChar)
         cmaInsert.Parameters.Add("pcod_ramo", SqlDbType.Int)
         cmaInsert.Parameters.Add("pcancela", SqlDbType.Bit)
@@ -549,21 +530,12 @@ Partial Module webservicelocal
         cmaUpdate.Parameters.Item("pdescricao").Value = wc_descricao
         cmaUpdate.Parameters.Item("pcodigo").Value = wn_codigo
 
-        Dim cmaMax As New SqlClient.SqlCommand
-        cmaMax.Connection = cn
-        ' The new code is the highest codigo among types of the same ramo. This depends on the
-        ' inserted row having the highest code there.
-        cmaMax.CommandText = "select top 1 codigo from a_tipoendosso where cod_ramo=@pcod_ramo order by codigo desc"
-        cmaMax.Parameters.Add("pcod_ramo", SqlDbType.Int)
-        cmaMax.Parameters.Item("pcod_ramo").Value = wn_codramo
-
         Dim wncodigo As Integer = 0
         Try
             abrir_cnSQL(cn)
             t = cn.BeginTransaction
             cmaInsert.Transaction = t
             cmaUpdate.Transaction = t
-            cmaMax.Transaction = t
         Catch ex As Exception
             fechar_cn(cn)
             rt.Rows(0).Item("codigo") = 0
@@ -574,9 +546,8 @@ Partial Module webservicelocal
         End Try
         Try
             If wn_codigo = 0 Then
-                cmaInsert.ExecuteNonQuery()
                 ' As with products, codigo is returned only for an insert; an update reports 0.
-                wncodigo = cmaMax.ExecuteScalar
+                wncodigo = cmaInsert.ExecuteScalar
             Else
                 cmaUpdate.ExecuteNonQuery()
             End If
@@ -593,6 +564,7 @@ Partial Module webservicelocal
                 rt.Rows(0).Item("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 rt.Rows(0).Item("vf") = False
             Catch ex1 As Exception
+                fechar_cn(cn)
                 rt.Rows(0).Item("codigo") = 0
                 rt.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 rt.Rows(0).Item("vf") = False
