@@ -82,7 +82,7 @@ Partial Module webservicelocal
 
         Dim cmCapaI As New SqlClient.SqlCommand
         cmCapaI.Connection = cn
-        cmCapaI.CommandText = "insert into seg_proposta (chavepasta,chaveorigem,cod_seguradora,cod_produto,cod_produtor,cod_tipoproposta,cod_tipoendosso,cod_status,descricaoseguro,cmp_endosso,renovar,dtcadastro,dtemissao,dtiniciovig,dtfinalvig,nproposta,napolice,nendosso,emitido,bloqueio,atual,gerarnome,obs,cod_grupo,numeropasta,cod_usuario) values (@pchavepasta,@pchaveorigem,@pcod_seguradora,@pcod_produto,@pcod_produtor,@pcod_tipoproposta,@pcod_tipoendosso,@pcod_status,@pdescricaoseguro,@pcmp_endosso,@prenovar,@pdtcadastro,@pdtemissao,@pdtiniciovig,@pdtfinalvig,@pnproposta,@pnapolice,@pnendosso,@pemitido,@pbloqueio,@patual,@pgerarnome,@pobs,@pcod_grupo,@pnumeropasta,@pcod_usuario)"
+        cmCapaI.CommandText = "insert into seg_proposta (chavepasta,chaveorigem,cod_seguradora,cod_produto,cod_produtor,cod_tipoproposta,cod_tipoendosso,cod_status,descricaoseguro,cmp_endosso,renovar,dtcadastro,dtemissao,dtiniciovig,dtfinalvig,nproposta,napolice,nendosso,emitido,bloqueio,atual,gerarnome,obs,cod_grupo,numeropasta,cod_usuario) values (@pchavepasta,@pchaveorigem,@pcod_seguradora,@pcod_produto,@pcod_produtor,@pcod_tipoproposta,@pcod_tipoendosso,@pcod_status,@pdescricaoseguro,@pcmp_endosso,@prenovar,@pdtcadastro,@pdtemissao,@pdtiniciovig,@pdtfinalvig,@pnproposta,@pnapolice,@pnendosso,@pemitido,@pbloqueio,@patual,@pgerarnome,@pobs,@pcod_grupo,@pnumeropasta,@pcod_usuario); select cast(scope_identity() as int)"
         cmCapaI.Parameters.Add("pchavepasta", SqlDbType.Int)
         cmCapaI.Parameters.Add("pchaveorigem", SqlDbType.Int)
         cmCapaI.Parameters.Add("pcod_seguradora", SqlDbType.Int)
@@ -110,11 +110,6 @@ Partial Module webservicelocal
         cmCapaI.Parameters.Add("pnumeropasta", SqlDbType.VarChar)
         cmCapaI.Parameters.Add("pcod_usuario", SqlDbType.Int)
 
-        Dim cmCodigoProposta As New SqlClient.SqlCommand
-        cmCodigoProposta.Connection = cn
-        cmCodigoProposta.CommandText = "select top 1 chave from seg_proposta where chavepasta=@pchavepasta order by chave desc"
-        cmCodigoProposta.Parameters.Add("pchavepasta", SqlDbType.Int)
-
         Dim cmChaveOrigem As New SqlClient.SqlCommand
         cmChaveOrigem.Connection = cn
         cmChaveOrigem.CommandText = "update seg_proposta set chaveorigem=@pchaveorigem where chave=@pchave"
@@ -131,16 +126,11 @@ Partial Module webservicelocal
 
         Dim cmSegitensI As New SqlClient.SqlCommand
         cmSegitensI.Connection = cn
-        cmSegitensI.CommandText = "insert into seg_itens (chaveproposta,nitem,descricaoseguro,ativo) values (@pchaveproposta,@pnitem,@pdescricaoseguro,@pativo)"
+        cmSegitensI.CommandText = "insert into seg_itens (chaveproposta,nitem,descricaoseguro,ativo) values (@pchaveproposta,@pnitem,@pdescricaoseguro,@pativo); select cast(scope_identity() as int)"
         cmSegitensI.Parameters.Add("pchaveproposta", SqlDbType.Int)
         cmSegitensI.Parameters.Add("pnitem", SqlDbType.Int)
         cmSegitensI.Parameters.Add("pdescricaoseguro", SqlDbType.VarChar)
         cmSegitensI.Parameters.Add("pativo", SqlDbType.Bit)
-
-        Dim cmSegitensCodigo As New SqlClient.SqlCommand
-        cmSegitensCodigo.Connection = cn
-        cmSegitensCodigo.CommandText = "select top 1 chave from seg_itens where chaveproposta=@pchaveproposta order by chave desc"
-        cmSegitensCodigo.Parameters.Add("pchaveproposta", SqlDbType.Int)
 
         Dim cmItemCamposI As New SqlClient.SqlCommand
         cmItemCamposI.Connection = cn
@@ -217,11 +207,9 @@ Partial Module webservicelocal
             cmSelect.Transaction = ts
             cmCapaAntiga.Transaction = ts
             cmCapaI.Transaction = ts
-            cmCodigoProposta.Transaction = ts
             cmChaveOrigem.Transaction = ts
             cmCapaCamposI.Transaction = ts
             cmSegitensI.Transaction = ts
-            cmSegitensCodigo.Transaction = ts
             cmItemCamposI.Transaction = ts
             cmInsert.Transaction = ts
             cmCancelaComissao.Transaction = ts
@@ -336,6 +324,8 @@ Partial Module webservicelocal
             cmCapaAntiga.Parameters("pchaveorigem").Value = ds.Tables("Capa").Rows(0).Item("chaveorigem")
             cmCapaAntiga.ExecuteNonQuery()
 
+            Dim wn_codigoproposta As Integer
+
             With ds.Tables("Capa").Rows(0)
                 cmCapaI.Parameters("pchavepasta").Value = .Item("chavepasta")
                 ' The chain key can't be known until the row exists, so a placeholder 0 is written
@@ -370,17 +360,8 @@ Partial Module webservicelocal
                 cmCapaI.Parameters("pcod_usuario").Value = wn_codusuario
 
                 vc_codigoerro = "cmCapaI"
-                cmCapaI.ExecuteNonQuery()
+                wn_codigoproposta = cmCapaI.ExecuteScalar
             End With
-
-            Dim wn_codigoproposta As Integer
-
-            ' The new key is read back as the highest chave in the folder. This relies on it
-            ' following cmCapaI inside the same transaction, with no other insert into that folder
-            ' in between.
-            cmCodigoProposta.Parameters("pchavepasta").Value = ds.Tables("Capa").Rows(0).Item("chavepasta")
-            vc_codigoerro = "cmCodigoProposta"
-            wn_codigoproposta = cmCodigoProposta.ExecuteScalar
 
             ' A renewal starts its own chain, so its chaveorigem is its own key. An endorsement or
             ' cancellation joins the source's chain by copying the source's chaveorigem.
@@ -421,13 +402,7 @@ Partial Module webservicelocal
                 cmSegitensI.Parameters("pativo").Value = ds.Tables("seg_itens").Rows(i).Item("ativo")
                 vc_codigoerro = "cmSegitensI"
 
-                cmSegitensI.ExecuteNonQuery()
-
-                ' Same read-back rule as for the proposal: the highest seg_itens key of the new
-                ' proposal is taken as the item just inserted.
-                cmSegitensCodigo.Parameters("pchaveproposta").Value = wn_codigoproposta
-                vc_codigoerro = "cmSegitensCodigo"
-                Dim wn_codigoitem As Integer = cmSegitensCodigo.ExecuteScalar
+                Dim wn_codigoitem As Integer = cmSegitensI.ExecuteScalar
 
                 Dim wn_segdiv As Integer
 
@@ -537,6 +512,8 @@ Partial Module webservicelocal
                 ret.Rows(0).Item("vf") = False
 
             Catch exTs As Exception
+
+                Rotinas.fechar_cn(cn)
 
                 ret.Rows(0).Item("codigo") = 0
                 ret.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente. - " + vc_codigoerro
