@@ -39,15 +39,10 @@ Partial Module webservicelocal
         '----- Comandos insert do Item
         Dim C_insert_item = New SqlClient.SqlCommand
         C_insert_item.Connection = cn
-        C_insert_item.CommandText = "insert into seg_itens (chaveproposta,nitem,descricaoseguro,ativo) values (@pchaveproposta,@pnitem,@pdescricaoseguro,1)"
+        C_insert_item.CommandText = "insert into seg_itens (chaveproposta,nitem,descricaoseguro,ativo) values (@pchaveproposta,@pnitem,@pdescricaoseguro,1); select cast(scope_identity() as int)"
         C_insert_item.Parameters.Add("pchaveproposta", SqlDbType.Int)
         C_insert_item.Parameters.Add("pnitem", SqlDbType.Int)
         C_insert_item.Parameters.Add("pdescricaoseguro", SqlDbType.VarChar)
-
-        Dim C_insert_item_select = New SqlClient.SqlCommand
-        C_insert_item_select.Connection = cn
-        C_insert_item_select.CommandText = "select top 1 chave from seg_itens where chaveproposta=@pchaveproposta order by chave desc"
-        C_insert_item_select.Parameters.Add("pchaveproposta", SqlDbType.Int)
 
         Dim C_insert_item_campos = New SqlClient.SqlCommand
         C_insert_item_campos.Connection = cn
@@ -93,7 +88,6 @@ Partial Module webservicelocal
             C_itens_campos.Transaction = myTrans
             c_tabelas_d.Transaction = myTrans
             C_insert_item.Transaction = myTrans
-            C_insert_item_select.Transaction = myTrans
             C_insert_item_campos.Transaction = myTrans
             c_campos_insert.Transaction = myTrans
             c_update.Transaction = myTrans
@@ -136,11 +130,8 @@ Partial Module webservicelocal
                 C_insert_item.Parameters("pchaveproposta").Value = wn_chaveproposta
                 C_insert_item.Parameters("pnitem").Value = wn_nitem
                 C_insert_item.Parameters("pdescricaoseguro").Value = ds.Tables("seg_itens").Rows(nt).Item("descricaoseguro")
-                C_insert_item.ExecuteNonQuery()
+                x = CType(C_insert_item.ExecuteScalar, Integer)
                 '--- INSERT seg_itens ---
-
-                C_insert_item_select.Parameters("pchaveproposta").Value = wn_chaveproposta
-                x = CType(C_insert_item_select.ExecuteScalar, Integer)
 
                 For xcont = 0 To tbTabelas.Rows.Count - 1
                     primeiro = True
@@ -208,6 +199,7 @@ Partial Module webservicelocal
                 dsRetorno.Rows(0).Item("mensagem") = mensagem_erro_comum(wc_registro, Ex.Message, True)
                 dsRetorno.Rows(0).Item("vf") = False
             Catch ExRoll As Exception
+                Rotinas.fechar_cn(cn)
                 dsRetorno.Rows(0).Item("codigo") = 0
                 dsRetorno.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 dsRetorno.Rows(0).Item("vf") = False
