@@ -73,21 +73,13 @@ Partial Module webservicelocal
         '-inserir pasta
         Dim cmPastaI As New SqlCommand
         cmPastaI.Connection = cn
-        cmPastaI.CommandText = "insert into seg_pasta (cod_ramo,codcli) values (@pcod_ramo,@pcodcli)"
+        cmPastaI.CommandText = "insert into seg_pasta (cod_ramo,codcli) values (@pcod_ramo,@pcodcli); select cast(scope_identity() as int)"
         cmPastaI.Parameters.Add("pcod_ramo", SqlDbType.Int)
         cmPastaI.Parameters.Add("pcodcli", SqlDbType.Int)
-        '-codigo da pasta
-        Dim cmPastaCod As New SqlCommand
-        cmPastaCod.Connection = cn
-        ' Reads back the new folder's key as the highest chave for that branch and client. This
-        ' runs inside the same transaction as the insert.
-        cmPastaCod.CommandText = "select top 1 chave from seg_pasta where cod_ramo=@pcod_ramo and codcli=@pcodcli order by chave desc"
-        cmPastaCod.Parameters.Add("pcod_ramo", SqlDbType.Int)
-        cmPastaCod.Parameters.Add("pcodcli", SqlDbType.Int)
         '-inserir capa
         Dim cmCapaI As New SqlCommand
         cmCapaI.Connection = cn
-        cmCapaI.CommandText = "insert into seg_proposta (chavepasta,chaveorigem,cod_seguradora,cod_produto,cod_produtor,cod_tipoproposta,cod_tipoendosso,cod_status,descricaoseguro,cmp_endosso,renovar,dtcadastro,dtemissao,dtiniciovig,dtfinalvig,nproposta,napolice,nendosso,emitido,bloqueio,atual,gerarnome,obs,cod_grupo,numeropasta,cod_usuario) values (@pchavepasta,@pchaveorigem,@pcod_seguradora,@pcod_produto,@pcod_produtor,@pcod_tipoproposta,@pcod_tipoendosso,@pcod_status,@pdescricaoseguro,@pcmp_endosso,@prenovar,@pdtcadastro,@pdtemissao,@pdtiniciovig,@pdtfinalvig,@pnproposta,@pnapolice,@pnendosso,@pemitido,@pbloqueio,@patual,@pgerarnome,@pobs,@pcod_grupo,@pnumeropasta,@pcod_usuario)"
+        cmCapaI.CommandText = "insert into seg_proposta (chavepasta,chaveorigem,cod_seguradora,cod_produto,cod_produtor,cod_tipoproposta,cod_tipoendosso,cod_status,descricaoseguro,cmp_endosso,renovar,dtcadastro,dtemissao,dtiniciovig,dtfinalvig,nproposta,napolice,nendosso,emitido,bloqueio,atual,gerarnome,obs,cod_grupo,numeropasta,cod_usuario) values (@pchavepasta,@pchaveorigem,@pcod_seguradora,@pcod_produto,@pcod_produtor,@pcod_tipoproposta,@pcod_tipoendosso,@pcod_status,@pdescricaoseguro,@pcmp_endosso,@prenovar,@pdtcadastro,@pdtemissao,@pdtiniciovig,@pdtfinalvig,@pnproposta,@pnapolice,@pnendosso,@pemitido,@pbloqueio,@patual,@pgerarnome,@pobs,@pcod_grupo,@pnumeropasta,@pcod_usuario); select cast(scope_identity() as int)"
         cmCapaI.Parameters.Add("pchavepasta", SqlDbType.Int)
         cmCapaI.Parameters.Add("pchaveorigem", SqlDbType.Int)
         cmCapaI.Parameters.Add("pcod_seguradora", SqlDbType.Int)
@@ -114,13 +106,6 @@ Partial Module webservicelocal
         cmCapaI.Parameters.Add("pcod_grupo", SqlDbType.Int)
         cmCapaI.Parameters.Add("pnumeropasta", SqlDbType.VarChar)
         cmCapaI.Parameters.Add("pcod_usuario", SqlDbType.Int)
-        '-buscar chave da capa
-        Dim cmChaveProposta As New SqlCommand
-        cmChaveProposta.Connection = cn
-        ' The new proposal's key is read back as the highest chave in the new folder. That folder
-        ' was created earlier in this same transaction.
-        cmChaveProposta.CommandText = "select top 1 chave from seg_proposta where chavepasta=@pchavepasta order by chave desc"
-        cmChaveProposta.Parameters.Add("pchavepasta", SqlDbType.Int)
         '-inserir chaveorigem
         Dim cmChaveOrigem As New SqlCommand
         cmChaveOrigem.Connection = cn
@@ -138,18 +123,11 @@ Partial Module webservicelocal
         '-inserir item
         Dim cmSegitensI As New SqlCommand
         cmSegitensI.Connection = cn
-        cmSegitensI.CommandText = "insert into seg_itens (chaveproposta,nitem,descricaoseguro,ativo) values (@pchaveproposta,@pnitem,@pdescricaoseguro,@pativo)"
+        cmSegitensI.CommandText = "insert into seg_itens (chaveproposta,nitem,descricaoseguro,ativo) values (@pchaveproposta,@pnitem,@pdescricaoseguro,@pativo); select cast(scope_identity() as int)"
         cmSegitensI.Parameters.Add("pchaveproposta", SqlDbType.Int)
         cmSegitensI.Parameters.Add("pnitem", SqlDbType.Int)
         cmSegitensI.Parameters.Add("pdescricaoseguro", SqlDbType.VarChar)
         cmSegitensI.Parameters.Add("pativo", SqlDbType.Bit)
-        '-buscar chave do item
-        Dim cmSegitensCodigo As New SqlCommand
-        cmSegitensCodigo.Connection = cn
-        ' Reads back the item just inserted as the highest chave under the new proposal. This must
-        ' run after each item insert and before that item's detail rows and fields are copied.
-        cmSegitensCodigo.CommandText = "select top 1 chave from seg_itens where chaveproposta=@pchaveproposta order by chave desc"
-        cmSegitensCodigo.Parameters.Add("pchaveproposta", SqlDbType.Int)
         '-inserir campo do item
         Dim cmItemCamposI As New SqlCommand
         cmItemCamposI.Connection = cn
@@ -198,12 +176,9 @@ Partial Module webservicelocal
 
             cmPastaI.Transaction = exTran
             cmCapaI.Transaction = exTran
-            cmPastaCod.Transaction = exTran
-            cmChaveProposta.Transaction = exTran
             cmChaveOrigem.Transaction = exTran
             cmCapaCamposI.Transaction = exTran
             cmSegitensI.Transaction = exTran
-            cmSegitensCodigo.Transaction = exTran
             cmItemCamposI.Transaction = exTran
 
             cmCI.Transaction = exTran
@@ -248,17 +223,13 @@ Partial Module webservicelocal
             '-inserir pasta
             cmPastaI.Parameters("pcod_ramo").Value = dsDados.Tables("Pasta").Rows(0)("cod_ramo")
             cmPastaI.Parameters("pcodcli").Value = dsDados.Tables("Pasta").Rows(0)("codcli")
-            cmPastaI.ExecuteNonQuery()
-            '-buscar chavePasta
-            cmPastaCod.Parameters("pcod_ramo").Value = dsDados.Tables("Pasta").Rows(0)("cod_ramo")
-            cmPastaCod.Parameters("pcodcli").Value = dsDados.Tables("Pasta").Rows(0)("codcli")
-            drcodPasta = cmPastaCod.ExecuteScalar()
+            drcodPasta = cmPastaI.ExecuteScalar()
 
             '-inserir capa
             With dsDados.Tables("Capa").Rows(0)
                 cmCapaI.Parameters("pchavepasta").Value = drcodPasta
                 ' The new key is unknown until after the insert, so 0 is stored here and replaced
-                ' by the proposal's own key once it has been read back.
+                ' by the proposal's own key, which the insert returns.
                 cmCapaI.Parameters("pchaveorigem").Value = 0
                 cmCapaI.Parameters("pcod_seguradora").Value = .Item("cod_seguradora")
                 cmCapaI.Parameters("pcod_produto").Value = .Item("cod_produto")
@@ -289,12 +260,8 @@ Partial Module webservicelocal
                 ' The caller's user becomes the owner, not the user on the source proposal.
                 cmCapaI.Parameters("pcod_usuario").Value = wn_codusuario
                 wc_erro = "cmCapaI"
-                cmCapaI.ExecuteNonQuery()
+                drCodProposta = cmCapaI.ExecuteScalar()
             End With
-            '-buscar chaveProposta
-            cmChaveProposta.Parameters("pchavepasta").Value = drcodPasta
-            wc_erro = "cmCodigoProposta"
-            drCodProposta = cmChaveProposta.ExecuteScalar()
             '-inserir chaveorigem igualando ao codigo da capa
             cmChaveOrigem.Parameters("pchaveorigem").Value = drCodProposta
             cmChaveOrigem.Parameters("pchave").Value = drCodProposta
@@ -321,11 +288,7 @@ Partial Module webservicelocal
                 cmSegitensI.Parameters("pdescricaoseguro").Value = dsDados.Tables("seg_itens").Rows(I)("descricaoseguro")
                 cmSegitensI.Parameters("pativo").Value = dsDados.Tables("seg_itens").Rows(I)("ativo")
                 wc_erro = "cmSegitensI"
-                cmSegitensI.ExecuteNonQuery()
-                '-pegar chave do item
-                cmSegitensCodigo.Parameters("pchaveproposta").Value = drCodProposta
-                wc_erro = "cmSegitensCodigo"
-                drCodigo = cmSegitensCodigo.ExecuteScalar()
+                drCodigo = cmSegitensI.ExecuteScalar()
                 '-inserir tabelas
                 For c = 0 To tbTabelas.Rows.Count - 1
                     ' The flag resets for each table and for each item. So the first matching row
@@ -401,6 +364,7 @@ Partial Module webservicelocal
                 vretorno.Rows(0)("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True) + " - " + wc_erro
                 vretorno.Rows(0)("vf") = False
             Catch ex2 As Exception
+                cn.Close()
                 vretorno.Rows(0)("codigo") = 0
                 vretorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente." + " - " + wc_erro
                 vretorno.Rows(0)("vf") = False
