@@ -151,6 +151,7 @@ Partial Module webservicelocal
                 ret.Rows(0).Item("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 ret.Rows(0).Item("vf") = False
             Catch ex1 As Exception
+                fechar_cn(cn)
                 ret.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 ret.Rows(0).Item("vf") = False
             End Try
@@ -174,7 +175,7 @@ Partial Module webservicelocal
 
         Dim cm2 As New SqlCommand
         cm2.Connection = cn
-        cm2.CommandText = "insert into a_camposcliente (descricao,codtipo,codpessoa) values (@pdescricao,@pcodtipo,@pcodpessoa)"
+        cm2.CommandText = "insert into a_camposcliente (descricao,codtipo,codpessoa) values (@pdescricao,@pcodtipo,@pcodpessoa); select cast(scope_identity() as int)"
         cm2.Parameters.Add("pdescricao", SqlDbType.VarChar)
         cm2.Parameters.Add("pcodtipo", SqlDbType.Int)
         cm2.Parameters.Add("pcodpessoa", SqlDbType.Int)
@@ -193,11 +194,6 @@ Partial Module webservicelocal
         cm.Parameters("pcodtipo").Value = wn_codtipo
         cm.Parameters("pcodpessoa").Value = wn_codpessoa
         cm.Parameters("pcodigo").Value = wn_codigo
-
-        'ultimo codigo inserido
-        Dim cm_ultcodigo As New SqlCommand
-        cm_ultcodigo.Connection = cn
-        cm_ultcodigo.CommandText = "select top 1 codigo from a_camposcliente order by codigo desc"
 
         'ultima ordem inserida
         Dim cm_ultordem As New SqlCommand
@@ -221,7 +217,6 @@ Partial Module webservicelocal
             tr = cn.BeginTransaction
             cm2.Transaction = tr
             cm.Transaction = tr
-            cm_ultcodigo.Transaction = tr
             cm_ultordem.Transaction = tr
             cm_updateordem.Transaction = tr
         Catch ex As Exception
@@ -235,11 +230,9 @@ Partial Module webservicelocal
             ' A new definition goes to the end of the list: if the highest ordem is 7, the new row
             ' gets 8. An update leaves ordem unchanged.
             If wn_codigo = 0 Then
-                cm2.ExecuteNonQuery()
-
-                ' The row just inserted is taken to be the one with the highest codigo, read
-                ' inside the same transaction.
-                wn_ultcodigo = cm_ultcodigo.ExecuteScalar
+                ' The codigo of the row just inserted is returned by the insert itself, inside
+                ' the same transaction.
+                wn_ultcodigo = CInt(cm2.ExecuteScalar)
                 wn_ordem = cm_ultordem.ExecuteScalar + 1
 
                 cm_updateordem.Parameters("pordem").Value = wn_ordem
@@ -254,9 +247,12 @@ Partial Module webservicelocal
             ret.Rows(0).Item("mensagem") = ""
             ret.Rows(0).Item("vf") = True
         Catch ex As Exception
-            tr.Rollback()
+            Try
+                tr.Rollback()
+            Catch
+            End Try
             fechar_cn(cn)
-            ret.Rows(0).Item("mensagem") = mensagem_erro_comum(wc_registro, Err.Description, True)
+            ret.Rows(0).Item("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
             ret.Rows(0).Item("vf") = False
         End Try
 
@@ -290,17 +286,12 @@ Partial Module webservicelocal
 
         Dim cm2 As New SqlCommand
         cm2.Connection = cn
-        cm2.CommandText = "insert into " & wc_tabela & " (descricao,codtipo,codramo) values (@pdescricao,@pcodtipo,@pcodramo)"
+        cm2.CommandText = "insert into " & wc_tabela & " (descricao,codtipo,codramo) values (@pdescricao,@pcodtipo,@pcodramo); select cast(scope_identity() as int)"
         cm2.Parameters.Add("pdescricao", SqlDbType.VarChar)
         cm2.Parameters.Add("pcodtipo", SqlDbType.Int)
         cm2.Parameters.Add("pcodramo", SqlDbType.Int)
         cm2.Parameters("pdescricao").Value = wc_descricao
         cm2.Parameters("pcodtipo").Value = wn_codtipo
-
-        'ultimo codigo inserido
-        Dim cm_ultcodigo As New SqlCommand
-        cm_ultcodigo.Connection = cn
-        cm_ultcodigo.CommandText = "select top 1 codigo from " & wc_tabela & " order by codigo desc"
 
         'ultima ordem inserida
         Dim cm_ultordem As New SqlCommand
@@ -323,7 +314,6 @@ Partial Module webservicelocal
             abrir_cnSQL(cn)
             tr = cn.BeginTransaction
             cm2.Transaction = tr
-            cm_ultcodigo.Transaction = tr
             cm_ultordem.Transaction = tr
             cm_updateordem.Transaction = tr
         Catch ex As Exception
@@ -340,9 +330,7 @@ Partial Module webservicelocal
             For wn_i = 0 To tbRamos.Rows.Count - 1
                 With tbRamos.Rows(wn_i)
                     cm2.Parameters("pcodramo").Value = .Item("codigo")
-                    cm2.ExecuteNonQuery()
-
-                    wn_ultcodigo = cm_ultcodigo.ExecuteScalar
+                    wn_ultcodigo = cm2.ExecuteScalar
                     wn_ordem = cm_ultordem.ExecuteScalar + 1
 
                     cm_updateordem.Parameters("pordem").Value = wn_ordem
@@ -356,9 +344,12 @@ Partial Module webservicelocal
             retorno.Rows(0).Item("mensagem") = ""
             retorno.Rows(0).Item("vf") = True
         Catch ex As Exception
-            tr.Rollback()
+            Try
+                tr.Rollback()
+            Catch
+            End Try
             fechar_cn(cn)
-            retorno.Rows(0).Item("mensagem") = mensagem_erro_comum(wc_registro, Err.Description, True)
+            retorno.Rows(0).Item("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
             retorno.Rows(0).Item("vf") = False
         End Try
 
@@ -415,9 +406,12 @@ Partial Module webservicelocal
             retorno.Rows(0).Item("mensagem") = ""
             retorno.Rows(0).Item("vf") = True
         Catch ex As Exception
-            tr.Rollback()
+            Try
+                tr.Rollback()
+            Catch
+            End Try
             fechar_cn(cn)
-            retorno.Rows(0).Item("mensagem") = mensagem_erro_comum(wc_registro, Err.Description, True)
+            retorno.Rows(0).Item("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
             retorno.Rows(0).Item("vf") = False
         End Try
 
@@ -492,9 +486,12 @@ Partial Module webservicelocal
             retorno.Rows(0).Item("mensagem") = ""
             retorno.Rows(0).Item("vf") = True
         Catch ex As Exception
-            tr.Rollback()
+            Try
+                tr.Rollback()
+            Catch
+            End Try
             fechar_cn(cn)
-            retorno.Rows(0).Item("mensagem") = mensagem_erro_comum(wc_registro, Err.Description, True)
+            retorno.Rows(0).Item("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
             retorno.Rows(0).Item("vf") = False
         End Try
 
@@ -615,9 +612,12 @@ Partial Module webservicelocal
             ret.Rows(0).Item("mensagem") = ""
             ret.Rows(0).Item("vf") = True
         Catch ex As Exception
-            tr.Rollback()
+            Try
+                tr.Rollback()
+            Catch
+            End Try
             fechar_cn(cn)
-            ret.Rows(0).Item("mensagem") = mensagem_erro_comum(wc_registro, Err.Description, True)
+            ret.Rows(0).Item("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
             ret.Rows(0).Item("vf") = False
         End Try
 
