@@ -32,7 +32,7 @@ Partial Module webservicelocal
         cm1.Connection = cn
         ' The insert path is the only place that writes chaveproposta, chaveitem and dtcadastro,
         ' so these are fixed once the claim exists.
-        cm1.CommandText = "insert into sinistro_processo (chaveproposta,chaveitem,cod_status,cod_natureza,cod_guincho,cod_culpa,informacondutor,cod_relcondutor,cod_clicondutor,informaoficina,cod_tipooficina,cod_clioficina,dtcadastro,dtaviso,dtsinistro,hrsinistro,nbo ,localbo,naviso,nvistoria,localsinistro,descricao,danos,obs ,vltotal,vlcoberto,vlfranquia,vlindenizado,vlparticular,vlterceiros,impactobonus,advogado,reclamante,valoracao,motivorecusa) values (@pchaveproposta,@pchaveitem,@pcod_status,@pcod_natureza,@pcod_guincho,@pcod_culpa,@pinformacondutor,@pcod_relcondutor,@pcod_clicondutor,@pinformaoficina,@pcod_tipooficina,@pcod_clioficina,@pdtcadastro,@pdtaviso,@pdtsinistro,@phrsinistro,@pnbo ,@plocalbo,@pnaviso,@pnvistoria,@plocalsinistro,@pdescricao,@pdanos,@pobs ,@pvltotal,@pvlcoberto,@pvlfranquia,@pvlindenizado,@pvlparticular,@pvlterceiros,@pimpactobonus,@padvogado,@preclamante,@pvaloracao,@pmotivorecusa)"
+        cm1.CommandText = "insert into sinistro_processo (chaveproposta,chaveitem,cod_status,cod_natureza,cod_guincho,cod_culpa,informacondutor,cod_relcondutor,cod_clicondutor,informaoficina,cod_tipooficina,cod_clioficina,dtcadastro,dtaviso,dtsinistro,hrsinistro,nbo ,localbo,naviso,nvistoria,localsinistro,descricao,danos,obs ,vltotal,vlcoberto,vlfranquia,vlindenizado,vlparticular,vlterceiros,impactobonus,advogado,reclamante,valoracao,motivorecusa) values (@pchaveproposta,@pchaveitem,@pcod_status,@pcod_natureza,@pcod_guincho,@pcod_culpa,@pinformacondutor,@pcod_relcondutor,@pcod_clicondutor,@pinformaoficina,@pcod_tipooficina,@pcod_clioficina,@pdtcadastro,@pdtaviso,@pdtsinistro,@phrsinistro,@pnbo ,@plocalbo,@pnaviso,@pnvistoria,@plocalsinistro,@pdescricao,@pdanos,@pobs ,@pvltotal,@pvlcoberto,@pvlfranquia,@pvlindenizado,@pvlparticular,@pvlterceiros,@pimpactobonus,@padvogado,@preclamante,@pvaloracao,@pmotivorecusa); select cast(scope_identity() as int)"
         cm1.Parameters.Add("pchaveproposta", SqlDbType.Int)
         cm1.Parameters.Add("pchaveitem", SqlDbType.Int)
         cm1.Parameters.Add("pcod_status", SqlDbType.Int)
@@ -206,14 +206,6 @@ Partial Module webservicelocal
             cm2.Parameters("pmotivorecusa").Value = .Item("motivorecusa")
             cm2.Parameters("pcodigo").Value = wn_codprocesso
         End With
-        Dim cm3 As New SqlCommand
-        cm3.Connection = cn
-        ' This finds the code of a newly inserted claim as the highest codigo for the item. It
-        ' runs on the same connection and transaction as the insert, so it sees the uncommitted
-        ' row.
-        cm3.CommandText = "select top 1 codigo from sinistro_processo where chaveitem=@pchaveitem order by codigo desc"
-        cm3.Parameters.Add("pchaveitem", SqlDbType.Int)
-        cm3.Parameters("pchaveitem").Value = wn_codigoitem
         Dim cm4 As New SqlCommand
         cm4.Connection = cn
         ' The losses of an existing claim are replaced, not merged. Every current loss row is
@@ -286,7 +278,6 @@ Partial Module webservicelocal
             tr = cn.BeginTransaction
             cm1.Transaction = tr
             cm2.Transaction = tr
-            cm3.Transaction = tr
             cm4.Transaction = tr
             cm5.Transaction = tr
             cm6.Transaction = tr
@@ -301,10 +292,9 @@ Partial Module webservicelocal
 
         Try
             If wn_codprocesso = 0 Then
-                cm1.ExecuteNonQuery()
                 ' From here on, wn_codprocesso holds the new claim's code. The loss and
                 ' third-party inserts below need that code, so they must run after this line.
-                wn_codprocesso = cm3.ExecuteScalar
+                wn_codprocesso = cm1.ExecuteScalar
             Else
                 cm2.ExecuteNonQuery()
                 ' New claims have no losses yet, so the delete runs only when an existing claim is
@@ -408,6 +398,7 @@ Partial Module webservicelocal
                 tbRetorno.Rows(0)("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 tbRetorno.Rows(0)("vf") = False
             Catch ex2 As Exception
+                Rotinas.fechar_cn(cn)
                 tbRetorno.Rows(0)("codigo") = 0
                 tbRetorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tbRetorno.Rows(0)("vf") = False
