@@ -64,6 +64,7 @@ Partial Module webservicelocal
                 retorno.Rows(0)("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 retorno.Rows(0)("vf") = False
             Catch ex1 As Exception
+                fechar_cn(cn)
                 retorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 retorno.Rows(0)("vf") = False
             End Try
@@ -97,7 +98,7 @@ Partial Module webservicelocal
         cm.Connection = cn
         ' cTabela only ever holds one of the two literals chosen above. Any wc_tipo other than "S"
         ' or "T" leaves it empty, the statement fails, and the call returns vf False.
-        cm.CommandText = "insert into " + cTabela + " (cod_processo,dtmovimento,hrmovimento,descricao,cod_usuario) values (@pcod_processo,@pdtmovimento,@phrmovimento,@pdescricao,@pcod_usuario)"
+        cm.CommandText = "insert into " + cTabela + " (cod_processo,dtmovimento,hrmovimento,descricao,cod_usuario) values (@pcod_processo,@pdtmovimento,@phrmovimento,@pdescricao,@pcod_usuario); select cast(scope_identity() as int)"
         cm.Parameters.Add("pcod_processo", SqlDbType.Int)
         cm.Parameters.Add("pdtmovimento", SqlDbType.SmallDateTime)
         cm.Parameters.Add("phrmovimento", SqlDbType.VarChar)
@@ -121,12 +122,6 @@ Partial Module webservicelocal
         cmAlterar.Parameters("pdescricao").Value = wc_descricao
         cmAlterar.Parameters("pcodigo").Value = wn_codigohistorico
 
-        Dim cmMax As New SqlClient.SqlCommand
-        cmMax.Connection = cn
-        cmMax.CommandText = "select top 1 codigo from " + cTabela + " where cod_processo=@pcod_processo order by codigo desc"
-        cmMax.Parameters.Add("pcod_processo", SqlDbType.Int)
-        cmMax.Parameters("pcod_processo").Value = wn_codigosinistro
-
         Dim st As SqlClient.SqlTransaction
         Dim wn_codigo As Integer = 0
         Try
@@ -134,7 +129,6 @@ Partial Module webservicelocal
             st = cn.BeginTransaction
             cm.Transaction = st
             cmAlterar.Transaction = st
-            cmMax.Transaction = st
         Catch ex As Exception
             fechar_cn(cn)
             retorno.Rows(0)("codigo") = 0
@@ -146,11 +140,8 @@ Partial Module webservicelocal
             ' A code of 0 means a new note. Any other value edits that note's date and text only,
             ' and the claim, user and time are left as they were.
             If wn_codigohistorico = 0 Then
-                cm.ExecuteNonQuery()
-                ' The new code is read back as the highest codigo for this claim, inside the same
-                ' transaction as the insert. This works only if codigo grows with each insert. On
-                ' the update path the returned codigo stays 0.
-                wn_codigo = cmMax.ExecuteScalar
+                ' The insert returns the new code. On the update path the returned codigo stays 0.
+                wn_codigo = cm.ExecuteScalar
             Else
                 cmAlterar.ExecuteNonQuery()
             End If
@@ -169,6 +160,7 @@ Partial Module webservicelocal
                 retorno.Rows(0)("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 retorno.Rows(0)("vf") = False
             Catch ex1 As Exception
+                fechar_cn(cn)
                 retorno.Rows(0)("codigo") = 0
                 retorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 retorno.Rows(0)("vf") = False
@@ -213,6 +205,12 @@ Partial Module webservicelocal
         cmExcluirHistoricos.Parameters.Add("pcod_processo", SqlDbType.Int)
         cmExcluirHistoricos.Parameters("pcod_processo").Value = wn_codigo
 
+        Dim cmExcluirHistoricosTerceiros As New SqlClient.SqlCommand
+        cmExcluirHistoricosTerceiros.Connection = cn
+        cmExcluirHistoricosTerceiros.CommandText = "delete from sinistro_historicoterceiro where cod_processo=@pcod_processo"
+        cmExcluirHistoricosTerceiros.Parameters.Add("pcod_processo", SqlDbType.Int)
+        cmExcluirHistoricosTerceiros.Parameters("pcod_processo").Value = wn_codigo
+
         Dim st As SqlClient.SqlTransaction
         Try
             abrir_cnSQL(cn)
@@ -221,16 +219,18 @@ Partial Module webservicelocal
             cmExcluirTerceiros.Transaction = st
             cmExcluirPrejuizos.Transaction = st
             cmExcluirHistoricos.Transaction = st
+            cmExcluirHistoricosTerceiros.Transaction = st
         Catch ex As Exception
             fechar_cn(cn)
             retorno.Rows(0)("mensagem") = "Não foi possível conexão com o Banco de Dados."
             retorno.Rows(0)("vf") = False
             Return retorno
         End Try
-        ' Children go first (third parties, losses, insured history) and the claim row last, all
+        ' Children go first (third-party history, third parties, losses, insured history) and the claim row last, all
         ' in one transaction, so rows that point at the claim are gone before it is deleted, and
         ' any failure rolls back every delete.
         Try
+            cmExcluirHistoricosTerceiros.ExecuteNonQuery()
             cmExcluirTerceiros.ExecuteNonQuery()
             cmExcluirPrejuizos.ExecuteNonQuery()
             cmExcluirHistoricos.ExecuteNonQuery()
@@ -246,6 +246,7 @@ Partial Module webservicelocal
                 retorno.Rows(0)("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 retorno.Rows(0)("vf") = False
             Catch ex1 As Exception
+                fechar_cn(cn)
                 retorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 retorno.Rows(0)("vf") = False
             End Try
@@ -270,7 +271,7 @@ Partial Module webservicelocal
 
         Dim cmInsert As New SqlClient.SqlCommand
         cmInsert.Connection = cn
-        cmInsert.CommandText = "insert into sinistro_natureza (descricao,codigo_tipo) values (@pdescricao,@pcodigo_tipo)"
+        cmInsert.CommandText = "insert into sinistro_natureza (descricao,codigo_tipo) values (@pdescricao,@pcodigo_tipo); select cast(scope_identity() as int)"
         cmInsert.Parameters.Add("pdescricao", SqlDbType.VarChar)
         cmInsert.Parameters.Add("pcodigo_tipo", SqlDbType.Int)
         cmInsert.Parameters("pdescricao").Value = wc_descricao
@@ -284,12 +285,6 @@ Partial Module webservicelocal
         cmUpdate.Parameters("pdescricao").Value = wc_descricao
         cmUpdate.Parameters("pcodigo").Value = wn_codigo
 
-        Dim cmMax As New SqlClient.SqlCommand
-        cmMax.Connection = cn
-        cmMax.CommandText = "select top 1 codigo from sinistro_natureza where codigo_tipo=@pcodigo_tipo order by codigo desc"
-        cmMax.Parameters.Add("pcodigo_tipo", SqlDbType.Int)
-        cmMax.Parameters("pcodigo_tipo").Value = wn_codtiporamo
-
         Dim st As SqlClient.SqlTransaction
         Dim wn_codigo2 As Integer = 0
 
@@ -298,7 +293,6 @@ Partial Module webservicelocal
             st = cn.BeginTransaction
             cmInsert.Transaction = st
             cmUpdate.Transaction = st
-            cmMax.Transaction = st
         Catch ex As Exception
             fechar_cn(cn)
             retorno.Rows(0)("codigo") = 0
@@ -310,10 +304,7 @@ Partial Module webservicelocal
             ' A code of 0 inserts a new category under wn_codtiporamo. Editing changes only the
             ' description; codigo_tipo keeps its stored value.
             If wn_codigo = 0 Then
-                cmInsert.ExecuteNonQuery()
-                ' The new code is the highest codigo within this codigo_tipo, read inside the
-                ' insert's transaction. It depends on codigo growing with each insert.
-                wn_codigo2 = cmMax.ExecuteScalar
+                wn_codigo2 = cmInsert.ExecuteScalar
             Else
                 cmUpdate.ExecuteNonQuery()
             End If
@@ -332,6 +323,7 @@ Partial Module webservicelocal
                 retorno.Rows(0)("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 retorno.Rows(0)("vf") = False
             Catch ex1 As Exception
+                fechar_cn(cn)
                 retorno.Rows(0)("codigo") = 0
                 retorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 retorno.Rows(0)("vf") = False
@@ -427,6 +419,7 @@ Partial Module webservicelocal
                 retorno.Rows(0)("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 retorno.Rows(0)("vf") = False
             Catch ex1 As Exception
+                fechar_cn(cn)
                 retorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 retorno.Rows(0)("vf") = False
             End Try
@@ -450,7 +443,7 @@ Partial Module webservicelocal
 
         Dim cmInsert As New SqlClient.SqlCommand
         cmInsert.Connection = cn
-        cmInsert.CommandText = "insert into sinistro_historicoterceiro (cod_processo,dtmovimento,hrmovimento,descricao,cod_usuario,codterceiro) values (@pcod_processo,@pdtmovimento,@phrmovimento,@pdescricao,@pcod_usuario,@pcodterceiro)"
+        cmInsert.CommandText = "insert into sinistro_historicoterceiro (cod_processo,dtmovimento,hrmovimento,descricao,cod_usuario,codterceiro) values (@pcod_processo,@pdtmovimento,@phrmovimento,@pdescricao,@pcod_usuario,@pcodterceiro); select cast(scope_identity() as int)"
         cmInsert.Parameters.Add("pcod_processo", SqlDbType.Int)
         cmInsert.Parameters.Add("pdtmovimento", SqlDbType.SmallDateTime)
         cmInsert.Parameters.Add("phrmovimento", SqlDbType.VarChar)
@@ -480,12 +473,6 @@ Partial Module webservicelocal
         cmAlterar.Parameters("pcodterceiro").Value = IIf(wn_codterceiro = 0, DBNull.Value, wn_codterceiro)
         cmAlterar.Parameters("pcodigo").Value = wn_codigohistorico
 
-        Dim cmMax As New SqlClient.SqlCommand
-        cmMax.Connection = cn
-        cmMax.CommandText = "select top 1 codigo from sinistro_historicoterceiro where cod_processo=@pcod_processo order by codigo desc"
-        cmMax.Parameters.Add("pcod_processo", SqlDbType.Int)
-        cmMax.Parameters("pcod_processo").Value = wn_codigosinistro
-
         Dim st As SqlClient.SqlTransaction
         Dim wn_codigo As Integer = 0
 
@@ -494,7 +481,6 @@ Partial Module webservicelocal
             st = cn.BeginTransaction
             cmInsert.Transaction = st
             cmAlterar.Transaction = st
-            cmMax.Transaction = st
         Catch ex As Exception
             fechar_cn(cn)
             retorno.Rows(0)("codigo") = 0
@@ -504,10 +490,8 @@ Partial Module webservicelocal
         End Try
         Try
             If wn_codigohistorico = 0 Then
-                cmInsert.ExecuteNonQuery()
-                ' The code is read back as the highest codigo for this claim within the
-                ' transaction. It stays 0 when an existing note is edited.
-                wn_codigo = cmMax.ExecuteScalar
+                ' The insert returns the new code. It stays 0 when an existing note is edited.
+                wn_codigo = cmInsert.ExecuteScalar
             Else
                 cmAlterar.ExecuteNonQuery()
             End If
@@ -527,6 +511,7 @@ Partial Module webservicelocal
                 retorno.Rows(0)("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 retorno.Rows(0)("vf") = False
             Catch ex1 As Exception
+                fechar_cn(cn)
                 retorno.Rows(0)("codigo") = 0
                 retorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 retorno.Rows(0)("vf") = False
