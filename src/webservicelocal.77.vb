@@ -70,6 +70,7 @@ Partial Module webservicelocal
                 ds.Rows(0).Item("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 ds.Rows(0).Item("vf") = False
             Catch ex2 As Exception
+                Rotinas.fechar_cn(cn)
                 ds.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 ds.Rows(0).Item("vf") = False
             End Try
@@ -281,11 +282,12 @@ Partial Module webservicelocal
         Dim cm_terceiros_endereco As New SqlCommand
         With cm_terceiros_endereco
             .Connection = cn
-            .CommandText = "select top 1 sinistro_terceiro.codigo,clientes_enderecos.*,a_endereco.descricao as endereco_descricao " &
+            .CommandText = "select sinistro_terceiro.codigo,clientes_enderecos.*,a_endereco.descricao as endereco_descricao " &
                            "from clientes_enderecos inner join a_endereco on clientes_enderecos.codtipoendereco = a_endereco.codigo " &
                            "inner join sinistro_terceiro on sinistro_terceiro.cod_clioficina = clientes_enderecos.codcli " &
                            "where sinistro_terceiro.cod_processo = @pcodprocesso " &
-                           "order by padrao desc"
+                           "and clientes_enderecos.chave = (select top 1 e.chave from clientes_enderecos e inner join a_endereco t on e.codtipoendereco = t.codigo " &
+                           "where e.codcli = sinistro_terceiro.cod_clioficina order by e.padrao desc)"
             .Parameters.Add("pcodprocesso", SqlDbType.Int)
             .Parameters("pcodprocesso").Value = wn_codigosinistro
         End With
