@@ -145,6 +145,7 @@ Partial Module webservicelocal
                 tb.Rows(0)("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 tb.Rows(0)("vf") = False
             Catch excn As Exception
+                Rotinas.fechar_cn(cn)
                 tb.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tb.Rows(0)("vf") = False
             End Try
@@ -350,6 +351,7 @@ Partial Module webservicelocal
                 tb.Rows(0)("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 tb.Rows(0)("vf") = False
             Catch excn As Exception
+                Rotinas.fechar_cn(cn)
                 tb.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tb.Rows(0)("vf") = False
             End Try
@@ -400,6 +402,7 @@ Partial Module webservicelocal
                     l_corpo = cm.ExecuteScalar
                     Rotinas.fechar_cn(cnl)
                 Catch ex As Exception
+                    Rotinas.fechar_cn(cnl)
                     l_corpo = wc_corpo
                 End Try
             Else
