@@ -22,7 +22,7 @@ Partial Module webservicelocal
 
         Dim cmdIncluir As SqlCommand = New SqlCommand
         cmdIncluir.Connection = cn
-        cmdIncluir.CommandText = "insert into produtores (nome,nomecompleto,email,fones,obs,corretora,comissao,nomeemail,docrecibo,smtp,senha,porta,chkssl,rateiopl,usuarioalternativo,favorecido,cod_pessoa,cpfcnpj,cod_banco,agencia,conta,cod_tipopix,chavepix) values (@pnome,@pnomecompleto,@pemail,@pfones,@pobs,@pcorretora,@pcomissao,@pnomeemail,@pdocrecibo,@psmtp,@psenha,@pporta,@pchkssl,@prateiopl,@pusuarioalternativo,@pfavorecido,@pcod_pessoa,@pcpfcnpj,@pcod_banco,@pagencia,@pconta,@pcod_tipopix,@pchavepix)"
+        cmdIncluir.CommandText = "insert into produtores (nome,nomecompleto,email,fones,obs,corretora,comissao,nomeemail,docrecibo,smtp,senha,porta,chkssl,rateiopl,usuarioalternativo,favorecido,cod_pessoa,cpfcnpj,cod_banco,agencia,conta,cod_tipopix,chavepix) values (@pnome,@pnomecompleto,@pemail,@pfones,@pobs,@pcorretora,@pcomissao,@pnomeemail,@pdocrecibo,@psmtp,@psenha,@pporta,@pchkssl,@prateiopl,@pusuarioalternativo,@pfavorecido,@pcod_pessoa,@pcpfcnpj,@pcod_banco,@pagencia,@pconta,@pcod_tipopix,@pchavepix); select cast(scope_identity() as int)"
 
         cmdIncluir.Parameters.Add("pnome", SqlDbType.VarChar)
         cmdIncluir.Parameters.Add("pnomecompleto", SqlDbType.VarChar)
@@ -129,11 +129,6 @@ Partial Module webservicelocal
         cmdAlterar.Parameters("pcod_tipopix").Value = wn_codchavepix
         cmdAlterar.Parameters("pchavepix").Value = wc_chavepix
 
-        Dim cmdRetornaCodigo As SqlCommand = New SqlCommand
-        cmdRetornaCodigo.Connection = cn
-        ' This is read in the same transaction right after the insert, and the highest codprod is
-        ' taken as the code of the row just added.
-        cmdRetornaCodigo.CommandText = "select top 1 codprod from produtores order by codprod desc"
         Dim wn_codproduto As Integer = 0
 
         Dim tran As SqlTransaction
@@ -145,7 +140,6 @@ Partial Module webservicelocal
             'assinala o SqlCommand ao local de transação 
             cmdIncluir.Transaction = tran
             cmdAlterar.Transaction = tran
-            cmdRetornaCodigo.Transaction = tran
         Catch Ex As Exception
             Call Rotinas.fechar_cn(cn)
             tb.Rows(0)("mensagem") = "Não foi possível conexão com o Banco de Dados."
@@ -158,9 +152,8 @@ Partial Module webservicelocal
             ' An update whose codprod matches no row changes nothing, yet it still commits and
             ' reports vf True with codigo set to wn_codigo.
             If wn_codigo = 0 Then
-                cmdIncluir.ExecuteNonQuery()
                 ' ExecuteScalar returns an Object, which is converted to Integer on assignment.
-                wn_codproduto = cmdRetornaCodigo.ExecuteScalar
+                wn_codproduto = cmdIncluir.ExecuteScalar
             Else
                 cmdAlterar.ExecuteNonQuery()
                 wn_codproduto = wn_codigo
@@ -184,6 +177,7 @@ Partial Module webservicelocal
                 tb.Rows(0)("vf") = False
                 tb.Rows(0)("codigo") = 0
             Catch e2 As Exception
+                Call Rotinas.fechar_cn(cn)
                 tb.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tb.Rows(0)("vf") = False
                 tb.Rows(0)("codigo") = 0
@@ -259,6 +253,7 @@ Partial Module webservicelocal
                 tb.Rows(0)("mensagem") = mensagem_erro_comum(wc_registro, Ex.Message, True)
                 tb.Rows(0)("vf") = False
             Catch e2 As Exception
+                Call Rotinas.fechar_cn(cn)
                 tb.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tb.Rows(0)("vf") = False
             End Try
@@ -284,7 +279,7 @@ Partial Module webservicelocal
 
         Dim cmdIncluir As SqlCommand = New SqlCommand
         cmdIncluir.Connection = cn
-        cmdIncluir.CommandText = "insert into envelope (descricao,altura,largura,imprimelogo,imprimerodape,usacorretora,corretora,endereco,orientacao,subir) values (@pdescricao,@paltura,@plargura,@pimprimelogo,@pimprimerodape,@pusacorretora,@pcorretora,@pendereco,@porientacao,@psubir)"
+        cmdIncluir.CommandText = "insert into envelope (descricao,altura,largura,imprimelogo,imprimerodape,usacorretora,corretora,endereco,orientacao,subir) values (@pdescricao,@paltura,@plargura,@pimprimelogo,@pimprimerodape,@pusacorretora,@pcorretora,@pendereco,@porientacao,@psubir); select cast(scope_identity() as int)"
         cmdIncluir.Parameters.Add("pdescricao", SqlDbType.VarChar)
         cmdIncluir.Parameters.Add("paltura", SqlDbType.Int)
         cmdIncluir.Parameters.Add("plargura", SqlDbType.Int)
@@ -334,11 +329,6 @@ Partial Module webservicelocal
         cmdAlterar.Parameters("psubir").Value = wn_subir
         cmdAlterar.Parameters("pcodigo").Value = wn_codigo
 
-        Dim cmdRetornaCodigo As SqlCommand = New SqlCommand
-        cmdRetornaCodigo.Connection = cn
-        ' This is read within the insert's transaction, and the highest codigo is taken as the new
-        ' envelope's code.
-        cmdRetornaCodigo.CommandText = "select top 1 codigo from envelope order by codigo desc"
         Dim wn_codenvelope As Integer = 0
 
         Dim tran As SqlTransaction
@@ -348,7 +338,6 @@ Partial Module webservicelocal
             'assinala o SqlCommand ao local de transação 
             cmdIncluir.Transaction = tran
             cmdAlterar.Transaction = tran
-            cmdRetornaCodigo.Transaction = tran
         Catch Ex As Exception
             Call Rotinas.fechar_cn(cn)
             tb.Rows(0)("codigo") = 0
@@ -359,8 +348,7 @@ Partial Module webservicelocal
 
         Try
             If wn_codigo = 0 Then
-                cmdIncluir.ExecuteNonQuery()
-                wn_codenvelope = cmdRetornaCodigo.ExecuteScalar
+                wn_codenvelope = cmdIncluir.ExecuteScalar
             Else
                 ' wn_codenvelope is left at 0 here, so a successful update returns codigo 0, not
                 ' wn_codigo.
@@ -383,6 +371,7 @@ Partial Module webservicelocal
                 tb.Rows(0)("mensagem") = mensagem_erro_comum(wc_registro, Ex.Message, True)
                 tb.Rows(0)("vf") = False
             Catch e2 As Exception
+                Call Rotinas.fechar_cn(cn)
                 tb.Rows(0)("codigo") = 0
                 tb.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tb.Rows(0)("vf") = False
@@ -450,6 +439,7 @@ Partial Module webservicelocal
                 tb.Rows(0)("mensagem") = mensagem_erro_comum(wc_registro, Ex.Message, True)
                 tb.Rows(0)("vf") = False
             Catch e2 As Exception
+                Call Rotinas.fechar_cn(cn)
                 tb.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tb.Rows(0)("vf") = False
             End Try
