@@ -21,7 +21,7 @@ Partial Module webservicelocal
 
         Dim wcomm_cadastrar As New SqlCommand
         wcomm_cadastrar.Connection = wcn
-        wcomm_cadastrar.CommandText = "insert into envelope_outros (linha1,linha2,linha3,linha4,linha5) values (@plinha1,@plinha2,@plinha3,@plinha4,@plinha5)"
+        wcomm_cadastrar.CommandText = "insert into envelope_outros (linha1,linha2,linha3,linha4,linha5) values (@plinha1,@plinha2,@plinha3,@plinha4,@plinha5); select cast(scope_identity() as int)"
         wcomm_cadastrar.Parameters.Add("plinha1", SqlDbType.VarChar)
         wcomm_cadastrar.Parameters.Add("plinha2", SqlDbType.VarChar)
         wcomm_cadastrar.Parameters.Add("plinha3", SqlDbType.VarChar)
@@ -50,10 +50,6 @@ Partial Module webservicelocal
         wcomm_alterar.Parameters("plinha5").Value = wc_linha5
         wcomm_alterar.Parameters("pcodigo").Value = wn_codigo
 
-        Dim wcomm_ultimo_codigo As New SqlCommand
-        wcomm_ultimo_codigo.Connection = wcn
-        wcomm_ultimo_codigo.CommandText = "select top 1 codigo from envelope_outros order by codigo desc"
-
         Dim wn_ultimo_codigo As Integer = 0
 
         Dim wtrans As SqlTransaction
@@ -66,7 +62,6 @@ Partial Module webservicelocal
             wtrans = wcn.BeginTransaction
             wcomm_cadastrar.Transaction = wtrans
             wcomm_alterar.Transaction = wtrans
-            wcomm_ultimo_codigo.Transaction = wtrans
         Catch ex As Exception
             fechar_cn(wcn)
             tbRetorno.Rows(0)("mensagem") = "Não foi possível conexão com o Banco de Dados."
@@ -76,10 +71,8 @@ Partial Module webservicelocal
         End Try
         Try
             If wn_codigo = 0 Then
-                wcomm_cadastrar.ExecuteNonQuery()
-                ' Runs inside the same transaction right after the insert, so it reads the largest
-                ' codigo visible to this transaction. The new row is included in that read.
-                wn_ultimo_codigo = wcomm_ultimo_codigo.ExecuteScalar
+                ' The insert itself returns the new row's code, inside the same transaction.
+                wn_ultimo_codigo = wcomm_cadastrar.ExecuteScalar
             Else
                 wcomm_alterar.ExecuteNonQuery()
                 ' On update, the caller's own code is echoed back so both paths fill codigo.
@@ -105,6 +98,7 @@ Partial Module webservicelocal
                 tbRetorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tbRetorno.Rows(0)("vf") = False
                 tbRetorno.Rows(0)("codigo") = 0
+                fechar_cn(wcn)
             End Try
         End Try
 
@@ -177,6 +171,7 @@ Partial Module webservicelocal
                 tbRetorno.Rows(0)("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 tbRetorno.Rows(0)("vf") = False
             Catch ex2 As Exception
+                fechar_cn(wcn)
                 tbRetorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tbRetorno.Rows(0)("vf") = False
             End Try
@@ -293,7 +288,7 @@ Partial Module webservicelocal
 
         Dim wcomm_cadastrar As New SqlCommand
         wcomm_cadastrar.Connection = wcn
-        wcomm_cadastrar.CommandText = "insert into prospect_status (descricao) values (@pdescricao)"
+        wcomm_cadastrar.CommandText = "insert into prospect_status (descricao) values (@pdescricao); select cast(scope_identity() as int)"
         wcomm_cadastrar.Parameters.Add("pdescricao", SqlDbType.VarChar)
         wcomm_cadastrar.Parameters("pdescricao").Value = wc_descricao
 
@@ -305,10 +300,6 @@ Partial Module webservicelocal
         wcomm_alterar.Parameters("pdescricao").Value = wc_descricao
         wcomm_alterar.Parameters("pcodigo").Value = wn_codigo
 
-        Dim wcomm_ultimo_codigo As New SqlCommand
-        wcomm_ultimo_codigo.Connection = wcn
-        wcomm_ultimo_codigo.CommandText = "select top 1 codigo from prospect_status order by codigo desc"
-
         Dim wultimocodigo As Integer = 0
 
         Dim wtrans As SqlTransaction
@@ -318,7 +309,6 @@ Partial Module webservicelocal
             wtrans = wcn.BeginTransaction
             wcomm_cadastrar.Transaction = wtrans
             wcomm_alterar.Transaction = wtrans
-            wcomm_ultimo_codigo.Transaction = wtrans
         Catch ex As Exception
             fechar_cn(wcn)
             tbRetorno.Rows(0)("codigo") = 0
@@ -329,10 +319,7 @@ Partial Module webservicelocal
 
         Try
             If wn_codigo = 0 Then
-                wcomm_cadastrar.ExecuteNonQuery()
-                ' Same last-code read as the envelope save: the largest codigo seen inside this
-                ' transaction after the insert.
-                wultimocodigo = wcomm_ultimo_codigo.ExecuteScalar
+                wultimocodigo = wcomm_cadastrar.ExecuteScalar
             Else
                 wcomm_alterar.ExecuteNonQuery()
             End If
@@ -352,6 +339,7 @@ Partial Module webservicelocal
                 tbRetorno.Rows(0)("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 tbRetorno.Rows(0)("vf") = False
             Catch ex2 As Exception
+                fechar_cn(wcn)
                 tbRetorno.Rows(0)("codigo") = 0
                 tbRetorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tbRetorno.Rows(0)("vf") = False
@@ -378,7 +366,7 @@ Partial Module webservicelocal
 
         Dim wcomm_cadastrar As New SqlCommand
         wcomm_cadastrar.Connection = wcn
-        wcomm_cadastrar.CommandText = "insert into grade (cod_ramo,cod_seguradora,descricao) values (@pcod_ramo,@pcod_seguradora,@pdescricao)"
+        wcomm_cadastrar.CommandText = "insert into grade (cod_ramo,cod_seguradora,descricao) values (@pcod_ramo,@pcod_seguradora,@pdescricao); select cast(scope_identity() as int)"
         wcomm_cadastrar.Parameters.Add("pcod_ramo", SqlDbType.Int)
         wcomm_cadastrar.Parameters.Add("pcod_seguradora", SqlDbType.Int)
         wcomm_cadastrar.Parameters.Add("pdescricao", SqlDbType.VarChar)
@@ -396,10 +384,6 @@ Partial Module webservicelocal
         wcomm_alterar.Parameters("pdescricao").Value = wc_descricao
         wcomm_alterar.Parameters("pcodigo").Value = wn_codigo
 
-        Dim wcomm_ultimo_codigo As New SqlCommand
-        wcomm_ultimo_codigo.Connection = wcn
-        wcomm_ultimo_codigo.CommandText = "select top 1 codigo from grade order by codigo desc"
-
         Dim wultimocodigo As Integer = 0
 
         Dim wtrans As SqlTransaction
@@ -409,7 +393,6 @@ Partial Module webservicelocal
             wtrans = wcn.BeginTransaction
             wcomm_cadastrar.Transaction = wtrans
             wcomm_alterar.Transaction = wtrans
-            wcomm_ultimo_codigo.Transaction = wtrans
         Catch ex As Exception
             fechar_cn(wcn)
             tbRetorno.Rows(0)("codigo") = 0
@@ -420,8 +403,7 @@ Partial Module webservicelocal
 
         Try
             If wn_codigo = 0 Then
-                wcomm_cadastrar.ExecuteNonQuery()
-                wultimocodigo = wcomm_ultimo_codigo.ExecuteScalar
+                wultimocodigo = wcomm_cadastrar.ExecuteScalar
             Else
                 wcomm_alterar.ExecuteNonQuery()
             End If
@@ -441,6 +423,7 @@ Partial Module webservicelocal
                 tbRetorno.Rows(0)("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 tbRetorno.Rows(0)("vf") = False
             Catch ex2 As Exception
+                fechar_cn(wcn)
                 tbRetorno.Rows(0)("codigo") = 0
                 tbRetorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tbRetorno.Rows(0)("vf") = False
@@ -507,6 +490,7 @@ Partial Module webservicelocal
                 tbRetorno.Rows(0)("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 tbRetorno.Rows(0)("vf") = False
             Catch ex2 As Exception
+                fechar_cn(wcn)
                 tbRetorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tbRetorno.Rows(0)("vf") = False
             End Try
@@ -591,6 +575,7 @@ Partial Module webservicelocal
                 tbRetorno.Rows(0)("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 tbRetorno.Rows(0)("vf") = False
             Catch ex2 As Exception
+                fechar_cn(wcn)
                 tbRetorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tbRetorno.Rows(0)("vf") = False
             End Try
