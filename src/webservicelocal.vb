@@ -147,6 +147,7 @@ Partial Module webservicelocal
                 cmdtroca.ExecuteNonQuery()
                 'FUNÇÕES DO FUNCIONÁRIO
                 cmdtroca.CommandText = "insert into acesso_principal (codigo,descricao) values (500430,'CADASTROS - OUTROS - FUNÇÕES FUNCIONÁRIOS')"
+                cmdtroca.ExecuteNonQuery()
                 '=========
                 wn_versaosql = 460
             End If
@@ -404,6 +405,7 @@ Partial Module webservicelocal
                 retorno.Rows(0).Item("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 retorno.Rows(0).Item("vf") = False
             Catch exc As Exception
+                fechar_cn(cn)
                 retorno.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 retorno.Rows(0).Item("vf") = False
             End Try
