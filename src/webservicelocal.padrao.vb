@@ -54,8 +54,8 @@ Partial Module webservicelocal
     ''' Runs, in one transaction, the insert, update and delete commands described by the tables of
     ''' Rotinas.tabelas_IUD_*: one command per row of tbTabelas (comando, tabela, where, vlwhere)
     ''' with the campos of that tabela as values. When wc_tabelacodigo is given, codigo returns the
-    ''' highest wc_campocodigo of that table read right after the command of row wn_voltarchave,
-    ''' which is the key of the row that insert created.
+    ''' key that the insert of row wn_voltarchave created, read through scope_identity in the same
+    ''' statement batch.
     ''' </summary>
     Public Function atualizar_tabelas_padrao(ByVal wc_registro As String, ByVal tbTabelas As DataTable, ByVal tbCampos As DataTable, ByVal wc_tabelacodigo As String, ByVal wc_campocodigo As String, ByVal wn_voltarchave As Integer) As DataTable
         Dim cn As New SqlConnection
@@ -81,13 +81,11 @@ Partial Module webservicelocal
             For i As Integer = 0 To tbTabelas.Rows.Count - 1
                 Dim cm As SqlCommand = comando_atualizar_padrao(cn, tbTabelas.Rows(i), tbCampos)
                 cm.Transaction = t
-                cm.ExecuteNonQuery()
                 If i = wn_voltarchave AndAlso Trim(wc_tabelacodigo) <> "" Then
-                    Dim cmMax As New SqlCommand
-                    cmMax.Connection = cn
-                    cmMax.Transaction = t
-                    cmMax.CommandText = "select top 1 " & identificador_sql(wc_campocodigo, False) & " from " & identificador_sql(wc_tabelacodigo, True) & " order by " & identificador_sql(wc_campocodigo, False) & " desc"
-                    wn_codigo = cmMax.ExecuteScalar
+                    cm.CommandText = cm.CommandText & "; select cast(scope_identity() as int)"
+                    wn_codigo = cm.ExecuteScalar
+                Else
+                    cm.ExecuteNonQuery()
                 End If
             Next
             t.Commit()
@@ -100,6 +98,7 @@ Partial Module webservicelocal
                 fechar_cn(cn)
                 rt.Rows(0).Item("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
             Catch ex1 As Exception
+                fechar_cn(cn)
                 rt.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
             End Try
         End Try
