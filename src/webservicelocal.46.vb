@@ -54,7 +54,7 @@ Partial Module webservicelocal
         '
         Dim cm_nova_titulo_nota As New SqlCommand
         cm_nova_titulo_nota.Connection = cn
-        cm_nova_titulo_nota.CommandText = "insert into cp_nota (nota,cod_ccusto,cod_fornecedor,cod_grupo,cod_subgrupo,dtemissao,dtlanca,vlbruto,vldesconto,vlliquido,cod_usuario,automatico,obs) values (@pnota,@pcod_ccusto,@pcod_fornecedor,@pcod_grupo,@pcod_subgrupo,@pdtemissao,@pdtlanca,@pvlbruto,@pvldesconto,@pvlliquido,@pcod_usuario,@pautomatico,@pobs)"
+        cm_nova_titulo_nota.CommandText = "insert into cp_nota (nota,cod_ccusto,cod_fornecedor,cod_grupo,cod_subgrupo,dtemissao,dtlanca,vlbruto,vldesconto,vlliquido,cod_usuario,automatico,obs) values (@pnota,@pcod_ccusto,@pcod_fornecedor,@pcod_grupo,@pcod_subgrupo,@pdtemissao,@pdtlanca,@pvlbruto,@pvldesconto,@pvlliquido,@pcod_usuario,@pautomatico,@pobs); select cast(scope_identity() as int)"
         cm_nova_titulo_nota.Parameters.Add("pnota", SqlDbType.VarChar)
         cm_nova_titulo_nota.Parameters.Add("pcod_ccusto", SqlDbType.Int)
         cm_nova_titulo_nota.Parameters.Add("pcod_fornecedor", SqlDbType.Int)
@@ -68,11 +68,6 @@ Partial Module webservicelocal
         cm_nova_titulo_nota.Parameters.Add("pcod_usuario", SqlDbType.Int)
         cm_nova_titulo_nota.Parameters.Add("pautomatico", SqlDbType.VarChar)
         cm_nova_titulo_nota.Parameters.Add("pobs", SqlDbType.VarChar)
-        '
-        Dim cm_retorna_cod As New SqlCommand
-        cm_retorna_cod.Connection = cn
-        cm_retorna_cod.CommandText = "select top 1 codigo from cp_nota where cod_fornecedor=@pcod_fornecedor order by codigo desc"
-        cm_retorna_cod.Parameters.Add("pcod_fornecedor", SqlDbType.Int)
         '
         Dim vfloatsaldo As Decimal = 0
         Dim dr As SqlDataReader
@@ -105,7 +100,6 @@ Partial Module webservicelocal
             cm_atualiza_titulo.Transaction = t
             cm_verifica_titulo_automatico.Transaction = t
             cm_nova_titulo_nota.Transaction = t
-            cm_retorna_cod.Transaction = t
             cm_retorna_saldo.Transaction = t
             cm_insere_extrato.Transaction = t
         Catch ex As Exception
@@ -147,6 +141,13 @@ Partial Module webservicelocal
                     cm_atualiza_titulo.Parameters("pcodigo").Value = .Item("codigo")
                     cm_atualiza_titulo.ExecuteNonQuery()
                     '
+                    vfloatsaldo = 0
+                    cm_retorna_saldo.Parameters("pcod_cc").Value = .Item("cod_cc")
+                    dr = cm_retorna_saldo.ExecuteReader
+                    If dr.Read Then
+                        vfloatsaldo = dr.GetDecimal(0)
+                    End If
+                    dr.Close()
                     vfloatsaldo -= .Item("vlpago")
                     cm_insere_extrato.Parameters("pdescricao").Value = .Item("descricao")
                     ' The ledger entry is dated today, not with dtpagamento.
@@ -187,10 +188,8 @@ Partial Module webservicelocal
                             ' note.
                             cm_nova_titulo_nota.Parameters("pautomatico").Value = .Item("automatico")
                             cm_nova_titulo_nota.Parameters("pobs").Value = .Item("obs")
-                            cm_nova_titulo_nota.ExecuteNonQuery()
                             'obtem cod nota fiscal
-                            cm_retorna_cod.Parameters("pcod_fornecedor").Value = .Item("cod_fornecedor")
-                            codigo_gerado = cm_retorna_cod.ExecuteScalar
+                            codigo_gerado = cm_nova_titulo_nota.ExecuteScalar
                         End With
                         'monta titulo conta a pagar
                         dataA = .Item("dtvencimento")
@@ -229,6 +228,7 @@ Partial Module webservicelocal
                 retorno.Rows(0)("vf") = False
                 retorno.Rows(0)("codigo") = 0
             Catch exx As Exception
+                fechar_cn(cn)
                 retorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 retorno.Rows(0)("vf") = False
                 retorno.Rows(0)("codigo") = 0
@@ -293,6 +293,7 @@ Partial Module webservicelocal
                 retorno.Rows(0)("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 retorno.Rows(0)("vf") = False
             Catch exx As Exception
+                fechar_cn(cn)
                 retorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 retorno.Rows(0)("vf") = False
             End Try
@@ -345,6 +346,7 @@ Partial Module webservicelocal
                 retorno.Rows(0)("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 retorno.Rows(0)("vf") = False
             Catch exx As Exception
+                fechar_cn(cn)
                 retorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 retorno.Rows(0)("vf") = False
             End Try
