@@ -106,6 +106,7 @@ Partial Module webservicelocal
                 retorno.Rows(0).Item("vf") = False
                 retorno.Rows(0).Item("codigo") = 0
             Catch ex2 As Exception
+                Rotinas.fechar_cn(cn)
                 retorno.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 retorno.Rows(0).Item("vf") = False
                 retorno.Rows(0).Item("codigo") = 0
@@ -177,6 +178,7 @@ Partial Module webservicelocal
                 retorno.Rows(0).Item("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 retorno.Rows(0).Item("vf") = False
             Catch ex2 As Exception
+                Rotinas.fechar_cn(cn)
                 retorno.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 retorno.Rows(0).Item("vf") = False
             End Try
@@ -373,6 +375,7 @@ Partial Module webservicelocal
                 retorno.Rows(0).Item("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 retorno.Rows(0).Item("vf") = False
             Catch ex2 As Exception
+                Rotinas.fechar_cn(cn)
                 retorno.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 retorno.Rows(0).Item("vf") = False
             End Try
