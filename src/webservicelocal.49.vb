@@ -173,6 +173,7 @@ Partial Module webservicelocal
                 rets.Rows.Item(0).Item("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 rets.Rows.Item(0).Item("vf") = False
             Catch exx As Exception
+                Rotinas.fechar_cn(cn)
                 rets.Rows.Item(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 rets.Rows.Item(0).Item("vf") = False
             End Try
@@ -271,6 +272,7 @@ Partial Module webservicelocal
                 rets.Rows.Item(0).Item("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
                 rets.Rows.Item(0).Item("vf") = False
             Catch exx As Exception
+                Rotinas.fechar_cn(cn)
                 rets.Rows.Item(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 rets.Rows.Item(0).Item("vf") = False
             End Try
