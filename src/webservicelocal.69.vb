@@ -79,9 +79,12 @@ Partial Module webservicelocal
         Catch ex As Exception
             ' vtrans is always set here, since a failed open or BeginTransaction has already
             ' returned.
-            vtrans.Rollback()
+            Try
+                vtrans.Rollback()
+            Catch
+            End Try
             Rotinas.fechar_cn(Cone)
-            dt.Rows(0)("mensagem") = mensagem_erro_comum(wc_registro, Err.Description, True)
+            dt.Rows(0)("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
             dt.Rows(0)("vf") = False
 
         End Try
