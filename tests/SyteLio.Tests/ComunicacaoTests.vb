@@ -131,4 +131,33 @@ Public Class ComunicacaoTests
         Assert.Equal({"frmMensagem: Lista copiada com sucesso."}, Mensagens)
     End Sub
 
+    <Fact>
+    Public Sub Letters_client_list_keeps_its_clients_when_an_address_was_saved_without_a_state()
+        AtrasDaLicenca()
+        CriarCadastros()
+        Dim codcli = ClientesTests.ClienteCompleto()
+        ' The address as saved with its state left empty (NULL): the address form does not require one.
+        Using c As New System.Data.SqlClient.SqlConnection(wc_cnDireta)
+            c.Open()
+            Dim cmd As New System.Data.SqlClient.SqlCommand("update clientes_enderecos set estado=null where codcli=@pcodcli", c)
+            cmd.Parameters.AddWithValue("pcodcli", codcli)
+            cmd.ExecuteNonQuery()
+        End Using
+        Dim falhas As New List(Of String)
+        Dim cidades As New List(Of Object)
+        ' The letters' client list (command 300175) filtered as it opens.
+        Try
+            Passos(falhas, Function() Comando(Of frmImpCliente)("300175", Function() Formularios.frmImpCliente),
+                   Sub(f)
+                       Clique(f.navFiltrar)
+                       cidades.AddRange(DirectCast(f.MailclienteBindingSource.DataSource, DataTable).Select("clientes_codcli=" & codcli).Select(Function(r) r("cidade")))
+                   End Sub)
+        Finally
+            ' The branch, which this job does not need, goes again.
+            ExcluirRamo()
+        End Try
+        Assert.True(falhas.Count = 0, String.Join(vbLf, falhas) & vbLf & String.Join(vbLf, Mensagens))
+        Assert.Equal({"CAMPINAS"}, cidades)
+    End Sub
+
 End Class
