@@ -140,4 +140,48 @@ Partial Public Class ComissoesTests
         Assert.Equal({"frmBaixaComissaoAjusteFatura"}, vistos)
     End Sub
 
+    ''' <summary>
+    ''' Write-off of an automatic commission whose policy has two instalments: the next month's header gets the policy's third
+    ''' instalment, a month after the second, not a second copy of the first.
+    ''' </summary>
+    <Fact>
+    Public Sub Commission_write_off_of_an_automatic_one_continues_after_the_last_policy_instalment()
+        AtrasDaLicenca()
+        Dim nome As String = "PRODUTOR DA AUTOMATICA " & Guid.NewGuid().ToString("N").Substring(0, 8).ToUpper()
+        Dim codprod As Integer = Consultar("insert into produtores (nome,nomecompleto,docrecibo,cod_status,cod_pessoa,comissao,corretora,rateiopl,obs) values (@pnome,@pnome,'',1,1,10,0,0,''); select scope_identity()", "pnome", nome)
+        Dim proposta As Integer = 900000000 + New Random().Next(1, 99999999)
+        Dim dia As New Date(2046, 3, 10)
+        Dim nova As Object()
+        Try
+            Consultar("insert into com_cabec (cod_tipolanca,cod_proposta,premioliquido,parcelacalculo,comissaotrab,impostoretido,valorcomissao,qtd_comissao,qtd_parcelas,obs,dtproducao,lancamentoconfirmado) values (3,@pprop,1000,1000,10,0,100,1,2,@pnome,@pdia,1); " &
+                      "insert into com_parcelas (automatica,cod_cabec,cod_proposta,cod_status,dtprevista,faturaseguradora,nparcela,vlprevisto) select 1,codigo,@pprop,1,@pdia,'',1,100 from com_cabec where cod_proposta=@pprop; " &
+                      "insert into com_rateio (cod_cabec,cod_parcela,cod_produtor,cod_proposta,rateio,vlprevisto) select cod_cabec,codigo,@pprod,@pprop,100,100 from com_parcelas where cod_proposta=@pprop; " &
+                      "insert into seg_parcelas (cod_cabec,cod_proposta,cod_status,nparcela,dtvencimento,valor) select codigo,@pprop,1,1,@pdia,500 from com_cabec where cod_proposta=@pprop; " &
+                      "insert into seg_parcelas (cod_cabec,cod_proposta,cod_status,nparcela,dtvencimento,valor) select codigo,@pprop,1,2,@pdia2,500 from com_cabec where cod_proposta=@pprop",
+                      "pprop", proposta, "pnome", nome, "pdia", dia, "pdia2", dia.AddMonths(1), "pprod", codprod)
+            Dim tb As New DataTable("baixas")
+            For Each c In {"codigo", "cod_cabec", "nparcela"}
+                tb.Columns.Add(c, GetType(Integer))
+            Next
+            For Each c In {"temsaldo", "destinosaldo", "obs", "faturaseguradora"}
+                tb.Columns.Add(c, GetType(String))
+            Next
+            For Each c In {"dtrecebe", "dtprevistasaldogerar", "datafaturaseguradora"}
+                tb.Columns.Add(c, GetType(DateTime))
+            Next
+            tb.Columns.Add("vlrecebe", GetType(Decimal))
+            tb.Columns.Add("vlsaldo", GetType(Decimal))
+            tb.Columns.Add("automatica", GetType(Boolean))
+            tb.Rows.Add(Consultar("select codigo from com_parcelas where cod_proposta=@pprop", "pprop", proposta), Consultar("select codigo from com_cabec where cod_proposta=@pprop", "pprop", proposta), 1,
+                        "N", "", "", "", dia, dia, dia, 100, 0, True)
+            Assert.True(webservicelocal.frmBaixaComissao_Baixar(wc_wregcliente, 1, -1, tb).Rows(0)("vf"))
+            nova = {Consultar("select nparcela from seg_parcelas where cod_proposta=@pprop and cod_cabec=(select max(codigo) from com_cabec where cod_proposta=@pprop)", "pprop", proposta),
+                    CDate(Consultar("select dtvencimento from seg_parcelas where cod_proposta=@pprop and cod_cabec=(select max(codigo) from com_cabec where cod_proposta=@pprop)", "pprop", proposta)).Date}
+        Finally
+            Consultar("delete from com_extrato where cod_produtor=@pprod; delete from com_rateio where cod_proposta=@pprop; delete from seg_parcelas where cod_proposta=@pprop; delete from com_parcelas where cod_proposta=@pprop; " &
+                      "delete from com_cabec where cod_proposta=@pprop; delete from produtores where codprod=@pprod", "pprop", proposta, "pprod", codprod)
+        End Try
+        Assert.Equal(New Object() {3, dia.AddMonths(2)}, nova)
+    End Sub
+
 End Class
