@@ -101,6 +101,44 @@ Public Class AdministracaoTests
     End Sub
 
     <Fact>
+    Public Sub Removing_a_routine_from_a_user_removes_its_options_though_another_user_keeps_it()
+        AtrasDaLicenca()
+        Const Dono As String = "USUÁRIO DAS OPÇÕES", Vizinho As String = "USUÁRIO VIZINHO DAS OPÇÕES"
+        ' Both users hold the policy folder (100110); the first also one of its options (100110115).
+        Dim limpar = "delete from acesso_usuario_opcao where cod_usuario in (select codigo from usuarios where nome in (@pdono,@pvizinho)); " &
+                     "delete from acesso_usuario_principal where cod_usuario in (select codigo from usuarios where nome in (@pdono,@pvizinho)); " &
+                     "delete from usuarios where nome in (@pdono,@pvizinho)"
+        Consultar(limpar & "; insert into usuarios (nome,senha,ativo,cod_tipo,cod_produtor,adm) select @pdono,'',1,2,codprod,'N' from produtores where cod_padrao=1; " &
+                  "insert into usuarios (nome,senha,ativo,cod_tipo,cod_produtor,adm) select @pvizinho,'',1,2,codprod,'N' from produtores where cod_padrao=1; " &
+                  "insert into acesso_usuario_principal (cod_principal,cod_usuario) select 100110,codigo from usuarios where nome in (@pdono,@pvizinho); " &
+                  "insert into acesso_usuario_opcao (cod_opcao,cod_usuario) select 100110115,codigo from usuarios where nome=@pdono", "pdono", Dono, "pvizinho", Vizinho)
+        Dim falhas As New List(Of String)
+        Dim opcoes As Object
+        Mensagens.Clear()
+        Try
+            Dentro("frmControleAcessoPrincipal") = {Sub(f)
+                                                        Dim principal = DirectCast(f, frmControleAcessoPrincipal)
+                                                        principal.tbAcessoPrincipal.Select("codigo=100110")(0)("permitir") = False
+                                                        Clique(principal.navSalvar)
+                                                    End Sub}
+            Dentro("frmConfirma") = {Sub(f) DirectCast(f, frmConfirma).SimpleButton2.PerformClick()}
+            Passos(falhas, Function()
+                               abrir_form(Formularios.frmControleAcesso, False)
+                               Return Formularios.frmControleAcesso
+                           End Function,
+                   Sub(f)
+                       PagarTests.Focar(f.GridView1, f.tbusuario, "nome", Dono)
+                       Clique(f.navConfigurar)
+                   End Sub)
+            opcoes = Consultar("select count(*) from acesso_usuario_opcao where cod_usuario in (select codigo from usuarios where nome=@pdono)", "pdono", Dono)
+        Finally
+            Consultar(limpar, "pdono", Dono, "pvizinho", Vizinho)
+        End Try
+        Assert.True(falhas.Count = 0, String.Join(vbLf, falhas) & vbLf & String.Join(vbLf, Mensagens))
+        Assert.Equal(0, CInt(opcoes))
+    End Sub
+
+    <Fact>
     Public Sub A_personal_menu_sorted_by_name_moves_down_the_routine_the_user_focused()
         AtrasDaLicenca()
         Const Menu As String = "MENU DA ORDENAÇÃO"
