@@ -265,4 +265,68 @@ Partial Public Class PagarTests
         Assert.Equal({"NOTA DO FILTRO"}, notas)
     End Sub
 
+    <Fact>
+    Public Sub Titles_paid_at_once_from_two_accounts_keep_each_accounts_balance()
+        AtrasDaLicenca()
+        CriarCadastros()
+        ' Two accounts of their own, with 1000.00 and 500.00 launched on them, and a bill with two open titles.
+        Dim contas As Integer() = {Consultar("insert into cp_contacorrente (descricao) values ('CONTA UM DOS SALDOS'); select max(codigo) from cp_contacorrente"),
+                                   Consultar("insert into cp_contacorrente (descricao) values ('CONTA DOIS DOS SALDOS'); select max(codigo) from cp_contacorrente")}
+        Dim notas As New List(Of Integer) From {Consultar("insert into cp_nota (automatico,cod_ccusto,cod_fornecedor,cod_grupo,cod_subgrupo,cod_usuario,dtemissao,dtlanca,nota,obs,vlbruto,vldesconto,vlliquido) " &
+                                                          "select 'N',(select codigo from cp_ccusto where descricao='CENTRO DA FAIXA'),(select codigo from fornecedor where razao='FORNECEDOR DA FAIXA'),(select codigo from cp_grupo where descricao='DESPESAS DA FAIXA'),(select codigo from cp_subgrupo where descricao='SUBGRUPO DA FAIXA'),1,@phoje,@phoje,'NOTA DOS SALDOS','',150,0,150; " &
+                                                          "select max(codigo) from cp_nota", "phoje", Today)}
+        Dim saldos As New List(Of Decimal)
+        Dim saldo = Sub() saldos.AddRange(contas.Select(Function(c) CDec(Consultar("select top 1 saldo from cp_extrato where cod_cc=@pconta order by codigo desc", "pconta", c))))
+        Try
+            Assert.True(webservicelocal.frmContaCorrente_Lancar(wc_wregcliente, contas(0), "SALDO DA CONTA UM", "C", 1000D, 1).Rows(0)("vf"))
+            Assert.True(webservicelocal.frmContaCorrente_Lancar(wc_wregcliente, contas(1), "SALDO DA CONTA DOIS", "C", 500D, 1).Rows(0)("vf"))
+            ' The two titles (100.00 and 50.00) settled in one batch, each from its own account.
+            Dim baixa As New DataTable("baixa")
+            For Each coluna In {"codigo", "cod_nota", "cod_cc", "cod_formapagto", "cod_local", "cod_usuario"}
+                baixa.Columns.Add(coluna, GetType(Integer))
+            Next
+            For Each coluna In {"vloriginal", "vldesconto", "vljuros", "vlpago"}
+                baixa.Columns.Add(coluna, GetType(Decimal))
+            Next
+            For Each coluna In {"titulo", "documento", "automatico", "descricao"}
+                baixa.Columns.Add(coluna, GetType(String))
+            Next
+            baixa.Columns.Add("dtvencimento", GetType(Date))
+            baixa.Columns.Add("dtpagamento", GetType(Date))
+            For i = 0 To 1
+                Dim valor = If(i = 0, 100D, 50D)
+                Dim titulo As Integer = Consultar("insert into cp_titulo (cod_cc,cod_formapagto,cod_local,cod_nota,cod_status,documento,dtvencimento,nparcela,titulo,vldesconto,vljuros,vloriginal,vlpago) " &
+                                                  "values (0,0,0,@pnota,1,'',@phoje,@pparcela,'',0,0,@pvalor,0); select max(codigo) from cp_titulo", "pnota", notas(0), "phoje", Today, "pparcela", i + 1, "pvalor", valor)
+                baixa.Rows.Add(titulo, notas(0), contas(i), 1, 0, 1, valor, 0D, 0D, valor, "", "", "N", "PAGAMENTO DOS SALDOS", Today, Today)
+            Next
+            Assert.True(webservicelocal.frmTitulo_Pagar_Multiplo_Confirma(wc_wregcliente, baixa).Rows(0)("vf"))
+            saldo()
+            ' A new bill saved paid, its two instalments (10.00 and 20.00) each from its own account.
+            Dim cabecalho As New DataTable("cabecalho")
+            For Each coluna In {"nota", "cod_ccusto", "cod_fornecedor", "cod_grupo", "cod_subgrupo", "dtemissao", "vlbruto", "vldesconto", "vlliquido", "cod_usuario", "automatico", "obs"}
+                cabecalho.Columns.Add(coluna, GetType(Object))
+            Next
+            cabecalho.Rows.Add("NOTA PAGA DOS SALDOS", Consultar("select codigo from cp_ccusto where descricao='CENTRO DA FAIXA'"), Consultar("select codigo from fornecedor where razao='FORNECEDOR DA FAIXA'"),
+                               Consultar("select codigo from cp_grupo where descricao='DESPESAS DA FAIXA'"), Consultar("select codigo from cp_subgrupo where descricao='SUBGRUPO DA FAIXA'"), Today, 30D, 0D, 30D, 1, "N", "")
+            Dim parcelas As New DataTable("tituloincluir")
+            For Each coluna In {"nparcela", "titulo", "cod_local", "dtvencimento", "vloriginal", "vldesconto", "documento", "cod_cc", "cod_formapagto", "dtpagamento"}
+                parcelas.Columns.Add(coluna, GetType(Object))
+            Next
+            parcelas.Rows.Add(1, "1/2", 0, Today, 10D, 0D, "", contas(0), 1, Today)
+            parcelas.Rows.Add(2, "2/2", 0, Today, 20D, 0D, "", contas(1), 1, Today)
+            Dim salvo = webservicelocal.frmNotasLancar_Salvar(wc_wregcliente, 0, True, True, cabecalho, parcelas, New DataTable("tituloalterar"), New DataTable("tituloexcluir"), True)
+            Assert.True(salvo.Rows(0)("vf"), salvo.Rows(0)("mensagem").ToString())
+            notas.Add(salvo.Rows(0)("codigo"))
+            saldo()
+        Finally
+            For Each nota In notas
+                Consultar("delete from cp_titulo where cod_nota=@pnota; delete from cp_nota where codigo=@pnota", "pnota", nota)
+            Next
+            For Each conta In contas
+                Consultar("delete from cp_extrato where cod_cc=@pconta; delete from cp_contacorrente where codigo=@pconta", "pconta", conta)
+            Next
+        End Try
+        Assert.Equal({900D, 450D, 890D, 430D}, saldos)
+    End Sub
+
 End Class
