@@ -175,4 +175,48 @@ Partial Public Class TabelasTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' Commission configuration (500390): a rule for an insurer that already has a rule of another kind (insurer and
+    ''' line) is included; the new row in the list carries the code of the rule just saved.
+    ''' </summary>
+    <Fact>
+    Public Sub Commission_configuration_lists_a_new_rule_with_its_own_code()
+        AtrasDaLicenca()
+        Dim nome As String = "SEGURADORA DA SEGUNDA REGRA " & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Consultar("insert into seguradoras (descricao,codigosusep,fone24horas,obs) values (@pnome,'','','')", "pnome", nome)
+        Dim seguradora As Integer = CInt(Consultar("select codigo from seguradoras where descricao=@pnome", "pnome", nome))
+        Consultar("insert into com_calculocabec (cod_tipo,comissaobase,custoapolice,tipodesconto,ca_primeira,pliquidadif,esgotamentodif,cod_seguradora,cod_ramo,cod_produto,configurado) " &
+                  "values (2,5,0,'P','N','N','N',@pseg,1,0,0)", "pseg", seguradora)
+        Dim responder = Function(f As Form) As Boolean
+                            If TypeOf f Is frmConfiguraComissaoIncluir Then
+                                Dim incluir = DirectCast(f, frmConfiguraComissaoIncluir)
+                                Dim seguradoras = Formularios.frmConfiguraComissao.dsComissao.Tables("seguradoras")
+                                incluir.GridView1.FocusedRowHandle = incluir.GridView1.GetRowHandle(seguradoras.Rows.IndexOf(seguradoras.Select("descricao='" & nome & "'")(0)))
+                                f.BeginInvoke(Sub() Clique(incluir.navSelecionar))
+                            ElseIf TypeOf f Is frmConfiguraComissaoCabec Then
+                                DirectCast(f, frmConfiguraComissaoCabec).calComissao.Value = 10
+                                Clicar(DirectCast(f, frmConfiguraComissaoCabec).cmdConfirma)
+                            ElseIf TypeOf f Is frmConfirma Then
+                                Clicar(DirectCast(f, frmConfirma).SimpleButton2)
+                            Else
+                                Return True
+                            End If
+                            Return False
+                        End Function
+        Dim listado As Object = Nothing
+        Ui.Run(Sub()
+                   stFormulario.janelassimultaneas = True
+                   Formularios.frmConfiguraComissao.Dispose()
+                   Comando("500390")
+                   Dim tela = Formularios.frmConfiguraComissao
+                   Try
+                       Clique(tela.navIncluir)
+                       listado = tela.dsComissao.Tables("com_calculocabec").Select("cod_tipo=1 and cod_seguradora=" & seguradora)(0)("codigo")
+                   Finally
+                       tela.Dispose()
+                       stFormulario.janelassimultaneas = False
+                   End Try
+               End Sub, responder)
+        Assert.Equal(CInt(Consultar("select codigo from com_calculocabec where cod_tipo=1 and cod_seguradora=@pseg", "pseg", seguradora)), CInt(listado))
+    End Sub
 End Class
