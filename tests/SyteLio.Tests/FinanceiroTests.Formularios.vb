@@ -95,6 +95,32 @@ Partial Public Class FinanceiroTests
     End Sub
 
     <Fact>
+    Public Sub Duplicated_launch_gives_each_commission_instalment_only_its_own_producer_share()
+        ' The commission of the launch comes in 2 instalments (the product's rule), each with the producer's share;
+        ' the launch is then duplicated: the copy's instalments get one share each, as the source's.
+        AtrasDaLicenca()
+        SegurosTests.Cadastros()
+        Dim regra As Integer = Consultar("insert into com_calculocabec (ca_primeira,cod_produto,cod_ramo,cod_seguradora,cod_tipo,comissaobase,configurado,custoapolice,esgotamentodif,pliquidadif,tipodesconto) " &
+                                         "select 'S',codigo,cod_ramo,cod_seguradora,3,10,1,0,'N','N','P' from produtos where descricao='RAMO 3'; select max(codigo) from com_calculocabec")
+        Try
+            Consultar("insert into com_calculoitem (cod_cabec,divisaosimples,pagaadicional,parcelaliquida,qtdpcliente,qtdpcomissao,tipofluxo) values (@pregra,'S','N',0,4,2,'F')", "pregra", regra)
+            Dim chave = PrimeiroLancamento("CLIENTE DO LANÇAMENTO DUPLICADO", "SEG808", Sub(f) SegurosTests.Acionar(f, "cmdDuplicarLancamento"),
+                                           Sub(pl)
+                                               pl.calPremioLiquido.Value = 1000
+                                               pl.spinQtdParcelas.Value = 4
+                                               SegurosTests.Acionar(pl, "cmdCalcular")
+                                               pl.calValor1.Value = 250
+                                               SegurosTests.Acionar(pl, "navSalvar")
+                                           End Sub)
+            Assert.Equal(2, Consultar("select count(*) from com_cabec where cod_proposta=@pchave", "pchave", chave))
+            Assert.Equal(4, Consultar("select count(*) from com_parcelas where cod_proposta=@pchave", "pchave", chave))
+            Assert.Equal(4, Consultar("select count(*) from com_rateio where cod_proposta=@pchave", "pchave", chave))
+        Finally
+            Consultar("delete from com_calculoitem where cod_cabec=@pregra; delete from com_calculocabec where codigo=@pregra", "pregra", regra)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub Premium_launch_searches_with_the_payment_method_cleared()
         ' On the premium screen the user picks account debit for the first instalment (its account search shows), clears
         ' the method again (Delete) and presses the search: nothing is searched, and the launch is entered as usual.
