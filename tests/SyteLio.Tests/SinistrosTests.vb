@@ -119,4 +119,30 @@ Public Class SinistrosTests
         Assert.Contains("rptAvisoSinistroRE", previas)
     End Sub
 
+    <Fact>
+    Public Sub Deleted_claim_leaves_none_of_its_third_party_notes()
+        ' A claim of the client's property policy with a note in its third-party history, deleted from the client's claims.
+        SegurosTests.PropostasComItens()
+        Const excluido As String = "AVISO DO SINISTRO EXCLUÍDO"
+        Consultar("if not exists (select codigo from sinistro_natureza where codigo_tipo=2) insert into sinistro_natureza (codigo_tipo,descricao) values (2,'COLISAO')")
+        Dim codigo As Integer = Consultar("insert into sinistro_processo (chaveproposta,chaveitem,cod_status,cod_natureza,naviso,dtcadastro,dtsinistro,hrsinistro) " &
+                                          "select top 1 i.chaveproposta,i.chave,(select min(codigo) from sinistro_status),(select min(codigo) from sinistro_natureza where codigo_tipo=2),@paviso,@pdia,@pdia,'10:00' " &
+                                          "from seg_itens i inner join seg_proposta p on p.chave=i.chaveproposta inner join seg_pasta s on s.chave=p.chavepasta inner join clientes c on c.codcli=s.codcli " &
+                                          "where c.codigocliente='SEG001' and p.descricaoseguro='SEGURO 2'; select max(codigo) from sinistro_processo", "paviso", excluido, "pdia", Today)
+        Assert.True(webservicelocal.frmSinistroHistoricoTerceiro_Incluir(wc_wregcliente, codigo, "NOTA DO TERCEIRO", 1, Today, 0, 0).Rows(0)("vf"))
+        Dim falhas As New List(Of String)
+        SegurosTests.Rodar(Sub()
+                               SegurosTests.SelecionarCliente()
+                               Formularios.frmSinistrosCliente.Dispose()
+                               abrir_form(Formularios.frmSinistrosCliente, False)
+                               Dim sinistros = Formularios.frmSinistrosCliente
+                               sinistros.GridView1.FocusedRowHandle = sinistros.GridView1.GetRowHandle(sinistros.tbSinistros.Rows.IndexOf(sinistros.tbSinistros.Select("naviso='" & excluido & "'")(0)))
+                               SegurosTests.Acionar(sinistros, "navExcluir")
+                               sinistros.Dispose()
+                           End Sub, New Dictionary(Of String, Action(Of Form)), falhas)
+        Assert.True(falhas.Count = 0, String.Join(vbLf, falhas))
+        Assert.Equal(0, Consultar("select count(*) from sinistro_processo where codigo=@pcodigo", "pcodigo", codigo))
+        Assert.Equal(0, Consultar("select count(*) from sinistro_historicoterceiro where cod_processo=@pcodigo", "pcodigo", codigo))
+    End Sub
+
 End Class
