@@ -121,6 +121,44 @@ Partial Public Class FinanceiroTests
     End Sub
 
     <Fact>
+    Public Sub Grade_launch_in_monthly_instalments_keeps_a_first_due_date_on_the_31st()
+        ' The grade's save (its SOAP operation) with 3 client instalments a month apart, the first due on 31/01:
+        ' after February's last day the later ones go back to the month's last day.
+        Dim falhas As New List(Of String)
+        Dim chave = SegurosTests.NovaPropostaDe("CLIENTE DA GRADE DO DIA 31", "SEG809", falhas)
+        Dim ds As New DataSet
+        Dim cabec = ds.Tables.Add("ComCabec")
+        For Each c In {"cod_proposta", "cod_tipolanca", "cod_dc", "qtd_comissao", "qtd_parcelas", "premioliquido", "custoapolice", "adicional", "iof", "fga", "impostoretido",
+                       "parcelacalculo", "comissaobruta", "desconto", "tipo_data", "tipo_segunda"}
+            cabec.Columns.Add(c, GetType(Integer))
+        Next
+        cabec.Columns.Add("dtproducao", GetType(Date))
+        cabec.Columns.Add("obs", GetType(String))
+        cabec.Rows.Add(chave, 3, 1, 1, 3, 300, 0, 0, 0, 0, 0, 100, 0, 0, 1, 1, New Date(2027, 1, 31), "")
+        ds.Tables.Add("grade").Columns.AddRange({New DataColumn("nparcela", GetType(Integer)), New DataColumn("comissao", GetType(Single)), New DataColumn("valorcomissao", GetType(Single))})
+        ds.Tables("grade").Rows.Add(1, 10, 30)
+        ds.Tables.Add("com_parcelas").Columns.AddRange({New DataColumn("dtprevista", GetType(Date)), New DataColumn("vlprevisto", GetType(Single))})
+        ds.Tables("com_parcelas").Rows.Add(New Date(2027, 1, 31), 30)
+        ds.Tables.Add("com_rateio").Columns.AddRange({New DataColumn("cod_produtor", GetType(Integer)), New DataColumn("rateio", GetType(Single))})
+        Dim parcelas = ds.Tables.Add("SegParcelas")
+        parcelas.Columns.AddRange({New DataColumn("dtvencimento", GetType(Date)), New DataColumn("valor", GetType(Single)), New DataColumn("cod_formapagto", GetType(Integer)), New DataColumn("tipodado", GetType(String))})
+        parcelas.Rows.Add(New Date(2027, 1, 31), 100, Consultar("select min(codigo) from seg_formapag where tipodado='N'"), "N")
+        Assert.True(webservicelocal.frmFinanceiroSeguroGrade_Salvar(wc_wregcliente, False, ds).Rows(0)("vf"))
+        Dim vencimentos As New List(Of String)
+        Using c As New SqlConnection(wc_cnDireta)
+            c.Open()
+            Dim cmd As New SqlCommand("select dtvencimento from seg_parcelas where cod_proposta=@pchave order by codigo", c)
+            cmd.Parameters.AddWithValue("pchave", chave)
+            Using r = cmd.ExecuteReader()
+                While r.Read()
+                    vencimentos.Add(r.GetDateTime(0).ToString("dd/MM/yyyy"))
+                End While
+            End Using
+        End Using
+        Assert.Equal({"31/01/2027", "28/02/2027", "31/03/2027"}, vencimentos)
+    End Sub
+
+    <Fact>
     Public Sub Premium_launch_searches_with_the_payment_method_cleared()
         ' On the premium screen the user picks account debit for the first instalment (its account search shows), clears
         ' the method again (Delete) and presses the search: nothing is searched, and the launch is entered as usual.
