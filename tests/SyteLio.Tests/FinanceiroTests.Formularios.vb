@@ -95,6 +95,70 @@ Partial Public Class FinanceiroTests
     End Sub
 
     <Fact>
+    Public Sub Duplicated_launch_gives_each_commission_instalment_only_its_own_producer_share()
+        ' The commission of the launch comes in 2 instalments (the product's rule), each with the producer's share;
+        ' the launch is then duplicated: the copy's instalments get one share each, as the source's.
+        AtrasDaLicenca()
+        SegurosTests.Cadastros()
+        Dim regra As Integer = Consultar("insert into com_calculocabec (ca_primeira,cod_produto,cod_ramo,cod_seguradora,cod_tipo,comissaobase,configurado,custoapolice,esgotamentodif,pliquidadif,tipodesconto) " &
+                                         "select 'S',codigo,cod_ramo,cod_seguradora,3,10,1,0,'N','N','P' from produtos where descricao='RAMO 3'; select max(codigo) from com_calculocabec")
+        Try
+            Consultar("insert into com_calculoitem (cod_cabec,divisaosimples,pagaadicional,parcelaliquida,qtdpcliente,qtdpcomissao,tipofluxo) values (@pregra,'S','N',0,4,2,'F')", "pregra", regra)
+            Dim chave = PrimeiroLancamento("CLIENTE DO LANÇAMENTO DUPLICADO", "SEG808", Sub(f) SegurosTests.Acionar(f, "cmdDuplicarLancamento"),
+                                           Sub(pl)
+                                               pl.calPremioLiquido.Value = 1000
+                                               pl.spinQtdParcelas.Value = 4
+                                               SegurosTests.Acionar(pl, "cmdCalcular")
+                                               pl.calValor1.Value = 250
+                                               SegurosTests.Acionar(pl, "navSalvar")
+                                           End Sub)
+            Assert.Equal(2, Consultar("select count(*) from com_cabec where cod_proposta=@pchave", "pchave", chave))
+            Assert.Equal(4, Consultar("select count(*) from com_parcelas where cod_proposta=@pchave", "pchave", chave))
+            Assert.Equal(4, Consultar("select count(*) from com_rateio where cod_proposta=@pchave", "pchave", chave))
+        Finally
+            Consultar("delete from com_calculoitem where cod_cabec=@pregra; delete from com_calculocabec where codigo=@pregra", "pregra", regra)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Grade_launch_in_monthly_instalments_keeps_a_first_due_date_on_the_31st()
+        ' The grade's save (its SOAP operation) with 3 client instalments a month apart, the first due on 31/01:
+        ' after February's last day the later ones go back to the month's last day.
+        Dim falhas As New List(Of String)
+        Dim chave = SegurosTests.NovaPropostaDe("CLIENTE DA GRADE DO DIA 31", "SEG809", falhas)
+        Dim ds As New DataSet
+        Dim cabec = ds.Tables.Add("ComCabec")
+        For Each c In {"cod_proposta", "cod_tipolanca", "cod_dc", "qtd_comissao", "qtd_parcelas", "premioliquido", "custoapolice", "adicional", "iof", "fga", "impostoretido",
+                       "parcelacalculo", "comissaobruta", "desconto", "tipo_data", "tipo_segunda"}
+            cabec.Columns.Add(c, GetType(Integer))
+        Next
+        cabec.Columns.Add("dtproducao", GetType(Date))
+        cabec.Columns.Add("obs", GetType(String))
+        cabec.Rows.Add(chave, 3, 1, 1, 3, 300, 0, 0, 0, 0, 0, 100, 0, 0, 1, 1, New Date(2027, 1, 31), "")
+        ds.Tables.Add("grade").Columns.AddRange({New DataColumn("nparcela", GetType(Integer)), New DataColumn("comissao", GetType(Single)), New DataColumn("valorcomissao", GetType(Single))})
+        ds.Tables("grade").Rows.Add(1, 10, 30)
+        ds.Tables.Add("com_parcelas").Columns.AddRange({New DataColumn("dtprevista", GetType(Date)), New DataColumn("vlprevisto", GetType(Single))})
+        ds.Tables("com_parcelas").Rows.Add(New Date(2027, 1, 31), 30)
+        ds.Tables.Add("com_rateio").Columns.AddRange({New DataColumn("cod_produtor", GetType(Integer)), New DataColumn("rateio", GetType(Single))})
+        Dim parcelas = ds.Tables.Add("SegParcelas")
+        parcelas.Columns.AddRange({New DataColumn("dtvencimento", GetType(Date)), New DataColumn("valor", GetType(Single)), New DataColumn("cod_formapagto", GetType(Integer)), New DataColumn("tipodado", GetType(String))})
+        parcelas.Rows.Add(New Date(2027, 1, 31), 100, Consultar("select min(codigo) from seg_formapag where tipodado='N'"), "N")
+        Assert.True(webservicelocal.frmFinanceiroSeguroGrade_Salvar(wc_wregcliente, False, ds).Rows(0)("vf"))
+        Dim vencimentos As New List(Of String)
+        Using c As New SqlConnection(wc_cnDireta)
+            c.Open()
+            Dim cmd As New SqlCommand("select dtvencimento from seg_parcelas where cod_proposta=@pchave order by codigo", c)
+            cmd.Parameters.AddWithValue("pchave", chave)
+            Using r = cmd.ExecuteReader()
+                While r.Read()
+                    vencimentos.Add(r.GetDateTime(0).ToString("dd/MM/yyyy"))
+                End While
+            End Using
+        End Using
+        Assert.Equal({"31/01/2027", "28/02/2027", "31/03/2027"}, vencimentos)
+    End Sub
+
+    <Fact>
     Public Sub Premium_launch_searches_with_the_payment_method_cleared()
         ' On the premium screen the user picks account debit for the first instalment (its account search shows), clears
         ' the method again (Delete) and presses the search: nothing is searched, and the launch is entered as usual.
