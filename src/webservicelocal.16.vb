@@ -71,7 +71,7 @@ Partial Friend Module webservicelocal
             End Try
             Call fechar_cn(wcn)
             wtb.Rows(0)("codigo") = 0
-            wtb.Rows(0)("mensagem") = mensagem_erro_comum(wc_registro, Err.Description, True)
+            wtb.Rows(0)("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
             wtb.Rows(0)("vf") = False
         End Try
 
@@ -131,7 +131,7 @@ Partial Friend Module webservicelocal
             Catch
             End Try
             Call fechar_cn(wcn)
-            wtb.Rows(0)("mensagem") = mensagem_erro_comum(wc_registro, Err.Description, True)
+            wtb.Rows(0)("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
             wtb.Rows(0)("vf") = False
         End Try
 

@@ -192,7 +192,7 @@ Partial Module webservicelocal
             Catch ex1 As Exception
             End Try
             fechar_cn(cn)
-            tbRetorno.Rows(0)("mensagem") = mensagem_erro_comum(wc_registro, Err.Description, True)
+            tbRetorno.Rows(0)("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
             tbRetorno.Rows(0)("codigo") = 0
             tbRetorno.Rows(0)("vf") = False
         End Try
@@ -241,7 +241,7 @@ Partial Module webservicelocal
             Catch ex1 As Exception
             End Try
             fechar_cn(cn)
-            tbRetorno.Rows(0)("mensagem") = mensagem_erro_comum(wc_registro, Err.Description, True)
+            tbRetorno.Rows(0)("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
             tbRetorno.Rows(0)("codigo") = 0
             tbRetorno.Rows(0)("vf") = False
         End Try
