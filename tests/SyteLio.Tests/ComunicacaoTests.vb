@@ -137,12 +137,7 @@ Public Class ComunicacaoTests
         CriarCadastros()
         Dim codcli = ClientesTests.ClienteCompleto()
         ' The address as saved with its state left empty (NULL): the address form does not require one.
-        Using c As New System.Data.SqlClient.SqlConnection(wc_cnDireta)
-            c.Open()
-            Dim cmd As New System.Data.SqlClient.SqlCommand("update clientes_enderecos set estado=null where codcli=@pcodcli", c)
-            cmd.Parameters.AddWithValue("pcodcli", codcli)
-            cmd.ExecuteNonQuery()
-        End Using
+        Consultar("update clientes_enderecos set estado=null where codcli=@pcodcli", "pcodcli", codcli)
         Dim falhas As New List(Of String)
         Dim cidades As New List(Of Object)
         ' The letters' client list (command 300175) filtered as it opens.
