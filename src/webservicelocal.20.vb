@@ -285,11 +285,10 @@ Partial Module webservicelocal
         'VERIFICAÇÃO DE PRÓXIMA PARCELA (NÃO PODE PERMITIR SALVAR CASO NÃO EXISTA PRÓXIMA PARCELA EM ABERTO)
         Try
             Dim ln_prox_parcela As Integer
-            ' The next-open-parcel lookup runs only when exactly one parcel is being received, and
-            ' the ln_prox_parcela found here is reused by the "A" branch below. It runs before any
-            ' write, so the rollback on failure discards nothing.
-            If tbBaixa.Rows.Count = 1 Then
-                With tbBaixa.Rows(0)
+            ' Each row's next open parcel, used by its "A" branch below, is looked up before the
+            ' row's own writes. Without one, the rollback discards the rows already written.
+            For n1 As Integer = 0 To tbBaixa.Rows.Count - 1
+                With tbBaixa.Rows(n1)
                     If .Item("temsaldo") = "S" Then
                         If .Item("destinosaldo") = "A" Then
                             ln_prox_parcela = 0
@@ -311,11 +310,6 @@ Partial Module webservicelocal
                             End If
                         End If
                     End If
-                End With
-            End If
-
-            For n1 As Integer = 0 To tbBaixa.Rows.Count - 1
-                With tbBaixa.Rows(n1)
                     ' The received amount is rounded to cents. nf_vlrecebido starts at the full
                     ' amount and loses each producer's part, leaving only the rounding leftover.
                     nf_parcelarecebe = Math.Round(.Item("vlrecebe"), 2)
@@ -628,30 +622,10 @@ Partial Module webservicelocal
                                         cmdUpdDiferençaCom.ExecuteNonQuery()
                                     End If
 
-                                ' "A" adds vlsaldo to the next open parcel, found before the loop
-                                ' for a single row or looked up here for each row of a batch.
-                                ' It then splits that parcel's whole new total among its producers
-                                ' again.
+                                ' "A" adds vlsaldo to the next open parcel found at the top of the
+                                ' row. It then splits that parcel's whole new total among its
+                                ' producers again.
                                 Case "A"
-                                    If tbBaixa.Rows.Count > 1 Then
-                                        ln_prox_parcela = 0
-                                        cmdProxParcela.Parameters("pcod_cabec").Value = .Item("cod_cabec")
-                                        cmdProxParcela.Parameters("pcodigo").Value = .Item("codigo")
-                                        cmdProxParcela.Parameters("pnparcela").Value = .Item("nparcela")
-                                        rdrProxParcela = cmdProxParcela.ExecuteReader
-                                        If rdrProxParcela.Read Then
-                                            ln_prox_parcela = rdrProxParcela.GetInt32(0)
-                                        End If
-                                        rdrProxParcela.Close()
-                                        If ln_prox_parcela = 0 Then 'NÃO EXISTE PRÓXIMA PARCELA EM ABERTO PARA JOGAR O SALDO
-                                            trn.Rollback()
-                                            Rotinas.fechar_cn(cn)
-                                            tbRetorno.Rows(0).Item("codigo") = 0
-                                            tbRetorno.Rows(0).Item("mensagem") = "NÃO EXISTE PRÓXIMA PARCELA EM ABERTO PARA FAZER O AJUSTE DE SALDO."
-                                            tbRetorno.Rows(0).Item("vf") = False
-                                            Return tbRetorno
-                                        End If
-                                    End If
                                     'BUSCAR PRÓXIMA PARCELA E LANÇAR SALDO E AMARRAR NOS PRODUTORES.
                                     cmdUpSaldoEtapa.Parameters("psaldo").Value = .Item("vlsaldo")
                                     cmdUpSaldoEtapa.Parameters("pcodigo").Value = ln_prox_parcela
