@@ -109,18 +109,6 @@ Partial Module webservicelocal
             Return retorno
         End Try
         Try
-            ' With no earlier cp_extrato row for the account, the balance starts at 0.
-            vfloatsaldo = 0
-            'verifica ultimo saldo do caixa
-            cm_retorna_saldo.Parameters("pcod_cc").Value = tbBaixa.Rows(0)("cod_cc")
-            dr = cm_retorna_saldo.ExecuteReader
-            If dr.Read Then
-                ' GetDecimal needs saldo to be a decimal or numeric column, and it throws on NULL.
-                vfloatsaldo = dr.GetDecimal(0)
-            End If
-            ' The reader must be closed before the next command runs, because a SqlConnection
-            ' without MARS allows only one open reader.
-            dr.Close()
             'insere titulos
             For i = 0 To tbBaixa.Rows.Count - 1
                 With tbBaixa.Rows(i)
@@ -141,12 +129,17 @@ Partial Module webservicelocal
                     cm_atualiza_titulo.Parameters("pcodigo").Value = .Item("codigo")
                     cm_atualiza_titulo.ExecuteNonQuery()
                     '
+                    ' With no earlier cp_extrato row for the account, the balance starts at 0.
                     vfloatsaldo = 0
+                    'verifica ultimo saldo do caixa
                     cm_retorna_saldo.Parameters("pcod_cc").Value = .Item("cod_cc")
                     dr = cm_retorna_saldo.ExecuteReader
                     If dr.Read Then
+                        ' GetDecimal needs saldo to be a decimal or numeric column, and it throws on NULL.
                         vfloatsaldo = dr.GetDecimal(0)
                     End If
+                    ' The reader must be closed before the next command runs, because a SqlConnection
+                    ' without MARS allows only one open reader.
                     dr.Close()
                     vfloatsaldo -= .Item("vlpago")
                     cm_insere_extrato.Parameters("pdescricao").Value = .Item("descricao")

@@ -111,8 +111,8 @@ Partial Module webservicelocal
         cm4_3.CommandText = "delete from cp_titulo where codigo=@pcodigo"
         cm4_3.Parameters.Add("pcodigo", SqlDbType.Int)
 
-        ' Running account balance. It starts from the last statement row and drops by each debit
-        ' posted in this call.
+        ' Account balance of each paid instalment. It starts from its account's last statement row
+        ' and drops by the instalment's debit.
         Dim wn_saldo As Decimal = 0
 
         Dim cm23_3 As New SqlClient.SqlCommand
@@ -176,20 +176,9 @@ Partial Module webservicelocal
         End Try
 
         Try
-            ' The balance and the history text are read before any insert, so they are ready for
-            ' each debit row in the loop.
+            ' The history text is read before any insert, so it is ready for each debit row in
+            ' the loop.
             If tp = "I" And wl_baixar = True Then
-                wn_saldo = 0
-                ' The first instalment's account balance is read here, and each paid row rereads
-                ' its own account's balance. An empty instalment table throws here, and the whole
-                ' save rolls back.
-                cm23_3.Parameters("pcod_cc").Value = tbTituloIncluir.Rows(0)("cod_cc")
-                rds = cm23_3.ExecuteReader
-                If rds.Read Then
-                    wn_saldo = rds.GetDecimal(0)
-                End If
-                rds.Close()
-
                 cm8.Parameters("pcodigo").Value = tbCabecalho.Rows(0)("cod_grupo")
                 wc_grupo = cm8.ExecuteScalar
                 cm9.Parameters("pcodigo").Value = tbCabecalho.Rows(0)("cod_subgrupo")
