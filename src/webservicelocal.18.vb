@@ -136,7 +136,7 @@ Partial Module webservicelocal
             End Try
             Call fechar_cn(cn)
 
-            tb_retorno.Rows(0)("mensagem") = mensagem_erro_comum(wc_registro, Err.Description, True)
+            tb_retorno.Rows(0)("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)
             tb_retorno.Rows(0)("vf") = False
         End Try
 
