@@ -32,8 +32,6 @@ Partial Module webservicelocal
         ' Reads the last identity generated on this connection, which is the key of the folder
         ' just inserted. Other sessions' inserts do not affect it.
         cmPasta_confirma.CommandText = "select cast(@@identity as int)"
-        cmPasta_confirma.Parameters.Add("pcod_ramo", SqlDbType.Int)
-        cmPasta_confirma.Parameters.Add("pcodcli", SqlDbType.Int)
 
         'comandos sql carrega
         Dim cmCapa_confirma As New SqlCommand
@@ -91,7 +89,6 @@ Partial Module webservicelocal
         ' Reads the last identity generated on this connection, which is the key of the proposal
         ' just inserted. Other sessions' inserts do not affect it.
         cmCapa_confirma_pegachave.CommandText = "select cast(@@identity as int)"
-        cmCapa_confirma_pegachave.Parameters.Add("pchavepasta", SqlDbType.Int)
 
         Dim cmCapa_confirma_atualiza As New SqlCommand
         cmCapa_confirma_atualiza.Connection = cn_seg
@@ -133,11 +130,9 @@ Partial Module webservicelocal
                 cmPasta_novo.Parameters("pcodcli").Value = wn_codcli
                 cmPasta_novo.ExecuteNonQuery()
 
-                cmPasta_confirma.Parameters("pcod_ramo").Value = wn_codramo
-                cmPasta_confirma.Parameters("pcodcli").Value = wn_codcli
                 wn_chavepasta_novo = cmPasta_confirma.ExecuteScalar
-                ' The caller's folder key is overwritten so the proposal insert and the key lookup
-                ' below both use the new folder.
+                ' The caller's folder key is overwritten so the proposal insert below uses the new
+                ' folder.
                 wn_chavepasta = wn_chavepasta_novo
             Else
                 wn_chavepasta_novo = wn_chavepasta
@@ -195,7 +190,6 @@ Partial Module webservicelocal
 
             Dim wn_chaveproposta_novo As Integer
             If wc_operacao <> "A" Then
-                cmCapa_confirma_pegachave.Parameters("pchavepasta").Value = wn_chavepasta
                 wn_chaveproposta_novo = cmCapa_confirma_pegachave.ExecuteScalar
 
                 cmCapa_confirma_atualiza.Parameters("pchave").Value = wn_chaveproposta_novo
@@ -384,7 +378,6 @@ Partial Module webservicelocal
             Catch
             End Try
             fechar_cn(cn_seg)
-            ' ex2.Message holds the message of the exception caught here.
             tb_retorno.Rows(0).Item("mensagem") = mensagem_erro_comum(wc_registro, ex2.Message, True)
             tb_retorno.Rows(0).Item("vf") = False
         End Try

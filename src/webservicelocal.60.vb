@@ -312,14 +312,6 @@ Partial Module webservicelocal
         ' column.
         sSQL.Parameters("pconfigurado").Value = False
 
-        Dim sSQLRet As New SqlCommand
-        sSQLRet.Connection = cn
-        ' This query runs on the same connection and transaction as the insert, so it can see the
-        ' row that insert has not yet committed.
-        sSQLRet.CommandText = "select top 1 codigo from com_calculocabec where cod_seguradora=@pcod_seguradora"
-        sSQLRet.Parameters.Add("pcod_seguradora", SqlDbType.Int)
-        sSQLRet.Parameters("pcod_seguradora").Value = wn_seguradora
-
         Dim sSQLUpd As New SqlCommand
         sSQLUpd.Connection = cn
         ' An update changes only the rate and option columns. cod_tipo, cod_seguradora, cod_ramo,
@@ -348,7 +340,6 @@ Partial Module webservicelocal
             abrir_cnSQL(cn)
             Tran = cn.BeginTransaction
             sSQL.Transaction = Tran
-            sSQLRet.Transaction = Tran
             sSQLUpd.Transaction = Tran
         Catch ex As Exception
             fechar_cn(cn)
@@ -358,8 +349,8 @@ Partial Module webservicelocal
             Return dtRetorno
         End Try
         Try
-            ' The statement is picked when the code runs, although all three commands were already
-            ' bound to the transaction.
+            ' The statement is picked when the code runs, although both commands were already bound
+            ' to the transaction.
             If wn_codigo = 0 Then
                 nret = CInt(sSQL.ExecuteScalar)
             Else
