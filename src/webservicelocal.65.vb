@@ -383,7 +383,7 @@ Partial Module webservicelocal
                 cm_amd.ExecuteNonQuery()
                 fechar_cn(cn)
             Catch ex As Exception
-                cn.Close()
+                fechar_cn(cn)
             End Try
         End If
 

@@ -555,7 +555,7 @@ Partial Module webservicelocal
         Catch ex As Exception
             Try
                 tr1.Rollback()
-            Catch ex2 As Exception
+            Catch
             End Try
             Rotinas.fechar_cn(cn)
             tbretorno.Rows(0)("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True)

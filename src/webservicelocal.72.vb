@@ -364,7 +364,7 @@ Partial Module webservicelocal
                 vretorno.Rows(0)("mensagem") = mensagem_erro_comum(wc_registro, ex.Message, True) + " - " + wc_erro
                 vretorno.Rows(0)("vf") = False
             Catch ex2 As Exception
-                cn.Close()
+                fechar_cn(cn)
                 vretorno.Rows(0)("codigo") = 0
                 vretorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente." + " - " + wc_erro
                 vretorno.Rows(0)("vf") = False

@@ -170,7 +170,7 @@ Partial Module webservicelocal
 
     End Function
     ''' <summary>
-    ''' Deletes a claim together with its third parties, losses and insured history.
+    ''' Deletes a claim together with its third parties, their history, losses and insured history.
     ''' </summary>
     Public Function frmSinistro_Excluir(ByVal wc_registro As String, ByVal wn_codigo As Integer) As DataTable
 
