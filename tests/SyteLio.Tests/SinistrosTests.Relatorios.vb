@@ -7,14 +7,14 @@ Partial Public Class SinistrosTests
     Private Shared historico As List(Of KeyValuePair(Of String, String))
     Private Shared ReadOnly falhasNoHistorico As New List(Of String)
 
-    ''' <summary>Runs passo on the client's claims screen with this file's claim (its notice number) focused.</summary>
-    Private Shared Function NoSinistro(ByVal acoes As Dictionary(Of String, Action(Of Form)), ByVal falhas As List(Of String), ByVal passo As Action(Of frmSinistrosCliente)) As List(Of String)
+    ''' <summary>Runs passo on the client's claims screen with the claim of notice number naviso (this file's claim by default) focused.</summary>
+    Private Shared Function NoSinistro(ByVal acoes As Dictionary(Of String, Action(Of Form)), ByVal falhas As List(Of String), ByVal passo As Action(Of frmSinistrosCliente), Optional ByVal naviso As String = Aviso) As List(Of String)
         Return SegurosTests.Rodar(Sub()
                                       SegurosTests.SelecionarCliente()
                                       Formularios.frmSinistrosCliente.Dispose()
                                       abrir_form(Formularios.frmSinistrosCliente, False)
                                       Dim sinistros = Formularios.frmSinistrosCliente
-                                      Dim linha = sinistros.tbSinistros.Rows.IndexOf(sinistros.tbSinistros.Select("naviso='" & Aviso & "'").FirstOrDefault())
+                                      Dim linha = sinistros.tbSinistros.Rows.IndexOf(sinistros.tbSinistros.Select("naviso='" & naviso & "'").FirstOrDefault())
                                       If linha >= 0 Then
                                           sinistros.GridView1.FocusedRowHandle = sinistros.GridView1.GetRowHandle(linha)
                                           passo(sinistros)
