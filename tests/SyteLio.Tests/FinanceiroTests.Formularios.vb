@@ -62,63 +62,54 @@ Partial Public Class FinanceiroTests
     Public Sub Premium_launch_pays_the_first_commission_on_one_client_instalment()
         ' The branch's product set up as its commission screen saves it: paid in 4 client instalments, the commission
         ' comes in 2, the first on one client instalment's premium, the rest in the second.
-        AtrasDaLicenca()
-        SegurosTests.Cadastros()
-        Dim regra As Integer = Consultar("insert into com_calculocabec (ca_primeira,cod_produto,cod_ramo,cod_seguradora,cod_tipo,comissaobase,configurado,custoapolice,esgotamentodif,pliquidadif,tipodesconto) " &
-                                         "select 'S',codigo,cod_ramo,cod_seguradora,3,10,1,0,'N','N','P' from produtos where descricao='RAMO 3'; select max(codigo) from com_calculocabec")
-        Try
-            Consultar("insert into com_calculoitem (cod_cabec,divisaosimples,pagaadicional,parcelaliquida,qtdpcliente,qtdpcomissao,tipofluxo) values (@pregra,'S','N',0,4,2,'F')", "pregra", regra)
-            Dim chave = PrimeiroLancamento("CLIENTE DA PRIMEIRA COMISSÃO", "SEG083", Sub(f) f.Refresh(),
-                                           Sub(pl)
-                                               pl.calPremioLiquido.Value = 1000
-                                               pl.spinQtdParcelas.Value = 4
-                                               SegurosTests.Acionar(pl, "cmdCalcular")
-                                               pl.calValor1.Value = 250
-                                               SegurosTests.Acionar(pl, "navSalvar")
-                                           End Sub)
-            ' 10% of one instalment of 250,00 first, the other 75,00 of the 100,00 commission next.
-            Dim previstos As New List(Of Decimal)
-            Using c As New SqlConnection(wc_cnDireta)
-                c.Open()
-                Dim cmd As New SqlCommand("select p.vlprevisto from com_parcelas p inner join com_cabec c on c.codigo=p.cod_cabec where c.cod_proposta=@pchave order by p.nparcela", c)
-                cmd.Parameters.AddWithValue("pchave", chave)
-                Using r = cmd.ExecuteReader()
-                    While r.Read()
-                        previstos.Add(r.GetDecimal(0))
-                    End While
-                End Using
+        Dim chave = LancamentoEmDuasComissoes("CLIENTE DA PRIMEIRA COMISSÃO", "SEG083", Sub(f) f.Refresh())
+        ' 10% of one instalment of 250,00 first, the other 75,00 of the 100,00 commission next.
+        Dim previstos As New List(Of Decimal)
+        Using c As New SqlConnection(wc_cnDireta)
+            c.Open()
+            Dim cmd As New SqlCommand("select p.vlprevisto from com_parcelas p inner join com_cabec c on c.codigo=p.cod_cabec where c.cod_proposta=@pchave order by p.nparcela", c)
+            cmd.Parameters.AddWithValue("pchave", chave)
+            Using r = cmd.ExecuteReader()
+                While r.Read()
+                    previstos.Add(r.GetDecimal(0))
+                End While
             End Using
-            Assert.Equal({25D, 75D}, previstos)
-        Finally
-            Consultar("delete from com_calculoitem where cod_cabec=@pregra; delete from com_calculocabec where codigo=@pregra", "pregra", regra)
-        End Try
+        End Using
+        Assert.Equal({25D, 75D}, previstos)
     End Sub
 
     <Fact>
     Public Sub Duplicated_launch_gives_each_commission_instalment_only_its_own_producer_share()
         ' The commission of the launch comes in 2 instalments (the product's rule), each with the producer's share;
         ' the launch is then duplicated: the copy's instalments get one share each, as the source's.
+        Dim chave = LancamentoEmDuasComissoes("CLIENTE DO LANÇAMENTO DUPLICADO", "SEG808", Sub(f) SegurosTests.Acionar(f, "cmdDuplicarLancamento"))
+        Assert.Equal(2, Consultar("select count(*) from com_cabec where cod_proposta=@pchave", "pchave", chave))
+        Assert.Equal(4, Consultar("select count(*) from com_parcelas where cod_proposta=@pchave", "pchave", chave))
+        Assert.Equal(4, Consultar("select count(*) from com_rateio where cod_proposta=@pchave", "pchave", chave))
+    End Sub
+
+    ' A premium of 1000,00 in 4 client instalments of 250,00 launched on the first proposal of cliente, its branch's
+    ' product set up as its commission screen saves it: the commission comes in 2, the first on one client
+    ' instalment's premium. passos runs on the finance screen after the launch; the proposal's key comes back.
+    Private Shared Function LancamentoEmDuasComissoes(ByVal cliente As String, ByVal codigo As String, ByVal passos As Action(Of frmFinanceiroSeguro)) As Integer
         AtrasDaLicenca()
         SegurosTests.Cadastros()
         Dim regra As Integer = Consultar("insert into com_calculocabec (ca_primeira,cod_produto,cod_ramo,cod_seguradora,cod_tipo,comissaobase,configurado,custoapolice,esgotamentodif,pliquidadif,tipodesconto) " &
                                          "select 'S',codigo,cod_ramo,cod_seguradora,3,10,1,0,'N','N','P' from produtos where descricao='RAMO 3'; select max(codigo) from com_calculocabec")
         Try
             Consultar("insert into com_calculoitem (cod_cabec,divisaosimples,pagaadicional,parcelaliquida,qtdpcliente,qtdpcomissao,tipofluxo) values (@pregra,'S','N',0,4,2,'F')", "pregra", regra)
-            Dim chave = PrimeiroLancamento("CLIENTE DO LANÇAMENTO DUPLICADO", "SEG808", Sub(f) SegurosTests.Acionar(f, "cmdDuplicarLancamento"),
-                                           Sub(pl)
-                                               pl.calPremioLiquido.Value = 1000
-                                               pl.spinQtdParcelas.Value = 4
-                                               SegurosTests.Acionar(pl, "cmdCalcular")
-                                               pl.calValor1.Value = 250
-                                               SegurosTests.Acionar(pl, "navSalvar")
-                                           End Sub)
-            Assert.Equal(2, Consultar("select count(*) from com_cabec where cod_proposta=@pchave", "pchave", chave))
-            Assert.Equal(4, Consultar("select count(*) from com_parcelas where cod_proposta=@pchave", "pchave", chave))
-            Assert.Equal(4, Consultar("select count(*) from com_rateio where cod_proposta=@pchave", "pchave", chave))
+            Return PrimeiroLancamento(cliente, codigo, passos,
+                                      Sub(pl)
+                                          pl.calPremioLiquido.Value = 1000
+                                          pl.spinQtdParcelas.Value = 4
+                                          SegurosTests.Acionar(pl, "cmdCalcular")
+                                          pl.calValor1.Value = 250
+                                          SegurosTests.Acionar(pl, "navSalvar")
+                                      End Sub)
         Finally
             Consultar("delete from com_calculoitem where cod_cabec=@pregra; delete from com_calculocabec where codigo=@pregra", "pregra", regra)
         End Try
-    End Sub
+    End Function
 
     <Fact>
     Public Sub Grade_launch_in_monthly_instalments_keeps_a_first_due_date_on_the_31st()
