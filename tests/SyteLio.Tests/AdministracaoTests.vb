@@ -77,24 +77,9 @@ Public Class AdministracaoTests
         AtrasDaLicenca()
         CriarUsuarioEComputador()
         Registros()
-        Dim falhas As New List(Of String)
         Mensagens.Clear()
         ' The client's personal documents (100120), allowed and saved in the routines screen of access control.
-        Dentro("frmControleAcessoPrincipal") = {Sub(f)
-                                                    Dim principal = DirectCast(f, frmControleAcessoPrincipal)
-                                                    Dim rotina = principal.tbAcessoPrincipal.Select("codigo=100120")(0)
-                                                    rotina("permitir") = True
-                                                    Clique(principal.navSalvar)
-                                                End Sub}
-        Dentro("frmConfirma") = {Sub(f) DirectCast(f, frmConfirma).SimpleButton2.PerformClick()}
-        Passos(falhas, Function()
-                           abrir_form(Formularios.frmControleAcesso, False)
-                           Return Formularios.frmControleAcesso
-                       End Function,
-               Sub(f)
-                   PagarTests.Focar(f.GridView1, f.tbusuario, "nome", Usuario)
-                   Clique(f.navConfigurar)
-               End Sub)
+        Dim falhas = SalvarRotinas(Usuario, 100120, True)
         Assert.True(falhas.Count = 0, String.Join(vbLf, falhas) & vbLf & String.Join(vbLf, Mensagens))
         Dim login = webservicelocal.frmPrincipal_validar_usuario_acesso(wc_wregcliente, Usuario, stUsuario.maquina, False)
         Assert.Contains(login.Tables("acesso_usuario_principal").Rows.Cast(Of DataRow)(), Function(r) r("cod_principal") = 100120)
@@ -112,24 +97,11 @@ Public Class AdministracaoTests
                   "insert into usuarios (nome,senha,ativo,cod_tipo,cod_produtor,adm) select @pvizinho,'',1,2,codprod,'N' from produtores where cod_padrao=1; " &
                   "insert into acesso_usuario_principal (cod_principal,cod_usuario) select 100110,codigo from usuarios where nome in (@pdono,@pvizinho); " &
                   "insert into acesso_usuario_opcao (cod_opcao,cod_usuario) select 100110115,codigo from usuarios where nome=@pdono", "pdono", Dono, "pvizinho", Vizinho)
-        Dim falhas As New List(Of String)
+        Dim falhas As List(Of String)
         Dim opcoes As Object
         Mensagens.Clear()
         Try
-            Dentro("frmControleAcessoPrincipal") = {Sub(f)
-                                                        Dim principal = DirectCast(f, frmControleAcessoPrincipal)
-                                                        principal.tbAcessoPrincipal.Select("codigo=100110")(0)("permitir") = False
-                                                        Clique(principal.navSalvar)
-                                                    End Sub}
-            Dentro("frmConfirma") = {Sub(f) DirectCast(f, frmConfirma).SimpleButton2.PerformClick()}
-            Passos(falhas, Function()
-                               abrir_form(Formularios.frmControleAcesso, False)
-                               Return Formularios.frmControleAcesso
-                           End Function,
-                   Sub(f)
-                       PagarTests.Focar(f.GridView1, f.tbusuario, "nome", Dono)
-                       Clique(f.navConfigurar)
-                   End Sub)
+            falhas = SalvarRotinas(Dono, 100110, False)
             opcoes = Consultar("select count(*) from acesso_usuario_opcao where cod_usuario in (select codigo from usuarios where nome=@pdono)", "pdono", Dono)
         Finally
             Consultar(limpar, "pdono", Dono, "pvizinho", Vizinho)
@@ -137,6 +109,26 @@ Public Class AdministracaoTests
         Assert.True(falhas.Count = 0, String.Join(vbLf, falhas) & vbLf & String.Join(vbLf, Mensagens))
         Assert.Equal(0, CInt(opcoes))
     End Sub
+
+    ' In access control, the user's routines screen (Configurar) allows or forbids one routine and saves, confirming.
+    Private Shared Function SalvarRotinas(ByVal usuario As String, ByVal rotina As Integer, ByVal permitir As Boolean) As List(Of String)
+        Dim falhas As New List(Of String)
+        Dentro("frmControleAcessoPrincipal") = {Sub(f)
+                                                    Dim principal = DirectCast(f, frmControleAcessoPrincipal)
+                                                    principal.tbAcessoPrincipal.Select("codigo=" & rotina)(0)("permitir") = permitir
+                                                    Clique(principal.navSalvar)
+                                                End Sub}
+        Dentro("frmConfirma") = {Sub(f) DirectCast(f, frmConfirma).SimpleButton2.PerformClick()}
+        Passos(falhas, Function()
+                           abrir_form(Formularios.frmControleAcesso, False)
+                           Return Formularios.frmControleAcesso
+                       End Function,
+               Sub(f)
+                   PagarTests.Focar(f.GridView1, f.tbusuario, "nome", usuario)
+                   Clique(f.navConfigurar)
+               End Sub)
+        Return falhas
+    End Function
 
     <Fact>
     Public Sub A_personal_menu_sorted_by_name_moves_down_the_routine_the_user_focused()
