@@ -3,7 +3,7 @@
 ' the same name, which runs in direct mode against the SQL connection the host was started with.
 ' Written mechanically from src/webSyteLio/ServiceSoap.vb. testar_conexao and testevalor_salvar,
 ' which have no webservicelocal routine, and the two licence operations, which it refuses, are in
-' ServiceSyteLio.2.vb.
+' ServiceSyteLio.TestesELicenca.vb.
 
 <ServiceBehavior(IncludeExceptionDetailInFaults:=True)>
 Partial Public Class ServiceSyteLio
