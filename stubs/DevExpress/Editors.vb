@@ -390,8 +390,7 @@ Namespace DevExpress.XtraEditors
         Public Overridable Function GetDisplayText(value As Object) As String
             If value Is Nothing OrElse IsDBNull(value) Then Return ""
             Dim fi = _props.DisplayFormat
-            Dim s As String = If(fi.FormatString <> "", fi.GetDisplayText(value), Convert.ToString(value))
-            Return s
+            Return If(fi.FormatString <> "", fi.GetDisplayText(value), Convert.ToString(value))
         End Function
 
 
