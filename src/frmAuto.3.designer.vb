@@ -1,4 +1,0 @@
-Partial Class frmAuto
-    Inherits DevExpress.XtraEditors.XtraForm
-
-End Class
