@@ -1,5 +1,0 @@
-Partial Class frmBaixaComisao
-    Inherits DevExpress.XtraEditors.XtraForm
-
-
-End Class
