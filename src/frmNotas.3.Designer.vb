@@ -1,4 +1,0 @@
-Partial Class frmNotas
-    Inherits DevExpress.XtraEditors.XtraForm
-
-End Class
