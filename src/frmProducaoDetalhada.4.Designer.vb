@@ -1,4 +1,0 @@
-Partial Class frmProducaoDetalhada
-    Inherits DevExpress.XtraEditors.XtraForm
-
-End Class
