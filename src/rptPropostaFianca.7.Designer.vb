@@ -1,4 +1,0 @@
-Partial Class rptPropostaFianca
-    Inherits DevExpress.XtraReports.UI.XtraReport
-
-End Class
