@@ -1,4 +1,0 @@
-Partial Class rptPropostaPessoas
-    Inherits DevExpress.XtraReports.UI.XtraReport
-
-End Class
