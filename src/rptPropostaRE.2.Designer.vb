@@ -1,4 +1,0 @@
-Partial Class rptPropostaRE
-    Inherits DevExpress.XtraReports.UI.XtraReport
-
-End Class
