@@ -1,4 +1,0 @@
-Partial Class rptPropostaViagem
-    Inherits DevExpress.XtraReports.UI.XtraReport
-
-End Class
