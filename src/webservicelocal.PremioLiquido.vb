@@ -5,8 +5,8 @@ Partial Module webservicelocal
 
 
     ''' <summary>
-    ''' Saves one commission plan inside a single transaction and returns a one-row table holding
-    ''' "mensagem" and "vf". vf is True only after the commit. wn_codigocabec = 0 inserts new
+    ''' Saves one net premium (prêmio líquido) launch inside a single transaction and returns a
+    ''' one-row table holding "mensagem" and "vf". vf is True only after the commit. wn_codigocabec = 0 inserts new
     ''' headers, and any other value rewrites that header and the rows under it. wn_replicar is the
     ''' number of extra monthly copies.
     ''' </summary>
