@@ -9,7 +9,7 @@ Partial Public Class frmPastas
     Inherits DevExpress.XtraEditors.XtraForm
 
 
-#Region "beziaComando"
+#Region "Comandos"
 
 
     ''' <summary>
