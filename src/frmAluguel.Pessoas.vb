@@ -166,7 +166,7 @@ Partial Public Class frmAluguel
         stCliente.codtipo = n_codtipo_ref
         Return True
     End Function
-    Private Sub SimpleButton1_Click(sender As Object, e As EventArgs) Handles cmdBuscaCEP.Click
+    Private Sub cmdBuscaCEP_Click(sender As Object, e As EventArgs) Handles cmdBuscaCEP.Click
         ' The hyphen is dropped and the digits are counted, so an incomplete code is refused.
         If Len(Trim(txtCEP.Text.Replace("-", ""))) < 8 Then
             mensagem("Atenção", "Informe o CEP completo, com 8 dígitos.")

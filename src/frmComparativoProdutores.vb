@@ -4,7 +4,7 @@ Imports DevExpress.XtraNavBar
 Public Class frmComparativoProdutores
     Public dsTabelas As New DataSet
     Public dsWeb As New DataSet
-    Private Sub frmfrmComparativoProdutores_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmComparativoProdutores_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' If loading fails, the form is disposed from Load, so inicia_combos never runs on empty
         ' tables.
         If carrega_dataset() = False Then
@@ -80,7 +80,7 @@ Public Class frmComparativoProdutores
     Private Sub rSeguradora_CheckedChanged(sender As Object, e As EventArgs) Handles rSeguradora.CheckedChanged
         Me.cSeguradora.Enabled = Me.rSeguradora.Checked
     End Sub
-    Private Sub optComparar_SelectedIndexChanged(sender As Object, e As EventArgs) Handles optEmitidos.SelectedIndexChanged
+    Private Sub optEmitidos_SelectedIndexChanged(sender As Object, e As EventArgs) Handles optEmitidos.SelectedIndexChanged
         ' Before the first filter dsWeb has no tables, so switching the option only rebinds once
         ' results exist.
         If dsWeb.Tables.Count = 0 Then Exit Sub
@@ -132,7 +132,7 @@ Public Class frmComparativoProdutores
         ' binding without data.
         Me.ComparativoprodutorBindingSource.DataSource = dsWeb.Tables("producao")
         Me.comissaoBindingSource1.DataSource = dsWeb.Tables("comissao")
-        ' Keep this choice in step with optComparar_SelectedIndexChanged, since both pick the
+        ' Keep this choice in step with optEmitidos_SelectedIndexChanged, since both pick the
         ' quantity table the same way.
         If Me.optEmitidos.EditValue = 1 Then
             Me.qtdBindingSource1.DataSource = dsWeb.Tables("qtd_emissao")

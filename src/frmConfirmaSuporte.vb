@@ -2,7 +2,7 @@ Public Class frmConfirmaSuporte
     ''' <summary>
     ''' wc_mensagem_corpo and wc_mensagem_titulo must be set before the dialog is shown.
     ''' </summary>
-    Private Sub frmConfirma_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmConfirmaSuporte_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         LabelControl1.Text = wc_mensagem_corpo
         LabelControl2.Text = wc_mensagem_titulo
     End Sub

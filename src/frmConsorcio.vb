@@ -24,7 +24,7 @@ Public Class frmConsorcio
         LookUpEdit8.Focus()
         wn_font = 11
     End Sub
-    Private Sub frmREDescricao_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub frmConsorcio_Load(sender As Object, e As EventArgs) Handles Me.Load
         wn_font = 11
         ' If loading fails, the form is disposed before any row or snapshot is built.
         If Not carrega_datasets() Then

@@ -87,7 +87,7 @@ Public Class frmConsultaAnual
     ''' stFornecedor is set up before the modal frmFornecedor and read after it closes. The label
     ''' changes only when confirma is True.
     ''' </summary>
-    Private Sub GroupControl4_CustomButtonClick(sender As Object, e As BaseButtonEventArgs) Handles fraFornecedor.CustomButtonClick
+    Private Sub fraFornecedor_CustomButtonClick(sender As Object, e As BaseButtonEventArgs) Handles fraFornecedor.CustomButtonClick
         'Buscar Fornecedor
         stFornecedor.codigo = 0
         stFornecedor.confirma = False

@@ -163,7 +163,7 @@ Public Class frmEndereco
 
 #End Region
 
-    Private Sub SimpleButton7_Click(sender As Object, e As EventArgs) Handles cmdBuscaCEP.Click
+    Private Sub cmdBuscaCEP_Click(sender As Object, e As EventArgs) Handles cmdBuscaCEP.Click
         ' The masked value reads like "12345-678"; the hyphen is dropped and anything under 8
         ' digits is rejected before the lookup.
         If Len(Trim(txtCEP.Text.Replace("-", ""))) < 8 Then

@@ -4,13 +4,13 @@ Public Class frmEnderecoNFE
     Dim tbAPessoa As New DataTable
     Dim wl_primeira As Boolean
 
-    Private Sub frmEndereco_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
+    Private Sub frmEnderecoNFE_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
         ' Focus is set after the form is shown, because a control cannot take focus while Load is
         ' still running.
         txtRazao.Focus()
     End Sub
 
-    Private Sub frmEndereco_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmEnderecoNFE_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         ' Raised while the form is being filled so that the LostFocus and EditValueChanged
         ' handlers skip validation and frame switching until the defaults or the stored record are
@@ -409,7 +409,7 @@ Public Class frmEnderecoNFE
         Me.Dispose()
     End Sub
 
-    Private Sub SimpleButton7_Click(sender As Object, e As EventArgs) Handles cmdBuscaCEP.Click
+    Private Sub cmdBuscaCEP_Click(sender As Object, e As EventArgs) Handles cmdBuscaCEP.Click
         ' With the mask the text reads like 12345-678, so the dash is dropped and fewer than 8
         ' digits means the code is incomplete.
         If Len(Trim(txtCEP.Text.Replace("-", ""))) < 8 Then

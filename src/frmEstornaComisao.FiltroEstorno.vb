@@ -7,7 +7,7 @@ Imports DevExpress.XtraLayout.Helpers
 Partial Public Class frmEstornaComisao
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private Sub frmBaixaComisao_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmEstornaComisao_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' Restores the saved grid layout under the form's name, the same key used for saving and
         ' deleting it below.

@@ -15,7 +15,7 @@ Partial Public Class frmFinanceiroSeguroGrade
         End Get
     End Property
 
-    Private Sub frmFinanceiroSeguroFatura_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmFinanceiroSeguroGrade_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         mascara_cpf_cnpj(txtCPF1)
         mascara_cpf_cnpj(txtCNPJ1)
 

@@ -420,7 +420,7 @@ Partial Public Class frmGraficoProducao
     ''' Despite its name, this handles optData and keeps the period caption in step with the chosen
     ''' date type.
     ''' </summary>
-    Private Sub optStatus_SelectedIndexChanged(sender As Object, e As EventArgs) Handles optData.SelectedIndexChanged
+    Private Sub optData_SelectedIndexChanged(sender As Object, e As EventArgs) Handles optData.SelectedIndexChanged
         Select Case optData.EditValue
             Case 1
                 fraPeriodo.Text = "Período Data de Produção"

@@ -582,14 +582,14 @@ Partial Public Class frmInicial
         SchedulerControl1.DayView.TopRowTime = New TimeSpan(6, 0, 0)
     End Sub
 
-    Private Sub SimpleButton27_Click(sender As Object, e As EventArgs) Handles cmdAgendaSemana.Click
+    Private Sub cmdAgendaSemana_Click(sender As Object, e As EventArgs) Handles cmdAgendaSemana.Click
         SchedulerControl1.GoToDate(Today)
 
         SchedulerControl1.ActiveViewType = DevExpress.XtraScheduler.SchedulerViewType.FullWeek
 
     End Sub
 
-    Private Sub SimpleButton28_Click(sender As Object, e As EventArgs) Handles cmdAgendaMes.Click
+    Private Sub cmdAgendaMes_Click(sender As Object, e As EventArgs) Handles cmdAgendaMes.Click
         SchedulerControl1.GoToDate(Today)
 
         SchedulerControl1.ActiveViewType = DevExpress.XtraScheduler.SchedulerViewType.Month

@@ -419,7 +419,7 @@ Public Class frmLocalRisco
 
     End Sub
 
-    Private Sub SimpleButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdBuscaCEP.Click
+    Private Sub cmdBuscaCEP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdBuscaCEP.Click
         ' The mask gives "99999-999"; the hyphen is dropped and fewer than 8 digits means the
         ' code is incomplete.
         If Len(Trim(txtCEP.Text.Replace("-", ""))) < 8 Then

@@ -78,7 +78,7 @@ Public Class frmMailMarcar
 
     End Sub
 
-    Private Sub radioStatus_SelectedIndexChanged(sender As Object, e As EventArgs) Handles radioQTD.SelectedIndexChanged
+    Private Sub radioQTD_SelectedIndexChanged(sender As Object, e As EventArgs) Handles radioQTD.SelectedIndexChanged
 
         If radioQTD.EditValue = 1 Then
             SpinEdit1.Enabled = True

@@ -73,7 +73,7 @@ Partial Public Class frmPagamentosProdutores
 
     End Function
 
-    Private Sub cmdNovo_ItemClick(sender As Object, e As ItemClickEventArgs) Handles cmdPagar.ItemClick
+    Private Sub cmdPagar_ItemClick(sender As Object, e As ItemClickEventArgs) Handles cmdPagar.ItemClick
 
     End Sub
 

@@ -2,7 +2,7 @@ Imports DevExpress.XtraBars.Docking2010
 
 Public Class frmPegaDataBaixa
 
-    Private Sub frmPegaDataUnica_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmPegaDataBaixa_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The editors refuse null, so Confirm always has a date.
         dtRecebe.DateTime = Today
         txtFaturaSeguradora.Text = ""

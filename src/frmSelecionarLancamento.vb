@@ -6,7 +6,7 @@ Public Class frmSelecionarLancamento
         ComtipolancaBindingSource.DataSource = frmFinanceiroSeguro.dsFinanceiroWeb.Tables("com_tipolanca")
     End Sub
 
-    Private Sub GridControl2_DoubleClick(sender As Object, e As EventArgs) Handles GridControl1.DoubleClick
+    Private Sub GridControl1_DoubleClick(sender As Object, e As EventArgs) Handles GridControl1.DoubleClick
         If selecionar_lancamento() Then
             Dispose()
         End If

@@ -104,11 +104,11 @@ Partial Public Class frmSinistroAcompanhamento
 
     End Function
 
-    Private Sub GroupControl2_CustomButtonClick(sender As Object, e As DevExpress.XtraBars.Docking2010.BaseButtonEventArgs) Handles fraPeriodo.CustomButtonClick
+    Private Sub fraPeriodo_CustomButtonClick(sender As Object, e As DevExpress.XtraBars.Docking2010.BaseButtonEventArgs) Handles fraPeriodo.CustomButtonClick
         aciona_data_completa(dtInicio, dtFinal)
     End Sub
 
-    Private Sub GroupControl1_CustomButtonClick(sender As Object, e As DevExpress.XtraBars.Docking2010.BaseButtonEventArgs) Handles fraAviso.CustomButtonClick
+    Private Sub fraAviso_CustomButtonClick(sender As Object, e As DevExpress.XtraBars.Docking2010.BaseButtonEventArgs) Handles fraAviso.CustomButtonClick
         aciona_data_completa(dtInicioAviso, dtFinalAviso)
     End Sub
 

@@ -26,7 +26,7 @@ Public Class frmUsuariosSenha
         End Select
     End Sub
 
-    Private Sub SimpleButton6_Click(sender As Object, e As EventArgs) Handles cmdCancela.Click
+    Private Sub cmdCancela_Click(sender As Object, e As EventArgs) Handles cmdCancela.Click
         MyBase.Dispose()
     End Sub
 

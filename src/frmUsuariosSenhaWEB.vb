@@ -14,7 +14,7 @@ Public Class frmUsuariosSenhaWEB
 
     End Sub
 
-    Private Sub SimpleButton6_Click(sender As Object, e As EventArgs) Handles cmdCancela.Click
+    Private Sub cmdCancela_Click(sender As Object, e As EventArgs) Handles cmdCancela.Click
         Me.Dispose()
     End Sub
 
