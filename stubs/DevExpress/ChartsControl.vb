@@ -81,8 +81,7 @@ Namespace DevExpress.XtraCharts
 
         ''' <summary>Draws the chart into the rectangle.</summary>
         Public Sub Draw(g As Graphics, bounds As Rectangle)
-            Dim back = If(BackColor.A = 0, Color.White, BackColor)
-            Using b As New SolidBrush(back)
+            Using b As New SolidBrush(If(BackColor.A = 0, Color.White, BackColor))
                 g.FillRectangle(b, bounds)
             End Using
             g.SmoothingMode = Drawing2D.SmoothingMode.AntiAlias

@@ -367,8 +367,7 @@ Namespace DevExpress.XtraEditors
             Dim a = _props.Appearance
             If a.Options.UseFont Then _inner.Font = a.Font
             _inner.ForeColor = If(a.Options.UseForeColor AndAlso Not a.ForeColor.IsEmpty, a.ForeColor, Color.Empty)
-            Dim back = If(a.Options.UseBackColor AndAlso Not a.BackColor.IsEmpty AndAlso a.BackColor.A = 255, a.BackColor, Color.Empty)
-            _inner.BackColor = back
+            _inner.BackColor = If(a.Options.UseBackColor AndAlso Not a.BackColor.IsEmpty AndAlso a.BackColor.A = 255, a.BackColor, Color.Empty)
             BuildButtons()
         End Sub
 
