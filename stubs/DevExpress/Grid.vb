@@ -828,8 +828,7 @@ Namespace DevExpress.XtraGrid
                             e.Graphics.DrawString(If(gv Is Nothing, "", gv.GetGroupRowDisplayText(h)), fb, Brushes.Black, b.Left, y)
                             y += lh
                         Else
-                            Dim hh = h
-                            drawRow(cols.Select(Function(c) v.GetRowCellDisplayText(hh, c)).ToList(), f)
+                            drawRow(cols.Select(Function(c) v.GetRowCellDisplayText(h, c)).ToList(), f)
                         End If
                         row += 1
                     End While

@@ -345,8 +345,7 @@ Namespace DevExpress.XtraGrid.Views.Base
                             Return a.CompareTo(b)
                         End Function
                     Array.Sort(idx, cmp)
-                    Dim sorted = idx.Select(Function(i) _rows(i)).ToList()
-                    _rows = sorted
+                    _rows = idx.Select(Function(i) _rows(i)).ToList()
                 End If
                 For h = 0 To _rows.Count - 1
                     _handleOf(_rows(h)) = h
