@@ -360,30 +360,30 @@ Namespace DevExpress.XtraGrid.Views.Base
                 _building = False
             End Try
             ' the focused row: the CurrencyManager's row, else the same item, else the first row
-            Dim h2 As Integer = InvalidRowHandle
+            Dim newFocus As Integer = InvalidRowHandle
             If _resetFocus Then
                 _resetFocus = False
                 If prevFocused <> InvalidRowHandle AndAlso IsValidHandle(prevFocused) Then
-                    h2 = prevFocused
+                    newFocus = prevFocused
                 ElseIf _vis.Count > 0 Then
-                    h2 = _vis(0)
+                    newFocus = _vis(0)
                 End If
                 _focused = InvalidRowHandle
-                SetFocusedRowCore(h2, True, True)
+                SetFocusedRowCore(newFocus, True, True)
                 Return
             End If
             Dim found As Integer
             If _cm IsNot Nothing AndAlso _cm.Position >= 0 AndAlso _cm.Position < _cm.Count AndAlso _handleOf.TryGetValue(_cm.Position, found) AndAlso (prevFocused >= 0 OrElse prevFocused = InvalidRowHandle) Then
-                h2 = found
+                newFocus = found
             ElseIf prevFocused < 0 AndAlso prevFocused <> InvalidRowHandle AndAlso IsValidHandle(prevFocused) Then
-                h2 = prevFocused
+                newFocus = prevFocused
             ElseIf prevItem IsNot Nothing AndAlso _list.IndexOf(prevItem) >= 0 AndAlso _handleOf.TryGetValue(_list.IndexOf(prevItem), found) Then
-                h2 = found
+                newFocus = found
             ElseIf _vis.Count > 0 Then
-                h2 = If(prevFocused >= 0 AndAlso prevFocused < _rows.Count, prevFocused, _vis(0))
+                newFocus = If(prevFocused >= 0 AndAlso prevFocused < _rows.Count, prevFocused, _vis(0))
             End If
             _focused = If(IsValidHandle(prevFocused), prevFocused, InvalidRowHandle)
-            SetFocusedRowCore(h2, True, True)
+            SetFocusedRowCore(newFocus, True, True)
         End Sub
 
         Private Sub BuildGroups(gcols As List(Of GridColumn), level As Integer, start As Integer, count As Integer, visible As Boolean, path As String)
