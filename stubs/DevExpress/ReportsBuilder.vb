@@ -554,35 +554,35 @@ Namespace DevExpress.XtraReports.UI
             Return Math.Max(maxBottom, baseHeight + ShiftAt(grown, baseHeight))
         End Function
 
-        Private Function LayoutControl(c As XRControl, x As Single, yy As Single, bricks As List(Of Brick)) As Single
+        Private Function LayoutControl(c As XRControl, x As Single, top As Single, bricks As List(Of Brick)) As Single
             Dim w = c.WidthF * k, h = c.HeightF * k
-            If TypeOf c Is XRTable Then Return LayoutTable(DirectCast(c, XRTable), x, yy, bricks)
+            If TypeOf c Is XRTable Then Return LayoutTable(DirectCast(c, XRTable), x, top, bricks)
             If TypeOf c Is XRPanel Then
                 Dim inner As New List(Of Brick)
-                Dim ch = LayoutChildren(c, h, inner, x, yy)
+                Dim ch = LayoutChildren(c, h, inner, x, top)
                 If Not c.CanGrow Then ch = h
-                bricks.Add(New VisualBrick With {.Rect = New RectangleF(x, yy, w, ch), .BackColor = c.BackColor, .BorderColor = c.BorderColor, .BorderWidth = c.BorderWidth, .Sides = c.Borders})
+                bricks.Add(New VisualBrick With {.Rect = New RectangleF(x, top, w, ch), .BackColor = c.BackColor, .BorderColor = c.BorderColor, .BorderWidth = c.BorderWidth, .Sides = c.Borders})
                 bricks.AddRange(inner)
                 Return ch
             End If
             If TypeOf c Is XRPictureBox Then
                 Dim p = DirectCast(c, XRPictureBox)
-                bricks.Add(New ImageBrick With {.Image = BoundImage(p), .SizeMode = p.Sizing, .Rect = New RectangleF(x, yy, w, h), .BackColor = c.BackColor, .BorderColor = c.BorderColor, .BorderWidth = c.BorderWidth, .Sides = c.Borders})
+                bricks.Add(New ImageBrick With {.Image = BoundImage(p), .SizeMode = p.Sizing, .Rect = New RectangleF(x, top, w, h), .BackColor = c.BackColor, .BorderColor = c.BorderColor, .BorderWidth = c.BorderWidth, .Sides = c.Borders})
                 Return h
             End If
             If TypeOf c Is XRLine Then
                 Dim l = DirectCast(c, XRLine)
-                bricks.Add(New LineBrick With {.Rect = New RectangleF(x, yy, w, h), .ForeColor = c.ForeColor, .LineWidth = l.LineWidth * k, .Vertical = l.LineDirection = LineDirection.Vertical})
+                bricks.Add(New LineBrick With {.Rect = New RectangleF(x, top, w, h), .ForeColor = c.ForeColor, .LineWidth = l.LineWidth * k, .Vertical = l.LineDirection = LineDirection.Vertical})
                 Return h
             End If
             If TypeOf c Is XRShape Then
-                bricks.Add(New ShapeBrick With {.Rect = New RectangleF(x, yy, w, h), .ForeColor = c.ForeColor, .FillColor = DirectCast(c, XRShape).FillColor})
+                bricks.Add(New ShapeBrick With {.Rect = New RectangleF(x, top, w, h), .ForeColor = c.ForeColor, .FillColor = DirectCast(c, XRShape).FillColor})
                 Return h
             End If
             If TypeOf c Is XRPageInfo Then
                 Dim pi = DirectCast(c, XRPageInfo)
                 Dim b As New PageInfoBrick With {.PageInfo = pi.PageInfo, .Format = If(pi.TextFormatString <> "", pi.TextFormatString, pi.Format), .StartPageNumber = pi.StartPageNumber}
-                StyleText(b, c, New RectangleF(x, yy, w, h))
+                StyleText(b, c, New RectangleF(x, top, w, h))
                 b.StringFormat.FormatFlags = StringFormatFlags.NoWrap Or StringFormatFlags.NoClip
                 bricks.Add(b)
                 Return h
@@ -594,7 +594,7 @@ Namespace DevExpress.XtraReports.UI
                 If c.CanGrow Then needed = Math.Max(h, TextHeight(c, text, w))
                 If c.CanShrink AndAlso text = "" Then needed = 0
                 Dim b As New TextBrick With {.Text = text}
-                StyleText(b, c, New RectangleF(x, yy, w, needed))
+                StyleText(b, c, New RectangleF(x, top, w, needed))
                 bricks.Add(b)
                 Return needed
             End If
@@ -622,11 +622,11 @@ Namespace DevExpress.XtraReports.UI
 
         ' Rows share the table's height and cells the table's width by their weights; a row grows
         ' to the tallest text of its cells.
-        Private Function LayoutTable(t As XRTable, x As Single, yy As Single, bricks As List(Of Brick)) As Single
+        Private Function LayoutTable(t As XRTable, x As Single, top As Single, bricks As List(Of Brick)) As Single
             Dim totalW = t.Rows.Sum(Function(r) r.Weight)
             If totalW <= 0 Then totalW = 1
             Dim tw = t.WidthF * k
-            Dim cy = yy
+            Dim cy = top
             For Each r In t.Rows.ToList()
                 If Not r.Visible OrElse Not r.RaiseBeforePrint() Then Continue For
                 Dim rh = CSng(t.HeightF * k * r.Weight / totalW)
@@ -661,7 +661,7 @@ Namespace DevExpress.XtraReports.UI
                 Next
                 cy += rh
             Next
-            Return cy - yy
+            Return cy - top
         End Function
 
     End Class
