@@ -96,7 +96,7 @@ Namespace DevExpress.XtraReports.UI
 
         ' On the first page the page header comes below the report header.
         Private Sub PrintPageHeader()
-            If pageHeader Is Nothing OrElse Not pageHeader.Visible OrElse (page.Index = 0 AndAlso (CInt(pageHeader.PrintOn) And 1) <> 0) Then Return
+            If pageHeader Is Nothing OrElse Not pageHeader.Visible OrElse (page.Index = 0 AndAlso (pageHeader.PrintOn And PrintOnPages.NotWithReportHeader) <> 0) Then Return
             Dim bricks As New List(Of Brick)
             Dim h = LayoutChildren(pageHeader, pageHeader.HeightF * k, bricks, 0, 0)
             Place(bricks, ml, y)
@@ -104,7 +104,7 @@ Namespace DevExpress.XtraReports.UI
         End Sub
 
         Private Sub ClosePage()
-            If pageFooter IsNot Nothing AndAlso pageFooter.Visible AndAlso Not (reportFooterOnPage AndAlso (CInt(pageFooter.PrintOn) And 2) <> 0) Then
+            If pageFooter IsNot Nothing AndAlso pageFooter.Visible AndAlso Not (reportFooterOnPage AndAlso (pageFooter.PrintOn And PrintOnPages.NotWithReportFooter) <> 0) Then
                 Dim bricks As New List(Of Brick)
                 Dim h = LayoutChildren(pageFooter, pageFooter.HeightF * k, bricks, 0, 0)
                 Place(bricks, ml, pageSize.Height - mb - h)
