@@ -107,7 +107,7 @@ Namespace DevExpress.XtraScheduler
             Return Enumerable.Range(0, n).Select(Function(i) first.AddDays(i)).ToList()
         End Function
 
-        Private Sub Move(dir As Integer)
+        Private Sub MovePeriod(dir As Integer)
             Select Case _view
                 Case SchedulerViewType.Day : _start = _start.AddDays(dir)
                 Case SchedulerViewType.Month : _start = _start.AddMonths(dir)
@@ -223,8 +223,8 @@ Namespace DevExpress.XtraScheduler
         Protected Overrides Sub OnMouseDown(e As MouseEventArgs)
             MyBase.OnMouseDown(e)
             Focus()
-            If _prevRect.Contains(e.Location) Then Move(-1) : Return
-            If _nextRect.Contains(e.Location) Then Move(1) : Return
+            If _prevRect.Contains(e.Location) Then MovePeriod(-1) : Return
+            If _nextRect.Contains(e.Location) Then MovePeriod(1) : Return
             Dim d = DayAt(e.Location)
             If d.HasValue Then _selectedDay = d.Value
             _selected = AppointmentAt(e.Location)
