@@ -296,7 +296,7 @@ Partial Public Class Sessao
     Private Function DatasLiterais(tk As List(Of Token)) As List(Of Token)
         If Not tk.Any(Function(x) x.Tipo = TipoToken.Texto) Then Return tk
         tk = New List(Of Token)(tk)
-        Dim aliases = Lexico2.Aliases(tk)
+        Dim aliases = FormaSelect.Aliases(tk)
         Dim tipoEm = Function(k As Integer, esquerda As Boolean) As TipoSql
                          If k < 0 OrElse k >= tk.Count OrElse tk(k).Tipo <> TipoToken.Identificador Then Return Nothing
                          If esquerda AndAlso k >= 2 AndAlso tk(k - 1).S(".") Then Return TipoColuna(tk(k - 2).Valor, tk(k).Valor, aliases)
@@ -360,8 +360,8 @@ Partial Public Class Sessao
 
     Private Function Consultar(sqlite As List(Of Token), valores As Dictionary(Of String, Object)) As Resultado
         Dim r As New Resultado With {.ComandoTds = &HC1}
-        Dim itens = Lexico2.ItensSelect(sqlite)
-        Dim aliases = Lexico2.Aliases(sqlite)
+        Dim itens = FormaSelect.ItensSelect(sqlite)
+        Dim aliases = FormaSelect.Aliases(sqlite)
         Dim usados As New HashSet(Of ItemSelect)
         Using cmd = Preparar(sqlite, valores)
             Using rd = cmd.ExecuteReader()

@@ -238,7 +238,7 @@ Partial Public Class Sessao
     ' + between strings -> ||
     Private Function TraduzirMais(tk As List(Of Token)) As List(Of Token)
         Dim r = New List(Of Token)(tk)
-        Dim aliases = Lexico2.Aliases(r)
+        Dim aliases = FormaSelect.Aliases(r)
         For i = 1 To r.Count - 2
             If Not r(i).S("+") Then Continue For
             If OperandoTexto(r, i - 1, True, aliases) OrElse OperandoTexto(r, i + 1, False, aliases) Then
@@ -343,9 +343,9 @@ Partial Public Class Sessao
         Loop
         If tk.Count = 0 Then Return Nothing
         If tk(0).E("SELECT") Then
-            Dim sub_ = Lexico2.ItensSelect(tk)
+            Dim sub_ = FormaSelect.ItensSelect(tk)
             If sub_.Count = 0 Then Return Nothing
-            Return Inferir(sub_(0).Expressao, Lexico2.Aliases(tk))
+            Return Inferir(sub_(0).Expressao, FormaSelect.Aliases(tk))
         End If
         If tk(0).E("CASE") Then
             For k = 0 To tk.Count - 1
@@ -496,7 +496,7 @@ Public Class ItemSelect
     End Property
 End Class
 
-Public Module Lexico2
+Public Module FormaSelect
 
     Private ReadOnly NaoApelido As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase) From {
         "where", "order", "group", "inner", "left", "right", "full", "cross", "outer", "join", "on", "having",
