@@ -228,7 +228,7 @@ Partial Public Class Sessao
         If identidade IsNot Nothing AndAlso Not restricoes.Any(Function(r) r.Tipo = "PK") Then
             restricoes.Add(New Restricao With {.Tabela = tabela, .Nome = NomeAuto("PK", tabela, identidade), .Tipo = "PK", .Colunas = New List(Of String) From {identidade}})
         End If
-        Executar1("CREATE TABLE " & Citar(tabela) & " (" & String.Join(", ", defs) & ")")
+        ExecutarSqlite("CREATE TABLE " & Citar(tabela) & " (" & String.Join(", ", defs) & ")")
         GravarRestricoes(restricoes)
         EsquemaMudou()
     End Sub
@@ -275,7 +275,7 @@ Partial Public Class Sessao
             If seExiste Then Return
             Throw New ErroSql(3701, "Cannot drop the table '" & tabela & "', because it does not exist or you do not have permission.", 11)
         End If
-        Executar1("DROP TABLE " & Citar(tabela))
+        ExecutarSqlite("DROP TABLE " & Citar(tabela))
         Using cmd As New SqliteCommand("DELETE FROM " & TabelaRestricoes & " WHERE tabela = @t COLLATE NOCASE", Con)
             cmd.Parameters.Add(New SqliteParameter("@t", tabela))
             cmd.ExecuteNonQuery()
@@ -334,7 +334,7 @@ Partial Public Class Sessao
                 Else
                     Dim existe = Escalar("select count(*) from sqlite_master where type='index' and name=@n", New Dictionary(Of String, Object) From {{"@n", nome}})
                     If Convert.ToInt64(existe) > 0 Then
-                        Executar1("DROP INDEX " & Citar(nome))
+                        ExecutarSqlite("DROP INDEX " & Citar(nome))
                     Else
                         TrocarEsquema(tabela, Function(sql) RemoverItem(sql, nome))
                     End If
@@ -345,7 +345,7 @@ Partial Public Class Sessao
                 End Using
             Else
                 If tk(k).E("COLUMN") Then k += 1
-                Executar1("ALTER TABLE " & Citar(tabela) & " DROP COLUMN " & Citar(tk(k).Valor))
+                ExecutarSqlite("ALTER TABLE " & Citar(tabela) & " DROP COLUMN " & Citar(tk(k).Valor))
             End If
         Else
             Throw New ErroSql(102, "Incorrect syntax near '" & tk(k).Valor & "'.", 15)
@@ -361,7 +361,7 @@ Partial Public Class Sessao
             Throw New ErroSql(2705, "Column names in each table must be unique. Column name '" & it(0).Valor & "' in table '" & tabela & "' is specified more than once.")
         End If
         If ident Then def = Citar(it(0).Valor) & " int"
-        Executar1("ALTER TABLE " & Citar(tabela) & " ADD COLUMN " & def)
+        ExecutarSqlite("ALTER TABLE " & Citar(tabela) & " ADD COLUMN " & def)
         EsquemaMudou()
         For Each r In restricoes
             CriarRestricao(r)
@@ -392,7 +392,7 @@ Partial Public Class Sessao
         Dim colsSql = String.Join(",", r.Colunas.Select(AddressOf Citar))
         If r.Tipo = "PK" OrElse r.Tipo = "UQ" Then
             Try
-                Executar1("CREATE UNIQUE INDEX " & Citar(r.Nome) & " ON " & Citar(r.Tabela) & " (" & colsSql & ")")
+                ExecutarSqlite("CREATE UNIQUE INDEX " & Citar(r.Nome) & " ON " & Citar(r.Tabela) & " (" & colsSql & ")")
             Catch ex As SqliteException When ex.Message.Contains("UNIQUE")
                 Throw New ErroSql(1505, "The CREATE UNIQUE INDEX statement terminated because a duplicate key was found for the object name 'dbo." & r.Tabela & "' and the index name '" & r.Nome & "'.", 16, True)
             End Try
@@ -463,16 +463,16 @@ Partial Public Class Sessao
         Dim sql = Convert.ToString(Escalar("SELECT sql FROM sqlite_master WHERE type='table' AND name=@n COLLATE NOCASE", New Dictionary(Of String, Object) From {{"@n", tabela}}))
         Dim novo = mudar(sql)
         Dim versao = Convert.ToInt64(Escalar("PRAGMA schema_version"))
-        Executar1("PRAGMA writable_schema=ON")
+        ExecutarSqlite("PRAGMA writable_schema=ON")
         Try
             Using cmd As New SqliteCommand("UPDATE sqlite_master SET sql=@s WHERE type='table' AND name=@n COLLATE NOCASE", Con)
                 cmd.Parameters.Add(New SqliteParameter("@s", novo))
                 cmd.Parameters.Add(New SqliteParameter("@n", tabela))
                 cmd.ExecuteNonQuery()
             End Using
-            Executar1("PRAGMA schema_version=" & (versao + 1))
+            ExecutarSqlite("PRAGMA schema_version=" & (versao + 1))
         Finally
-            Executar1("PRAGMA writable_schema=OFF")
+            ExecutarSqlite("PRAGMA writable_schema=OFF")
         End Try
         EsquemaMudou()
     End Sub

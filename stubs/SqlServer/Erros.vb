@@ -149,9 +149,9 @@ Partial Public Class Sessao
         Dim achada As Restricao = If(todas.Count = 1, todas(0), Nothing)
         If achada Is Nothing AndAlso todas.Count > 1 AndAlso valores IsNot Nothing Then
             Try
-                Executar1("SAVEPOINT tsql_fk")
+                ExecutarSqlite("SAVEPOINT tsql_fk")
                 Try
-                    Executar1("PRAGMA defer_foreign_keys=ON")
+                    ExecutarSqlite("PRAGMA defer_foreign_keys=ON")
                     Using cmd = Preparar(Traduzir(tk), valores)
                         cmd.ExecuteNonQuery()
                     End Using
@@ -179,9 +179,9 @@ Partial Public Class Sessao
                         If achada IsNot Nothing Then Exit For
                     Next
                 Finally
-                    Executar1("ROLLBACK TO tsql_fk")
-                    Executar1("RELEASE tsql_fk")
-                    Executar1("PRAGMA defer_foreign_keys=OFF")
+                    ExecutarSqlite("ROLLBACK TO tsql_fk")
+                    ExecutarSqlite("RELEASE tsql_fk")
+                    ExecutarSqlite("PRAGMA defer_foreign_keys=OFF")
                 End Try
             Catch
             End Try

@@ -51,7 +51,7 @@ Partial Public Class Sessao
     Public Sub Fechar()
         If Con IsNot Nothing Then
             Try
-                If EmTransacao Then Executar1("ROLLBACK")
+                If EmTransacao Then ExecutarSqlite("ROLLBACK")
             Catch
             End Try
             EmTransacao = False
@@ -61,7 +61,7 @@ Partial Public Class Sessao
     End Sub
 
     ' Statement without results, straight to SQLite.
-    Private Sub Executar1(sql As String)
+    Private Sub ExecutarSqlite(sql As String)
         Using cmd As New SqliteCommand(sql, Con)
             cmd.ExecuteNonQuery()
         End Using
@@ -109,20 +109,20 @@ Partial Public Class Sessao
 
     Public Sub Iniciar()
         If EmTransacao Then Return
-        Executar1("BEGIN IMMEDIATE")
+        ExecutarSqlite("BEGIN IMMEDIATE")
         EmTransacao = True
         Descritor = Interlocked.Increment(_proximoDescritor)
     End Sub
 
     Public Sub Confirmar()
         If Not EmTransacao Then Throw New ErroSql(3902, "The COMMIT TRANSACTION request has no corresponding BEGIN TRANSACTION.")
-        Executar1("COMMIT")
+        ExecutarSqlite("COMMIT")
         EmTransacao = False
     End Sub
 
     Public Sub Desfazer()
         If Not EmTransacao Then Throw New ErroSql(3903, "The ROLLBACK TRANSACTION request has no corresponding BEGIN TRANSACTION.")
-        Executar1("ROLLBACK")
+        ExecutarSqlite("ROLLBACK")
         EmTransacao = False
     End Sub
 
@@ -240,7 +240,7 @@ Partial Public Class Sessao
             If t0.E("CREATE") Then
                 ' CREATE [UNIQUE] [CLUSTERED|NONCLUSTERED] INDEX ...
                 Dim tk2 = tk.Where(Function(x) Not x.E("CLUSTERED", "NONCLUSTERED")).ToList()
-                Executar1(Lexico.Juntar(Traduzir(tk2)))
+                ExecutarSqlite(Lexico.Juntar(Traduzir(tk2)))
                 EsquemaMudou()
                 Return Nothing
             End If
