@@ -239,8 +239,8 @@ Partial Public Class Sessao
             End If
             If t0.E("CREATE") Then
                 ' CREATE [UNIQUE] [CLUSTERED|NONCLUSTERED] INDEX ...
-                Dim tk2 = tk.Where(Function(x) Not x.E("CLUSTERED", "NONCLUSTERED")).ToList()
-                ExecutarSqlite(Lexico.Juntar(Traduzir(tk2)))
+                Dim semClustered = tk.Where(Function(x) Not x.E("CLUSTERED", "NONCLUSTERED")).ToList()
+                ExecutarSqlite(Lexico.Juntar(Traduzir(semClustered)))
                 EsquemaMudou()
                 Return Nothing
             End If

@@ -343,9 +343,9 @@ Partial Public Class Sessao
         Loop
         If tk.Count = 0 Then Return Nothing
         If tk(0).E("SELECT") Then
-            Dim sub_ = FormaSelect.ItensSelect(tk)
-            If sub_.Count = 0 Then Return Nothing
-            Return Inferir(sub_(0).Expressao, FormaSelect.Aliases(tk))
+            Dim itens = FormaSelect.ItensSelect(tk)
+            If itens.Count = 0 Then Return Nothing
+            Return Inferir(itens(0).Expressao, FormaSelect.Aliases(tk))
         End If
         If tk(0).E("CASE") Then
             For k = 0 To tk.Count - 1
