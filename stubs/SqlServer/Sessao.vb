@@ -143,8 +143,7 @@ Partial Public Class Sessao
             Next
         End If
         Rastro(BancoAtual & ": " & sql)
-        Dim lista = Lexico.Comandos(Lexico.Tokenizar(sql))
-        ExecutarLista(lista, valores, saida)
+        ExecutarLista(Lexico.Comandos(Lexico.Tokenizar(sql)), valores, saida)
     End Sub
 
     Private Sub ExecutarLista(lista As List(Of Comando), valores As Dictionary(Of String, Object), saida As Action(Of Resultado))
