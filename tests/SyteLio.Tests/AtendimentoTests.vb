@@ -123,8 +123,7 @@ Public Class AtendimentoTests
         Dim opcoes As Func(Of frmAgendaOpcoes, DevExpress.XtraNavBar.NavBarItem)() = {Function(f) f.navDefinirVisual, Function(f) f.navDefinirHorario, Function(f) f.navEscolherUsuario,
                                                                                       Function(f) f.navLiberarUso, Function(f) f.navCarregarPeriodoAgenda}
         For Each opcao In opcoes
-            Dim item = opcao
-            Dentro("frmAgendaOpcoes") = {Sub(f As frmAgendaOpcoes) Clique(item(f))}
+            Dentro("frmAgendaOpcoes") = {Sub(f As frmAgendaOpcoes) Clique(opcao(f))}
             vistos.AddRange(Dialogo(falhas, Sub() Clicado(Formularios.frmInicial.cmdOpcoesAgenda)))
         Next
         ' A new appointment, as a double click on a free hour opens it, saved.

@@ -22,19 +22,18 @@ Public Class FormulariosAvulsosTests
         ' Each as its one caller opens it (the default instance, shown as a dialog), or as nothing does.
         For Each nome In {"frmDigitalAtualiza", "frmDigitalExclusaoLote", "frmProducaoDetalhadaFatura", "frmDataRecibo", "frmPegaData",
                           "frmPegaDataCompleta", "frmLink", "frmChat", "frmTesteLogo", "frmSenhaAutorun", "frmAdmAutorunLogin", "frmImportacoesAntigas"}
-            Dim n = nome
             Try
                 vistos.AddRange(Ui.Run(Sub()
                                            stFormulario.janelassimultaneas = False
-                                           DirectCast(GetType(SyteLio.My.MyProject.MyForms).GetProperty(n).GetValue(Formularios), Form).ShowDialog()
+                                           DirectCast(GetType(SyteLio.My.MyProject.MyForms).GetProperty(nome).GetValue(Formularios), Form).ShowDialog()
                                        End Sub, Function(f)
-                                                    If TypeOf f Is frmMensagem Then mensagens.Add(n & ": " & wc_mensagem_corpo)
+                                                    If TypeOf f Is frmMensagem Then mensagens.Add(nome & ": " & wc_mensagem_corpo)
                                                     Return True
                                                 End Function))
             Catch ex As TimeoutException
                 Throw
             Catch ex As Exception
-                falhas.Add(n & ": " & If(ex.InnerException, ex).ToString)
+                falhas.Add(nome & ": " & If(ex.InnerException, ex).ToString)
             End Try
         Next
         stDigital = antes

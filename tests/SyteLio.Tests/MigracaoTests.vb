@@ -8,12 +8,11 @@ Public Class MigracaoTests
         Dim mensagens As New List(Of String)
         ' The migration command asks which migration; the user picks each in turn.
         For Each opcao In {"cmdClientes", "cmdComissao", "cmdPagar", "cmdFuso"}
-            Dim escolha = opcao
             vistos.AddRange(Ui.Run(Sub() Comando("600210"),
                                    Function(f)
                                        If TypeOf f Is frmMigrarSegFlexTipo Then
                                            Dim tipo = DirectCast(f, frmMigrarSegFlexTipo)
-                                           f.BeginInvoke(Sub() DirectCast(tipo.GetType().GetProperty(escolha, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public).GetValue(tipo), DevExpress.XtraBars.BarItem).PerformClick())
+                                           f.BeginInvoke(Sub() DirectCast(tipo.GetType().GetProperty(opcao, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public).GetValue(tipo), DevExpress.XtraBars.BarItem).PerformClick())
                                            Return False
                                        End If
                                        If TypeOf f Is frmMensagem Then mensagens.Add(wc_mensagem_corpo)

@@ -120,7 +120,6 @@ Public Class PagarTests
                                 End Sub))
         ' A new bill in instalments, single or paid, as the bills screen opens it after the supplier is picked.
         For Each lancar In {"frmNotasLancar", "frmNotasLancarUnica", "frmNotasLancarPaga"}
-            Dim nome = lancar
             vistos.AddRange(Ui.Run(Sub()
                                        stFormulario.janelassimultaneas = False
                                        stPagarNota.codigofornecedor = codfornecedor
@@ -128,7 +127,7 @@ Public Class PagarTests
                                        stPagarNota.confirma = 0
                                        stPagarNota.exibirsalvar = True
                                        stPagarNota.nomeform = "frmNotas"
-                                       DirectCast(GetType(SyteLio.My.MyProject.MyForms).GetProperty(nome).GetValue(Formularios), Form).ShowDialog()
+                                       DirectCast(GetType(SyteLio.My.MyProject.MyForms).GetProperty(lancar).GetValue(Formularios), Form).ShowDialog()
                                    End Sub, Function(f)
                                                 If TypeOf f Is frmMensagem Then mensagens.Add(f.GetType().Name & ": " & wc_mensagem_corpo)
                                                 Return True
