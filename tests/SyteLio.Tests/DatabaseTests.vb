@@ -9,8 +9,7 @@ Public Class DatabaseTests
         Assert.True(File.Exists(Path.Combine(pasta, "parametros.xml")))
         Using c As New SqlConnection("User ID=sa;PWD=" & SenhaSa & ";Initial Catalog=DBLOCAL;Data Source=127.0.0.1,1433")
             c.Open()
-            Dim versao = New SqlCommand("select versaoservidor from parametros_sistema", c).ExecuteScalar()
-            Assert.Equal("6.50", versao)
+            Assert.Equal("6.50", New SqlCommand("select versaoservidor from parametros_sistema", c).ExecuteScalar())
             Assert.Equal(0, New SqlCommand("select count(*) from controle", c).ExecuteScalar())
         End Using
     End Sub

@@ -116,7 +116,6 @@ Public Module Programa
         cn.ConnectionString = wc_cnDireta
         ' Forms open as dialogs (the user setting of windows beside the main one is off) until a test turns it on.
         stFormulario.janelassimultaneas = False
-        Dim vistos = vistosNaPartida
         With stUsuario
             .codigo = 1
             .cod_tipo = 1
@@ -134,7 +133,7 @@ Public Module Programa
         stRegiao.literal_cnpj = "CNPJ"
         stRegiao.literal_moeda = "R$"
         stRegiao.literal_iof = "IOF"
-        Return vistos
+        Return vistosNaPartida
     End Function
 
     ''' <summary>

@@ -33,8 +33,7 @@ Public Class RibbonTests
                 Try
                     ' A command on the selected client finds it: otherwise the main window says none is selected.
                     Ui.Run(Sub()
-                               Dim item = Formularios.frmInicial.ribGeral.Items.First(Function(i) etiqueta.Equals(i.Tag))
-                               item.PerformClick()
+                               Formularios.frmInicial.ribGeral.Items.First(Function(i) etiqueta.Equals(i.Tag)).PerformClick()
                            End Sub,
                            Function(f)
                                If TypeOf f Is frmMensagem AndAlso wc_mensagem_corpo.StartsWith("Selecione um cliente") Then falhas.Add(etiqueta & ": " & wc_mensagem_corpo)
