@@ -126,7 +126,7 @@ Partial Public Class ComissoesTests
             vistos = Ui.Run(Sub()
                                 Dim baixa = Formularios.frmBaixaComisao
                                 Try
-                                    GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(baixa.GridControl1, {New KeyPressEventArgs(ChrW(13))})
+                                    GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(baixa.GridControl1, {New KeyPressEventArgs(ChrW(Keys.Enter))})
                                 Finally
                                     baixa.Dispose()
                                 End Try
