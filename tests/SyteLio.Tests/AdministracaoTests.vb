@@ -55,7 +55,7 @@ Public Class AdministracaoTests
         ' A new computer: the licence's machine limit (which only the licence server raises) is already taken by this registered one.
         vistos.AddRange(Abrindo(Sub() abrir_form(Formularios.frmComputadores, False), "frmComputadores", {"navIncluir"}, falhas, mensagens))
         Assert.Contains(mensagens, Function(m) m.Contains("limite máximo de computadores"))
-        ' The maintenance area lies behind the support sign-in, which refuses; it is opened directly, as design.md says.
+        ' The maintenance area lies behind the support sign-in, which refuses; it is opened directly.
         vistos.AddRange(Abrindo(Sub() abrir_form(Formularios.frmAreaManutencao, False), "frmAreaManutencao", {"SimpleButton10"}, falhas, mensagens))
         ' An unknown computer at login: registering it asks the support sign-in, which refuses.
         vistos.AddRange(Abrindo(Sub()
