@@ -175,8 +175,8 @@ Public Module Ui
     ''' <summary>A new, empty data folder made the working folder, with the folders the program writes into.</summary>
     Public Function NewDataFolder() As String
         Dim pasta As String = Path.Combine(Path.GetTempPath(), "sytelio-" & Guid.NewGuid().ToString("N"))
-        For Each sub_ In {"", "XML", "Temp", "tempdigital"}
-            Directory.CreateDirectory(Path.Combine(pasta, sub_))
+        For Each subpasta In {"", "XML", "Temp", "tempdigital"}
+            Directory.CreateDirectory(Path.Combine(pasta, subpasta))
         Next
         Directory.SetCurrentDirectory(pasta)
         Return pasta
