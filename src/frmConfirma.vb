@@ -8,9 +8,9 @@ Public Class frmConfirma
         LabelControl1.Text = wc_mensagem_corpo
         LabelControl2.Text = wc_mensagem_titulo
         If wc_mensagem_cor = "vermelho" Then
-            Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(140, Byte), Integer), CType(CType(20, Byte), Integer), CType(CType(20, Byte), Integer))
+            Me.BackColor = System.Drawing.Color.FromArgb(140, 20, 20)
         Else
-            Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(10, Byte), Integer), CType(CType(22, Byte), Integer), CType(CType(46, Byte), Integer))
+            Me.BackColor = System.Drawing.Color.FromArgb(10, 22, 46)
         End If
     End Sub
 
