@@ -325,17 +325,17 @@ Public Class frmEvolucaoProducao
     End Sub
 
 
-    Public Function meses_anteriores(wn_mesanterior As Integer, wc_tabela As String) As Boolean
+    Public Function meses_anteriores(wn_anosatras As Integer, wc_tabela As String) As Boolean
         Dim wn_pos As Integer
         For wn_row = 0 To dsWeb.Tables(wc_tabela).Rows.Count - 1
             Dim Row1 As DataRow = dsWeb.Tables(wc_tabela).Rows(wn_row)
             wn_pos = -1
             For w1 = 0 To DsConsultas.EvolucaoProducao.Rows.Count - 1
                 ' A row for a month of year Y from the earlier-year table belongs to the current
-                ' row with the same month and year Y + wn_mesanterior. For example, MAR of the
-                ' previous year goes into MAR of the current year when wn_mesanterior is 1. If
+                ' row with the same month and year Y + wn_anosatras. For example, MAR of the
+                ' previous year goes into MAR of the current year when wn_anosatras is 1. If
                 ' several rows match, the last one wins.
-                If Row1.Item("mes") = DsConsultas.EvolucaoProducao.Rows(w1).Item("mes") And Row1.Item("ano") + wn_mesanterior = DsConsultas.EvolucaoProducao.Rows(w1).Item("ano") Then
+                If Row1.Item("mes") = DsConsultas.EvolucaoProducao.Rows(w1).Item("mes") And Row1.Item("ano") + wn_anosatras = DsConsultas.EvolucaoProducao.Rows(w1).Item("ano") Then
                     wn_pos = w1
                 End If
             Next
@@ -345,10 +345,10 @@ Public Class frmEvolucaoProducao
                 DsConsultas.EvolucaoProducao.Rows.Add()
                 wn_pos = DsConsultas.EvolucaoProducao.Rows.Count - 1
                 DsConsultas.EvolucaoProducao.Rows(wn_pos).Item("mes") = Row1.Item("mes")
-                DsConsultas.EvolucaoProducao.Rows(wn_pos).Item("ano") = Row1.Item("ano") + wn_mesanterior
-                DsConsultas.EvolucaoProducao.Rows(wn_pos).Item("descricao") = retorna_descricao_mes_ano(Row1.Item("mes"), Row1.Item("ano") + wn_mesanterior)
+                DsConsultas.EvolucaoProducao.Rows(wn_pos).Item("ano") = Row1.Item("ano") + wn_anosatras
+                DsConsultas.EvolucaoProducao.Rows(wn_pos).Item("descricao") = retorna_descricao_mes_ano(Row1.Item("mes"), Row1.Item("ano") + wn_anosatras)
                 DsConsultas.EvolucaoProducao.Rows(wn_pos).Item("valor") = 0
-                Select Case wn_mesanterior
+                Select Case wn_anosatras
                     Case 1
                         DsConsultas.EvolucaoProducao.Rows(wn_pos).Item("valor1") = Row1.Item("valor")
                         DsConsultas.EvolucaoProducao.Rows(wn_pos).Item("valor2") = 0
@@ -363,7 +363,7 @@ Public Class frmEvolucaoProducao
                         DsConsultas.EvolucaoProducao.Rows(wn_pos).Item("valor3") = Row1.Item("valor")
                 End Select
             Else
-                Select Case wn_mesanterior
+                Select Case wn_anosatras
                     Case 1
                         DsConsultas.EvolucaoProducao.Rows(wn_pos).Item("valor1") = Row1.Item("valor")
                     Case 2
