@@ -18,7 +18,7 @@ Imports Google.Apis.Util.Store
 ''' </summary>
 Module RotinasGoogleDrive
 
-    Private wl_mensagemgoogle As String = "Não foi possível acessar a Pasta Online. Entre em contato com o Suporte."
+    Private wc_mensagemgoogle As String = "Não foi possível acessar a Pasta Online. Entre em contato com o Suporte."
 
     Public Function AutenticarGoogleDrive(ByVal wl_exibirmensagem As Boolean) As Boolean
         If stDigital.autenticacaoefetuada AndAlso Servico IsNot Nothing Then Return True
@@ -60,7 +60,7 @@ Module RotinasGoogleDrive
         Catch ex As Exception
             Servico = Nothing
             stDigital.autenticacaoefetuada = False
-            If wl_exibirmensagem Then erro_comum(wl_mensagemgoogle)
+            If wl_exibirmensagem Then erro_comum(wc_mensagemgoogle)
             Return False
         End Try
     End Function
@@ -79,7 +79,7 @@ Module RotinasGoogleDrive
             If lista.Files Is Nothing Then Return New String() {}
             Return lista.Files.Select(Function(f) f.Id).ToArray()
         Catch ex As Exception
-            If wl_exibirmensagem Then erro_comum(wl_mensagemgoogle)
+            If wl_exibirmensagem Then erro_comum(wc_mensagemgoogle)
             Return Nothing
         End Try
     End Function
@@ -100,12 +100,12 @@ Module RotinasGoogleDrive
             End Using
             If progresso.Status <> DownloadStatus.Completed Then
                 File.Delete(wc_destino)
-                erro_comum(wl_mensagemgoogle)
+                erro_comum(wc_mensagemgoogle)
                 Return False
             End If
             Return True
         Catch ex As Exception
-            erro_comum(wl_mensagemgoogle)
+            erro_comum(wc_mensagemgoogle)
             Return False
         End Try
     End Function
@@ -121,7 +121,7 @@ Module RotinasGoogleDrive
             Next
             Return True
         Catch ex As Exception
-            erro_comum(wl_mensagemgoogle)
+            erro_comum(wc_mensagemgoogle)
             Return False
         End Try
     End Function
