@@ -69,7 +69,7 @@ Partial Module webservicelocal
         cm_nova_titulo_nota.Parameters.Add("pautomatico", SqlDbType.VarChar)
         cm_nova_titulo_nota.Parameters.Add("pobs", SqlDbType.VarChar)
         '
-        Dim vfloatsaldo As Decimal = 0
+        Dim vsaldo As Decimal = 0
         Dim dr As SqlDataReader
         Dim cm_retorna_saldo As New SqlCommand
         cm_retorna_saldo.Connection = cn
@@ -130,18 +130,18 @@ Partial Module webservicelocal
                     cm_atualiza_titulo.ExecuteNonQuery()
                     '
                     ' With no earlier cp_extrato row for the account, the balance starts at 0.
-                    vfloatsaldo = 0
+                    vsaldo = 0
                     'verifica ultimo saldo do caixa
                     cm_retorna_saldo.Parameters("pcod_cc").Value = .Item("cod_cc")
                     dr = cm_retorna_saldo.ExecuteReader
                     If dr.Read Then
                         ' GetDecimal needs saldo to be a decimal or numeric column, and it throws on NULL.
-                        vfloatsaldo = dr.GetDecimal(0)
+                        vsaldo = dr.GetDecimal(0)
                     End If
                     ' The reader must be closed before the next command runs, because a SqlConnection
                     ' without MARS allows only one open reader.
                     dr.Close()
-                    vfloatsaldo -= .Item("vlpago")
+                    vsaldo -= .Item("vlpago")
                     cm_insere_extrato.Parameters("pdescricao").Value = .Item("descricao")
                     ' The ledger entry is dated today, not with dtpagamento.
                     cm_insere_extrato.Parameters("pdata").Value = data12(Today)
@@ -152,7 +152,7 @@ Partial Module webservicelocal
                     cm_insere_extrato.Parameters("ptipodc").Value = "D"
                     cm_insere_extrato.Parameters("pvalorc").Value = 0
                     cm_insere_extrato.Parameters("pvalord").Value = .Item("vlpago")
-                    cm_insere_extrato.Parameters("psaldo").Value = vfloatsaldo
+                    cm_insere_extrato.Parameters("psaldo").Value = vsaldo
                     cm_insere_extrato.ExecuteNonQuery()
                     'gera titulo conta a pagar se caso o titulo baixado tem outro titulo a pagar associado
                     If .Item("automatico") = "S" Then
