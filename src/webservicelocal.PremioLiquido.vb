@@ -6,9 +6,9 @@ Partial Module webservicelocal
 
     ''' <summary>
     ''' Saves one net premium (prêmio líquido) launch inside a single transaction and returns a
-    ''' one-row table holding "mensagem" and "vf". vf is True only after the commit. wn_codigocabec = 0 inserts new
-    ''' headers, and any other value rewrites that header and the rows under it. wn_replicar is the
-    ''' number of extra monthly copies.
+    ''' one-row table holding "mensagem" and "vf". vf is True only after the commit.
+    ''' wn_codigocabec = 0 inserts new headers, and any other value rewrites that header and the rows
+    ''' under it. wn_replicar is the number of extra monthly copies.
     ''' </summary>
     Function frmFinanceiroSeguroPL_Salvar(wc_registro As String, wn_codigocabec As Integer, wn_replicar As Integer, wl_automatica As Boolean, wl_so_parcelas_cliente As Boolean, wc_tab_pl As String, ds As DataSet, wl_naoalterarparcelas As Boolean) As DataTable
         Dim cn As New SqlClient.SqlConnection
