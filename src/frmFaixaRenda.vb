@@ -23,7 +23,7 @@ Public Class frmFaixaRenda
             End If
 
             Call Rotinas.fechar_aguardando()
-            ' An empty result also counts as failure, so the form closes when a_renda has no rows.
+            ' tb_Vazia flags only a failed load (no columns): an a_renda with no rows still opens.
             If Rotinas.tb_Vazia(tbPadrao) Then
                 Call Rotinas.erro_comum("Não foi possível carregar tabelas do Servidor.")
                 Return False

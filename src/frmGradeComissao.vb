@@ -96,7 +96,7 @@ Public Class frmGradeComissao
             End If
             fechar_aguardando()
 
-            ' An empty result counts as a load failure, and Load then disposes the form.
+            ' tb_Vazia flags only a failed load (no columns): a grade with no saved rows still opens.
             If tb_Vazia(tbComissaoCadastrada) Then
                 erro_comum("Não foi possível carregar tabelas do Servidor.")
 
