@@ -195,8 +195,8 @@ Partial Public Class frmImprimeFichaAuto
                     Else
                         .Item("descricao") = ds.Tables("coberturas").Rows(i).Item("cobertura_descricao")
                     End If
-                    ' Only insured value and deductible are written here.
                     .Item("valorsegurado") = Format(ds.Tables("coberturas").Rows(i).Item("valoris"), "###,###,##0.00")
+                    .Item("contribuicao") = Format(ds.Tables("coberturas").Rows(i).Item("premio"), "###,###,##0.00")
                     .Item("franquia") = Format(ds.Tables("coberturas").Rows(i).Item("franquia"), "###,###,##0.00")
                 End With
             Next
