@@ -136,11 +136,9 @@ Public Class frmNotasLancarUnica
         tbCabeca.Columns.Add("cod_grupo", GetType(Integer))
         tbCabeca.Columns.Add("cod_subgrupo", GetType(Integer))
         tbCabeca.Columns.Add("dtemissao", GetType(Date))
-        ' Amounts are Single, about 7 significant digits, so 123456.78 shows as 123456.8 at that
-        ' precision.
-        tbCabeca.Columns.Add("vlbruto", GetType(Single))
-        tbCabeca.Columns.Add("vldesconto", GetType(Single))
-        tbCabeca.Columns.Add("vlliquido", GetType(Single))
+        tbCabeca.Columns.Add("vlbruto", GetType(Decimal))
+        tbCabeca.Columns.Add("vldesconto", GetType(Decimal))
+        tbCabeca.Columns.Add("vlliquido", GetType(Decimal))
         tbCabeca.Columns.Add("cod_usuario", GetType(Integer))
         tbCabeca.Columns.Add("automatico", GetType(String))
         tbCabeca.Columns.Add("obs", GetType(String))
@@ -151,8 +149,8 @@ Public Class frmNotasLancarUnica
         tbTituloIncluir.Columns.Add("titulo", GetType(String))
         tbTituloIncluir.Columns.Add("cod_local", GetType(Integer))
         tbTituloIncluir.Columns.Add("dtvencimento", GetType(Date))
-        tbTituloIncluir.Columns.Add("vloriginal", GetType(Single))
-        tbTituloIncluir.Columns.Add("vldesconto", GetType(Single))
+        tbTituloIncluir.Columns.Add("vloriginal", GetType(Decimal))
+        tbTituloIncluir.Columns.Add("vldesconto", GetType(Decimal))
         tbTituloIncluir.Columns.Add("documento", GetType(String))
         tbTituloIncluir.Columns.Add("cod_cc", GetType(Integer))
         tbTituloIncluir.Columns.Add("cod_formapagto", GetType(Integer))
@@ -165,8 +163,8 @@ Public Class frmNotasLancarUnica
         tbTituloAlterar.Columns.Add("titulo", GetType(String))
         tbTituloAlterar.Columns.Add("cod_local", GetType(Integer))
         tbTituloAlterar.Columns.Add("dtvencimento", GetType(Date))
-        tbTituloAlterar.Columns.Add("vloriginal", GetType(Single))
-        tbTituloAlterar.Columns.Add("vldesconto", GetType(Single))
+        tbTituloAlterar.Columns.Add("vloriginal", GetType(Decimal))
+        tbTituloAlterar.Columns.Add("vldesconto", GetType(Decimal))
         tbTituloAlterar.Columns.Add("documento", GetType(String))
 
         ' PARCELAS PARA excluir
