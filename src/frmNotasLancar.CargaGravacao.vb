@@ -175,8 +175,7 @@ Partial Public Class frmNotasLancar
             Dim vinc As Boolean
 
             ' These tables are the save payload. Column names and types must match what
-            ' frmNotasLancar_Salvar reads. Amounts travel as Single, about 7 significant digits,
-            ' so 1234567.89 arrives as 1234568.
+            ' frmNotasLancar_Salvar reads. Amounts travel as Decimal.
             Dim cabecalho As New DataTable("cabecalho")
             cabecalho.Columns.Add("nota", GetType(String))
             cabecalho.Columns.Add("cod_ccusto", GetType(Integer))
@@ -184,9 +183,9 @@ Partial Public Class frmNotasLancar
             cabecalho.Columns.Add("cod_grupo", GetType(Integer))
             cabecalho.Columns.Add("cod_subgrupo", GetType(Integer))
             cabecalho.Columns.Add("dtemissao", GetType(Date))
-            cabecalho.Columns.Add("vlbruto", GetType(Single))
-            cabecalho.Columns.Add("vldesconto", GetType(Single))
-            cabecalho.Columns.Add("vlliquido", GetType(Single))
+            cabecalho.Columns.Add("vlbruto", GetType(Decimal))
+            cabecalho.Columns.Add("vldesconto", GetType(Decimal))
+            cabecalho.Columns.Add("vlliquido", GetType(Decimal))
             cabecalho.Columns.Add("cod_usuario", GetType(Integer))
             cabecalho.Columns.Add("automatico", GetType(String))
             cabecalho.Columns.Add("obs", GetType(String))
@@ -195,8 +194,8 @@ Partial Public Class frmNotasLancar
             tituloincluir.Columns.Add("titulo", GetType(String))
             tituloincluir.Columns.Add("cod_local", GetType(Integer))
             tituloincluir.Columns.Add("dtvencimento", GetType(Date))
-            tituloincluir.Columns.Add("vloriginal", GetType(Single))
-            tituloincluir.Columns.Add("vldesconto", GetType(Single))
+            tituloincluir.Columns.Add("vloriginal", GetType(Decimal))
+            tituloincluir.Columns.Add("vldesconto", GetType(Decimal))
             tituloincluir.Columns.Add("documento", GetType(String))
             tituloincluir.Columns.Add("cod_cc", GetType(Integer))
             tituloincluir.Columns.Add("cod_formapagto", GetType(Integer))
@@ -207,8 +206,8 @@ Partial Public Class frmNotasLancar
             tituloalterar.Columns.Add("titulo", GetType(String))
             tituloalterar.Columns.Add("cod_local", GetType(Integer))
             tituloalterar.Columns.Add("dtvencimento", GetType(Date))
-            tituloalterar.Columns.Add("vloriginal", GetType(Single))
-            tituloalterar.Columns.Add("vldesconto", GetType(Single))
+            tituloalterar.Columns.Add("vloriginal", GetType(Decimal))
+            tituloalterar.Columns.Add("vldesconto", GetType(Decimal))
             tituloalterar.Columns.Add("documento", GetType(String))
             Dim tituloexcluir As New DataTable("tituloexcluir")
             tituloexcluir.Columns.Add("codigo", GetType(Integer))
