@@ -477,8 +477,8 @@ Partial Public Class frmSinistroProcesso
     ''' Sums one numeric column over all loss rows. It returns 0 when there are none, and a null
     ''' cell in that column stops the sum with an error.
     ''' </summary>
-    Public Function calcula_total(wc_campo As String) As Single
-        Dim wn_total As Single = 0
+    Public Function calcula_total(wc_campo As String) As Decimal
+        Dim wn_total As Decimal = 0
         Dim j As Integer
 
         For j = 0 To dsTabelasSinistro.Tables("sinistro_prejuizo").Rows.Count - 1
