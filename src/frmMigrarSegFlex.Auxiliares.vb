@@ -46,7 +46,7 @@ Partial Public Class frmMigrarSegFlex
             stValido = Trim(wc_string)
         End If
     End Function
-    Function vlValido10_2(ByVal wn_valor As Double) As Single
+    Function vlValido10_2(ByVal wn_valor As Double) As Decimal
         If wn_valor > 9999999.99 Then
             vlValido10_2 = 0
         Else
