@@ -458,7 +458,7 @@ Public Class frmMigrarSegFlexPagar
         Dim trans As SqlTransaction
         Dim erro As String
         Dim wc_migrar As String
-        Dim wn_saldo As Single
+        Dim wn_saldo As Decimal
         Try
             abrir_cnSQL(cn)
             ' Comando de transação
@@ -835,9 +835,8 @@ Public Class frmMigrarSegFlexPagar
                             ' sign. A positive balance is stored as a discount, for example valord
                             ' 100.00 and vlpago 95.50 give saldo 4.50 and vldesconto 4.50.
                             wn_saldo = vlValido10_2(newRowIt("valord")) - vlValido10_2(newRowIt("vlpago"))
-                            ' The operands are Single, so their difference can carry a tiny
-                            ' residue. Rounding to two places makes a fully paid parcel compare
-                            ' equal to zero below.
+                            ' The source amounts may carry more than two decimal places, so the
+                            ' difference is rounded to cents before it is compared with zero below.
                             wn_saldo = Math.Round(wn_saldo, 2)
 
                             If wn_saldo = 0 Then
@@ -982,10 +981,10 @@ Public Class frmMigrarSegFlexPagar
     End Function
     ''' <summary>
     ''' Values above 9,999,999.99 or below -999,999.99 become 0, for example 12,000,000 yields 0.
-    ''' The result is a Single.
+    ''' The result is a Decimal.
     ''' </summary>
-    Function vlValido10_2(ByVal wn_valor As Double) As Single
-        Dim wn_valorsaida As Single
+    Function vlValido10_2(ByVal wn_valor As Double) As Decimal
+        Dim wn_valorsaida As Decimal
         If wn_valor > 9999999.99 Then
             wn_valorsaida = 0
         Else
