@@ -703,7 +703,7 @@ Public Class frmMigrarSegFlexFinanceiro
         ' invoice instalments, porcentagemgrade.
         Dim dtComRateio As New DataTable
         dtComRateio.Columns.Add("cod_produtor", GetType(Integer))
-        dtComRateio.Columns.Add("rateio", GetType(Single))
+        dtComRateio.Columns.Add("rateio", GetType(Decimal))
         dtComRateio.Columns.Add("grade", GetType(Single))
 
         Dim tnMigrar As SqlClient.SqlTransaction
@@ -747,11 +747,11 @@ Public Class frmMigrarSegFlexFinanceiro
         Dim wn_cod_cabec As Integer
         Dim wn_cod_parcela As Integer
         Dim wn_indicecom_rateio As Integer
-        Dim wn_valorcomissao As Single
+        Dim wn_valorcomissao As Decimal
         Dim wn_indicecom_parcelas As Integer
         Dim wn_indicecom_extra As Integer
         Dim wn_rateio_grade As Single
-        Dim wn_vlrateio As Single
+        Dim wn_vlrateio As Decimal
         Dim wn_indiceextrato As Integer
         Dim wn_indicesegparcelas As Integer
 
@@ -1634,7 +1634,7 @@ Public Class frmMigrarSegFlexFinanceiro
     ''' The impostoretido of the given proposal, found by a linear search of seg_proposta; 0 when
     ''' the proposal is missing.
     ''' </summary>
-    Public Function retorna_imposto_retido(ByVal wn_chaveproposta As Integer) As Single
+    Public Function retorna_imposto_retido(ByVal wn_chaveproposta As Integer) As Decimal
 
         Dim wn_indice As Integer
 
@@ -1809,7 +1809,7 @@ Public Class frmMigrarSegFlexFinanceiro
     ''' Values above 9999999.99 or below -999999.99 become 0 rather than being clipped. 12000000 and
     ''' -1500000 both give 0. The two bounds are not symmetric.
     ''' </summary>
-    Public Function vlValido10_2(ByVal wn_valor As Double) As Single
+    Public Function vlValido10_2(ByVal wn_valor As Double) As Decimal
 
         If wn_valor > 9999999.99 Then
             vlValido10_2 = 0.0
