@@ -223,6 +223,84 @@ Partial Public Class PagarTests
     End Sub
 
     <Fact>
+    Public Sub New_bills_in_instalments_single_and_paid_keep_their_cents()
+        AtrasDaLicenca()
+        CriarCadastros()
+        ' These screens need no branch: it goes again.
+        ExcluirRamo()
+        ' Three bills of 123456.78 of their own, each begun from the bills screen on the supplier picked; the paid one from an account of its own.
+        Dim notas = {"NOTA GRANDE PARCELADA", "NOTA GRANDE ÚNICA", "NOTA GRANDE PAGA"}
+        Dim conta As Integer = Consultar("insert into cp_contacorrente (descricao) values ('CONTA DAS NOTAS GRANDES'); select max(codigo) from cp_contacorrente")
+        Dim centro As Integer = Consultar("select codigo from cp_ccusto where descricao='CENTRO DA FAIXA'")
+        Dim subgrupo As Integer = Consultar("select codigo from cp_subgrupo where descricao='SUBGRUPO DA FAIXA'")
+        Dim local As Integer = Consultar("select min(codigo) from cp_localtitulo")
+        Dim valores As New List(Of Decimal)
+        Dim falhas As New List(Of String)
+        Try
+            Passos(falhas, Function() Comando(Of frmNotas)("200150", Function() Formularios.frmNotas),
+                   Sub(f)
+                       Dentro("frmFornecedor") = {Sub(x)
+                                                      Dim lista = DirectCast(x, frmFornecedor)
+                                                      Clique(lista.navTodos)
+                                                      Focar(lista.GridView1, lista.tbfornecedor, "fantasia", "FORNECEDOR DA FAIXA")
+                                                      Clique(lista.navSelecionar)
+                                                  End Sub}
+                       Dentro("frmNotasLancar") = {Sub(x)
+                                                       Dim lancar = DirectCast(x, frmNotasLancar)
+                                                       lancar.TextEdit1.Text = notas(0)
+                                                       lancar.LookUpEdit1.EditValue = centro
+                                                       lancar.SearchLookUpEdit1.EditValue = subgrupo
+                                                       lancar.CalcEdit1.Value = 123456.78D
+                                                       Clique(lancar.navIncluirParcelas)
+                                                       Clique(lancar.navSalvar)
+                                                   End Sub}
+                       Dentro("frmNotasLancarParcelamento") = {Sub(x)
+                                                                   DirectCast(x, frmNotasLancarParcelamento).LookUpEdit1.EditValue = local
+                                                                   DirectCast(x, frmNotasLancarParcelamento).cmdConfirma.PerformClick()
+                                                               End Sub}
+                       f.cmdNovo1.PerformClick()
+                   End Sub,
+                   Sub(f)
+                       Dentro("frmNotasLancarUnica") = {Sub(x)
+                                                            Dim unica = DirectCast(x, frmNotasLancarUnica)
+                                                            unica.TextEdit2.Text = notas(1)
+                                                            unica.LookUpEdit2.EditValue = centro
+                                                            unica.SearchLookUpEdit1.EditValue = subgrupo
+                                                            unica.LookUpEdit1.EditValue = local
+                                                            unica.CalcEdit3.Value = 123456.78D
+                                                            unica.cmdConfirma.PerformClick()
+                                                        End Sub}
+                       f.cmdNovo2.PerformClick()
+                   End Sub,
+                   Sub(f)
+                       Dentro("frmNotasLancarPaga") = {Sub(x)
+                                                           Dim paga = DirectCast(x, frmNotasLancarPaga)
+                                                           paga.TextEdit2.Text = notas(2)
+                                                           paga.LookUpEdit2.EditValue = centro
+                                                           paga.SearchLookUpEdit1.EditValue = subgrupo
+                                                           paga.LookUpEdit1.EditValue = local
+                                                           paga.LookUpEdit3.EditValue = conta
+                                                           paga.LookUpEdit4.EditValue = 1
+                                                           paga.CalcEdit3.Value = 123456.78D
+                                                           paga.cmdConfirma.PerformClick()
+                                                       End Sub}
+                       f.cmdNovo3.PerformClick()
+                   End Sub)
+            For Each nota In notas
+                valores.Add(CDec(Consultar("select vlliquido from cp_nota where nota=@pnota", "pnota", nota)))
+                valores.Add(CDec(Consultar("select sum(t.vloriginal) from cp_titulo t inner join cp_nota n on n.codigo=t.cod_nota where n.nota=@pnota", "pnota", nota)))
+            Next
+        Finally
+            For Each nota In notas
+                Consultar("delete from cp_titulo where cod_nota in (select codigo from cp_nota where nota=@pnota); delete from cp_nota where nota=@pnota", "pnota", nota)
+            Next
+            Consultar("delete from cp_extrato where cod_cc=@pconta; delete from cp_contacorrente where codigo=@pconta", "pconta", conta)
+        End Try
+        Assert.True(falhas.Count = 0, String.Join(vbLf, falhas) & vbLf & String.Join(vbLf, Mensagens))
+        Assert.Equal(Enumerable.Repeat(123456.78D, 6), valores)
+    End Sub
+
+    <Fact>
     Public Sub Bills_filtered_on_a_supplier_stay_on_it_after_a_new_bill_is_given_up()
         AtrasDaLicenca()
         CriarCadastros()
