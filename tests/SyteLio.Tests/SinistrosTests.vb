@@ -137,4 +137,46 @@ Public Class SinistrosTests
         Assert.Equal(0, Consultar("select count(*) from sinistro_historicoterceiro where cod_processo=@pcodigo", "pcodigo", codigo))
     End Sub
 
+    <Fact>
+    Public Sub Claim_loss_totals_keep_their_cents()
+        ' A claim of the client's property policy entered as the user does, with a loss of 123456.78.
+        SegurosTests.PropostasComItens()
+        Const aviso As String = "AVISO DOS CENTAVOS"
+        Consultar("if not exists (select codigo from sinistro_natureza where codigo_tipo=2) insert into sinistro_natureza (codigo_tipo,descricao) values (2,'COLISAO')")
+        Dim falhas As New List(Of String)
+        Dim acoes As New Dictionary(Of String, Action(Of Form)) From {
+            {"frmPastas", Sub(f)
+                              Dim pasta = DirectCast(f, frmPastas)
+                              For h As Integer = 0 To pasta.GridView2.RowCount - 1
+                                  Dim i = pasta.GridView2.GetDataSourceRowIndex(h)
+                                  If i >= 0 AndAlso pasta.tbArquivoDeSeguros.Rows(i)("descricaoseguro").ToString = "SEGURO 2" Then pasta.GridView2.FocusedRowHandle = h
+                              Next
+                              SegurosTests.Acionar(f, "cmdSelecionar")
+                          End Sub},
+            {"frmSinistroProcesso", Sub(f)
+                                        DirectCast(f, frmSinistroProcesso).txtnaviso.Text = aviso
+                                        SegurosTests.Acionar(f, "SimpleButton4", "navSalvar")
+                                        If Not f.IsDisposed Then f.Close()
+                                    End Sub},
+            {"frmSinistroCoberturas", Sub(f)
+                                          DirectCast(f, frmSinistroCoberturas).calTotal.Value = 123456.78D
+                                          SegurosTests.Acionar(f, "cmdConfirma")
+                                      End Sub}}
+        Dim total As Object
+        Try
+            SegurosTests.Rodar(Sub()
+                                   SegurosTests.SelecionarCliente()
+                                   Formularios.frmSinistrosCliente.Dispose()
+                                   abrir_form(Formularios.frmSinistrosCliente, False)
+                                   SegurosTests.Acionar(Formularios.frmSinistrosCliente, "navIncluir")
+                                   Formularios.frmSinistrosCliente.Dispose()
+                               End Sub, acoes, falhas)
+            total = Consultar("select vltotal from sinistro_processo where naviso=@paviso", "paviso", aviso)
+        Finally
+            Consultar("delete from sinistro_prejuizo where cod_processo in (select codigo from sinistro_processo where naviso=@paviso); delete from sinistro_processo where naviso=@paviso", "paviso", aviso)
+        End Try
+        Assert.True(falhas.Count = 0, String.Join(vbLf, falhas))
+        Assert.Equal(123456.78D, CDec(total))
+    End Sub
+
 End Class
