@@ -265,9 +265,9 @@ Partial Public Class frmChamados
             End If
 
             If IsDBNull(.Item("cod_fornecedor")) Then
-                stChamado.cod_fornecedor = 0
+                frmChamadosMovimento.cod_fornecedor_movimento = 0
             Else
-                stChamado.cod_fornecedor = .Item("cod_fornecedor")
+                frmChamadosMovimento.cod_fornecedor_movimento = .Item("cod_fornecedor")
             End If
 
             stChamado.cod_tipo = .Item("cod_tipo")
