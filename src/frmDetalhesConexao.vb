@@ -33,8 +33,7 @@ Public Class frmDetalhesConexao
     End Sub
 
     Private Sub txtSenha_EditValueChanged(sender As Object, e As EventArgs) Handles txtSenha.EditValueChanged
-        Me.txtSenha.Text = Trim(Me.txtSenha.Text)
-
+        ' Unlike the names above, the password is kept as typed: a space may be part of it.
         If Me.txtSenha.Text = "SENHA_PADRAO" Then
             Me.txtSenha.BackColor = Color.Honeydew
         Else
