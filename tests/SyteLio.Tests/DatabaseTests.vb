@@ -37,6 +37,33 @@ Public Class DatabaseTests
     End Sub
 
     <Fact>
+    Public Sub Connection_details_keep_a_password_typed_with_a_space()
+        Dim senha As String = ""
+        Ui.Run(Sub() Formularios.frmConfiguraConexao.ShowDialog(),
+               Function(f)
+                   If TypeOf f Is frmConfiguraConexao Then
+                       Dim conexao = DirectCast(f, frmConfiguraConexao)
+                       ' The server field's button opens the connection details.
+                       conexao.BeginInvoke(Sub()
+                                               GetType(DevExpress.XtraEditors.ButtonEdit).GetMethod("OnEditorButtonClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(conexao.txtServidor, {conexao.txtServidor.Properties.Buttons(0)})
+                                               senha = conexao.wc_senhabanco
+                                               conexao.Dispose()
+                                           End Sub)
+                   ElseIf TypeOf f Is frmDetalhesConexao Then
+                       Dim detalhes = DirectCast(f, frmDetalhesConexao)
+                       ' The password typed key by key.
+                       detalhes.txtSenha.Text = ""
+                       For Each tecla In "MINHA SENHA"
+                           detalhes.txtSenha.Text &= tecla
+                       Next
+                       Clicar(detalhes.cmdConfirma)
+                   End If
+                   Return False
+               End Function)
+        Assert.Equal("MINHA SENHA", senha)
+    End Sub
+
+    <Fact>
     Public Sub Start_reads_the_startup_tables_and_stops_at_the_licence()
         Dim vistos = AtrasDaLicenca()
         Assert.Contains("frmControleLicenca", vistos)
