@@ -355,15 +355,36 @@ Partial Public Class frmGraficoProducao
     Function carrega_sinistros() As Boolean
         Dim doc_endosso As Integer = 0 'se pega o numero do docato e do endosso consolidado
         Dim doc_data As Integer = 0 'se considera as datas de seletor abaixo
-        ' The claims query receives only the period, the two date flags and the report type. The
-        ' ramo, seguradora, produtor, grupo, tipo and document filters are not sent.
+        ' The claims query receives the period, the two date flags, the report type and the same
+        ' ramo, seguradora, produtor, grupo and tipo filters as the commissions. The document filter
+        ' only counts documents and is not sent.
         Dim tipo_opcao As Integer = optTipo.EditValue
+        Dim filtro_ramo As Integer = 0
+        Dim filtro_seguradora As Integer = 0
+        Dim filtro_produtor As Integer = 0
+        Dim filtro_grupo As Integer = 0
+        Dim filtro_tipo As Integer = 0
 
         If rData1.Checked = True Then
             doc_data = 1
         End If
         If rData2.Checked = True Then
             doc_endosso = 1
+        End If
+        If rRamo.Checked = True Then
+            filtro_ramo = cRamo.EditValue
+        End If
+        If rSeguradora.Checked = True Then
+            filtro_seguradora = cSeguradora.EditValue
+        End If
+        If rProdutor.Checked = True Then
+            filtro_produtor = cProdutor.EditValue
+        End If
+        If rGrupo.Checked = True Then
+            filtro_grupo = cGrupo.EditValue
+        End If
+        If rTipo.Checked = True Then
+            filtro_tipo = cTipo.EditValue
         End If
 
         tbSinistro.Rows.Clear()
@@ -375,12 +396,12 @@ Partial Public Class frmGraficoProducao
             exibir_aguardando()
 
             If wc_tipoacesso = "D" Then
-                tbSinistro = webservicelocal.dsGraficosProducaoSinistros(wc_wregcliente, doc_data, doc_endosso, dtaInicio, dtaFim, tipo_opcao)
+                tbSinistro = webservicelocal.dsGraficosProducaoSinistros(wc_wregcliente, doc_data, doc_endosso, dtaInicio, dtaFim, tipo_opcao, filtro_ramo, filtro_seguradora, filtro_produtor, filtro_grupo, filtro_tipo)
             Else
                 Dim servicow As New webSyteLio.ServiceSoapClient
                 servicow = criar_obj_web(5)
 
-                tbSinistro = servicow.dsGraficosProducaoSinistros(wc_wregcliente, doc_data, doc_endosso, dtaInicio, dtaFim, tipo_opcao)
+                tbSinistro = servicow.dsGraficosProducaoSinistros(wc_wregcliente, doc_data, doc_endosso, dtaInicio, dtaFim, tipo_opcao, filtro_ramo, filtro_seguradora, filtro_produtor, filtro_grupo, filtro_tipo)
             End If
 
             fechar_aguardando()

@@ -562,7 +562,7 @@ Partial Module webservicelocal
         Return loTable
 
     End Function
-    Public Function dsGraficosProducaoSinistros(ByVal wc_registro As String, ByVal wn_dtinicio As Integer, ByVal wn_dtfinal As Integer, ByVal wd_dtinicio As Date, ByVal wd_dtfinal As Date, ByVal wn_tipo As Integer) As DataTable
+    Public Function dsGraficosProducaoSinistros(ByVal wc_registro As String, ByVal wn_dtinicio As Integer, ByVal wn_dtfinal As Integer, ByVal wd_dtinicio As Date, ByVal wd_dtfinal As Date, ByVal wn_tipo As Integer, ByVal wn_ramo As Integer, ByVal wn_seguradora As Integer, ByVal wn_produtor As Integer, ByVal wn_grupo As Integer, ByVal wn_tipoproposta As Integer) As DataTable
 
         wd_dtinicio = primeira_hora(wd_dtinicio)
         wd_dtfinal = ultima_hora(wd_dtfinal)
@@ -580,6 +580,22 @@ Partial Module webservicelocal
         End If
         If wn_dtfinal = 1 Then
             lc_where += "and sinistro_processo.dtaviso<=@pdtfinal "
+        End If
+        ' The same code filters as the production totals, so each share's claims match its commissions.
+        If wn_ramo <> 0 Then
+            lc_where += "and seg_pasta.cod_ramo=@pcodramo "
+        End If
+        If wn_seguradora <> 0 Then
+            lc_where += "and seg_proposta.cod_seguradora=@pcodseguradora "
+        End If
+        If wn_produtor <> 0 Then
+            lc_where += "and seg_proposta.cod_produtor=@pcodprodutor "
+        End If
+        If wn_grupo <> 0 Then
+            lc_where += "and seg_proposta.cod_grupo=@pcodgrupo "
+        End If
+        If wn_tipoproposta <> 0 Then
+            lc_where += "and seg_proposta.cod_tipoproposta=@pcod_tipoproposta "
         End If
 
         Dim cm As New SqlCommand
@@ -621,6 +637,26 @@ Partial Module webservicelocal
         If wn_dtfinal = 1 Then
             cm.Parameters.Add("pdtfinal", SqlDbType.SmallDateTime)
             cm.Parameters.Item("pdtfinal").Value = wd_dtfinal
+        End If
+        If wn_ramo <> 0 Then
+            cm.Parameters.Add("pcodramo", SqlDbType.Int)
+            cm.Parameters.Item("pcodramo").Value = wn_ramo
+        End If
+        If wn_seguradora <> 0 Then
+            cm.Parameters.Add("pcodseguradora", SqlDbType.Int)
+            cm.Parameters.Item("pcodseguradora").Value = wn_seguradora
+        End If
+        If wn_produtor <> 0 Then
+            cm.Parameters.Add("pcodprodutor", SqlDbType.Int)
+            cm.Parameters.Item("pcodprodutor").Value = wn_produtor
+        End If
+        If wn_grupo <> 0 Then
+            cm.Parameters.Add("pcodgrupo", SqlDbType.Int)
+            cm.Parameters.Item("pcodgrupo").Value = wn_grupo
+        End If
+        If wn_tipoproposta <> 0 Then
+            cm.Parameters.Add("pcod_tipoproposta", SqlDbType.Int)
+            cm.Parameters.Item("pcod_tipoproposta").Value = wn_tipoproposta
         End If
         Try
 

@@ -844,11 +844,11 @@ Namespace webSyteLio
 		Function dsConsultaVidas(ByVal wc_registro As String, ByVal wn_ramo As Integer, ByVal wn_seguradora As Integer, ByVal wn_produtor As Integer, ByVal wn_cliente As Integer, ByVal wl_dataemissao As Boolean, ByVal wd_inicio As Date, ByVal wd_final As Date) As System.Data.DataSet
 		
 		''' <summary>
-		''' A shorter chart call: two Integer-and-Date pairs and wn_tipo.
+		''' A shorter chart call: two Integer-and-Date pairs, wn_tipo and five code filters (0 = all).
 		''' </summary>
 		<System.ServiceModel.OperationContractAttribute(Action:="http://www.brokerdesk.example/dsGraficosProducaoSinistros", ReplyAction:="*"),  _
 		 System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
-		Function dsGraficosProducaoSinistros(ByVal wc_registro As String, ByVal wn_dtinicio As Integer, ByVal wn_dtfinal As Integer, ByVal wd_dtinicio As Date, ByVal wd_dtfinal As Date, ByVal wn_tipo As Integer) As System.Data.DataTable
+		Function dsGraficosProducaoSinistros(ByVal wc_registro As String, ByVal wn_dtinicio As Integer, ByVal wn_dtfinal As Integer, ByVal wd_dtinicio As Date, ByVal wd_dtfinal As Date, ByVal wn_tipo As Integer, ByVal wn_ramo As Integer, ByVal wn_seguradora As Integer, ByVal wn_produtor As Integer, ByVal wn_grupo As Integer, ByVal wn_tipoproposta As Integer) As System.Data.DataTable
 		
 		''' <summary>
 		''' This list keeps the four date blocks of dsPropostasGeral, then keeps only wn_status and

@@ -696,8 +696,8 @@ Public Class ServiceSoapClient
         Return MyBase.Channel.dsConsultaVidas(wc_registro, wn_ramo, wn_seguradora, wn_produtor, wn_cliente, wl_dataemissao, wd_inicio, wd_final)
     End Function
 
-    Public Function dsGraficosProducaoSinistros(ByVal wc_registro As String, ByVal wn_dtinicio As Integer, ByVal wn_dtfinal As Integer, ByVal wd_dtinicio As Date, ByVal wd_dtfinal As Date, ByVal wn_tipo As Integer) As System.Data.DataTable Implements ServiceSoap.dsGraficosProducaoSinistros
-        Return MyBase.Channel.dsGraficosProducaoSinistros(wc_registro, wn_dtinicio, wn_dtfinal, wd_dtinicio, wd_dtfinal, wn_tipo)
+    Public Function dsGraficosProducaoSinistros(ByVal wc_registro As String, ByVal wn_dtinicio As Integer, ByVal wn_dtfinal As Integer, ByVal wd_dtinicio As Date, ByVal wd_dtfinal As Date, ByVal wn_tipo As Integer, ByVal wn_ramo As Integer, ByVal wn_seguradora As Integer, ByVal wn_produtor As Integer, ByVal wn_grupo As Integer, ByVal wn_tipoproposta As Integer) As System.Data.DataTable Implements ServiceSoap.dsGraficosProducaoSinistros
+        Return MyBase.Channel.dsGraficosProducaoSinistros(wc_registro, wn_dtinicio, wn_dtfinal, wd_dtinicio, wd_dtfinal, wn_tipo, wn_ramo, wn_seguradora, wn_produtor, wn_grupo, wn_tipoproposta)
     End Function
 
     Public Function dsPropostasLocalRisco(ByVal wc_registro As String, ByVal wn_vigencia1 As Integer, ByVal wn_vigencia2 As Integer, ByVal wd_iniciovig As Date, ByVal wd_finalvig As Date, ByVal wn_emissao1 As Integer, ByVal wn_emissao2 As Integer, ByVal wd_inicioemissao As Date, ByVal wd_finalemissao As Date, ByVal wn_inicio1 As Integer, ByVal wn_inicio2 As Integer, ByVal wd_inicio1 As Date, ByVal wd_inicio2 As Date, ByVal wn_cadastro1 As Integer, ByVal wn_cadastro2 As Integer, ByVal wd_cadastro1 As Date, ByVal wd_cadastro2 As Date, ByVal wn_status As Integer, ByVal wn_ultimaproposta As Integer) As System.Data.DataTable Implements ServiceSoap.dsPropostasLocalRisco

@@ -58,4 +58,52 @@ Public Class ConsultasTests
         Assert.Contains(mes & "/" & Today.Year & " 2", pontos)
     End Sub
 
+    ''' <summary>
+    ''' Production pie chart (400200) by branch, filtered by one insurer: a branch's claims are only those of that insurer's
+    ''' policies, so its loss ratio counts the 100.00 claim against its 1,000.00 commission, not the other insurer's 400.00.
+    ''' </summary>
+    <Fact>
+    Public Sub Production_chart_filtered_by_insurer_counts_only_that_insurers_claims()
+        AtrasDaLicenca()
+        CriarCadastros()
+        Dim marca As String = "SINISTROS DO FILTRO " & Guid.NewGuid().ToString("N").Substring(0, 8).ToUpper()
+        Dim dia As New Date(2047, 5, 10)
+        Consultar("insert into ramos (descricao,codigo_tipo,iofpadrao,isspadrao,renovar) values (@pmarca,1,0,0,1); " &
+                  "insert into seguradoras (descricao,codigosusep,fone24horas,obs) values (@pmarca,'','',''); " &
+                  "insert into seg_pasta (cod_ramo,codcli) select codigo,(select min(codcli) from clientes) from ramos where descricao=@pmarca; " &
+                  "insert into seg_proposta (chavepasta,cod_seguradora,cod_status,atual,cod_tipoproposta,emitido,nproposta) select max(p.chave),s.codigo,1,1,1,1,@pmarca from seg_pasta p, seguradoras s where s.descricao=@pmarca group by s.codigo; " &
+                  "insert into seg_proposta (chavepasta,cod_seguradora,cod_status,atual,cod_tipoproposta,emitido,nproposta) select max(p.chave),(select min(codigo) from seguradoras where descricao<>@pmarca),1,1,1,1,@pmarca from seg_pasta p; " &
+                  "insert into com_cabec (cod_tipolanca,cod_proposta,premioliquido,parcelacalculo,comissaotrab,impostoretido,valorcomissao,qtd_comissao,qtd_parcelas,obs,dtproducao,lancamentoconfirmado) select 1,min(chave),10000,1000,10,0,100,1,1,@pmarca,@pdia,1 from seg_proposta where nproposta=@pmarca; " &
+                  "insert into sinistro_processo (chaveproposta,dtaviso,vlindenizado,naviso) select chave,@pdia,case when chave=(select min(chave) from seg_proposta where nproposta=@pmarca) then 100 else 400 end,@pmarca from seg_proposta where nproposta=@pmarca",
+                  "pmarca", marca, "pdia", dia)
+        Dim falhas As New List(Of String)
+        Dim mensagens As New List(Of String)
+        Dim partes As New List(Of String)
+        Try
+            Abrindo(Sub() Comando("400200"), "frmGraficoProducao", {"navFiltrar"}, falhas, mensagens,
+                    Sub(f)
+                        Dim grafico = DirectCast(f, frmGraficoProducao)
+                        grafico.dtInicioData.DateTime = New Date(2047, 5, 1)
+                        grafico.dtFinalData.DateTime = New Date(2047, 5, 31)
+                        grafico.optTipo.EditValue = 1
+                        grafico.rSeguradora.Checked = True
+                        grafico.cSeguradora.EditValue = Consultar("select codigo from seguradoras where descricao=@pmarca", "pmarca", marca)
+                    End Sub, manter:=True)
+            Ui.Run(Sub()
+                       Dim grafico = Formularios.frmGraficoProducao
+                       For Each linha As DataRow In DirectCast(grafico.ComissoesGraficoBindingSource1.DataSource, DataTable).Select("descricao='" & marca & "'")
+                           partes.Add(CDec(linha("valorsinistro")).ToString("0.00") & " " & CDec(linha("sinistropremio")).ToString("0.00"))
+                       Next
+                       partes.Add(grafico.lblSinistro.Text)
+                       grafico.Dispose()
+                   End Sub)
+        Finally
+            Consultar("delete from sinistro_processo where naviso=@pmarca; delete from com_cabec where obs=@pmarca; " &
+                      "delete from seg_proposta where nproposta=@pmarca; delete from seg_pasta where cod_ramo in (select codigo from ramos where descricao=@pmarca); " &
+                      "delete from seguradoras where descricao=@pmarca; delete from ramos where descricao=@pmarca", "pmarca", marca)
+        End Try
+        Assert.True(falhas.Count = 0 AndAlso mensagens.Count = 0, String.Join(vbLf, falhas) & vbLf & String.Join(" | ", mensagens))
+        Assert.Equal({"100,00 10,00", "10,00"}, partes)
+    End Sub
+
 End Class
