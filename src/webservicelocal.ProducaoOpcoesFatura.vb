@@ -152,8 +152,7 @@ Partial Module webservicelocal
         cm1.Connection = cn
 
         ' The empty cast columns exist only so retorno has telefones and address fields to fill
-        ' later. Only this query selects codcli and cod_intermedio, so retorno's schema comes from
-        ' cm1 alone.
+        ' later. Only this query selects them, so retorno's schema comes from cm1 alone.
         cm1.CommandText = "select com_cabec.dtproducao,com_cabec.qtd_parcelas,com_cabec.qtd_comissao,com_cabec.comissaotrab,com_cabec.premioliquido,com_cabec.parcelacalculo,com_cabec.cod_tipolanca,com_cabec.valorcomissao,com_cabec.obs,com_cabec.impostoretido,isnull(com_cabec.custoapolice,0) as custoapolice,isnull(com_cabec.adicional,0) as adicional,isnull(com_cabec.iof,0) as iof,clientes.nome,clientes.codpessoa,clientes.cpf,clientes.cnpj,clientes.cod_intermedio,clientes.codcli,cast('' as varchar) as telefones,cast('' as varchar) as endereco,cast('' as varchar) as bairro,cast('' as varchar) as cidade,cast('' as varchar) as estado,cast('' as varchar) as cep" + ",seg_proposta.chave as chaveproposta,seg_proposta.descricaoseguro,seg_proposta.cod_seguradora,seg_proposta.cod_produtor,seg_proposta.napolice,seg_proposta.nproposta,seg_proposta.nendosso,seg_proposta.cod_grupo,seg_proposta.dtemissao,seg_proposta.dtiniciovig,seg_proposta.dtfinalvig" + ",seg_proposta.cod_tipoproposta,seg_proposta.cod_tipoendosso,seg_proposta.cod_status,seg_proposta.emitido,seg_proposta.cod_tipoproposta,seg_pasta.cod_ramo" + " from com_cabec" + " inner join seg_proposta on com_cabec.cod_proposta=seg_proposta.chave" + " inner join seg_pasta on seg_proposta.chavepasta=seg_pasta.chave" + " inner join clientes on seg_pasta.codcli=clientes.codcli " + w_where
 
 
@@ -426,7 +425,7 @@ Partial Module webservicelocal
 
         End If
 
-        cm2.CommandText = "select " + ww + "com_cabec.qtd_parcelas,com_cabec.qtd_comissao,com_cabec.comissaotrab,com_cabec.premioliquido,com_cabec.parcelacalculo,com_cabec.cod_tipolanca,com_cabec.valorcomissao,isnull(com_cabec.custoapolice,0) as custoapolice,isnull(com_cabec.adicional,0) as adicional,isnull(com_cabec.iof,0) as iof,com_cabec.obs,clientes.nome,clientes.codpessoa,clientes.cpf,clientes.cnpj" + ",seg_proposta.chave as chaveproposta,seg_proposta.descricaoseguro,seg_proposta.cod_seguradora,seg_proposta.cod_produtor,seg_proposta.napolice,seg_proposta.nproposta,seg_proposta.nendosso,seg_proposta.cod_grupo,seg_proposta.dtemissao,seg_proposta.dtiniciovig,seg_proposta.dtfinalvig" + ",seg_proposta.cod_tipoproposta,seg_proposta.cod_tipoendosso,seg_proposta.cod_status,seg_proposta.emitido,seg_proposta.cod_tipoproposta,seg_pasta.cod_ramo" + " from seg_parcelas" + " inner join com_cabec on seg_parcelas.cod_cabec=com_cabec.codigo" + " inner join seg_proposta on com_cabec.cod_proposta=seg_proposta.chave" + " inner join seg_pasta on seg_proposta.chavepasta=seg_pasta.chave" + " inner join clientes on seg_pasta.codcli=clientes.codcli " + wh2
+        cm2.CommandText = "select " + ww + "com_cabec.qtd_parcelas,com_cabec.qtd_comissao,com_cabec.comissaotrab,com_cabec.premioliquido,com_cabec.parcelacalculo,com_cabec.cod_tipolanca,com_cabec.valorcomissao,isnull(com_cabec.custoapolice,0) as custoapolice,isnull(com_cabec.adicional,0) as adicional,isnull(com_cabec.iof,0) as iof,com_cabec.obs,clientes.nome,clientes.codpessoa,clientes.cpf,clientes.cnpj,clientes.cod_intermedio,clientes.codcli" + ",seg_proposta.chave as chaveproposta,seg_proposta.descricaoseguro,seg_proposta.cod_seguradora,seg_proposta.cod_produtor,seg_proposta.napolice,seg_proposta.nproposta,seg_proposta.nendosso,seg_proposta.cod_grupo,seg_proposta.dtemissao,seg_proposta.dtiniciovig,seg_proposta.dtfinalvig" + ",seg_proposta.cod_tipoproposta,seg_proposta.cod_tipoendosso,seg_proposta.cod_status,seg_proposta.emitido,seg_proposta.cod_tipoproposta,seg_pasta.cod_ramo" + " from seg_parcelas" + " inner join com_cabec on seg_parcelas.cod_cabec=com_cabec.codigo" + " inner join seg_proposta on com_cabec.cod_proposta=seg_proposta.chave" + " inner join seg_pasta on seg_proposta.chavepasta=seg_pasta.chave" + " inner join clientes on seg_pasta.codcli=clientes.codcli " + wh2
 
         If wl_datapessoas = True Then
 
@@ -613,8 +612,8 @@ Partial Module webservicelocal
             For i = 0 To ds.Rows.Count - 1
 
                 ' Rows.Add() with no values creates a row with every column DBNull. Any column not
-                ' copied below stays DBNull for installment rows, including codcli, cod_intermedio
-                ' and the address and phone columns.
+                ' copied below stays DBNull for installment rows, including the address columns;
+                ' telefones starts empty, as in cm1's rows, so phones can be appended to it.
                 retorno.Rows.Add()
 
                 With retorno.Rows(retorno.Rows.Count - 1)
@@ -636,6 +635,9 @@ Partial Module webservicelocal
                     .Item("codpessoa") = ds.Rows(i)("codpessoa")
                     .Item("cpf") = ds.Rows(i)("cpf")
                     .Item("cnpj") = ds.Rows(i)("cnpj")
+                    .Item("cod_intermedio") = ds.Rows(i)("cod_intermedio")
+                    .Item("codcli") = ds.Rows(i)("codcli")
+                    .Item("telefones") = ""
 
                     .Item("chaveproposta") = ds.Rows(i)("chaveproposta")
                     .Item("descricaoseguro") = ds.Rows(i)("descricaoseguro")

@@ -106,4 +106,60 @@ Public Class ConsultasTests
         Assert.Equal({"100,00 10,00", "10,00"}, partes)
     End Sub
 
+    ''' <summary>
+    ''' Detailed production (400180) with the invoice options and addresses and phones: the rows of a commission entered by
+    ''' installments carry their client's address and phone, as the other rows do.
+    ''' </summary>
+    <Fact>
+    Public Sub Detailed_production_shows_the_address_and_phone_of_installment_rows()
+        AtrasDaLicenca()
+        CriarCadastros()
+        Dim marca As String = "PARCELAS COM ENDERECO " & Guid.NewGuid().ToString("N").Substring(0, 8).ToUpper()
+        Dim dia As New Date(2047, 6, 10)
+        Consultar("insert into clientes (nome,codtipo,codstatus,codpessoa,datacadastro,cpf,apelidocliente,obs) values (@pmarca,1,1,1,@pdia,'','',''); " &
+                  "insert into clientes_enderecos (codcli,endereco,bairro,cidade,estado,cep,padrao) select codcli,'RUA DAS PARCELAS','CENTRO','CIDADE','SP','01000-000',1 from clientes where nome=@pmarca; " &
+                  "insert into clientes_fones (codcli,fone) select codcli,'1111-2222' from clientes where nome=@pmarca; " &
+                  "insert into seguradoras (descricao,codigosusep,fone24horas,obs) values (@pmarca,'','',''); " &
+                  "insert into seg_pasta (cod_ramo,codcli) select (select min(codigo) from ramos),codcli from clientes where nome=@pmarca; " &
+                  "insert into seg_proposta (chavepasta,cod_seguradora,cod_status,atual,cod_tipoproposta,emitido,nproposta) select p.chave,s.codigo,1,1,1,1,@pmarca from seg_pasta p inner join clientes c on p.codcli=c.codcli, seguradoras s where c.nome=@pmarca and s.descricao=@pmarca; " &
+                  "insert into com_cabec (cod_tipolanca,cod_proposta,premioliquido,parcelacalculo,comissaotrab,impostoretido,valorcomissao,qtd_comissao,qtd_parcelas,obs,dtproducao,lancamentoconfirmado) select 3,chave,3000,300,10,0,30,2,2,@pmarca,@pdia,1 from seg_proposta where nproposta=@pmarca; " &
+                  "insert into seg_parcelas (cod_cabec,cod_proposta,cod_status,nparcela,dtvencimento,valor) select codigo,cod_proposta,1,1,@pdia,1500 from com_cabec where obs=@pmarca; " &
+                  "insert into seg_parcelas (cod_cabec,cod_proposta,cod_status,nparcela,dtvencimento,valor) select codigo,cod_proposta,1,2,@pdia,1500 from com_cabec where obs=@pmarca",
+                  "pmarca", marca, "pdia", dia)
+        Dim producao = stProducaoDetalhada
+        stProducaoDetalhada.padrao_datapessoas = False
+        stProducaoDetalhada.padrao_primeiraparcela = False
+        stProducaoDetalhada.configurado = True
+        Dim falhas As New List(Of String)
+        Dim mensagens As New List(Of String)
+        Dim linhas As New List(Of String)
+        Try
+            Abrindo(Sub() Comando("400180"), "frmProducaoDetalhada", {"navFiltrar"}, falhas, mensagens,
+                    Sub(f)
+                        Dim tela = DirectCast(f, frmProducaoDetalhada)
+                        tela.dtInicioData.DateTime = New Date(2047, 6, 1)
+                        tela.dtFinalData.DateTime = New Date(2047, 6, 30)
+                        tela.rStatus.Checked = False
+                        tela.rSeguradora.Checked = True
+                        tela.cSeguradora.EditValue = Consultar("select codigo from seguradoras where descricao=@pmarca", "pmarca", marca)
+                        tela.optEnderecoTelefone.EditValue = 2
+                    End Sub, manter:=True)
+            Ui.Run(Sub()
+                       Dim tela = Formularios.frmProducaoDetalhada
+                       For Each linha As DataRow In If(TryCast(tela.ProducaoDetalhadaBindingSource.DataSource, DataTable), New DataTable).Rows
+                           linhas.Add(linha("cod_tipolanca") & " " & linha("endereco").ToString & " " & linha("telefones").ToString)
+                       Next
+                       tela.Dispose()
+                   End Sub)
+        Finally
+            stProducaoDetalhada = producao
+            Consultar("delete from seg_parcelas where cod_cabec in (select codigo from com_cabec where obs=@pmarca); delete from com_cabec where obs=@pmarca; " &
+                      "delete from seg_proposta where nproposta=@pmarca; delete from seg_pasta where codcli in (select codcli from clientes where nome=@pmarca); " &
+                      "delete from clientes_enderecos where codcli in (select codcli from clientes where nome=@pmarca); delete from clientes_fones where codcli in (select codcli from clientes where nome=@pmarca); " &
+                      "delete from clientes where nome=@pmarca; delete from seguradoras where descricao=@pmarca", "pmarca", marca)
+        End Try
+        Assert.True(falhas.Count = 0 AndAlso mensagens.Count = 0, String.Join(vbLf, falhas) & vbLf & String.Join(" | ", mensagens))
+        Assert.Equal({"3 RUA DAS PARCELAS 1111-2222", "3 RUA DAS PARCELAS 1111-2222"}, linhas)
+    End Sub
+
 End Class
