@@ -488,13 +488,13 @@ Partial Module webservicelocal
 
         Dim sqlleitura As New SqlCommand
         sqlleitura.Connection = cn
-        If wc_ordem2 = "" Then
-            sqlleitura.CommandText = "select * from " & wc_nometabela & " order by " & wc_ordem1
-        Else
-            sqlleitura.CommandText = "select * from " & wc_nometabela & " order by " & wc_ordem1 & "," & wc_ordem2
-        End If
 
         Try
+            If wc_ordem2 = "" Then
+                sqlleitura.CommandText = "select * from " & identificador_sql(wc_nometabela, True) & " order by " & lista_sql_padrao(wc_ordem1)
+            Else
+                sqlleitura.CommandText = "select * from " & identificador_sql(wc_nometabela, True) & " order by " & lista_sql_padrao(wc_ordem1) & "," & lista_sql_padrao(wc_ordem2)
+            End If
             Dim da As New SqlClient.SqlDataAdapter(sqlleitura)
             da.Fill(Table)
         Catch ex As Exception
@@ -545,6 +545,14 @@ Partial Module webservicelocal
         End Try
 
         Return Table
+    End Function
+
+    ''' <summary>
+    ''' A comma list of columns, each as campo_sql_padrao takes it: "ordem,descricao" or
+    ''' "padrao desc,chave".
+    ''' </summary>
+    Private Function lista_sql_padrao(ByVal wc_lista As String) As String
+        Return String.Join(",", Array.ConvertAll(Split(wc_lista, ","), AddressOf campo_sql_padrao))
     End Function
 
 End Module
