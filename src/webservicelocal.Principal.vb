@@ -511,13 +511,13 @@ Partial Module webservicelocal
 
         Dim sqlleitura As New SqlCommand
         sqlleitura.Connection = cn
-        If wc_ordem2 = "" Then
-            sqlleitura.CommandText = "select " & wc_campos & " from " & wc_nometabela & " order by " & wc_ordem1
-        Else
-            sqlleitura.CommandText = "select " & wc_campos & " from " & wc_nometabela & " order by " & wc_ordem1 & "," & wc_ordem2
-        End If
 
         Try
+            If wc_ordem2 = "" Then
+                sqlleitura.CommandText = "select " & wc_campos & " from " & identificador_sql(wc_nometabela, True) & " order by " & lista_sql_padrao(wc_ordem1)
+            Else
+                sqlleitura.CommandText = "select " & wc_campos & " from " & identificador_sql(wc_nometabela, True) & " order by " & lista_sql_padrao(wc_ordem1) & "," & lista_sql_padrao(wc_ordem2)
+            End If
             Dim da As New SqlClient.SqlDataAdapter(sqlleitura)
             da.Fill(Table)
         Catch ex As Exception
