@@ -533,11 +533,11 @@ Partial Module webservicelocal
         Dim Table As New DataTable("retorno")
         Dim sqlleitura As New SqlCommand
         sqlleitura.Connection = cn
-        sqlleitura.CommandText = "select * from " & wc_nometabela & " where " & wc_campo & "=@pvalor order by " & wc_ordem
         sqlleitura.Parameters.Add("pvalor", SqlDbType.Int)
         sqlleitura.Parameters("pvalor").Value = wn_valor
 
         Try
+            sqlleitura.CommandText = "select * from " & identificador_sql(wc_nometabela, True) & " where " & identificador_sql(wc_campo, False) & "=@pvalor order by " & lista_sql_padrao(wc_ordem)
             Dim da As New SqlClient.SqlDataAdapter(sqlleitura)
             da.Fill(Table)
         Catch ex As Exception
