@@ -8,10 +8,10 @@ Partial Module webservicelocal
         Dim dar As SqlDataAdapter
         Dim cm As New SqlCommand
         cm.Connection = cn
-        cm.CommandText = "select * from " & wc_nometabela & " where " & wc_campo & "=@pvalor order by " & wc_ordem
         cm.Parameters.Add("pvalor", SqlDbType.Bit)
         cm.Parameters("pvalor").Value = wl_valor
         Try
+            cm.CommandText = "select * from " & identificador_sql(wc_nometabela, True) & " where " & identificador_sql(wc_campo, False) & "=@pvalor order by " & lista_sql_padrao(wc_ordem)
             dar = New SqlDataAdapter(cm)
             dar.Fill(tbRetorno)
         Catch ex As Exception
