@@ -63,8 +63,8 @@ Partial Module webservicelocal
         Dim dar As SqlDataAdapter
         Dim cm As New SqlCommand
         cm.Connection = cn
-        cm.CommandText = wc_query
         Try
+            cm.CommandText = "select " & lista_sql_padrao(wc_query1) & " from " & wc_query2
             dar = New SqlDataAdapter(cm)
             dar.Fill(tbRetorno)
         Catch ex As Exception
