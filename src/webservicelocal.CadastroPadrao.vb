@@ -90,7 +90,7 @@ Partial Module webservicelocal
                 If row("tborder") = "" Then
                     wc_order = ""
                 Else
-                    wc_order = " order by " & row("tborder")
+                    wc_order = " order by " & lista_sql_padrao(row("tborder"))
                 End If
                 If row("campochave") = "" Then
                     cm.CommandText = "select " & row("campos") & " from " & row("tbselect") & wc_order
@@ -104,7 +104,7 @@ Partial Module webservicelocal
                         Else
                             wc_campochave = row("campochave")
                         End If
-                        cm.CommandText = "select " & row("campos") & " from " & row("tbselect") & " where " & row("campochave") & "=@p" & wc_campochave & wc_order
+                        cm.CommandText = "select " & row("campos") & " from " & row("tbselect") & " where " & identificador_sql(row("campochave"), True) & "=@p" & wc_campochave & wc_order
                         cm.Parameters.Add("p" & wc_campochave, SqlDbType.Int)
                         cm.Parameters("p" & wc_campochave).Value = row("valorchave")
                     Else
@@ -118,7 +118,7 @@ Partial Module webservicelocal
                         Else
                             wc_campochave2 = row("campochave2")
                         End If
-                        cm.CommandText = "select " & row("campos") & " from " & row("tbselect") & " where " & row("campochave") & "=@p" & wc_campochave & " and " & row("campochave2") & "=@p" & wc_campochave2 & wc_order
+                        cm.CommandText = "select " & row("campos") & " from " & row("tbselect") & " where " & identificador_sql(row("campochave"), True) & "=@p" & wc_campochave & " and " & identificador_sql(row("campochave2"), True) & "=@p" & wc_campochave2 & wc_order
                         cm.Parameters.Add("p" & wc_campochave, SqlDbType.Int)
                         cm.Parameters.Add("p" & wc_campochave2, SqlDbType.Int)
                         cm.Parameters("p" & wc_campochave).Value = row("valorchave")
