@@ -369,6 +369,12 @@ Partial Module webservicelocal
             Exit Function
         End Try
         Try
+            ' Called only so a table or column that is not a plain name throws before the insert
+            ' built above runs.
+            identificador_sql(wc_tabela, True)
+            For Each rw As DataRow In tbCampos.Rows
+                identificador_sql(rw("campo"), False)
+            Next
             cmd.ExecuteNonQuery()
             tnsInsert.Commit()
             fechar_cn(cn)
