@@ -141,4 +141,20 @@ Public Class TabelasTests
         Assert.True(falhas.Count = 0 AndAlso faltam.Count = 0, "not opened: " & String.Join(", ", faltam) & vbLf & String.Join(vbLf, falhas) & vbLf & "seen: " & String.Join(", ", vistos) & vbLf & "messages: " & String.Join(" | ", mensagens))
     End Sub
 
+    <Fact>
+    Public Sub Table_readers_take_names_and_their_lists_only()
+        AtrasDaLicenca()
+        ' The generic screen's two-column order still reads; a table with an alias or an order or column
+        ' by an expression is no name, and nothing is read.
+        Assert.NotEqual(0, webservicelocal.carrega_cadastro_padrao(wc_wregcliente, "a_profissao", "ordem,descricao", "").Columns.Count)
+        Assert.Equal(0, webservicelocal.carrega_cadastro_padrao(wc_wregcliente, "a_profissao p", "descricao", "").Columns.Count)
+        Assert.Equal(0, webservicelocal.carrega_cadastro_padrao_campos(wc_wregcliente, "a_profissao p", "codigo", "descricao", "").Columns.Count)
+        Assert.Equal(0, webservicelocal.carrega_cadastro_padrao_int(wc_wregcliente, "a_profissao p", "descricao", "ordem", 2).Columns.Count)
+        Assert.Equal(0, webservicelocal.carrega_cadastro_padrao_bit(wc_wregcliente, "usuarios u", "nome", "ativo", True).Columns.Count)
+        Assert.Equal(0, webservicelocal.carrega_cadastro_query(wc_wregcliente, "count(*)", "a_profissao").Columns.Count)
+        Dim pedido As New dsApoio.TabelasSelectDataTable
+        Rotinas.inserir_pedido_select(pedido, "a_profissao", "a_profissao", "*", "", 0, "", 0, "len(descricao)")
+        Assert.Equal(0, webservicelocal.carrega_lista_tabelas(wc_wregcliente, pedido).Tables.Count)
+    End Sub
+
 End Class
