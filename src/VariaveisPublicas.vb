@@ -460,6 +460,7 @@ Module VariaveisPublicas
         Dim cod_cliente As Integer
         Dim sovisualizar As Boolean
         Dim cod_cliente_movimento As Integer
+        Dim cod_fornecedor_movimento As Integer
         Dim cod_fornecedor As Integer
         Dim tipoletra As Integer
         Dim confirma As Boolean

@@ -265,9 +265,9 @@ Partial Public Class frmChamados
             End If
 
             If IsDBNull(.Item("cod_fornecedor")) Then
-                frmChamadosMovimento.cod_fornecedor_movimento = 0
+                stChamado.cod_fornecedor_movimento = 0
             Else
-                frmChamadosMovimento.cod_fornecedor_movimento = .Item("cod_fornecedor")
+                stChamado.cod_fornecedor_movimento = .Item("cod_fornecedor")
             End If
 
             stChamado.cod_tipo = .Item("cod_tipo")

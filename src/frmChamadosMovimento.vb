@@ -4,8 +4,6 @@ Public Class frmChamadosMovimento
     Public tbSubTipo As New DataTable
     Dim tbNomeCliente As New DataTable
     Dim tbRazaoFornecedor As New DataTable
-    ' The ticket's supplier, given by the ticket list: stChamado.cod_fornecedor is that list's filter.
-    Public cod_fornecedor_movimento As Integer
 
     '//
     '// ESTOU USANDO UM ESTRUTURA DE INCLUIR/EDITAR EM UM SÓ DIALOG PARA ESTA TABELA
@@ -19,7 +17,7 @@ Public Class frmChamadosMovimento
             Exit Sub
         End If
 
-        If stChamado.cod_cliente_movimento = 0 And cod_fornecedor_movimento = 0 Then
+        If stChamado.cod_cliente_movimento = 0 And stChamado.cod_fornecedor_movimento = 0 Then
 
             fraCliente.Visible = False
 
@@ -67,8 +65,8 @@ Public Class frmChamadosMovimento
                 If stChamado.cod_cliente_movimento <> 0 Then
                     tbNomeCliente = webservicelocal.carrega_cadastro_padrao_int(wc_wregcliente, "clientes", "codcli", "codcli", stChamado.cod_cliente_movimento)
                 End If
-                If cod_fornecedor_movimento <> 0 Then
-                    tbRazaoFornecedor = webservicelocal.carrega_cadastro_padrao_int(wc_wregcliente, "fornecedor", "codigo", "codigo", cod_fornecedor_movimento)
+                If stChamado.cod_fornecedor_movimento <> 0 Then
+                    tbRazaoFornecedor = webservicelocal.carrega_cadastro_padrao_int(wc_wregcliente, "fornecedor", "codigo", "codigo", stChamado.cod_fornecedor_movimento)
                 End If
 
             Else
@@ -84,8 +82,8 @@ Public Class frmChamadosMovimento
                     tbNomeCliente = wsp.carrega_cadastro_padrao_int(wc_wregcliente, "clientes", "codcli", "codcli", stChamado.cod_cliente_movimento)
                 End If
 
-                If cod_fornecedor_movimento <> 0 Then
-                    tbRazaoFornecedor = wsp.carrega_cadastro_padrao_int(wc_wregcliente, "fornecedor", "codigo", "codigo", cod_fornecedor_movimento)
+                If stChamado.cod_fornecedor_movimento <> 0 Then
+                    tbRazaoFornecedor = wsp.carrega_cadastro_padrao_int(wc_wregcliente, "fornecedor", "codigo", "codigo", stChamado.cod_fornecedor_movimento)
                 End If
 
             End If
