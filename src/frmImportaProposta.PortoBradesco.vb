@@ -422,7 +422,7 @@ Partial Public Class frmImportaProposta
                 deletar = my_trim(deletar)
                 Dim linha As String
                 linha = conteudo_linha_apostexto(TextBox1.Lines(indice + 1), deletar)
-                linha = RotinasImportacao.conteudo_linha_enquanto_cadeia(linha, "ABCDEFGHIJKLMNOPQRSTUVXZWY ")
+                linha = RotinasImportacao.conteudo_linha_enquanto_cadeia(linha, "ABCDEFGHIJKLMNOPQRSTUVXZWYÁÀÂÃÉÊÍÓÔÕÚÜÇ ")
                 linha = my_trim(linha)
                 stImporta.nomecliente = (UCase(linha))
             Else

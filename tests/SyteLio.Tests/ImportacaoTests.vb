@@ -333,4 +333,42 @@ Public Class ImportacaoTests
         Assert.Equal("JULIA DAS IMPORTACOES|123.456.789-09", lidos)
     End Sub
 
+    ''' <summary>A Bradesco vehicle-substitution endorsement for a holder whose name carries accents, as Portuguese names do.</summary>
+    Private Shared ReadOnly BradescoEndosso As String() = {
+        "Bradesco Auto/RE", "ENDOSSO DE SEGURO DE AUTOMÓVEL", "Bradesco Auto/RE Companhia de Seguros CNPJ 92.682.038/0001-00", "101. SUBSTITUICAO DE VEICULOS",
+        "CHAVE SEGURADO", "0001 123456 01 3132 JOÃO DA CONCEIÇÃO 123.456.789-09", "Nome: JOÃO DA CONCEIÇÃO 123.456.789-09"}
+
+    <Fact>
+    Public Sub Client_import_of_a_Bradesco_endorsement_reads_an_accented_holder_name_whole()
+        AtrasDaLicenca()
+        CadastrosDaImportacao()
+        Dim falhas As New List(Of String)
+        Dim pasta = Path.Combine(Path.GetTempPath(), "sytelio-importar-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(pasta)
+        EscreverPdf(Path.Combine(pasta, "proposta.pdf"), BradescoEndosso)
+        stDigital.pastapadrao = pasta
+        Dim lidos As String = ""
+        ' The insured's record open for change, the endorsement imported into it and the record read back unsaved.
+        Ui.Run(Sub()
+                   stCliente.codcli = Consultar("select codcli from clientes where codigocliente='IMP001'")
+                   stCliente.operacao = "A"
+                   stCliente.botaosalvar = True
+                   stCliente.sairdireto = False
+                   Formularios.frmClientes.Dispose()
+                   abrir_form(Formularios.frmClientes, False)
+               End Sub)
+        SegurosTests.Rodar(Sub() SegurosTests.Acionar(Formularios.frmClientes, "navImportar"), New Dictionary(Of String, Action(Of Form)) From {{"frmImportaProposta", AddressOf Importar}}, falhas)
+        Ui.Run(Sub()
+                   Dim linha = Formularios.frmClientes.tbCliente.Rows(0)
+                   lidos = linha("nome") & "|" & linha("cpf")
+                   Formularios.frmClientes.Dispose()
+                   stFormulario.janelassimultaneas = False
+               End Sub)
+        stDigital.pastapadrao = ""
+        Directory.Delete(pasta, True)
+        ' The name comes in whole, its accented letters with it.
+        Assert.Empty(falhas)
+        Assert.Equal("JOÃO DA CONCEIÇÃO|123.456.789-09", lidos)
+    End Sub
+
 End Class
