@@ -1,7 +1,7 @@
 Imports System.Security.Cryptography
 Imports System.Text
 
-Public Class Senhas
+Public Class SenhasCopiaMembrosPrivados
     Private Const chaveSenha As String = "CHAVE_SENHA_PLACEHOLDER"
     Private Shared valTripleDES As New TripleDESCryptoServiceProvider
     Private Shared valMD5 As New MD5CryptoServiceProvider
