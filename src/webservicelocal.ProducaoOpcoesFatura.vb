@@ -400,6 +400,12 @@ Partial Module webservicelocal
 
         End If
 
+        If wn_ultimaproposta <> 0 Then
+
+            wh2 += " and seg_proposta.atual=@patual"
+
+        End If
+
         If wh2 <> "" Then
 
             wh2 = "where " + wh2 + " "
@@ -569,6 +575,13 @@ Partial Module webservicelocal
 
             cm2.Parameters.Add("pcod_status", SqlDbType.Int)
             cm2.Parameters("pcod_status").Value = wn_status
+
+        End If
+
+        If wn_ultimaproposta <> 0 Then
+
+            cm2.Parameters.Add("patual", SqlDbType.Bit)
+            cm2.Parameters("patual").Value = True
 
         End If
 

@@ -108,7 +108,8 @@ Public Class ConsultasTests
 
     ''' <summary>
     ''' Detailed production (400180) with the invoice options and addresses and phones: the rows of a commission entered by
-    ''' installments carry their client's address and phone, as the other rows do.
+    ''' installments carry their client's address and phone, as the other rows do. With the latest proposals only, the
+    ''' installments of the proposal it superseded are not listed.
     ''' </summary>
     <Fact>
     Public Sub Detailed_production_shows_the_address_and_phone_of_installment_rows()
@@ -121,7 +122,8 @@ Public Class ConsultasTests
                   "insert into clientes_fones (codcli,fone) select codcli,'1111-2222' from clientes where nome=@pmarca; " &
                   "insert into seguradoras (descricao,codigosusep,fone24horas,obs) values (@pmarca,'','',''); " &
                   "insert into seg_pasta (cod_ramo,codcli) select (select min(codigo) from ramos),codcli from clientes where nome=@pmarca; " &
-                  "insert into seg_proposta (chavepasta,cod_seguradora,cod_status,atual,cod_tipoproposta,emitido,nproposta) select p.chave,s.codigo,1,1,1,1,@pmarca from seg_pasta p inner join clientes c on p.codcli=c.codcli, seguradoras s where c.nome=@pmarca and s.descricao=@pmarca; " &
+                  "insert into seg_proposta (chavepasta,cod_seguradora,cod_status,atual,cod_tipoproposta,emitido,nproposta,napolice) select p.chave,s.codigo,1,1,1,1,@pmarca,'ATUAL' from seg_pasta p inner join clientes c on p.codcli=c.codcli, seguradoras s where c.nome=@pmarca and s.descricao=@pmarca; " &
+                  "insert into seg_proposta (chavepasta,cod_seguradora,cod_status,atual,cod_tipoproposta,emitido,nproposta,napolice) select p.chave,s.codigo,1,0,1,1,@pmarca,'ANTERIOR' from seg_pasta p inner join clientes c on p.codcli=c.codcli, seguradoras s where c.nome=@pmarca and s.descricao=@pmarca; " &
                   "insert into com_cabec (cod_tipolanca,cod_proposta,premioliquido,parcelacalculo,comissaotrab,impostoretido,valorcomissao,qtd_comissao,qtd_parcelas,obs,dtproducao,lancamentoconfirmado) select 3,chave,3000,300,10,0,30,2,2,@pmarca,@pdia,1 from seg_proposta where nproposta=@pmarca; " &
                   "insert into seg_parcelas (cod_cabec,cod_proposta,cod_status,nparcela,dtvencimento,valor) select codigo,cod_proposta,1,1,@pdia,1500 from com_cabec where obs=@pmarca; " &
                   "insert into seg_parcelas (cod_cabec,cod_proposta,cod_status,nparcela,dtvencimento,valor) select codigo,cod_proposta,1,2,@pdia,1500 from com_cabec where obs=@pmarca",
@@ -140,6 +142,7 @@ Public Class ConsultasTests
                         tela.dtInicioData.DateTime = New Date(2047, 6, 1)
                         tela.dtFinalData.DateTime = New Date(2047, 6, 30)
                         tela.rStatus.Checked = False
+                        tela.rUltimaProposta.Checked = True
                         tela.rSeguradora.Checked = True
                         tela.cSeguradora.EditValue = Consultar("select codigo from seguradoras where descricao=@pmarca", "pmarca", marca)
                         tela.optEnderecoTelefone.EditValue = 2
@@ -147,7 +150,7 @@ Public Class ConsultasTests
             Ui.Run(Sub()
                        Dim tela = Formularios.frmProducaoDetalhada
                        For Each linha As DataRow In If(TryCast(tela.ProducaoDetalhadaBindingSource.DataSource, DataTable), New DataTable).Rows
-                           linhas.Add(linha("cod_tipolanca") & " " & linha("endereco").ToString & " " & linha("telefones").ToString)
+                           linhas.Add(linha("cod_tipolanca") & " " & linha("napolice").ToString & " " & linha("endereco").ToString & " " & linha("telefones").ToString)
                        Next
                        tela.Dispose()
                    End Sub)
@@ -159,7 +162,7 @@ Public Class ConsultasTests
                       "delete from clientes where nome=@pmarca; delete from seguradoras where descricao=@pmarca", "pmarca", marca)
         End Try
         Assert.True(falhas.Count = 0 AndAlso mensagens.Count = 0, String.Join(vbLf, falhas) & vbLf & String.Join(" | ", mensagens))
-        Assert.Equal({"3 RUA DAS PARCELAS 1111-2222", "3 RUA DAS PARCELAS 1111-2222"}, linhas)
+        Assert.Equal({"3 ATUAL RUA DAS PARCELAS 1111-2222", "3 ATUAL RUA DAS PARCELAS 1111-2222"}, linhas)
     End Sub
 
 End Class
