@@ -453,7 +453,9 @@ Partial Module webservicelocal
 
         Select Case wn_data
             Case 1
-                wc_campo_data = "com_cabec.dtproducao"
+                ' Type 3 reads no com_cabec and seg_proposta has no production date, so there it
+                ' counts by issue date, as frmEvolucaoProducao then shows.
+                wc_campo_data = IIf(wn_tipo = 3, "seg_proposta.dtemissao", "com_cabec.dtproducao")
             Case 2
                 wc_campo_data = "seg_proposta.dtemissao"
             Case 3

@@ -6,6 +6,7 @@ Public Class ConsultasTests
     ''' <summary>
     ''' Production evolution (400190), Quantidade of an insurer's proposals: the date moves from Produção (a
     ''' launch's date, which proposals without launches lack) to Emissão, and the chart shows this month's count.
+    ''' Asked with Produção all the same (as a web caller may), the query counts them by Emissão too.
     ''' </summary>
     <Fact>
     Public Sub Production_evolution_charts_the_number_of_proposals_by_issue_date()
@@ -25,6 +26,7 @@ Public Class ConsultasTests
         End Using
         Dim data As Object = Nothing
         Dim pontos As New List(Of String)
+        Dim producao As New List(Of String)
         Dim mensagens As New List(Of String)
         Ui.Run(Sub()
                    stFormulario.janelassimultaneas = True
@@ -39,6 +41,10 @@ Public Class ConsultasTests
                        tela.SimpleButton1.PerformClick()
                        For Each p In tela.ChartControl1.Series("Valor").GetPoints()
                            pontos.Add(p.Argument & " " & p.Value)
+                       Next
+                       Dim tabelas = webservicelocal.dsGraficoEvolucaoProducao(wc_wregcliente, Today.AddDays(1 - Today.Day), Today, 1, 3, 0, tela.cSeguradora.EditValue, 0, 0, 0)
+                       For Each linha As DataRow In If(tabelas.Tables.Contains("atual"), tabelas.Tables("atual").Rows, New DataTable().Rows)
+                           producao.Add(linha("mes") & "/" & linha("ano") & " " & linha("valor"))
                        Next
                    Finally
                        tela.Dispose()
@@ -56,6 +62,7 @@ Public Class ConsultasTests
         Assert.Equal(2, data)
         Dim mes = {"JAN", "FEV", "MAR", "ABR", "MAI", "JUN", "JUL", "AGO", "SET", "OUT", "NOV", "DEZ"}(Today.Month - 1)
         Assert.Contains(mes & "/" & Today.Year & " 2", pontos)
+        Assert.Equal({Today.Month & "/" & Today.Year & " 2"}, producao)
     End Sub
 
     ''' <summary>
