@@ -64,9 +64,7 @@ Public Class frmTitulo_Editar
                 Rotinas.exibir_aguardando()
                 Dim webService As New webSyteLio.ServiceSoapClient
                 webService = Rotinas.criar_obj_web(0)
-                ' The SOAP contract still takes Single here, which keeps about seven significant
-                ' digits; 1234567.89 goes out as 1234567.875.
-                dt = webService.frmCP_TituloEditar(wc_wregcliente, at, Convert.ToInt32(Me.SpinEdit2.Value), Me.TextEdit1.Text, dt1, Convert.ToSingle(Me.CalcEdit3.Value), Convert.ToSingle(Me.CalcEdit1.Value), Me.LookUpEdit1.EditValue, Me.txtDocumento.Text)
+                dt = webService.frmCP_TituloEditar(wc_wregcliente, at, Convert.ToInt32(Me.SpinEdit2.Value), Me.TextEdit1.Text, dt1, Me.CalcEdit3.Value, Me.CalcEdit1.Value, Me.LookUpEdit1.EditValue, Me.txtDocumento.Text)
             Catch ex As Exception
                 vf = False
             Finally

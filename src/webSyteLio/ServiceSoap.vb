@@ -1272,12 +1272,12 @@ Namespace webSyteLio
 		Function frmTitulo_Pagar_Multiplo_Confirma(ByVal wc_registro As String, ByVal tbBaixa As System.Data.DataTable) As System.Data.DataTable
 		
 		''' <summary>
-		''' wn_vloriginal and wn_vldesconto are adjacent Singles. wn_codlocal is an Integer between
+		''' wn_vloriginal and wn_vldesconto are adjacent Decimals. wn_codlocal is an Integer between
 		''' them and the String wc_documento.
 		''' </summary>
 		<System.ServiceModel.OperationContractAttribute(Action:="http://www.brokerdesk.example/frmCP_TituloEditar", ReplyAction:="*"),  _
 		 System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
-		Function frmCP_TituloEditar(ByVal wc_registro As String, ByVal wn_codigotitulo As Integer, ByVal wn_nparcela As Integer, ByVal wc_titulo As String, ByVal wd_dtvencimento As Date, ByVal wn_vloriginal As Single, ByVal wn_vldesconto As Single, ByVal wn_codlocal As Integer, ByVal wc_documento As String) As System.Data.DataTable
+		Function frmCP_TituloEditar(ByVal wc_registro As String, ByVal wn_codigotitulo As Integer, ByVal wn_nparcela As Integer, ByVal wc_titulo As String, ByVal wd_dtvencimento As Date, ByVal wn_vloriginal As Decimal, ByVal wn_vldesconto As Decimal, ByVal wn_codlocal As Integer, ByVal wc_documento As String) As System.Data.DataTable
 		
 		<System.ServiceModel.OperationContractAttribute(Action:="http://www.brokerdesk.example/frmTitulo_Pagar_Cancelar", ReplyAction:="*"),  _
 		 System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _

@@ -809,7 +809,7 @@ Partial Public Class ServiceSyteLio
         Return webservicelocal.frmTitulo_Pagar_Multiplo_Confirma(wc_registro, tbBaixa)
     End Function
 
-    Public Function frmCP_TituloEditar(ByVal wc_registro As String, ByVal wn_codigotitulo As Integer, ByVal wn_nparcela As Integer, ByVal wc_titulo As String, ByVal wd_dtvencimento As Date, ByVal wn_vloriginal As Single, ByVal wn_vldesconto As Single, ByVal wn_codlocal As Integer, ByVal wc_documento As String) As System.Data.DataTable Implements webSyteLio.ServiceSoap.frmCP_TituloEditar
+    Public Function frmCP_TituloEditar(ByVal wc_registro As String, ByVal wn_codigotitulo As Integer, ByVal wn_nparcela As Integer, ByVal wc_titulo As String, ByVal wd_dtvencimento As Date, ByVal wn_vloriginal As Decimal, ByVal wn_vldesconto As Decimal, ByVal wn_codlocal As Integer, ByVal wc_documento As String) As System.Data.DataTable Implements webSyteLio.ServiceSoap.frmCP_TituloEditar
         Return webservicelocal.frmCP_TituloEditar(wc_registro, wn_codigotitulo, wn_nparcela, wc_titulo, wd_dtvencimento, wn_vloriginal, wn_vldesconto, wn_codlocal, wc_documento)
     End Function
 

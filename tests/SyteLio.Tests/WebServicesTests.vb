@@ -170,4 +170,56 @@ Public Class WebServicesTests
         Assert.False(aguardandoDepois)
     End Sub
 
+    <Fact>
+    Public Sub Web_mode_bill_edit_saves_an_amount_above_a_hundred_thousand_to_the_cent()
+        AtrasDaLicenca()
+        IniciarWebServices()
+        CriarCadastros()
+        Dim nome As String = "FORNECEDOR PELA WEB " & Guid.NewGuid().ToString("N").Substring(0, 6).ToUpper()
+        ' A supplier of its own with one open title of 10,00, on a location of its own.
+        Dim codfornecedor As Integer = Consultar("insert into fornecedor (razao,fantasia,codpessoa,datacadastro,indefinido,obs) values (@pnome,@pnome,2,@phoje,0,''); " &
+                                                 "insert into cp_localtitulo (descricao,padrao) values (@pnome,0); " &
+                                                 "insert into cp_nota (automatico,cod_ccusto,cod_fornecedor,cod_grupo,cod_subgrupo,cod_usuario,dtemissao,dtlanca,nota,obs,vlbruto,vldesconto,vlliquido) " &
+                                                 "select 'N',(select min(codigo) from cp_ccusto),codigo,(select min(codigo) from cp_grupo),(select min(codigo) from cp_subgrupo),1,@phoje,@phoje,@pnome,'',10,0,10 from fornecedor where razao=@pnome; " &
+                                                 "insert into cp_titulo (cod_cc,cod_formapagto,cod_local,cod_nota,cod_status,documento,dtvencimento,nparcela,titulo,vldesconto,vljuros,vloriginal,vlpago) " &
+                                                 "select 0,0,(select codigo from cp_localtitulo where descricao=@pnome),codigo,1,'',@phoje,1,'1/1',0,0,10,0 from cp_nota where nota=@pnome; " &
+                                                 "select codigo from fornecedor where razao=@pnome", "pnome", nome, "phoje", Today)
+        Dim falhas As New List(Of String)
+        Dim mensagens As New List(Of String)
+        Dim vistos As List(Of String) = Nothing
+        Try
+            wc_tipoacesso = "W"
+            wc_cnWeb = "http://127.0.0.1:8090/SyteLio650/ServiceSyteLio.asmx"
+            ' The open titles screen (command 200160) on the supplier; Editar opens the title, whose confirmation saves it.
+            vistos = Abrindo(Sub() Comando("200160"), "frmTitulo_Pagar", {"cmdEditarTitulo"}, falhas, mensagens,
+                             Sub(f)
+                                 Dim titulos = DirectCast(f, frmTitulo_Pagar)
+                                 titulos.radioFornecedor.EditValue = 1
+                                 stFornecedor.codigo = codfornecedor
+                                 titulos.radioVence.EditValue = 2
+                                 titulos.SimpleButton5.PerformClick()
+                                 titulos.GridView1.FocusedRowHandle = 0
+                             End Sub, agir:=Function(x)
+                                                If TypeOf x Is frmTitulo_Editar Then
+                                                    Dim edicao = DirectCast(x, frmTitulo_Editar)
+                                                    edicao.CalcEdit3.Value = 123456.78D
+                                                    Clicar(edicao.cmdConfirma)
+                                                    Return False
+                                                ElseIf TypeOf x Is frmConfirma Then
+                                                    Clicar(DirectCast(x, frmConfirma).SimpleButton2)
+                                                    Return False
+                                                End If
+                                                Return True
+                                            End Function)
+        Finally
+            wc_tipoacesso = "D"
+        End Try
+        Dim gravado = Consultar("select vloriginal from cp_titulo where cod_nota=(select codigo from cp_nota where nota=@pnome)", "pnome", nome)
+        Consultar("delete from cp_titulo where cod_nota=(select codigo from cp_nota where nota=@pnome); delete from cp_nota where nota=@pnome; " &
+                  "delete from cp_localtitulo where descricao=@pnome; delete from fornecedor where razao=@pnome", "pnome", nome)
+        Assert.Empty(falhas)
+        Assert.Equal({"frmTitulo_Editar", "frmConfirma"}, vistos)
+        Assert.Equal(123456.78D, CDec(gravado))
+    End Sub
+
 End Class
