@@ -1197,12 +1197,12 @@ Namespace webSyteLio
 		
 		''' <summary>
 		''' wn_mesref and wn_anoref are adjacent Integers; so are the three codes at the end.
-		''' wn_valor is Single. The Date in wd_dtemissao carries its time part and Kind like every
+		''' wn_valor is Decimal. The Date in wd_dtemissao carries its time part and Kind like every
 		''' other Date here.
 		''' </summary>
 		<System.ServiceModel.OperationContractAttribute(Action:="http://www.brokerdesk.example/frmNFE_RPS_Salvar", ReplyAction:="*"),  _
 		 System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
-		Function frmNFE_RPS_Salvar(ByVal wc_registro As String, ByVal wn_codigorps As Integer, ByVal wn_nrps As Integer, ByVal wc_serie As String, ByVal wd_dtemissao As Date, ByVal wn_mesref As Integer, ByVal wn_anoref As Integer, ByVal wn_valor As Single, ByVal wn_cod_prestador As Integer, ByVal wn_cod_tomador As Integer, ByVal wn_cod_servico As Integer) As System.Data.DataTable
+		Function frmNFE_RPS_Salvar(ByVal wc_registro As String, ByVal wn_codigorps As Integer, ByVal wn_nrps As Integer, ByVal wc_serie As String, ByVal wd_dtemissao As Date, ByVal wn_mesref As Integer, ByVal wn_anoref As Integer, ByVal wn_valor As Decimal, ByVal wn_cod_prestador As Integer, ByVal wn_cod_tomador As Integer, ByVal wn_cod_servico As Integer) As System.Data.DataTable
 		
 		''' <summary>
 		''' The seguradora code comes after the Date pair.
@@ -1212,12 +1212,12 @@ Namespace webSyteLio
 		Function frmImpostos_filtrar(ByVal wc_registro As String, ByVal wd_inicio As Date, ByVal wd_final As Date, ByVal wn_seguradora As Integer) As System.Data.DataTable
 		
 		''' <summary>
-		''' Six adjacent Singles, from wn_bruto to wn_credito. Each holds about seven significant
-		''' digits, and any two can be swapped without a compile error.
+		''' Six adjacent Decimals, from wn_bruto to wn_credito. Any two can be swapped without a
+		''' compile error.
 		''' </summary>
 		<System.ServiceModel.OperationContractAttribute(Action:="http://www.brokerdesk.example/frmImpostos_Salvar", ReplyAction:="*"),  _
 		 System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
-		Function frmImpostos_Salvar(ByVal wc_registro As String, ByVal wn_codigo As Integer, ByVal wd_data As Date, ByVal wn_seguradora As Integer, ByVal wn_bruto As Single, ByVal wn_ir As Single, ByVal wn_iss As Single, ByVal wn_inss As Single, ByVal wn_debito As Single, ByVal wn_credito As Single) As System.Data.DataTable
+		Function frmImpostos_Salvar(ByVal wc_registro As String, ByVal wn_codigo As Integer, ByVal wd_data As Date, ByVal wn_seguradora As Integer, ByVal wn_bruto As Decimal, ByVal wn_ir As Decimal, ByVal wn_iss As Decimal, ByVal wn_inss As Decimal, ByVal wn_debito As Decimal, ByVal wn_credito As Decimal) As System.Data.DataTable
 		
 		''' <summary>
 		''' wl_alterougrupo is the last argument, after the group code.
@@ -1320,11 +1320,11 @@ Namespace webSyteLio
 		Function dsPagar_consulta_cnota_filtros(ByVal wc_registro As String, ByVal wc_nota As String, ByVal wn_codfor1 As Integer, ByVal wn_codfor2 As Integer, ByVal wn_codgrupo1 As Integer, ByVal wn_codgrupo2 As Integer, ByVal wd_dtinicio As Date, ByVal wd_dtfinal As Date) As System.Data.DataTable
 		
 		''' <summary>
-		''' wn_valor is Single. Three Integers surround it: two before and one after.
+		''' wn_valor is Decimal. Three Integers surround it: two before and one after.
 		''' </summary>
 		<System.ServiceModel.OperationContractAttribute(Action:="http://www.brokerdesk.example/frmTitulo_Pagos_Estorno", ReplyAction:="*"),  _
 		 System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
-		Function frmTitulo_Pagos_Estorno(ByVal wc_registro As String, ByVal wn_codigo As Integer, ByVal wn_codcc As Integer, ByVal wc_descricao As String, ByVal wn_valor As Single, ByVal wn_codusuario As Integer) As System.Data.DataTable
+		Function frmTitulo_Pagos_Estorno(ByVal wc_registro As String, ByVal wn_codigo As Integer, ByVal wn_codcc As Integer, ByVal wc_descricao As String, ByVal wn_valor As Decimal, ByVal wn_codusuario As Integer) As System.Data.DataTable
 		
 		''' <summary>
 		''' dsPagar_acumulado_dia, dsPagar_grafico_grupo and dsPagar_grafico_centrocusto share the

@@ -951,7 +951,7 @@ Public Class ServiceSoapClient
     ''' other. The last three Integers, wn_cod_prestador, wn_cod_tomador and wn_cod_servico, are
     ''' likewise adjacent.
     ''' </summary>
-    Public Function frmNFE_RPS_Salvar(ByVal wc_registro As String, ByVal wn_codigorps As Integer, ByVal wn_nrps As Integer, ByVal wc_serie As String, ByVal wd_dtemissao As Date, ByVal wn_mesref As Integer, ByVal wn_anoref As Integer, ByVal wn_valor As Single, ByVal wn_cod_prestador As Integer, ByVal wn_cod_tomador As Integer, ByVal wn_cod_servico As Integer) As System.Data.DataTable Implements ServiceSoap.frmNFE_RPS_Salvar
+    Public Function frmNFE_RPS_Salvar(ByVal wc_registro As String, ByVal wn_codigorps As Integer, ByVal wn_nrps As Integer, ByVal wc_serie As String, ByVal wd_dtemissao As Date, ByVal wn_mesref As Integer, ByVal wn_anoref As Integer, ByVal wn_valor As Decimal, ByVal wn_cod_prestador As Integer, ByVal wn_cod_tomador As Integer, ByVal wn_cod_servico As Integer) As System.Data.DataTable Implements ServiceSoap.frmNFE_RPS_Salvar
         Return MyBase.Channel.frmNFE_RPS_Salvar(wc_registro, wn_codigorps, wn_nrps, wc_serie, wd_dtemissao, wn_mesref, wn_anoref, wn_valor, wn_cod_prestador, wn_cod_tomador, wn_cod_servico)
     End Function
 
@@ -960,9 +960,9 @@ Public Class ServiceSoapClient
     End Function
 
     ''' <summary>
-    ''' wn_bruto through wn_credito are six adjacent Singles, told apart only by position.
+    ''' wn_bruto through wn_credito are six adjacent Decimals, told apart only by position.
     ''' </summary>
-    Public Function frmImpostos_Salvar(ByVal wc_registro As String, ByVal wn_codigo As Integer, ByVal wd_data As Date, ByVal wn_seguradora As Integer, ByVal wn_bruto As Single, ByVal wn_ir As Single, ByVal wn_iss As Single, ByVal wn_inss As Single, ByVal wn_debito As Single, ByVal wn_credito As Single) As System.Data.DataTable Implements ServiceSoap.frmImpostos_Salvar
+    Public Function frmImpostos_Salvar(ByVal wc_registro As String, ByVal wn_codigo As Integer, ByVal wd_data As Date, ByVal wn_seguradora As Integer, ByVal wn_bruto As Decimal, ByVal wn_ir As Decimal, ByVal wn_iss As Decimal, ByVal wn_inss As Decimal, ByVal wn_debito As Decimal, ByVal wn_credito As Decimal) As System.Data.DataTable Implements ServiceSoap.frmImpostos_Salvar
         Return MyBase.Channel.frmImpostos_Salvar(wc_registro, wn_codigo, wd_data, wn_seguradora, wn_bruto, wn_ir, wn_iss, wn_inss, wn_debito, wn_credito)
     End Function
 
@@ -1050,7 +1050,7 @@ Public Class ServiceSoapClient
         Return MyBase.Channel.dsPagar_consulta_cnota_filtros(wc_registro, wc_nota, wn_codfor1, wn_codfor2, wn_codgrupo1, wn_codgrupo2, wd_dtinicio, wd_dtfinal)
     End Function
 
-    Public Function frmTitulo_Pagos_Estorno(ByVal wc_registro As String, ByVal wn_codigo As Integer, ByVal wn_codcc As Integer, ByVal wc_descricao As String, ByVal wn_valor As Single, ByVal wn_codusuario As Integer) As System.Data.DataTable Implements ServiceSoap.frmTitulo_Pagos_Estorno
+    Public Function frmTitulo_Pagos_Estorno(ByVal wc_registro As String, ByVal wn_codigo As Integer, ByVal wn_codcc As Integer, ByVal wc_descricao As String, ByVal wn_valor As Decimal, ByVal wn_codusuario As Integer) As System.Data.DataTable Implements ServiceSoap.frmTitulo_Pagos_Estorno
         Return MyBase.Channel.frmTitulo_Pagos_Estorno(wc_registro, wn_codigo, wn_codcc, wc_descricao, wn_valor, wn_codusuario)
     End Function
 

@@ -765,7 +765,7 @@ Partial Public Class ServiceSyteLio
         Return webservicelocal.frmRPS_CarregaTabelas(wc_registro)
     End Function
 
-    Public Function frmNFE_RPS_Salvar(ByVal wc_registro As String, ByVal wn_codigorps As Integer, ByVal wn_nrps As Integer, ByVal wc_serie As String, ByVal wd_dtemissao As Date, ByVal wn_mesref As Integer, ByVal wn_anoref As Integer, ByVal wn_valor As Single, ByVal wn_cod_prestador As Integer, ByVal wn_cod_tomador As Integer, ByVal wn_cod_servico As Integer) As System.Data.DataTable Implements webSyteLio.ServiceSoap.frmNFE_RPS_Salvar
+    Public Function frmNFE_RPS_Salvar(ByVal wc_registro As String, ByVal wn_codigorps As Integer, ByVal wn_nrps As Integer, ByVal wc_serie As String, ByVal wd_dtemissao As Date, ByVal wn_mesref As Integer, ByVal wn_anoref As Integer, ByVal wn_valor As Decimal, ByVal wn_cod_prestador As Integer, ByVal wn_cod_tomador As Integer, ByVal wn_cod_servico As Integer) As System.Data.DataTable Implements webSyteLio.ServiceSoap.frmNFE_RPS_Salvar
         Return webservicelocal.frmNFE_RPS_Salvar(wc_registro, wn_codigorps, wn_nrps, wc_serie, wd_dtemissao, wn_mesref, wn_anoref, wn_valor, wn_cod_prestador, wn_cod_tomador, wn_cod_servico)
     End Function
 
@@ -773,7 +773,7 @@ Partial Public Class ServiceSyteLio
         Return webservicelocal.frmImpostos_filtrar(wc_registro, wd_inicio, wd_final, wn_seguradora)
     End Function
 
-    Public Function frmImpostos_Salvar(ByVal wc_registro As String, ByVal wn_codigo As Integer, ByVal wd_data As Date, ByVal wn_seguradora As Integer, ByVal wn_bruto As Single, ByVal wn_ir As Single, ByVal wn_iss As Single, ByVal wn_inss As Single, ByVal wn_debito As Single, ByVal wn_credito As Single) As System.Data.DataTable Implements webSyteLio.ServiceSoap.frmImpostos_Salvar
+    Public Function frmImpostos_Salvar(ByVal wc_registro As String, ByVal wn_codigo As Integer, ByVal wd_data As Date, ByVal wn_seguradora As Integer, ByVal wn_bruto As Decimal, ByVal wn_ir As Decimal, ByVal wn_iss As Decimal, ByVal wn_inss As Decimal, ByVal wn_debito As Decimal, ByVal wn_credito As Decimal) As System.Data.DataTable Implements webSyteLio.ServiceSoap.frmImpostos_Salvar
         Return webservicelocal.frmImpostos_Salvar(wc_registro, wn_codigo, wd_data, wn_seguradora, wn_bruto, wn_ir, wn_iss, wn_inss, wn_debito, wn_credito)
     End Function
 
@@ -845,7 +845,7 @@ Partial Public Class ServiceSyteLio
         Return webservicelocal.dsPagar_consulta_cnota_filtros(wc_registro, wc_nota, wn_codfor1, wn_codfor2, wn_codgrupo1, wn_codgrupo2, wd_dtinicio, wd_dtfinal)
     End Function
 
-    Public Function frmTitulo_Pagos_Estorno(ByVal wc_registro As String, ByVal wn_codigo As Integer, ByVal wn_codcc As Integer, ByVal wc_descricao As String, ByVal wn_valor As Single, ByVal wn_codusuario As Integer) As System.Data.DataTable Implements webSyteLio.ServiceSoap.frmTitulo_Pagos_Estorno
+    Public Function frmTitulo_Pagos_Estorno(ByVal wc_registro As String, ByVal wn_codigo As Integer, ByVal wn_codcc As Integer, ByVal wc_descricao As String, ByVal wn_valor As Decimal, ByVal wn_codusuario As Integer) As System.Data.DataTable Implements webSyteLio.ServiceSoap.frmTitulo_Pagos_Estorno
         Return webservicelocal.frmTitulo_Pagos_Estorno(wc_registro, wn_codigo, wn_codcc, wc_descricao, wn_valor, wn_codusuario)
     End Function
 

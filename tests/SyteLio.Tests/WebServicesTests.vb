@@ -222,4 +222,40 @@ Public Class WebServicesTests
         Assert.Equal(123456.78D, CDec(gravado))
     End Sub
 
+    <Fact>
+    Public Sub Web_mode_tax_entry_saves_amounts_above_a_hundred_thousand_to_the_cent()
+        AtrasDaLicenca()
+        IniciarWebServices()
+        CriarCadastros()
+        Dim anterior As Integer = Consultar("select isnull(max(codigo),0) from impostos")
+        Dim falhas As New List(Of String)
+        Dim mensagens As New List(Of String)
+        Dim vistos As List(Of String) = Nothing
+        Try
+            wc_tipoacesso = "W"
+            wc_cnWeb = "http://127.0.0.1:8090/SyteLio650/ServiceSyteLio.asmx"
+            ' The taxes screen (command 200450); Incluir opens the entry form, whose confirmation saves it.
+            vistos = Abrindo(Sub() Comando("200450"), "frmImpostos", {"navIncluir"}, falhas, mensagens,
+                             agir:=Function(x)
+                                       If TypeOf x Is frmImpostosManutencao Then
+                                           Dim entrada = DirectCast(x, frmImpostosManutencao)
+                                           entrada.calBruto.Value = 123456.78D
+                                           entrada.calCredito.Value = 234567.89D
+                                           Clicar(entrada.cmdConfirma)
+                                           Return False
+                                       End If
+                                       Return True
+                                   End Function)
+        Finally
+            wc_tipoacesso = "D"
+        End Try
+        Dim bruto = Consultar("select bruto from impostos where codigo>@pcodigo", "pcodigo", anterior)
+        Dim credito = Consultar("select credito from impostos where codigo>@pcodigo", "pcodigo", anterior)
+        Consultar("delete from impostos where codigo>@pcodigo", "pcodigo", anterior)
+        Assert.Empty(falhas)
+        Assert.Equal({"frmImpostosManutencao"}, vistos)
+        Assert.Equal(123456.78D, CDec(bruto))
+        Assert.Equal(234567.89D, CDec(credito))
+    End Sub
+
 End Class
