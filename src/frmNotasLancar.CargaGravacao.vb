@@ -263,9 +263,10 @@ Partial Public Class frmNotasLancar
                     For c = 0 To tbTitulo.Rows.Count - 1
                         If tbTituloCompara.Rows(l).Item("codigo") = tbTitulo.Rows(c).Item("codigo") Then
                             With tbTitulo.Rows(c)
-                                ' Only these seven fields count as a change. A row that differs
-                                ' only in cod_cc or cod_formapagto is not sent, and tituloalterar
-                                ' has no columns for them.
+                                ' Only these seven fields count as a change: they are the grid's
+                                ' editable columns. cod_cc and cod_formapagto are read-only there
+                                ' (colcod_cc, colcod_formapagto), so tituloalterar has no columns
+                                ' for them.
                                 If .Item("nparcela") <> tbTituloCompara.Rows(l).Item("nparcela") Then vAlt = True
                                 If .Item("titulo") <> tbTituloCompara.Rows(l).Item("titulo") Then vAlt = True
                                 If .Item("dtvencimento") <> tbTituloCompara.Rows(l).Item("dtvencimento") Then vAlt = True
