@@ -300,14 +300,13 @@ Public Class ImportacaoTests
         "Proposta de Seguro Auto Allianz", "Allianz Seguros S.A.", "Nome: JULIA DAS IMPORTACOES", "CPF/CNPJ: 123.456.789-09 Tel: E-mail: julia@importacoes.com.br",
         "Endereço: RUA DAS PALMEIRAS, 50 - CENTRO - SAO PAULO/SP - 01234-567", "Auto em allianz.com.br"}
 
-    <Fact>
-    Public Sub Client_import_of_an_Allianz_pdf_without_a_phone_fills_the_record()
+    ''' <summary>Imports a PDF of these lines into the insured's record open for change, and reads back its name and CPF unsaved.</summary>
+    Private Shared Function ImportarNoCliente(linhasPdf As String(), falhas As List(Of String)) As String
         AtrasDaLicenca()
         CadastrosDaImportacao()
-        Dim falhas As New List(Of String)
         Dim pasta = Path.Combine(Path.GetTempPath(), "sytelio-importar-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(pasta)
-        EscreverPdf(Path.Combine(pasta, "proposta.pdf"), Allianz)
+        EscreverPdf(Path.Combine(pasta, "proposta.pdf"), linhasPdf)
         stDigital.pastapadrao = pasta
         Dim lidos As String = ""
         ' The insured's record open for change, the PDF imported into it and the record read back unsaved.
@@ -328,6 +327,13 @@ Public Class ImportacaoTests
                End Sub)
         stDigital.pastapadrao = ""
         Directory.Delete(pasta, True)
+        Return lidos
+    End Function
+
+    <Fact>
+    Public Sub Client_import_of_an_Allianz_pdf_without_a_phone_fills_the_record()
+        Dim falhas As New List(Of String)
+        Dim lidos = ImportarNoCliente(Allianz, falhas)
         ' No phone to read stops nothing: the name and CPF come in.
         Assert.Empty(falhas)
         Assert.Equal("JULIA DAS IMPORTACOES|123.456.789-09", lidos)
@@ -340,32 +346,8 @@ Public Class ImportacaoTests
 
     <Fact>
     Public Sub Client_import_of_a_Bradesco_endorsement_reads_an_accented_holder_name_whole()
-        AtrasDaLicenca()
-        CadastrosDaImportacao()
         Dim falhas As New List(Of String)
-        Dim pasta = Path.Combine(Path.GetTempPath(), "sytelio-importar-" & Guid.NewGuid().ToString("N"))
-        Directory.CreateDirectory(pasta)
-        EscreverPdf(Path.Combine(pasta, "proposta.pdf"), BradescoEndosso)
-        stDigital.pastapadrao = pasta
-        Dim lidos As String = ""
-        ' The insured's record open for change, the endorsement imported into it and the record read back unsaved.
-        Ui.Run(Sub()
-                   stCliente.codcli = Consultar("select codcli from clientes where codigocliente='IMP001'")
-                   stCliente.operacao = "A"
-                   stCliente.botaosalvar = True
-                   stCliente.sairdireto = False
-                   Formularios.frmClientes.Dispose()
-                   abrir_form(Formularios.frmClientes, False)
-               End Sub)
-        SegurosTests.Rodar(Sub() SegurosTests.Acionar(Formularios.frmClientes, "navImportar"), New Dictionary(Of String, Action(Of Form)) From {{"frmImportaProposta", AddressOf Importar}}, falhas)
-        Ui.Run(Sub()
-                   Dim linha = Formularios.frmClientes.tbCliente.Rows(0)
-                   lidos = linha("nome") & "|" & linha("cpf")
-                   Formularios.frmClientes.Dispose()
-                   stFormulario.janelassimultaneas = False
-               End Sub)
-        stDigital.pastapadrao = ""
-        Directory.Delete(pasta, True)
+        Dim lidos = ImportarNoCliente(BradescoEndosso, falhas)
         ' The name comes in whole, its accented letters with it.
         Assert.Empty(falhas)
         Assert.Equal("JOÃO DA CONCEIÇÃO|123.456.789-09", lidos)
